@@ -1,0 +1,57 @@
+Partial Class frmCheck
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents WO_Number As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblwords As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Print_DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Post_dateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents printdate As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Due_DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Vendor_NameTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents PropertyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UnitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UnitTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.UnitTableAdapter
+    Friend WithEvents TenantBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TenantTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.TenantTableAdapter
+    Friend WithEvents PropertyTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.PropertyTableAdapter
+    Friend WithEvents PropertyDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LblStatus As System.Windows.Forms.Label
+    Friend WithEvents Check_NbrLabel As System.Windows.Forms.Label
+    Friend WithEvents txtType As System.Windows.Forms.TextBox
+    Friend WithEvents GLAcctsBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents lbRecon As System.Windows.Forms.Label
+    Friend WithEvents ReconciledCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents btnClear As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnAddItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmbConsolidated As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCons As System.Windows.Forms.Label
+    Friend WithEvents UsrAcct1 As BRIDEVIK.usrAcct
+    Friend WithEvents InvoicesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoicesTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.InvoicesTableAdapter
+    Friend WithEvents InvoicesDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents WorkOrderBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents WorkOrderTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.WorkOrderTableAdapter
+    Friend WithEvents WorkOrderDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents Check_Nbr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VendorNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Entry_Date As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Check_Amt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RectangleShape4 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+End Class

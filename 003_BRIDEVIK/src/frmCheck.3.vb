@@ -1,0 +1,367 @@
+Partial Public Class frmCheck
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Edit path rebuilds every item from the grid and saves. New path fills the check, saves items
+    ''' then check, and may advance numbering and post. An unknown property or unit shows a message
+    ''' and returns before any table adapter Update runs.
+    ''' </summary>
+    Private Sub SaveCheck()
+
+        Dim i%, sFilter$
+        Dim ID As Guid
+        Dim AcctGroupID As Guid, PropertyID As Guid
+        Dim CheckNbr$
+        Dim CheckAmt As Decimal = 0
+        Dim CheckDate As Date
+        Dim j As Integer
+        Dim CheckDataRow As DataRowView
+        Dim uRowItem As usrRowItems
+
+        'Update check
+        If Not (IsNew) Then
+            Me.SuspendLayout()
+
+            ' Stops bound controls refreshing on every delete and add. Notifications are turned
+            ' back on only after the tables are refilled.
+            ChecksBindingSource.RaiseListChangedEvents = False
+            CheckItemsBindingSource.RaiseListChangedEvents = False
+
+            ChecksBindingSource.Current("SystemPrint") = RadioButton1.Checked
+            If ChecksBindingSource.Current("Type") = 3 Then
+                ChecksBindingSource.Current("PostStatus") = cmbPeriod.SelectedIndex
+                ChecksBindingSource.Current("Entry_date") = DBNull.Value
+            End If
+
+
+            'take all check items out, then add 1 by 1. This allows items to be deleted.
+            For Each CheckDataRow In CheckItemsBindingSource
+                ' Deleting every item and re-adding from the grid is what removes items dropped in
+                ' the grid. Each save gives the surviving items new IDs.
+                CheckDataRow.Delete()
+            Next
+
+            For i = 1 To UsrCheckItems2.RowCount
+                uRowItem = UsrCheckItems2.Item(i)
+                If uRowItem IsNot Nothing Then
+                    CheckItemsBindingSource.AddNew()
+                    CheckItemsBindingSource.Current("ID") = Guid.NewGuid
+                    CheckItemsBindingSource.Current("Check_ID") = ChecksBindingSource.Current("ID")
+                    ' CInt and CDec raise an exception on non-numeric text, before anything is
+                    ' written.
+                    CheckItemsBindingSource.Current("Item_Number") = CInt(uRowItem.TXTNum.Text)
+                    CheckItemsBindingSource.Current("Account") = uRowItem.UsrAcct1.Account
+                    CheckItemsBindingSource.Current("Amt") = CDec(uRowItem.txtAmount.Text)
+
+                    ' Running total of item amounts, e.g. 100.00 and 25.50 give 125.50.
+                    CheckAmt = CheckAmt + CDec(uRowItem.txtAmount.Text)
+
+                    If uRowItem.txtDescription.Text.Trim > "" Then
+                        CheckItemsBindingSource.Current("Description") = uRowItem.txtDescription.Text
+                    Else
+                        CheckItemsBindingSource.Current("Description") = "N/A"
+                    End If
+                    CheckItemsBindingSource.Current("Cash_account") = UsrAcct1.Account
+                    CheckItemsBindingSource.Current("Property_Name") = uRowItem.cmbProperty.Text
+
+                    'find property id based on name 
+                    sFilter = PropertyBindingSource.Filter
+                    ' Doubling quotes keeps a name containing an apostrophe from breaking the
+                    ' filter. The name must match exactly one property. None or duplicates abort
+                    ' the save.
+                    PropertyBindingSource.Filter = "Property_Name = '" & Replace(uRowItem.cmbProperty.Text, "'", "''") & "'"
+                    If PropertyBindingSource.Count <> 1 Then
+                        MsgBox("Property '" & uRowItem.cmbProperty.Text & "' not found.")
+                        PropertyBindingSource.Filter = sFilter
+                        Exit Sub 'do not post unless property is found...
+                    End If
+                    PropertyID = PropertyBindingSource.Current("ID")
+                    CheckItemsBindingSource.Current("Property_ID") = PropertyBindingSource.Current("ID")
+                    PropertyBindingSource.Filter = sFilter
+
+                    CheckItemsBindingSource.Current("Group_ID") = ChecksBindingSource.Current("Group_ID")
+
+                    ' Template items carry an empty check number. Other items copy the check's
+                    ' number only when it is not null.
+                    If ComboBox1.Text = "Permanent (Template)" Then
+                        CheckItemsBindingSource.Current("Check_nbr") = ""
+                    Else
+                        If Not IsDBNull(ChecksBindingSource.Current("Check_nbr")) Then
+                            CheckItemsBindingSource.Current("Check_nbr") = ChecksBindingSource.Current("Check_nbr")
+                        End If
+                    End If
+
+                    If uRowItem.cmbUnit.Text > "" Then
+
+                        sFilter = UnitBindingSource.Filter
+                        CheckItemsBindingSource.Current("Unit_nbr") = uRowItem.cmbUnit.Text
+                        ' The unit is searched only within the property just found, so the same
+                        ' unit number under another property does not match.
+                        UnitBindingSource.Filter = "property_ID = '" & PropertyID.ToString & "' and Unit_Nbr ='" & Replace(uRowItem.cmbUnit.Text, "'", "''") & "'"
+                        If UnitBindingSource.Count <> 1 Then
+                            MsgBox("Unit '" & uRowItem.cmbUnit.Text & "' not found.")
+                            UnitBindingSource.Filter = sFilter
+                            Exit Sub 'do not post unless property is found...
+                        End If
+                        CheckItemsBindingSource.Current("Unit_ID") = UnitBindingSource.Current("ID")
+                        UnitBindingSource.Filter = sFilter
+                    End If
+
+                    'Use check's work order number for the entire check
+                    If Not IsDBNull(CheckItemsBindingSource.Current("WO_Number")) Then
+                        CheckItemsBindingSource.Current("WO_Number") = CheckItemsBindingSource.Current("WO_Number")
+                    End If
+
+                    CheckItemsBindingSource.Current("Date_Update") = Now
+                    CheckItemsBindingSource.Current("Updated_By") = gUser.Name
+
+                End If
+            Next
+
+            ' Either branch stores the same value, so Check_Amt always equals the item sum. With
+            ' no grid rows in the new path it becomes 0.
+            If CheckAmt <> CDec(Check_AmtTextBox.Text) Then
+                'recalc check amount
+                ChecksBindingSource.Current("Check_Amt") = CheckAmt
+            Else
+                ChecksBindingSource.Current("Check_Amt") = CDec(Check_AmtTextBox.Text)
+            End If
+
+            Me.Validate()
+            ChecksBindingSource.EndEdit()
+            CheckItemsBindingSource.EndEdit()
+            ' Both tables are written, then reloaded so the form shows stored values.
+            ChecksTableAdapter.Update(Me._2008dataDataSet.Checks)
+            CheckItemsTableAdapter.Update(Me._2008dataDataSet.CheckItems)
+
+            ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
+            CheckItemsTableAdapter.Fill(Me._2008dataDataSet.CheckItems)
+            ChecksBindingSource.RaiseListChangedEvents = True
+            CheckItemsBindingSource.RaiseListChangedEvents = True
+        Else
+
+            'add new check
+
+            CheckDate = CDate(Due_DateDateTimePicker.Value.ToShortDateString)
+            ' Captured before saves and refills so this check can be found again after posting.
+            ID = ChecksBindingSource.Current("ID")
+            AcctGroupID = frmMain.CheckBookBindingSource.Current("ID")
+            ChecksBindingSource.Current("Type") = ComboBox1.SelectedIndex
+            ChecksBindingSource.Current("Cash_account") = UsrAcct1.Account
+
+            CheckNbr = Check_NbrTextBox.Text.Trim
+
+            ' With no grid rows, Item_Count and Group_ID are left as they are and no items are
+            ' written, but the check itself is still saved.
+            If UsrCheckItems2.RowCount > 0 Then
+
+                ChecksBindingSource.Current("Item_Count") = UsrCheckItems2.RowCount
+                ChecksBindingSource.Current("Group_ID") = AcctGroupID
+
+                If VendorBindingSource Is Nothing = True Then
+                    If Not IsDBNull(VendorBindingSource.Current("ID")) Then
+                        ChecksBindingSource.Current("Vendor_ID") = VendorBindingSource.Current("ID")
+                    End If
+                End If
+
+
+                If Not VendorID = Guid.Empty Then
+                    ChecksBindingSource.Current("Vendor_ID") = VendorID
+                ElseIf ComboBox1.Text = "Tenant" Then
+                    ChecksBindingSource.Current("Vendor_ID") = TenantBindingSource.Current("ID")
+                End If
+
+                ChecksBindingSource.Current("SystemPrint") = RadioButton1.Checked
+
+                'Only do this when loaded, otherwise leave post status alone...
+                If ChecksBindingSource.Current("Type") = 3 Then
+                    ChecksBindingSource.Current("PostStatus") = cmbPeriod.SelectedIndex
+                    ChecksBindingSource.Current("Post") = ckPost.Checked
+                    ChecksBindingSource.Current("Check_nbr") = ""
+                    ChecksBindingSource.Current("Due_Date") = DBNull.Value
+                    ChecksBindingSource.Current("Entry_Date") = DBNull.Value
+
+                Else
+                    ' Otherwise the status is 3 only for cash accounting and a nonzero type. All
+                    ' other cases start at 0.
+                    If frmMain.CheckBookBindingSource.Current("Accounting_Method") = 1 _
+                        And ChecksBindingSource.Current("Type") <> 0 Then 'cash accounting
+                        ChecksBindingSource.Current("PostStatus") = 3 'voided and needs to be posted
+                    Else
+                        ChecksBindingSource.Current("PostStatus") = 0
+                    End If
+
+                    ChecksBindingSource.Current("Check_nbr") = CheckNbr
+                    ChecksBindingSource.Current("Due_Date") = CDate(Due_DateDateTimePicker.Value.ToShortDateString)
+                    ' Entry date is set to the due date, not the current date.
+                    ChecksBindingSource.Current("Entry_Date") = CDate(Due_DateDateTimePicker.Value.ToShortDateString)
+
+                End If
+
+                ChecksBindingSource.Current("Date_Update") = Now
+                ChecksBindingSource.Current("Updated_By") = gUser.Name
+                ChecksBindingSource.Current("Cash_account") = UsrAcct1.Account
+
+
+                'Add check items for AcctGroups or permanent checks...
+                For j = 1 To UsrCheckItems2.RowCount
+                    uRowItem = UsrCheckItems2.Item(j)
+                    PropertyID = Guid.Empty
+                    If uRowItem IsNot Nothing Then
+                        CheckItemsBindingSource.AddNew()
+                        CheckItemsBindingSource.Current("ID") = Guid.NewGuid
+                        CheckItemsBindingSource.Current("Check_ID") = ChecksBindingSource.Current("ID")
+                        CheckItemsBindingSource.Current("Item_Number") = CInt(uRowItem.TXTNum.Text)
+
+                        CheckItemsBindingSource.Current("Account") = uRowItem.UsrAcct1.Account
+                        CheckItemsBindingSource.Current("Amt") = CDec(uRowItem.txtAmount.Text)
+                        CheckAmt = CheckAmt + CDec(uRowItem.txtAmount.Text)
+
+
+                        If uRowItem.txtDescription.Text.Trim > "" Then
+                            CheckItemsBindingSource.Current("Description") = uRowItem.txtDescription.Text
+                        Else
+                            CheckItemsBindingSource.Current("Description") = "N/A"
+                        End If
+
+                        CheckItemsBindingSource.Current("Cash_account") = UsrAcct1.Account
+                        CheckItemsBindingSource.Current("Property_Name") = uRowItem.cmbProperty.Text
+
+                        'find property id based on name 
+                        sFilter = PropertyBindingSource.Filter
+                        PropertyBindingSource.Filter = "Property_Name = '" & Replace(uRowItem.cmbProperty.Text, "'", "''") & "'"
+
+                        If PropertyBindingSource.Count <> 1 Then
+                            MsgBox("Property '" & Replace(uRowItem.cmbProperty.Text, "'", "''") & "' not found.")
+                            PropertyBindingSource.Filter = sFilter
+                            Exit Sub 'do not post unless property is found...
+                        End If
+                        PropertyID = PropertyBindingSource.Current("ID")
+                        CheckItemsBindingSource.Current("Property_ID") = PropertyBindingSource.Current("ID")
+
+                        PropertyBindingSource.Filter = sFilter
+
+                        CheckItemsBindingSource.Current("Group_ID") = ChecksBindingSource.Current("Group_ID")
+
+                        If ComboBox1.Text = "Permanent (Template)" Then
+                            CheckItemsBindingSource.Current("Check_nbr") = ""
+                        Else
+                            If Not IsDBNull(ChecksBindingSource.Current("Check_nbr")) Then
+                                CheckItemsBindingSource.Current("Check_nbr") = ChecksBindingSource.Current("Check_nbr")
+                            End If
+                        End If
+
+                        '----------------------------------------
+                        If uRowItem.cmbUnit.Text > "" Then
+
+                            sFilter = UnitBindingSource.Filter
+                            CheckItemsBindingSource.Current("Unit_nbr") = uRowItem.cmbUnit.Text
+                            UnitBindingSource.Filter = "property_ID = '" & PropertyID.ToString & "' and Unit_Nbr ='" & Replace(uRowItem.cmbUnit.Text, "'", "''") & "'"
+                            If UnitBindingSource.Count <> 1 Then
+                                MsgBox("Unit '" & uRowItem.cmbUnit.Text & "' not found.")
+                                UnitBindingSource.Filter = sFilter
+                                Exit Sub 'do not post unless property is found
+                            End If
+                            CheckItemsBindingSource.Current("Unit_ID") = UnitBindingSource.Current("ID")
+                            UnitBindingSource.Filter = sFilter
+
+                        End If
+                        '----------------------------------------
+
+                        'Use check's work order number for the entire check
+                        If Not IsDBNull(CheckItemsBindingSource.Current("WO_Number")) Then
+                            CheckItemsBindingSource.Current("WO_Number") = CheckItemsBindingSource.Current("WO_Number")
+                        End If
+
+                        CheckItemsBindingSource.Current("Date_Update") = Now
+                        CheckItemsBindingSource.Current("Updated_By") = gUser.Name
+
+                    End If
+                Next
+
+                CheckItemsBindingSource.EndEdit()
+                ' In this path items are written before the check row at 273.
+                CheckItemsTableAdapter.Update(Me._2008dataDataSet.CheckItems)
+
+            End If
+
+            If CheckAmt <> CDec(Check_AmtTextBox.Text) Then
+                'recalc check amount
+                ChecksBindingSource.Current("Check_Amt") = CheckAmt
+            Else
+                ChecksBindingSource.Current("Check_Amt") = CDec(Check_AmtTextBox.Text)
+            End If
+
+            Me.Validate()
+            ChecksBindingSource.EndEdit()
+            ChecksTableAdapter.Update(Me._2008dataDataSet.Checks)
+
+            'update new check number only if not a template
+            If Not (ComboBox1.Text = "Permanent (Template)") Then
+
+                Dim bUpdateCheckNbr As Boolean = True
+
+                ' The prompt appears only when the typed number differs from NextCheck. Answering
+                ' No leaves the sequence unchanged.
+                If Not CheckNbr = NextCheck Then
+
+                    If MsgBox("Do you want to update your check numbering sequence to start with '" & CheckNbr & "?", MsgBoxStyle.YesNo, "New Check Number") = MsgBoxResult.No Then
+                        bUpdateCheckNbr = False
+                    End If
+                End If
+
+                If bUpdateCheckNbr Then
+                    ' Val takes leading digits, so "1005" gives 1005, "12A" gives 12 and
+                    ' non-numeric text gives 0.
+                    UpdateCheckNumber(ChecksBindingSource.Current("Group_ID"), UsrAcct1.Account, Val(CheckNbr))
+                End If
+
+                ' Posting needs the box visible, checked, and the user's posting permission.
+                ' Templates never reach this point.
+                If ckPost.Visible And ckPost.Checked And gUser.Edit_Posting Then
+
+                    If ChecksBindingSource.Count > 0 Then
+                        CheckDataRow = ChecksBindingSource.Current
+                        If PostPayable(CheckDataRow, Due_DateDateTimePicker.Value) Then
+
+                            ' Cash basis posts twice: post, reset status to 0, reload, re-find the
+                            ' check, post again. Accrual sets status 1 after one post.
+                            If frmMain.CheckBookBindingSource.Current("Accounting_Method") = 1 Then
+                                ' cash basis
+                                SetPostStatus(ChecksBindingSource.Current("ID"), 0, CheckDate)
+                                ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
+                                ' The refill moves Current, so the check is re-selected by the ID
+                                ' saved before any write. The filter is removed at the end of the
+                                ' new path.
+                                ChecksBindingSource.Filter = "id = '" & ID.ToString & "'"
+                                If ChecksBindingSource.Count > 0 Then
+                                    CheckDataRow = ChecksBindingSource.Current
+                                    Call PostPayable(CheckDataRow, Due_DateDateTimePicker.Value)
+                                End If
+
+                            Else
+                                'accrual basis
+                                SetPostStatus(ChecksBindingSource.Current("ID"), 1, CheckDate)
+                            End If
+
+                        End If
+
+                    End If
+
+
+                End If
+
+            End If
+
+            ChecksBindingSource.RemoveFilter()
+        End If
+
+
+        ' Pairs with SuspendLayout, which is called only when editing.
+        If Not (IsNew) Then
+            Me.ResumeLayout()
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmCheckbook
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BindingNavigatorMoveLastItem2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GLBindingsource As System.Windows.Forms.BindingSource
+    Friend WithEvents pnlNew As System.Windows.Forms.Panel
+    Friend WithEvents btnCancelNew As System.Windows.Forms.Button
+    Friend WithEvents rbca3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents btnNewCheckbook As System.Windows.Forms.Button
+    Friend WithEvents rbca5 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbca2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbCA1 As System.Windows.Forms.RadioButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents StatusDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserFieldSetup As System.Windows.Forms.TabPage
+    Friend WithEvents UserFieldsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UserFieldsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.UserFieldsTableAdapter
+    Friend WithEvents UserFieldsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents BindingNavigator3 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripComboBox3 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents BindingNavigatorMoveFirstItem3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorPositionItem3 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorMoveNextItem3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorAddNewItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents pnlCustom As System.Windows.Forms.Panel
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents User_TitleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents User_FormatComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PanelCaption As System.Windows.Forms.Label
+    Friend WithEvents CAM As System.Windows.Forms.TabPage
+    Friend WithEvents pnlCAM As System.Windows.Forms.Panel
+    Friend WithEvents lblCaption1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox10 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox7 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TenantTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.TenantTableAdapter
+    Friend WithEvents UnitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UnitTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.UnitTableAdapter
+    Friend WithEvents PostChargesAndCreditsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChargeReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditOrDeleteJournalEntriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateEvent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsddAssigned As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents TicklersDataSet1 As BRIDEVIK.TicklersDataSet
+    Friend WithEvents pnlDetail As System.Windows.Forms.Panel
+    Friend WithEvents DetailsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TitleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ActivityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Assigned_toTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TimeDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Date_EventDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents progressbar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents lblLogin As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblstatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnDetail As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnCalendar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ResolutionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompletedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ShowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlTickler As System.Windows.Forms.Panel
+    Friend WithEvents NewRecurringJournalEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditOrDeleteRecurringJournalEntriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PostRecurringJournalEntriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As ToolStripSeparator
+    Friend WithEvents CheckPageSetupDialog As PageSetupDialog
+    Friend WithEvents CheckPrintDialog As PrintDialog
+    Friend WithEvents ToolStripSeparator24 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator23 As ToolStripSeparator
+    Friend WithEvents lblNAG As Label
+    Friend WithEvents ToolStripSeparator25 As ToolStripSeparator
+    Friend WithEvents TicklersToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LogInAsAnotherUserToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CashAccountViewToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AccountViewToolStripMenuItem1 As ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmOptions
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlSecurity As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents UsersDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents UserNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Active As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Level1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Status As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents lblSecInfo As System.Windows.Forms.Label
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents User_PasswordTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lblPwd As System.Windows.Forms.Label
+    Friend WithEvents cmbStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbUser As System.Windows.Forms.ComboBox
+    Friend WithEvents UserNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SplitContainer6 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cmbPosting As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTicklers As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbOptions As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbReports As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbAccount As System.Windows.Forms.ComboBox
+    Friend WithEvents Access_CheckbookCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_AccountingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_UnitCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_PropertyCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_OwnerCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_TenantCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_PayablesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_ReceivablesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_PostingCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_TicklersCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Access_OptionsCheckBox As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmPost
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnPost As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents _2008dataDataSet As BRIDEVIK._2008dataDataSet
+    Friend WithEvents ReceiptsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReceiptsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.ReceiptsTableAdapter
+    Friend WithEvents ChecksBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ChecksTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.ChecksTableAdapter
+    Friend WithEvents ChecksDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ReceiptsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ONjournalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ONjournalTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.ONjournalTableAdapter
+    Friend WithEvents ONjournalDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TChargeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TChargeTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.TChargeTableAdapter
+    Friend WithEvents TChargeDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TransTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChgTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CRBcodeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Post As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents Entry_Nbr As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OJ_Date As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Account As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Description As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Credit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Debit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IDDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupIdDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PropertyIdDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DepositedDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents TenantBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TenantTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.TenantTableAdapter
+    Friend WithEvents dgTenant As System.Windows.Forms.DataGridView
+    Friend WithEvents ReceiptItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReceiptItemsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.ReceiptItemsTableAdapter
+    Friend WithEvents LblStatus As System.Windows.Forms.StatusStrip
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents CheckItemsBindingSource As System.Windows.Forms.BindingSource
+End Class

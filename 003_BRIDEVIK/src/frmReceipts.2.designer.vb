@@ -1,0 +1,54 @@
+Partial Class frmReceipts
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PropertyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PropertyTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.PropertyTableAdapter
+    Friend WithEvents UnitBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UnitTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.UnitTableAdapter
+    Friend WithEvents GLAcctsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GLAcctsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.GLAcctsTableAdapter
+    Friend WithEvents btnEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmbUnit As System.Windows.Forms.ComboBox
+    Friend WithEvents pnlShortTerm As System.Windows.Forms.Panel
+    Friend WithEvents UsrState1 As BRIDEVIK.usrState
+    Friend WithEvents CityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MoveInDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents MoveOutDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtProperty As System.Windows.Forms.TextBox
+    Friend WithEvents txtUnitNbr As System.Windows.Forms.TextBox
+    Friend WithEvents Entry_DateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtCash As System.Windows.Forms.TextBox
+    Friend WithEvents txtMoveout As System.Windows.Forms.TextBox
+    Friend WithEvents txtMovein As System.Windows.Forms.TextBox
+    Friend WithEvents txtPaymentType As System.Windows.Forms.TextBox
+    Friend WithEvents btnRev As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnNSF As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblPmtType As System.Windows.Forms.Label
+    Friend WithEvents cmbCash As BRIDEVIK.usrAcct
+    Friend WithEvents lblTtl As System.Windows.Forms.Label
+    Friend WithEvents ttlDuetxt As System.Windows.Forms.TextBox
+    Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents RectangleShape1 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents lblInfo As System.Windows.Forms.Label
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents PostStatus As System.Windows.Forms.TextBox
+    Friend WithEvents lblAlert As System.Windows.Forms.Label
+    Friend WithEvents chkTax As System.Windows.Forms.CheckBox
+    Friend WithEvents btnSaveAndNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReceiptItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReceiptItemsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.ReceiptItemsTableAdapter
+    Friend WithEvents TChargeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TChargeTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.TChargeTableAdapter
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TChargeDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents gbDeposits As System.Windows.Forms.GroupBox
+    Friend WithEvents UsrAcct3 As usrAcct
+    Friend WithEvents UsrAcct1 As usrAcct
+    Friend WithEvents UsrAcct2 As usrAcct
+    Friend WithEvents Cleaning_DepositTextBox As System.Windows.Forms.TextBox
+End Class

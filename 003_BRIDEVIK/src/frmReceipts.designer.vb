@@ -1,0 +1,53 @@
+Partial Class frmReceipts
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _2008dataDataSet As BRIDEVIK._2008dataDataSet
+    Friend WithEvents ReceiptsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReceiptsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.ReceiptsTableAdapter
+    Friend WithEvents ReceiptsBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ReceiptsBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GrpIdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PropIdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrpPropTenChkDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrpPropDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrpPropTenDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem1DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem3DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem4DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem5DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem6DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem7DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem8DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem9DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MultItem10DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckChargeAcctDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrpPropUnitTenDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OtherAcctsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OtherAcctsTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.OtherAcctsTableAdapter
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents ReceiptsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TenantBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TenantTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.TenantTableAdapter
+    Friend WithEvents UnitNbrDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DisplayName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CurrentBalanceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VendorBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VendorTableAdapter As BRIDEVIK._2008dataDataSetTableAdapters.VendorTableAdapter
+    Friend WithEvents VendorDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ReceiptsDataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents cmbPmtType As System.Windows.Forms.ComboBox
+    Friend WithEvents NoteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Check_NbrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Check_AmtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tenant_NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents pnlNSF As System.Windows.Forms.Panel
+    Friend WithEvents NSF_ChargeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cmbProperty As System.Windows.Forms.ComboBox
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+End Class

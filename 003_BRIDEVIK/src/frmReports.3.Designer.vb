@@ -1,0 +1,4 @@
+Partial Class frmReports
+    Inherits System.Windows.Forms.Form
+
+End Class

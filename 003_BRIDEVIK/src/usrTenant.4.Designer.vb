@@ -1,0 +1,54 @@
+Partial Class usrTenant
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Rent_DueTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lblLine As System.Windows.Forms.Label
+    Friend WithEvents TxtTaxDue As System.Windows.Forms.TextBox
+    Friend WithEvents Late_DueTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Base_RentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Current_BalanceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OneTime_ChargeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Late_FeeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PastDueTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents CAM_PastTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CAM_DUETextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CAM_ChargeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents YTD_RentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Receipt_MTDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Nbr_non_Suff_FundsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Nbr_Times_LateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cleaning_FeeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Security_DepositTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Last_Mo_DepositTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Ledger As System.Windows.Forms.TabPage
+    Friend WithEvents pnlLedgerItem As System.Windows.Forms.Panel
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents cmbItemType As System.Windows.Forms.ComboBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents ChargeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DescriptionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TChargeDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnadd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnTrucate As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents cmbSortorder As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents cmbSortField As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Lease As System.Windows.Forms.TabPage
+End Class

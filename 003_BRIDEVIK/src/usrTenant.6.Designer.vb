@@ -1,0 +1,56 @@
+Partial Class usrTenant
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtRate As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents cmbPayment As System.Windows.Forms.ComboBox
+    Friend WithEvents Loan_1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Loan_1_DateDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtannlPrincipal As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents txtannlinterest As System.Windows.Forms.TextBox
+    Friend WithEvents Principal_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtannlPayment As System.Windows.Forms.TextBox
+    Friend WithEvents txtnxtdue As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents Interest_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtpayment As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Tracking As System.Windows.Forms.TabPage
+    Friend WithEvents pnlVerbiage As System.Windows.Forms.Panel
+    Friend WithEvents CITATIONTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VERBIAGETextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents SplitContainer12 As System.Windows.Forms.SplitContainer
+    Friend WithEvents VIOLATIONSDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents btnBrowse As System.Windows.Forms.Button
+    Friend WithEvents LetterTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UsrAcct1 As BRIDEVIK.usrAcct
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents CommentsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HistoryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Date_Next_InspectDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Date_Next_StepDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Date_CreatedDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents FineTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RuleNameComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents StatusTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TITLETextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StepTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Date_CreatedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Date_Next_StepTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Date_Next_InspectTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cmbStep As System.Windows.Forms.ComboBox
+End Class
