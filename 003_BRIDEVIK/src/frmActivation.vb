@@ -33,7 +33,7 @@ Public Class frmActivation
             Else
                 With gSerialrecord
                     .Owner = txtName.Text
-                    .Edition = FSinfo.Edition
+                    .Edition = [Enum].Parse(GetType(Edition), FSinfo.Edition.ToString)
                     .SN = Val(Me.TextBox1.Text)
                     .AP = FSinfo.AP
                     .Demo = False

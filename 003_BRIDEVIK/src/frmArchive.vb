@@ -71,12 +71,12 @@ Public Class frmArchive
                     myDatabase.Execute(sLocation)
                     sLocation = "insert into UserFields in '" & sArchiveSQL & "' select * from UserFields where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
                     myDatabase.Execute(sLocation)
-                    sLocation = "insert into Attachments in '" & sArchiveSQL & "' select * from Attachments where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
+                    sLocation = "insert into Attachments in '" & sArchiveSQL & "' select * from Attachments where Tenant_ID = " & sParentID
                     myDatabase.Execute(sLocation)
                     ' Now remove them from original Database
                     sSQL = "delete from Tcharge where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
                     myDatabase.Execute(sSQL)
-                    sSQL = "delete from Attachments  where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
+                    sSQL = "delete from Attachments  where Tenant_ID = " & sParentID
                     myDatabase.Execute(sSQL)
                     sSQL = "delete from UserFields  where Tenant_ID =" & sParentID & " and Group_ID = {" & strGroupID & "}"
                     myDatabase.Execute(sSQL)

@@ -487,16 +487,16 @@ Partial Public Class frmCheck
         'THIS GETS CALLED EVERYTIME FORM IS CLICKED TO BRING IT TO FRONT!
     End Sub
 
-    Private Sub frmCheck_ForeColorChanged(sender As Object, e As System.EventArgs)
+    Private Sub frmCheck_ForeColorChanged(sender As Object, e As System.EventArgs) Handles Me.ForeColorChanged
 
     End Sub
-    Private Sub frmCheck_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmCheck_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Me.Hide()
         frmMain.EnableMenus()
     End Sub
 
-    Private Sub frmCheck_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmCheck_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim sAcct, sdesc As String
 
         If IsNew Then

@@ -461,11 +461,11 @@ Partial Public Class frmCheck
         btnDeleteItem.Enabled = (UsrCheckItems2.RowCount > 0)
     End Sub
 
-    Private Sub UsrCheckItems2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub UsrCheckItems2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UsrCheckItems2.KeyDown
 
     End Sub
 
-    Private Sub UsrCheckItems2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub UsrCheckItems2_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UsrCheckItems2.KeyUp
     End Sub
 
     Private Sub Print_Acct_NbrLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

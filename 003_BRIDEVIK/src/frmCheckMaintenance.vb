@@ -56,7 +56,7 @@ Public Class frmCheckMaintenance
             Me.ToolStripProgressBar1.Value = 0
             Me.ToolStripStatusLabel1.Text = "Initializing..."
 
-            StrSQL = "Select * from checks where Group_ID = '" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and Cash_Acct =[pCashAcct]"
+            StrSQL = "Select * from checks where Group_ID = '" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and Cash_Account =[pCashAcct]"
             Select Case Me.ComboBox1.SelectedIndex
                 Case 0 'Reconciled Checks
                     StrSQL = StrSQL & " and Reconciled =true"

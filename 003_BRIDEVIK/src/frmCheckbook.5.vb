@@ -41,7 +41,7 @@ Partial Public Class frmCheckbook
 
     End Sub
 
-    Private Sub MaskedTextBox1_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub MaskedTextBox1_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles MaskedTextBox1.MaskInputRejected
 
     End Sub
 
@@ -81,7 +81,7 @@ Partial Public Class frmCheckbook
         ChangeFY()
     End Sub
 
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown2.ValueChanged
         ChangeFY()
     End Sub
 
@@ -89,11 +89,11 @@ Partial Public Class frmCheckbook
 
     End Sub
 
-    Private Sub TableLayoutPanel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub TableLayoutPanel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TableLayoutPanel5.Paint
 
     End Sub
 
-    Private Sub Label37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label37.Click
 
     End Sub
 
@@ -171,15 +171,15 @@ Partial Public Class frmCheckbook
 
     End Sub
 
-    Private Sub TextBox4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.DoubleClick
         RunExecute(FKCheckBookMICRBindingSource.Current("Website"), "")
     End Sub
 
-    Private Sub TextBox4_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox4_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox4.MouseDoubleClick
 
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
 
     End Sub
 

@@ -201,7 +201,7 @@ Partial Public Class frmCheckbook
 
     End Sub
 
-    Private Sub ToolStripLabel8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripLabel8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripLabel8.Click
 
     End Sub
 

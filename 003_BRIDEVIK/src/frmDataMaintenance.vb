@@ -8,7 +8,7 @@ Public Class frmDataMaintenance
         Me.Dispose()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         validatecheckposting()
     End Sub
 
@@ -162,7 +162,7 @@ Public Class frmDataMaintenance
     End Sub
 
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         With Me.OpenFileDialog1
             .InitialDirectory = guDataPath
             .CheckFileExists = True
@@ -178,7 +178,7 @@ Public Class frmDataMaintenance
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim db As Database, db1 As Database
         Dim rstq As Recordset
         Dim rstq1 As Recordset
@@ -276,7 +276,7 @@ Public Class frmDataMaintenance
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim db As Database, db1 As Database
         Dim rstq As Recordset
         Dim rstq1 As Recordset

@@ -1,8 +1,6 @@
 Partial Public Class frmMailMerge
     Inherits System.Windows.Forms.Form
 
-    Private Filter As String
-
     ''' <summary>
     ''' Rebuilds the grid filter for the chosen scope: 0 is the whole group, 1 is the current
     ''' property and 2 is the properties picked in UsrPropSelect1. It does nothing to the filters

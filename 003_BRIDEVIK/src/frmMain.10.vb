@@ -1,8 +1,8 @@
 Partial Public Class frmMain
 	Inherits System.Windows.Forms.Form
 
-	Private ddCheckbooks As New ToolStripBoundDropdown
-	Private ddProperties As New ToolStripBoundDropdown
+	Friend ddCheckbooks As New ToolStripBoundDropdown
+	Friend ddProperties As New ToolStripBoundDropdown
 	Private date1 As New ToolStripMonthCalendar
 	Private date2 As New ToolStripMonthCalendar
 	Private newcal As New ToolStripMonthCalendar
@@ -10,7 +10,7 @@ Partial Public Class frmMain
 	Private lblDate As New ToolStripLabel
 	Private lblProp As New ToolStripLabel
 	Private lblCkbk As New ToolStripLabel
-	Dim bInitDate As Boolean = False
+	Friend bInitDate As Boolean = False
 	Public bDatabaseLoading As Boolean = False
 	Public Initing As Boolean = False
 
@@ -304,7 +304,7 @@ Partial Public Class frmMain
 	End Sub
 
 	Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-		Me.Dispose()
+		Me.Close()
 	End Sub
 
 	Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

@@ -64,7 +64,7 @@ Partial Public Class frmMain
         ElseIf gSerialrecord.Edition = Edition.DEMONSTRATION Then
             ' The trial lasts 60 days from StartDate. If the start was 50 days ago, the expiry is
             ' 10 days ahead and the banner shows 11 days.
-            Dim expiredate As Date = DateAdd(DateInterval.Day, 60, gSerialrecord.StartDate)
+            Dim expiredate As Date = DateAdd(DateInterval.Day, 60, CDate(gSerialrecord.StartDate))
             Dim days As Integer = DateDiff(DateInterval.Day, Now, expiredate) + 1
 
             lblNAG.BackColor = Color.Gold

@@ -76,20 +76,5 @@ Partial Public Class frmMain
     Friend WithEvents GettingStartedWithBRIDEVIK10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DatabaseMaintenanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    'windows API calls for determining resolution and screen size
-    Public Declare Function GetWindowRect Lib "user32.dll" (ByVal hwnd As Integer, ByRef lpRect As RECT) As Boolean
-
-    Public Declare Function GetDesktopWindow Lib "user32" () As Integer
-    Public Declare Function GetDC Lib "user32" (ByVal hwnd As Integer) As Integer
-    Public Declare Function GetDeviceCaps Lib "gdi32" (ByVal hdc As Integer, ByVal nIndex As Integer) As Integer
-    Public Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hdc As Integer) As Integer
-
-    Public Structure RECT
-        Dim Left As Integer
-        Dim Top As Integer
-        Dim Right As Integer
-        Dim Bottom As Integer
-    End Structure
-
     Public bDateChanging As Boolean
 End Class

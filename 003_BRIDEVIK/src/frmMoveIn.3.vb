@@ -411,7 +411,7 @@ Partial Public Class frmMoveIn
 
     End Sub
 
-    Private Sub UsrAcct2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UsrAcct2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsrAcct2.Load
 
     End Sub
     Private Sub TextBox34_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -286,16 +286,16 @@ Partial Public Class frmOptions
     End Sub
 
 
-    Private Sub UsersDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub UsersDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles UsersDataGridView.CellContentClick
 
     End Sub
 
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
     End Sub
 
 
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs)
+    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
 
         ' e.Node.Index is the position within the node's parent. Tree node order must match tab
         ' page order, and a child node selects the tab at its sibling index.
@@ -326,14 +326,14 @@ Partial Public Class frmOptions
 
     End Sub
 
-    Private Sub RuleNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RuleNameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RuleNameTextBox.TextChanged
     End Sub
 
     Private Sub DaysTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
-    Private Sub FineTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FineTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FineTextBox.TextChanged
 
     End Sub
 
@@ -345,7 +345,7 @@ Partial Public Class frmOptions
 
     End Sub
 
-    Private Sub ViolationMasterDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub ViolationMasterDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ViolationMasterDataGridView.CellContentClick
 
     End Sub
 
@@ -369,7 +369,7 @@ Partial Public Class frmOptions
 
     End Sub
 
-    Private Sub BindingNavigatorSaveItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorSaveItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSaveItem1.Click
 
         ' This saves only the events table. Steps, users and defaults are not written here.
         Me.Validate()

@@ -153,7 +153,7 @@ Partial Public Class frmPost
                 PostGridJournalEntries()
             Case "RecurJournal"
                 PostGridJournalEntries()
-            Case "DirectDeposit"
+            Case "DirectDeposits"
 
                 PostGridDirectDeposit()
         End Select

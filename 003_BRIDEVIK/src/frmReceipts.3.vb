@@ -85,7 +85,7 @@ Partial Public Class frmReceipts
                     If strComp > "" Then Ten.Fields("complement").Value = strComp
 
                 Else
-                    Ten.Fields("Occ_Business").Value = True
+                    Ten.Fields("OccType").Value = 2
                     Ten.Fields("Business_name").Value = Tenant_NameTextBox.Text
                 End If
                 Ten.Fields("Unit_Nbr").Value = cmbUnit.Text

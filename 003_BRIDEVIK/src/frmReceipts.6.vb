@@ -5,8 +5,6 @@ Imports CrystalDecisions.Shared
 Partial Public Class frmReceipts
     Inherits System.Windows.Forms.Form
 
-    Public Property Group As Guid
-
     ''' <summary>
     ''' Builds a three-level tree of property, unit and tenant with balances. It shows either the
     ''' main form's current property or every property in Group.

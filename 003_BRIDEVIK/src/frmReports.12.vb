@@ -51,7 +51,7 @@ Partial Public Class frmReports
 
     End Property
 
-    Private Sub frmReports_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmReports_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         ' In VB string comparison Nothing equals "", so this is false for both a null and an empty
         ' gSQL.
@@ -64,7 +64,7 @@ Partial Public Class frmReports
 
     End Sub
 
-    Private Sub frmReports_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmReports_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Closing the report document releases its resources when the form closes.
         If Not (reportDocument1 Is Nothing) Then
@@ -74,7 +74,7 @@ Partial Public Class frmReports
 
     End Sub
 
-    Private Sub Reports_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Reports_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Static bShowLabels As Boolean
 
         pnlbilling.Visible = False
@@ -199,7 +199,7 @@ Partial Public Class frmReports
         Me.ReceiptsTableAdapter.FillUniqueBy(Me._2008dataDataSet.Receipts)
         Me.TChargeTableAdapter.FillUniqueBy(Me._2008dataDataSet.TCharge)
         Me.ReportsTableAdapter.Fill(Me._2008dataDataSet.Reports)
-        Me.ReportsBindingSource.Sort = "Groupname Asc, Order ASC"
+        Me.ReportsBindingSource.Sort = "GroupName Asc, Order ASC"
 
         lblinfo.Text = "Select a report from the listing at left.  "
         UsrPropSelect1.Group = guGroupID
@@ -234,11 +234,11 @@ Partial Public Class frmReports
         LoadFavoriteReports()
     End Sub
 
-    Private Sub TreeView1_AfterExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView1_AfterExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterExpand
 
     End Sub
 
-    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         gSQL = ""
         lblReport.Text = e.Node.Text
         Dim bbb As Boolean
@@ -287,11 +287,11 @@ Partial Public Class frmReports
         lblinfo.Visible = Not bbb
     End Sub
 
-    Private Sub frmReports_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub frmReports_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
 
     End Sub
 
-    Private Sub frmReports_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmReports_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         pnlFavorites.Width = SplitContainer5.Panel1.Width - 108
         pnlFavorites.Top = 0
         pnlFavorites.Left = 0
@@ -299,7 +299,7 @@ Partial Public Class frmReports
 
     End Sub
 
-    Private Sub Reports_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Reports_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If Cursor.Current = Cursors.WaitCursor Then Cursor.Current = Cursors.Default
         ' Nodes.Item returns Nothing when no top-level node has that key, hence the check before
         ' Expand.
@@ -365,11 +365,11 @@ Partial Public Class frmReports
         SplitContainer1.SplitterDistance = 250
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
 
     End Sub
 
-    Private Sub cmbOpt2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbOpt2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOpt2.SelectedIndexChanged
         Dim nd As Long
         ' ReportName is only set in AfterSelect, so this handler expects a tree node to have been
         ' selected first.
@@ -413,16 +413,16 @@ Partial Public Class frmReports
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         frmQueryBuilder.ShowDialog(Me)
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         PreviewReport("")
     End Sub
 
-    Private Sub UsrPropSelect1_SelectionChanged(ByVal Selection As Integer)
+    Private Sub UsrPropSelect1_SelectionChanged(ByVal Selection As Integer) Handles UsrPropSelect1.SelectionChanged
         Call SetFilter()
         Call SetToFrom()
 
@@ -439,12 +439,12 @@ Partial Public Class frmReports
 
     End Sub
 
-    Private Sub cmbLimits_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbLimits_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLimits.SelectedIndexChanged
         Call SetToFrom()
 
     End Sub
 
-    Private Sub cmbSortField_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbSortField_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSortField.SelectedIndexChanged
         ' A new sort field resets the limit choice to its first entry before the to/from range is
         ' rebuilt.
         cmbLimits.SelectedIndex = 0
@@ -459,7 +459,7 @@ Partial Public Class frmReports
 
     End Sub
 
-    Private Sub ckSeparatePreview_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ckSeparatePreview_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckSeparatePreview.CheckedChanged
         ' A separate preview collapses the viewer pane and narrows the form to 580 px. An inline
         ' viewer needs 1000 px.
         SplitContainer2.Panel2Collapsed = ckSeparatePreview.Checked
@@ -493,7 +493,7 @@ Partial Public Class frmReports
 
     End Sub
 
-    Private Sub cmbOpt4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbOpt4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOpt4.SelectedIndexChanged
 
         If ReportName = "Operating Statement" Then
             Dim sd As Date

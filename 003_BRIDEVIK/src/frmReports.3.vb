@@ -22,7 +22,7 @@ Partial Public Class frmReports
     ''' when ckConsolidate is checked. tblGL must hold the chart of accounts in report order. tblck
     ''' supplies the income and expense account ranges.
     ''' </summary>
-    Public Sub BudgetingContent(ByVal tblWorking As Recordset, ByRef tblck As Recordset, ByRef tblGL As Recordset, ByRef srcdb As Database, ByRef tbloutprop As Recordset, ByRef tblProperties As Recordset, ByVal startdate1 As Date, ByVal enddate1 As Date)
+    Public Sub BudgetingContent(ByVal tblWorking As Recordset, ByRef tblck As Recordset, ByRef tblGL As Recordset, ByRef srcdb As DAO.Database, ByRef tbloutprop As Recordset, ByRef tblProperties As Recordset, ByVal startdate1 As Date, ByVal enddate1 As Date)
         Dim lngAccount As Long
         Dim curHeaderGL As Decimal = 0
         Dim curHeaderBudg As Decimal = 0

@@ -781,7 +781,6 @@ Partial Class frmReports
         '
         Me.ReportsBindingSource.DataMember = "Reports"
         Me.ReportsBindingSource.DataSource = Me._2008dataDataSet
-        Me.ReportsBindingSource.Sort = "Order ASC"
         '
         '_2008dataDataSet
         '
@@ -2271,6 +2270,7 @@ Partial Class frmReports
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ReportsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me._2008dataDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ReportsBindingSource.Sort = "Order ASC"
         Me.ToolStrip3.ResumeLayout(False)
         Me.ToolStrip3.PerformLayout()
         CType(Me.ReportsDataGridView2, System.ComponentModel.ISupportInitialize).EndInit()

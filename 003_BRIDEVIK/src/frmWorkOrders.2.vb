@@ -8,7 +8,7 @@ Partial Public Class frmWorkOrders
 
     End Sub
 
-    Private Sub StateTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StateTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StateTextBox.TextChanged
 
     End Sub
 
@@ -201,7 +201,7 @@ Partial Public Class frmWorkOrders
 
     End Sub
 
-    Private Sub WorkOrderBindingNavigator_RefreshItems(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WorkOrderBindingNavigator_RefreshItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WorkOrderBindingNavigator.RefreshItems
 
     End Sub
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -215,11 +215,11 @@ Partial Public Class frmWorkOrders
         End If
     End Sub
 
-    Private Sub WorkOrderDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub WorkOrderDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles WorkOrderDataGridView.CellContentClick
 
     End Sub
 
-    Private Sub UsrAcct1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UsrAcct1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsrAcct1.Load
 
     End Sub
 
@@ -317,7 +317,7 @@ Partial Public Class frmWorkOrders
 
     End Sub
 
-    Private Sub VendorBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VendorBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorBindingSource.CurrentChanged
 
     End Sub
 
@@ -376,7 +376,7 @@ Partial Public Class frmWorkOrders
         Setfilter()
     End Sub
 
-    Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.Click
 
 
     End Sub
@@ -513,7 +513,7 @@ Partial Public Class frmWorkOrders
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
     End Sub
 
-    Private Sub TreeView1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TreeView1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeView1.MouseClick
 
     End Sub
 

@@ -84,7 +84,7 @@ Partial Public Class frmWorkOrders
         frmMain.DisplayCharges("NEW", WorkOrderBindingSource.Current("Unit_ID").ToString, CDec(Act_CostTextBox.Text), "WO:" & WO_NbrTextBox.Text & "-" & TitleTextBox.Text)
     End Sub
 
-    Private Sub TreeView1_AfterSelect_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub TreeView1_AfterSelect_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         SelectNode(e.Node)
 
     End Sub

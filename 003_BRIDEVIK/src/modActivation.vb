@@ -16,6 +16,14 @@ Module modActivation
         BETA = 9
         INVALIDCODE = 98
         INVALIDDATEORSN = 99
+        ' The earlier editions' names, as the main window's checks still use them.
+        BASIC = EXPRESS
+        PLUS = STANDARD
+        PREMIER = ENTERPRISE
+        SINGLEUSER = STANDARD
+        MULTIUSER = UNLIMITED
+        DATABASE = ENTERPRISE
+        BETA_RELEASE = BETA
     End Enum
 
     Public Function StrVersion(ByVal Edition As Edition) As String

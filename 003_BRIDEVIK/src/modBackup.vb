@@ -102,6 +102,8 @@ Module modBackup
 		Dim Maxloc, DotLoc As Integer
         Const Slash = "\"
 		
+		' Paths from Mono's file dialogs use "/".
+		InName = InName.Replace("/", Slash)
 		DotLoc = InStr(InName, ".")
 		
 		' With no dot, the warning is shown and the function returns Nothing.

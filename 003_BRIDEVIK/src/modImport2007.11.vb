@@ -1,4 +1,5 @@
 Imports DAO
+Imports DAO.UpdateTypeEnum
 Imports VB = Microsoft.VisualBasic
 Partial Module modImport2007
     Function AppendProperties(ByVal srcdb, ByVal newdb) As Boolean

@@ -25,7 +25,7 @@ Partial Module modImport2007
         Public Type As String
     End Structure
 
-    Function ConvertBusiness(ByVal Type As String) As GNWizardFrameWork.modGeneral.uBusType
+    Function ConvertBusiness(ByVal Type As String) As modGeneral.uBusType
         Dim busType As String
         ' Matching ignores case. Unknown codes map to Other. A Nothing code throws on ToUpper.
         busType = Type.ToUpper
@@ -95,7 +95,7 @@ Partial Module modImport2007
                         If Not IsDBNull(srcrs.Fields("Description").Value) Then .Fields("Description").Value = srcrs.Fields("Description").Value
                         If Not IsDBNull(srcrs.Fields("OJ_Date").Value) Then .Fields("OJ_Date").Value = srcrs.Fields("OJ_Date").Value
                         .Fields("Date_Update").Value = Now
-                        .Fields("Updated_by").Value = GNWizardFrameWork.gUser.Name
+                        .Fields("Updated_by").Value = gUser.Name
                         .Update()
                     End With
                 End If
@@ -126,7 +126,7 @@ Partial Module modImport2007
             .Fields("Check_Nbr").Value = tblReceipt.Fields("Check_Nbr").Value
             .Fields("Receipt_ID").Value = tblReceipt.Fields("ID").Value
             .Fields("Date_Update").Value = Now
-            .Fields("Updated_by").Value = GNWizardFrameWork.gUser.Name
+            .Fields("Updated_by").Value = gUser.Name
             .Update()
         End With
 

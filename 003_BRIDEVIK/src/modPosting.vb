@@ -138,14 +138,14 @@ Module modPosting
 
                If Not IsDBNull(Checkrs.Fields("Invoice_ID").Value) And Checkrs.Fields("Invoice_ID").Value <> System.Guid.Empty Then
                   Dim inv As DAO.Recordset
-                  inv = db.OpenRecordset("select * from Invoices where Invoice_ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'")
+                  inv = db.OpenRecordset("select * from Invoices where ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'")
                   If inv.RecordCount <> 1 Then
                      MsgBox("Problem with Invoice")
                   Else
                      inv.Edit()
                      inv.Fields("Status").Value = 0
                      inv.Fields("Check_nbr").Value = dr.Item("Check_nbr") & "V"
-                     inv.Fields("Check_date_Paid").Value = dr.Item("Print_date")
+                     inv.Fields("PaymentDate").Value = dr.Item("Print_date")
                      inv.Fields("Check_amt").Value = -Checkrs.Fields("Amt").Value
                      inv.Fields("Updated_by").Value = gUser.Name
                      inv.Fields("Date_Update").Value = Now()
@@ -339,14 +339,14 @@ Module modPosting
                               Dim Amt1 As Decimal = 0
                               Dim inv As DAO.Recordset
                               Dim invi As DAO.Recordset
-                              inv = db.OpenRecordset("Select * from Invoice where Invoice_ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'")
+                              inv = db.OpenRecordset("Select * from Invoices where ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'")
                               If inv.RecordCount <> 1 Then
                                  MsgBox("Problem with Invoice")
                               Else
                                  ' Only one matching invoice item is updated. With zero or several
                                  ' matches the items are left alone, but the invoice header is
                                  ' still marked paid.
-                                 invi = db.OpenRecordset("Select * from InvoiceItem where Invoice_ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'" & " and Item_Number = " & Checkrs.Fields("ITem_Number").Value)
+                                 invi = db.OpenRecordset("Select * from InvoiceItems where Invoice_ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'" & " and Item_Number = " & Checkrs.Fields("ITem_Number").Value)
 
                                  If invi.RecordCount = 1 Then
                                     ' Amount_Paid is capped at the invoice item's amount. Example:

@@ -608,7 +608,7 @@ ContinueJLoop:
             ' totals keep adding up across properties.
             If CType(me1_rs.Fields("Property_ID").Value, Guid) <> PrevProp And PrevProp <> Guid.Empty Then
                 If frmReports.ckConsolidate.Checked = False Then
-                    TakeTotals(NetIndex, SqFt, NetIndex, dbtemp, ctr2, me1_rs.Fields("Account").Value, EndDate)
+                    TakeTotals(NetIndex, SqFt, NetIndex, mainds, ctr2, me1_rs.Fields("Account").Value, EndDate)
                     LoadOperatingTable(GroupID, PropertyID)
                 End If
             End If
@@ -673,7 +673,7 @@ ContinueJLoop:
         Loop
         ' The last property never meets a property change inside the loop, so its totals are
         ' written here.
-        TakeTotals(NetIndex, SqFt, NetIndex, dbtemp, ctr2, me1_rs.Fields("Account").Value, EndDate)
+        TakeTotals(NetIndex, SqFt, NetIndex, mainds, ctr2, me1_rs.Fields("Account").Value, EndDate)
 
         If frmReports.ckConsolidate.Checked = True Then
 

@@ -228,9 +228,9 @@ Partial Module modTenLedger
                                 LCharge = CDec(Amount)
                             End If
                         Case 2
-                            ' (days from late_date to Pdate + Grace_days) * Amount. For example, 5
+                            ' (days from late_date to Pdate + GraceDays) * Amount. For example, 5
                             ' days late, 3 grace days and Amount 2 give (5 + 3) * 2 = 16.
-                            LCharge = (((DateDiff(DateInterval.Day, CDate(Chargers.Fields("late_date").Value), Pdate)) + Chargers.Fields("Grace_days").Value) * Amount)
+                            LCharge = (((DateDiff(DateInterval.Day, CDate(Chargers.Fields("late_date").Value), Pdate)) + Chargers.Fields("GraceDays").Value) * Amount)
                         Case 3
                             LCharge = TenantTotalCharges(Chargers.Fields("ID").Value) * Amount
                         Case 4

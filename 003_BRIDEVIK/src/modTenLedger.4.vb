@@ -50,18 +50,24 @@ Partial Module modTenLedger
             drw("AmtApplied") = 0
             drw("Balance") = 0
 
-            ' Post_Date is set before PostAccrualCharges so the posting sees it. Both calls run
-            ' before the row is saved.
-            If Post Then
-                drw("Post_Date") = PDate
-                modPosting.PostAccrualCharges(drw, PDate)
-                UseTenantCredit(drw)
-            End If
+            If Post Then drw("Post_Date") = PDate
             drw("Date_Update") = Now
             drw("Updated_by") = gUser.Name
             bs.EndEdit()
 
             TChargeTA.Update(ds)
+            ' The posting routines take a DAO recordset: the saved row is reopened as one, with
+            ' its Post_Date set, and their changes are written back to it.
+            If Post Then
+                Dim qd As DAO.QueryDef = New DAO.DBEngine().OpenDatabase(gBRIDEVIKDatabase).CreateQueryDef("", "SELECT * FROM TCharge WHERE ID = [pID]")
+                qd.Parameters("pID").Value = drw("id")
+                Dim CRS As DAO.Recordset = qd.OpenRecordset()
+                CRS.Edit()
+                modPosting.PostAccrualCharges(CRS, PDate)
+                UseTenantCredit(CRS)
+                CRS.Update()
+                CRS.Close()
+            End If
         Catch ex As Exception
             ' Errors are handed to HandleError and not rethrown, so the caller cannot tell that
             ' nothing was saved.

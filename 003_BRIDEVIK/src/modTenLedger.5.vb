@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports DAO
+Imports DAO.UpdateTypeEnum
 Imports VB = Microsoft.VisualBasic
 Partial Module modTenLedger
 

@@ -10,7 +10,7 @@ Partial Module modTenLedger
         Dim tch As Recordset
         Dim pca As Decimal
         Dim env As New DBEngine
-        Dim db As Database
+        Dim db As DAO.Database
         Dim clrec As Decimal
         Dim iPaid As Decimal
 
@@ -255,8 +255,11 @@ Partial Module modTenLedger
             taxesCh = 0
             camCh = 0
 
+            ' GetChargeTotal reads a DAO recordset: each row is read back through one.
+            Dim qd As DAO.QueryDef = New DAO.DBEngine().OpenDatabase(gBRIDEVIKDatabase).CreateQueryDef("", "SELECT * FROM TCharge WHERE ID = [pID]")
             For Each TapplyRowView In TchargeBS
-                rTmp = TapplyRowView
+                qd.Parameters("pID").Value = TapplyRowView("ID")
+                rTmp = qd.OpenRecordset()
                 ' By position, netbal receives amount and netpastdue receives the open net.
                 GetChargeTotal(rTmp, netbal, netpastdue)
                 runningbal = netbal + runningbal
@@ -366,7 +369,7 @@ Partial Module modTenLedger
     Public Function UpdateTenantLedgerBalance(ByVal tenID As Guid, Optional bForce As Boolean = True, Optional ByVal dbPath As String = "", Optional ByVal bCleanup As Boolean = False) As Decimal
         'Forces to recalculate balance
         Dim env As New DBEngine
-        Dim db As Database
+        Dim db As DAO.Database
 
         Dim TenantR As Recordset
         Dim temp As Decimal

@@ -19,7 +19,39 @@ Partial Module modTenLedger
         SecurityDepositToOwner = 14
         CleaningDepositToOwner = 15
         LastMonthDepositToOwner = 16
+        OneTimeCharges = OneTime
+        PropertyTaxes = Taxes
+        Tax = Taxes
+        OtherCharges = 7
+        OtherCharge = 7
+        Rent = Base
+        Charge = Base
+        LateCharges = Late
+        LatFeeCharge = Late
+        Security = SecurityDeposit
+        Cleaning = CleaningDeposit
+        LastMonths = LastMonthDeposit
+        Maint = 17
+        Utils = 18
+        NSFCharge = 19
+        WriteOff = 20
+        BadDebt = 21
+        SecInterest = 22
+        Returned = 23
 	End Enum
+
+    ''' <summary>TCharge.Type of the ledger entries PostTenantJournalEntry writes (ChargeType's values).</summary>
+    Public Enum TDType
+        Payment = ChargeType.Payment
+        Credit = ChargeType.Credit
+        OneTimeCharge = ChargeType.OneTime
+        AdjustedBalance = ChargeType.AdjustedBalance
+        Tax = ChargeType.Taxes
+        OtherCharge = ChargeType.OtherCharge
+        CAMCharge = ChargeType.CAM
+        Rent = ChargeType.Base
+        LateFee = ChargeType.Late
+    End Enum
 	
     Public Sub UpdateTChargeName(ByVal TenID As System.Guid, ByVal Displayname As String)
         Dim rsT As DAO.Recordset

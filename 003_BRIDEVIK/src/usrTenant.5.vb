@@ -92,7 +92,7 @@ Partial Public Class usrTenant
     ''' The event is raised before Dispose so its handler can still save the dataset while the
     ''' control and its data exist.
     ''' </summary>
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         RaiseEvent DisposeTenant()
         Me.Dispose()
     End Sub

@@ -101,7 +101,7 @@ Partial Public Class usrTenant
 
     End Sub
 
-    Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView3_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView3.CellContentClick
 
     End Sub
 
@@ -366,10 +366,10 @@ Partial Public Class usrTenant
         End If
     End Sub
 
-    Private Sub OtherAcctsDataGridView_CellLeave(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub OtherAcctsDataGridView_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles OtherAcctsDataGridView.CellLeave
     End Sub
 
-    Private Sub OtherAcctsDataGridView_CellValidated(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub OtherAcctsDataGridView_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles OtherAcctsDataGridView.CellValidated
         UpdateCAMTotals()
     End Sub
 #End Region
@@ -419,7 +419,7 @@ Partial Public Class usrTenant
         End Try
     End Sub
 
-    Private Sub btnLeaseOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLeaseOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseOK.Click
         pnlNewLease.Visible = False
 
         ' EndEdit commits the pending tenant edits to the row before Update writes the Tenant
@@ -430,30 +430,30 @@ Partial Public Class usrTenant
         LeasesBindingSource.ResetBindings(False)
     End Sub
 
-    Private Sub btnLeaseCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLeaseCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseCancel.Click
         pnlNewLease.Visible = False
 
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
 
-    Private Sub LeasesDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub LeasesDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles LeasesDataGridView.CellClick
         btnLeaseOK.Enabled = True
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
     End Sub
 
-    Private Sub MaskedTextBox14_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub MaskedTextBox14_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles MaskedTextBox14.MaskInputRejected
 
     End Sub
 
-    Private Sub Label51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label51.Click
 
     End Sub
 

@@ -221,7 +221,7 @@ Partial Public Class usrTenant
         NumericUpDown2.Enabled = TaxableCheckBox.Checked
     End Sub
 
-    Private Sub OtherAcctsDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub OtherAcctsDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles OtherAcctsDataGridView.DataError
         Try
         Catch ex As Exception
             MsgBox(ex.Message)

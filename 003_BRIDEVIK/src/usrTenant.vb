@@ -5,8 +5,6 @@ Partial Public Class usrTenant
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Custom As System.Windows.Forms.TabPage
-
     Friend WithEvents BindingNavigator2 As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorCountItem1 As System.Windows.Forms.ToolStripLabel
     ''' <summary>

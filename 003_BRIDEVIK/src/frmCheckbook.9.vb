@@ -1,0 +1,44 @@
+Partial Public Class frmCheckbook
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Fills the checkbooks and the tables the form shows from the open database. Constraints stay
+    ''' off while the tables fill one at a time.
+    ''' </summary>
+    Private Sub Checkbook_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me._2008dataDataSet.EnforceConstraints = False
+        For Each ta As Object In New Object() {CheckBookTableAdapter, DefaultsTableAdapter, GlAcctsTableAdapter, MICRTableAdapter, _
+                                               OtherAcctsTableAdapter, UserFieldsTableAdapter, ReceiptsTableAdapter, ChecksTableAdapter, PropertyTableAdapter}
+            ta.Connection.ConnectionString = DataConnection
+        Next
+        DefaultsTableAdapter.Fill(Me._2008dataDataSet.GLAccts)
+        MICRTableAdapter.Fill(Me._2008dataDataSet.MICR)
+        OtherAcctsTableAdapter.Fill(Me._2008dataDataSet.OtherAccts)
+        UserFieldsTableAdapter.Fill(Me._2008dataDataSet.UserFields)
+        ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
+        ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
+        PropertyTableAdapter.Fill(Me._2008dataDataSet._Property)
+        CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
+    End Sub
+
+    Private Sub Checkbook_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        UpdateToolbar(CheckBookBindingNavigator, frmMain.ShowLabelsToolStripMenuItem.Checked)
+    End Sub
+
+    ''' <summary>
+    ''' Closing saves the checkbook, as the other maintenance screens do, and re-enables the main
+    ''' window's menus.
+    ''' </summary>
+    Private Sub Checkbook_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.Hide()
+        If CheckBookBindingSource.Current IsNot Nothing Then Save()
+        frmMain.EnableMenus()
+    End Sub
+
+    ' A new checkbook is made on the new-checkbook panel (name and chart of accounts).
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        CheckBookBindingSource.CancelEdit()
+        pnlNew.Visible = True
+        pnlNew.BringToFront()
+    End Sub
+End Class
