@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Accounting > Batch Journal Entries: many journal lines entered in one grid and saved to the
-''' ONjournal table together, optionally posted (PostJournal). With SetNew the grid starts with one new line;
-''' otherwise it lists the checkbook's unposted entries for editing.
+''' ONjournal table together, optionally posted (PostJournal). With SetNew the grid starts with
+''' one new line; otherwise it lists the checkbook's unposted entries for editing.
 ''' </summary>
 Public Class frmBatchJE
     Private bSetNew As Boolean = True

@@ -134,11 +134,8 @@ Public Class frmCharges
                 End If
                 TChargeBindingSource.Current("Type") = Accounttype
                 If ckPost.Checked Then
-                    ' Accrual entries are posted only when Accounting_Method > 0. The row is
-                    ' marked posted either way.
-                    If BRIDEVIK.frmMain.CheckBookBindingSource.Current("Accounting_Method") > 0 Then
-                        PostAccrualCharges(TChargeBindingSource.Current, dtPosting)
-                    End If
+                    ' Accrual entries are posted only when Accounting_Method > 0, from the saved
+                    ' row after the Update below. The row is marked posted either way.
                     ' The ToShortDateString round trip drops the time part.
                     TChargeBindingSource.Current("Post_Date") = CDate(dtPosting.ToShortDateString)
                     TChargeBindingSource.Current("poststatus") = 1
@@ -156,11 +153,17 @@ Public Class frmCharges
             ' The tenant ID is read before Update and Fill. Fill reloads TCharge, after which
             ' Current may be a different row.
             x = TChargeBindingSource.Current("Tenant_ID")
+            Dim chargeID As Guid = TChargeBindingSource.Current("ID")
             Me.Validate()
             TChargeBindingSource.EndEdit()
             ' Order matters here. Pending edits are pushed and saved, the table is reloaded, and
             ' only then is the tenant's ledger balance recomputed from the saved rows.
             TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
+            If bSetNew And ckPost.Checked AndAlso BRIDEVIK.frmMain.CheckBookBindingSource.Current("Accounting_Method") > 0 Then
+                Dim cdb As DAO.Database = New DAO.DBEngine().OpenDatabase(gBRIDEVIKDatabase)
+                PostAccrualCharges(cdb.OpenRecordset("SELECT * FROM TCharge WHERE ID = {guid {" & chargeID.ToString & "}}"), dtPosting)
+                cdb.Close()
+            End If
             TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
             UpdateTenantLedgerBalance(x, True, "", False)
             Enablesaved()
@@ -406,7 +409,7 @@ Public Class frmCharges
         Next
         PropertyBindingSource.RaiseListChangedEvents = True
         UnitBindingSource.Filter = "Group_ID ='" & GroupID.ToString & "'"
-        UnitBindingSource.Sort = "Unit_nbr Asc"
+        UnitBindingSource.Sort = "Unit_Nbr Asc"
         UnitBindingSource.MoveFirst()
         For Each y In UnitBindingSource
             xy = CType(UnitBindingSource.Current, DataRowView).Row
@@ -423,7 +426,7 @@ Public Class frmCharges
         Next
         UnitBindingSource.RaiseListChangedEvents = True
         TenantBindingSource.Filter = "Group_ID ='" & GroupID.ToString & "' and Status =0"
-        TenantBindingSource.Sort = "unit_nbr ASC"
+        TenantBindingSource.Sort = "Unit_Nbr ASC"
         TenantBindingSource.MoveFirst()
         For Each Parent In TenantBindingSource
             np = Parent("Property_Id").ToString
@@ -585,7 +588,7 @@ Public Class frmCharges
                     Else
                         For Each node1 As TreeNode In Node.Nodes
                             Debug.Print(node1.Text)
-                            If node1.Name = tCharge.TenantID Then
+                            If node1.Tag = tCharge.TenantID Then
                                 P = node1
                                 bf = True
                                 Exit For

@@ -45,6 +45,7 @@ Partial Public Class frmCheck
                 uRowItem = UsrCheckItems2.Item(i)
                 If uRowItem IsNot Nothing Then
                     CheckItemsBindingSource.AddNew()
+                    CheckItemsBindingSource.Position = CheckItemsBindingSource.Count - 1 ' Mono leaves Current on the row before
                     CheckItemsBindingSource.Current("ID") = Guid.NewGuid
                     CheckItemsBindingSource.Current("Check_ID") = ChecksBindingSource.Current("ID")
                     ' CInt and CDec raise an exception on non-numeric text, before anything is
@@ -128,6 +129,7 @@ Partial Public Class frmCheck
             End If
 
             Me.Validate()
+            PullBoundValues()
             ChecksBindingSource.EndEdit()
             CheckItemsBindingSource.EndEdit()
             ' Both tables are written, then reloaded so the form shows stored values.
@@ -209,6 +211,7 @@ Partial Public Class frmCheck
                     PropertyID = Guid.Empty
                     If uRowItem IsNot Nothing Then
                         CheckItemsBindingSource.AddNew()
+                        CheckItemsBindingSource.Position = CheckItemsBindingSource.Count - 1 ' Mono leaves Current on the row before
                         CheckItemsBindingSource.Current("ID") = Guid.NewGuid
                         CheckItemsBindingSource.Current("Check_ID") = ChecksBindingSource.Current("ID")
                         CheckItemsBindingSource.Current("Item_Number") = CInt(uRowItem.TXTNum.Text)
@@ -293,6 +296,7 @@ Partial Public Class frmCheck
             End If
 
             Me.Validate()
+            PullBoundValues()
             ChecksBindingSource.EndEdit()
             ChecksTableAdapter.Update(Me._2008dataDataSet.Checks)
 
@@ -362,6 +366,19 @@ Partial Public Class frmCheck
             Me.ResumeLayout()
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono's Validate and EndEdit don't pull the bound controls' text into the check row as .NET
+    ''' does; text that doesn't parse leaves the value as it was.
+    ''' </summary>
+    Private Sub PullBoundValues()
+        For Each b As Binding In ChecksBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
 
 End Class

@@ -415,7 +415,11 @@ Partial Public Class frmCheck
         Dim rvCheck As DataRowView
 
         IsNew = True
-        Me.ChecksBindingSource.AddNew()
+        ' A new check not saved yet is dropped, not kept as a blank check row.
+        Me.ChecksBindingSource.CancelEdit()
+        Dim rvNew As Object = Me.ChecksBindingSource.AddNew()
+        ' Mono leaves Current on the row before.
+        If Me.ChecksBindingSource.Current IsNot rvNew Then Me.ChecksBindingSource.Position = Me.ChecksBindingSource.IndexOf(rvNew)
 
         ' A fresh Guid is assigned before the item filter, so the item list matches only this new
         ' check and starts empty.

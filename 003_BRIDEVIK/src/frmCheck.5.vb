@@ -8,7 +8,7 @@ Partial Public Class frmCheck
     Inherits System.Windows.Forms.Form
 
 #Region "Load"
-    Private Sub Check_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Check_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The period list sits where the date picker is, so both take the same spot.
         cmbPeriod.Location = Due_DateDateTimePicker.Location
@@ -38,7 +38,7 @@ Partial Public Class frmCheck
         CenterPanel(Me, pnlManagement, 0.5)
         CenterPanel(Me, pnlProps, 0.5)
         ' Null selection cells show as checked.
-        Owner_PropertyDataGridView.Columns("Sel1").DefaultCellStyle.NullValue = True
+        Owner_PropertyDataGridView.Columns("sel1").DefaultCellStyle.NullValue = True
         dgvManagement.Columns("Selected1").DefaultCellStyle.NullValue = True
         My.Application.DoEvents()
         ' Each Dock is set in its own Try so one failure does not stop the others.
@@ -107,7 +107,11 @@ Partial Public Class frmCheck
         VendorBindingSource.Sort = "Vendor_Name ASC"
         ChecksBindingSource.Sort = "Vendor_Name ASC"
         CheckItemsBindingSource.Sort = "Item_Number ASC"
-        Owner_PropertyBindingSource.Sort = "Owner_Name ASC"
+        ' Mono can't sort an owner's properties while no owner is listed (no columns yet).
+        Try
+            Owner_PropertyBindingSource.Sort = "Owner_Name ASC"
+        Catch ex As ArgumentException
+        End Try
         OwnerBindingSource.Sort = "Name ASC"
 
         Owner_PropertyTableAdapter.Fill(Me._2008dataDataSet.Owner_Property)
@@ -127,6 +131,10 @@ Partial Public Class frmCheck
         VendorTableAdapter.Fill(Me._2008dataDataSet.Vendor)
 
         VendorYTDTableAdapter.Fill(Me._2008dataDataSet.VendorYTD)
+        ' Mono resolves the vendor's YTD rows (a relation) only while a vendor is listed, which
+        ' isn't so while the form is built; they are resolved again now.
+        VendorYTDBindingSource.DataMember = ""
+        VendorYTDBindingSource.DataMember = "Vendor_VendorYTD"
 
         ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
 
@@ -277,7 +285,7 @@ Partial Public Class frmCheck
     End Sub
 
 
-    Private Sub Check_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Check_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
 
 
         If System.Windows.Forms.Cursor.Current = Cursors.WaitCursor Then System.Windows.Forms.Cursor.Current = Cursors.Default

@@ -53,7 +53,7 @@ Partial Public Class frmCheck
             Next drv
 
             Dim r As DataRowView
-            UnitBindingSource.Sort = "Unit_nbr Asc"
+            UnitBindingSource.Sort = "Unit_Nbr Asc"
             UnitBindingSource.MoveFirst()
             For Each r In UnitBindingSource
                 UnitName = r("Unit_Nbr").ToString()
@@ -72,7 +72,7 @@ Partial Public Class frmCheck
 
             Dim person_cnt As Integer
 
-            TenantBindingSource.Sort = "unit_nbr ASC"
+            TenantBindingSource.Sort = "Unit_Nbr ASC"
             TenantBindingSource.MoveFirst()
             ' Counts every filtered tenant, including those the loop below does not place in the
             ' tree.

@@ -2492,7 +2492,7 @@ Partial Class frmCheckbook
         'btnCancelNew
         '
         Me.btnCancelNew.Name = "btnCancelNew"
-        Me.btnCancelNew.Location = New System.Drawing.Point(8, 8)
+        Me.btnCancelNew.Location = New System.Drawing.Point(360, 296)
         Me.btnCancelNew.Size = New System.Drawing.Size(100, 22)
         Me.btnCancelNew.Text = "Cancel"
         Me.btnCancelNew.UseVisualStyleBackColor = True
@@ -2500,22 +2500,22 @@ Partial Class frmCheckbook
         'rbca3
         '
         Me.rbca3.Name = "rbca3"
-        Me.rbca3.Location = New System.Drawing.Point(114, 8)
-        Me.rbca3.Size = New System.Drawing.Size(150, 22)
+        Me.rbca3.Location = New System.Drawing.Point(10, 66)
+        Me.rbca3.Size = New System.Drawing.Size(230, 22)
         Me.rbca3.Text = "Copy from a checkbook in another database"
         '
         'Label15
         '
         Me.Label15.Name = "Label15"
-        Me.Label15.Location = New System.Drawing.Point(270, 8)
-        Me.Label15.Size = New System.Drawing.Size(120, 22)
+        Me.Label15.Location = New System.Drawing.Point(10, 180)
+        Me.Label15.Size = New System.Drawing.Size(450, 22)
         Me.Label15.Text = ""
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'btnNewCheckbook
         '
         Me.btnNewCheckbook.Name = "btnNewCheckbook"
-        Me.btnNewCheckbook.Location = New System.Drawing.Point(8, 34)
+        Me.btnNewCheckbook.Location = New System.Drawing.Point(250, 296)
         Me.btnNewCheckbook.Size = New System.Drawing.Size(100, 22)
         Me.btnNewCheckbook.Text = "Create"
         Me.btnNewCheckbook.UseVisualStyleBackColor = True
@@ -2523,104 +2523,104 @@ Partial Class frmCheckbook
         'rbca5
         '
         Me.rbca5.Name = "rbca5"
-        Me.rbca5.Location = New System.Drawing.Point(114, 34)
-        Me.rbca5.Size = New System.Drawing.Size(150, 22)
+        Me.rbca5.Location = New System.Drawing.Point(10, 150)
+        Me.rbca5.Size = New System.Drawing.Size(330, 22)
         Me.rbca5.Text = "No chart of accounts"
         '
         'rbca2
         '
         Me.rbca2.Name = "rbca2"
-        Me.rbca2.Location = New System.Drawing.Point(270, 34)
-        Me.rbca2.Size = New System.Drawing.Size(150, 22)
+        Me.rbca2.Location = New System.Drawing.Point(10, 38)
+        Me.rbca2.Size = New System.Drawing.Size(230, 22)
         Me.rbca2.Text = "Copy from another checkbook"
         '
         'rbCA1
         '
         Me.rbCA1.Name = "rbCA1"
-        Me.rbCA1.Location = New System.Drawing.Point(8, 60)
-        Me.rbCA1.Size = New System.Drawing.Size(150, 22)
+        Me.rbCA1.Location = New System.Drawing.Point(10, 10)
+        Me.rbCA1.Size = New System.Drawing.Size(330, 22)
         Me.rbCA1.Text = "Default chart of accounts"
         '
         'ProgressBar1
         '
         Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Location = New System.Drawing.Point(164, 60)
-        Me.ProgressBar1.Size = New System.Drawing.Size(200, 22)
+        Me.ProgressBar1.Location = New System.Drawing.Point(10, 232)
+        Me.ProgressBar1.Size = New System.Drawing.Size(450, 22)
         '
         'ProgressBar2
         '
         Me.ProgressBar2.Name = "ProgressBar2"
-        Me.ProgressBar2.Location = New System.Drawing.Point(8, 86)
-        Me.ProgressBar2.Size = New System.Drawing.Size(200, 22)
+        Me.ProgressBar2.Location = New System.Drawing.Point(10, 252)
+        Me.ProgressBar2.Size = New System.Drawing.Size(450, 22)
         '
         'ProgressBar3
         '
         Me.ProgressBar3.Name = "ProgressBar3"
-        Me.ProgressBar3.Location = New System.Drawing.Point(214, 86)
-        Me.ProgressBar3.Size = New System.Drawing.Size(200, 22)
+        Me.ProgressBar3.Location = New System.Drawing.Point(10, 272)
+        Me.ProgressBar3.Size = New System.Drawing.Size(450, 22)
         '
         'rbca4
         '
         Me.rbca4.Name = "rbca4"
-        Me.rbca4.Location = New System.Drawing.Point(8, 112)
-        Me.rbca4.Size = New System.Drawing.Size(150, 22)
+        Me.rbca4.Location = New System.Drawing.Point(10, 122)
+        Me.rbca4.Size = New System.Drawing.Size(230, 22)
         Me.rbca4.Text = "Chart of accounts from a template file"
         '
         'Label40
         '
         Me.Label40.Name = "Label40"
-        Me.Label40.Location = New System.Drawing.Point(164, 112)
-        Me.Label40.Size = New System.Drawing.Size(120, 22)
+        Me.Label40.Location = New System.Drawing.Point(10, 204)
+        Me.Label40.Size = New System.Drawing.Size(220, 22)
         Me.Label40.Text = ""
         Me.Label40.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label41
         '
         Me.Label41.Name = "Label41"
-        Me.Label41.Location = New System.Drawing.Point(290, 112)
-        Me.Label41.Size = New System.Drawing.Size(120, 22)
+        Me.Label41.Location = New System.Drawing.Point(240, 204)
+        Me.Label41.Size = New System.Drawing.Size(220, 22)
         Me.Label41.Text = ""
         Me.Label41.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'btnBrowseNew
         '
         Me.btnBrowseNew.Name = "btnBrowseNew"
-        Me.btnBrowseNew.Location = New System.Drawing.Point(8, 138)
-        Me.btnBrowseNew.Size = New System.Drawing.Size(100, 22)
+        Me.btnBrowseNew.Location = New System.Drawing.Point(386, 122)
+        Me.btnBrowseNew.Size = New System.Drawing.Size(80, 22)
         Me.btnBrowseNew.Text = "Browse..."
         Me.btnBrowseNew.UseVisualStyleBackColor = True
         '
         'txtPath
         '
         Me.txtPath.Name = "txtPath"
-        Me.txtPath.Location = New System.Drawing.Point(114, 138)
-        Me.txtPath.Size = New System.Drawing.Size(160, 22)
+        Me.txtPath.Location = New System.Drawing.Point(250, 122)
+        Me.txtPath.Size = New System.Drawing.Size(130, 22)
         '
         'txtCKPath
         '
         Me.txtCKPath.Name = "txtCKPath"
-        Me.txtCKPath.Location = New System.Drawing.Point(280, 138)
-        Me.txtCKPath.Size = New System.Drawing.Size(160, 22)
+        Me.txtCKPath.Location = New System.Drawing.Point(250, 66)
+        Me.txtCKPath.Size = New System.Drawing.Size(130, 22)
         '
         'btnCKBrowse
         '
         Me.btnCKBrowse.Name = "btnCKBrowse"
-        Me.btnCKBrowse.Location = New System.Drawing.Point(8, 164)
-        Me.btnCKBrowse.Size = New System.Drawing.Size(100, 22)
+        Me.btnCKBrowse.Location = New System.Drawing.Point(386, 66)
+        Me.btnCKBrowse.Size = New System.Drawing.Size(80, 22)
         Me.btnCKBrowse.Text = "Browse..."
         Me.btnCKBrowse.UseVisualStyleBackColor = True
         '
         'cmbDefOtherck
         '
         Me.cmbDefOtherck.Name = "cmbDefOtherck"
-        Me.cmbDefOtherck.Location = New System.Drawing.Point(114, 164)
-        Me.cmbDefOtherck.Size = New System.Drawing.Size(160, 22)
+        Me.cmbDefOtherck.Location = New System.Drawing.Point(250, 94)
+        Me.cmbDefOtherck.Size = New System.Drawing.Size(210, 22)
         '
         'cmbDefCK
         '
         Me.cmbDefCK.Name = "cmbDefCK"
-        Me.cmbDefCK.Location = New System.Drawing.Point(280, 164)
-        Me.cmbDefCK.Size = New System.Drawing.Size(160, 22)
+        Me.cmbDefCK.Location = New System.Drawing.Point(250, 38)
+        Me.cmbDefCK.Size = New System.Drawing.Size(210, 22)
         Me.SplitContainer1.Panel1.Controls.Add(Me.CheckBookDataGridView)
         Me.TabControl1.Controls.Add(Me.Accounting)
         Me.gbLockbox.Controls.Add(Me.LockBox_Addr_4TextBox)

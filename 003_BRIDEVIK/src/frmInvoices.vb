@@ -85,6 +85,8 @@ Public Class frmInvoices
             Else
 
                 InvoiceItemsBindingSource.AddNew()
+                ' Mono leaves Current on the row before; the new row is the last.
+                InvoiceItemsBindingSource.Position = InvoiceItemsBindingSource.Count - 1
                 InvoiceItemsBindingSource.Current("ID") = Guid.NewGuid
                 InvoiceItemsBindingSource.Current("Invoice_ID") = InvoicesBindingSource.Current("ID")
                 ' CInt and CDec throw on empty or non-numeric text, which stops the save part way
@@ -139,6 +141,14 @@ Public Class frmInvoices
         ' Validate pushes any pending edit in a bound control into the invoice row before EndEdit
         ' and Update.
         Me.Validate()
+        ' Mono's Validate and EndEdit don't pull the bound controls' text into the row as .NET
+        ' does; text that doesn't parse leaves the value as it was.
+        For Each b As Binding In InvoicesBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
         InvoicesBindingSource.EndEdit()
         InvoicesTableAdapter.Update(Me._2008dataDataSet.Invoices)
         InvoicesTableAdapter.Fill(Me._2008dataDataSet.Invoices)
@@ -392,6 +402,7 @@ Public Class frmInvoices
         IsNew = True
 
         InvoicesBindingSource.AddNew()
+        InvoicesBindingSource.Position = InvoicesBindingSource.Count - 1
         InvoicesBindingSource.Current("ID") = Guid.NewGuid
         InvoicesBindingSource.Current("Group_ID") = guGroupID
         InvoicesBindingSource.Current("Terms") = 3

@@ -34,7 +34,7 @@ Partial Public Class frmMain
 
                 ' A PostAfterDate of 1/1/1901 is treated the same as null. Either way, NewDate is
                 ' accepted with no fiscal-year check.
-                If Not IsDBNull(CheckBookBindingSource.Current("PostAfterDate")) And CheckBookBindingSource.Current("PostAfterDate") <> CDate("#01/01/1901#") Then
+                If Not IsDBNull(CheckBookBindingSource.Current("PostAfterDate")) AndAlso CheckBookBindingSource.Current("PostAfterDate") <> CDate("#01/01/1901#") Then
                     Dim CurrentPostDate As Date = CheckBookBindingSource.Current("PostAfterDate")
                     Dim CurrentEndDate As Date = CheckBookBindingSource.Current("Fiscal_End")
                     ' Column names are matched without regard to case, so fiscal_YEar and

@@ -176,6 +176,9 @@ Public Class frmMassCharges
     Public Sub StartCharge(ByVal Recurring As Boolean)
         bRecurring = Recurring
         IsNew = True
+        ' The bound row shows the entry and takes its stamps; the charges themselves are written
+        ' per tenant through DAO (BuildCharge).
+        TChargeBindingSource.AddNew()
         UsrPropSelect1.Enabled = True
         ' Limits the property selector to the group of the main form's current property.
         UsrPropSelect1.Group = frmMain.PropertyBindingSource.Current("Group_ID")
@@ -709,17 +712,15 @@ Public Class frmMassCharges
             Me.TChargeBindingSource.Current("account") = acctnum.Trim
         End If
         Me.TChargeBindingSource.Current("Type") = type
+        ' The charge itself was posted from its DAO record above; the bound row is only stamped.
         If ckPost.Checked Then
-            If frmMain.CheckBookBindingSource.Current("Accounting_Method") > 0 Then
-                PostAccrualCharges(TChargeBindingSource.Current, posting)
-            End If
             Me.TChargeBindingSource.Current("Post_Date") = CDate(posting.ToShortDateString)
             Me.TChargeBindingSource.Current("poststatus") = 1
         End If
         Me.TChargeBindingSource.Current("Date_Update") = CDate(Now.ToShortDateString)
         Me.TChargeBindingSource.Current("Updated_By") = gUser.Name
-        ' The ledger refresh uses the Tenant_ID of the bound TCharge row.
-        tenantguid = Me.TChargeBindingSource.Current("Tenant_ID")
+        ' The ledger of the tenant just charged is refreshed.
+        tenantguid = New Guid(tenrs.Fields("ID").Value.ToString.Substring(7, 36))
         Call UpdateTenantLedgerBalance(tenantguid, True, "", False)
         Enablesaved()
         Return DD

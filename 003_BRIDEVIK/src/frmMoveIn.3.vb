@@ -161,13 +161,13 @@ Partial Public Class frmMoveIn
         L3.ForeColor = Color.Black
     End Sub
 
-    Private Sub frmMoveIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMoveIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         frmMain.EnableMenus()
     End Sub
 
 
     Private Sub MoveIn_Load(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles MyBase.Load
         w = frmMain.ShowLabelsToolStripMenuItem.Checked
         ' On a main form narrower than 1100 pixels, the wizard opens maximized unless small fonts
         ' are set. Otherwise it gets a fixed 777 width.
@@ -208,7 +208,7 @@ Partial Public Class frmMoveIn
         Me.TenantAlternatesTableAdapter.Fill(Me._2008dataDataSet.TenantAlternates)
 
         ' Sorts are set before FillTreeview so the nodes come out in name and unit-number order.
-        UnitBindingSource.Sort = "unit_nbr ASC"
+        UnitBindingSource.Sort = "Unit_Nbr ASC"
 
         PropertyBindingSource.Sort = "Property_Name ASC"
         FillTreeview()
@@ -389,6 +389,14 @@ Partial Public Class frmMoveIn
     End Sub
 
     Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
+        ' The new tenant, moved in on the wizard's date, and its alternate contact are written.
+        Me.Validate()
+        TenantBindingSource.Current("MoveInDate") = MoveInDateTimePicker.Value.Date
+        TenantBindingSource.EndEdit()
+        TenantAlternatesBindingSource.EndEdit()
+        TenantTableAdapter.Update(_2008dataDataSet.Tenant)
+        TenantAlternatesTableAdapter.Update(_2008dataDataSet.TenantAlternates)
+        frmMain.TenantTableAdapter.Fill(frmMain._2008dataDataSet.Tenant)
         Me.Close()
     End Sub
 

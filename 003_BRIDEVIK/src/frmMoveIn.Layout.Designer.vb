@@ -2452,8 +2452,6 @@ Partial Class frmMoveIn
         Me.pnlOneTime.Controls.Add(Me.ToolStrip2)
         Me.Controls.Add(Me.pnlOneTime)
         Me.Controls.Add(Me.WizardTemplate1)
-        AddHandler Me.Load, AddressOf Me.MoveIn_Load
-        AddHandler Me.FormClosing, AddressOf Me.frmMoveIn_FormClosing
         '
         'frmMoveIn
         '

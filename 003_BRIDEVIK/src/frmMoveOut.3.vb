@@ -56,7 +56,7 @@ Partial Public Class frmMoveOut
                     TranferFromDeposits(sAcctNbr, sAccount, lTtlAmt)
                     CreateCharge(TenantBindingSource.Current, sAccount, -lTtlAmt, "Retained Cleaning/Pet Deposit", ChargeType.CleaningDeposit, dtDue, ckPost.Checked, 0, "")
                     TenantBindingSource.Current("Cleaning_Fee") = lAmount
-                    drTCharge("Amt_applied") = Min(drTCharge("Charge"), drTCharge("Amt_Applied") + lTtlAmt)
+                    drTCharge("AmtApplied") = Min(drTCharge("Charge"), drTCharge("AmtApplied") + lTtlAmt)
                 End If
                 If TenantBindingSource.Current("Last_Mo_Deposit") > 0 Then
                     lAmount = TenantBindingSource.Current("Last_Mo_Deposit")
@@ -67,7 +67,7 @@ Partial Public Class frmMoveOut
                     TranferFromDeposits(sAcctNbr, sAccount, lTtlAmt)
                     CreateCharge(TenantBindingSource.Current, sAccount, -lTtlAmt, "Retained Last Month's Deposit", ChargeType.LastMonthDeposit, dtDue, ckPost.Checked, 0, "")
                     TenantBindingSource.Current("Last_Mo_Deposit") = lAmount
-                    drTCharge("Amt_applied") = Min(drTCharge("Charge"), drTCharge("Amt_Applied") + lTtlAmt)
+                    drTCharge("AmtApplied") = Min(drTCharge("Charge"), drTCharge("AmtApplied") + lTtlAmt)
                 End If
             End If
         Next

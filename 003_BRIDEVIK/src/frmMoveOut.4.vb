@@ -57,7 +57,7 @@ Partial Public Class frmMoveOut
         Me.UnitTableAdapter.Fill(Me._2008dataDataSet.Unit)
         ' Within a posting date, items sort by Type descending, then by record number, so equal
         ' rows keep their entry order.
-        Me.TChargeBindingSource.Sort = "Post_date ASC, Type Desc, Recnum asc"
+        Me.TChargeBindingSource.Sort = "Post_Date ASC, Type Desc, Recnum asc"
         Due_DateTextBox.Text = DateTimePicker1.Value.ToShortDateString
         Cursor.Current = Cursors.Default
         ' These lines read the current checkbook and default rows of frmMain, so both must have a

@@ -80,6 +80,55 @@ Partial Public Class frmMoveOut
         InitializeComponent()
     End Sub
 
+    ' The ledger item begun by btnadd is written as a charge of the type chosen (the order of
+    ' cmbItemType's items), posted when ckPost is checked; the tenant's items are then reread.
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Dim types() As ChargeType = {ChargeType.Base, ChargeType.CAM, ChargeType.Late, ChargeType.OneTime, ChargeType.Taxes}
+        Me.Validate()
+        TChargeBindingSource.EndEdit()
+        Dim r As DataRowView = TChargeBindingSource.Current
+        Dim amt As Decimal = IIf(IsDBNull(r("Charge")), 0D, r("Charge")) - IIf(IsDBNull(r("Payment")), 0D, r("Payment"))
+        Dim sDesc As String = r("Description").ToString
+        r.Delete()
+        CreateCharge(TenantBindingSource.Current, UsrAcct1.Account, amt, sDesc, types(Math.Max(cmbItemType.SelectedIndex, 0)), DateTimePicker1.Value.Date, ckPost.Checked)
+        pnlLedgerItem.Visible = False
+        Dim id As Object = TenantBindingSource.Current("ID")
+        TChargeTableAdapter.Fill(_2008dataDataSet.TCharge)
+        TenantTableAdapter.Fill(_2008dataDataSet.Tenant)
+        TenantBindingSource.Position = TenantBindingSource.Find("ID", id)
+    End Sub
+
+    ' The refund check: deposits applied to what is owed, the rest refunded.
+    Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
+        CreateCheck()
+        btnCreate.Enabled = False
+        btnPrint.Enabled = RadioButton1.Checked
+    End Sub
+
+    ' A check left for the system to print goes out through Print Checks.
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        frmMain.PrintChecksToolStripMenuItem.PerformClick()
+        bCheckPrinted = True
+    End Sub
+
+    Private Sub btnReceive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReceive.Click
+        If CreateReceipt() Then
+            btnReceive.Enabled = False
+            btnREceipt.Enabled = True
+        End If
+    End Sub
+
+    Private Sub btnREceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnREceipt.Click
+        frmReports.PrintTenantReceipt(gRID)
+    End Sub
+
+    Private Sub btnDeleteTenant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteTenant.Click
+        If MsgBox("Do you want to permanently delete '" & TenantBindingSource.Current("DisplayName") & "' and his/her ledger?", MsgBoxStyle.YesNo, "Delete Tenant") = MsgBoxResult.Yes Then
+            bDeleted = DeleteTenant(TenantBindingSource.Current("ID"))
+            btnDeleteTenant.Enabled = Not bDeleted
+        End If
+    End Sub
+
     Private Sub frmMoveOut_MinimumSizeChanged(sender As Object, e As System.EventArgs) Handles Me.MinimumSizeChanged
 
     End Sub

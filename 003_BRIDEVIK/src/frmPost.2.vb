@@ -146,6 +146,7 @@ Partial Public Class frmPost
                 .Current("PostStatus") = 0
                 .Current("PmtType") = 2
                 .Current("Check_Amt") = Amt
+                .Current("Cash_Account") = GetDefaultAccount(Trec("Group_ID"), AcctType.Cash)
                 .Current("Entry_Date") = PDate
                 'Post date of Receipt 
                 .Current("Date_Update") = Now
@@ -155,6 +156,7 @@ Partial Public Class frmPost
                 ' Sorting by Post_Date ascending makes the loop below pay the oldest open charges
                 ' first.
                 TChargeBindingSource.Sort = "Post_Date ASC"
+                TChargeBindingSource.Filter = "Tenant_ID = '" & Trec("ID").ToString & "'"
                 Dim AmtLeft As Decimal = Amt
                 For Each tdrv In TChargeBindingSource
                     ' Charges whose Charge or AmtApplied is null are skipped and get no part of
@@ -170,7 +172,7 @@ Partial Public Class frmPost
                             If CamAmount > 0 Then
                                 ReceiptItemsBindingSource.AddNew()
                                 ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
-                                ReceiptItemsBindingSource.Current("CAM_Id") = tdrv("CAMID")
+                                ReceiptItemsBindingSource.Current("CAM_Id") = tdrv("ID")
                                 ReceiptItemsBindingSource.Current("Check_nbr") = "DD"
                                 ReceiptItemsBindingSource.Current("Cam_Description") = tdrv("Description")
                                 ReceiptItemsBindingSource.Current("CAM_Account") = tdrv("Account")
@@ -208,7 +210,15 @@ Partial Public Class frmPost
             Dim rpos As Object = ReceiptsBindingSource.Find("ID", rcptid)
             If rpos > -1 Then
                 ReceiptsBindingSource.Position = rpos
-                PostReceipts(ReceiptsBindingSource.Current, PDate)
+                Dim rdb As DAO.Database = New DAO.DBEngine().OpenDatabase(gBRIDEVIKDatabase)
+                Dim rrs As DAO.Recordset = rdb.OpenRecordset("SELECT * FROM Receipts WHERE ID = {guid {" & rcptid.ToString & "}}")
+                If PostReceipts(rrs, PDate) Then
+                    rrs.Edit()
+                    rrs("PostDate").Value = CDate(PDate.ToShortDateString)
+                    rrs("PostStatus").Value = 1
+                    rrs.Update()
+                End If
+                rdb.Close()
             End If
             tBool = True
         Catch ex As Exception
@@ -237,7 +247,7 @@ Partial Public Class frmPost
 
         J = -1
         For I = 0 To dgTenant.Rows.Count - 1
-            If dgTenant.Rows(I).Cells("Post").Value = True Then
+            If dgTenant.Rows(I).Cells("Post4").Value = True Then
                 J = J + 1
                 ReDim Preserve itemids(J)
                 itemids(J) = dgTenant.Rows(I).Cells("IDDataGridViewTextBoxColumn2").Value.ToString

@@ -57,6 +57,14 @@ Partial Public Class frmPost
                 TenantTableAdapter.Connection.ConnectionString = DataConnection
                 TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
                 TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
+            Case "DirectDeposits"
+                ' The tenants to list, their open charges to spread each deposit over, and the
+                ' receipts written for them (PostGridDirectDeposit).
+                For Each ta As Object In New Object() {TenantTableAdapter, TChargeTableAdapter, ReceiptsTableAdapter, ReceiptItemsTableAdapter, ONjournalTableAdapter}
+                    ta.Connection.ConnectionString = DataConnection
+                Next
+                TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
+                TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
         End Select
         ' Resume the layout of the following controls
         Me.ResumeLayout()
@@ -117,7 +125,7 @@ Partial Public Class frmPost
             Case "DirectDeposits"
                 ' Direct deposits are limited further to the property current on frmMain and to
                 ' tenants with DD_Enabled set.
-                TenantBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and Property_ID = '" & frmMain.PropertyBindingSource.Current("ID").ToString & " 'and DD_Enabled =true "
+                TenantBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and Property_ID = '" & frmMain.PropertyBindingSource.Current("ID").ToString & "' and DD_Enabled =true "
                 ' Disabling RadioButton1 does not stop it being checked in code. Checking it
                 ' leaves DateTimePicker1 disabled.
                 RadioButton1.Enabled = False

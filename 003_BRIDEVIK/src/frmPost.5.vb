@@ -258,7 +258,7 @@ Partial Public Class frmPost
                     row.Cells(0).Value = False
                 Next
 
-            Case "DirectDeposit"  'Direct Deposit...
+            Case "DirectDeposits"  'Direct Deposit...
                 For Each row In dgTenant.Rows
                     row.Cells(0).Value = False
                 Next
@@ -301,7 +301,7 @@ Partial Public Class frmPost
                     row.Cells(0).Value = True
                 Next
 
-            Case "DirectDeposit"  'Direct Deposit...
+            Case "DirectDeposits"  'Direct Deposit...
                 For Each row In dgTenant.Rows
                     row.Cells(0).Value = True
                 Next

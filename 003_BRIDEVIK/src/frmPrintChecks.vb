@@ -322,8 +322,9 @@ Public Class frmPrintChecks
         ' Only one range pair is shown at a time: dates for Print Date, check numbers otherwise.
         NumericUpDown1.Visible = (DateTimePicker1.Visible = False) And (ComboBox2.Visible)
         NumericUpDown2.Visible = NumericUpDown1.Visible
-        ChecksDataGridView.Columns("Print_date").Visible = (ComboBox1.Text = "Printed")
-        ChecksDataGridView.Columns("Due_date").Visible = (ComboBox1.Text = "Unprinted")
+        ' The columns' names as written: Mono finds a grid column by its exact name.
+        ChecksDataGridView.Columns("Print_Date").Visible = (ComboBox1.Text = "Printed")
+        ChecksDataGridView.Columns("Due_Date").Visible = (ComboBox1.Text = "Unprinted")
         EnablePrint()
 
     End Sub

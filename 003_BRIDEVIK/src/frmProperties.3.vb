@@ -42,7 +42,7 @@ Partial Public Class frmProperties
                           " and Unit_ID ='" & System.Guid.Empty.ToString & "'" & _
                           " and tenant_id ='" & System.Guid.Empty.ToString & "'"
 
-                OtherAcctsBindingSource.Sort = "CAM_Title ASC"
+                OtherAcctsBindingSource.Sort = "CAM_TITLE ASC"
 
                 UUSerFieldsBindingSource.Filter = "Group_ID = '" & PropertyBindingSource.Current("Group_ID").ToString & "' and Property_ID ='" & PropertyID.ToString & "'and Property = True"
                 UUSerFieldsBindingSource.Sort = "User_Title ASC"
@@ -203,7 +203,7 @@ Partial Public Class frmProperties
         cmbTin.SelectedIndex = 0
         If Not OwnerBindingSource.Current Is Nothing Then
             OUserFieldBindingSource.Filter = "Owner_ID='" & OwnerBindingSource.Current("ID").ToString() & "' and Owner=True"
-            OUserFieldBindingSource.Sort = "user_title ASC"
+            OUserFieldBindingSource.Sort = "User_Title ASC"
             If Not IsDBNull(OwnerBindingSource.Current("TINcd")) Then
                 ' A Boolean True converts to -1 in VB, so Abs maps it to index 1 and False to 0.
                 cmbTin.SelectedIndex = Math.Abs(CInt(OwnerBindingSource.Current("TINcd")))

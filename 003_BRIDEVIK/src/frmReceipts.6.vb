@@ -53,7 +53,7 @@ Partial Public Class frmReceipts
         Else
             TVUnitBS.Filter = "Group_ID ='" & Group.ToString & "' and Property_ID='" & frmMain.PropertyBindingSource.Current("ID").ToString & "'"
         End If
-        TVUnitBS.Sort = "Unit_nbr Asc"
+        TVUnitBS.Sort = "Unit_Nbr Asc"
         TVUnitBS.MoveFirst()
 
         For Each tvUnitRow In TVUnitBS
@@ -76,7 +76,7 @@ Partial Public Class frmReceipts
         ' The picker uses the same filter as the tree, so both list the same active tenants.
         ' Status = 0 is the only status included.
         TenantPickerBindingSource.Filter = TenantBindingSource.Filter
-        TenantBindingSource.Sort = "unit_nbr ASC"
+        TenantBindingSource.Sort = "Unit_Nbr ASC"
         TenantPickerBindingSource.Sort = "DisplayName ASC"
         TenantBindingSource.MoveFirst()
         MoneyHere = 0.0

@@ -67,7 +67,7 @@ Partial Public Class frmReceipts
         Me.ReceiptItemsTableAdapter.Fill(Me._2008dataDataSet.ReceiptItems)
         Me.TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
 
-        ReceiptsBindingSource.Sort = "Tenant_Name ASC, Postdate DESC, Check_Nbr DESC"
+        ReceiptsBindingSource.Sort = "Tenant_Name ASC, PostDate DESC, Check_Nbr DESC"
         VendorBindingSource.Sort = "Vendor_Name ASC"
 
         cmbCash.GroupID = frmMain.CheckBookBindingSource.Current("ID")

@@ -209,7 +209,7 @@ Partial Public Class frmReceipts
             End If
         ElseIf ToolStripTextBox2.Text = "Tenant Receipt" Or ToolStripTextBox2.Text = "Member Receipt" Then
             If Not IsDBNull(TenantBindingSource.Current("ID")) Then
-                OtherAcctsBindingSource.Sort = "cam_Title Asc"
+                OtherAcctsBindingSource.Sort = "CAM_TITLE Asc"
                 ' CAM is used as a boolean column, so only the tenant's CAM accounts remain.
                 OtherAcctsBindingSource.Filter = "tENANT_ID ='" & TenantBindingSource.Current("ID").ToString & "' and CAM"
                 ' Only unpaid charges with a type above 5 are listed for applying the receipt.

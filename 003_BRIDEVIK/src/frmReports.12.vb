@@ -413,7 +413,19 @@ Partial Public Class frmReports
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, btnSql.Click
+        ' For a custom or ad hoc report the button ("..." / "Open...") picks its definition file,
+        ' which PreviewReport reads from TextBox4; TextBox3 shows it.
+        If sender Is Button1 And (ReportName = "Custom Reports" Or ReportName = "Ad Hoc") Then
+            OpenFileDialog1.FileName = ""
+            OpenFileDialog1.InitialDirectory = IO.Path.Combine(guReportsPath, "User")
+            If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
+                TextBox3.Text = OpenFileDialog1.FileName
+                TextBox4.Text = OpenFileDialog1.FileName
+                Button2.Enabled = True
+            End If
+            Exit Sub
+        End If
         frmQueryBuilder.ShowDialog(Me)
     End Sub
 

@@ -193,7 +193,7 @@ Partial Public Class frmReports
             Do While Not gl.EOF
                 Dim sAcct As String = gl.Fields("Account").Value.ToString.Trim
                 Dim cBal As Decimal = Amt(bal, sAcct)
-                If Not IsCaption(gl) And (cBal <> 0 Or cmbOpt2.SelectedIndex = 1) Then
+                If Not IsCaption(gl) And (cBal <> 0 Or cmbOpt2.Text = "All Accounts") Then
                     rsOut.AddNew()
                     rsOut.Fields("PropertyName").Value = sec.Key
                     rsOut.Fields("Account").Value = sAcct

@@ -458,9 +458,25 @@ Partial Public Class frmReports
         Return WorkFile
     End Function
 
-    ''' <summary>Shows the current checkbook's favorite reports (the Reports table).</summary>
-    Public Sub LoadFavoriteReports()
-        ReportsBindingSource.Filter = "Group_ID = '" & guGroupID.ToString & "'"
+    ''' <summary>
+    ''' Lists the current checkbook's favorite groups (the Reports table) and shows the reports of
+    ''' the group Selected, or of the first group.
+    ''' </summary>
+    Public Sub LoadFavoriteReports(Optional ByVal Selected As String = "")
+        Dim groups As New List(Of String)
+        For Each r As DataRow In _2008dataDataSet.Reports.Select("Group_ID = '" & guGroupID.ToString & "'", "GroupName")
+            If Not groups.Contains(r("GroupName").ToString) Then groups.Add(r("GroupName").ToString)
+        Next
+        ReportsDataGridView2.Rows.Clear()
+        ReportsBindingSource.Filter = "Group_ID = '" & guGroupID.ToString & "' and GroupName = ''"
+        GroupBox1.Visible = False
+        For Each g As String In groups
+            ReportsDataGridView2.Rows.Add(g)
+        Next
+        If groups.Count > 0 Then
+            ReportsDataGridView2.CurrentCell = ReportsDataGridView2.Rows(Math.Max(0, groups.IndexOf(Selected))).Cells(0)
+            ReportsDataGridView2_SelectionChanged(ReportsDataGridView2, EventArgs.Empty)
+        End If
     End Sub
 
     ''' <summary>Opens the favorites panel over the report options.</summary>

@@ -498,7 +498,6 @@ Partial Class frmTenant
         '
         Me.TenantAlternatesBindingSource.DataMember = "FK_Tenant_TenantAlternates"
         Me.TenantAlternatesBindingSource.DataSource = Me.TenantBindingSource
-        Me.TenantAlternatesBindingSource.Filter = "Alternate=true"
         '
         'OtherAcctsBindingSource
         '
@@ -589,7 +588,6 @@ Partial Class frmTenant
         '
         Me.srcPropUnitBindingSource.DataMember = "Unit"
         Me.srcPropUnitBindingSource.DataSource = Me._2008dataDataSet
-        Me.srcPropUnitBindingSource.Sort = "unit_nbr ASC"
         '
         'Label3
         '
@@ -622,7 +620,6 @@ Partial Class frmTenant
         '
         Me.srcPropertyBindingSource.DataMember = "Property"
         Me.srcPropertyBindingSource.DataSource = Me._2008dataDataSet
-        Me.srcPropertyBindingSource.Sort = "Property_Name ASC"
         '
         'Unit_NbrComboBox
         '
@@ -642,7 +639,6 @@ Partial Class frmTenant
         '
         Me.srcUnitBindingSource.DataMember = "Unit"
         Me.srcUnitBindingSource.DataSource = Me._2008dataDataSet
-        Me.srcUnitBindingSource.Sort = "unit_nbr ASC"
         '
         'Label2
         '
@@ -846,6 +842,9 @@ Partial Class frmTenant
         CType(Me.srcPropUnitBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.srcPropertyBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.srcUnitBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.srcPropUnitBindingSource.Sort = "Unit_Nbr ASC"
+        Me.srcPropertyBindingSource.Sort = "Property_Name ASC"
+        Me.srcUnitBindingSource.Sort = "Unit_Nbr ASC"
         Me.pnlNew.ResumeLayout(False)
         Me.pnlNew.PerformLayout()
         Me.ResumeLayout(False)

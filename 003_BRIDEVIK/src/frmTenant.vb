@@ -154,7 +154,7 @@ Public Class frmTenant
             TreeView1.Nodes.Add(sProperty, sText)
             TreeView1.Nodes(sProperty).Expand()
         Next
-        UnitBindingSource.Sort = "Unit_nbr Asc"
+        UnitBindingSource.Sort = "Unit_Nbr Asc"
         UnitBindingSource.MoveFirst()
         For Each r As DataRowView In UnitBindingSource
             sText = r.Item("Unit_Nbr").ToString
@@ -172,7 +172,7 @@ Public Class frmTenant
             End If
         Next
 
-        TenantBindingSource.Sort = "unit_nbr ASC"
+        TenantBindingSource.Sort = "Unit_Nbr ASC"
         TenantBindingSource.MoveFirst()
         Dim tenantcount As Integer = TenantBindingSource.Count
         For Each drv As DataRowView In TenantBindingSource

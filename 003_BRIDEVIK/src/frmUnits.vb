@@ -86,6 +86,9 @@ Public Class frmUnits
                 End If
             Next
             UnitTableAdapter.Update(_2008dataDataSet.Unit)
+            ' The main window's units decide which tenant menus are offered.
+            frmMain.UnitTableAdapter.Fill(frmMain._2008dataDataSet.Unit)
+            frmMain.EnableMenus()
             Return True
         Catch ex As Exception
             HandleError(ex)

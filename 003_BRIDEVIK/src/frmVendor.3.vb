@@ -54,7 +54,7 @@ Partial Public Class frmVendor
         VendorBindingSource.Sort = "Vendor_Name ASC"
 
         AttachmentsBindingSource.Sort = "Description ASC"
-        ChecksBindingSource.Sort = "Post_Date DESC"
+        ChecksBindingSource.Sort = "Post_date DESC"
 
         Me.ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
 

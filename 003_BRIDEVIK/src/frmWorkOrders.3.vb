@@ -81,7 +81,7 @@ Partial Public Class frmWorkOrders
     End Sub
 
     Private Sub btnBill_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        frmMain.DisplayCharges("NEW", WorkOrderBindingSource.Current("Unit_ID").ToString, CDec(Act_CostTextBox.Text), "WO:" & WO_NbrTextBox.Text & "-" & TitleTextBox.Text)
+        frmMain.DisplayCharges("NEW", TenantBindingSource.Current("ID").ToString, CDec(Act_CostTextBox.Text), "WO:" & WO_NbrTextBox.Text & "-" & TitleTextBox.Text)
     End Sub
 
     Private Sub TreeView1_AfterSelect_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect

@@ -56,7 +56,6 @@ Partial Public Class frmWorkOrders
         AddHandler ToolStripComboBox1.SelectedIndexChanged, AddressOf ToolStripComboBox1_SelectedIndexChanged
         AddHandler cmbStatus.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
         AddHandler WorkOrderDataGridView.CellFormatting, AddressOf WorkOrderDataGridView_CellFormatting
-        AddHandler TreeView1.NodeMouseClick, AddressOf TreeView1_NodeMouseClick
         AddHandler btnPrintWO.Click, AddressOf btnPrintWO_Click
         AddHandler btnReports.Click, AddressOf btnReports_Click
         AddHandler btnBill.Click, AddressOf btnBill_Click

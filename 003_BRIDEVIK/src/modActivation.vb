@@ -262,7 +262,7 @@ Failure:
         Dim Br As BinaryWriter
         'install new serial number
         'License.dll added (caution bin directory writable)
-        S = File.Open(Application.StartupPath & "\License.dll", FileMode.Create)
+        S = File.Open(My.Application.Info.DirectoryPath & "\License.dll", FileMode.Create)
         Br = New BinaryWriter(S)
         Br.Write(gSerialrecord.SN)  'serial number
         Br.Write(gSerialrecord.Edition)

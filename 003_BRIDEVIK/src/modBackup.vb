@@ -134,6 +134,7 @@ Module modBackup
 		Const Slash = "\"
 		
 		tmpFile = ""
+		Databasepath = Databasepath.Replace("/", Slash)
 		DotLoc = InStr(Databasepath, ".")
 		Maxloc = 0
 		

@@ -882,9 +882,7 @@ Done:
                      Dim varTenID As System.Guid
                      varTenID = New System.Guid(drs.Fields("Tenant_ID").Value.ToString.Substring(7, 36))
                      UpdateTenantLedgerBalance(varTenID, True)
-                     chargeRS.AddNew()
                      PostGJCredits(drs, chargeRS, PostDate)
-                     chargeRS.Update()
                   End If
 
                End If
@@ -950,9 +948,13 @@ Done:
                   If Not IsDBNull(charge_rs.Fields("CR_Account").Value) Then
                      If charge_rs.Fields("CR_Account").Value Then
                         acct = charge_rs.Fields("CR_Account").Value
+                        OutRow.AddNew()
                         CreatePostRecord(inRow, OutRow, acct, chargeamt, True, Postdate)
+                        OutRow.Update()
                         acct = charge_rs.Fields("Account").Value
+                        OutRow.AddNew()
                         CreatePostRecord(inRow, OutRow, acct, chargeamt, False, Postdate)
+                        OutRow.Update()
                         charge_rs.Edit()
                         charge_rs.Fields("Paid").Value = True
                         charge_rs.Update()
@@ -1021,9 +1023,9 @@ Done:
                defaulttacct = crs.Fields("Acct_Receivable").Value
                If defaulttacct > "" Then
                   trs = db.OpenRecordset("Trans")
-                  ' Types 1 and 2 take Payment and credit A/R; types 3, 7, 8 and 9 take Charge and
-                  ' debit A/R. Any other type leaves amt at 0, so both CreatePostRecord calls
-                  ' write nothing.
+                  ' Types 1 and 2 take Payment and credit A/R; the charge types (one-time, taxes,
+                  ' other, CAM, rent and late fees) take Charge and debit A/R. Any other type
+                  ' leaves amt at 0, so both CreatePostRecord calls write nothing.
                   Select Case dr.Fields("type").Value
                      Case 1, 2
                         debit = False
@@ -1031,7 +1033,7 @@ Done:
                         If Not IsDBNull(dr.Fields("Payment").Value) Then
                            amt = dr.Fields("Payment").Value
                         End If
-                     Case 3, 7, 8, 9
+                     Case 3, 6, 7, 8, 9, 10
                         debit = True
                         If Not IsDBNull(dr.Fields("Charge").Value) Then
                            amt = dr.Fields("Charge").Value

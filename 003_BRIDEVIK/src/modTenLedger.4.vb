@@ -53,7 +53,7 @@ Partial Module modTenLedger
             If Post Then drw("Post_Date") = PDate
             drw("Date_Update") = Now
             drw("Updated_by") = gUser.Name
-            bs.EndEdit()
+            drw.EndEdit() : bs.EndEdit()
 
             TChargeTA.Update(ds)
             ' The posting routines take a DAO recordset: the saved row is reopened as one, with
@@ -223,7 +223,7 @@ Partial Module modTenLedger
             CRS = Nothing
 
             If Post Then
-                UpdateTenantLedgerBalance(TenantRS.Fields("ID").Value)
+                UpdateTenantLedgerBalance(New Guid(TenantRS.Fields("ID").Value.ToString.Substring(7, 36)))
 
             End If
 

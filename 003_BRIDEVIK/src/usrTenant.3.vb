@@ -298,11 +298,11 @@ Partial Public Class usrTenant
 
                     If Not TChargeBindingSource.Current Is Nothing Then
                         tsort = TChargeBindingSource.Sort
-                        If tsort <> "Post_date Desc, Type Asc, Recnum Desc" Then TenantBindingSource.Sort = "Post_date Desc, Type Asc, Recnum Desc"
+                        If tsort <> "Post_Date Desc, Type Asc, Recnum Desc" Then TChargeBindingSource.Sort = "Post_Date Desc, Type Asc, Recnum Desc"
                         ' updatefromUSR runs only when the tenant's Current_Balance differs from
                         ' the current charge row's Balance.
                         If TenantBindingSource.Current("Current_Balance") <> TChargeBindingSource.Current("Balance") Then updatefromUSR(False, True)
-                        If tsort <> TenantBindingSource.Sort Then TenantBindingSource.Sort = tsort
+                        If tsort <> TChargeBindingSource.Sort Then TChargeBindingSource.Sort = tsort
                     End If
                 End If
 

@@ -174,8 +174,8 @@ Partial Public Class usrTenant
             InsuranceTableAdapter.Connection.ConnectionString = DataConnection
             Lease_AdjustmentsTableAdapter.Connection.ConnectionString = DataConnection
             TenantAlternatesTableAdapter.Connection.ConnectionString = DataConnection
-            UnitBindingSource.Sort = "Unit_nbr Asc"
-            OtherAcctsBindingSource.Sort = "CAM_Title ASC"
+            UnitBindingSource.Sort = "Unit_Nbr Asc"
+            OtherAcctsBindingSource.Sort = "CAM_TITLE ASC"
             VIOLATIONSBindingSource.Sort = "VIOLATION_ID ASC"
             Me.UnitTableAdapter.Fill(Me._2008dataDataSet.Unit)
 

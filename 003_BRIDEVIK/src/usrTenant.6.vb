@@ -193,7 +193,7 @@ Partial Public Class usrTenant
                 cmbSortField.Text = "Date"
                 ' Newest postings come first, matching the "Descending" and "Date" shown in the
                 ' sort combos.
-                TChargeBindingSource.Sort = "Post_date Desc, Type Asc, Recnum Desc"
+                TChargeBindingSource.Sort = "Post_Date Desc, Type Asc, Recnum Desc"
                 UserFieldsBindingSource.Filter = "Tenant_ID = '" & TenantBindingSource.Current("ID").ToString & "' and tenant =true"
                 ' The list is rebuilt on every move. The fixed items always come first, then a CAM
                 ' item and its Prepaid twin for each other account. Index 0 is "Adjusted Balance".

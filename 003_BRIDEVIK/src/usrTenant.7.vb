@@ -607,9 +607,9 @@ Partial Public Class usrTenant
         If Me.cmbSortorder.Text = "Ascending" Then
             ' Sorting by post date alone would leave rows on the same day unordered. Type and
             ' Recnum break those ties, and each runs in the opposite direction from the date sort.
-            TChargeBindingSource.Sort = "Post_date ASC, Type Desc, Recnum asc"
+            TChargeBindingSource.Sort = "Post_Date ASC, Type Desc, Recnum asc"
         Else
-            TChargeBindingSource.Sort = "Post_date Desc, Type Asc, Recnum Desc"
+            TChargeBindingSource.Sort = "Post_Date Desc, Type Asc, Recnum Desc"
         End If
 
     End Sub

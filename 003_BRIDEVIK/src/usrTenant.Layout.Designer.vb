@@ -644,7 +644,7 @@ Partial Class usrTenant
         Me.SplitContainer1.Name = "SplitContainer1"
         Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer1.Size = New System.Drawing.Size(900, 620)
+        Me.SplitContainer1.Size = New System.Drawing.Size(768, 520)
         Me.SplitContainer1.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainer1.SplitterDistance = 130
         '
@@ -714,21 +714,21 @@ Partial Class usrTenant
         'comp
         '
         Me.comp.Name = "comp"
-        Me.comp.Location = New System.Drawing.Point(672, 34)
+        Me.comp.Location = New System.Drawing.Point(8, 60)
         Me.comp.Size = New System.Drawing.Size(160, 22)
         Me.comp.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Complement", True))
         '
         'Business_NameTextBox
         '
         Me.Business_NameTextBox.Name = "Business_NameTextBox"
-        Me.Business_NameTextBox.Location = New System.Drawing.Point(8, 60)
+        Me.Business_NameTextBox.Location = New System.Drawing.Point(174, 60)
         Me.Business_NameTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Business_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Business_Name", True))
         '
         'lblName
         '
         Me.lblName.Name = "lblName"
-        Me.lblName.Location = New System.Drawing.Point(174, 60)
+        Me.lblName.Location = New System.Drawing.Point(340, 60)
         Me.lblName.Size = New System.Drawing.Size(120, 22)
         Me.lblName.Text = ""
         Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -736,27 +736,27 @@ Partial Class usrTenant
         'TextBox6
         '
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Location = New System.Drawing.Point(300, 60)
+        Me.TextBox6.Location = New System.Drawing.Point(466, 60)
         Me.TextBox6.Size = New System.Drawing.Size(160, 22)
         '
         'CheckBox2
         '
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Location = New System.Drawing.Point(466, 60)
+        Me.CheckBox2.Location = New System.Drawing.Point(8, 86)
         Me.CheckBox2.Size = New System.Drawing.Size(170, 22)
         Me.CheckBox2.Text = "CheckBox2"
         '
         'displayname
         '
         Me.displayname.Name = "displayname"
-        Me.displayname.Location = New System.Drawing.Point(642, 60)
+        Me.displayname.Location = New System.Drawing.Point(184, 86)
         Me.displayname.Size = New System.Drawing.Size(160, 22)
         Me.displayname.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "DisplayName", True))
         '
         'Label17
         '
         Me.Label17.Name = "Label17"
-        Me.Label17.Location = New System.Drawing.Point(8, 86)
+        Me.Label17.Location = New System.Drawing.Point(350, 86)
         Me.Label17.Size = New System.Drawing.Size(120, 22)
         Me.Label17.Text = "Name:"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -764,7 +764,7 @@ Partial Class usrTenant
         'Label43
         '
         Me.Label43.Name = "Label43"
-        Me.Label43.Location = New System.Drawing.Point(134, 86)
+        Me.Label43.Location = New System.Drawing.Point(476, 86)
         Me.Label43.Size = New System.Drawing.Size(120, 22)
         Me.Label43.Text = "and"
         Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -772,42 +772,42 @@ Partial Class usrTenant
         'comp2
         '
         Me.comp2.Name = "comp2"
-        Me.comp2.Location = New System.Drawing.Point(260, 86)
+        Me.comp2.Location = New System.Drawing.Point(602, 86)
         Me.comp2.Size = New System.Drawing.Size(160, 22)
         Me.comp2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Complement2", True))
         '
         'MiddleInitial2
         '
         Me.MiddleInitial2.Name = "MiddleInitial2"
-        Me.MiddleInitial2.Location = New System.Drawing.Point(426, 86)
+        Me.MiddleInitial2.Location = New System.Drawing.Point(8, 112)
         Me.MiddleInitial2.Size = New System.Drawing.Size(160, 22)
         Me.MiddleInitial2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "MI2", True))
         '
         'Title2
         '
         Me.Title2.Name = "Title2"
-        Me.Title2.Location = New System.Drawing.Point(592, 86)
+        Me.Title2.Location = New System.Drawing.Point(174, 112)
         Me.Title2.Size = New System.Drawing.Size(160, 22)
         Me.Title2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Title2", True))
         '
         'LastName2
         '
         Me.LastName2.Name = "LastName2"
-        Me.LastName2.Location = New System.Drawing.Point(8, 112)
+        Me.LastName2.Location = New System.Drawing.Point(340, 112)
         Me.LastName2.Size = New System.Drawing.Size(160, 22)
         Me.LastName2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Surname2", True))
         '
         'FirstName2
         '
         Me.FirstName2.Name = "FirstName2"
-        Me.FirstName2.Location = New System.Drawing.Point(174, 112)
+        Me.FirstName2.Location = New System.Drawing.Point(506, 112)
         Me.FirstName2.Size = New System.Drawing.Size(160, 22)
         Me.FirstName2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "First_name2", True))
         '
         'Label46
         '
         Me.Label46.Name = "Label46"
-        Me.Label46.Location = New System.Drawing.Point(340, 112)
+        Me.Label46.Location = New System.Drawing.Point(8, 138)
         Me.Label46.Size = New System.Drawing.Size(120, 22)
         Me.Label46.Text = ""
         Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -815,7 +815,7 @@ Partial Class usrTenant
         'Label45
         '
         Me.Label45.Name = "Label45"
-        Me.Label45.Location = New System.Drawing.Point(466, 112)
+        Me.Label45.Location = New System.Drawing.Point(134, 138)
         Me.Label45.Size = New System.Drawing.Size(120, 22)
         Me.Label45.Text = ""
         Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -823,7 +823,7 @@ Partial Class usrTenant
         'Label44
         '
         Me.Label44.Name = "Label44"
-        Me.Label44.Location = New System.Drawing.Point(592, 112)
+        Me.Label44.Location = New System.Drawing.Point(260, 138)
         Me.Label44.Size = New System.Drawing.Size(120, 22)
         Me.Label44.Text = ""
         Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -831,7 +831,7 @@ Partial Class usrTenant
         'Label47
         '
         Me.Label47.Name = "Label47"
-        Me.Label47.Location = New System.Drawing.Point(8, 138)
+        Me.Label47.Location = New System.Drawing.Point(386, 138)
         Me.Label47.Size = New System.Drawing.Size(120, 22)
         Me.Label47.Text = ""
         Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -839,7 +839,7 @@ Partial Class usrTenant
         'ComboBox2
         '
         Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Location = New System.Drawing.Point(134, 138)
+        Me.ComboBox2.Location = New System.Drawing.Point(512, 138)
         Me.ComboBox2.Size = New System.Drawing.Size(160, 22)
         Me.ComboBox2.Items.AddRange(New Object() {"Individual", "Couple", "Business"})
         Me.SplitContainer1.Panel1.AutoScroll = True
@@ -849,7 +849,7 @@ Partial Class usrTenant
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
-        Me.TabControl1.Size = New System.Drawing.Size(900, 486)
+        Me.TabControl1.Size = New System.Drawing.Size(768, 386)
         '
         'tenant
         '
@@ -857,14 +857,14 @@ Partial Class usrTenant
         Me.tenant.Text = "Tenant"
         Me.tenant.UseVisualStyleBackColor = True
         Me.tenant.Location = New System.Drawing.Point(4, 22)
-        Me.tenant.Size = New System.Drawing.Size(892, 460)
+        Me.tenant.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer4
         '
         Me.SplitContainer4.Name = "SplitContainer4"
         Me.SplitContainer4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer4.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer4.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer4.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer4.SplitterDistance = 440
         '
         'UsrZip2
@@ -1001,7 +1001,7 @@ Partial Class usrTenant
         Me.SplitContainer6.Name = "SplitContainer6"
         Me.SplitContainer6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer6.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer6.Size = New System.Drawing.Size(448, 460)
+        Me.SplitContainer6.Size = New System.Drawing.Size(316, 360)
         Me.SplitContainer6.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainer6.SplitterDistance = 300
         '
@@ -1038,46 +1038,46 @@ Partial Class usrTenant
         'UsrState3
         '
         Me.UsrState3.Name = "UsrState3"
-        Me.UsrState3.Location = New System.Drawing.Point(300, 34)
+        Me.UsrState3.Location = New System.Drawing.Point(8, 60)
         Me.UsrState3.Size = New System.Drawing.Size(60, 22)
         '
         'Employer_Addr2TextBox
         '
         Me.Employer_Addr2TextBox.Name = "Employer_Addr2TextBox"
-        Me.Employer_Addr2TextBox.Location = New System.Drawing.Point(8, 60)
+        Me.Employer_Addr2TextBox.Location = New System.Drawing.Point(74, 60)
         Me.Employer_Addr2TextBox.Size = New System.Drawing.Size(160, 22)
         Me.Employer_Addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmploymentAlternateBindingSource, "Address2", True))
         '
         'MaskedTextBox8
         '
         Me.MaskedTextBox8.Name = "MaskedTextBox8"
-        Me.MaskedTextBox8.Location = New System.Drawing.Point(174, 60)
+        Me.MaskedTextBox8.Location = New System.Drawing.Point(8, 86)
         Me.MaskedTextBox8.Size = New System.Drawing.Size(120, 22)
         '
         'Employer_CityTextBox
         '
         Me.Employer_CityTextBox.Name = "Employer_CityTextBox"
-        Me.Employer_CityTextBox.Location = New System.Drawing.Point(8, 86)
+        Me.Employer_CityTextBox.Location = New System.Drawing.Point(134, 86)
         Me.Employer_CityTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Employer_CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmploymentAlternateBindingSource, "City", True))
         '
         'MaskedTextBox7
         '
         Me.MaskedTextBox7.Name = "MaskedTextBox7"
-        Me.MaskedTextBox7.Location = New System.Drawing.Point(174, 86)
+        Me.MaskedTextBox7.Location = New System.Drawing.Point(8, 112)
         Me.MaskedTextBox7.Size = New System.Drawing.Size(120, 22)
         '
         'Employer_EmailTextBox
         '
         Me.Employer_EmailTextBox.Name = "Employer_EmailTextBox"
-        Me.Employer_EmailTextBox.Location = New System.Drawing.Point(8, 112)
+        Me.Employer_EmailTextBox.Location = New System.Drawing.Point(134, 112)
         Me.Employer_EmailTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Employer_EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmploymentAlternateBindingSource, "Email", True))
         '
         'Employer_AddrTextBox
         '
         Me.Employer_AddrTextBox.Name = "Employer_AddrTextBox"
-        Me.Employer_AddrTextBox.Location = New System.Drawing.Point(174, 112)
+        Me.Employer_AddrTextBox.Location = New System.Drawing.Point(8, 138)
         Me.Employer_AddrTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Employer_AddrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EmploymentAlternateBindingSource, "Address", True))
         '
@@ -1086,6 +1086,7 @@ Partial Class usrTenant
         Me.UsrPicBar1.Name = "UsrPicBar1"
         Me.UsrPicBar1.Location = New System.Drawing.Point(8, 8)
         Me.UsrPicBar1.Size = New System.Drawing.Size(160, 120)
+        Me.SplitContainer6.Panel2.AutoScroll = True
         '
         'Alternate
         '
@@ -1093,14 +1094,14 @@ Partial Class usrTenant
         Me.Alternate.Text = "Alternate"
         Me.Alternate.UseVisualStyleBackColor = True
         Me.Alternate.Location = New System.Drawing.Point(4, 22)
-        Me.Alternate.Size = New System.Drawing.Size(892, 460)
+        Me.Alternate.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer5
         '
         Me.SplitContainer5.Name = "SplitContainer5"
         Me.SplitContainer5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer5.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer5.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer5.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer5.SplitterDistance = 300
         '
         'Button2
@@ -1198,7 +1199,7 @@ Partial Class usrTenant
         Me.SplitContainer3.Name = "SplitContainer3"
         Me.SplitContainer3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer3.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer3.Size = New System.Drawing.Size(588, 460)
+        Me.SplitContainer3.Size = New System.Drawing.Size(456, 360)
         Me.SplitContainer3.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainer3.SplitterDistance = 250
         '
@@ -1223,35 +1224,35 @@ Partial Class usrTenant
         'Alt_RelationshipTextBox
         '
         Me.Alt_RelationshipTextBox.Name = "Alt_RelationshipTextBox"
-        Me.Alt_RelationshipTextBox.Location = New System.Drawing.Point(386, 8)
+        Me.Alt_RelationshipTextBox.Location = New System.Drawing.Point(8, 34)
         Me.Alt_RelationshipTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Alt_RelationshipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Relationship", True))
         '
         'Alt_EmailTextBox
         '
         Me.Alt_EmailTextBox.Name = "Alt_EmailTextBox"
-        Me.Alt_EmailTextBox.Location = New System.Drawing.Point(8, 34)
+        Me.Alt_EmailTextBox.Location = New System.Drawing.Point(174, 34)
         Me.Alt_EmailTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Alt_EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Email", True))
         '
         'Alt_CityTextBox
         '
         Me.Alt_CityTextBox.Name = "Alt_CityTextBox"
-        Me.Alt_CityTextBox.Location = New System.Drawing.Point(174, 34)
+        Me.Alt_CityTextBox.Location = New System.Drawing.Point(8, 60)
         Me.Alt_CityTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Alt_CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "City", True))
         '
         'Alt_AddressTextBox
         '
         Me.Alt_AddressTextBox.Name = "Alt_AddressTextBox"
-        Me.Alt_AddressTextBox.Location = New System.Drawing.Point(340, 34)
+        Me.Alt_AddressTextBox.Location = New System.Drawing.Point(174, 60)
         Me.Alt_AddressTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Alt_AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Address", True))
         '
         'Alt_NameTextBox
         '
         Me.Alt_NameTextBox.Name = "Alt_NameTextBox"
-        Me.Alt_NameTextBox.Location = New System.Drawing.Point(8, 60)
+        Me.Alt_NameTextBox.Location = New System.Drawing.Point(8, 86)
         Me.Alt_NameTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Alt_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Name", True))
         '
@@ -1290,7 +1291,7 @@ Partial Class usrTenant
         'Label57
         '
         Me.Label57.Name = "Label57"
-        Me.Label57.Location = New System.Drawing.Point(340, 34)
+        Me.Label57.Location = New System.Drawing.Point(8, 60)
         Me.Label57.Size = New System.Drawing.Size(120, 22)
         Me.Label57.Text = ""
         Me.Label57.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1298,7 +1299,7 @@ Partial Class usrTenant
         'Label19
         '
         Me.Label19.Name = "Label19"
-        Me.Label19.Location = New System.Drawing.Point(8, 60)
+        Me.Label19.Location = New System.Drawing.Point(134, 60)
         Me.Label19.Size = New System.Drawing.Size(120, 22)
         Me.Label19.Text = ""
         Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1306,19 +1307,19 @@ Partial Class usrTenant
         'TextBox12
         '
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Location = New System.Drawing.Point(134, 60)
+        Me.TextBox12.Location = New System.Drawing.Point(260, 60)
         Me.TextBox12.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox15
         '
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Location = New System.Drawing.Point(300, 60)
+        Me.TextBox15.Location = New System.Drawing.Point(8, 86)
         Me.TextBox15.Size = New System.Drawing.Size(160, 22)
         '
         'Label21
         '
         Me.Label21.Name = "Label21"
-        Me.Label21.Location = New System.Drawing.Point(8, 86)
+        Me.Label21.Location = New System.Drawing.Point(174, 86)
         Me.Label21.Size = New System.Drawing.Size(120, 22)
         Me.Label21.Text = ""
         Me.Label21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1326,7 +1327,7 @@ Partial Class usrTenant
         'Label16
         '
         Me.Label16.Name = "Label16"
-        Me.Label16.Location = New System.Drawing.Point(134, 86)
+        Me.Label16.Location = New System.Drawing.Point(300, 86)
         Me.Label16.Size = New System.Drawing.Size(120, 22)
         Me.Label16.Text = ""
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1334,7 +1335,7 @@ Partial Class usrTenant
         'Label18
         '
         Me.Label18.Name = "Label18"
-        Me.Label18.Location = New System.Drawing.Point(260, 86)
+        Me.Label18.Location = New System.Drawing.Point(8, 112)
         Me.Label18.Size = New System.Drawing.Size(120, 22)
         Me.Label18.Text = ""
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1342,7 +1343,7 @@ Partial Class usrTenant
         'Label22
         '
         Me.Label22.Name = "Label22"
-        Me.Label22.Location = New System.Drawing.Point(386, 86)
+        Me.Label22.Location = New System.Drawing.Point(134, 112)
         Me.Label22.Size = New System.Drawing.Size(120, 22)
         Me.Label22.Text = ""
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1350,7 +1351,7 @@ Partial Class usrTenant
         'Label20
         '
         Me.Label20.Name = "Label20"
-        Me.Label20.Location = New System.Drawing.Point(8, 112)
+        Me.Label20.Location = New System.Drawing.Point(8, 138)
         Me.Label20.Size = New System.Drawing.Size(120, 22)
         Me.Label20.Text = ""
         Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1358,19 +1359,19 @@ Partial Class usrTenant
         'TextBox13
         '
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Location = New System.Drawing.Point(134, 112)
+        Me.TextBox13.Location = New System.Drawing.Point(134, 138)
         Me.TextBox13.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox16
         '
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Location = New System.Drawing.Point(300, 112)
+        Me.TextBox16.Location = New System.Drawing.Point(8, 164)
         Me.TextBox16.Size = New System.Drawing.Size(160, 22)
         '
         'Label23
         '
         Me.Label23.Name = "Label23"
-        Me.Label23.Location = New System.Drawing.Point(8, 138)
+        Me.Label23.Location = New System.Drawing.Point(8, 190)
         Me.Label23.Size = New System.Drawing.Size(120, 22)
         Me.Label23.Text = ""
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1378,13 +1379,13 @@ Partial Class usrTenant
         'TextBox21
         '
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Location = New System.Drawing.Point(134, 138)
+        Me.TextBox21.Location = New System.Drawing.Point(134, 190)
         Me.TextBox21.Size = New System.Drawing.Size(160, 22)
         '
         'Label58
         '
         Me.Label58.Name = "Label58"
-        Me.Label58.Location = New System.Drawing.Point(8, 164)
+        Me.Label58.Location = New System.Drawing.Point(8, 216)
         Me.Label58.Size = New System.Drawing.Size(120, 22)
         Me.Label58.Text = ""
         Me.Label58.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1392,31 +1393,31 @@ Partial Class usrTenant
         'TextBox18
         '
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Location = New System.Drawing.Point(134, 164)
+        Me.TextBox18.Location = New System.Drawing.Point(134, 216)
         Me.TextBox18.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox20
         '
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Location = New System.Drawing.Point(300, 164)
+        Me.TextBox20.Location = New System.Drawing.Point(8, 242)
         Me.TextBox20.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox19
         '
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Location = New System.Drawing.Point(8, 190)
+        Me.TextBox19.Location = New System.Drawing.Point(174, 242)
         Me.TextBox19.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox23
         '
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Location = New System.Drawing.Point(174, 190)
+        Me.TextBox23.Location = New System.Drawing.Point(8, 268)
         Me.TextBox23.Size = New System.Drawing.Size(160, 22)
         '
         'Label28
         '
         Me.Label28.Name = "Label28"
-        Me.Label28.Location = New System.Drawing.Point(340, 190)
+        Me.Label28.Location = New System.Drawing.Point(174, 268)
         Me.Label28.Size = New System.Drawing.Size(120, 22)
         Me.Label28.Text = ""
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1424,7 +1425,7 @@ Partial Class usrTenant
         'Label27
         '
         Me.Label27.Name = "Label27"
-        Me.Label27.Location = New System.Drawing.Point(8, 216)
+        Me.Label27.Location = New System.Drawing.Point(8, 294)
         Me.Label27.Size = New System.Drawing.Size(120, 22)
         Me.Label27.Text = ""
         Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1432,13 +1433,13 @@ Partial Class usrTenant
         'TextBox22
         '
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Location = New System.Drawing.Point(134, 216)
+        Me.TextBox22.Location = New System.Drawing.Point(134, 294)
         Me.TextBox22.Size = New System.Drawing.Size(160, 22)
         '
         'Label26
         '
         Me.Label26.Name = "Label26"
-        Me.Label26.Location = New System.Drawing.Point(300, 216)
+        Me.Label26.Location = New System.Drawing.Point(300, 294)
         Me.Label26.Size = New System.Drawing.Size(120, 22)
         Me.Label26.Text = ""
         Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1446,7 +1447,7 @@ Partial Class usrTenant
         'Label24
         '
         Me.Label24.Name = "Label24"
-        Me.Label24.Location = New System.Drawing.Point(426, 216)
+        Me.Label24.Location = New System.Drawing.Point(8, 320)
         Me.Label24.Size = New System.Drawing.Size(120, 22)
         Me.Label24.Text = ""
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1454,7 +1455,7 @@ Partial Class usrTenant
         'Label25
         '
         Me.Label25.Name = "Label25"
-        Me.Label25.Location = New System.Drawing.Point(8, 242)
+        Me.Label25.Location = New System.Drawing.Point(134, 320)
         Me.Label25.Size = New System.Drawing.Size(120, 22)
         Me.Label25.Text = ""
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1466,14 +1467,14 @@ Partial Class usrTenant
         Me.Financial.Text = "Financial"
         Me.Financial.UseVisualStyleBackColor = True
         Me.Financial.Location = New System.Drawing.Point(4, 22)
-        Me.Financial.Size = New System.Drawing.Size(892, 460)
+        Me.Financial.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer7
         '
         Me.SplitContainer7.Name = "SplitContainer7"
         Me.SplitContainer7.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer7.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer7.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer7.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer7.SplitterDistance = 440
         '
         'SplitContainer9
@@ -1481,7 +1482,7 @@ Partial Class usrTenant
         Me.SplitContainer9.Name = "SplitContainer9"
         Me.SplitContainer9.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer9.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer9.Size = New System.Drawing.Size(440, 460)
+        Me.SplitContainer9.Size = New System.Drawing.Size(440, 360)
         Me.SplitContainer9.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainer9.SplitterDistance = 330
         '
@@ -1630,7 +1631,7 @@ Partial Class usrTenant
         '
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Location = New System.Drawing.Point(4, 0)
-        Me.GroupBox1.Size = New System.Drawing.Size(440, 260)
+        Me.GroupBox1.Size = New System.Drawing.Size(308, 260)
         Me.GroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.GroupBox1.Text = "Group Box1"
         '
@@ -1643,14 +1644,14 @@ Partial Class usrTenant
         'CAM_DUETextBox
         '
         Me.CAM_DUETextBox.Name = "CAM_DUETextBox"
-        Me.CAM_DUETextBox.Location = New System.Drawing.Point(174, 8)
+        Me.CAM_DUETextBox.Location = New System.Drawing.Point(8, 34)
         Me.CAM_DUETextBox.Size = New System.Drawing.Size(160, 22)
         Me.CAM_DUETextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "CAM_DUE", True))
         '
         'CAM_ChargeTextBox
         '
         Me.CAM_ChargeTextBox.Name = "CAM_ChargeTextBox"
-        Me.CAM_ChargeTextBox.Location = New System.Drawing.Point(8, 34)
+        Me.CAM_ChargeTextBox.Location = New System.Drawing.Point(8, 60)
         Me.CAM_ChargeTextBox.Size = New System.Drawing.Size(160, 22)
         Me.CAM_ChargeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "CAM_Charge", True))
         '
@@ -1659,8 +1660,8 @@ Partial Class usrTenant
         Me.SplitContainer2.Name = "SplitContainer2"
         Me.SplitContainer2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer2.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer2.Size = New System.Drawing.Size(448, 460)
-        Me.SplitContainer2.SplitterDistance = 149
+        Me.SplitContainer2.Size = New System.Drawing.Size(316, 360)
+        Me.SplitContainer2.SplitterDistance = 105
         '
         'TextBox25
         '
@@ -1738,7 +1739,7 @@ Partial Class usrTenant
         Me.Ledger.Text = "Tenant Ledger"
         Me.Ledger.UseVisualStyleBackColor = True
         Me.Ledger.Location = New System.Drawing.Point(4, 22)
-        Me.Ledger.Size = New System.Drawing.Size(892, 460)
+        Me.Ledger.Size = New System.Drawing.Size(760, 360)
         '
         'ToolStrip1
         '
@@ -1783,14 +1784,14 @@ Partial Class usrTenant
         Me.ToolStripButton4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
-        Me.ToolStrip1.Size = New System.Drawing.Size(892, 25)
+        Me.ToolStrip1.Size = New System.Drawing.Size(760, 25)
         '
         'TChargeDataGridView
         '
         Me.TChargeDataGridView.Name = "TChargeDataGridView"
         Me.TChargeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TChargeDataGridView.Location = New System.Drawing.Point(0, 25)
-        Me.TChargeDataGridView.Size = New System.Drawing.Size(892, 435)
+        Me.TChargeDataGridView.Size = New System.Drawing.Size(760, 335)
         Me.TChargeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DatePosted, Me.colType, Me.DataGridViewTextBoxColumn30, Me.Check_Nbr, Me.Charge, Me.Payment, Me.AmtApplied, Me.Balance, Me.transtype})
         Me.DatePosted.Name = "DatePosted"
         Me.DatePosted.DataPropertyName = "Post_Date"
@@ -1828,7 +1829,7 @@ Partial Class usrTenant
         '
         Me.pnlLedgerItem.Name = "pnlLedgerItem"
         Me.pnlLedgerItem.Visible = False
-        Me.pnlLedgerItem.Location = New System.Drawing.Point(200, 60)
+        Me.pnlLedgerItem.Location = New System.Drawing.Point(150, 60)
         Me.pnlLedgerItem.Size = New System.Drawing.Size(420, 170)
         Me.pnlLedgerItem.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
@@ -1941,7 +1942,7 @@ Partial Class usrTenant
         '
         Me.pnlTruncate.Name = "pnlTruncate"
         Me.pnlTruncate.Visible = False
-        Me.pnlTruncate.Location = New System.Drawing.Point(200, 60)
+        Me.pnlTruncate.Location = New System.Drawing.Point(150, 60)
         Me.pnlTruncate.Size = New System.Drawing.Size(420, 160)
         Me.pnlTruncate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
@@ -2014,10 +2015,11 @@ Partial Class usrTenant
         'Lease
         '
         Me.Lease.Name = "Lease"
+        Me.Lease.AutoScroll = True
         Me.Lease.Text = "Lease"
         Me.Lease.UseVisualStyleBackColor = True
         Me.Lease.Location = New System.Drawing.Point(4, 22)
-        Me.Lease.Size = New System.Drawing.Size(892, 460)
+        Me.Lease.Size = New System.Drawing.Size(760, 360)
         '
         'ToolStrip3
         '
@@ -2035,7 +2037,7 @@ Partial Class usrTenant
         Me.ToolStripButton15.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStrip3.Dock = System.Windows.Forms.DockStyle.Top
         Me.ToolStrip3.Location = New System.Drawing.Point(0, 0)
-        Me.ToolStrip3.Size = New System.Drawing.Size(892, 25)
+        Me.ToolStrip3.Size = New System.Drawing.Size(760, 25)
         '
         'ComboBox1
         '
@@ -2056,7 +2058,7 @@ Partial Class usrTenant
         '
         Me.pnlLease.Name = "pnlLease"
         Me.pnlLease.Location = New System.Drawing.Point(0, 58)
-        Me.pnlLease.Size = New System.Drawing.Size(880, 200)
+        Me.pnlLease.Size = New System.Drawing.Size(740, 200)
         Me.pnlLease.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'btnFind
@@ -2098,7 +2100,7 @@ Partial Class usrTenant
         'Label97
         '
         Me.Label97.Name = "Label97"
-        Me.Label97.Location = New System.Drawing.Point(698, 8)
+        Me.Label97.Location = New System.Drawing.Point(8, 34)
         Me.Label97.Size = New System.Drawing.Size(120, 22)
         Me.Label97.Text = ""
         Me.Label97.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2106,7 +2108,7 @@ Partial Class usrTenant
         'Label98
         '
         Me.Label98.Name = "Label98"
-        Me.Label98.Location = New System.Drawing.Point(8, 34)
+        Me.Label98.Location = New System.Drawing.Point(134, 34)
         Me.Label98.Size = New System.Drawing.Size(120, 22)
         Me.Label98.Text = "Move In Date:"
         Me.Label98.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2114,14 +2116,14 @@ Partial Class usrTenant
         'MoveInDateDateTimePicker
         '
         Me.MoveInDateDateTimePicker.Name = "MoveInDateDateTimePicker"
-        Me.MoveInDateDateTimePicker.Location = New System.Drawing.Point(134, 34)
+        Me.MoveInDateDateTimePicker.Location = New System.Drawing.Point(260, 34)
         Me.MoveInDateDateTimePicker.Size = New System.Drawing.Size(140, 22)
         Me.MoveInDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TenantBindingSource, "MoveInDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'Lease_NameTextBox
         '
         Me.Lease_NameTextBox.Name = "Lease_NameTextBox"
-        Me.Lease_NameTextBox.Location = New System.Drawing.Point(280, 34)
+        Me.Lease_NameTextBox.Location = New System.Drawing.Point(406, 34)
         Me.Lease_NameTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Lease_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LeasesBindingSource, "Lease_Name", True))
         '
@@ -2129,7 +2131,7 @@ Partial Class usrTenant
         '
         Me.VerbiageTextBox.Name = "VerbiageTextBox"
         Me.VerbiageTextBox.Location = New System.Drawing.Point(4, 66)
-        Me.VerbiageTextBox.Size = New System.Drawing.Size(872, 60)
+        Me.VerbiageTextBox.Size = New System.Drawing.Size(732, 60)
         Me.VerbiageTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.VerbiageTextBox.Multiline = True
         Me.VerbiageTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -2139,8 +2141,13 @@ Partial Class usrTenant
         '
         Me.TenantDataGridView.Name = "TenantDataGridView"
         Me.TenantDataGridView.Location = New System.Drawing.Point(4, 130)
-        Me.TenantDataGridView.Size = New System.Drawing.Size(872, 120)
+        Me.TenantDataGridView.Size = New System.Drawing.Size(732, 120)
         Me.TenantDataGridView.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TenantDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DisplayNameDataGridViewTextBoxColumn})
+        Me.DisplayNameDataGridViewTextBoxColumn.Name = "DisplayNameDataGridViewTextBoxColumn"
+        Me.DisplayNameDataGridViewTextBoxColumn.DataPropertyName = "DisplayName"
+        Me.DisplayNameDataGridViewTextBoxColumn.HeaderText = "Display Name"
+        Me.TenantDataGridView.AutoGenerateColumns = False
         Me.TenantDataGridView.DataSource = Me.TenantsOnLeaseBindingSource
         Me.TenantDataGridView.AllowUserToAddRows = False
         '
@@ -2148,7 +2155,7 @@ Partial Class usrTenant
         '
         Me.TermsTextBox.Name = "TermsTextBox"
         Me.TermsTextBox.Location = New System.Drawing.Point(4, 254)
-        Me.TermsTextBox.Size = New System.Drawing.Size(872, 60)
+        Me.TermsTextBox.Size = New System.Drawing.Size(732, 60)
         Me.TermsTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.TermsTextBox.Multiline = True
         Me.TermsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -2158,7 +2165,7 @@ Partial Class usrTenant
         '
         Me.pnlRent.Name = "pnlRent"
         Me.pnlRent.Location = New System.Drawing.Point(0, 262)
-        Me.pnlRent.Size = New System.Drawing.Size(880, 110)
+        Me.pnlRent.Size = New System.Drawing.Size(740, 70)
         Me.pnlRent.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'Date_Next_DueDateTimePicker
@@ -2201,7 +2208,7 @@ Partial Class usrTenant
         'Label101
         '
         Me.Label101.Name = "Label101"
-        Me.Label101.Location = New System.Drawing.Point(698, 8)
+        Me.Label101.Location = New System.Drawing.Point(8, 34)
         Me.Label101.Size = New System.Drawing.Size(120, 22)
         Me.Label101.Text = ""
         Me.Label101.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2209,7 +2216,7 @@ Partial Class usrTenant
         'Label102
         '
         Me.Label102.Name = "Label102"
-        Me.Label102.Location = New System.Drawing.Point(8, 34)
+        Me.Label102.Location = New System.Drawing.Point(134, 34)
         Me.Label102.Size = New System.Drawing.Size(120, 22)
         Me.Label102.Text = ""
         Me.Label102.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2217,8 +2224,8 @@ Partial Class usrTenant
         'TabControl3
         '
         Me.TabControl3.Name = "TabControl3"
-        Me.TabControl3.Location = New System.Drawing.Point(0, 376)
-        Me.TabControl3.Size = New System.Drawing.Size(880, 160)
+        Me.TabControl3.Location = New System.Drawing.Point(0, 336)
+        Me.TabControl3.Size = New System.Drawing.Size(740, 200)
         '
         'General
         '
@@ -2226,14 +2233,14 @@ Partial Class usrTenant
         Me.General.Text = "General"
         Me.General.UseVisualStyleBackColor = True
         Me.General.Location = New System.Drawing.Point(4, 22)
-        Me.General.Size = New System.Drawing.Size(872, 134)
+        Me.General.Size = New System.Drawing.Size(732, 174)
         '
         'TabControl2
         '
         Me.TabControl2.Name = "TabControl2"
         Me.TabControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl2.Location = New System.Drawing.Point(0, 0)
-        Me.TabControl2.Size = New System.Drawing.Size(872, 134)
+        Me.TabControl2.Size = New System.Drawing.Size(732, 174)
         '
         'Annual
         '
@@ -2241,7 +2248,7 @@ Partial Class usrTenant
         Me.Annual.Text = "Annual"
         Me.Annual.UseVisualStyleBackColor = True
         Me.Annual.Location = New System.Drawing.Point(4, 22)
-        Me.Annual.Size = New System.Drawing.Size(864, 108)
+        Me.Annual.Size = New System.Drawing.Size(724, 148)
         '
         'TableLayoutPanel2
         '
@@ -2250,7 +2257,7 @@ Partial Class usrTenant
         Me.TableLayoutPanel2.RowCount = 3
         Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel2.Location = New System.Drawing.Point(0, 0)
-        Me.TableLayoutPanel2.Size = New System.Drawing.Size(864, 108)
+        Me.TableLayoutPanel2.Size = New System.Drawing.Size(724, 148)
         '
         'Rent_OctTextBox
         '
@@ -2279,7 +2286,7 @@ Partial Class usrTenant
         Me.Adjustments.Text = "Adjustments"
         Me.Adjustments.UseVisualStyleBackColor = True
         Me.Adjustments.Location = New System.Drawing.Point(4, 22)
-        Me.Adjustments.Size = New System.Drawing.Size(872, 134)
+        Me.Adjustments.Size = New System.Drawing.Size(732, 174)
         '
         'BindingNavigator5
         '
@@ -2330,14 +2337,14 @@ Partial Class usrTenant
         Me.btnAdjEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.BindingNavigator5.Dock = System.Windows.Forms.DockStyle.Top
         Me.BindingNavigator5.Location = New System.Drawing.Point(0, 0)
-        Me.BindingNavigator5.Size = New System.Drawing.Size(872, 25)
+        Me.BindingNavigator5.Size = New System.Drawing.Size(732, 25)
         '
         'Lease_AdjustmentsDataGridView
         '
         Me.Lease_AdjustmentsDataGridView.Name = "Lease_AdjustmentsDataGridView"
         Me.Lease_AdjustmentsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Lease_AdjustmentsDataGridView.Location = New System.Drawing.Point(0, 25)
-        Me.Lease_AdjustmentsDataGridView.Size = New System.Drawing.Size(872, 109)
+        Me.Lease_AdjustmentsDataGridView.Size = New System.Drawing.Size(732, 149)
         Me.Lease_AdjustmentsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn38})
         Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
         Me.DataGridViewTextBoxColumn19.DataPropertyName = "Lease_Adj_Date"
@@ -2369,21 +2376,21 @@ Partial Class usrTenant
         Me.Others.Text = "Others"
         Me.Others.UseVisualStyleBackColor = True
         Me.Others.Location = New System.Drawing.Point(4, 22)
-        Me.Others.Size = New System.Drawing.Size(872, 134)
+        Me.Others.Size = New System.Drawing.Size(732, 174)
         '
         'TableLayoutPanel1
         '
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(872, 134)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(732, 174)
         '
         'OtherAcctsDataGridView
         '
         Me.OtherAcctsDataGridView.Name = "OtherAcctsDataGridView"
         Me.OtherAcctsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.OtherAcctsDataGridView.Location = New System.Drawing.Point(0, 0)
-        Me.OtherAcctsDataGridView.Size = New System.Drawing.Size(872, 134)
+        Me.OtherAcctsDataGridView.Size = New System.Drawing.Size(732, 174)
         Me.OtherAcctsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.Format, Me.CAMCharge, Me.CamDue, Me.CAM_PastDue, Me.CAM_FORMAT, Me.MasterID, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.Type, Me.debit, Me.credit})
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         Me.DataGridViewTextBoxColumn9.DataPropertyName = "CAM_TITLE"
@@ -2433,7 +2440,7 @@ Partial Class usrTenant
         '
         Me.pnlNewLease.Name = "pnlNewLease"
         Me.pnlNewLease.Visible = False
-        Me.pnlNewLease.Location = New System.Drawing.Point(200, 60)
+        Me.pnlNewLease.Location = New System.Drawing.Point(150, 60)
         Me.pnlNewLease.Size = New System.Drawing.Size(440, 260)
         Me.pnlNewLease.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
@@ -2512,15 +2519,13 @@ Partial Class usrTenant
         Me.LeasesDataGridView.Location = New System.Drawing.Point(4, 216)
         Me.LeasesDataGridView.Size = New System.Drawing.Size(432, 120)
         Me.LeasesDataGridView.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
-        Me.LeasesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn8, Me.DisplayNameDataGridViewTextBoxColumn, Me.LeaseAdjDateDataGridViewTextBoxColumn, Me.AdjType, Me.Adjustment, Me.Adj_Type, Me.adj_per, Me.adj_val})
+        Me.LeasesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn8, Me.LeaseAdjDateDataGridViewTextBoxColumn, Me.AdjType, Me.Adjustment, Me.Adj_Type, Me.adj_per, Me.adj_val})
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         Me.DataGridViewTextBoxColumn6.DataPropertyName = "Lease_Name"
         Me.DataGridViewTextBoxColumn6.HeaderText = "Lease Name"
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
         Me.DataGridViewTextBoxColumn8.DataPropertyName = "Lease_Expir_Date"
         Me.DataGridViewTextBoxColumn8.HeaderText = "Lease Expir Date"
-        Me.DisplayNameDataGridViewTextBoxColumn.Name = "DisplayNameDataGridViewTextBoxColumn"
-        Me.DisplayNameDataGridViewTextBoxColumn.HeaderText = "Display Name"
         Me.LeaseAdjDateDataGridViewTextBoxColumn.Name = "LeaseAdjDateDataGridViewTextBoxColumn"
         Me.LeaseAdjDateDataGridViewTextBoxColumn.HeaderText = "Lease Adj Date"
         Me.AdjType.Name = "AdjType"
@@ -2540,7 +2545,7 @@ Partial Class usrTenant
         '
         Me.pnlNewAdj.Name = "pnlNewAdj"
         Me.pnlNewAdj.Visible = False
-        Me.pnlNewAdj.Location = New System.Drawing.Point(200, 60)
+        Me.pnlNewAdj.Location = New System.Drawing.Point(150, 60)
         Me.pnlNewAdj.Size = New System.Drawing.Size(420, 170)
         Me.pnlNewAdj.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
@@ -2631,14 +2636,14 @@ Partial Class usrTenant
         Me.Insurance.Text = "Insurance"
         Me.Insurance.UseVisualStyleBackColor = True
         Me.Insurance.Location = New System.Drawing.Point(4, 22)
-        Me.Insurance.Size = New System.Drawing.Size(892, 460)
+        Me.Insurance.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer14
         '
         Me.SplitContainer14.Name = "SplitContainer14"
         Me.SplitContainer14.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer14.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer14.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer14.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer14.SplitterDistance = 330
         '
         'BindingNavigator3
@@ -2690,7 +2695,7 @@ Partial Class usrTenant
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView2.Location = New System.Drawing.Point(0, 25)
-        Me.DataGridView2.Size = New System.Drawing.Size(330, 435)
+        Me.DataGridView2.Size = New System.Drawing.Size(330, 335)
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colCompany, Me.TypeDataGridViewTextBoxColumn, Me.ColInsType})
         Me.colCompany.Name = "colCompany"
         Me.colCompany.DataPropertyName = "Company"
@@ -2748,7 +2753,7 @@ Partial Class usrTenant
         Me.btnInsEmail.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.Top
         Me.BindingNavigator1.Location = New System.Drawing.Point(0, 0)
-        Me.BindingNavigator1.Size = New System.Drawing.Size(558, 25)
+        Me.BindingNavigator1.Size = New System.Drawing.Size(426, 25)
         '
         'TextBox9
         '
@@ -2771,79 +2776,79 @@ Partial Class usrTenant
         'UsrZip1
         '
         Me.UsrZip1.Name = "UsrZip1"
-        Me.UsrZip1.Location = New System.Drawing.Point(406, 33)
+        Me.UsrZip1.Location = New System.Drawing.Point(8, 59)
         Me.UsrZip1.Size = New System.Drawing.Size(110, 22)
         '
         'TextBox24
         '
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Location = New System.Drawing.Point(8, 59)
+        Me.TextBox24.Location = New System.Drawing.Point(124, 59)
         Me.TextBox24.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox39
         '
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Location = New System.Drawing.Point(174, 59)
+        Me.TextBox39.Location = New System.Drawing.Point(8, 85)
         Me.TextBox39.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox40
         '
         Me.TextBox40.Name = "TextBox40"
-        Me.TextBox40.Location = New System.Drawing.Point(340, 59)
+        Me.TextBox40.Location = New System.Drawing.Point(174, 85)
         Me.TextBox40.Size = New System.Drawing.Size(160, 22)
         '
         'MaskedTextBox14
         '
         Me.MaskedTextBox14.Name = "MaskedTextBox14"
-        Me.MaskedTextBox14.Location = New System.Drawing.Point(8, 85)
+        Me.MaskedTextBox14.Location = New System.Drawing.Point(8, 111)
         Me.MaskedTextBox14.Size = New System.Drawing.Size(120, 22)
         '
         'MaskedTextBox15
         '
         Me.MaskedTextBox15.Name = "MaskedTextBox15"
-        Me.MaskedTextBox15.Location = New System.Drawing.Point(134, 85)
+        Me.MaskedTextBox15.Location = New System.Drawing.Point(134, 111)
         Me.MaskedTextBox15.Size = New System.Drawing.Size(120, 22)
         '
         'ComboBox6
         '
         Me.ComboBox6.Name = "ComboBox6"
-        Me.ComboBox6.Location = New System.Drawing.Point(260, 85)
+        Me.ComboBox6.Location = New System.Drawing.Point(260, 111)
         Me.ComboBox6.Size = New System.Drawing.Size(160, 22)
         '
         'MaskedTextBox17
         '
         Me.MaskedTextBox17.Name = "MaskedTextBox17"
-        Me.MaskedTextBox17.Location = New System.Drawing.Point(426, 85)
+        Me.MaskedTextBox17.Location = New System.Drawing.Point(8, 137)
         Me.MaskedTextBox17.Size = New System.Drawing.Size(120, 22)
         '
         'TextBox41
         '
         Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.Location = New System.Drawing.Point(8, 111)
+        Me.TextBox41.Location = New System.Drawing.Point(134, 137)
         Me.TextBox41.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox42
         '
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Location = New System.Drawing.Point(174, 111)
+        Me.TextBox42.Location = New System.Drawing.Point(8, 163)
         Me.TextBox42.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox43
         '
         Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.Location = New System.Drawing.Point(340, 111)
+        Me.TextBox43.Location = New System.Drawing.Point(174, 163)
         Me.TextBox43.Size = New System.Drawing.Size(160, 22)
         '
         'DateTimePicker1
         '
         Me.DateTimePicker1.Name = "DateTimePicker1"
-        Me.DateTimePicker1.Location = New System.Drawing.Point(8, 137)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(8, 189)
         Me.DateTimePicker1.Size = New System.Drawing.Size(140, 22)
         '
         'Label92
         '
         Me.Label92.Name = "Label92"
-        Me.Label92.Location = New System.Drawing.Point(154, 137)
+        Me.Label92.Location = New System.Drawing.Point(8, 215)
         Me.Label92.Size = New System.Drawing.Size(120, 22)
         Me.Label92.Text = "Agent:"
         Me.Label92.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2851,95 +2856,95 @@ Partial Class usrTenant
         'AgentTextBox
         '
         Me.AgentTextBox.Name = "AgentTextBox"
-        Me.AgentTextBox.Location = New System.Drawing.Point(280, 137)
+        Me.AgentTextBox.Location = New System.Drawing.Point(134, 215)
         Me.AgentTextBox.Size = New System.Drawing.Size(160, 22)
         Me.AgentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Agent", True))
         '
         'EmailTextBox1
         '
         Me.EmailTextBox1.Name = "EmailTextBox1"
-        Me.EmailTextBox1.Location = New System.Drawing.Point(8, 163)
+        Me.EmailTextBox1.Location = New System.Drawing.Point(8, 241)
         Me.EmailTextBox1.Size = New System.Drawing.Size(160, 22)
         Me.EmailTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Email", True))
         '
         'UsrZip4
         '
         Me.UsrZip4.Name = "UsrZip4"
-        Me.UsrZip4.Location = New System.Drawing.Point(174, 163)
+        Me.UsrZip4.Location = New System.Drawing.Point(174, 241)
         Me.UsrZip4.Size = New System.Drawing.Size(110, 22)
         '
         'CityTextBox2
         '
         Me.CityTextBox2.Name = "CityTextBox2"
-        Me.CityTextBox2.Location = New System.Drawing.Point(290, 163)
+        Me.CityTextBox2.Location = New System.Drawing.Point(8, 267)
         Me.CityTextBox2.Size = New System.Drawing.Size(160, 22)
         Me.CityTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "City", True))
         '
         'Address1TextBox
         '
         Me.Address1TextBox.Name = "Address1TextBox"
-        Me.Address1TextBox.Location = New System.Drawing.Point(8, 189)
+        Me.Address1TextBox.Location = New System.Drawing.Point(174, 267)
         Me.Address1TextBox.Size = New System.Drawing.Size(160, 22)
         Me.Address1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Address1", True))
         '
         'TextBox1
         '
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Location = New System.Drawing.Point(174, 189)
+        Me.TextBox1.Location = New System.Drawing.Point(8, 293)
         Me.TextBox1.Size = New System.Drawing.Size(160, 22)
         '
         'MaskedTextBox1
         '
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
-        Me.MaskedTextBox1.Location = New System.Drawing.Point(340, 189)
+        Me.MaskedTextBox1.Location = New System.Drawing.Point(174, 293)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(120, 22)
         '
         'MaskedTextBox13
         '
         Me.MaskedTextBox13.Name = "MaskedTextBox13"
-        Me.MaskedTextBox13.Location = New System.Drawing.Point(8, 215)
+        Me.MaskedTextBox13.Location = New System.Drawing.Point(300, 293)
         Me.MaskedTextBox13.Size = New System.Drawing.Size(120, 22)
         '
         'ComboBox5
         '
         Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Location = New System.Drawing.Point(134, 215)
+        Me.ComboBox5.Location = New System.Drawing.Point(8, 319)
         Me.ComboBox5.Size = New System.Drawing.Size(160, 22)
         '
         'Insurance_Co_PhoneTextBox
         '
         Me.Insurance_Co_PhoneTextBox.Name = "Insurance_Co_PhoneTextBox"
-        Me.Insurance_Co_PhoneTextBox.Location = New System.Drawing.Point(300, 215)
+        Me.Insurance_Co_PhoneTextBox.Location = New System.Drawing.Point(174, 319)
         Me.Insurance_Co_PhoneTextBox.Size = New System.Drawing.Size(120, 22)
         '
         'Insured_ValueTextBox
         '
         Me.Insured_ValueTextBox.Name = "Insured_ValueTextBox"
-        Me.Insured_ValueTextBox.Location = New System.Drawing.Point(8, 241)
+        Me.Insured_ValueTextBox.Location = New System.Drawing.Point(8, 345)
         Me.Insured_ValueTextBox.Size = New System.Drawing.Size(160, 22)
         '
         'Policy_NbrTextBox
         '
         Me.Policy_NbrTextBox.Name = "Policy_NbrTextBox"
-        Me.Policy_NbrTextBox.Location = New System.Drawing.Point(174, 241)
+        Me.Policy_NbrTextBox.Location = New System.Drawing.Point(174, 345)
         Me.Policy_NbrTextBox.Size = New System.Drawing.Size(160, 22)
         '
         'Insurance_CoTextBox
         '
         Me.Insurance_CoTextBox.Name = "Insurance_CoTextBox"
-        Me.Insurance_CoTextBox.Location = New System.Drawing.Point(340, 241)
+        Me.Insurance_CoTextBox.Location = New System.Drawing.Point(8, 371)
         Me.Insurance_CoTextBox.Size = New System.Drawing.Size(160, 22)
         '
         'Policy_Expiration_DateDateTimePicker
         '
         Me.Policy_Expiration_DateDateTimePicker.Name = "Policy_Expiration_DateDateTimePicker"
-        Me.Policy_Expiration_DateDateTimePicker.Location = New System.Drawing.Point(8, 267)
+        Me.Policy_Expiration_DateDateTimePicker.Location = New System.Drawing.Point(174, 371)
         Me.Policy_Expiration_DateDateTimePicker.Size = New System.Drawing.Size(140, 22)
         '
         'Label78
         '
         Me.Label78.Name = "Label78"
-        Me.Label78.Location = New System.Drawing.Point(154, 267)
+        Me.Label78.Location = New System.Drawing.Point(8, 397)
         Me.Label78.Size = New System.Drawing.Size(120, 22)
         Me.Label78.Text = "Annual Cost:"
         Me.Label78.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2947,15 +2952,16 @@ Partial Class usrTenant
         'Annual_CostTextBox1
         '
         Me.Annual_CostTextBox1.Name = "Annual_CostTextBox1"
-        Me.Annual_CostTextBox1.Location = New System.Drawing.Point(280, 267)
+        Me.Annual_CostTextBox1.Location = New System.Drawing.Point(134, 397)
         Me.Annual_CostTextBox1.Size = New System.Drawing.Size(160, 22)
         '
         'NotesTextBox
         '
         Me.NotesTextBox.Name = "NotesTextBox"
-        Me.NotesTextBox.Location = New System.Drawing.Point(8, 293)
+        Me.NotesTextBox.Location = New System.Drawing.Point(8, 423)
         Me.NotesTextBox.Size = New System.Drawing.Size(160, 22)
         Me.NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Notes", True))
+        Me.SplitContainer14.Panel2.AutoScroll = True
         '
         'SplitContainer13
         '
@@ -3034,7 +3040,7 @@ Partial Class usrTenant
         Me.Notes.Text = "Notes"
         Me.Notes.UseVisualStyleBackColor = True
         Me.Notes.Location = New System.Drawing.Point(4, 22)
-        Me.Notes.Size = New System.Drawing.Size(892, 460)
+        Me.Notes.Size = New System.Drawing.Size(760, 360)
         '
         'Label54
         '
@@ -3048,7 +3054,7 @@ Partial Class usrTenant
         '
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Location = New System.Drawing.Point(4, 40)
-        Me.TextBox38.Size = New System.Drawing.Size(884, 400)
+        Me.TextBox38.Size = New System.Drawing.Size(752, 400)
         Me.TextBox38.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.TextBox38.Multiline = True
         Me.TextBox38.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -3059,14 +3065,14 @@ Partial Class usrTenant
         Me.Custom.Text = "Custom"
         Me.Custom.UseVisualStyleBackColor = True
         Me.Custom.Location = New System.Drawing.Point(4, 22)
-        Me.Custom.Size = New System.Drawing.Size(892, 460)
+        Me.Custom.Size = New System.Drawing.Size(760, 360)
         '
         'UserFieldsDataGridView
         '
         Me.UserFieldsDataGridView.Name = "UserFieldsDataGridView"
         Me.UserFieldsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UserFieldsDataGridView.Location = New System.Drawing.Point(0, 0)
-        Me.UserFieldsDataGridView.Size = New System.Drawing.Size(892, 460)
+        Me.UserFieldsDataGridView.Size = New System.Drawing.Size(760, 360)
         Me.UserFieldsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.User_Title, Me.DataGridViewTextBoxColumn11, Me.Value, Me.DataGridViewTextBoxColumn12})
         Me.User_Title.Name = "User_Title"
         Me.User_Title.DataPropertyName = "User_Title"
@@ -3090,14 +3096,14 @@ Partial Class usrTenant
         Me.loan.Text = "Loan"
         Me.loan.UseVisualStyleBackColor = True
         Me.loan.Location = New System.Drawing.Point(4, 22)
-        Me.loan.Size = New System.Drawing.Size(892, 460)
+        Me.loan.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer10
         '
         Me.SplitContainer10.Name = "SplitContainer10"
         Me.SplitContainer10.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer10.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer10.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer10.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer10.SplitterDistance = 330
         '
         'NumericUpDown1
@@ -3178,7 +3184,7 @@ Partial Class usrTenant
         Me.SplitContainer11.Name = "SplitContainer11"
         Me.SplitContainer11.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer11.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer11.Size = New System.Drawing.Size(558, 460)
+        Me.SplitContainer11.Size = New System.Drawing.Size(426, 360)
         Me.SplitContainer11.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainer11.SplitterDistance = 120
         '
@@ -3197,19 +3203,19 @@ Partial Class usrTenant
         'txtannlPayment
         '
         Me.txtannlPayment.Name = "txtannlPayment"
-        Me.txtannlPayment.Location = New System.Drawing.Point(340, 8)
+        Me.txtannlPayment.Location = New System.Drawing.Point(8, 34)
         Me.txtannlPayment.Size = New System.Drawing.Size(160, 22)
         '
         'txtnxtdue
         '
         Me.txtnxtdue.Name = "txtnxtdue"
-        Me.txtnxtdue.Location = New System.Drawing.Point(8, 34)
+        Me.txtnxtdue.Location = New System.Drawing.Point(174, 34)
         Me.txtnxtdue.Size = New System.Drawing.Size(160, 22)
         '
         'txtpayment
         '
         Me.txtpayment.Name = "txtpayment"
-        Me.txtpayment.Location = New System.Drawing.Point(174, 34)
+        Me.txtpayment.Location = New System.Drawing.Point(8, 60)
         Me.txtpayment.Size = New System.Drawing.Size(160, 22)
         '
         'DataGridView1
@@ -3217,7 +3223,7 @@ Partial Class usrTenant
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.Location = New System.Drawing.Point(0, 0)
-        Me.DataGridView1.Size = New System.Drawing.Size(558, 336)
+        Me.DataGridView1.Size = New System.Drawing.Size(426, 236)
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6})
         Me.Column1.Name = "Column1"
         Me.Column1.HeaderText = "Payment"
@@ -3238,14 +3244,14 @@ Partial Class usrTenant
         Me.Tracking.Text = "Tracking"
         Me.Tracking.UseVisualStyleBackColor = True
         Me.Tracking.Location = New System.Drawing.Point(4, 22)
-        Me.Tracking.Size = New System.Drawing.Size(892, 460)
+        Me.Tracking.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer12
         '
         Me.SplitContainer12.Name = "SplitContainer12"
         Me.SplitContainer12.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer12.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer12.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer12.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer12.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainer12.SplitterDistance = 180
         '
@@ -3316,14 +3322,14 @@ Partial Class usrTenant
         Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
         Me.BindingNavigator2.Dock = System.Windows.Forms.DockStyle.Top
         Me.BindingNavigator2.Location = New System.Drawing.Point(0, 0)
-        Me.BindingNavigator2.Size = New System.Drawing.Size(892, 25)
+        Me.BindingNavigator2.Size = New System.Drawing.Size(760, 25)
         '
         'VIOLATIONSDataGridView
         '
         Me.VIOLATIONSDataGridView.Name = "VIOLATIONSDataGridView"
         Me.VIOLATIONSDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.VIOLATIONSDataGridView.Location = New System.Drawing.Point(0, 25)
-        Me.VIOLATIONSDataGridView.Size = New System.Drawing.Size(892, 155)
+        Me.VIOLATIONSDataGridView.Size = New System.Drawing.Size(760, 155)
         Me.VIOLATIONSDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.AgentDataGridViewTextBoxColumn, Me.ValueDataGridViewTextBoxColumn, Me.ExpirationDataGridViewTextBoxColumn, Me.AnnualCostDataGridViewTextBoxColumn, Me.NotesDataGridViewTextBoxColumn})
         Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
         Me.DataGridViewTextBoxColumn23.DataPropertyName = "Property_Name"
@@ -3377,90 +3383,90 @@ Partial Class usrTenant
         'Date_Next_InspectDateTimePicker
         '
         Me.Date_Next_InspectDateTimePicker.Name = "Date_Next_InspectDateTimePicker"
-        Me.Date_Next_InspectDateTimePicker.Location = New System.Drawing.Point(682, 8)
+        Me.Date_Next_InspectDateTimePicker.Location = New System.Drawing.Point(8, 34)
         Me.Date_Next_InspectDateTimePicker.Size = New System.Drawing.Size(140, 22)
         Me.Date_Next_InspectDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.VIOLATIONSBindingSource, "Date_Next_Inspect", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'Date_Next_StepDateTimePicker
         '
         Me.Date_Next_StepDateTimePicker.Name = "Date_Next_StepDateTimePicker"
-        Me.Date_Next_StepDateTimePicker.Location = New System.Drawing.Point(8, 34)
+        Me.Date_Next_StepDateTimePicker.Location = New System.Drawing.Point(154, 34)
         Me.Date_Next_StepDateTimePicker.Size = New System.Drawing.Size(140, 22)
         Me.Date_Next_StepDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.VIOLATIONSBindingSource, "Date_Next_Step", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'Date_CreatedDateTimePicker
         '
         Me.Date_CreatedDateTimePicker.Name = "Date_CreatedDateTimePicker"
-        Me.Date_CreatedDateTimePicker.Location = New System.Drawing.Point(154, 34)
+        Me.Date_CreatedDateTimePicker.Location = New System.Drawing.Point(300, 34)
         Me.Date_CreatedDateTimePicker.Size = New System.Drawing.Size(140, 22)
         Me.Date_CreatedDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.VIOLATIONSBindingSource, "Date_Created", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'FineTextBox
         '
         Me.FineTextBox.Name = "FineTextBox"
-        Me.FineTextBox.Location = New System.Drawing.Point(300, 34)
+        Me.FineTextBox.Location = New System.Drawing.Point(446, 34)
         Me.FineTextBox.Size = New System.Drawing.Size(160, 22)
         Me.FineTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Fine", True))
         '
         'RuleNameComboBox
         '
         Me.RuleNameComboBox.Name = "RuleNameComboBox"
-        Me.RuleNameComboBox.Location = New System.Drawing.Point(466, 34)
+        Me.RuleNameComboBox.Location = New System.Drawing.Point(8, 60)
         Me.RuleNameComboBox.Size = New System.Drawing.Size(160, 22)
         '
         'StatusTextBox
         '
         Me.StatusTextBox.Name = "StatusTextBox"
-        Me.StatusTextBox.Location = New System.Drawing.Point(632, 34)
+        Me.StatusTextBox.Location = New System.Drawing.Point(174, 60)
         Me.StatusTextBox.Size = New System.Drawing.Size(160, 22)
         Me.StatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Status", True))
         '
         'TITLETextBox
         '
         Me.TITLETextBox.Name = "TITLETextBox"
-        Me.TITLETextBox.Location = New System.Drawing.Point(8, 60)
+        Me.TITLETextBox.Location = New System.Drawing.Point(340, 60)
         Me.TITLETextBox.Size = New System.Drawing.Size(160, 22)
         Me.TITLETextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Title", True))
         '
         'StepTextBox
         '
         Me.StepTextBox.Name = "StepTextBox"
-        Me.StepTextBox.Location = New System.Drawing.Point(174, 60)
+        Me.StepTextBox.Location = New System.Drawing.Point(506, 60)
         Me.StepTextBox.Size = New System.Drawing.Size(160, 22)
         Me.StepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Step", True))
         '
         'Date_CreatedTextBox
         '
         Me.Date_CreatedTextBox.Name = "Date_CreatedTextBox"
-        Me.Date_CreatedTextBox.Location = New System.Drawing.Point(340, 60)
+        Me.Date_CreatedTextBox.Location = New System.Drawing.Point(8, 86)
         Me.Date_CreatedTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Date_CreatedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Date_Created", True))
         '
         'Date_Next_StepTextBox
         '
         Me.Date_Next_StepTextBox.Name = "Date_Next_StepTextBox"
-        Me.Date_Next_StepTextBox.Location = New System.Drawing.Point(506, 60)
+        Me.Date_Next_StepTextBox.Location = New System.Drawing.Point(174, 86)
         Me.Date_Next_StepTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Date_Next_StepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Date_Next_Step", True))
         '
         'Date_Next_InspectTextBox
         '
         Me.Date_Next_InspectTextBox.Name = "Date_Next_InspectTextBox"
-        Me.Date_Next_InspectTextBox.Location = New System.Drawing.Point(672, 60)
+        Me.Date_Next_InspectTextBox.Location = New System.Drawing.Point(340, 86)
         Me.Date_Next_InspectTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Date_Next_InspectTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Date_Next_Inspect", True))
         '
         'cmbStep
         '
         Me.cmbStep.Name = "cmbStep"
-        Me.cmbStep.Location = New System.Drawing.Point(8, 86)
+        Me.cmbStep.Location = New System.Drawing.Point(506, 86)
         Me.cmbStep.Size = New System.Drawing.Size(160, 22)
         '
         'CommentsTextBox
         '
         Me.CommentsTextBox.Name = "CommentsTextBox"
         Me.CommentsTextBox.Location = New System.Drawing.Point(4, 118)
-        Me.CommentsTextBox.Size = New System.Drawing.Size(884, 60)
+        Me.CommentsTextBox.Size = New System.Drawing.Size(752, 60)
         Me.CommentsTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.CommentsTextBox.Multiline = True
         Me.CommentsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -3470,7 +3476,7 @@ Partial Class usrTenant
         '
         Me.HistoryTextBox.Name = "HistoryTextBox"
         Me.HistoryTextBox.Location = New System.Drawing.Point(4, 182)
-        Me.HistoryTextBox.Size = New System.Drawing.Size(884, 60)
+        Me.HistoryTextBox.Size = New System.Drawing.Size(752, 60)
         Me.HistoryTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.HistoryTextBox.Multiline = True
         Me.HistoryTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -3480,7 +3486,7 @@ Partial Class usrTenant
         '
         Me.pnlVerbiage.Name = "pnlVerbiage"
         Me.pnlVerbiage.Visible = False
-        Me.pnlVerbiage.Location = New System.Drawing.Point(200, 60)
+        Me.pnlVerbiage.Location = New System.Drawing.Point(150, 60)
         Me.pnlVerbiage.Size = New System.Drawing.Size(440, 220)
         Me.pnlVerbiage.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
@@ -3520,14 +3526,14 @@ Partial Class usrTenant
         Me.LockBoxDD.Text = "Lockbox / DD"
         Me.LockBoxDD.UseVisualStyleBackColor = True
         Me.LockBoxDD.Location = New System.Drawing.Point(4, 22)
-        Me.LockBoxDD.Size = New System.Drawing.Size(892, 460)
+        Me.LockBoxDD.Size = New System.Drawing.Size(760, 360)
         '
         'SplitContainer15
         '
         Me.SplitContainer15.Name = "SplitContainer15"
         Me.SplitContainer15.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer15.Location = New System.Drawing.Point(0, 0)
-        Me.SplitContainer15.Size = New System.Drawing.Size(892, 460)
+        Me.SplitContainer15.Size = New System.Drawing.Size(760, 360)
         Me.SplitContainer15.SplitterDistance = 440
         '
         'Panel2
@@ -3535,7 +3541,7 @@ Partial Class usrTenant
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel2.Location = New System.Drawing.Point(0, 0)
-        Me.Panel2.Size = New System.Drawing.Size(440, 460)
+        Me.Panel2.Size = New System.Drawing.Size(440, 360)
         '
         'CheckBox4
         '
@@ -3578,7 +3584,7 @@ Partial Class usrTenant
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel1.Location = New System.Drawing.Point(0, 0)
-        Me.Panel1.Size = New System.Drawing.Size(448, 460)
+        Me.Panel1.Size = New System.Drawing.Size(316, 360)
         '
         'TextBox33
         '
@@ -3589,14 +3595,14 @@ Partial Class usrTenant
         'Date_Last_DelinquentTextBox
         '
         Me.Date_Last_DelinquentTextBox.Name = "Date_Last_DelinquentTextBox"
-        Me.Date_Last_DelinquentTextBox.Location = New System.Drawing.Point(174, 8)
+        Me.Date_Last_DelinquentTextBox.Location = New System.Drawing.Point(8, 34)
         Me.Date_Last_DelinquentTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Date_Last_DelinquentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Date_Last_Delinquent", True))
         '
         'Lockbox
         '
         Me.Lockbox.Name = "Lockbox"
-        Me.Lockbox.Location = New System.Drawing.Point(8, 34)
+        Me.Lockbox.Location = New System.Drawing.Point(174, 34)
         Me.Lockbox.Size = New System.Drawing.Size(120, 22)
         Me.Lockbox.Text = "Lockbox"
         Me.Lockbox.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -3607,7 +3613,7 @@ Partial Class usrTenant
         Me.Attachments.Text = "Attachments"
         Me.Attachments.UseVisualStyleBackColor = True
         Me.Attachments.Location = New System.Drawing.Point(4, 22)
-        Me.Attachments.Size = New System.Drawing.Size(892, 460)
+        Me.Attachments.Size = New System.Drawing.Size(760, 360)
         '
         'BindingNavigator4
         '
@@ -3704,14 +3710,14 @@ Partial Class usrTenant
         Me.ToolStripMenuItem10.Text = "ToolStripMenuItem10"
         Me.BindingNavigator4.Dock = System.Windows.Forms.DockStyle.Top
         Me.BindingNavigator4.Location = New System.Drawing.Point(0, 0)
-        Me.BindingNavigator4.Size = New System.Drawing.Size(892, 25)
+        Me.BindingNavigator4.Size = New System.Drawing.Size(760, 25)
         '
         'AttachmentsDataGridView
         '
         Me.AttachmentsDataGridView.Name = "AttachmentsDataGridView"
         Me.AttachmentsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AttachmentsDataGridView.Location = New System.Drawing.Point(0, 25)
-        Me.AttachmentsDataGridView.Size = New System.Drawing.Size(892, 435)
+        Me.AttachmentsDataGridView.Size = New System.Drawing.Size(760, 335)
         Me.AttachmentsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         Me.DataGridViewTextBoxColumn16.DataPropertyName = "Description"
@@ -4080,7 +4086,7 @@ Partial Class usrTenant
         '
         'usrTenant
         '
-        Me.Size = New System.Drawing.Size(900, 620)
+        Me.Size = New System.Drawing.Size(768, 520)
         Me.Name = "usrTenant"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -42,6 +42,8 @@ Namespace Global.CrystalDecisions.Windows.Forms
         ' Zooms the listing's text; 100 is its normal size.
         Public Sub Zoom(ByVal zoomLevel As Integer)
             mText.Font = New Font(mText.Font.FontFamily, Math.Max(6.0F, 9.0F * zoomLevel / 100))
+            ' Mono gives the text box its one-line height again on a new font; the layout fills the control anew.
+            PerformLayout()
         End Sub
     End Class
 

@@ -47,9 +47,9 @@ Namespace Global.DAO
             Dim rs As New Recordset(db, sql)
             Using conn As SqliteConnection = db.Connect()
                 Dim head As Match = Regex.Match(sql, "^\s*SELECT\s+", RegexOptions.IgnoreCase)
-                Dim src As Match = Regex.Match(sql, "\bFROM\s+(""[^""]+""|\w+)(\s+(AS\s+)?\w+)?\s*(\bWHERE\b|\bORDER\b|\bLIMIT\b|;|$)", RegexOptions.IgnoreCase)
+                Dim src As Match = Regex.Match(sql, "\bFROM\s+(""[^""]+""|\[[^\]]+\]|\w+)(\s+(AS\s+)?\w+)?\s*(\bWHERE\b|\bORDER\b|\bLIMIT\b|;|$)", RegexOptions.IgnoreCase)
                 If head.Success AndAlso src.Success AndAlso Not Regex.IsMatch(sql, "\b(JOIN|UNION|DISTINCT|GROUP\s+BY)\b|\b(COUNT|SUM|MIN|MAX|AVG)\s*\(", RegexOptions.IgnoreCase) Then
-                    rs.mTable = TableName(conn, src.Groups(1).Value.Trim(""""c))
+                    rs.mTable = TableName(conn, src.Groups(1).Value.Trim(""""c, "["c, "]"c))
                     If rs.mTable IsNot Nothing Then
                         Try
                             rs.Load(conn, Command(conn, head.Value & "rowid, " & sql.Substring(head.Length), values), True)
