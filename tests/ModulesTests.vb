@@ -68,11 +68,11 @@ Public Class ModulesTests
         AddTrans("1010", "2/1/2024", 1000, 0)
         AddTrans("4100", "1/20/2024", 0, 300)
         AddTrans("5100", "1/21/2024", 120, 20)
-        ' Debits less credits from the first to the last day, both included; the balance forward only when asked for.
+        ' Debits less credits from the first to the last day (credits less debits for income and equity), both included; the balance forward only when asked for.
         Assert.Equal(650D, GetBalance(#1/1/2024#, #1/31/2024 3:00:00 PM#, True, "1010", Group, Guid.Empty, False))
         Assert.Equal(150D, GetBalance(#1/1/2024#, #1/31/2024#, False, "1010", Group, Guid.Empty, False))
         Assert.Equal(700D, GetBalance(#1/1/2024#, #1/31/2024#, True, 1010, Group, Prop, False))
-        Assert.Equal(-300D, GetBalance(#1/1/2024#, #1/31/2024#, True, "4100", Group, Nothing, False))
+        Assert.Equal(300D, GetBalance(#1/1/2024#, #1/31/2024#, True, "4100", Group, Nothing, False))
         ' Income counts credits, expenses debits.
         Assert.Equal(300D, modGLFunctions.GetIncomeTotal(#1/1/2024#, #1/31/2024#, Group, Prop))
         Assert.Equal(100D, modGLFunctions.GetExpenseTotal(#1/1/2024#, #1/31/2024#, Group, Prop))

@@ -21,7 +21,7 @@ Public Class frmAlarm
     End Sub
 
     Private Sub TicklerBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
-        Me.Validate()
+        ValidateActive(Me)
         Me.TicklerBindingSource.EndEdit()
         Me.TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
 
@@ -29,7 +29,7 @@ Public Class frmAlarm
 
     Private Sub Alarm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Save the edits before the data is filled again and the timer is restored.
-        Me.Validate()
+        ValidateActive(Me)
         Me.TicklerBindingSource.EndEdit()
         Me.TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
 

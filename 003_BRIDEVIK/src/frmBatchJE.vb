@@ -160,7 +160,7 @@ Public Class frmBatchJE
     Public Function SaveBatch() As Boolean
         Dim lastNbr As Integer = 0
         Try
-            Me.Validate()
+            ValidateActive(Me)
             ONjournalBindingSource.EndEdit()
             For Each r As DataRow In _2008dataDataSet.ONjournal.Rows
                 If r.RowState = DataRowState.Added Or r.RowState = DataRowState.Modified Then

@@ -602,7 +602,7 @@ Partial Class frmCharges
         '
         'Chg_DateDateTimePicker
         '
-        Me.Chg_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TChargeBindingSource, "Chg_Date", True))
+        Me.Chg_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TChargeBindingSource, "Chg_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Chg_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Chg_DateDateTimePicker, "2008Prototype_Form_frmCharges.htm#frmCharges_Chg_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Chg_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)

@@ -154,7 +154,7 @@ Public Class frmCharges
             ' Current may be a different row.
             x = TChargeBindingSource.Current("Tenant_ID")
             Dim chargeID As Guid = TChargeBindingSource.Current("ID")
-            Me.Validate()
+            ValidateActive(Me)
             TChargeBindingSource.EndEdit()
             ' Order matters here. Pending edits are pushed and saved, the table is reloaded, and
             ' only then is the tenant's ledger balance recomputed from the saved rows.
@@ -350,7 +350,7 @@ Public Class frmCharges
     Sub StartCharge(ByVal Recurring As Boolean)
         bRecurring = Recurring
         IsNew = True
-        TChargeBindingSource.AddNew()
+        TChargeBindingSource.Position = TChargeBindingSource.IndexOf(TChargeBindingSource.AddNew())
         TChargeBindingSource.Current("ID") = Guid.NewGuid
         TChargeBindingSource.Current("type") = 3
         TChargeBindingSource.Current("Balance") = 0.0
@@ -394,6 +394,9 @@ Public Class frmCharges
         TenantBindingSource.RaiseListChangedEvents = False
         PropertyBindingSource.Filter = "Group_ID ='" & GroupID.ToString & "'"
         PropertyBindingSource.Sort = "Property_Name ASC"
+        ' With list events off, Mono keeps the position the list had before the filter; moving from
+        ' a row the filter removed throws, so the list is reset first.
+        PropertyBindingSource.ResetBindings(False)
         PropertyBindingSource.MoveFirst()
         ' The loop reads Current rather than x. MoveFirst before the loop and MoveNext at its end
         ' keep Current in step with the enumerated row.
@@ -410,6 +413,7 @@ Public Class frmCharges
         PropertyBindingSource.RaiseListChangedEvents = True
         UnitBindingSource.Filter = "Group_ID ='" & GroupID.ToString & "'"
         UnitBindingSource.Sort = "Unit_Nbr Asc"
+        UnitBindingSource.ResetBindings(False)
         UnitBindingSource.MoveFirst()
         For Each y In UnitBindingSource
             xy = CType(UnitBindingSource.Current, DataRowView).Row
@@ -427,6 +431,7 @@ Public Class frmCharges
         UnitBindingSource.RaiseListChangedEvents = True
         TenantBindingSource.Filter = "Group_ID ='" & GroupID.ToString & "' and Status =0"
         TenantBindingSource.Sort = "Unit_Nbr ASC"
+        TenantBindingSource.ResetBindings(False)
         TenantBindingSource.MoveFirst()
         For Each Parent In TenantBindingSource
             np = Parent("Property_Id").ToString
@@ -466,7 +471,7 @@ Public Class frmCharges
         Cursor = Cursors.Default
     End Sub
     Private Sub PropertyBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         PropertyBindingSource.EndEdit()
         PropertyTableAdapter.Update(Me._2008dataDataSet._Property)
 
@@ -832,7 +837,7 @@ Public Class frmCharges
         ' The row is removed from the table first; Update then sends the delete and Fill reloads.
         TChargeBindingSource.RemoveCurrent()
         SuspendLayout()
-        Me.Validate()
+        ValidateActive(Me)
         TChargeBindingSource.EndEdit()
         TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
         TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
@@ -900,7 +905,7 @@ Public Class frmCharges
             If frmMain.CheckBookBindingSource.Current("Accounting_Method") = 0 Then
                 TChargeBindingSource.RemoveCurrent()
                 SuspendLayout()
-                Me.Validate()
+                ValidateActive(Me)
                 TChargeBindingSource.EndEdit()
                 TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
                 TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)

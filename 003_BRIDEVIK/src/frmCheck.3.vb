@@ -18,14 +18,15 @@ Partial Public Class frmCheck
         Dim CheckDataRow As DataRowView
         Dim uRowItem As usrRowItems
 
+        PullBoundValues()
         'Update check
         If Not (IsNew) Then
             Me.SuspendLayout()
 
             ' Stops bound controls refreshing on every delete and add. Notifications are turned
-            ' back on only after the tables are refilled.
+            ' back on only after the tables are refilled. The items' stay on: without them Mono's
+            ' position in the item list goes stale as items are deleted and added.
             ChecksBindingSource.RaiseListChangedEvents = False
-            CheckItemsBindingSource.RaiseListChangedEvents = False
 
             ChecksBindingSource.Current("SystemPrint") = RadioButton1.Checked
             If ChecksBindingSource.Current("Type") = 3 Then
@@ -128,8 +129,7 @@ Partial Public Class frmCheck
                 ChecksBindingSource.Current("Check_Amt") = CDec(Check_AmtTextBox.Text)
             End If
 
-            Me.Validate()
-            PullBoundValues()
+            ValidateActive(Me)
             ChecksBindingSource.EndEdit()
             CheckItemsBindingSource.EndEdit()
             ' Both tables are written, then reloaded so the form shows stored values.
@@ -295,8 +295,7 @@ Partial Public Class frmCheck
                 ChecksBindingSource.Current("Check_Amt") = CDec(Check_AmtTextBox.Text)
             End If
 
-            Me.Validate()
-            PullBoundValues()
+            ValidateActive(Me)
             ChecksBindingSource.EndEdit()
             ChecksTableAdapter.Update(Me._2008dataDataSet.Checks)
 
@@ -370,14 +369,20 @@ Partial Public Class frmCheck
 
     ''' <summary>
     ''' Mono's Validate and EndEdit don't pull the bound controls' text into the check row as .NET
-    ''' does; text that doesn't parse leaves the value as it was.
+    ''' does, so what the form shows is written into the row before the save changes it; empty
+    ''' text, and text that doesn't parse, leave the value as it was.
     ''' </summary>
-    Private Sub PullBoundValues()
-        For Each b As Binding In ChecksBindingSource.CurrencyManager.Bindings
-            Try
-                b.WriteValue()
-            Catch ex As Exception
-            End Try
+    Private Sub PullBoundValues(Optional ByVal Parent As Control = Nothing)
+        ' The controls' own bindings, as Mono lists only those of controls shown so far.
+        For Each c As Control In If(Parent, Me).Controls
+            For Each b As Binding In c.DataBindings
+                Try
+                    Dim v As Object = CallByName(c, b.PropertyName, CallType.Get)
+                    If b.DataSource Is ChecksBindingSource And Not v.Equals("") Then ChecksBindingSource.Current(b.BindingMemberInfo.BindingField) = v
+                Catch ex As Exception
+                End Try
+            Next
+            PullBoundValues(c)
         Next
     End Sub
 

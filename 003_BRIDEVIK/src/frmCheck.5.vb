@@ -9,6 +9,8 @@ Partial Public Class frmCheck
 
 #Region "Load"
     Private Sub Check_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindRelation(OwnerPropertyfromOwnerBindingSource, "Owner_Property_from_Owner")
+        BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
 
         ' The period list sits where the date picker is, so both take the same spot.
         cmbPeriod.Location = Due_DateDateTimePicker.Location
@@ -131,10 +133,8 @@ Partial Public Class frmCheck
         VendorTableAdapter.Fill(Me._2008dataDataSet.Vendor)
 
         VendorYTDTableAdapter.Fill(Me._2008dataDataSet.VendorYTD)
-        ' Mono resolves the vendor's YTD rows (a relation) only while a vendor is listed, which
-        ' isn't so while the form is built; they are resolved again now.
-        VendorYTDBindingSource.DataMember = ""
-        VendorYTDBindingSource.DataMember = "Vendor_VendorYTD"
+        ' Again now that the vendors are loaded: Mono doesn't always report the fill above.
+        BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
 
         ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
 
@@ -250,7 +250,7 @@ Partial Public Class frmCheck
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CheckItemsBindingSource.AddNew()
+        CheckItemsBindingSource.Position = CheckItemsBindingSource.IndexOf(CheckItemsBindingSource.AddNew())
         Dim y As Integer
         ' The item number continues from the check's Item_Count and is written back, so with
         ' Item_Count 3 the new item is 4 and the next is 5; a null count starts at 1.
@@ -290,6 +290,10 @@ Partial Public Class frmCheck
 
         If System.Windows.Forms.Cursor.Current = Cursors.WaitCursor Then System.Windows.Forms.Cursor.Current = Cursors.Default
 
+        ' Mono's grids skip the rows that were loaded while the form was not yet shown.
+        For Each bs As BindingSource In New BindingSource() {VendorBindingSource, InvoicesBindingSource, WorkOrderBindingSource, OwnerBindingSource, PropertyBindingSource}
+            bs.ResetBindings(False)
+        Next
         If SetNew Then
             Me.StartNewDisbursement(SetType)
             ToolStripTextBox1.Focus()
@@ -311,6 +315,8 @@ Partial Public Class frmCheck
             Me.ResumeLayout()
 
             ChecksBindingSource.MoveFirst()
+            ' The first check shows its items now that all are loaded.
+            ChecksBindingSource_CurrentChanged(Nothing, Nothing)
 
         End If
 
@@ -393,6 +399,30 @@ Partial Public Class frmCheck
 
     End Sub
 
+    ''' <summary>
+    ''' Editing: the check picked in the grid shows its items and the form is laid out for its
+    ''' status, as SaveCheck and UpdateFormat expect.
+    ''' </summary>
+    Private Sub ChecksBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChecksBindingSource.CurrentChanged
+        If IsNew Or ChecksBindingSource.Current Is Nothing Then Exit Sub
+        If IsDBNull(ChecksBindingSource.Current("ID")) Then Exit Sub
+        CheckItemsBindingSource.Filter = "Check_ID = '" & ChecksBindingSource.Current("ID").ToString & "'"
+        UsrCheckItems2.updatefromDatabase(CheckItemsBindingSource)
+        If Not IsDBNull(ChecksBindingSource.Current("Type")) AndAlso ChecksBindingSource.Current("Type") >= 0 AndAlso ChecksBindingSource.Current("Type") < ComboBox1.Items.Count Then
+            txtType.Text = ComboBox1.Items(ChecksBindingSource.Current("Type"))
+        End If
+        UpdateFormat()
+    End Sub
+
+    Private Sub btnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddItem.Click
+        Additem()
+    End Sub
+
+    Private Sub btnDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteItem.Click
+        UsrCheckItems2.Delete(UsrCheckItems2.SelectedIndex)
+        EnableDelete()
+    End Sub
+
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         If ComboBox1.SelectedIndex = -1 Then Exit Sub
@@ -403,6 +433,17 @@ Partial Public Class frmCheck
             ' The check type is stored as the list index, and only for a new check.
             ChecksBindingSource.Current("Type") = ComboBox1.SelectedIndex
             UpdateFormat()
+            ' A management check is computed from the properties picked in its panel.
+            pnlManagement.Visible = (ComboBox1.Text = "Management")
+            If pnlManagement.Visible Then pnlManagement.BringToFront()
+        End If
+    End Sub
+
+    Private Sub OwnerDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OwnerDataGridView.CellClick
+        ' The owner picked shows the properties the draw is computed from.
+        If bSetNew Then
+            pnlOwner.Visible = True
+            pnlOwner.BringToFront()
         End If
     End Sub
 

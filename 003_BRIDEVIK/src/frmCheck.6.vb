@@ -302,7 +302,7 @@ Partial Public Class frmCheck
 
             ' Validate and EndEdit push pending edits from the bound controls into the current
             ' row. They must run before Update, or those edits are not written.
-            Me.Validate()
+            ValidateActive(Me)
             ChecksBindingSource.EndEdit()
             ChecksTableAdapter.Update(Me._2008dataDataSet.Checks)
         End If

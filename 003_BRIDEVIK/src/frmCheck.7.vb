@@ -189,7 +189,7 @@ Partial Public Class frmCheck
                 ' Called directly because setting Position alone may not raise CurrentChanged when
                 ' the position does not change.
                 VendorBindingSource_CurrentChanged(Nothing, Nothing)
-                ChecksBindingSource.Current("Invoice_ID") = VendorID
+                ChecksBindingSource.Current("Invoice_ID") = InvoicesBindingSource.Current("ID")
             End If
             Descrip = ""
             For Each r As DataRowView In InvoiceItemsBindingSource
@@ -262,6 +262,7 @@ Partial Public Class frmCheck
     End Sub
 
     Private Sub UsrAcct1_ValueChanged(ByVal Acct As String, ByVal Desc As String) Handles UsrAcct1.ValueChanged
-        StartNewDisbursement(ComboBox1.Text)
+        ' Only a form opened for a new check starts one; editing keeps the checks listed.
+        If bSetNew Then StartNewDisbursement(ComboBox1.Text)
     End Sub
 End Class

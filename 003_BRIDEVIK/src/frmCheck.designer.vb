@@ -1474,7 +1474,7 @@ Partial Class frmCheck
         Me.ReconciledCheckBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ReconciledCheckBox.AutoSize = True
-        Me.ReconciledCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ChecksBindingSource, "Reconciled", True))
+        Me.ReconciledCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ChecksBindingSource, "Reconciled", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CNetHelpProvider.SetHelpKeyword(Me.ReconciledCheckBox, "2008Prototype_Form_frmCheck.htm#frmCheck_ReconciledCheckBox")
         Me.CNetHelpProvider.SetHelpNavigator(Me.ReconciledCheckBox, System.Windows.Forms.HelpNavigator.Topic)
         Me.ReconciledCheckBox.Location = New System.Drawing.Point(649, 154)
@@ -1573,7 +1573,7 @@ Partial Class frmCheck
         '
         'Due_DateDateTimePicker
         '
-        Me.Due_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ChecksBindingSource, "Due_Date", True))
+        Me.Due_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ChecksBindingSource, "Due_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Due_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Due_DateDateTimePicker, "2008Prototype_Form_frmCheck.htm#frmCheck_Due_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Due_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)

@@ -80,7 +80,7 @@ Partial Public Class frmCheckbook
             CheckBookBindingSource.Current("Date_Update") = Now()
             ' The audit stamps are set before Validate and EndEdit so they are committed along
             ' with the user's edits.
-            Me.Validate()
+            ValidateActive(Me)
 
             UserFieldsBindingSource.EndEdit()
             OtherAcctsBindingSource.EndEdit()
@@ -135,6 +135,8 @@ Partial Public Class frmCheckbook
             frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
             frmMain.CheckBookBindingSource.Position = nPos
             frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
+            ' The refill replaced the rows the toolbar's list shows; Mono reads them from the list.
+            frmMain.CheckBookBindingSource.ResetBindings(False)
             frmMain.ResumeLayout()
         Catch ex As Exception
             HandleError(ex)

@@ -564,6 +564,7 @@ Partial Public Class frmCheckbook
         strOldDescription = ""
         strOldFormat = ""
         rv = UserFieldsBindingSource.AddNew
+        UserFieldsBindingSource.Position = UserFieldsBindingSource.IndexOf(rv)
         rv("FieldNum") = cntr
         rv("group_ID") = CheckBookBindingSource.Current("ID")
         ' property_ID gets the checkbook ID rather than Guid.Empty.

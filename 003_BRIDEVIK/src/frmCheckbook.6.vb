@@ -149,6 +149,7 @@ Partial Public Class frmCheckbook
         newID += 1
 
         row1 = OtherAcctsBindingSource.AddNew()
+        OtherAcctsBindingSource.Position = OtherAcctsBindingSource.IndexOf(row1)
         ' The prepaid default is put into UsrAcct3 first and read back into the row's
         ' prepaidaccount column further down.
         UsrAcct3.Account = GetDefaultAccount(CheckBookBindingSource.Current("ID"), AcctType.PrePaid)

@@ -7,7 +7,7 @@ Partial Public Class frmCheckbook
     ''' </summary>
     Private Sub btnOkOther_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOkOther.Click
         Dim AcctType As String
-        OtherAcctsBindingSource.AddNew()
+        OtherAcctsBindingSource.Position = OtherAcctsBindingSource.IndexOf(OtherAcctsBindingSource.AddNew())
         OtherAcctsBindingSource.Current("ID") = Guid.NewGuid
         OtherAcctsBindingSource.Current("Group_ID") = CheckBookBindingSource.Current("ID")
         OtherAcctsBindingSource.Current("Account") = UsrAcct1.Account

@@ -6,6 +6,9 @@ Partial Public Class frmCheckbook
     ''' off while the tables fill one at a time.
     ''' </summary>
     Private Sub Checkbook_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        BindRelation(FKCheckBookMICRBindingSource, "FK_CheckBook_MICR")
+        BindRelation(FKCheckBookChecksBindingSource, "FK_CheckBook_Checks")
+        BindRelation(FKCheckBookReceiptsBindingSource, "FK_Checkbook_Receipts")
         Me._2008dataDataSet.EnforceConstraints = False
         For Each ta As Object In New Object() {CheckBookTableAdapter, DefaultsTableAdapter, GlAcctsTableAdapter, MICRTableAdapter, _
                                                OtherAcctsTableAdapter, UserFieldsTableAdapter, ReceiptsTableAdapter, ChecksTableAdapter, PropertyTableAdapter}

@@ -473,8 +473,10 @@ Partial Class frmCheckbook
         Me.btnSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(121, 25)
+        Me.ToolStripComboBox1.Items.AddRange(New Object() {"Current Fiscal Year", "Previous Fiscal Year", "Current Month", "Previous Calendar Year", "All"})
         Me.ToolStripComboBox2.Name = "ToolStripComboBox2"
         Me.ToolStripComboBox2.Size = New System.Drawing.Size(121, 25)
+        Me.ToolStripComboBox2.Items.AddRange(New Object() {"Current Fiscal Year", "Previous Fiscal Year", "Current Month", "Previous Calendar Year", "All"})
         Me.ToolStripButton3.Name = "ToolStripButton3"
         Me.ToolStripButton3.Text = "Financial Reports"
         Me.ToolStripButton3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
@@ -1537,6 +1539,8 @@ Partial Class frmCheckbook
         Me.cmbPos.Name = "cmbPos"
         Me.cmbPos.Location = New System.Drawing.Point(8, 216)
         Me.cmbPos.Size = New System.Drawing.Size(160, 22)
+        Me.cmbPos.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbPos.Items.AddRange(New Object() {"Top", "Bottom"})
         '
         'CheckBox1
         '
@@ -1693,6 +1697,8 @@ Partial Class frmCheckbook
         Me.cmbNum.Name = "cmbNum"
         Me.cmbNum.Location = New System.Drawing.Point(160, 8)
         Me.cmbNum.Size = New System.Drawing.Size(160, 22)
+        Me.cmbNum.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbNum.Items.AddRange(New Object() {"Leading zeros", "Leading spaces"})
         '
         'ShowIndicatorCheckBox
         '
@@ -1752,6 +1758,7 @@ Partial Class frmCheckbook
         Me.ToolStripLabel3.Text = ""
         Me.ToolStripComboBox3.Name = "ToolStripComboBox3"
         Me.ToolStripComboBox3.Size = New System.Drawing.Size(121, 25)
+        Me.ToolStripComboBox3.Items.AddRange(New Object() {"Tenant User Fields", "Property User Fields", "Unit User Fields", "Vendor User Fields", "Owner User Fields"})
         Me.BindingNavigatorMoveFirstItem3.Name = "BindingNavigatorMoveFirstItem3"
         Me.BindingNavigatorMoveFirstItem3.Text = "|<"
         Me.BindingNavigatorMoveFirstItem3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text

@@ -49,7 +49,7 @@ Public Class frmDeposits
         ReceiptsDataGridView.Columns(1).Visible = True
         ReceiptsDataGridView.Columns(0).Visible = False
         ReceiptsDataGridView.Columns("Description").Visible = False
-        ReceiptsBindingSource.Sort = "DepositNumber DESC, Entry_date Desc"
+        ReceiptsBindingSource.Sort = "DepositNumber DESC, Entry_Date Desc"
         dgDeposits.Rows.Clear()
         Dim nCount As Integer = 0
         Dim ttlAmount As Decimal = 0
@@ -123,7 +123,7 @@ Public Class frmDeposits
     Private Sub ReceiptsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptsBindingNavigatorSaveItem.Click
         ' Validate commits a pending cell edit and EndEdit pushes it into the DataTable before
         ' Update writes it. Fill then reloads, and ClearBeforeFill drops the old rows.
-        Me.Validate()
+        ValidateActive(Me)
         Me.ReceiptsBindingSource.EndEdit()
         Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
         Me.ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
@@ -172,7 +172,7 @@ Public Class frmDeposits
         dgDeposits.Visible = False
         ' Lets Receipts fill on its own without constraint checks.
         Me._2008dataDataSet.EnforceConstraints = False
-        ReceiptsBindingSource.Sort = "Postdate DESC"
+        ReceiptsBindingSource.Sort = "PostDate DESC"
         Me.ReceiptsTableAdapter.Connection.ConnectionString = DataConnection
         Me.ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
         ' The Include column is unbound, so every row shows it checked.
@@ -220,7 +220,7 @@ Public Class frmDeposits
                                             "'"
                 ReceiptsDataGridView.Columns(1).Visible = True
                 ReceiptsDataGridView.Columns("Description").Visible = True
-                ReceiptsBindingSource.Sort = "DepositNumber ASC, Postdate Desc"
+                ReceiptsBindingSource.Sort = "DepositNumber ASC, PostDate Desc"
                 ToolStripComboBox2.Visible = False
                 ReceiptsDataGridView.ReadOnly = False
                 ReceiptsDataGridView.Columns(1).ReadOnly = False

@@ -64,7 +64,7 @@ Public Class frmEmail
 
 
     Private Sub VendorBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
 
         Me.VendorBindingSource.EndEdit()
 

@@ -17,13 +17,15 @@ Public Class frmErrors
                 Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(strFile)
                     Dim allFields As String()  'Array
                     parser.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.FixedWidth
+                    ' One field, the whole line.
+                    parser.SetFieldWidths(-1)
                     Dim go As Boolean = True
                     Dim i As Integer = 0
                     Dim j As Integer = 0
                     While (Not parser.EndOfData And j < 10)
                         Try
                             allFields = parser.ReadFields()
-                            ListBox1.Items.Add(allFields)
+                            ListBox1.Items.Add(allFields(0))
                         Catch eMLE As Microsoft.VisualBasic.FileIO.MalformedLineException
                             'Do Nothing
                         End Try

@@ -339,7 +339,7 @@ Partial Public Class frmGL
     Private Sub GLAcctsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GLAcctsBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit any pending edit before Update, or the last change typed
         ' would not be saved.
-        Me.Validate()
+        ValidateActive(Me)
         Me.GLAcctsBindingSource.EndEdit()
         ' Accounts are saved before the checkbook row.
         Me.GLAcctsTableAdapter.Update(Me._2008dataDataSet.GLAccts)

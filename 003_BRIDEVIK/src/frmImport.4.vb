@@ -263,7 +263,7 @@ Microsoft.VisualBasic.FileIO.TextFieldParser(ImportTemplate)
 
         For Each r As DataGridViewRow In Me.DataGridView2.Rows
 
-            bs.Filter = "ID = '" & r.Cells("tenant_id").Value & "'"
+            bs.Filter = "ID = '" & r.Cells("tenant_id").Value.ToString & "'"
             If bs.Count = 1 Then
                 CreateCharge(bs.Current, _
               UsrAcct1.Account, CDbl(r.Cells("Amount").Value), _

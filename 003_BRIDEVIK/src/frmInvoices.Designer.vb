@@ -443,7 +443,7 @@ Partial Class frmInvoices
         '
         'Due_DateDateTimePicker1
         '
-        Me.Due_DateDateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InvoicesBindingSource, "Due_Date", True))
+        Me.Due_DateDateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InvoicesBindingSource, "Due_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Due_DateDateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Due_DateDateTimePicker1, "2008Prototype_Form_frmInvoices.htm#frmInvoices_Due_DateDateTimePicker1")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Due_DateDateTimePicker1, System.Windows.Forms.HelpNavigator.Topic)
@@ -455,7 +455,7 @@ Partial Class frmInvoices
         '
         'Entry_DateDateTimePicker
         '
-        Me.Entry_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InvoicesBindingSource, "Entry_Date", True))
+        Me.Entry_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InvoicesBindingSource, "Entry_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Entry_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Entry_DateDateTimePicker, "2008Prototype_Form_frmInvoices.htm#frmInvoices_Entry_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Entry_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)

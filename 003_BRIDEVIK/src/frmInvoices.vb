@@ -6,7 +6,7 @@ Public Class frmInvoices
     Private IsNew As Boolean = False
     Public Sub StartNewInvoice()
         IsNew = True
-        InvoicesBindingSource.AddNew()
+        InvoicesBindingSource.Position = InvoicesBindingSource.IndexOf(InvoicesBindingSource.AddNew())
         InvoicesBindingSource.Current("ID") = Guid.NewGuid
     End Sub
 
@@ -45,6 +45,8 @@ Public Class frmInvoices
         InvoicesTableAdapter.Fill(Me._2008dataDataSet.Invoices)
 
         InvoiceItemsTableAdapter.Fill(Me._2008dataDataSet.InvoiceItems)
+        ' The invoice shown first gets its items now that they are loaded.
+        InvoicesBindingSource_CurrentChanged(Nothing, Nothing)
         VendorYTDTableAdapter.Fill(Me._2008dataDataSet.VendorYTD)
 
         VendorBindingSource.Sort = "Vendor_Name ASC"
@@ -70,6 +72,15 @@ Public Class frmInvoices
     ''' row is saved.
     ''' </summary>
     Public Sub SaveInvoice()
+        ' Mono's Validate and EndEdit don't pull the bound controls' text into the row as .NET
+        ' does, so what the form shows is written into the row before the save changes it; empty
+        ' text, and text that doesn't parse, leave the value as it was.
+        For Each b As Binding In InvoicesBindingSource.CurrencyManager.Bindings
+            Try
+                If Not CallByName(b.Control, b.PropertyName, CallType.Get).Equals("") Then b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
         If Not IsNew Then
             For Each drv As DataRowView In InvoiceItemsBindingSource
                 drv.Delete()
@@ -140,15 +151,7 @@ Public Class frmInvoices
         IsNew = False
         ' Validate pushes any pending edit in a bound control into the invoice row before EndEdit
         ' and Update.
-        Me.Validate()
-        ' Mono's Validate and EndEdit don't pull the bound controls' text into the row as .NET
-        ' does; text that doesn't parse leaves the value as it was.
-        For Each b As Binding In InvoicesBindingSource.CurrencyManager.Bindings
-            Try
-                b.WriteValue()
-            Catch ex As Exception
-            End Try
-        Next
+        ValidateActive(Me)
         InvoicesBindingSource.EndEdit()
         InvoicesTableAdapter.Update(Me._2008dataDataSet.Invoices)
         InvoicesTableAdapter.Fill(Me._2008dataDataSet.Invoices)

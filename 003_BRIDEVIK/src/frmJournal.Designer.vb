@@ -556,7 +556,7 @@ Partial Class frmJournal
         '
         'OJ_DateDateTimePicker
         '
-        Me.OJ_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ONjournalBindingSource, "OJ_Date", True))
+        Me.OJ_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ONjournalBindingSource, "OJ_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.OJ_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.OJ_DateDateTimePicker, "2008Prototype_Form_frmJournal.htm#frmJournal_OJ_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.OJ_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)
@@ -829,7 +829,7 @@ Partial Class frmJournal
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ONjournalBindingSource, "OJ_Date", True))
+        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ONjournalBindingSource, "OJ_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.DateTimePicker1, "2008Prototype_Form_frmJournal.htm#frmJournal_DateTimePicker1")
         Me.CNetHelpProvider.SetHelpNavigator(Me.DateTimePicker1, System.Windows.Forms.HelpNavigator.Topic)

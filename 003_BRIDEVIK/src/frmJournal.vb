@@ -284,8 +284,10 @@ Public Class frmJournal
                     End If
                 End If
 
-                ' AddNew makes the new row Current. The RemoveCurrent calls below depend on that.
+                ' The new row is made Current (Mono's AddNew leaves Current where it was). The
+                ' RemoveCurrent calls and the EndEdit below depend on that.
                 newrow = CType(ONjournalBindingSource.AddNew, DataRowView)
+                ONjournalBindingSource.Position = ONjournalBindingSource.IndexOf(newrow)
 
                 newrow("ID") = System.Guid.NewGuid()
                 newrow("Group_ID") = frmMain.CheckBookBindingSource.Current("ID")
@@ -347,6 +349,7 @@ Public Class frmJournal
                 ' amount, which CreditTextBox_Validating also copies into TextBox5.
                 If TextBox6.Visible Then
                     newrow = CType(ONjournalBindingSource.AddNew, DataRowView)
+                    ONjournalBindingSource.Position = ONjournalBindingSource.IndexOf(newrow)
 
                     newrow("ID") = System.Guid.NewGuid()
                     newrow("Group_ID") = frmMain.CheckBookBindingSource.Current("ID")
@@ -391,7 +394,7 @@ Public Class frmJournal
 
                 End If
 
-                Me.Validate()
+                ValidateActive(Me)
                 ONjournalBindingSource.EndEdit()
 
                 ' Fill reloads the table (ClearBeforeFill is True), so the binding position and
@@ -573,7 +576,7 @@ Public Class frmJournal
             ' error is swallowed, and EnableMenus always runs.
             Me.Hide()
 
-            Me.Validate()
+            ValidateActive(Me)
             ONjournalBindingSource.EndEdit()
             ONjournalTableAdapter.Update(Me._2008dataDataSet.ONjournal)
 
@@ -777,17 +780,18 @@ Public Class frmJournal
         End If
 
         EnableInterface()
-        TextBox5.Text = Val(TextBox5.Text.ToString).ToString("c2")
+        TextBox5.Text = CDec(IIf(IsNumeric(TextBox5.Text), TextBox5.Text, 0)).ToString("c2")
         TotalBatch()
 
     End Sub
 
     Private Sub CreditTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CreditTextBox.Validating
 
-        ' Val reads the leading number and "c2" formats it as currency in the current culture. For
-        ' example, 12.5 is shown with two decimals as 12.50 plus the currency symbol. The result
-        ' is copied to TextBox5, so the offset amount always matches the primary one.
-        CreditTextBox.Text = Val(CreditTextBox.Text.ToString).ToString("c2")
+        ' The amount, typed or already formatted (Val would read "$12.50" as 0 when the box is left
+        ' a second time), is shown as currency in the current culture: 12.5 gives 12.50 plus the
+        ' currency symbol. The result is copied to TextBox5, so the offset amount always matches
+        ' the primary one.
+        CreditTextBox.Text = CDec(IIf(IsNumeric(CreditTextBox.Text), CreditTextBox.Text, 0)).ToString("c2")
         TextBox5.Text = CreditTextBox.Text
         TotalBatch()
         EnableInterface()

@@ -109,7 +109,7 @@ Public Class frmListAccounts
 
 
     Private Sub CheckBookBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
 
         Me.CheckBookBindingSource.EndEdit()
 

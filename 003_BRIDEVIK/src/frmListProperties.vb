@@ -14,7 +14,7 @@ Partial Public Class frmListProperties
     Dim gGroup As Guid = System.Guid.Empty
 
     Private Sub PropertyBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.PropertyBindingSource.EndEdit()
         Me.PropertyTableAdapter.Update(Me._2008dataDataSet._Property)
 
@@ -36,7 +36,7 @@ Partial Public Class frmListProperties
         ' Rows the user never touches show as ticked. btnOk treats their empty value as selected,
         ' so these two must stay in step.
         PropertyDataGridView.Columns(0).DefaultCellStyle.NullValue = True
-        PropertyBindingSource.Sort = "Property_name ASC"
+        PropertyBindingSource.Sort = "Property_Name ASC"
         SetFilter()
         Me.PropertyTableAdapter.Fill(Me._2008dataDataSet._Property)
 

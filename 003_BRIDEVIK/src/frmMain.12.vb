@@ -8,8 +8,9 @@ Partial Public Class frmMain
     Public gDateChanging As Boolean
     Public LastPostingDate As Date
 
-    ' The databases opened last, most recent first (UpdateHistory, SetHistoryMenu, File menu).
-    Public History(9) As HistoryEntry
+    ' The databases opened last, most recent first (UpdateHistory, SetHistoryMenu, File menu):
+    ' NumHistory (10) of them. UpdateHistory's shift moves entries up to index UBound - 1.
+    Public History(10) As HistoryEntry
 
     ''' <summary>
     ''' Reads the history list kept in the user's program settings; a missing entry is blank.

@@ -25,6 +25,8 @@ Partial Public Class frmMain
         Cursor.Current = Cursors.WaitCursor
         frmExport.StartPosition = FormStartPosition.CenterScreen
         frmExport.ShowDialog()
+        ' Mono leaves the main window disabled when a dialog disposes itself (Cancel, Finish).
+        Enabled = True
     End Sub
     Public Sub Displayimport()
 
@@ -42,6 +44,7 @@ Partial Public Class frmMain
                 'Dont do anything if people close with x
 
             End Try
+            Enabled = True
 
         End With
     End Sub
@@ -59,6 +62,7 @@ Partial Public Class frmMain
         ' non-modal path.
         If ShowDialog Then
             frmBackup.ShowDialog()
+            Enabled = True
         Else
             frmBackup.MdiParent = Me
             frmBackup.Show()

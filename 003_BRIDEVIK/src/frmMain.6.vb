@@ -95,6 +95,8 @@ Partial Public Class frmMain
                             CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
                             CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
                             CheckBookBindingSource.RaiseListChangedEvents = True
+                            ' The refill replaced the rows the toolbar's list shows; Mono repaints them from the list.
+                            CheckBookBindingSource.ResetBindings(False)
 
                         Else
                             ControlDate = NewDate
@@ -118,6 +120,7 @@ Partial Public Class frmMain
                             CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
                             CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
                             CheckBookBindingSource.RaiseListChangedEvents = True
+                            CheckBookBindingSource.ResetBindings(False)
 
                             ControlDate = NewDate
 

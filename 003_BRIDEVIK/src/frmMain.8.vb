@@ -26,7 +26,7 @@ Partial Public Class frmMain
             ' opening another file.
             If dbDefaultBindingSource IsNot Nothing Then
                 Try
-                    Validate()
+                    ValidateActive(Me)
                     dbDefaultBindingSource.EndEdit()
                     dbDefaultTableAdapter.Update(_2008dataDataSet.dbDefault)
                     dbDefaultTableAdapter.Fill(Me._2008dataDataSet.dbDefault)
@@ -110,6 +110,7 @@ Partial Public Class frmMain
                         Wiz.WizardTemplate1_OnMoveNext(frmImport.WizardPage5)
                         Wiz.txtSourceDatabase.Text = NewDB
                         Wiz.ShowDialog()
+                        Enabled = True
                         Wiz = Nothing
                     End If
                     EnableInterface()
@@ -528,6 +529,28 @@ Partial Public Class frmMain
         ResumeLayout()
     End Sub
 
+    ' Mono leaves controls inside a child's SplitContainers and tab pages without its BindingContext
+    ' (bindings get no manager) and doesn't redraw grids for the fills in Load, so on a child's first
+    ' activation, after Load, each control is bound again to the form's context.
+    Private BoundForms As New List(Of Form)
+    Private Sub frmMain_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+        Dim f As Form = ActiveMdiChild
+        If f Is Nothing OrElse BoundForms.Contains(f) Then Return
+        BoundForms.Add(f)
+        AddHandler f.FormClosed, Sub() BoundForms.Remove(f)
+        ShareBindingContext(f, f.BindingContext)
+    End Sub
+    Private Sub ShareBindingContext(ByVal parent As Control, ByVal context As BindingContext)
+        For Each c As Control In parent.Controls
+            Try
+                c.BindingContext = Nothing
+                c.BindingContext = context
+            Catch ex As ArgumentException
+                ' A value the control can't show (a DateTimePicker's empty date) is left unshown, as .NET does.
+            End Try
+            ShareBindingContext(c, context)
+        Next
+    End Sub
 
     ''' <summary>
     ''' The DAO engine is created lazily on the first activation and uses the same System.mdw as the

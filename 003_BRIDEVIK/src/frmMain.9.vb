@@ -24,7 +24,7 @@ Partial Public Class frmMain
 
             ' Commits any edit still pending in a bound control, so the values below are read
             ' after the user's last change.
-            Me.Validate()
+            ValidateActive(Me)
 
             'save back changes to last_ckbook
             If Not dbDefaultBindingSource.Current Is Nothing Then
@@ -410,7 +410,7 @@ Partial Public Class frmMain
             With newcal
                 .Alignment = ToolStripItemAlignment.Right
                 .DateTimePicker.Format = DateTimePickerFormat.Short
-                .DateTimePicker.DataBindings.Add(New Binding("Value", dbDefaultBindingSource, "PostingDate", True))
+                .DateTimePicker.DataBindings.Add(New Binding("Value", dbDefaultBindingSource, "PostingDate", True, DataSourceUpdateMode.OnValidation, Date.Today))
                 .AutoSize = False
                 .Width = 90
                 .ControlAlign = ContentAlignment.MiddleLeft

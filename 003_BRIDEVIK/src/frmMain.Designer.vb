@@ -683,7 +683,7 @@ Partial Class frmMain
         '
         'TimeDateTimePicker
         '
-        Me.TimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource1, "Time", True))
+        Me.TimeDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource1, "Time", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.TimeDateTimePicker.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TimeDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.CNetHelpProvider.SetHelpKeyword(Me.TimeDateTimePicker, "2008Prototype_Form_frmMain.htm#frmMain_TimeDateTimePicker")
@@ -759,7 +759,7 @@ Partial Class frmMain
         '
         'Date_EventDateTimePicker
         '
-        Me.Date_EventDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource1, "Date_Event", True))
+        Me.Date_EventDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource1, "Date_Event", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Date_EventDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Date_EventDateTimePicker, "2008Prototype_Form_frmMain.htm#frmMain_Date_EventDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Date_EventDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)
@@ -771,7 +771,7 @@ Partial Class frmMain
         '
         'CompletedCheckBox
         '
-        Me.CompletedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TicklerBindingSource1, "Completed", True))
+        Me.CompletedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TicklerBindingSource1, "Completed", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CNetHelpProvider.SetHelpKeyword(Me.CompletedCheckBox, "2008Prototype_Form_frmMain.htm#frmMain_CompletedCheckBox")
         Me.CNetHelpProvider.SetHelpNavigator(Me.CompletedCheckBox, System.Windows.Forms.HelpNavigator.Topic)
         Me.CompletedCheckBox.Location = New System.Drawing.Point(63, 3)

@@ -178,7 +178,7 @@ Public Class frmMassCharges
         IsNew = True
         ' The bound row shows the entry and takes its stamps; the charges themselves are written
         ' per tenant through DAO (BuildCharge).
-        TChargeBindingSource.AddNew()
+        TChargeBindingSource.Position = TChargeBindingSource.IndexOf(TChargeBindingSource.AddNew())
         UsrPropSelect1.Enabled = True
         ' Limits the property selector to the group of the main form's current property.
         UsrPropSelect1.Group = frmMain.PropertyBindingSource.Current("Group_ID")
@@ -206,7 +206,7 @@ Public Class frmMassCharges
     End Sub
 
     Private Sub PropertyBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.PropertyBindingSource.EndEdit()
         Me.PropertyTableAdapter.Update(Me._2008dataDataSet._Property)
 
@@ -511,7 +511,7 @@ Public Class frmMassCharges
         ' The delete is saved at once, and TCharge is reloaded from the database.
         Me.TChargeBindingSource.RemoveCurrent()
         Me.SuspendLayout()
-        Me.Validate()
+        ValidateActive(Me)
         Me.TChargeBindingSource.EndEdit()
         Me.TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
         Me.TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)

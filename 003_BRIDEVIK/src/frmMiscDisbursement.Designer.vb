@@ -298,7 +298,7 @@ Partial Class frmMiscDisbursement
         '
         'OJ_DateDateTimePicker
         '
-        Me.OJ_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ONjournalBindingSource, "OJ_Date", True))
+        Me.OJ_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ONjournalBindingSource, "OJ_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.OJ_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.OJ_DateDateTimePicker, "2008Prototype_Form_frmMiscDisbursement.htm#frmMiscDisbursement_OJ_DateDateTimePic" & _
                 "ker")

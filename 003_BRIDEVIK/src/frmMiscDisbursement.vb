@@ -82,6 +82,7 @@ Public Class frmMiscDisbursement
         UsrAcct2.Enable = True
         bCancelable = True
         rs = ONjournalBindingSource.AddNew
+        ONjournalBindingSource.Position = ONjournalBindingSource.IndexOf(rs)
         g = System.Guid.NewGuid
         rs("ID") = g
         ' writeMD overwrites this with "MD" before saving.
@@ -104,6 +105,14 @@ Public Class frmMiscDisbursement
         ' Captured before Update and Fill because Fill rebuilds the table and moves Current; the
         ' posting step finds the row again by this ID.
         GID = ONjournalBindingSource.Current("ID")
+        ' Mono's Validate and EndEdit don't pull the bound controls' values (the accounts) into
+        ' the row as .NET does, so they are written in before the save changes it.
+        For Each b As Binding In ONjournalBindingSource.CurrencyManager.Bindings
+            Try
+                If Not CallByName(b.Control, b.PropertyName, CallType.Get).Equals("") Then b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
         TROW2 = UBound(aryProperty, 2)
         strpropID = ""
         Try
@@ -128,7 +137,7 @@ Public Class frmMiscDisbursement
             ONjournalBindingSource.Current("Debit") = CDbl(DebitTextBox.Text)
             ONjournalBindingSource.Current("OJ_Date") = OJ_DateDateTimePicker.Value
             strfilter = ONjournalBindingSource.Filter
-            Validate()
+            ValidateActive(Me)
             ONjournalBindingSource.EndEdit()
             ONjournalTableAdapter.Update(_2008dataDataSet.ONjournal)
             ONjournalTableAdapter.Fill(_2008dataDataSet.ONjournal)
@@ -149,7 +158,7 @@ Public Class frmMiscDisbursement
                     ' otherwise it stays listed as pending.
                     If PostCashMiscD(rrv, OJ_DateDateTimePicker.Value) Then
                         ONjournalBindingSource.RemoveCurrent()
-                        Validate()
+                        ValidateActive(Me)
                         ONjournalBindingSource.EndEdit()
                         ONjournalTableAdapter.Update(_2008dataDataSet.ONjournal)
                         ONjournalTableAdapter.Fill(_2008dataDataSet.ONjournal)

@@ -12,7 +12,7 @@ Partial Public Class frmMoveIn
 
         ' AddNew moves Current to the new row, so every assignment below fills that row. The row
         ' stays pending until the binding source ends the edit.
-        ReceiptItemsBindingSource.AddNew()
+        ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
         ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptID
         ReceiptItemsBindingSource.Current("CAM_Id") = id
         ' The check number comes from the form at call time, so every line added before it changes

@@ -222,7 +222,7 @@ Partial Public Class frmMoveIn
 
         ' A fresh tenant row is started for the first unit in the sorted filter. Clicking a node
         ' later replaces the unit.
-        TenantBindingSource.AddNew()
+        TenantBindingSource.Position = TenantBindingSource.IndexOf(TenantBindingSource.AddNew())
         Dim tenantId As New Guid
         tenantId = Guid.NewGuid()
         TenantBindingSource.Current("ID") = tenantId
@@ -234,7 +234,7 @@ Partial Public Class frmMoveIn
         Business_NameTextBox.BringToFront()
 
         ' The alternates row is linked to the new tenant through the same tenantId.
-        TenantAlternatesBindingSource.AddNew()
+        TenantAlternatesBindingSource.Position = TenantAlternatesBindingSource.IndexOf(TenantAlternatesBindingSource.AddNew())
         TenantAlternatesBindingSource.Current("ID") = Guid.NewGuid()
         TenantAlternatesBindingSource.Current("Tenant_ID") = tenantId
         TenantAlternatesBindingSource.Current("Employment") = True
@@ -390,8 +390,12 @@ Partial Public Class frmMoveIn
 
     Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
         ' The new tenant, moved in on the wizard's date, and its alternate contact are written.
-        Me.Validate()
+        ValidateActive(Me)
         TenantBindingSource.Current("MoveInDate") = MoveInDateTimePicker.Value.Date
+        ' The name built from the name fields is set in code, which doesn't commit its binding.
+        TenantBindingSource.Current("DisplayName") = displayname.Text
+        ' The status is stored as the index of cmbStatus, in GetFilter's order, as the move-out does.
+        TenantBindingSource.Current("Status") = Math.Max(cmbStatus.SelectedIndex, 0)
         TenantBindingSource.EndEdit()
         TenantAlternatesBindingSource.EndEdit()
         TenantTableAdapter.Update(_2008dataDataSet.Tenant)

@@ -37,7 +37,7 @@ Partial Public Class frmMoveOut
             ires = Check_AmtTextBox.Text
             Dim iamt As Decimal = 0
 
-            ReceiptsBindingSource.AddNew()
+            ReceiptsBindingSource.Position = ReceiptsBindingSource.IndexOf(ReceiptsBindingSource.AddNew())
             TChargeDataGridView1.Enabled = False
             With ReceiptsBindingSource
                 .Current("ID") = gRID
@@ -72,7 +72,7 @@ Partial Public Class frmMoveOut
                             ' of the check.
                             iamt = Min(drv("charge") - drv("AmtApplied"), ires)
                             If iamt > 0 Then
-                                ReceiptItemsBindingSource.AddNew()
+                                ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                                 ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
                                 ReceiptItemsBindingSource.Current("CAM_Id") = drv("CAMID")
                                 ReceiptItemsBindingSource.Current("Check_nbr") = Check_NbrTextBox.Text

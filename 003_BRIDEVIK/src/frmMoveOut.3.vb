@@ -148,7 +148,7 @@ Partial Public Class frmMoveOut
             End Select
             ' Zero amounts add no item, so item numbers stay consecutive from 1.
             If lCharge <> 0 Then
-                CheckItemsBindingSource.AddNew()
+                CheckItemsBindingSource.Position = CheckItemsBindingSource.IndexOf(CheckItemsBindingSource.AddNew())
                 With CheckItemsBindingSource
                     .Current("ID") = Guid.NewGuid
                     .Current("Check_ID") = CheckID

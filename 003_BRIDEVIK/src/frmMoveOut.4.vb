@@ -84,7 +84,7 @@ Partial Public Class frmMoveOut
 
 
     Private Sub PropertyBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.PropertyBindingSource.EndEdit()
         Me.PropertyTableAdapter.Update(Me._2008dataDataSet._Property)
 
@@ -152,7 +152,7 @@ Partial Public Class frmMoveOut
         ' When the tenant has been deleted there is no row to update, so only Dispose runs.
         If Not bDeleted Then
             Me.TenantBindingSource.Current("Status") = cmbStatus.SelectedIndex
-            Me.Validate()
+            ValidateActive(Me)
             Me.TenantBindingSource.EndEdit()
             Me.TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
             ' Refilling reloads the Tenant table from the database after the update.
@@ -212,7 +212,7 @@ Partial Public Class frmMoveOut
     Private Sub btnadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnadd.Click
         ' Add new record to Tcharge
         Chg_DateTextBox.Text = CStr(DateTimePicker1.Value)
-        TChargeBindingSource.AddNew()
+        TChargeBindingSource.Position = TChargeBindingSource.IndexOf(TChargeBindingSource.AddNew())
         TChargeBindingSource.Current("ID") = Guid.NewGuid
         ' The new ledger item takes its keys and names from the current tenant, so a tenant must
         ' be selected before adding.

@@ -84,7 +84,7 @@ Partial Public Class frmMoveOut
     ' cmbItemType's items), posted when ckPost is checked; the tenant's items are then reread.
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim types() As ChargeType = {ChargeType.Base, ChargeType.CAM, ChargeType.Late, ChargeType.OneTime, ChargeType.Taxes}
-        Me.Validate()
+        ValidateActive(Me)
         TChargeBindingSource.EndEdit()
         Dim r As DataRowView = TChargeBindingSource.Current
         Dim amt As Decimal = IIf(IsDBNull(r("Charge")), 0D, r("Charge")) - IIf(IsDBNull(r("Payment")), 0D, r("Payment"))

@@ -49,7 +49,7 @@ Partial Public Class frmOptions
                         ' Validate commits the value still in the focused control, and EndEdit
                         ' pushes each pending row edit into the DataSet. Without these, Update
                         ' would not see the last change.
-                        Me.Validate()
+                        ValidateActive(Me)
                         Me.UserBindingSource.EndEdit()
                         Me.ViolationMasterBindingSource.EndEdit()
                         Me.ViolationRulesBindingSource.EndEdit()
@@ -363,7 +363,7 @@ Partial Public Class frmOptions
     Private Sub BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' This saves only the steps table. Users, events and defaults wait for the form to close.
-        Me.Validate()
+        ValidateActive(Me)
         Me.ViolationRulesBindingSource.EndEdit()
         Me.ViolationRulesTableAdapter.Update(Me._2008dataDataSet.ViolationRules)
 
@@ -372,7 +372,7 @@ Partial Public Class frmOptions
     Private Sub BindingNavigatorSaveItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSaveItem1.Click
 
         ' This saves only the events table. Steps, users and defaults are not written here.
-        Me.Validate()
+        ValidateActive(Me)
         Me.ViolationMasterBindingSource.EndEdit()
         Me.ViolationMasterTableAdapter.Update(Me._2008dataDataSet.ViolationMaster)
 

@@ -8,7 +8,7 @@ Partial Public Class frmOptions
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Me.Validate()
+        ValidateActive(Me)
         UserBindingSource.EndEdit()
         UserTableAdapter.Update(Me._2008dataDataSet.Users)
     End Sub

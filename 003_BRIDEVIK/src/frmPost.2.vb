@@ -35,9 +35,8 @@ Partial Public Class frmPost
             End If
         Next I
         strFilter = ChecksBindingSource.Filter
-        ' Turning off list-change events keeps the grid from redrawing on every filter and
-        ' position change while posting.
-        ChecksBindingSource.RaiseListChangedEvents = False
+        ' List-change events stay on while posting: Mono's grid follows the position even with
+        ' them off, past the rows it shows.
 
         ' Without the filter, Find can reach every check, not only the ones visible when the IDs
         ' were collected.
@@ -131,7 +130,7 @@ Partial Public Class frmPost
                 fComplete = True
             End If
 
-            ReceiptsBindingSource.AddNew()
+            ReceiptsBindingSource.Position = ReceiptsBindingSource.IndexOf(ReceiptsBindingSource.AddNew())
             With ReceiptsBindingSource
                 .Current("ID") = rcptid
                 .Current("Group_ID") = Trec("Group_ID")
@@ -170,7 +169,7 @@ Partial Public Class frmPost
                             CamAmount = Min((tdrv("charge") - tdrv("AmtApplied")), AmtLeft)
 
                             If CamAmount > 0 Then
-                                ReceiptItemsBindingSource.AddNew()
+                                ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                                 ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
                                 ReceiptItemsBindingSource.Current("CAM_Id") = tdrv("ID")
                                 ReceiptItemsBindingSource.Current("Check_nbr") = "DD"
@@ -187,7 +186,7 @@ Partial Public Class frmPost
                 'Balance of payment goes to Rent 
                 If AmtLeft > 0 Then
                     rcpt_items_cnt += 1
-                    ReceiptItemsBindingSource.AddNew()
+                    ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                     ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
                     ReceiptItemsBindingSource.Current("Check_nbr") = "DD"
                     ReceiptItemsBindingSource.Current("Cam_Description") = "Prepaid"
@@ -375,7 +374,9 @@ Partial Public Class frmPost
             ProgressBar1.Value = Min(Count, I + 1)
         Next I
 
-        ONjournalBindingSource.EndEdit()
+        ' With list events off, Mono's binding still holds a row position when every entry was
+        ' removed, and EndEdit on the empty list throws.
+        If ONjournalBindingSource.Count > 0 Then ONjournalBindingSource.EndEdit()
         ' Saves the removals before the reload. Without this, the Fill would bring the posted
         ' entries back.
         ONjournalTableAdapter.Update(_2008dataDataSet.ONjournal)

@@ -119,7 +119,7 @@ Partial Public Class frmPost
 
                     Dim intRecord As Long
                     Dim strFilter As String = ChecksBindingSource.Filter
-                    ChecksBindingSource.RaiseListChangedEvents = False
+                    ' List-change events stay on: Mono's grid follows the position past its rows.
                     ChecksBindingSource.RemoveFilter()
 
                     For J = 0 To RowCount

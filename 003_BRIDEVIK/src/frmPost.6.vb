@@ -27,11 +27,10 @@ Partial Public Class frmPost
             End If
         Next i
 
-        ' The filter is saved and removed so Find can reach checks hidden by it, and list-changed
-        ' events are paused so the grid stays still while posting. Both are restored after the
-        ' reload below.
+        ' The filter is saved and removed so Find can reach checks hidden by it, and restored after
+        ' the reload below. List-change events stay on: Mono's grid follows the position even with
+        ' them off, past the rows it shows.
         Dim strFilter As String = ChecksBindingSource.Filter
-        ChecksBindingSource.RaiseListChangedEvents = False
         ChecksBindingSource.RemoveFilter()
         For i = 0 To Counter
             ' refers to the binding source

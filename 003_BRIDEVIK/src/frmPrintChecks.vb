@@ -300,7 +300,7 @@ Public Class frmPrintChecks
                 orderBY = "Print_Date DESC"
             Else
                 checksFilter = checksFilter & " and Check_nbr >= " & NumericUpDown1.Value.ToString & " and Check_nbr <= " & NumericUpDown2.Value.ToString & " "
-                orderBY = "Check_nbr DESC"
+                orderBY = "Check_Nbr DESC"
             End If
         End If
         ChecksBindingSource.Filter = checksFilter

@@ -42,7 +42,7 @@ Partial Public Class frmProperties
             AddNewRecordCamFields(CType(Me.PropertyBindingSource.Current, DataRowView), "Property")
             Me.TabControl1.Enabled = True
         End If 'end new
-        Me.Validate()
+        ValidateActive(Me)
         ' List-changed events stay off while rows are committed, written and reloaded, so bound
         ' grids and controls don't react to every row. They are switched back on only after all
         ' the refills.
@@ -150,7 +150,7 @@ Partial Public Class frmProperties
         Me.Enabled = False
         Dim NextID As Guid
         NextID = System.Guid.NewGuid
-        PropertyBindingSource.AddNew()
+        PropertyBindingSource.Position = PropertyBindingSource.IndexOf(PropertyBindingSource.AddNew())
 
         With PropertyBindingSource
             .Current("ID") = NextID
@@ -232,7 +232,7 @@ Partial Public Class frmProperties
 
     Private Sub PropertyBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Me.Validate()
+        ValidateActive(Me)
 
         Me.PropertyBindingSource.EndEdit()
         Me.PropertyTableAdapter.Update(Me._2008dataDataSet._Property)
@@ -368,15 +368,15 @@ Partial Public Class frmProperties
 
         ' Formatting is enabled so the binding can convert each stored picture column into an
         ' Image.
-        UsrPicBar1.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture1", True))
+        UsrPicBar1.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture1", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
 
-        UsrPicBar2.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture2", True))
-        UsrPicBar3.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture3", True))
-        UsrPicBar4.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture4", True))
-        UsrPicBar5.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture5", True))
-        UsrPicBar6.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture6", True))
+        UsrPicBar2.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture2", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        UsrPicBar3.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture3", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        UsrPicBar4.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture4", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        UsrPicBar5.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture5", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        UsrPicBar6.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture6", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
 
-        UsrPicBar7.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Mgmt_Logo", True))
+        UsrPicBar7.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Mgmt_Logo", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
 
 
         If frmMain.CheckBookBindingSource.Current("business") = uBusType.Condo Then

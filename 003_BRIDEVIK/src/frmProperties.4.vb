@@ -2,7 +2,7 @@ Partial Public Class frmProperties
     Inherits System.Windows.Forms.Form
 
     Private Sub BindingNavigatorAddNewItem2_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Me.LeasesBindingSource.AddNew()
+        Me.LeasesBindingSource.Position = Me.LeasesBindingSource.IndexOf(Me.LeasesBindingSource.AddNew())
         ' The new lease gets a fresh GUID key, and takes the group and property of the current
         ' property row, which must exist.
         Me.LeasesBindingSource.Current("ID") = Guid.NewGuid
@@ -147,7 +147,7 @@ Partial Public Class frmProperties
     Private Sub ToolStripButton25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsAdd.Click
         bNewIns = True
 
-        Me.InsuranceBindingSource.AddNew()
+        Me.InsuranceBindingSource.Position = Me.InsuranceBindingSource.IndexOf(Me.InsuranceBindingSource.AddNew())
         ' New policies get their own GUID, and take the group and property IDs from the current
         ' property, so a property must be current.
         Me.InsuranceBindingSource.Current("ID") = Guid.NewGuid

@@ -24,7 +24,7 @@ Partial Public Class frmProperties
         End If
 
         'The add references to the Owner_Property table to link the owner and the property.
-        Owner_PropertyBindingSource.AddNew()
+        Owner_PropertyBindingSource.Position = Owner_PropertyBindingSource.IndexOf(Owner_PropertyBindingSource.AddNew())
         ' Both branches leave NewOwnerID set, so the link row and any new Owner row share the same
         ' ID. The link also copies the property's Group_ID and both display names, so the grid can
         ' show the pair without a join.
@@ -40,7 +40,7 @@ Partial Public Class frmProperties
         If RadioButton1.Checked Then
             ' Only a new owner needs an Owner row. It gets the property's Group_ID so it belongs
             ' to the same group as the link row.
-            NewOwnerBindingSource.AddNew()
+            NewOwnerBindingSource.Position = NewOwnerBindingSource.IndexOf(NewOwnerBindingSource.AddNew())
             NewOwnerBindingSource.Current("Group_ID") = PropertyBindingSource.Current("Group_ID")
             NewOwnerBindingSource.Current("ID") = NewOwnerID
             NewOwnerBindingSource.Current("Name") = NewOwnerName

@@ -1004,6 +1004,7 @@ Partial Class frmProperties
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Location = New System.Drawing.Point(134, 210)
         Me.ComboBox2.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox2.Items.AddRange(New Object() {"Soc Sec Number", "Tax ID Number"})
         '
         'GroupBox1
         '
@@ -1026,6 +1027,7 @@ Partial Class frmProperties
         Me.cmbFormat.Name = "cmbFormat"
         Me.cmbFormat.Location = New System.Drawing.Point(134, 8)
         Me.cmbFormat.Size = New System.Drawing.Size(160, 22)
+        Me.cmbFormat.Items.AddRange(New Object() {"Fixed Amount", "Fixed + Percentage", "Fixed + Percentage (2)", "Fixed + Percentage (3)", "Percentage"})
         '
         'NumericUpDown2
         '
@@ -1212,6 +1214,8 @@ Partial Class frmProperties
         Me.cmbRole.Name = "cmbRole"
         Me.cmbRole.Location = New System.Drawing.Point(8, 34)
         Me.cmbRole.Size = New System.Drawing.Size(160, 22)
+        Me.cmbRole.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbRole.Items.AddRange(New Object() {"Owner", "Officer", "Management"})
         '
         'Person_to_ContactTextBox
         '
@@ -1261,6 +1265,7 @@ Partial Class frmProperties
         Me.cmbTin.Name = "cmbTin"
         Me.cmbTin.Location = New System.Drawing.Point(134, 112)
         Me.cmbTin.Size = New System.Drawing.Size(160, 22)
+        Me.cmbTin.Items.AddRange(New Object() {"Soc Sec Number", "Tax ID Number"})
         '
         'MaskedTextBox4
         '
@@ -2146,6 +2151,7 @@ Partial Class frmProperties
         Me.ToolStripButton31.Text = "ToolStripButton31"
         Me.ToolStripButton31.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
+        Me.cmbShowWO.Items.AddRange(New Object() {"All", "Open", "Closed", "Invoiced"})
         Me.cmbShowWO.Name = "cmbShowWO"
         Me.cmbShowWO.Size = New System.Drawing.Size(121, 25)
         Me.ToolStripLabel7.Name = "ToolStripLabel7"

@@ -29,7 +29,7 @@ Partial Public Class frmReceipts
         ' cRecord still refers to the original.
         cRecord.Item("PostStatus") = iType
         cRecord.EndEdit()
-        ReceiptsBindingSource.AddNew()
+        ReceiptsBindingSource.Position = ReceiptsBindingSource.IndexOf(ReceiptsBindingSource.AddNew())
         NRcptID = Guid.NewGuid
         ReceiptsBindingSource.Current.Item("ID") = NRcptID
 
@@ -95,7 +95,7 @@ Partial Public Class frmReceipts
             ' receipt's lines.
             receiptitemstableadaptre.Fill(_2008dataDataSet.ReceiptItems)
             For Each crecords As DataRowView In rceiptitemsbindingsource
-                ReceiptItemsBindingSource.AddNew()
+                ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                 ReceiptItemsBindingSource.Current.Item("Receipt_Id") = NRcptID
                 ReceiptItemsBindingSource.Current.Item("CAM_Id") = crecords.Item("CAM_Id")
                 ReceiptItemsBindingSource.Current.Item("Check_nbr") = crecords.Item("Check_nbr") & StrRevNSF
@@ -123,7 +123,7 @@ Partial Public Class frmReceipts
         ReceiptsBindingSource.Current.Item("Date_Update") = Now()
         ReceiptsBindingSource.Current.Item("Updated_By") = gUser.Name
         ' Pushes pending edits from bound controls into the row before EndEdit.
-        Me.Validate()
+        ValidateActive(Me)
         ReceiptsBindingSource.EndEdit()
 
         ' One save writes both the status change on the original and the new negating row.

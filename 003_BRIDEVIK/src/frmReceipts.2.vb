@@ -56,7 +56,7 @@ End Function
         Try
             ' Validate and EndEdit commit edits still pending in controls and binding sources;
             ' without them the update would miss the last typed change.
-            Me.Validate()
+            ValidateActive(Me)
             Me.ReceiptsBindingSource.EndEdit()
             Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
             Me.ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)

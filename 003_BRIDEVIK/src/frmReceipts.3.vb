@@ -111,7 +111,7 @@ Partial Public Class frmReceipts
             End Try
             Ten = Nothing
             myDB = Nothing
-            Me.Validate()
+            ValidateActive(Me)
             ' Reloads tenants so the row written through DAO appears in the dataset.
             TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
         ElseIf ToolStripTextBox2.Text = "Tenant Receipt" Or ToolStripTextBox2.Text = "Member Receipt" Then
@@ -165,6 +165,7 @@ Partial Public Class frmReceipts
                             row("CAM_Amount") = CDec(TChargeDataGridView.Rows(ix).Cells("Received").Value)
                             row("Date_Update") = CDate(Now.ToShortDateString)
                             row("Updated_By") = gUser.Name
+                            row.EndEdit()
                             TranWritten = True
                             My.Application.DoEvents()
 
@@ -200,7 +201,7 @@ Partial Public Class frmReceipts
         ReceiptsBindingSource.Current("Date_Update") = CDate(Now.ToShortDateString)
         ReceiptsBindingSource.Current("Updated_By") = gUser.Name
         ' Validate commits pending control edits before EndEdit and the table update.
-        Me.Validate()
+        ValidateActive(Me)
         ReceiptsBindingSource.EndEdit()
         ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
         ReceiptsBindingSource.RemoveFilter()

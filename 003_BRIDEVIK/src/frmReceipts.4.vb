@@ -219,6 +219,7 @@ Partial Public Class frmReceipts
                 ' filter literal.
                 Me.PropertyBindingSource.Filter = "Group_ID = '" & Replace(frmMain.CheckBookBindingSource.Current("ID").ToString, "'", "''") & "' and Property_Name='" & Replace(Me.cmbProperty.Text, "'", "''") & "'"
                 Me.PropertyTableAdapter.Fill(Me._2008dataDataSet._Property)
+                Me.PropertyBindingSource.ResetBindings(False)
                 Me.PropertyBindingSource.MoveFirst()
                 Me.PropertyBindingSource.RaiseListChangedEvents = True
             End If

@@ -38,6 +38,9 @@ Partial Public Class frmReceipts
         End If
         TVPropBS.Filter = Filter
         TVPropBS.Sort = "Property_Name ASC"
+        ' With list events off, Mono keeps the position the list had before the filter; moving from
+        ' a row the filter removed throws, so the list is reset first.
+        TVPropBS.ResetBindings(False)
         TVPropBS.MoveLast()
         TVPropBS.MoveFirst()
 
@@ -54,6 +57,7 @@ Partial Public Class frmReceipts
             TVUnitBS.Filter = "Group_ID ='" & Group.ToString & "' and Property_ID='" & frmMain.PropertyBindingSource.Current("ID").ToString & "'"
         End If
         TVUnitBS.Sort = "Unit_Nbr Asc"
+        TVUnitBS.ResetBindings(False)
         TVUnitBS.MoveFirst()
 
         For Each tvUnitRow In TVUnitBS
@@ -78,6 +82,7 @@ Partial Public Class frmReceipts
         TenantPickerBindingSource.Filter = TenantBindingSource.Filter
         TenantBindingSource.Sort = "Unit_Nbr ASC"
         TenantPickerBindingSource.Sort = "DisplayName ASC"
+        TenantBindingSource.ResetBindings(False)
         TenantBindingSource.MoveFirst()
         MoneyHere = 0.0
         TenantName = ""
@@ -164,7 +169,7 @@ Partial Public Class frmReceipts
         ' The Receipts table is refilled before AddNew, so the new row is added to freshly loaded
         ' data.
         ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
-        ReceiptsBindingSource.AddNew()
+        ReceiptsBindingSource.Position = ReceiptsBindingSource.IndexOf(ReceiptsBindingSource.AddNew())
         ReceiptsBindingSource.Current("ID") = Guid.NewGuid
         cmbCash.Enable = True
 

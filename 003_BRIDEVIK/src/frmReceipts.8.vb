@@ -126,7 +126,7 @@ Partial Public Class frmReceipts
             If MsgBox("Press OK to Save the current record or press Cancel to disgard it.", MsgBoxStyle.OkCancel, "Save New Receipt?") = MsgBoxResult.Ok Then
                 ' Validate first pushes any pending control edit into the row, so EndEdit commits
                 ' it.
-                Me.Validate()
+                ValidateActive(Me)
                 ReceiptsBindingSource.EndEdit()
             Else
                 ReceiptsBindingSource.CancelEdit()
@@ -399,9 +399,10 @@ Partial Public Class frmReceipts
         If bSelecting Then Exit Sub
         ' An index of -1 means a header cell, so those are ignored.
         If e.RowIndex > -1 And e.ColumnIndex > -1 Then
-            If IsNumeric(TChargeDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
-                ' Writing Value back raises CellValueChanged again, this time with the currency
-                ' text. bSelecting skips all of this while it is set.
+            ' Writing Value back raises CellValueChanged again, this time with the currency
+            ' text; Mono raises it even for the same text, so only a change is written back.
+            ' bSelecting skips all of this while it is set.
+            If IsNumeric(TChargeDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) AndAlso Not CDec(TChargeDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value).ToString("c2").Equals(TChargeDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value) Then
                 TChargeDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = (CDec(TChargeDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)).ToString("c2")
             End If
         End If

@@ -480,7 +480,7 @@ Partial Class frmReceipts
         Me.Check_AmtTextBox.Name = "Check_AmtTextBox"
         Me.Check_AmtTextBox.Location = New System.Drawing.Point(8, 60)
         Me.Check_AmtTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Check_AmtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Check_Amt", True))
+        Me.Check_AmtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Check_Amt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'Tenant_NameTextBox
         '
@@ -535,6 +535,8 @@ Partial Class frmReceipts
         Me.ttlDuetxt.Name = "ttlDuetxt"
         Me.ttlDuetxt.Location = New System.Drawing.Point(134, 164)
         Me.ttlDuetxt.Size = New System.Drawing.Size(160, 22)
+        Me.ttlDuetxt.ReadOnly = True
+        Me.ttlDuetxt.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Current_Balance", True, System.Windows.Forms.DataSourceUpdateMode.Never, "$0.00", "C2"))
         '
         'chkTax
         '
@@ -896,7 +898,7 @@ Partial Class frmReceipts
         Me.Other_AmtTextBox.Name = "Other_AmtTextBox"
         Me.Other_AmtTextBox.Location = New System.Drawing.Point(8, 86)
         Me.Other_AmtTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Other_AmtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Other_Amt", True))
+        Me.Other_AmtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Other_Amt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'txtTaxes
         '
@@ -1013,21 +1015,21 @@ Partial Class frmReceipts
         Me.Cleaning_DepositTextBox.Name = "Cleaning_DepositTextBox"
         Me.Cleaning_DepositTextBox.Location = New System.Drawing.Point(8, 86)
         Me.Cleaning_DepositTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Cleaning_DepositTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Cleaning_Deposit", True))
+        Me.Cleaning_DepositTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Cleaning_Deposit", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'Last_Mo_DepositTextBox
         '
         Me.Last_Mo_DepositTextBox.Name = "Last_Mo_DepositTextBox"
         Me.Last_Mo_DepositTextBox.Location = New System.Drawing.Point(8, 112)
         Me.Last_Mo_DepositTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Last_Mo_DepositTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Last_Mo_Deposit", True))
+        Me.Last_Mo_DepositTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Last_Mo_Deposit", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'Security_DepositTextBox
         '
         Me.Security_DepositTextBox.Name = "Security_DepositTextBox"
         Me.Security_DepositTextBox.Location = New System.Drawing.Point(8, 138)
         Me.Security_DepositTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Security_DepositTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Security_Deposit", True))
+        Me.Security_DepositTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Security_Deposit", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'gbOutOfBalance
         '
@@ -1056,6 +1058,7 @@ Partial Class frmReceipts
         'TextBox3
         '
         Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Text = "$0.00"
         Me.TextBox3.Location = New System.Drawing.Point(134, 34)
         Me.TextBox3.Size = New System.Drawing.Size(160, 22)
         '

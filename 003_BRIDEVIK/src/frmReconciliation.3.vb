@@ -288,7 +288,7 @@ Partial Public Class frmReconciliation
         End If
         ' The sort must be set before RefreshDeposits, because that method groups consecutive rows
         ' by deposit number.
-        Me.ReceiptsBindingSource.Sort = "DepositNumber ASC, postdate ASC"
+        Me.ReceiptsBindingSource.Sort = "DepositNumber ASC, PostDate ASC"
         Depsql = "Group_ID = '" & frmMain.CheckBookBindingSource.Current("ID").ToString() & _
         "' and  cash_account = '" & UsrAcct1.Account.ToString.Trim & _
         "' and (poststatus =1 or poststatus =3)" & strfilter
@@ -343,7 +343,7 @@ Partial Public Class frmReconciliation
     Public Sub Reconcile()
         ' Validate commits any pending grid cell edit and EndEdit commits the current row. Both
         ' must run before Update, or the last change is not saved.
-        Me.Validate()
+        ValidateActive(Me)
         Me.ReceiptsBindingSource.EndEdit()
         Me.ChecksBindingSource.EndEdit()
         Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
@@ -443,7 +443,7 @@ Partial Public Class frmReconciliation
 
 
     Private Sub ChecksBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.ChecksBindingSource.EndEdit()
         Me.ChecksTableAdapter.Update(Me._2008dataDataSet.Checks)
 

@@ -591,13 +591,14 @@ Partial Public Class frmReconciliation
 
         Dim row As DataGridViewRow
 
-        ' Each row is made current and taken through BeginEdit/EndEdit, so the value is committed
-        ' to the bound row rather than left in an open edit.
+        ' Each row is made current and taken through BeginEdit/EndEdit before the tick is set, so
+        ' no open edit is left; Mono's EndEdit writes the editor's old value back over a tick set
+        ' during the edit.
         For Each row In dgdeposits.Rows
             dgdeposits.CurrentCell = row.Cells(0)
             dgdeposits.BeginEdit(True)
-            row.Cells(0).Value = True
             dgdeposits.EndEdit()
+            row.Cells(0).Value = True
         Next
         CalculateTotals()
 
@@ -610,8 +611,8 @@ Partial Public Class frmReconciliation
         For Each row In dgdeposits.Rows
             dgdeposits.CurrentCell = row.Cells(0)
             dgdeposits.BeginEdit(True)
-            row.Cells(0).Value = False
             dgdeposits.EndEdit()
+            row.Cells(0).Value = False
         Next
 
         CalculateTotals()
@@ -665,8 +666,8 @@ Partial Public Class frmReconciliation
         For Each row In dgChecks.Rows
             dgChecks.CurrentCell = row.Cells(0)
             dgChecks.BeginEdit(True)
-            row.Cells(0).Value = False
             dgChecks.EndEdit()
+            row.Cells(0).Value = False
         Next
         CalculateTotals()
         Cursor = Cursors.Default
@@ -679,8 +680,8 @@ Partial Public Class frmReconciliation
         For Each row In dgChecks.Rows
             dgChecks.CurrentCell = row.Cells(0)
             dgChecks.BeginEdit(True)
-            row.Cells(0).Value = True
             dgChecks.EndEdit()
+            row.Cells(0).Value = True
         Next
         CalculateTotals()
 

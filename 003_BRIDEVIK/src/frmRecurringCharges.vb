@@ -220,7 +220,7 @@ Public Class frmRecurringCharges
             UsrPropSelect2.ComboBox1.SelectedIndex = 0
 
 
-            TenantBindingSource.Sort = "Property_ID ASC, Unit_Nbr ASC, DisplayName ASC"
+            TenantBindingSource.Sort = "Property_Id ASC, Unit_Nbr ASC, DisplayName ASC"
 
             TextBox1.Visible = False
 

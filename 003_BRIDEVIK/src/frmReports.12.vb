@@ -464,7 +464,7 @@ Partial Public Class frmReports
     End Sub
 
     Private Sub TenantBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.TenantBindingSource.EndEdit()
         Me.TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
 

@@ -138,7 +138,7 @@ Partial Public Class frmReports
 
     Friend Function FindReportNode(ByVal Nodes As TreeNodeCollection, ByVal Name As String) As TreeNode
         For Each n As TreeNode In Nodes
-            If n.Text = Name Then Return n
+            If n.Text.Trim = Name.Trim Then Return n
             Dim found As TreeNode = FindReportNode(n.Nodes, Name)
             If found IsNot Nothing Then Return found
         Next

@@ -158,10 +158,10 @@ Partial Public Class frmReports
                 ' Maps the sort choice shown to the user onto a column name of the tracked-item
                 ' list.
                 Select Case cmbSortField.Text
-                    Case "Name" : X = "Tenant"
+                    Case "Name" : X = "TENANT"
                     Case "Unit Number" : X = "Unit_Nbr"
-                    Case "Item Number" : X = "Violation_ID"
-                    Case "Item Title" : X = "Title"
+                    Case "Item Number" : X = "VIOLATION_ID"
+                    Case "Item Title" : X = "TITLE"
                 End Select
 
                 VIOLATIONSBindingSource.Sort = X & " Asc"

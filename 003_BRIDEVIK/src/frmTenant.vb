@@ -854,7 +854,7 @@ Public Class frmTenant
     End Sub
 
     Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         TenantBindingSource.EndEdit()
         TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
     End Sub

@@ -225,7 +225,7 @@ Partial Public Class frmTicklers
         Dim day As Integer
         ' A one-off reminder is saved as the bound row itself, with no cloning.
         If cmbOccur.Text = "Once" Then
-            Me.Validate()
+            ValidateActive(Me)
             TicklerBindingSource.EndEdit()
             TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
             TicklerTableAdapter.Fill(Me.TicklersDataSet.Tickler)

@@ -76,7 +76,7 @@ Partial Public Class frmTicklers
         bNew = True
         ' AddNew raises CurrentChanged, whose handler writes default values such as Activity
         ' "Telephone Call", so the prefills below must come after this call to overwrite them.
-        TicklerBindingSource.AddNew()
+        TicklerBindingSource.Position = TicklerBindingSource.IndexOf(TicklerBindingSource.AddNew())
 
         If tTitle > "" Then Me.TitleTextBox.Text = tTitle
         If tDetails > "" Then TextBox2.Text = tDetails
@@ -283,7 +283,7 @@ Partial Public Class frmTicklers
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Validate()
+        ValidateActive(Me)
         Me.TicklerBindingSource.EndEdit()
         Me.TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
         frmMain.TicklerTableAdapter.Fill(Me.TicklersDataSet.Tickler)
@@ -435,7 +435,7 @@ Partial Public Class frmTicklers
         ' A new record still pending is not written here; only edits to existing rows are saved on
         ' close.
         If bNew = False Then
-            Me.Validate()
+            ValidateActive(Me)
             TicklerBindingSource.EndEdit()
             Me.TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
             Me.TicklerTableAdapter.Fill(Me.TicklersDataSet.Tickler)

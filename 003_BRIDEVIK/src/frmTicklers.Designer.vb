@@ -595,7 +595,7 @@ Partial Class frmTicklers
         'DateTimePicker2
         '
         Me.DateTimePicker2.AllowDrop = True
-        Me.DateTimePicker2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource, "Time", True))
+        Me.DateTimePicker2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource, "Time", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DateTimePicker2.Enabled = False
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.CNetHelpProvider.SetHelpKeyword(Me.DateTimePicker2, "2008Prototype_Form_frmTicklers.htm#frmTicklers_DateTimePicker2")
@@ -633,7 +633,7 @@ Partial Class frmTicklers
         'DateTimePicker1
         '
         Me.DateTimePicker1.AllowDrop = True
-        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource, "Date_Event", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "D"))
+        Me.DateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TicklerBindingSource, "Date_Event", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today, "D"))
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.DateTimePicker1, "2008Prototype_Form_frmTicklers.htm#frmTicklers_DateTimePicker1")
         Me.CNetHelpProvider.SetHelpNavigator(Me.DateTimePicker1, System.Windows.Forms.HelpNavigator.Topic)
@@ -700,7 +700,7 @@ Partial Class frmTicklers
         'CheckBox2
         '
         Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TicklerBindingSource, "Use_Banner", True))
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TicklerBindingSource, "Use_Banner", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CNetHelpProvider.SetHelpKeyword(Me.CheckBox2, "2008Prototype_Form_frmTicklers.htm#frmTicklers_CheckBox2")
         Me.CNetHelpProvider.SetHelpNavigator(Me.CheckBox2, System.Windows.Forms.HelpNavigator.Topic)
         Me.CheckBox2.Location = New System.Drawing.Point(268, 36)
@@ -769,7 +769,7 @@ Partial Class frmTicklers
         'CheckBox1
         '
         Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TicklerBindingSource, "SpecificTime", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TicklerBindingSource, "SpecificTime", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CNetHelpProvider.SetHelpKeyword(Me.CheckBox1, "2008Prototype_Form_frmTicklers.htm#frmTicklers_CheckBox1")
         Me.CNetHelpProvider.SetHelpNavigator(Me.CheckBox1, System.Windows.Forms.HelpNavigator.Topic)
         Me.CheckBox1.Location = New System.Drawing.Point(77, 36)
@@ -874,7 +874,7 @@ Partial Class frmTicklers
         '
         'CompletedCheckBox
         '
-        Me.CompletedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TicklerBindingSource, "Completed", True))
+        Me.CompletedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TicklerBindingSource, "Completed", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CNetHelpProvider.SetHelpKeyword(Me.CompletedCheckBox, "2008Prototype_Form_frmTicklers.htm#frmTicklers_CompletedCheckBox")
         Me.CNetHelpProvider.SetHelpNavigator(Me.CompletedCheckBox, System.Windows.Forms.HelpNavigator.Topic)
         Me.CompletedCheckBox.Location = New System.Drawing.Point(268, 7)

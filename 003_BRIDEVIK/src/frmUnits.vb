@@ -77,7 +77,7 @@ Public Class frmUnits
 
     Public Function SaveUnits() As Boolean
         Try
-            Me.Validate()
+            ValidateActive(Me)
             UnitBindingSource.EndEdit()
             For Each r As DataRow In _2008dataDataSet.Unit.Rows
                 If r.RowState = DataRowState.Added Or r.RowState = DataRowState.Modified Then
@@ -105,7 +105,7 @@ Public Class frmUnits
     End Sub
 
     Private Sub frmUnits_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Me.Validate()
+        ValidateActive(Me)
         UnitBindingSource.EndEdit()
         If _2008dataDataSet.Unit.GetChanges Is Nothing Then Return
         Select Case MsgBox("Save the changes to the units?", MsgBoxStyle.YesNoCancel)

@@ -23,7 +23,7 @@ Partial Public Class frmVendor
             VendorBindingSource.Current("Updated_by") = gUser.Name
             ' Validate pushes the focused control's value into its row before the EndEdit calls
             ' commit pending edits.
-            Validate()
+            ValidateActive(Me)
             InsuranceBindingSource.EndEdit()
             AttachmentsBindingSource.EndEdit()
             UserFieldsBindingSource.EndEdit()

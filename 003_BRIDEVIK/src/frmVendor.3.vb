@@ -2,6 +2,9 @@ Partial Public Class frmVendor
     Inherits System.Windows.Forms.Form
 
     Private Sub Vendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
+        BindRelation(VendorInsuranceBindingSource, "Vendor_Insurance")
+        BindRelation(InsuranceBindingSource, "Vendor_Insurance")
 
         ' A single & in GroupBox text marks a mnemonic and is not shown, so each & in the
         ' checkbook name is doubled to display a literal ampersand.
@@ -60,6 +63,7 @@ Partial Public Class frmVendor
 
         Me.VendorTableAdapter.Fill(Me._2008dataDataSet.Vendor)
         Me.VendorYTDTableAdapter.Fill(Me._2008dataDataSet.VendorYTD)
+        BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
 
         Me.UserFieldsTableAdapter.Fill(Me._2008dataDataSet.UserFields)
         Me.AttachmentsTableAdapter.Fill(Me._2008dataDataSet.Attachments)

@@ -58,7 +58,7 @@ Partial Public Class frmVendor
 
 
   Private Sub btnInsAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsAdd.Click
-    InsuranceBindingSource.AddNew()
+    InsuranceBindingSource.Position = InsuranceBindingSource.IndexOf(InsuranceBindingSource.AddNew())
     InsuranceBindingSource.Current("ID") = System.Guid.NewGuid()
 
     ' The policy copies the vendor's Group_ID, and its Property_ID column receives the vendor's
@@ -303,7 +303,7 @@ Partial Public Class frmVendor
     ' The ID is created first so the new vendor row and its YTD rows share it.
     Dim id As Guid = Guid.NewGuid
 
-    VendorBindingSource.AddNew()
+    VendorBindingSource.Position = VendorBindingSource.IndexOf(VendorBindingSource.AddNew())
     VendorBindingSource.Current("ID") = id
 
 
@@ -365,7 +365,7 @@ Partial Public Class frmVendor
 
     ' Edits are committed before saving so that pending changes in each table reach the database.
     VendorBindingSource.RemoveCurrent()
-    Me.Validate()
+    ValidateActive(Me)
     InsuranceBindingSource.EndEdit()
     AttachmentsBindingSource.EndEdit()
     UserFieldsBindingSource.EndEdit()

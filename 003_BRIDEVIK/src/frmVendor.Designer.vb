@@ -1837,7 +1837,7 @@ Partial Class frmVendor
         '
         'Policy_Expiration_DateDateTimePicker
         '
-        Me.Policy_Expiration_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InsuranceBindingSource, "Expiration", True))
+        Me.Policy_Expiration_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InsuranceBindingSource, "Expiration", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Policy_Expiration_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Policy_Expiration_DateDateTimePicker, "2008Prototype_Form_frmVendor.htm#frmVendor_Policy_Expiration_DateDateTimePicke" & _
         "r")

@@ -336,7 +336,7 @@ Partial Public Class frmWorkOrders
     ''' </summary>
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         WorkOrderBindingSource.RemoveCurrent()
-        Me.Validate()
+        ValidateActive(Me)
         WorkOrderBindingSource.EndEdit()
         WorkOrderTableAdapter.Update(Me._2008dataDataSet.WorkOrder)
         WorkOrderTableAdapter.Fill(Me._2008dataDataSet.WorkOrder)

@@ -86,7 +86,7 @@ Partial Public Class frmWorkOrders
         Finally
             db.Close()
         End Try
-        WorkOrderBindingSource.AddNew()
+        WorkOrderBindingSource.Position = WorkOrderBindingSource.IndexOf(WorkOrderBindingSource.AddNew())
         With WorkOrderBindingSource
             .Current("ID") = Guid.NewGuid
             .Current("Group_Id") = ck("ID")
@@ -110,7 +110,7 @@ Partial Public Class frmWorkOrders
     ''' <summary>Saves the work order; a new one takes the checkbook's next work-order number.</summary>
     Private Sub WorkOrderBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WorkOrderBindingNavigatorSaveItem.Click
         If WorkOrderBindingSource.Current Is Nothing Then Exit Sub
-        Me.Validate()
+        ValidateActive(Me)
         With WorkOrderBindingSource
             If cmbVendor.Text > "" AndAlso VendorBindingSource.Current IsNot Nothing Then .Current("Vendor_ID") = VendorBindingSource.Current("ID")
             If cmbStatus.SelectedIndex > -1 Then .Current("Status") = cmbStatus.SelectedIndex

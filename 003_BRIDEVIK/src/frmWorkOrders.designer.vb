@@ -841,7 +841,7 @@ Partial Class frmWorkOrders
         '
         'Add_DateDateTimePicker
         '
-        Me.Add_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Add_Date", True))
+        Me.Add_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Add_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Add_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Add_DateDateTimePicker, "2008Prototype_Form_frmWorkOrders.htm#frmWorkOrders_Add_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Add_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)
@@ -1253,7 +1253,7 @@ Partial Class frmWorkOrders
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Hours", True))
+        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Hours", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0D))
         Me.NumericUpDown1.DecimalPlaces = 2
         Me.CNetHelpProvider.SetHelpKeyword(Me.NumericUpDown1, "2008Prototype_Form_frmWorkOrders.htm#frmWorkOrders_NumericUpDown1")
         Me.CNetHelpProvider.SetHelpNavigator(Me.NumericUpDown1, System.Windows.Forms.HelpNavigator.Topic)
@@ -1280,7 +1280,7 @@ Partial Class frmWorkOrders
         '
         'Act_Comp_DateDateTimePicker
         '
-        Me.Act_Comp_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Act_Comp_Date", True))
+        Me.Act_Comp_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Act_Comp_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Act_Comp_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Act_Comp_DateDateTimePicker, "2008Prototype_Form_frmWorkOrders.htm#frmWorkOrders_Act_Comp_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Act_Comp_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)
@@ -1292,7 +1292,7 @@ Partial Class frmWorkOrders
         '
         'Est_Comp_DateDateTimePicker
         '
-        Me.Est_Comp_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Est_Comp_Date", True))
+        Me.Est_Comp_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WorkOrderBindingSource, "Est_Comp_Date", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.Est_Comp_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.CNetHelpProvider.SetHelpKeyword(Me.Est_Comp_DateDateTimePicker, "2008Prototype_Form_frmWorkOrders.htm#frmWorkOrders_Est_Comp_DateDateTimePicker")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Est_Comp_DateDateTimePicker, System.Windows.Forms.HelpNavigator.Topic)

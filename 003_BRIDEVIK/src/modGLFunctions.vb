@@ -153,9 +153,11 @@ Public Module modGLFunctions
 
     ''' <summary>
     ''' Debits less credits of an account over the period (PropertyID empty or Nothing: every
-    ''' property). IncludeStart takes in the balance-forward entries (Source_Cd "BF") that open a
-    ''' fiscal year; without it the period's activity alone is summed. The last argument changes
-    ''' nothing: every caller passes False.
+    ''' property); credits less debits for the equity and income accounts (the checkbook's ranges),
+    ''' as the statements set income beside the income total and the annual close takes equity as
+    ''' it stands and reverses the liabilities. IncludeStart takes in the balance-forward entries
+    ''' (Source_Cd "BF") that open a fiscal year; without it the period's activity alone is summed.
+    ''' The last argument changes nothing: every caller passes False.
     ''' </summary>
     Public Function GetBalance(ByVal StartDate As Date, ByVal EndDate As Date, ByVal IncludeStart As Boolean, ByVal Account As Object, _
                                ByVal GroupID As Object, ByVal PropertyID As Object, ByVal Reserved As Boolean) As Decimal
@@ -170,6 +172,13 @@ Public Module modGLFunctions
                 rs.MoveNext()
             Loop
             rs.Close()
+            Dim ck As DAO.Recordset = OpenQuery(db, "Select * from CheckBook where ID = [p0]", ToGuid(GroupID).ToString)
+            If ck.RecordCount > 0 Then
+                For Each sRange As String In New String() {"Equity", "Income"}
+                    If CStr(Account).Trim >= ck.Fields(sRange & "_Low").Value.ToString And CStr(Account).Trim <= ck.Fields(sRange & "_High").Value.ToString Then GetBalance = -GetBalance
+                Next
+            End If
+            ck.Close()
         Finally
             db.Close()
         End Try
@@ -500,7 +509,12 @@ Public Module modGLFunctions
     Private Function CountRows(ByVal Table As DataTable, ByVal Postable As Func(Of DataRow, Boolean), ByVal AmountColumn As String, _
                                ByRef TotalAmount As Decimal, ByRef SmallestAmount As Decimal, ByRef LargestAmount As Decimal) As Integer
         TotalAmount = 0 : SmallestAmount = 0 : LargestAmount = 0
-        For Each r As DataRow In Table.Rows
+        ' The main window's data set doesn't load these tables, so their rows are read here.
+        Dim Rows As DataTable = Table.Clone()
+        Using da As New OleDb.OleDbDataAdapter("SELECT * FROM [" & Table.TableName & "]", New OleDb.OleDbConnection(DataConnection))
+            da.Fill(Rows)
+        End Using
+        For Each r As DataRow In Rows.Rows
             If r.RowState <> DataRowState.Deleted AndAlso Postable(r) Then
                 Dim a As Decimal = Amount(r(AmountColumn))
                 If CountRows = 0 OrElse a < SmallestAmount Then SmallestAmount = a

@@ -61,7 +61,9 @@ Public Module modGeneral
     Public guGroupID As Guid
     Public guPropertyID As Guid
     Public guCommandline As String = ""
-    Public guDBE As DAO.DBEngineClass
+    ' Made at once: frmMain makes it on its first activation, which a window that is never
+    ' activated (no window manager, Xvfb) doesn't get.
+    Public guDBE As New DAO.DBEngineClass
     Public gSQL As String = ""
     Public gUser As New clsUser
     Public gSize As New clsSize
@@ -369,6 +371,47 @@ Public Module modGeneral
         If s = "" Then Return Guid.Empty
         If s.StartsWith("{guid ", StringComparison.OrdinalIgnoreCase) Then s = s.Substring(7, 36)
         Return New Guid(s)
+    End Function
+
+    ''' <summary>Mono binds a BindingSource to a relation of its parent BindingSource only if the
+    ''' parent has rows at that moment; otherwise it drops the relation and lists the parent's own
+    ''' rows. This binds it to the relation again once the parent has rows.</summary>
+    Friend Sub BindRelation(ByVal child As BindingSource, ByVal relation As String)
+        Dim parent As BindingSource = CType(child.DataSource, BindingSource)
+        Dim bind As System.ComponentModel.ListChangedEventHandler = Sub(s, e)
+                                                  If child.List Is parent AndAlso parent.Count > 0 Then
+                                                      ' Setting the same DataMember again does nothing.
+                                                      child.DataMember = ""
+                                                      child.DataMember = relation
+                                                  End If
+                                              End Sub
+        AddHandler parent.ListChanged, bind
+        bind(parent, Nothing)
+    End Sub
+
+    ''' <summary>Mono's ContainerControl.Validate does nothing, so what was typed into the control
+    ''' that has the focus never reaches its row. As .NET's Validate does, this writes the bindings
+    ''' of that control and of the controls holding it; empty text that the column can't take
+    ''' writes no value.</summary>
+    Friend Function ValidateActive(ByVal Container As ContainerControl) As Boolean
+        Dim c As Control = Container.ActiveControl
+        Do While TypeOf c Is ContainerControl AndAlso CType(c, ContainerControl).ActiveControl IsNot Nothing
+            c = CType(c, ContainerControl).ActiveControl
+        Loop
+        Do While c IsNot Nothing AndAlso c IsNot Container
+            For Each b As Binding In c.DataBindings
+                Try
+                    b.WriteValue()
+                Catch ex As Exception
+                    Try
+                        If c.Text = "" Then b.BindingManagerBase.Current(b.BindingMemberInfo.BindingField) = DBNull.Value
+                    Catch ex2 As Exception
+                    End Try
+                End Try
+            Next
+            c = c.Parent
+        Loop
+        Return True
     End Function
 #End Region
 

@@ -441,8 +441,10 @@ ClosePayables:
 
       Postdate = Postdate.ToShortDateString
       Try
-         BS.AddNew()
-         With BS.Current
+         ' The row AddNew hands back is the new one, and it is committed itself: Mono's
+         ' BindingSource, bound to no control, leaves Current on the table's first row.
+         Dim NewRow As DataRowView = BS.AddNew()
+         With NewRow
             .Item("ID") = Guid.NewGuid
             .Item("Account") = inRow.Item("Account")
             Dim journaltype As Boolean
@@ -478,7 +480,7 @@ ClosePayables:
             .Item("Updated_By") = gUser.Name
 
          End With
-         BS.EndEdit()
+         NewRow.EndEdit()
          TA.Update(ds.Trans)
          BS.Dispose()
          TA.Dispose()

@@ -171,7 +171,7 @@ Partial Module modTenLedger
                         End Try
 
                         remrec = Db.OpenRecordset("Select * from Lease_Adjustments where Lease_ID = '" & _
-                            trec.Fields("Lease_Id").Value.ToString & "' and Lease_ADj_Date >= #" & _
+                            trec.Fields("Lease_Id").Value.ToString.Substring(7, 36) & "' and Lease_ADj_Date <= #" & _
                          Pdate.ToShortDateString & "# and not adj_Completed")
 
                         If remrec.RecordCount > 0 Then
@@ -194,7 +194,10 @@ Partial Module modTenLedger
                             ' The adjusted rent becomes the tenant's base rent, so later
                             ' months start from it. The adjustment is marked completed so it
                             ' is not applied again.
+                            trec.Edit()
                             trec.Fields("rent_Charge").Value = Charge
+                            trec.Update()
+                            remrec.Edit()
                             remrec.Fields("adj_Completed").Value = True
 
                             remrec.Update()

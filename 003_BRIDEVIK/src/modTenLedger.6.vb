@@ -232,7 +232,7 @@ Partial Module modTenLedger
             ' Only posted rows for this tenant are used. The sort decides which row is left in
             ' TapplyRowView after the loop.
             TchargeBS.Filter = "Tenant_ID =" & "'" & tenID.ToString & "'" & " and poststatus =1"
-            TchargeBS.Sort = "Post_date ASC, Type Desc, Recnum asc"
+            TchargeBS.Sort = "Post_Date ASC, Type Desc, Recnum asc"
 
             TchargeTA.Connection.ConnectionString = DataConnection
             TchargeTA.Fill(ds.TCharge)
@@ -391,7 +391,7 @@ Partial Module modTenLedger
             If TenantR.RecordCount = 1 Then
                 TenantR.Edit()
                 'get the ledger balance
-                temp = UpdateTenantLedgerBalance(TenantR, bForce, bCleanup)
+                temp = UpdateTenantLedgerBalance(TenantR, bForce, bCleanup, dbPath)
             End If
             ' When no row was put in edit mode, the failing Update is ignored.
             Try

@@ -6,7 +6,7 @@ Partial Module modTenLedger
     ''' up. Returns the new balance, or 0 when nothing is recomputed or an error occurs before it is
     ''' set.
     ''' </summary>
-    Public Function UpdateTenantLedgerBalance(ByRef tenrow As DAO.Recordset, Optional ByVal bForce As Boolean = False, Optional ByVal bCleanup As Boolean = False) As Decimal
+    Public Function UpdateTenantLedgerBalance(ByRef tenrow As DAO.Recordset, Optional ByVal bForce As Boolean = False, Optional ByVal bCleanup As Boolean = False, Optional ByVal dbPath As String = "") As Decimal
         Dim dBal As Decimal
         Dim wrk As DAO.DBEngine = New DAO.DBEngine
         wrk.SystemDB = "System.mdw"
@@ -17,7 +17,8 @@ Partial Module modTenLedger
 Rebalance:
         Try
             tencurbal = tenrow.Fields("Current_Balance").Value
-            dbs = wrk.OpenDatabase(gBRIDEVIKDatabase)
+            ' The charges are read from the database the tenant row came from (dbPath: the 2007 import's new one).
+            dbs = wrk.OpenDatabase(If(dbPath > "", dbPath, gBRIDEVIKDatabase))
             ' The tenant key is the 36 characters starting at index 7 of the id text. An id
             ' shorter than 43 characters throws here and goes to HandleError.
             rsOther = dbs.OpenRecordset("Select * from OTherAccts where Tenant_ID ='" & tenrow.Fields("id").Value.ToString.Substring(7, 36).Replace("'", "''") & "' and CAM")

@@ -253,14 +253,25 @@ Partial Module modTenLedger
         ' The count includes the prepaid line.
         receipt.Current("CAM_ITems") = charges
 
-        If Post Then
-            PostReceipts(CType(receipt.Current, Recordset), Postdate)
-        End If
         receipt.EndEdit()
 
         ' Item rows are saved before the receipt row.
         ReceiptItemAdapter.Update(ds.ReceiptItems)
         ReceiptAdapter.Update(ds.Receipts)
+
+        ' PostReceipts takes the saved receipt as a DAO recordset, as the receipts screen hands it on.
+        If Post Then
+            Dim db As DAO.Database = OpenBRIDEVIKDatabase()
+            Dim rs As DAO.Recordset = OpenQuery(db, "Select * from Receipts where ID = [p0]", recid.ToString)
+            If rs.RecordCount = 1 AndAlso PostReceipts(rs, Postdate) Then
+                rs.Edit()
+                rs.Fields("Postdate").Value = CDate(Postdate.ToShortDateString)
+                rs.Fields("PostStatus").Value = 1
+                rs.Update()
+            End If
+            rs.Close()
+            db.Close()
+        End If
 
         tennants.Dispose()
         ten.Dispose()

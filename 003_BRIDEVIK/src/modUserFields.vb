@@ -27,11 +27,14 @@ Public Module modUserFields
         End Try
     End Sub
 
-    ''' <summary>Gives a cash account its check settings row (MICR), starting at check 1000, unless it has one.</summary>
+    ''' <summary>
+    ''' Gives the checkbook its check settings row (MICR, one a checkbook: its key is Group_ID), for the
+    ''' cash account, starting at check 1000, unless it has one.
+    ''' </summary>
     Public Sub AddMICR(ByVal GroupID As Guid, ByVal Account As String)
         Dim db As DAO.Database = OpenBRIDEVIKDatabase()
         Try
-            Dim rs As DAO.Recordset = OpenQuery(db, "Select * from MICR where Group_ID = [p0] and Account = [p1]", GroupID.ToString, Account)
+            Dim rs As DAO.Recordset = OpenQuery(db, "Select * from MICR where Group_ID = [p0]", GroupID.ToString)
             If rs.RecordCount = 0 Then
                 rs.AddNew()
                 rs.Fields("Group_ID").Value = GroupID.ToString

@@ -23,7 +23,7 @@ Public Class usrCkSelect
             Me._2008dataDataSet.EnforceConstraints = False
             Me.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
             ' Sort is set before Fill so the list is ordered by name.
-            CheckBookBindingSource.Sort = "Checkbook_name ASC"
+            CheckBookBindingSource.Sort = "CheckBook_Name ASC"
             Me.CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
             ComboBox1.Text = frmMain.CheckBookBindingSource.Current("Checkbook_name")
         Catch ex As Exception

@@ -129,7 +129,7 @@ Partial Public Class usrTenant
                 bNew = 0
             End If
 
-            Me.Validate()
+            ValidateActive(Me)
             ' The ID is captured before the update and refill, which move Current. It is used to
             ' filter back to this same tenant afterwards.
             Dim vid As Guid = TenantBindingSource.Current("ID")
@@ -198,6 +198,7 @@ Partial Public Class usrTenant
 
             Me.TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
 
+            Me.TenantBindingSource.ResetBindings(False)
             Me.TenantBindingSource.MoveFirst()
 
             Me.TenantAlternatesTableAdapter.Fill(Me._2008dataDataSet.TenantAlternates)
@@ -255,7 +256,7 @@ Partial Public Class usrTenant
                 ' The refill happens before AddNew so the new row is added to freshly loaded data.
                 Me.TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
                 TenantBindingSource.RaiseListChangedEvents = True
-                TenantBindingSource.AddNew()
+                TenantBindingSource.Position = TenantBindingSource.IndexOf(TenantBindingSource.AddNew())
                 Initializerecord(TenantBindingSource.Current, True)
 
             End If

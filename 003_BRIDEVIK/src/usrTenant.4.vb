@@ -125,7 +125,7 @@ Partial Public Class usrTenant
         If bNew = True Then
 
             drv = TenantBindingSource.Current
-            LeasesBindingSource.AddNew()
+            LeasesBindingSource.Position = LeasesBindingSource.IndexOf(LeasesBindingSource.AddNew())
 
 
             LeasesBindingSource.Current("ID") = LeaseID

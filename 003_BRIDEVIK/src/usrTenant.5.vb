@@ -72,7 +72,7 @@ Partial Public Class usrTenant
     Private Sub OtherAcctsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Validate pushes pending control edits into the binding, and EndEdit commits the row
         ' being edited. Without both, Update would miss the last change.
-        Me.Validate()
+        ValidateActive(Me)
         Me.OtherAcctsBindingSource.EndEdit()
         Me.OtherAcctsTableAdapter.Update(Me._2008dataDataSet.OtherAccts)
     End Sub

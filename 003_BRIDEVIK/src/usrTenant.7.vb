@@ -421,6 +421,8 @@ Partial Public Class usrTenant
 
     Private Sub btnLeaseOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseOK.Click
         pnlNewLease.Visible = False
+        ' The unit's lease picked in the list becomes the tenant's.
+        If UnitLeaseBindingSource.Current IsNot Nothing Then NewLease(False)
 
         ' EndEdit commits the pending tenant edits to the row before Update writes the Tenant
         ' table. Without it, the last edit would not be saved.
@@ -428,6 +430,11 @@ Partial Public Class usrTenant
         TenantTableAdapter.Update(_2008dataDataSet.Tenant)
         ' False refreshes the bound values without rereading the schema.
         LeasesBindingSource.ResetBindings(False)
+    End Sub
+
+    ' New Lease: a lease of the tenant's unit, named after the tenant, becomes the tenant's.
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
+        NewLease(True)
     End Sub
 
     Private Sub btnLeaseCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseCancel.Click

@@ -84,7 +84,7 @@ Partial Public Class usrTenant
 
         ' Validate and EndEdit commit the control values and the pending row into the DataTable.
         ' Update sees only committed rows.
-        Me.Validate()
+        ValidateActive(Me)
         Me.TChargeBindingSource.EndEdit()
         Try
             Me.TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
@@ -165,7 +165,7 @@ Partial Public Class usrTenant
         TChargeBindingSource.Current.Item("Account") = UsrAcct2.Account
         TChargeBindingSource.Current.Item("Updated_by") = gUser.Name
         TChargeBindingSource.Current.Item("DAte_Update") = Now
-        Me.Validate()
+        ValidateActive(Me)
         Me.TChargeBindingSource.EndEdit()
         Me.TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
         ' Reloading after the save replaces the table contents with what the database now holds.
@@ -180,7 +180,7 @@ Partial Public Class usrTenant
         UsrAcct2.Account = GetDefaultAccount(CType(TenantBindingSource.Current("Group_ID"), Guid), AcctType.Rent)
         ' AddNew makes the new row Current, and AddCharge later fills that row. Cancel drops it
         ' through CancelEdit.
-        TChargeBindingSource.AddNew()
+        TChargeBindingSource.Position = TChargeBindingSource.IndexOf(TChargeBindingSource.AddNew())
         Label69.Text = "Add New Ledger Item"
         cmbItemType.SelectedIndex = 0
         ChargeTextBox.Text = "$0.00"

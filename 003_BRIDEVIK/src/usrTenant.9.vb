@@ -82,7 +82,7 @@ Partial Public Class usrTenant
                 End With
                 ' Commits any pending edit in the bound controls before the adapter writes the new
                 ' row.
-                Me.Validate()
+                ValidateActive(Me)
                 TChargeBindingSource.EndEdit()
                 TChargeTableAdapter.Update(_2008dataDataSet.TCharge)
                 TChargeTableAdapter.Fill(_2008dataDataSet.TCharge)

@@ -2605,6 +2605,7 @@ Partial Class usrTenant
         '
         'cmbAdjType
         '
+        Me.cmbAdjType.Items.AddRange(New Object() {"Percent", "Amount"})
         Me.cmbAdjType.Name = "cmbAdjType"
         Me.cmbAdjType.Location = New System.Drawing.Point(8, 86)
         Me.cmbAdjType.Size = New System.Drawing.Size(160, 22)

@@ -282,9 +282,11 @@ Namespace Global.DAO
                         mBuffer(i) = JetSql.NextCounter(conn, mTable, mNames(i))
                         mDirty(i) = True
                     ElseIf defaults.ContainsKey(mNames(i)) Then
+                        ' Stored as shown, so a GenGUID() default keeps the value read at AddNew.
                         Using cmd As New SqliteCommand("SELECT " & defaults(mNames(i)), conn)
                             mBuffer(i) = ToDao(cmd.ExecuteScalar(), mTypes(i))
                         End Using
+                        mDirty(i) = True
                     End If
                 Next
             End Using

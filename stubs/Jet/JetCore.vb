@@ -614,6 +614,13 @@ Namespace Global.JetStandIn
                 Return If(Truth(a(0)), a(1), a(2))
             End Function
         End Class
+        ' Jet's GenGUID(), the default of a Replication ID AutoNumber column: a new GUID each row.
+        <SqliteFunction(Name:="GENGUID", Arguments:=0, FuncType:=FunctionType.Scalar)>
+        Friend Class FnGenGuid : Inherits JetFunction
+            Protected Overrides Function [Call](ByVal a() As Object) As Object
+                Return Guid.NewGuid().ToString("D").ToUpperInvariant()
+            End Function
+        End Class
         <SqliteFunction(Name:="NZ", Arguments:=-1, FuncType:=FunctionType.Scalar)>
         Friend Class FnNz : Inherits JetFunction
             Protected Overrides ReadOnly Property NullPropagates As Boolean = False

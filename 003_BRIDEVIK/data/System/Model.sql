@@ -19,7 +19,7 @@ CREATE TABLE [Attachments] (
 );
 
 CREATE TABLE [CheckBook] (
-    [ID] GUID NOT NULL,
+    [ID] GUID DEFAULT (GenGUID()) NOT NULL,
     [CheckBook_Name] TEXT(20),
     [Accounting_Method] LONG,
     [Business] LONG,
@@ -207,9 +207,9 @@ CREATE TABLE [GLAccts] (
     [Account] TEXT(20) NOT NULL,
     [Description] TEXT(90),
     [Level] LONG,
-    [MTD_Total] CURRENCY,
-    [YTD_Total] CURRENCY,
-    [Fiscal_Start_Balance] CURRENCY,
+    [MTD_Total] CURRENCY DEFAULT 0,
+    [YTD_Total] CURRENCY DEFAULT 0,
+    [Fiscal_Start_Balance] CURRENCY DEFAULT 0,
     [last_Budget_Update] DATETIME,
     [Budg_Jan] CURRENCY,
     [Budg_Feb] CURRENCY,

@@ -1,0 +1,435 @@
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' The checkbook, property, unit, tenant, vendor and work-order jobs (J082-J107) through
+''' BRIDEVIK's own forms and routines, on a database made from Model.sql with a checkbook whose
+''' chart of accounts comes from the default template, one property, one unit and one tenant.
+''' Needs a display (xvfb-run), as the forms build their controls.
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class MasterDataJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "mdtest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Group As Guid
+    Private ReadOnly Prop As Guid = Guid.NewGuid()
+    Private ReadOnly Unit As Guid = Guid.NewGuid()
+    Private ReadOnly Tenant As Guid = Guid.NewGuid()
+    Private ReadOnly Db As DAO.Database
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub New()
+        Directory.CreateDirectory(Dir)
+        Dim file = Path.Combine(Dir, "data.mdb")
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
+        gBRIDEVIKDatabase = file
+        Main.ToString()
+        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
+        gUser.Name = "Tester"
+        gUser.Edit_Posting = True
+        gPostingDate = #3/15/2026#
+        Using ck As New frmCheckbook
+            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
+        End Using
+        Db = New DAO.DBEngine().OpenDatabase(file)
+        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
+        guGroupID = Group
+        guPropertyID = Prop
+        Db.Execute("UPDATE CheckBook SET Acct_Receivable = '1100', Acct_Rent_Income = '4100', Acct_Security_Deposit = '2200'")
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")
+        Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Potential_Rent, Status) VALUES ('" & Unit.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '101', 900, 1)")
+        Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status, Rent_Charge) VALUES ('" & Tenant.ToString & "', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Ann Lee', 'Lee', 'Ann', 0, 900)")
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Main._2008dataDataSet.EnforceConstraints = False
+        Main._2008dataDataSet.Clear()
+        Main.dbDefaultTableAdapter.Connection.ConnectionString = DataConnection
+        Main.dbDefaultTableAdapter.Fill(Main._2008dataDataSet.dbDefault)
+        Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Main.PropertyTableAdapter.Connection.ConnectionString = DataConnection
+        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
+        Main.UnitTableAdapter.Connection.ConnectionString = DataConnection
+        ' The main window makes the shared engine (guDBE) when it is activated.
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {EventArgs.Empty})
+        Main.TenantTableAdapter.Connection.ConnectionString = DataConnection
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Db.Close()
+        Directory.Delete(Dir, True)
+    End Sub
+
+    ' Raises a control's event (OnClick, OnValidated, ...) as the user's action does.
+    Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Function Rows(ByVal sql As String) As DAO.Recordset
+        Return Db.OpenRecordset(sql)
+    End Function
+
+    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
+    ' don't show; the form is set up as that routine does and shown on its own.
+    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' J082, Toolbar Checkbooks: the checkbook's settings are edited on the form and Save writes them.
+    <Fact>
+    Public Sub CheckbookSettingsAreSaved()
+        Dim ck = Shown(New frmCheckbook)
+        ck.CheckBookBindingSource.Current("Description") = "Main account"
+        ck.btnSave.PerformClick()
+        Assert.Equal("Main account", Rows("SELECT Description FROM CheckBook").Fields(0).Value)
+        ' The receipts drilled into are those of the period picked.
+        ck.ToolStripComboBox1.SelectedIndex = 0
+        Assert.Contains("PostDate >= #01/01/2026#", ck.ReceiptsBindingSource.Filter)
+    End Sub
+
+    ' J083: the default template gives the new checkbook its chart of accounts and default accounts.
+    <Fact>
+    Public Sub NewCheckbookGetsTheDefaultChart()
+        Assert.True(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount > 20)
+        Assert.Equal("1010", GetDefaultAccount(Group, AcctType.Cash))
+    End Sub
+
+    ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved.
+    <Fact>
+    Public Sub PropertyIsAddedWithItsAccounts()
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
+        Shown(pf)
+        pf.BindingNavigatorAddNewItem.PerformClick()
+        pf.btnSave.PerformClick()
+        Dim rs = Rows("SELECT ID FROM Property WHERE Property_Name <> 'Elm Court'")
+        Assert.Equal(1, rs.RecordCount)
+        Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
+        Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)
+    End Sub
+
+    ' J092, Toolbar Units: a unit added to the current property and saved.
+    <Fact>
+    Public Sub UnitIsAdded()
+        Dim uf = Shown(New frmUnits With {.DefaultProperty = Prop})
+        uf.btnAdd.PerformClick()
+        uf.UnitBindingSource.Current("Unit_Nbr") = "102"
+        uf.btnSave.PerformClick()
+        Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
+    End Sub
+
+    ' J093/J094, Toolbar Tenants > New: a tenant added to unit 101 and saved.
+    <Fact>
+    Public Sub TenantIsAddedToAUnit()
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        tf.cmNewTenUnit.Text = "101"
+        tf.btnNewTen.PerformClick()
+        tf.UsrTenant11.TenantBindingSource.Current("Surname") = "Park"
+        tf.UsrTenant11.TenantBindingSource.Current("DisplayName") = "Bo Park"
+        tf.btnSave.PerformClick()
+        Assert.Equal(Unit.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
+    End Sub
+
+    ' J095: deleting a tenant removes it and its ledger.
+    <Fact>
+    Public Sub TenantDeleteRemovesItsLedger()
+        Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Charge, Chg_Date) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', 900, #3/1/2026#)")
+        Assert.True(DeleteTenant(Tenant))
+        Assert.Equal(0, Rows("SELECT * FROM Tenant").RecordCount)
+        Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
+    End Sub
+
+    ' J103, Tools > View Screens > Name Lookup: a search by surname finds the tenant.
+    <Fact>
+    Public Sub NameLookupFindsTheTenant()
+        Dim nl = Shown(New frmNameLookup)
+        nl.TextBox1.Text = "Lee"
+        nl.CheckBox3.Checked = True
+        nl.BtnSearch.PerformClick()
+        Assert.Equal(1, nl.TenantBindingSource.Count)
+        Assert.Equal("Ann Lee", nl.TenantBindingSource.Current("DisplayName"))
+    End Sub
+
+    ' J104, Toolbar Vendors > Add new: a vendor saved with its year-to-date row for the checkbook.
+    <Fact>
+    Public Sub VendorIsAdded()
+        Dim vf = Shown(New frmVendor)
+        vf.BindingNavigatorAddNewItem.PerformClick()
+        vf.VendorBindingSource.Current("Vendor_Name") = "Acme Plumbing"
+        vf.SaveVendor()
+        Assert.Equal(1, Rows("SELECT * FROM Vendor WHERE Vendor_Name = 'Acme Plumbing'").RecordCount)
+        Assert.Equal(1, Rows("SELECT * FROM VendorYTD WHERE Group_ID = '" & Group.ToString & "'").RecordCount)
+    End Sub
+
+    ' J106, Tools > Work Orders > Add: a new work order numbered from the checkbook and saved.
+    <Fact>
+    Public Sub WorkOrderIsCreated()
+        Dim wf = Shown(New frmWorkOrders With {.SetNew = True})
+        wf.StartNewWO()
+        wf.WorkOrderBindingSource.Current("Title") = "Leaking tap"
+        wf.WorkOrderBindingSource.Current("Unit_ID") = Unit
+        wf.WorkOrderBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM WorkOrder WHERE Title = 'Leaking tap' AND WO_Nbr = 1").RecordCount)
+        Assert.Equal(2, CInt(Rows("SELECT Next_WO_Nbr FROM CheckBook").Fields(0).Value))
+    End Sub
+
+    ' J107, Tools > Mass Maintenance: one field set on every tenant of the checkbook.
+    <Fact>
+    Public Sub MassMaintenanceSetsAField()
+        Dim mm = Shown(New frmMassMaintenance)
+        mm.cmbField.Text = "City"
+        mm.txtNewValue.Text = "Dayton"
+        Assert.Equal(1, mm.ApplyChange())
+        Assert.Equal("Dayton", Rows("SELECT City FROM Tenant").Fields(0).Value)
+    End Sub
+
+    ' J101, Toolbar Move In: the wizard starts a tenant in the first unit; Finish saves it.
+    <Fact>
+    Public Sub MoveInSavesTheTenant()
+        Dim mi = Shown(New frmMoveIn)
+        mi.TenantBindingSource.Current("Surname") = "Cho"
+        mi.LastName.Text = "Cho"
+        mi.FirstName.Text = "Kim"
+        Assert.Equal("Cho, Kim", mi.displayname.Text.Trim)
+        mi.WizardTemplate1.GotoPage(mi.WizardTemplate1.Pages.Count - 1)
+        CType(mi.WizardTemplate1.GetType.GetField("btnFinish", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(mi.WizardTemplate1), Button).PerformClick()
+        Dim t = Rows("SELECT * FROM Tenant WHERE Surname = 'Cho'")
+        Assert.Equal(Unit.ToString.ToUpper, t.Fields("Unit_ID").Value.ToString.Substring(7, 36))
+        Assert.Equal("Cho, Kim", t.Fields("DisplayName").Value.ToString.Trim)
+        Assert.Equal(#3/15/2026#, CDate(t.Fields("MoveInDate").Value))
+        Assert.Equal(mi.cmbStatus.SelectedIndex, CInt(t.Fields("Status").Value))
+    End Sub
+    ' J096, Tenants > Move: the tenant and its ledger go to another unit.
+    <Fact>
+    Public Sub TenantIsTransferredToAnotherUnit()
+        Dim other = Guid.NewGuid
+        Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) VALUES ('" & other.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '102', 0)")
+        AddCharge(ChargeType.Base, "3/1/2026", 900, 0)
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        tf.UsrTenant11.TenantBindingSource.Position = tf.UsrTenant11.TenantBindingSource.Find("ID", Tenant)
+        ' The move panel, as the tenant control's MoveTenant event opens it.
+        tf.pnlMove.Visible = True
+        tf.RadioButton1.Checked = True
+        tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", other)
+        tf.btnMoveOK.PerformClick()
+        Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant").Fields(0).Value.ToString.Substring(7, 36))
+        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM TCharge").Fields(0).Value)
+    End Sub
+
+    ' J106, Work Orders > Create Charge: the cost is billed to the tenant of the order's unit.
+    <Fact>
+    Public Sub WorkOrderCostIsBilledToTheUnitsTenant()
+        Db.Execute("INSERT INTO WorkOrder (ID, Group_Id, Property_ID, Unit_id, WO_NBR, Title, Status, Act_Cost) VALUES ('" & Guid.NewGuid.ToString & "', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', 7, 'Broken window', 2, 75)")
+        Dim wf = Shown(New frmWorkOrders)
+        Assert.Equal("Ann Lee", wf.Business_NameTextBox.Text)
+        wf.Act_CostTextBox.Text = "75"
+        Raise(wf.Act_CostTextBox, "OnValidated")
+        ' The button sits on a tab page not shown, so its Click is raised as a click does.
+        Raise(wf.btnBill, "OnClick")
+        Dim charge = GetType(frmCharges).GetField("tCharge", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(BRIDEVIK.My.MyProject.Forms.frmCharges)
+        Assert.Equal(Tenant.ToString, charge.TenantID.ToString)
+        Assert.Equal(75D, charge.Amount)
+        Assert.Equal("WO:7-Broken window", charge.Description)
+    End Sub
+
+    ' J098, tenant violations > Create Charge: the fine is billed to the tenant shown.
+    <Fact>
+    Public Sub ViolationFineIsChargedToTheTenant()
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim ut = tf.UsrTenant11
+        ut.TenantBindingSource.Position = ut.TenantBindingSource.Find("ID", Tenant)
+        ut.FineTextBox.Text = "25"
+        ut.StepTextBox.Text = "Noise, first notice"
+        ut.ToolStripButton23.PerformClick()
+        Dim charge = GetType(frmCharges).GetField("tCharge", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(BRIDEVIK.My.MyProject.Forms.frmCharges)
+        Assert.Equal(Tenant.ToString, charge.TenantID.ToString)
+        Assert.Equal(25D, charge.Amount)
+        Assert.Equal("Noise, first notice", charge.Description)
+    End Sub
+
+    ' J089, Properties > Insurance: a policy added and saved under the property.
+    <Fact>
+    Public Sub PropertyInsurancePolicyIsSaved()
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
+        Shown(pf)
+        pf.btnInsAdd.PerformClick()
+        pf.InsuranceBindingSource.Current("Company") = "Elm Mutual"
+        pf.btnInsSave.PerformClick()
+        Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Insurance WHERE Company = 'Elm Mutual'").Fields(0).Value.ToString.Substring(7, 36))
+    End Sub
+
+    ' J086, Checkbooks > User Fields: a tenant user field defined for the checkbook is given to
+    ' every tenant of it.
+    <Fact>
+    Public Sub TenantUserFieldReachesEveryTenant()
+        Dim ck = Shown(New frmCheckbook)
+        ck.ToolStripComboBox3.SelectedIndex = 0
+        ck.BindingNavigatorAddNewItem1.PerformClick()
+        Assert.Equal("Tenant User Field 1", ck.UserFieldsBindingSource.Current("User_Title"))
+        Raise(ck.Button17, "OnClick")
+        Dim rs = Rows("SELECT * FROM UserFields WHERE Tenant AND Tenant_ID = '" & Tenant.ToString & "'")
+        Assert.Equal(1, rs.RecordCount)
+        Assert.Equal("Tenant User Field 1", rs.Fields("User_Title").Value)
+    End Sub
+
+    ' J085, Checkbooks > Cash accounts: an account added becomes a default cash account; the
+    ' checkbook keeps its one row of check settings (MICR).
+    <Fact>
+    Public Sub CashAccountIsAdded()
+        Dim ck = Shown(New frmCheckbook)
+        ck.btnAddCash.PerformClick()
+        ck.UACash.Account = "1020"
+        ck.btnSaveCash.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM MICR").RecordCount)
+        Assert.True(CBool(Rows("SELECT DefaultCash FROM GLAccts WHERE Account = '1020' AND Property_ID = '" & Guid.Empty.ToString & "'").Fields(0).Value))
+    End Sub
+
+    ' J088, Properties > Owner: a new owner linked to the property and saved with it.
+    <Fact>
+    Public Sub NewOwnerIsLinkedToTheProperty()
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
+        Shown(pf)
+        pf.BindingNavigatorAddNewItem3.PerformClick()
+        pf.RadioButton1.Checked = True
+        pf.txtNewOwner.Text = "Pat Owner"
+        Raise(pf.btnNewOwnerOK, "OnClick")
+        pf.btnSave.PerformClick()
+        Assert.Equal("Pat Owner", Rows("SELECT Name FROM Owner").Fields(0).Value)
+        Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Owner_Property WHERE Owner_Name = 'Pat Owner'").Fields(0).Value.ToString.Substring(7, 36))
+    End Sub
+
+    Private Sub AddCharge(ByVal type As ChargeType, ByVal day As String, ByVal charge As Decimal, ByVal payment As Decimal, Optional ByVal tenantId As Guid = Nothing)
+        Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Account, Type, CAMID, Description, Chg_Date, Post_Date, PostStatus, Charge, Payment, AmtApplied, Balance) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & If(tenantId = Guid.Empty, Tenant, tenantId).ToString & "', '4100', " &
+                   CInt(type) & ", 0, 'Item', #" & day & "#, #" & day & "#, 1, " & charge & ", " & payment & ", 0, 0)")
+    End Sub
+
+    ' J097 rule, Tenants > Recalc All: each tenant's balance is rebuilt from its posted items,
+    ' charges less payments, whatever the stored balance said.
+    <Fact>
+    Public Sub RecalculatedLedgerIsChargesLessPayments()
+        AddCharge(ChargeType.Base, "3/1/2026", 900, 0)
+        AddCharge(ChargeType.Late, "3/6/2026", 50, 0)
+        AddCharge(ChargeType.Payment, "3/5/2026", 0, 600)
+        Db.Execute("UPDATE Tenant SET Current_Balance = 12345")
+        UpdateAllTenantLedgers(Group)
+        Assert.Equal(350D, CDec(Rows("SELECT Current_Balance FROM Tenant").Fields(0).Value))
+    End Sub
+
+    ' J101 rules: the first month's rent is prorated from the move-in day (900 from the 21st of a
+    ' 30-day month is 300), and the amounts received add up to the total received.
+    <Fact>
+    Public Sub MoveInProratesRentAndTotalsDeposits()
+        Dim mi = Shown(New frmMoveIn)
+        mi.Rent_ChargeTextBox.Text = "900"
+        mi.MoveInDateTimePicker.Value = #4/21/2026#
+        mi.Unit_NbrTextBox.Text = "101 "
+        Assert.Contains("300.00", mi.txtProratedRent.Text)
+        mi.rentrcvd.Text = "300"
+        mi.secRcvd.Text = "900"
+        mi.cleaningrcvd.Text = "150"
+        Assert.Contains("1,350.00", mi.ttlrcvd.Text)
+    End Sub
+
+    ' J102 rules: at move-out the security deposit first pays what is still owed (a retained
+    ' deposit charge), and the rest is refunded on a check with a refund item.
+    <Fact>
+    Public Sub MoveOutAppliesDepositThenRefundsTheRest()
+        Db.Execute("UPDATE Tenant SET Security_Deposit = 500, Cleaning_Fee = 0, Last_Mo_Deposit = 0")
+        AddCharge(ChargeType.Base, "3/1/2026", 200, 0)
+        Dim mo = Shown(New frmMoveOut)
+        mo.TreeView1.SelectedNode = mo.TreeView1.Nodes.Find(Tenant.ToString, True)(0)
+        mo.TextBox3.Text = "1001"
+        mo.UsrAcct2.Account = "1010"
+        mo.txtTtlAmount.Text = "300"
+        mo.CreateCheck()
+        Assert.Equal(-200D, CDec(Rows("SELECT Charge FROM TCharge WHERE Description = 'Retained Security Deposit'").Fields(0).Value))
+        Assert.Equal(300D, CDec(Rows("SELECT Check_Amt FROM Checks").Fields(0).Value))
+        Dim item = Rows("SELECT * FROM CheckItems")
+        Assert.Equal(1, item.RecordCount)
+        Assert.Equal("Security Deposit refund", item.Fields("Description").Value)
+        Assert.Equal(300D, CDec(item.Fields("Amt").Value))
+    End Sub
+
+    ' J084/J087 rules: deleting a checkbook removes everything filed under it; deleting a
+    ' property removes only what is filed under that property.
+    <Fact>
+    Public Sub DeletesCascadeToWhatTheyHold()
+        Dim other = Guid.NewGuid
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & other.ToString & "', '" & Group.ToString & "', 'Oak Row')")
+        Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & other.ToString & "', '1')")
+        AddCharge(ChargeType.Base, "3/1/2026", 900, 0)
+
+        Assert.True(DeleteEverything(Guid.Empty, Prop, Guid.Empty, Guid.Empty, "Property"))
+        Assert.Equal(0, Rows("SELECT * FROM Property WHERE Property_Name = 'Elm Court'").RecordCount)
+        Assert.Equal(0, Rows("SELECT * FROM Tenant").RecordCount)
+        Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
+        Assert.Equal(1, Rows("SELECT * FROM Unit").RecordCount)
+        Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & Guid.Empty.ToString & "'").RecordCount > 20)
+
+        Assert.True(DeleteEverything(Group, Guid.Empty, Guid.Empty, Guid.Empty, "Checkbook"))
+        For Each t In {"CheckBook", "Property", "Unit", "GLAccts", "MICR"}
+            Assert.Equal(0, Rows("SELECT * FROM " & t).RecordCount)
+        Next
+    End Sub
+
+    ' J099 rule: a pending lease adjustment changes the rent charged once it falls due, and the new
+    ' rent stays the tenant's rent; it is then marked done.
+    <Fact>
+    Public Sub LeaseAdjustmentRaisesTheRent()
+        Dim lease = Guid.NewGuid
+        Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & lease.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', 'L')")
+        Db.Execute("UPDATE Tenant SET Lease = True, Lease_ID = '" & lease.ToString & "', Payment_Type = 1")
+        Db.Execute("INSERT INTO Lease_Adjustments (Lease_ID, Lease_Adj_Date, Adj_Type, adj_val, adj_Completed) VALUES ('" & lease.ToString & "', #3/1/2026#, 1, 50, False)")
+        CreateRecurringCharges(Tenant, #4/1/2026#, False)
+        Assert.Equal(950D, CDec(Rows("SELECT Charge FROM TCharge WHERE Type = 9").Fields(0).Value))
+        Assert.Equal(950D, CDec(Rows("SELECT Rent_Charge FROM Tenant").Fields(0).Value))
+        Assert.True(CBool(Rows("SELECT adj_Completed FROM Lease_Adjustments").Fields(0).Value))
+    End Sub
+
+    ' Error paths the routines check: a charge of nothing or to no account is not written, a delete
+    ' with nothing named deletes nothing, and a work order can't be billed without a tenant.
+    <Fact>
+    Public Sub EmptyInputsAreRefused()
+        Dim t = Main._2008dataDataSet.Tenant
+        Dim ta As New _2008dataDataSetTableAdapters.TenantTableAdapter
+        ta.Connection.ConnectionString = DataConnection
+        ta.Fill(t)
+        Dim drv = t.DefaultView(0)
+        CreateCharge(drv, "4100", 0, "Nothing", ChargeType.OneTime, #3/1/2026#, False)
+        CreateCharge(drv, " ", 25, "No account", ChargeType.OneTime, #3/1/2026#, False)
+        Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
+        Assert.False(DeleteEverything(Guid.Empty, Guid.Empty, Guid.Empty, Guid.Empty, "Property"))
+        Assert.Equal(1, Rows("SELECT * FROM Property").RecordCount)
+
+        Dim wf = Shown(New frmWorkOrders)
+        wf.Act_CostTextBox.Text = "75"
+        wf.Business_NameTextBox.Text = ""
+        ' The text box's Validated event, as leaving it raises it.
+        Raise(wf.Act_CostTextBox, "OnValidated")
+        Assert.False(wf.btnBill.Enabled)
+    End Sub
+End Class

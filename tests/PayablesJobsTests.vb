@@ -1,0 +1,517 @@
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' The Payables jobs (J022-J035) through BRIDEVIK's own forms and posting routines, on a database
+''' made from Model.sql with a checkbook whose chart of accounts comes from the default template,
+''' one property and one vendor. Needs a display (xvfb-run), as the forms build their controls.
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class PayablesJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "paytest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Group As Guid
+    Private ReadOnly Prop As Guid = Guid.NewGuid()
+    Private ReadOnly Vendor As Guid = Guid.NewGuid()
+    Private ReadOnly Db As DAO.Database
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub New()
+        Directory.CreateDirectory(Dir)
+        Dim file = Path.Combine(Dir, "data.mdb")
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
+        gBRIDEVIKDatabase = file
+        ' The main window sets its own connection string when it is made, so it comes first.
+        Main.ToString()
+        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
+        gUser.Name = "Tester"
+        gUser.Edit_Posting = True
+        gUser.Edit_Payables = True
+        gUser.Edit_Accounting = True
+        gPostingDate = #3/15/2026#
+        ' File > New checkbook, "Default chart of accounts"; then the default accounts the user sets.
+        Using ck As New frmCheckbook
+            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
+        End Using
+        Db = New DAO.DBEngine().OpenDatabase(file)
+        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
+        guGroupID = Group
+        Db.Execute("UPDATE CheckBook SET Acct_Payable = '2100', Acct_Mgmt_Fee = '5200', Acct_Owner_Withdraw = '3200', Acct_Security_Deposit = '2200', Acct_Receivable = '1100', Acct_Rent_Income = '4100'")
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")
+        Db.Execute("INSERT INTO Vendor (ID, Group_ID, Vendor_Name, Address, City, State, Zip_Code, Status) VALUES ('" & Vendor.ToString & "', '" & Group.ToString & "', 'Acme Plumbing', '1 Main St', 'Dayton', 'OH', '45402', 0)")
+        Using p As New frmProperties
+            p.CopyGLaccounts(Group, Prop, Nothing)
+        End Using
+        AddVendorYTD(Group, Vendor, "")
+        Db.Execute("UPDATE VendorYTD SET GLAccount = '5300', Description = 'Repairs', Terms = 5")
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Main._2008dataDataSet.EnforceConstraints = False
+        Main._2008dataDataSet.Clear()
+        Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Main.PropertyTableAdapter.Connection.ConnectionString = DataConnection
+        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
+        Main.dbDefaultTableAdapter.Connection.ConnectionString = DataConnection
+        Main.dbDefaultTableAdapter.Fill(Main._2008dataDataSet.dbDefault)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Db.Close()
+        Directory.Delete(Dir, True)
+    End Sub
+
+    Private Function Rows(ByVal sql As String) As DAO.Recordset
+        Return Db.OpenRecordset(sql)
+    End Function
+
+    Private Function Sum(ByVal sql As String) As Decimal
+        Dim v = Db.OpenRecordset(sql).Fields(0).Value
+        Return If(IsDBNull(v), 0D, CDec(v))
+    End Function
+
+    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
+    ' don't show; the form is set up as that routine does and shown on its own.
+    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Payables > New Invoices (DisplayInvoices(True)): the vendor picked fills the invoice, its
+    ' terms the due date, its account the first line; Save writes the invoice and its items.
+    Private Function NewInvoice(ByVal number As String, ByVal ParamArray amounts() As String) As frmInvoices
+        Dim f As New frmInvoices
+        f.StartNewInvoice()
+        Shown(f)
+        f.VendorBindingSource.Position = 0
+        f.PopulateInvoice()
+        f.Invoice_NbrTextBox.Text = number
+        For i = 0 To amounts.Length - 1
+            If i > 0 Then f.Additem()
+            f.UsrCheckItems1.Item(i + 1).txtAmount.Text = amounts(i)
+        Next
+        f.btnSave.PerformClick()
+        Return f
+    End Function
+
+    ' J022, a new vendor invoice.
+    <Fact>
+    Public Sub NewInvoiceIsSavedWithItsItems()
+        Dim f = NewInvoice("A-17", "120.00", "30.50")
+        Assert.Equal("New Invoices", f.Text)
+        Assert.Equal("Acme Plumbing", f.Vendor_NameTextBox.Text)
+        Dim inv = Rows("SELECT * FROM Invoices")
+        Assert.Equal(1, inv.RecordCount)
+        Assert.Equal("A-17", inv.Fields("Invoice_Nbr").Value)
+        Assert.Equal(5, CInt(inv.Fields("Terms").Value))
+        Assert.Equal(0, CInt(inv.Fields("Status").Value))
+        ' Net 30 from the posting date.
+        Assert.Equal(#4/14/2026#, CDate(inv.Fields("Due_Date").Value).Date)
+        Assert.Equal(150.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems WHERE Account = '5300' AND Property_Name = 'Elm Court' AND Property_ID = '" & Prop.ToString & "'"))
+    End Sub
+
+    ' J023, Payables > Edit or Delete Invoices: the saved invoice's lines are shown, an edited line
+    ' replaces the old ones on Save, and Delete removes the invoice with its lines.
+    <Fact>
+    Public Sub InvoiceIsEditedAndDeleted()
+        NewInvoice("A-18", "120.00", "30.50").Dispose()
+        Dim f As New frmInvoices
+        Shown(f)
+        Assert.Equal("Edit or Delete Invoices", f.Text)
+        Assert.True(f.BtnDelete.Enabled)
+        Assert.Equal(2, f.UsrCheckItems1.RowCount)
+        f.UsrCheckItems1.Item(2).txtAmount.Text = "45.00"
+        f.btnSave.PerformClick()
+        Assert.Equal(165D, Sum("SELECT SUM(Amt) FROM InvoiceItems"))
+        Assert.Equal(2, Rows("SELECT * FROM InvoiceItems").RecordCount)
+        f.BtnDelete.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM Invoices").RecordCount)
+        Assert.Equal(0, Rows("SELECT * FROM InvoiceItems").RecordCount)
+    End Sub
+
+    ' A check as Payables > New Checks saves it: the check row and its item rows (account, amount).
+    Private Function AddCheck(ByVal nbr As String, ByVal status As Integer, ByVal ParamArray items() As Object) As Guid
+        Dim id = Guid.NewGuid
+        Dim total As Decimal = 0
+        For i = 0 To items.Length - 1 Step 2
+            total += CDec(items(i + 1))
+            Db.Execute("INSERT INTO CheckItems (ID, Group_ID, Check_ID, Item_Number, Account, Amt, Description, Cash_Account, Property_Name, Property_ID, Check_Nbr) VALUES ('" &
+                       Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & id.ToString & "', " & (i \ 2 + 1) & ", '" & items(i) & "', " & items(i + 1) & ", 'Repairs', '1010', 'Elm Court', '" & Prop.ToString & "', '" & nbr & "')")
+        Next
+        Db.Execute("INSERT INTO Checks (ID, Group_Id, PostStatus, Vendor_Id, Vendor_Name, Check_Nbr, Check_Amt, Item_count, Cash_Account, Type, Entry_Date, Due_Date, SystemPrint, Print) VALUES ('" &
+                   id.ToString & "', '" & Group.ToString & "', " & status & ", '" & Vendor.ToString & "', 'Acme Plumbing', '" & nbr & "', " & total & ", " & items.Length \ 2 & ", '1010', 4, #3/10/2026#, #3/10/2026#, False, False)")
+        Return id
+    End Function
+
+    ' The Post... menus: DisplayPost sets the kind; the form lists the items, all ticked, and Post
+    ' posts them.
+    Private Function Post(ByVal kind As String) As frmPost
+        Dim f As New frmPost
+        f.SetType = kind
+        Shown(f)
+        f.btnPost.PerformClick()
+        Return f
+    End Function
+
+    ' Debits less credits of one account in the ledger.
+    Private Function Balance(ByVal account As String) As Decimal
+        Return Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans WHERE Account = '" & account & "'")
+    End Function
+
+    ' J031, Payables > Post Checks: each unposted check credits cash and debits each item's
+    ' account; the check becomes posted.
+    <Fact>
+    Public Sub PostChecksWritesBalancedLedgerEntries()
+        Dim id = AddCheck("1000", 0, "5300", 250D, "5400", 40D)
+        Dim f = Post("Disbursements")
+        Assert.Equal("Post Checks", f.Text)
+        Assert.Equal(-290D, Balance("1010"))
+        Assert.Equal(250D, Balance("5300"))
+        Assert.Equal(40D, Balance("5400"))
+        Assert.Equal(Sum("SELECT SUM(Debit) FROM Trans"), Sum("SELECT SUM(Credit) FROM Trans"))
+        Assert.Equal(4, Rows("SELECT * FROM Trans WHERE Check_Nbr = '1000' AND Property_Id = '" & Prop.ToString & "'").RecordCount)
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+    End Sub
+
+    ' J033, Payables > Post Voided Checks: a posted check that was voided (status 4) is reversed,
+    ' so its accounts come back to what they were.
+    <Fact>
+    Public Sub PostVoidedChecksReversesTheEntries()
+        AddCheck("1000", 0, "5300", 250D)
+        Post("Disbursements")
+        Assert.Equal(-250D, Balance("1010"))
+        Db.Execute("UPDATE Checks SET PostStatus = 4")
+        Dim f = Post("VoidChecks")
+        Assert.Equal("Post Void Checks", f.Text)
+        Assert.Equal(0D, Balance("1010"))
+        Assert.Equal(0D, Balance("5300"))
+        Assert.Equal(2, Rows("SELECT * FROM Trans WHERE Check_Nbr LIKE '%REV%'").RecordCount)
+        Assert.Equal(2, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+    End Sub
+
+    ' J030, Payables > Post Accounts Payable on a cash-method checkbook: the payable (status 3)
+    ' credits the checkbook's payable account, not cash, and debits the expense.
+    <Fact>
+    Public Sub PostAccountsPayableCreditsThePayableAccount()
+        Db.Execute("UPDATE CheckBook SET Accounting_Method = 1")
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        AddCheck("1000", 3, "5300", 120D)
+        Dim f = Post("Payables")
+        Assert.Equal("Post Accounts Payable", f.Text)
+        Assert.Equal(-120D, Balance("2100"))
+        Assert.Equal(120D, Balance("5300"))
+        Assert.Equal(0D, Balance("1010"))
+        ' Status 0: the check is now listed for Post Checks, which pays the payable from cash.
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+    End Sub
+
+    ' J032, Payables > Post Miscellaneous Disbursements: the disbursement debits its account and
+    ' credits its cash account.
+    <Fact>
+    Public Sub PostMiscellaneousDisbursementsDebitsTheAccount()
+        Db.Execute("INSERT INTO ONjournal (ID, Group_Id, Property_Id, Property_Name, Account, Cash_Account, Debit, Credit, Description, JE_Type, OJ_Date, Recur) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Court', '5400', '1010', 75, 0, 'Water bill', 'MD', #3/12/2026#, False)")
+        Dim f = Post("MiscD")
+        Assert.Equal("Post Miscellaneous Disbursements", f.Text)
+        Assert.Equal(75D, Balance("5400"))
+        Assert.Equal(-75D, Balance("1010"))
+        Assert.Equal(2, Rows("SELECT * FROM Trans WHERE Source_Cd = 'MD' AND Check_Nbr = 'MISC DISB'").RecordCount)
+        Assert.Equal(0, Rows("SELECT * FROM ONjournal").RecordCount)
+    End Sub
+
+    ' Calls a handler of a form's control the way the control's event does.
+    Private Shared Sub Raise(ByVal f As Form, ByVal handler As String, Optional ByVal e As EventArgs = Nothing)
+        f.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, e})
+    End Sub
+
+    ' Payables > New Checks (DisplayCheck): the vendor picked in the grid gives the first line its
+    ' account; the lines get their amounts.
+    Private Function NewCheck(ByVal type As String, ByVal ParamArray amounts() As String) As frmCheck
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = True
+        Shown(f)
+        If type <> "Regular" Then f.ComboBox1.Text = type
+        f.VendorBindingSource.Position = 0
+        Raise(f, "VendorDataGridView_CellClick")
+        For i = 0 To amounts.Length - 1
+            If i > 0 Then f.UsrCheckItems2.Add("5400", "Water", 0, "Elm Court", "")
+            f.UsrCheckItems2.Item(i + 1).txtAmount.Text = amounts(i)
+        Next
+        Return f
+    End Function
+
+    ' J024, a regular check: Save writes the check with the next number and its lines, and
+    ' advances the numbering.
+    <Fact>
+    Public Sub NewCheckIsSavedWithTheNextNumber()
+        Assert.Equal(1000L, GetNextCheckNumber(Group, "1010"))
+        Dim f = NewCheck("Regular", "250.00", "40.00")
+        Assert.Equal("1000", f.Check_NbrTextBox.Text)
+        f.ckPost.Checked = False
+        Dim id As Guid = f.ChecksBindingSource.Current("ID")
+        f.btnSave.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.Equal(1, Rows("SELECT * FROM Checks").RecordCount)
+        Dim ck = Rows("SELECT * FROM Checks WHERE ID = '" & id.ToString & "'")
+        Assert.Equal("1000", ck.Fields("Check_Nbr").Value)
+        Assert.Equal("Acme Plumbing", ck.Fields("Vendor_Name").Value)
+        Assert.Equal("Dayton, OH", ck.Fields("Vendor_CityState").Value)
+        Assert.Equal(#3/15/2026#, CDate(ck.Fields("Due_Date").Value))
+        Assert.Equal("1010", ck.Fields("Cash_Account").Value)
+        Assert.Equal(4, CInt(ck.Fields("Type").Value))
+        Assert.Equal(290D, CDec(ck.Fields("Check_Amt").Value))
+        Assert.Equal(0, CInt(ck.Fields("PostStatus").Value))
+        Assert.Equal(250D, Sum("SELECT SUM(Amt) FROM CheckItems WHERE Account = '5300' AND Cash_Account = '1010' AND Check_Nbr = '1000'"))
+        Assert.Equal(40D, Sum("SELECT SUM(Amt) FROM CheckItems WHERE Account = '5400' AND Property_ID = '" & Prop.ToString & "'"))
+        Assert.Equal(1001L, GetNextCheckNumber(Group, "1010"))
+        Assert.Equal(0, Rows("SELECT * FROM Trans").RecordCount)
+    End Sub
+
+    ' J024 with Post ticked: the check is posted as it is saved (accrual checkbook: status 1).
+    <Fact>
+    Public Sub NewCheckWithPostTickedIsPostedAtOnce()
+        Dim f = NewCheck("Regular", "80.00")
+        Assert.True(f.ckPost.Visible)
+        f.ckPost.Checked = True
+        f.btnSave.PerformClick()
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+        Assert.Equal(-80D, Balance("1010"))
+        Assert.Equal(80D, Balance("5300"))
+    End Sub
+
+    ' J024 template check, then J028, Payables > Set Up Template (Permanent) Checks > Create: the
+    ' template (type 3, a period instead of a number) gives a regular check with the next number.
+    <Fact>
+    Public Sub ChecksAreCreatedFromTemplates()
+        Dim f = NewCheck("Permanent (Template)", "500.00")
+        Assert.True(f.cmbPeriod.Visible)
+        f.cmbPeriod.Text = "Monthly"
+        f.btnSave.PerformClick()
+        Dim tpl = Rows("SELECT * FROM Checks")
+        Assert.Equal(1, tpl.RecordCount)
+        Assert.Equal(3, CInt(tpl.Fields("Type").Value))
+        Assert.Equal(2, CInt(tpl.Fields("PostStatus").Value))
+        Assert.Equal("", tpl.Fields("Check_Nbr").Value)
+        Assert.Equal(1000L, GetNextCheckNumber(Group, "1010"))
+
+        Dim t As New frmCheckTemplates
+        Shown(t)
+        Assert.Equal(1, t.ChecksDataGridView.RowCount)
+        t.Button2.PerformClick()
+        t.btnCreate.PerformClick()
+        Assert.Equal("Done.", t.lblinfo.Text)
+        Dim ck = Rows("SELECT * FROM Checks WHERE Type = 4")
+        Assert.Equal(1, ck.RecordCount)
+        Assert.Equal("1000", ck.Fields("Check_Nbr").Value)
+        Assert.Equal(500D, CDec(ck.Fields("Check_Amt").Value))
+        Assert.Equal(0, CInt(ck.Fields("PostStatus").Value))
+        Assert.Equal(500D, Sum("SELECT SUM(Amt) FROM CheckItems WHERE Check_Nbr = '1000' AND Account = '5300'"))
+        Assert.Equal(1001L, GetNextCheckNumber(Group, "1010"))
+        Assert.Equal(gPostingDate, CDate(Rows("SELECT Due_Date FROM Checks WHERE Type = 3").Fields(0).Value))
+    End Sub
+
+    ' J027, Payables > Miscellaneous Disbursements: a new disbursement is saved as an 'MD' journal
+    ' line with its account, cash account and property; it can be edited and deleted.
+    <Fact>
+    Public Sub MiscellaneousDisbursementIsSavedEditedAndDeleted()
+        Dim f As New frmMiscDisbursement
+        f.SetNew = True
+        Shown(f)
+        f.ckpost.Checked = False
+        f.ComboBox2.Text = "Elm Court"
+        f.UsrAcct1.Account = "5400"
+        f.UsrAcct2.Account = "1010"
+        f.DescriptionTextBox.Text = "Water bill"
+        f.DebitTextBox.Text = "75.00"
+        Assert.True(f.btnSave.Enabled)
+        f.btnSave.PerformClick()
+        Dim md = Rows("SELECT * FROM ONjournal")
+        Assert.Equal(1, md.RecordCount)
+        Assert.Equal("MD", md.Fields("JE_Type").Value)
+        Assert.Equal("5400", md.Fields("Account").Value)
+        Assert.Equal("1010", md.Fields("Cash_Account").Value)
+        Assert.Equal(75D, CDec(md.Fields("Debit").Value))
+        Assert.Equal(Prop, New Guid(md.Fields("Property_Id").Value.ToString.Substring(7, 36)))
+        Assert.Equal(0, Rows("SELECT * FROM Trans").RecordCount)
+
+        ' The menu always opens a new entry; Undo drops it and leaves the saved one to edit.
+        f = New frmMiscDisbursement
+        f.SetNew = True
+        Shown(f)
+        f.btnUndo.PerformClick()
+        Assert.Equal(1, f.ONjournalBindingSource.Count)
+        Assert.Equal("Water bill", f.DescriptionTextBox.Text)
+        f.DebitTextBox.Text = "80.00"
+        f.btnSave.PerformClick()
+        Assert.Equal(80D, Sum("SELECT Debit FROM ONjournal"))
+        f = New frmMiscDisbursement
+        f.SetNew = True
+        Shown(f)
+        f.btnUndo.PerformClick()
+        Assert.True(f.btnDelete.Enabled)
+        f.btnDelete.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM ONjournal").RecordCount)
+    End Sub
+
+    ' J035, reviewing before posting: Clear unticks every item, and only the items ticked again are
+    ' posted; Select All ticks them all.
+    <Fact>
+    Public Sub OnlyTheTickedItemsArePosted()
+        AddCheck("1000", 0, "5300", 100D)
+        AddCheck("1001", 0, "5400", 60D)
+        Dim f As New frmPost
+        f.SetType = "Disbursements"
+        Shown(f)
+        Assert.Equal(2, f.ChecksDataGridView.Rows.Count)
+        Assert.True(f.ChecksDataGridView.Rows.Cast(Of DataGridViewRow).All(Function(r) r.Cells("Post2").Value = True))
+        f.Button3.PerformClick()
+        Assert.True(f.ChecksDataGridView.Rows.Cast(Of DataGridViewRow).All(Function(r) r.Cells("Post2").Value <> True))
+        Dim row = f.ChecksDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("PostID").Value.ToString.Length > 0 AndAlso Rows("SELECT Check_Nbr FROM Checks WHERE ID = '" & r.Cells("PostID").Value.ToString & "'").Fields(0).Value = "1001")
+        row.Cells("Post2").Value = True
+        f.btnPost.PerformClick()
+        Assert.Equal(-60D, Balance("1010"))
+        Assert.Equal(0D, Balance("5300"))
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr = '1000'").Fields(0).Value))
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr = '1001'").Fields(0).Value))
+        f.Button2.PerformClick()
+        Assert.True(f.ChecksDataGridView.Rows.Cast(Of DataGridViewRow).All(Function(r) r.Cells("Post2").Value = True))
+    End Sub
+
+    ' J026, Payables > Edit, Delete or Void Checks: the check picked shows its lines; an edited line
+    ' is saved with the check's new amount; a system-printed check is marked for reprint.
+    <Fact>
+    Public Sub CheckIsEditedAndMarkedForReprint()
+        AddCheck("1000", 0, "5300", 100D, "5400", 60D)
+        Db.Execute("UPDATE Checks SET SystemPrint = True")
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = False
+        Shown(f)
+        Assert.Equal(1, f.ChecksBindingSource.Count)
+        Assert.Equal(2, f.UsrCheckItems2.RowCount)
+        Assert.Equal("Regular", f.txtType.Text)
+        Assert.True(f.btnSave.Visible)
+        f.UsrCheckItems2.Item(2).txtAmount.Text = "75.00"
+        f.btnReprint.PerformClick()
+        f.btnSave.PerformClick()
+        Assert.False(f.IsDisposed)
+        Dim ck = Rows("SELECT * FROM Checks")
+        Assert.Equal(175D, CDec(ck.Fields("Check_Amt").Value))
+        Assert.True(CBool(ck.Fields("Queued").Value))
+        Assert.Equal("1000", ck.Fields("Check_Nbr").Value)
+        Assert.Equal(2, Rows("SELECT * FROM CheckItems").RecordCount)
+        Assert.Equal(75D, Sum("SELECT Amt FROM CheckItems WHERE Account = '5400'"))
+    End Sub
+
+    ' J024, a check paying an invoice: the invoice picked gives the vendor and one line for each of
+    ' its items; the check keeps the invoice's number and ID, which the invoice's payment history
+    ' reads once the check is posted.
+    <Fact>
+    Public Sub InvoicePaymentCheckTakesTheInvoiceLines()
+        NewInvoice("A-19", "120.00", "30.00").Dispose()
+        Dim invoice = New Guid(Rows("SELECT ID FROM Invoices").Fields(0).Value.ToString.Substring(7, 36))
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = True
+        Shown(f)
+        f.ComboBox1.Text = "Invoice"
+        Assert.True(f.InvoicesDataGridView.Visible)
+        f.InvoicesBindingSource.Position = 0
+        Raise(f, "InvoicesDataGridView_CellClick")
+        Assert.Equal(2, f.UsrCheckItems2.RowCount)
+        Assert.Equal("Acme Plumbing", f.Vendor_NameTextBox1.Text)
+        f.ckPost.Checked = True
+        f.btnSave.PerformClick()
+        Dim ck = Rows("SELECT * FROM Checks")
+        Assert.Equal(150D, CDec(ck.Fields("Check_Amt").Value))
+        Assert.Equal(0, CInt(ck.Fields("Type").Value))
+        Assert.Equal("A-19", ck.Fields("Invoice_Number").Value)
+        Assert.Equal(invoice, New Guid(ck.Fields("Invoice_ID").Value.ToString.Substring(7, 36)))
+        Assert.Equal(1, CInt(ck.Fields("PostStatus").Value))
+        Dim inv As New frmInvoices
+        Shown(inv)
+        Assert.Equal(150D.ToString("c2"), inv.Check_AmtTextBox.Text)
+        Assert.Equal("1000", inv.Check_NbrTextBox.Text)
+    End Sub
+
+    ' Error paths: a check with no payee is not posted and stays listed, and the posting form says
+    ' it failed; a miscellaneous disbursement can't be saved without an amount and a description.
+    <Fact>
+    Public Sub ItemsThatCannotBePostedOrSavedAreRefused()
+        AddCheck("1000", 0, "5300", 100D)
+        Db.Execute("UPDATE Checks SET Vendor_Name = ''")
+        Dim f = Post("Disbursements")
+        Assert.Contains("1 Item failed to post", f.ToolStripStatusLabel1.Text)
+        Assert.Equal(0, Rows("SELECT * FROM Trans").RecordCount)
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+
+        Dim md As New frmMiscDisbursement
+        md.SetNew = True
+        Shown(md)
+        md.DescriptionTextBox.Text = "Water bill"
+        md.DebitTextBox.Text = "0"
+        Assert.False(md.btnSave.Enabled)
+        md.DebitTextBox.Text = "75"
+        md.DescriptionTextBox.Text = " "
+        Assert.False(md.btnSave.Enabled)
+        md.DescriptionTextBox.Text = "Water bill"
+        Assert.True(md.btnSave.Enabled)
+    End Sub
+
+    ' J024, a management fee check: picking the type shows the properties with their fee terms; OK
+    ' adds one line a property, the fee (10% of this month's income) to the checkbook's management
+    ' fee account.
+    <Fact>
+    Public Sub ManagementFeeIsComputedFromTheMonthsIncome()
+        Db.Execute("UPDATE Property SET mgmt_Format = 4, Mgmt_Percent = 10, Mgmt_Fixed = 0")
+        Db.Execute("INSERT INTO Trans (ID, Group_id, Property_Id, Account, Trans_Date, Source_Cd, Debit, Credit) VALUES ('" & Guid.NewGuid.ToString & "', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', '4100', #3/5/2026#, 'CR', 0, 1250)")
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = True
+        Shown(f)
+        f.ComboBox1.Text = "Management"
+        Assert.True(f.pnlManagement.Visible)
+        Assert.Equal(1, f.dgvManagement.Rows.Count)
+        f.btnMgtOK.PerformClick()
+        Assert.Equal(1, f.UsrCheckItems2.RowCount)
+        Assert.Equal("5200", f.UsrCheckItems2.Item(1).UsrAcct1.Account)
+        Assert.Equal(125D, f.UsrCheckItems2.Item(1).Amount)
+        Assert.Equal("Elm Court", f.UsrCheckItems2.Item(1).cmbProperty.Text)
+    End Sub
+
+    ' The Post... menus are enabled from what waits in the database: unposted checks, payables of
+    ' a cash-method checkbook, voided checks and miscellaneous disbursements.
+    <Fact>
+    Public Sub PostMenusCountWhatWaits()
+        Dim ds = Main._2008dataDataSet
+        AddCheck("1000", 0, "5300", 100D)
+        AddCheck("1001", 3, "5300", 40D)
+        AddCheck("1002", 4, "5300", 25D)
+        Dim total As Decimal
+        Assert.Equal(1, CountPostableDisbursements(Group, ds, total, 0, 0))
+        Assert.Equal(100D, total)
+        Assert.Equal(1, CountPostableAccountsPayables(Group, ds, total, 0, 0))
+        Assert.Equal(1, CountPostableChangevoid(Group, ds, total, 0, 0))
+        Assert.Equal(0, CountPostableDisbursements(Guid.NewGuid, ds, total, 0, 0))
+        Assert.Equal(0, CountPostableMD(Group, ds))
+        Db.Execute("INSERT INTO ONjournal (ID, Group_Id, Account, Cash_Account, Debit, JE_Type, Recur) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '5400', '1010', 75, 'MD', False)")
+        Assert.Equal(1, CountPostableMD(Group, ds))
+    End Sub
+End Class

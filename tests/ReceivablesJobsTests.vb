@@ -1,0 +1,534 @@
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' The Receivables jobs (J037-J050) through BRIDEVIK's own menus, forms and posting routines, on a
+''' database made from Model.sql with an accrual checkbook, its chart of accounts, one property,
+''' one unit and a tenant on a lease paying 800 a month. Needs a display (xvfb-run).
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class ReceivablesJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "rcvtest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Group As Guid = Guid.NewGuid()
+    Private ReadOnly Prop As Guid = Guid.NewGuid()
+    Private ReadOnly Unit As Guid = Guid.NewGuid()
+    Private ReadOnly Tenant As Guid = Guid.NewGuid()
+    Private ReadOnly Db As DAO.Database
+
+    Private Shared Function ModelSql(<Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", "System", "Model.sql")
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub New()
+        ' The forms write and read amounts as US currency text ("$0.00").
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Directory.CreateDirectory(Dir)
+        Dim file = Path.Combine(Dir, "data.mdb")
+        Assert.Equal(0, MakeDb.Main({ModelSql(), file}))
+        gBRIDEVIKDatabase = file
+        Main.ToString()
+        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
+        gUser.Name = "Tester"
+        gUser.Edit_Receivables = True
+        gUser.Edit_Posting = True
+        gPostingDate = #3/15/2026#
+        guGroupID = Group
+        guPropertyID = Prop
+        ' The DAO engine of the program, as frmMain's activation makes it (closing frmMain drops it).
+        guDBE = Activator.CreateInstance(GetType(frmMain).Assembly.GetType("DAO.DBEngineClass"))
+        Db = New DAO.DBEngine().OpenDatabase(file)
+        Db.Execute("INSERT INTO CheckBook (ID, CheckBook_Name, Accounting_Method, Business, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, " &
+                   "Assets_Low, Assets_High, Liab_Low, Liab_High, Equity_Low, Equity_High, Income_Low, Income_High, Expense_Low, Expense_High, " &
+                   "Acct_Cash, Acct_Rent_Income, Acct_Other_Fees, Acct_Prepaid, Acct_Late_Fees, Acct_Last_Mo_Deposit, Acct_Pet_Cln_Deposit, " &
+                   "Acct_Security_Deposit, Acct_Curr_Earnings, Acct_Payable, Acct_Receivable, Acct_Retained, Acct_Retained_Deposits, Next_Dep_Nbr) VALUES ('" &
+                   Group.ToString & "', 'Oakbook', 1, 0, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, '1000', '1999', '2000', '2999', '3000', '3999', " &
+                   "'4000', '4999', '5000', '5999', '1010', '4100', '4200', '2400', '4300', '2200', '2300', '2100', '3900', '2000', '1200', '3800', '4900', 1)")
+        For Each a In {"1010", "1200", "2000", "2100", "2200", "2300", "2400", "3800", "3900", "4100", "4200", "4300", "4900", "5100"}
+            For Each p In {Guid.Empty, Prop}
+                Db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, [Level]) VALUES ('" & Group.ToString & "', '" & p.ToString & "', '" & a & "', 'Account " & a & "', 1)")
+            Next
+        Next
+        Db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name, DefaultGraceDays, DefaultLateFee) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Oak Court', 5, 25)")
+        Db.Execute("INSERT INTO Unit (ID, Group_Id, Property_Id, Unit_Nbr, Status) VALUES ('" & Unit.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '101', 1)")
+        Db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Id, Unit_Nbr, DisplayName, Status, Rent_Charge, Late_Fee_Charge, GraceDays, " &
+                   "Current_Balance, Lease, Payment_type, Date_Next_Due, DD_Enabled, DD_Amount, Taxable, taxrate, NoLateFee) VALUES ('" & Tenant.ToString & "', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Ann Lee', 0, 800, 25, 5, 0, False, 2, #3/1/2026#, True, 800, False, 0, False)")
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Main._2008dataDataSet.EnforceConstraints = False
+        Main._2008dataDataSet.Clear()
+        Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Main.PropertyTableAdapter.Connection.ConnectionString = DataConnection
+        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
+        Main.dbDefaultTableAdapter.Connection.ConnectionString = DataConnection
+        Main.dbDefaultTableAdapter.Fill(Main._2008dataDataSet.dbDefault)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Db.Close()
+        Directory.Delete(Dir, True)
+    End Sub
+
+    Private Function Rows(ByVal sql As String) As DAO.Recordset
+        Return Db.OpenRecordset(sql)
+    End Function
+
+    Private Function Sum(ByVal sql As String) As Decimal
+        Dim v = Db.OpenRecordset(sql).Fields(0).Value
+        Return If(IsDBNull(v), 0D, CDec(v))
+    End Function
+
+    ' Debits less credits on an account of the ledger.
+    Private Function Ledger(ByVal account As String) As Decimal
+        Return Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans WHERE Account = '" & account & "'")
+    End Function
+
+    Private Function Balance() As Decimal
+        Return Sum("SELECT Current_Balance FROM Tenant WHERE ID = '" & Tenant.ToString & "'")
+    End Function
+
+    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' A one-time charge entered as Receivables > New One-Time Charge or Credits does, pre-filled as
+    ' DisplayCharges hands it on, saved with Post ticked.
+    Private Function NewCharge(ByVal amount As Decimal, ByVal account As String) As frmCharges
+        Dim f As New frmCharges
+        f.SetNew = True
+        f.CreateCharge = New frmCharges.newCharge With {.TenantID = Tenant.ToString, .Amount = amount, .Description = "Key replacement"}
+        Shown(f)
+        f.UsrAcct1.Account = account
+        f.TChargeBindingSource.Current("Charge") = amount
+        f.ckPost.Checked = True
+        f.BindingNavigatorSaveItem.PerformClick()
+        Return f
+    End Function
+
+    ' J046, Receivables > Manage Recurring (Rent) Charges: the month's rent is charged, posted to
+    ' A/R against rent income, and the tenant's next bill moves a month on.
+    <Fact>
+    Public Sub RecurringRentIsChargedAndPosted()
+        Dim f = Shown(New frmRecurringCharges)
+        f.TenantDataGridView.Rows(0).Cells(0).Value = True
+        f.ckPost.Checked = True
+        f.btnProcess.PerformClick()
+        Dim c = Rows("SELECT * FROM TCharge WHERE Tenant_ID = '" & Tenant.ToString & "'")
+        Assert.Equal(1, c.RecordCount)
+        Assert.Equal("Rent for March 2026", c.Fields("Description").Value)
+        Assert.Equal(800D, CDec(c.Fields("Charge").Value))
+        Assert.Equal(#3/1/2026#, CDate(c.Fields("Chg_Date").Value))
+        Assert.Equal(1, CInt(c.Fields("PostStatus").Value))
+        Assert.Equal(800D, Ledger("1200"))
+        Assert.Equal(-800D, Ledger("4100"))
+        Assert.Equal(800D, Balance())
+        Assert.Equal(#4/1/2026#, CDate(Rows("SELECT Date_Next_Due FROM Tenant").Fields(0).Value))
+    End Sub
+
+    ' J043, Receivables > New One-Time Charge or Credits: the charge is saved for the tenant and,
+    ' on an accrual checkbook, posted from the saved row (A/R debit, the charge's account credit).
+    <Fact>
+    Public Sub OneTimeChargeIsSavedAndPosted()
+        NewCharge(75D, "4200")
+        Dim c = Rows("SELECT * FROM TCharge WHERE Tenant_ID = '" & Tenant.ToString & "'")
+        Assert.Equal(1, c.RecordCount)
+        Assert.Equal(75D, CDec(c.Fields("Charge").Value))
+        Assert.Equal(3, CInt(c.Fields("Type").Value))
+        Assert.Equal("4200", c.Fields("Account").Value)
+        Assert.Equal(1, CInt(c.Fields("PostStatus").Value))
+        Assert.Equal(75D, Ledger("1200"))
+        Assert.Equal(-75D, Ledger("4200"))
+    End Sub
+
+    ' J044, Receivables > Edit or Reverse Charges or Credits: reversing a posted charge adds the
+    ' opposite charge, posted, and the tenant owes nothing again.
+    <Fact>
+    Public Sub ReversingAChargeCancelsIt()
+        NewCharge(75D, "4200").Dispose()
+        Dim f = Shown(New frmCharges)
+        f.ToolStripComboBox1.Text = "All"
+        f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Charge", 75D)
+        f.ckPost.Checked = True
+        f.btnVoid.PerformClick()
+        Assert.Equal(-75D, Sum("SELECT Charge FROM TCharge WHERE Charge < 0"))
+        Assert.Equal(0D, Ledger("1200"))
+        Assert.Equal(0D, Ledger("4200"))
+        Assert.Equal(0D, Balance())
+    End Sub
+
+    ' J045, Receivables > Create Late Charges: the tenant's late fee is charged and posted to the
+    ' late-fee account.
+    <Fact>
+    Public Sub LateChargeIsCreated()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Dim f = Shown(New frmLateCharges)
+        f.RadioButton1.Checked = True
+        f.txtFlat.Text = "30"
+        f.ckPost.Checked = True
+        f.btnProcess.PerformClick()
+        Dim c = Rows("SELECT * FROM TCharge WHERE Tenant_ID = '" & Tenant.ToString & "'")
+        Assert.Equal(2, c.RecordCount)
+        c.MoveLast()
+        Assert.Equal("Late Fee Charge", c.Fields("Description").Value)
+        Assert.Equal(30D, CDec(c.Fields("Charge").Value))
+        Assert.Equal(-30D, Ledger("4300"))
+        Assert.Equal(830D, Ledger("1200"))
+    End Sub
+
+    ' J049, Receivables > Post Charges and Credits: an unposted charge is posted from the post
+    ' screen; the row is marked posted.
+    <Fact>
+    Public Sub PostChargesWritesTheLedger()
+        Db.Execute("INSERT INTO TCharge (ID, Group_Id, Property_Id, Unit_ID, Tenant_ID, Tenant_Name, Account, Type, Description, Chg_Date, Charge, Payment, AmtApplied, PostStatus) " &
+                   "VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', 'Ann Lee', '4200', 3, 'Pool key', #3/10/2026#, 40, 0, 0, 0)")
+        Dim f As New frmPost
+        f.SetType = "Charges and Credits"
+        Shown(f)
+        f.btnPost.PerformClick()
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM TCharge").Fields(0).Value))
+        Assert.Equal(40D, Ledger("1200"))
+        Assert.Equal(-40D, Ledger("4200"))
+        Assert.Equal(40D, Balance())
+    End Sub
+
+    ' J050, Receivables > Post Direct Deposits: each direct-deposit tenant gets a receipt of the
+    ' deposit amount, spread over the open rent, and posted (cash debit, A/R credit).
+    <Fact>
+    Public Sub DirectDepositBecomesAPostedReceipt()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Dim f As New frmPost
+        f.SetType = "DirectDeposits"
+        Shown(f)
+        f.btnPost.PerformClick()
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(1, r.RecordCount)
+        Assert.Equal(800D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(1, CInt(r.Fields("PostStatus").Value))
+        Assert.Equal(800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE CAM_Description = 'Rent for March 2026'"))
+        Assert.Equal(800D, Ledger("1010"))
+        Assert.Equal(0D, Ledger("1200"))
+        Assert.Equal(0D, Balance())
+    End Sub
+
+    ' J047, Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the
+    ' checkbook, each posted once.
+    <Fact>
+    Public Sub MassChargeReachesEveryTenant()
+        Dim f As New frmMassCharges
+        f.SetNew = True
+        Shown(f)
+        f.cmbCharge.Text = "Charge"
+        f.DescriptionTextBox.Text = "Pool fee"
+        f.txtboxCredit.Text = "20"
+        f.UsrAcct1.Account = "4200"
+        f.ckPost.Checked = True
+        f.BindingNavigatorSaveItem.PerformClick()
+        Dim c = Rows("SELECT * FROM TCharge WHERE Tenant_ID = '" & Tenant.ToString & "'")
+        Assert.Equal(1, c.RecordCount)
+        Assert.Equal("Pool fee", c.Fields("Description").Value)
+        Assert.Equal(20D, CDec(c.Fields("Charge").Value))
+        Assert.Equal(1, CInt(c.Fields("PostStatus").Value))
+        Assert.Equal(20D, Ledger("1200"))
+        Assert.Equal(-20D, Ledger("4200"))
+    End Sub
+
+    ' A saved, unposted tenant receipt of 800 paying the March rent, as frmReceipts writes it.
+    Private Function AddReceipt(ByVal amount As Decimal, ByVal chargeID As Object) As Guid
+        Dim id = Guid.NewGuid
+        Db.Execute("INSERT INTO Receipts (ID, Group_Id, Property_Id, Tenant_Id, Unit_ID, Tenant_Name, Description, Check_Nbr, PostStatus, Type, PmtType, Entry_Date, Check_Amt, Cash_Account, CAM_Items) VALUES ('" &
+                   id.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Tenant.ToString & "', '" & Unit.ToString & "', 'Ann Lee', 'March rent', '1001', 0, 2, 0, #3/5/2026#, " & amount & ", '1010', 1)")
+        Db.Execute("INSERT INTO ReceiptItems (Receipt_ID, CAM_ID, CAM_Account, CAM_Description, CAM_Amount, Check_Nbr, Rent) VALUES ('" & id.ToString & "', '" &
+                   chargeID.ToString.Substring(7, 36) & "', '4100', 'Rent for March 2026', " & amount & ", '1001', True)")
+        Return id
+    End Function
+
+    ' J048, Receivables > Post Receipts: the receipt is posted (cash debit, A/R credit on an
+    ' accrual checkbook), marked posted, and the tenant's balance falls by it.
+    <Fact>
+    Public Sub PostReceiptsWritesTheLedger()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        AddReceipt(800D, Rows("SELECT ID FROM TCharge").Fields(0).Value)
+        Dim f As New frmPost
+        f.SetType = "Receivables"
+        Shown(f)
+        f.btnPost.PerformClick()
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Receipts").Fields(0).Value))
+        Assert.Equal(800D, Ledger("1010"))
+        Assert.Equal(0D, Ledger("1200"))
+        Assert.Equal(0D, Balance())
+    End Sub
+
+    ' Receivables > New Tenant Receipts (DisplayReceipt): the tenant picked in the tree, the amount
+    ' typed and spread over the open charges, then Save.
+    Private Function NewReceipt(ByVal amount As String) As frmReceipts
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Tenant Receipt"
+        f.SetNew = True
+        Shown(f)
+        Dim node = f.TreeView1.Nodes(0).Nodes(0)
+        f.TreeView1.SelectedNode = node
+        f.SelectTenant(node)
+        f.Check_NbrTextBox.Text = "1001"
+        f.Check_AmtTextBox.Text = amount
+        ' Leaving the amount box writes it to the receipt and (Validated) spreads it; a form not
+        ' shown to a user gets no focus change, so both are done here.
+        f.Check_NbrTextBox.DataBindings("Text").WriteValue()
+        f.Check_AmtTextBox.DataBindings("Text").WriteValue()
+        GetType(frmReceipts).GetMethod("Check_AmtTextBox_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Check_AmtTextBox, EventArgs.Empty})
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' J037, Receivables > New Tenant Receipts: 800 received against the March rent is spread onto
+    ' it and saved unposted with one item paying that charge.
+    <Fact>
+    Public Sub TenantReceiptIsSpreadAndSaved()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Dim f = NewReceipt("800")
+        Assert.True(f.ReceiptsBindingNavigatorSaveItem.Enabled)
+        ' The open rent is listed with its date, and the whole amount is spread onto it.
+        Assert.Equal("Rent for March 2026 3/1/2026", f.TChargeDataGridView.Rows(0).Cells("Title").Value)
+        Assert.Equal("$800.00", f.TChargeDataGridView.Rows(0).Cells("Received").Value)
+        f.ReceiptsBindingNavigatorSaveItem.PerformClick()
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(1, r.RecordCount)
+        Assert.Equal(800D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(0, CInt(r.Fields("PostStatus").Value))
+        Assert.Equal(800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE CAM_ID = '" & Rows("SELECT ID FROM TCharge").Fields(0).Value.ToString.Substring(7, 36) & "'"))
+    End Sub
+
+    ' A posted receipt paying the March rent in full, as J037 and J048 leave it.
+    Private Function PostedReceipt() As Guid
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        Dim id = AddReceipt(800D, Rows("SELECT ID FROM TCharge").Fields(0).Value)
+        Dim f As New frmPost
+        f.SetType = "Receivables"
+        Shown(f)
+        f.btnPost.PerformClick()
+        f.Dispose()
+        Return id
+    End Function
+
+    ' J041, Receivables > Edit, NSF or Reverse Receipts: a bounced check is marked NSF; an opposite
+    ' receipt is posted, the tenant owes the rent again and the NSF fee is charged.
+    <Fact>
+    Public Sub NsfReceiptIsReversedWithAFee()
+        Dim id = PostedReceipt()
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Tenant Receipt"
+        f.TargetReceipt = id
+        f.SetNew = False
+        Shown(f)
+        f.btnNSF.PerformClick()
+        f.NSF_ChargeTextBox.Text = "25"
+        f.UsrAcct4.Account = "4200"
+        f.ckPosting2.Checked = True
+        f.btnOk.PerformClick()
+        Assert.Equal(4, CInt(Rows("SELECT PostStatus FROM Receipts WHERE Check_Nbr = '1001'").Fields(0).Value))
+        Dim nsf = Rows("SELECT * FROM Receipts WHERE Check_Nbr = '1001-NSF'")
+        Assert.Equal(-800D, CDec(nsf.Fields("Check_Amt").Value))
+        Assert.Equal(1, CInt(nsf.Fields("PostStatus").Value))
+        Assert.Equal(-800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE Check_Nbr = '1001-NSF'"))
+        Assert.Equal(25D, Sum("SELECT Charge FROM TCharge WHERE Description = 'NSF Charge: Check #1001'"))
+        Assert.Equal(0D, Ledger("1010"))
+        Assert.Equal(825D, Ledger("1200"))
+        Assert.Equal(825D, Balance())
+    End Sub
+
+    ' The spread of a receipt over the open charges: an exact payment is spread at once; a short
+    ' or a larger one waits for the Spread button, then pays the oldest charge first and puts
+    ' what is left on the prepaid row.
+    <Fact>
+    Public Sub ReceiptSpreadOverOpenCharges()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Dim f = NewReceipt("500")
+        Assert.True(f.pnlSpread.Visible)
+        Assert.Equal("Underpayment", f.Label21.Text)
+        Assert.Equal("$0.00", f.TChargeDataGridView.Rows(0).Cells("Received").Value)
+        f.btnSpread.PerformClick()
+        Assert.Equal("$500.00", f.TChargeDataGridView.Rows(0).Cells("Received").Value)
+        f.Dispose()
+        f = NewReceipt("900")
+        Assert.Equal("Overpayment", f.Label21.Text)
+        f.btnSpread.PerformClick()
+        Assert.Equal("$800.00", f.TChargeDataGridView.Rows(0).Cells("Received").Value)
+        Assert.Equal("Prepaid Rent", f.TChargeDataGridView.Rows(1).Cells("Title").Value)
+        Assert.Equal("$100.00", f.TChargeDataGridView.Rows(1).Cells("Received").Value)
+    End Sub
+
+    ' The tenant's balance after each step: the rent is owed, a part payment lowers it, and a new
+    ' charge within its grace days is not owed yet.
+    <Fact>
+    Public Sub TenantBalanceAfterEachStep()
+        gPostingDate = #3/31/2026#
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Assert.Equal(800D, Balance())
+        AddReceipt(500D, Rows("SELECT ID FROM TCharge").Fields(0).Value)
+        Dim f As New frmPost
+        f.SetType = "Receivables"
+        Shown(f)
+        f.btnPost.PerformClick()
+        Assert.Equal(300D, Balance())
+        Assert.Equal(300D, Ledger("1200"))
+        ' A charge dated within the grace days is not owed yet, though it is on the ledger.
+        NewCharge(75D, "4200")
+        Assert.Equal(300D, Balance())
+        Assert.Equal(375D, Ledger("1200"))
+    End Sub
+
+    ' Late-charge amounts and dates: a flat fee of 0 takes the tenant's own late fee; a daily fee
+    ' counts the days since the late date plus the grace days (9 + 5 days at 2); the next late date
+    ' is the next bill date, or the next day when multiple late fees are allowed; adding to this
+    ' month's fee grows that charge (0 + 5 days at 2) instead of writing another.
+    <Fact>
+    Public Sub LateChargeAmountsAndDates()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        Assert.Equal(#3/6/2026#, CDate(Rows("SELECT Late_Date FROM Tenant").Fields(0).Value))
+        Assert.True(CreateLateCharges(Tenant, #3/15/2026#, 0D, 1, True, 0D, False))
+        Assert.Equal(25D, Sum("SELECT Charge FROM TCharge WHERE Type = 10"))
+        Assert.Equal(#4/1/2026#, CDate(Rows("SELECT Late_Date FROM Tenant").Fields(0).Value))
+        Db.Execute("DELETE FROM TCharge WHERE Type = 10")
+        Db.Execute("UPDATE Tenant SET Late_Date = #3/6/2026#")
+        Assert.True(CreateLateCharges(Tenant, #3/15/2026#, 2D, 2, False, 0D, True))
+        Assert.Equal(28D, Sum("SELECT Charge FROM TCharge WHERE Type = 10"))
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM TCharge WHERE Type = 10").Fields(0).Value))
+        Assert.Equal(#3/16/2026#, CDate(Rows("SELECT Late_Date FROM Tenant").Fields(0).Value))
+        Assert.True(CreateLateCharges(Tenant, #3/16/2026#, 2D, 2, False, 0D, True, True))
+        Assert.Equal(1, Rows("SELECT * FROM TCharge WHERE Type = 10").RecordCount)
+        Assert.Equal(38D, Sum("SELECT Charge FROM TCharge WHERE Type = 10"))
+    End Sub
+
+    ' Recurring-charge amounts and dates: a weekly tenant is next billed a week on and late five
+    ' grace days after the bill; charges made unposted write no ledger entries and leave the
+    ' balance alone.
+    <Fact>
+    Public Sub RecurringChargeAmountsAndDates()
+        Db.Execute("UPDATE Tenant SET Payment_type = 0")
+        CreateRecurringCharges(Tenant, #3/1/2026#, False)
+        Assert.Equal(800D, Sum("SELECT Charge FROM TCharge"))
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM TCharge").Fields(0).Value))
+        Assert.Equal(0, Rows("SELECT * FROM Trans").RecordCount)
+        Assert.Equal(#3/8/2026#, CDate(Rows("SELECT Date_Next_Due FROM Tenant").Fields(0).Value))
+        Assert.Equal(#3/6/2026#, CDate(Rows("SELECT Late_Date FROM Tenant").Fields(0).Value))
+        Assert.Equal(0D, Balance())
+        CreateRecurringCharges(Tenant, #3/8/2026#, False)
+        Assert.Equal("Rent for March 2026", Rows("SELECT Description FROM TCharge WHERE Chg_Date = #3/8/2026#").Fields(0).Value)
+        Assert.Equal(1600D, Sum("SELECT SUM(Charge) FROM TCharge"))
+    End Sub
+
+    ' The error paths the charge and posting routines check: no charge for an unknown tenant or a
+    ' zero amount, and no ledger entry without an account or an amount.
+    <Fact>
+    Public Sub ChargesAndPostingsRefuseEmptyInput()
+        Assert.False(CreateLateCharges(Guid.NewGuid, #3/15/2026#, 30D, 1, True, 0D, False))
+        Db.Execute("UPDATE Tenant SET Late_Fee_Charge = 0")
+        Assert.True(CreateLateCharges(Tenant, #3/15/2026#, 0D, 1, True, 0D, False))
+        Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
+        Db.Execute("INSERT INTO TCharge (ID, Group_Id, Property_Id, Tenant_ID, Tenant_Name, Account, Type, Chg_Date, Charge, Payment, PostStatus) " &
+                   "VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Tenant.ToString & "', 'Ann Lee', '', 3, #3/10/2026#, 40, 0, 0)")
+        Dim f As New frmPost
+        f.SetType = "Charges and Credits"
+        Shown(f)
+        f.btnPost.PerformClick()
+        Assert.Equal(40D, Ledger("1200"))
+        Assert.Equal(1, Rows("SELECT * FROM Trans").RecordCount)
+    End Sub
+
+    ' J039, Receivables > New Miscellaneous Receipts: a receipt from someone who is not a tenant,
+    ' saved for posting.
+    <Fact>
+    Public Sub MiscellaneousReceiptIsSaved()
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Miscellaneous Receipt"
+        f.SetNew = True
+        Shown(f)
+        f.Tenant_NameTextBox.Text = "Laundry machines"
+        f.Check_NbrTextBox.Text = "77"
+        f.Check_AmtTextBox.Text = "120"
+        f.cmbOther.Account = "4200"
+        f.Tenant_NameTextBox.DataBindings("Text").WriteValue()
+        f.Check_NbrTextBox.DataBindings("Text").WriteValue()
+        f.Check_AmtTextBox.DataBindings("Text").WriteValue()
+        GetType(frmReceipts).GetMethod("Check_AmtTextBox_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Check_AmtTextBox, EventArgs.Empty})
+        Assert.True(f.ReceiptsBindingNavigatorSaveItem.Enabled)
+        f.ReceiptsBindingNavigatorSaveItem.PerformClick()
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(1, r.RecordCount)
+        Assert.Equal(120D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal("Laundry machines", r.Fields("Tenant_Name").Value)
+        Assert.Equal(0, CInt(r.Fields("PostStatus").Value))
+    End Sub
+
+    ' Receivables > New Short-Term Receipts / New Vendor Refund or Credit: the receipt screen set up
+    ' for the type, the payer's name, number and amount typed in.
+    Private Function OtherReceipt(ByVal type As String, ByVal payer As String, ByVal amount As String) As frmReceipts
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = type
+        f.SetNew = True
+        Shown(f)
+        f.Tenant_NameTextBox.Text = payer
+        f.Check_NbrTextBox.Text = "55"
+        f.Check_AmtTextBox.Text = amount
+        f.Tenant_NameTextBox.DataBindings("Text").WriteValue()
+        f.Check_NbrTextBox.DataBindings("Text").WriteValue()
+        f.Check_AmtTextBox.DataBindings("Text").WriteValue()
+        Return f
+    End Function
+
+    ' J038, Receivables > New Short-Term Receipts: the guest is added as a tenant of the unit
+    ' picked and the receipt is saved under that tenant.
+    <Fact>
+    Public Sub ShortTermReceiptAddsTheGuest()
+        Dim f = OtherReceipt("Short Term Tenant Receipt", "Bob Day", "300")
+        f.cmbUnit.Text = "101"
+        GetType(frmReceipts).GetMethod("Check_AmtTextBox_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Check_AmtTextBox, EventArgs.Empty})
+        f.ReceiptsBindingNavigatorSaveItem.PerformClick()
+        Dim guest = Rows("SELECT * FROM Tenant WHERE DisplayName = 'Bob Day'")
+        Assert.Equal(1, guest.RecordCount)
+        Assert.Equal("101", guest.Fields("Unit_Nbr").Value)
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(300D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(guest.Fields("ID").Value.ToString, r.Fields("Tenant_ID").Value.ToString)
+    End Sub
+
+    ' J040, Receivables > New Vendor Refund or Credit: the vendor picked from the list is the payer.
+    <Fact>
+    Public Sub VendorRefundIsSaved()
+        Dim vendor = Guid.NewGuid
+        Db.Execute("INSERT INTO Vendor (ID, Group_ID, Vendor_Name) VALUES ('" & vendor.ToString & "', '" & Group.ToString & "', 'Ace Plumbing')")
+        Dim f = OtherReceipt("Vendor Credit/Refund", "", "45")
+        f.VendorBindingSource.Position = f.VendorBindingSource.Find("Vendor_Name", "Ace Plumbing")
+        GetType(frmReceipts).GetMethod("VendorDataGridView_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f,
+            {f.VendorDataGridView, New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+        GetType(frmReceipts).GetMethod("Check_AmtTextBox_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Check_AmtTextBox, EventArgs.Empty})
+        f.ReceiptsBindingNavigatorSaveItem.PerformClick()
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(1, r.RecordCount)
+        Assert.Equal("Ace Plumbing", r.Fields("Tenant_Name").Value)
+        Assert.Equal(45D, CDec(r.Fields("Check_Amt").Value))
+    End Sub
+End Class

@@ -1,0 +1,194 @@
+Imports System.Windows.Forms
+Imports BRIDEVIK
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' The report jobs beside the builders' figures (ReportsTests): check printing (J029), the tenant
+''' receipt (J042), ad hoc reports (J079) and favorite reports (J081), through BRIDEVIK's own forms
+''' on a database made from Model.sql with the default chart of accounts, one property, one
+''' tenant's receipt and two checks. The layouts are the placeholders of data/Reports, beside the
+''' program's folder as the build lays them out. Needs a display (xvfb-run).
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class ReportJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "rptjobs-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Group As Guid
+    Private ReadOnly Prop As Guid = Guid.NewGuid()
+    Private ReadOnly Receipt As Guid = Guid.NewGuid()
+    Private ReadOnly Db As DAO.Database
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub New()
+        Directory.CreateDirectory(Dir)
+        Dim dbFile = Path.Combine(Dir, "data.mdb")
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), dbFile}))
+        gBRIDEVIKDatabase = dbFile
+        ' The main window sets its own connection string when it is made, so it comes first.
+        Main.ToString()
+        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & dbFile & "';Jet OLEDB:System Database=system.mdw"
+        gUser.Name = "Tester"
+        gUser.Edit_Posting = True
+        gPostingDate = #12/15/2026#
+        gSQL = ""
+        Using ck As New frmCheckbook
+            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
+        End Using
+        Db = New DAO.DBEngine().OpenDatabase(dbFile)
+        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
+        guGroupID = Group
+        guPropertyID = Prop
+        Db.Execute("UPDATE CheckBook SET Fiscal_End = #12/31/2026#, Acct_Cash = '1010'")
+        Db.Execute("DELETE FROM MICR")
+        Db.Execute("INSERT INTO MICR (Group_ID, Account, Acct_Name, Bank_Name, Check_Style, NextCheckNbr) VALUES ('" & Group.ToString & "', '1010', 'Elm Court LLC', 'First Bank', 12, 1003)")
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")
+        Db.Execute("INSERT INTO Receipts (ID, Group_Id, Property_Id, Property_Name, Tenant_Name, Check_Nbr, PostStatus, PostDate, Check_Amt, Unit_Nbr) VALUES ('" &
+                   Receipt.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Court', 'Jane Doe', '1234', 1, #12/5/2026#, 600, '101')")
+        Db.Execute("INSERT INTO Receipts (ID, Group_Id, Property_Id, Property_Name, Tenant_Name, Check_Nbr, PostStatus, PostDate, Check_Amt, Unit_Nbr) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Court', 'John Roe', '77', 1, #12/6/2026#, 450, '102')")
+        ' Check 1002 waits to be printed.
+        AddCheck("1002", 75)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        ' As ValidateDatabase opens the database in the main window.
+        Main._2008dataDataSet.EnforceConstraints = False
+        Main._2008dataDataSet.Clear()
+        Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Main.PropertyTableAdapter.Connection.ConnectionString = DataConnection
+        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
+        Main.dbDefaultTableAdapter.Connection.ConnectionString = DataConnection
+        Main.dbDefaultTableAdapter.Fill(Main._2008dataDataSet.dbDefault)
+        ' The layouts where the program looks for them, beside its own folder.
+        InitPaths()
+        For Each rpt In Directory.GetFiles(DataFile("Reports"), "*.rpt", SearchOption.AllDirectories)
+            Dim target = Path.Combine(guReportsPath, rpt.Substring(DataFile("Reports").Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(target))
+            If Not File.Exists(target) Then File.Copy(rpt, target)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        BRIDEVIK.My.MyProject.Forms.frmReports = Nothing
+        gSQL = ""
+        Db.Close()
+        Directory.Delete(Dir, True)
+    End Sub
+
+    Private Sub AddCheck(ByVal number As String, ByVal amount As Decimal)
+        Db.Execute("INSERT INTO Checks (ID, Group_Id, PostStatus, Print, SystemPrint, Queued, Check_Nbr, Check_Amt, Vendor_Name, Due_Date, Cash_Account, Type) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', 0, False, True, False, '" & number & "', " & amount & ", 'Acme Plumbing', #12/20/2026#, '1010', 0)")
+    End Sub
+
+    ''' <summary>What a viewer shows: the listing of its report.</summary>
+    Private Shared Function Shown(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String
+        Return viewer.Controls(0).Text
+    End Function
+
+    ' J029, Payables > Print Checks: the unprinted check is queued, and Preview shows it on the
+    ' layout of the account's check style, with its print date saved.
+    <Fact>
+    Public Sub PrintChecksPreviewsTheUnprintedChecksOnTheirLayout()
+        ' As Payables > Print Checks (DisplayCheckPrinting) shows it, without the main window around it.
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmPrintChecks
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal(1, f.ChecksBindingSource.Count)
+        Assert.Equal("1002", f.ChecksBindingSource.Current("Check_Nbr"))
+        f.btnPreview.PerformClick()
+
+        Dim view = BRIDEVIK.My.MyProject.Forms.frmReportView
+        Assert.EndsWith("Check12.rpt", CType(view.CrystalReportViewer1.ReportSource, ReportDocument).FileName.Replace("\", "/"))
+        Dim listing = Shown(view.CrystalReportViewer1)
+        Assert.Contains("Checks: 1 rows", listing)
+        Assert.Contains("Elm Court LLC", listing)
+        Assert.Contains("75", listing)
+        Assert.Equal(Today, CDate(Db.OpenRecordset("SELECT Print_Date FROM Checks WHERE Check_Nbr = '1002'").Fields(0).Value))
+    End Sub
+
+    ' J042, frmReceipts > Print Receipts: the one receipt goes to the printer on the tenant receipt
+    ' layout. This machine has no printer: the job runs to the PrintDocument, which says so.
+    <Fact>
+    Public Sub PrintTenantReceiptPrintsTheOneReceipt()
+        Try
+            BRIDEVIK.My.MyProject.Forms.frmReports.PrintTenantReceipt(Receipt)
+        Catch ex As Drawing.Printing.InvalidPrinterException
+        End Try
+        Dim rpt = BRIDEVIK.My.MyProject.Forms.frmReports.reportDocument1
+        Assert.EndsWith("Receivables/TenantReceipt.rpt", rpt.FileName.Replace("\", "/"))
+        Dim listing = String.Join(vbLf, rpt.Render())
+        Assert.Contains("Receipts: 1 rows", listing)
+        Assert.Contains("Jane Doe", listing)
+        Assert.DoesNotContain("John Roe", listing)
+        Assert.Equal("", gSQL)
+    End Sub
+
+    ' J079, Reports > Ad Hoc: the definition file picked gives the report database its rows, cut
+    ' to the fields' widths, and the landscape template.
+    <Fact>
+    Public Sub AdHocReportWritesTheRowsOfItsQuery()
+        Dim def = Path.Combine(Dir, "receipts.adh")
+        File.WriteAllLines(def, {"AdHoc", "True", "Receipts", "SELECT Tenant_Name, Check_Amt FROM Receipts ORDER BY Tenant_Name", "Receipts list", "End", "True",
+                                 "Tenant_Name;Tenant;6", "Check_Amt;Amount;8"})
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Ad Hoc")
+        ' What "Open..." puts on the screen once the file is picked in its dialog.
+        f.TextBox3.Text = def
+        f.TextBox4.Text = def
+        f.Button2.Enabled = True
+        f.Button2.PerformClick()
+
+        Assert.EndsWith("User/LandscapeTemplate.rpt", f.reportDocument1.FileName.Replace("\", "/"))
+        Dim listing = Shown(f.CrystalReportViewer1)
+        Assert.Contains("Parameter 0: Receipts list", listing)
+        Assert.Contains("Parameter 1: End", listing)
+        Assert.Contains("Parameter 3: TenantAmount", listing)
+        Dim lines = New DAO.DBEngine().OpenDatabase(Path.Combine(guReportsPath, "Temp", "Temp.mdb")).OpenRecordset("SELECT Line FROM Report")
+        Assert.Equal("Jane D600     ", lines.Fields(0).Value)
+        lines.MoveNext()
+        Assert.Equal("John R450     ", lines.Fields(0).Value)
+    End Sub
+
+    ' J081, favorites: a report added to a group keeps its options, the group's reports move up
+    ' and down, and printing the group to PDF writes each report's PDF in the reports folder.
+    <Fact>
+    Public Sub FavoriteGroupPrintsItsReportsToPdf()
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        For Each name In {"Chart of Accounts", "Trial Balance"}
+            f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, name)
+            f.btnAdd.PerformClick()
+            f.txtGroup2.Text = "Month end"
+            f.btnAddToGroup2.PerformClick()
+        Next
+        Assert.Equal(2, f.ReportsBindingSource.Count)
+        Assert.Equal("Trial Balance", f.ReportsBindingSource(1)("ReportName"))
+        f.ReportsBindingSource.Position = 1
+        f.btnUp1.PerformClick()
+        Assert.Equal("Trial Balance", f.ReportsBindingSource(0)("ReportName"))
+        Assert.Equal(1, Db.OpenRecordset("SELECT [Order] FROM Reports WHERE ReportName = 'Trial Balance'").Fields(0).Value)
+
+        For Each pdf In {"Chart of Accounts", "Trial Balance"}
+            File.Delete(Path.Combine(guReportsPath, pdf & ".pdf"))
+        Next
+        f.ComboBox1.Text = "PDF"
+        f.Button5.PerformClick()
+        Assert.True(File.Exists(Path.Combine(guReportsPath, "Chart of Accounts.pdf")))
+        Assert.Contains("GLAccts", File.ReadAllText(Path.Combine(guReportsPath, "Trial Balance.pdf")))
+    End Sub
+End Class

@@ -1,0 +1,318 @@
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' Answers a modal window (a form or a message box) that the code under test opens on the test's
+''' thread: a timer of that thread finds the first visible open form that when picks out, and hands
+''' it to act while the dialog's own message loop runs.
+''' </summary>
+Friend Module ModalAnswer
+    Private ReadOnly Pending As New List(Of Timer)
+
+    Public Function Answer(ByVal [when] As Func(Of Form, Boolean), ByVal act As Action(Of Form)) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        Pending.Add(t)
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If f.Visible AndAlso [when](f) Then
+                                       t.Stop()
+                                       act(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Stops the answers a test set up and did not use.</summary>
+    Public Sub StopAnswers()
+        For Each t In Pending
+            t.Dispose()
+        Next
+        Pending.Clear()
+    End Sub
+
+    ''' <summary>A message box (Mono's MessageBoxForm) with the caption given.</summary>
+    Public Function IsMessage(ByVal f As Form, ByVal caption As String) As Boolean
+        Return f.GetType.Name = "MessageBoxForm" AndAlso f.Text = caption
+    End Function
+End Module
+
+''' <summary>
+''' The start-up jobs (J129-J138, J001, J004, J019) through BRIDEVIK's own main window, forms and
+''' routines as the start joins them: a database made through File > New from System/Model.mdb,
+''' reopened, logged in to and closed with its backups; the trial licence, its banner and the
+''' refused activations. Needs a display (xvfb-run).
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class StartJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "starttest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Licence As modActivation.SerialFormat = gSerialrecord
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property LicenseFile As String
+        Get
+            Return Path.Combine(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath, "License.dll")
+        End Get
+    End Property
+
+    ' The program's folders laid out as the build does: bin/BRIDEVIK for the exe, System/Model.mdb
+    ' and System/ticklers.mdb beside it (guBasePath is bin).
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(Dir, "bin"))
+        Directory.CreateDirectory(Path.Combine(Dir, "Data"))
+        Directory.CreateDirectory(Path.Combine(Dir, "bin", "Backups"))
+        ' The backup screen keeps its folder in the settings (frmBackup_Load): the test's own is used.
+        BRIDEVIK.My.MySettings.Default.BackupPath = ""
+        InitPaths(Path.Combine(Dir, "bin", "BRIDEVIK"))
+        Directory.CreateDirectory(guSystemPath)
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), Path.Combine(guSystemPath, "Model.mdb")}))
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "ticklers.sql")), guTicklerPath}))
+        ' The code names the folder both ways ("System\", "system\"): the build links one to the other.
+        Diagnostics.Process.Start("ln", "-s System " & Path.Combine(guBasePath, "system")).WaitForExit()
+        CloseForms()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopAnswers()
+        CloseForms()
+        ' The licence tests start from a fresh trial and leave none behind.
+        IO.File.Delete(LicenseFile)
+        gSerialrecord = Licence
+        gBRIDEVIKDatabase = ""
+        ' The settings the tests changed go back to the saved ones.
+        BRIDEVIK.My.MySettings.Default.Reload()
+        Directory.Delete(Dir, True)
+    End Sub
+
+    Private Shared Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If Not TypeOf f Is frmMain Then f.Dispose()
+        Next
+    End Sub
+
+    ' The licence as a first start reads it: no License.dll yet, so a new trial is written.
+    Private Shared Sub FreshTrial()
+        IO.File.Delete(LicenseFile)
+        gSerialrecord = New modActivation.SerialFormat
+        Readlicense()
+    End Sub
+
+    ' File > New as the user does it: the folder and name in frmNew, then OK.
+    Private Function NewDatabaseFromMenu(ByVal name As String) As String
+        ' The menu (ToolStripMenuItem2) shows the form inside the main window, which the tests
+        ' don't show: it is shown on its own.
+        Dim dlg As New frmNew
+        dlg.Show()
+        dlg.txtPath.Text = Path.Combine(Dir, "Data")
+        dlg.txtName.Text = name
+        dlg.btnOK.PerformClick()
+        Return Path.Combine(Dir, "Data", name & ".mdb")
+    End Function
+
+    ' J004: File > New copies System/Model.mdb to the folder and name given and opens it, logged
+    ' in as the first user (passwords are off in a new database).
+    <Fact>
+    Public Sub J004_NewDatabaseFromTheFileMenu()
+        Dim file = NewDatabaseFromMenu("Rentals")
+        Assert.True(IO.File.Exists(file))
+        Assert.Equal(file, gBRIDEVIKDatabase)
+        Assert.Equal(file, Main.History(0).FullPath)
+        Assert.Equal("Logged in: Admin, Administrator", Main.lblLogin.Text)
+        Dim rs = New DAO.DBEngine().OpenDatabase(file).OpenRecordset("SELECT Version FROM dbDefault")
+        Assert.Equal("10.0.0.0", rs.Fields("Version").Value)
+    End Sub
+
+    ' J001 and J129: the database opened last is reopened at the next start (the history read back
+    ' from the settings, ValidateDatabase("")), with the checkbook, property and posting date it was
+    ' left on.
+    <Fact>
+    Public Sub J001_J129_NextStartReopensTheLastDatabase()
+        Dim file = NewDatabaseFromMenu("Rentals")
+        Dim group = Guid.NewGuid.ToString
+        Dim db = New DAO.DBEngine().OpenDatabase(file)
+        For Each ck In {"Elm Street", "Oak Street"}
+            db.Execute("INSERT INTO CheckBook (ID, CheckBook_Name, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End) VALUES ('" &
+                       If(ck = "Oak Street", group, Guid.NewGuid.ToString) & "', '" & ck & "', 1, 2026, #1/1/2026#, #12/31/2026#)")
+        Next
+        db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & group & "', 'Oak Apartments')")
+        db.Execute("UPDATE dbDefault SET Last_CkBook = 'Oak Street', Last_Property = 'Oak Apartments', UseCurrentDate = False, PostingDate = #3/16/2026#")
+        db.Close()
+        Dim other = NewDatabaseFromMenu("Other")
+        Assert.Equal(other, gBRIDEVIKDatabase)
+        Assert.True(Main.ValidateDatabase(file))
+
+        Array.Clear(Main.History, 0, Main.History.Length)
+        Main.ReadHistory()
+        Assert.True(Main.ValidateDatabase(""))
+        Assert.Equal(file, gBRIDEVIKDatabase)
+        Assert.Equal(other, Main.History(1).FullPath)
+        Assert.Equal("Oak Street", Main.CheckBookBindingSource.Current("CheckBook_Name"))
+        Assert.Equal("Oak Apartments", Main.PropertyBindingSource.Current("Property_Name"))
+        Assert.Equal(#3/16/2026#, gPostingDate.Date)
+    End Sub
+
+    ' J001: a file that is not there is not opened, and no database stays current.
+    <Fact>
+    Public Sub J001_MissingFileIsNotOpened()
+        Dim file = NewDatabaseFromMenu("Rentals")
+        Dim shown As String = ""
+        Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f)
+                                                                  shown = f.Text
+                                                                  f.Close()
+                                                              End Sub)
+        Assert.False(Main.ValidateDatabase(Path.Combine(Dir, "Data", "Gone.mdb")))
+        Assert.True(gBRIDEVIKDatabase = "")
+        Assert.Equal(file, Main.History(0).FullPath)
+    End Sub
+
+    ' J019 and J138: closing the main window saves the posting date to dbDefault, backs the
+    ' database up to the backup folder (AutoBackup without the prompt, then the backup screen)
+    ' and makes the emergency backup when the last one is 7 days old.
+    <Fact>
+    Public Sub J019_J138_ExitSavesAndBacksUp()
+        Dim file = NewDatabaseFromMenu("Rentals")
+        Dim settings = BRIDEVIK.My.MySettings.Default
+        settings.AutoBackup = True
+        settings.PromptBackup = False
+        settings.LastEmergencyBackup = Now.Date.AddDays(-8)
+        gPostingDate = #4/2/2026#
+        ' The backup screen follows the automatic backup: it is closed unused.
+        Dim shown As Boolean
+        Answer(Function(f) TypeOf f Is frmBackup, Sub(f)
+                                                      shown = True
+                                                      f.Close()
+                                                  End Sub)
+        ' File > Exit closes the main window (Me.Close); a window the tests never showed is not
+        ' closed by Mono with the event, so the event is raised as Close raises it.
+        GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {New FormClosingEventArgs(CloseReason.UserClosing, False)})
+
+        Assert.True(shown)
+        Assert.Single(Directory.GetFiles(guBackupPath, "*-Rentals.BKU"))
+        Assert.Single(Directory.GetFiles(Path.Combine(guSystemPath, "EBackup"), "*-Rentals.EBKU"))
+        Assert.Equal(Now.Date, settings.LastEmergencyBackup)
+        Dim rs = New DAO.DBEngine().OpenDatabase(file).OpenRecordset("SELECT PostingDate FROM dbDefault")
+        Assert.Equal(#4/2/2026#, CDate(rs.Fields("PostingDate").Value))
+    End Sub
+
+    ' J130: the screen check reads the real screen (the user32/gdi32 stand-in): 1280x1024 is
+    ' above the 800x600 the start refuses.
+    <Fact>
+    Public Sub J130_ScreenSizeIsRead()
+        Main.GetScreenResolution()
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Width, gSize.Width)
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Height, gSize.Height)
+        Assert.Equal(gSize.Width / 1280, gSize.Xfactor)
+    End Sub
+
+    ' J136: the ticklers database is loaded into the tickler panel, and its assignees into the
+    ' "For" list after "All".
+    <Fact>
+    Public Sub J136_TicklersFillThePanel()
+        Dim db = New DAO.DBEngine().OpenDatabase(guTicklerPath)
+        db.Execute("INSERT INTO Tickler (Date_Event, Assigned_to, Title, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Ann', 'Inspect unit 101', False)")
+        db.Execute("INSERT INTO Tickler (Date_Event, Assigned_to, Title, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Bob', 'Call the plumber', False)")
+        db.Close()
+        Main.SetTicklers()
+        Assert.Equal(2, Main.TicklersDataSet1.Tickler.Rows.Count)
+        Assert.Equal({"All", "Ann", "Bob"}, Main.tsddAssigned.Items.Cast(Of String).ToArray)
+    End Sub
+
+    ' J132: the trial splash waits for the user (nothing preloaded); Continue Trial closes it.
+    <Fact>
+    Public Sub J132_TrialSplashContinues()
+        FreshTrial()
+        Dim splash As New frmSplashScreen
+        splash.Trial = True
+        Answer(Function(f) f Is splash, Sub(f) splash.btnContinue.PerformClick())
+        splash.ShowDialog()
+        Assert.True(splash.IsDisposed)
+    End Sub
+
+    ' J131: a first start writes a fresh 60-day trial licence, and the main window's banner counts
+    ' its days; a trial started 61 days ago reads back as invalid, with the red banner.
+    <Fact>
+    Public Sub J131_FreshTrialAndItsBanner()
+        FreshTrial()
+        Assert.True(IO.File.Exists(LicenseFile))
+        Assert.Equal(modActivation.Edition.DEMONSTRATION, gSerialrecord.Edition)
+        Main.SetupVersion()
+        Assert.Equal("Trial Edition: 60 Days Remaining.", Main.lblNAG.Text)
+
+        gSerialrecord.StartDate = Now.Date.AddDays(-61).ToString
+        WriteLicense()
+        gSerialrecord = New modActivation.SerialFormat
+        Readlicense()
+        Assert.Equal(modActivation.Edition.INVALID, gSerialrecord.Edition)
+        Main.SetupVersion()
+        Assert.Equal(Drawing.Color.Red, Main.lblNAG.BackColor)
+        Assert.StartsWith("Invalid Edition", Main.lblNAG.Text)
+    End Sub
+
+    ' J134: Activate by phone with a code that is not today's for this serial number: refused with
+    ' the code's message, and the licence is no longer a trial.
+    <Fact>
+    Public Sub J134_WrongPhoneCodeIsRefused()
+        FreshTrial()
+        Using dlg As New frmActivation
+            dlg.Show()
+            dlg.RadioButton2.Checked = True
+            dlg.TextBox1.Text = "12345"
+            dlg.NUM1.Text = "1234" : dlg.NUM2.Text = "5678" : dlg.NUM3.Text = "9012" : dlg.NUM4.Text = "3456"
+            Dim refused As Boolean
+            Answer(Function(f) IsMessage(f, "Invalid Unlock Code"), Sub(f)
+                                                                       refused = True
+                                                                       f.Close()
+                                                                   End Sub)
+            dlg.btnActivate.PerformClick()
+            Assert.True(refused)
+        End Using
+        Assert.Equal(modActivation.Edition.INVALID, gSerialrecord.Edition)
+        Assert.StartsWith("Invalid Edition", Main.lblNAG.Text)
+    End Sub
+
+    ' J133: Activate over the Internet asks the licence server (the stand-in of stubs/WebService,
+    ' at the address BRIDEVIK's settings name), which refuses; the trial stays as it was.
+    <Fact>
+    Public Sub J133_OnlineActivationIsRefused()
+        FreshTrial()
+        Dim server As New VendorService.Server(VendorServiceFixture.FreePort(), "10.0.0.0", "", "")
+        server.Start()
+        Dim settings = BRIDEVIK.My.MySettings.Default
+        Dim url = settings("BRIDEVIK_com_lorvivik_www_WebService")
+        settings("BRIDEVIK_com_lorvivik_www_WebService") = server.Url
+        Try
+            Using dlg As New frmActivation
+                dlg.Show()
+                dlg.RadioButton1.Checked = True
+                dlg.TextBox1.Text = "12345"
+                dlg.txtName.Text = "Test Owner"
+                Dim message As String = Nothing
+                Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f)
+                                                                          message = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                                                                          f.Close()
+                                                                      End Sub)
+                dlg.btnActivate.PerformClick()
+                Assert.Contains("Serial number 12345 cannot be activated", message)
+                Assert.Equal("Error Registering Online.", dlg.Label14.Text)
+            End Using
+        Finally
+            settings("BRIDEVIK_com_lorvivik_www_WebService") = url
+            server.Stop()
+        End Try
+        Assert.Equal(modActivation.Edition.DEMONSTRATION, gSerialrecord.Edition)
+        Assert.Equal(99999, gSerialrecord.SN)
+    End Sub
+End Class

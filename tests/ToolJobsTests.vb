@@ -1,0 +1,164 @@
+Imports System.Linq
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' The Tools and Help jobs (J108-J128, J135) through BRIDEVIK's own main window, forms and routines,
+''' on a database made from Model.sql with one checkbook and two tenants, opened as File > Open
+''' does (frmMain.ValidateDatabase), and a ticklers database made from ticklers.sql. Needs a display.
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class ToolJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "tooltest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly DbFile As String
+    Private Const Group As String = "11111111-1111-1111-1111-111111111111"
+    Private Const Gone As String = "44444444-4444-4444-4444-444444444444"
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    ' Oak Street with an active tenant and an inactive one (Status 3) holding a charge.
+    Private Shared ReadOnly Seed() As String = {
+        "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &
+            "VALUES ('" & Group & "', 'Oak Street', 0, 0, 1, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#)",
+        "INSERT INTO Property (ID, Group_Id, Property_Name, Date_Update) VALUES ('22222222-2222-2222-2222-222222222222', '" & Group & "', 'Oak Apartments', #1/2/2026#)",
+        "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance, Date_Update) VALUES ('33333333-3333-3333-3333-333333333333', '" & Group & "', " &
+            "'22222222-2222-2222-2222-222222222222', '101', 'Ann Smith', 1, 0, #1/2/2026#)",
+        "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance, Date_Update) VALUES ('" & Gone & "', '" & Group & "', " &
+            "'22222222-2222-2222-2222-222222222222', '102', 'Bob Gone', 3, 0, #1/2/2026#)",
+        "INSERT INTO TCharge (ID, Group_Id, Tenant_ID, Description, Charge) VALUES ('99999999-9999-9999-9999-999999999999', '" & Group & "', '" & Gone & "', 'Parking', 25)",
+        "UPDATE dbDefault SET Last_CkBook = 'Oak Street', PostingDate = #12/15/2026#"}
+
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(Dir, "bin"))
+        InitPaths(Path.Combine(Dir, "bin", "BRIDEVIK"))
+        Directory.CreateDirectory(guSystemPath)
+        Directory.CreateDirectory(guArchivesPath)
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "ticklers.sql")), guTicklerPath}))
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), Path.Combine(guSystemPath, "Model.mdb")}))
+        Diagnostics.Process.Start("ln", "-s System """ & Path.Combine(guBasePath, "system") & """").WaitForExit()
+        Diagnostics.Process.Start("ln", "-s Model.mdb """ & Path.Combine(guSystemPath, "model.mdb") & """").WaitForExit()
+        DbFile = Path.Combine(Dir, "Rentals.mdb")
+        File.Copy(Path.Combine(guSystemPath, "Model.mdb"), DbFile)
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        For Each s In Seed
+            db.Execute(s)
+        Next
+        db.Close()
+        CloseForms()
+        Main.SetTicklers()
+        Assert.True(Main.ValidateDatabase(DbFile))
+    End Sub
+
+    Private Shared Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Main.MdiChildren).ToList
+            If Not TypeOf f Is frmMain Then f.Dispose()
+        Next
+    End Sub
+
+    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
+    ' don't show; the form is set up as that routine does and shown on its own.
+    Private Shared Function Opened(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseForms()
+        gBRIDEVIKDatabase = ""
+        Directory.Delete(Dir, True)
+    End Sub
+
+    Private Shared Function Count(ByVal file As String, ByVal sql As String) As Integer
+        Dim db = New DAO.DBEngine().OpenDatabase(file)
+        Dim rs = db.OpenRecordset(sql)
+        Count = rs.RecordCount
+        rs.Close()
+        db.Close()
+    End Function
+
+    ' J113 then J114: Tools > Archive > Inactive Tenants moves Bob Gone and his charge into the
+    ' archive; Tools > Retrieve > Inactive Tenants brings the same rows back.
+    <Fact>
+    Public Sub ArchiveThenRetrieveGivesBackTheSameTenant()
+        Dim arc = Opened(BRIDEVIK.My.MyProject.Forms.frmArchive)
+        ' Retrieve reads the archive beside the program's own folder.
+        Dim archive = Path.Combine(GetParentPath(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath), "Archives", "Tenant Archive.arc")
+        Directory.CreateDirectory(Path.GetDirectoryName(archive))
+        Try
+            arc.txtArchiveLocation.Text = archive
+            arc.btnOk.PerformClick()
+            Assert.Equal("Archive function complete.", arc.lblStatus.Text)
+            Assert.Equal(0, Count(DbFile, "SELECT * FROM Tenant WHERE Status = 3"))
+            Assert.Equal(0, Count(DbFile, "SELECT * FROM TCharge"))
+            Assert.Equal(1, Count(DbFile, "SELECT * FROM Tenant"))
+            Assert.Equal(1, Count(archive, "SELECT * FROM Tenant WHERE DisplayName = 'Bob Gone'"))
+
+            Dim ret = Opened(BRIDEVIK.My.MyProject.Forms.frmRetrieve)
+            Assert.Equal(1, ret.DataGridView1.Rows.Count)
+            ret.Button2.PerformClick()
+            ret.btnOk.PerformClick()
+            Assert.Equal(1, Count(DbFile, "SELECT * FROM Tenant WHERE DisplayName = 'Bob Gone' AND Status = 3 AND Unit_Nbr = '102'"))
+            Assert.Equal(1, Count(DbFile, "SELECT * FROM TCharge WHERE Description = 'Parking' AND Charge = 25"))
+        Finally
+            File.Delete(archive)
+        End Try
+    End Sub
+
+    ' Error path: with no inactive tenant, the archive reports failure, stays open and the tenants stay.
+    <Fact>
+    Public Sub ArchiveWithNoInactiveTenantFails()
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        db.Execute("UPDATE Tenant SET Status = 1")
+        db.Close()
+        Dim arc = Opened(BRIDEVIK.My.MyProject.Forms.frmArchive)
+        arc.txtArchiveLocation.Text = Path.Combine(guArchivesPath, "Tenant Archive.arc")
+        arc.btnOk.PerformClick()
+        Assert.Equal("Archiving function failed.", arc.lblStatus.Text)
+        Assert.Equal(2, Count(DbFile, "SELECT * FROM Tenant"))
+    End Sub
+
+    ' J125: an error written by the handler shows in Help > Error Log.
+    <Fact>
+    Public Sub ErrorLogShowsTheLastError()
+        Dim log = Path.Combine(GetParentPath(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath), "system", "errors.log")
+        Directory.CreateDirectory(Path.GetDirectoryName(log))
+        ' The handler writes errors.log and the form reads Errors.log: the build links the two.
+        Diagnostics.Process.Start("ln", "-sfn errors.log """ & Path.Combine(Path.GetDirectoryName(log), "Errors.log") & """").WaitForExit()
+        Try
+            writeErrorfile(New InvalidOperationException("Posting period is closed"))
+            Dim form = Opened(BRIDEVIK.My.MyProject.Forms.frmErrors)
+            Assert.Equal(1, form.ListBox1.Items.Count)
+            Assert.Contains("Posting period is closed", form.ListBox1.Items(0).ToString)
+        Finally
+            File.Delete(log)
+        End Try
+    End Sub
+
+    ' J128: Help > About shows the version and the trial licence read at start-up.
+    <Fact>
+    Public Sub AboutShowsVersionAndLicence()
+        Dim about = Opened(BRIDEVIK.My.MyProject.Forms.frmAbout)
+        Assert.Equal("Version " & GetVersionString(), about.lblVersion.Text)
+        Assert.Contains("Edition:", about.lblLicense.Text)
+    End Sub
+
+    ' J117: Tools > Show Database Users lists this computer as holding the database.
+    <Fact>
+    Public Sub ShowDatabaseUsersListsThisComputer()
+        Dim users = Opened(BRIDEVIK.My.MyProject.Forms.frmUsers)
+        Assert.NotNull(users.dgvUsers.DataSource)
+        Assert.True(users.dgvUsers.Rows.Count >= 1)
+    End Sub
+
+End Class
