@@ -58,21 +58,11 @@ Partial Public Class frmCheck
         EnableDelete()
     End Sub
 
-    Private Shared ReadOnly Ones() As String = {"", "One", "Two", "Three", "Four", "Five", "Six", "Seven", "Eight", "Nine", "Ten", "Eleven", "Twelve", _
-        "Thirteen", "Fourteen", "Fifteen", "Sixteen", "Seventeen", "Eighteen", "Nineteen"}
-    Private Shared ReadOnly Tens() As String = {"", "", "Twenty", "Thirty", "Forty", "Fifty", "Sixty", "Seventy", "Eighty", "Ninety"}
-
-    ''' <summary>The words of 1 to 999, e.g. 342 gives "Three Hundred Forty-Two".</summary>
+    ''' <summary>The words of 1 to 999 from frmMain's WrittenNumber table, e.g. 342 gives "Three Hundred Forty-Two".</summary>
     Private Shared Function HundredsToWords(ByVal n As Integer) As String
         Dim s As String = ""
-        If n >= 100 Then s = Ones(n \ 100) & " Hundred" : n = n Mod 100
-        If n > 0 And s > "" Then s &= " "
-        If n >= 20 Then
-            s &= Tens(n \ 10)
-            If n Mod 10 > 0 Then s &= "-" & Ones(n Mod 10)
-        ElseIf n > 0 Then
-            s &= Ones(n)
-        End If
+        If n >= 100 Then s = frmMain.WrittenNumber(n \ 100) & " Hundred" : n = n Mod 100
+        If n > 0 Then s = (s & " " & frmMain.WrittenNumber(n)).Trim
         Return s
     End Function
 
