@@ -181,6 +181,9 @@ Public Class AccountingJobsTests
         Assert.Equal(105D, CDec(f.Proj_Budg_JanTextBox.Text))
         f.btnRecalc.PerformClick()
         Assert.Equal(80D, CDec(f.GLAcctsBindingSource.Current("Hist_Mar")))
+        f.GLAcctsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(100D, Sum("SELECT Budg_Dec FROM GLAccts WHERE Account = '5300' AND Property_ID = '" & Prop.ToString & "'"))
+        Assert.Equal(105D, Sum("SELECT Proj_Budg_Dec FROM GLAccts WHERE Account = '5300' AND Property_ID = '" & Prop.ToString & "'"))
     End Sub
 
     ' J054, Set starting balance: the amount becomes the account's balance-forward entry at the
@@ -195,6 +198,10 @@ Public Class AccountingJobsTests
         Assert.Equal(1, bf.RecordCount)
         Assert.Equal(25000D, CDec(bf.Fields("Credit").Value))
         Assert.Equal(#1/1/2026#, CDate(bf.Fields("Trans_Date").Value))
+        Assert.Equal(25000D, Sum("SELECT Fiscal_Start_Balance FROM GLAccts WHERE Account = '2500' AND Property_ID = '" & Prop.ToString & "'"))
+        ' Moving on saves the account again; the amount stored by the entry is no conflict.
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes.Find("1010", True)(0)
+        f.GLAcctsBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(25000D, Sum("SELECT Fiscal_Start_Balance FROM GLAccts WHERE Account = '2500' AND Property_ID = '" & Prop.ToString & "'"))
     End Sub
 
@@ -423,7 +430,8 @@ Public Class AccountingJobsTests
         f.SetNew = True
         Shown(f)
         Dim line1 = CType(f.ONjournalBindingSource.Current, DataRowView)
-        line1("Account") = "5400"
+        ' The account is picked in the list, which hands back the text it shows.
+        f.ONjournalDataGridView.Rows(0).Cells(f.colAccount.Index).Value = "5400 - Utilities"
         line1("Debit") = 60D
         f.AddLine()
         Dim line2 = CType(f.ONjournalBindingSource.Current, DataRowView)
@@ -432,6 +440,7 @@ Public Class AccountingJobsTests
         Assert.True(f.SaveBatch())
         Assert.Equal(2, Rows("SELECT * FROM ONjournal").RecordCount)
         Assert.Equal(60D, Sum("SELECT Credit FROM ONjournal WHERE Entry_Nbr = 2001 AND Type = 1"))
+        Assert.Equal(60D, Sum("SELECT Debit FROM ONjournal WHERE Entry_Nbr = 2000 AND Account = '5400'"))
         Assert.Equal(2002, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
     End Sub
 
@@ -596,8 +605,9 @@ Public Class AccountingJobsTests
         Assert.Equal(1, Rows("SELECT * FROM ONjournal").RecordCount)
     End Sub
 
-    ' Error paths: a batch line without an account is refused; a posting date inside the closed
-    ' year is refused unless the year is re-opened, and goes back to the fiscal year's start.
+    ' Error paths: a batch line without an account is refused; check journal maintenance is refused
+    ' to a user who is not an administrator; a posting date inside the closed year is refused
+    ' unless the year is re-opened, and goes back to the fiscal year's start.
     <Fact>
     Public Sub EmptyAccountAndClosedPeriodAreRefused()
         Main.PropertyBindingSource.Position = 0
@@ -607,6 +617,12 @@ Public Class AccountingJobsTests
         Answer("OK")
         Assert.False(b.SaveBatch())
         Assert.Equal(0, Rows("SELECT * FROM ONjournal").RecordCount)
+
+        gUser.Level = gLevel.Custom
+        Dim m = Shown(New frmCheckMaintenance)
+        Assert.False(m.btnRepair.Enabled)
+        Assert.Contains("Administrator", m.Label3.Text)
+        gUser.Level = gLevel.Administrator
 
         Answer("No")
         Main.ChangePostingDate(#6/1/2025#)

@@ -184,7 +184,7 @@ Public Class FileJobsTests
             f.DateTimePicker1.Value = #12/1/2026#
             f.Button2.PerformClick()
             ' Reports (saved report settings) has no Date_Update column: the only table left out.
-            Assert.Equal("Export function completed, but failed on Reports", f.lblStatus.Text)
+            Assert.Equal("Export function complete.", f.lblStatus.Text)
         End Using
         Return Path.Combine(Dir, "Exports", name)
     End Function

@@ -100,6 +100,7 @@ Public Class MasterDataJobsTests
         ck.btnSave.PerformClick()
         Assert.Equal("Main account", Rows("SELECT Description FROM CheckBook").Fields(0).Value)
         ' The receipts drilled into are those of the period picked.
+        ck.ToolStripComboBox1.SelectedIndex = 1
         ck.ToolStripComboBox1.SelectedIndex = 0
         Assert.Contains("PostDate >= #01/01/2026#", ck.ReceiptsBindingSource.Filter)
     End Sub

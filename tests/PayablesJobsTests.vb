@@ -496,6 +496,58 @@ Public Class PayablesJobsTests
         Assert.Equal("Elm Court", f.UsrCheckItems2.Item(1).cmbProperty.Text)
     End Sub
 
+    ' J024 Cancel: the check not saved is dropped and its window goes for good, so the menu's
+    ' next New Checks starts a new check instead of bringing back this one over a check on file.
+    <Fact>
+    Public Sub CancelledCheckLeavesItsWindowAndTheChecksOnFile()
+        Dim other = AddCheck("1000", 3, "5300", 100D)
+        Dim f = NewCheck("Regular", "75.00")
+        f.btnClear.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.Equal(1, Rows("SELECT * FROM Checks").RecordCount)
+        Assert.Equal(100D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE ID = '" & other.ToString & "'").Fields(0).Value))
+    End Sub
+
+    ' J031 and J033 with the blank line that tabbing out of the last amount adds: the line posts
+    ' nothing, the others post, debits equal credits, and the void reverses exactly them.
+    <Fact>
+    Public Sub BlankCheckLinePostsNothing()
+        Dim id = AddCheck("1000", 0, "5300", 120D, "5400", 0D)
+        Post("Disbursements")
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+        Assert.Equal(2, Rows("SELECT * FROM Trans").RecordCount)
+        Assert.Equal(0D, Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans"))
+        Assert.Equal(-120D, Balance("1010"))
+        Db.Execute("UPDATE Checks SET PostStatus = 4")
+        Post("VoidChecks")
+        Assert.Equal(4, Rows("SELECT * FROM Trans").RecordCount)
+        Assert.Equal(0D, Balance("1010"))
+        Assert.Equal(0D, Balance("5300"))
+    End Sub
+
+    ' J024 work-order check, then J031: the completed work order picked gives the line (its
+    ' account and cost) and the check its number; posting marks the work order paid.
+    <Fact>
+    Public Sub WorkOrderCheckPaysTheWorkOrder()
+        Db.Execute("INSERT INTO WorkOrder (ID, Group_Id, Property_ID, Vendor_ID, WO_NBR, Act_Cost, Title, GL_Account, Status) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Vendor.ToString & "', 7, 75, 'Leaky faucet', '5300', 2)")
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = True
+        Shown(f)
+        f.ComboBox1.Text = "Work Order"
+        f.WorkOrderBindingSource.Position = 0
+        Raise(f, "WorkOrderDataGridView_CellClick", New DataGridViewCellEventArgs(0, 0))
+        Assert.Equal("Acme Plumbing", f.Vendor_NameTextBox1.Text)
+        f.ckPost.Checked = False
+        f.btnSave.PerformClick()
+        Assert.Equal(7, CInt(Rows("SELECT WO_Number FROM CheckItems WHERE Account = '5300'").Fields(0).Value))
+        Post("Disbursements")
+        Dim wo = Rows("SELECT * FROM WorkOrder")
+        Assert.Equal(0, CInt(wo.Fields("Status").Value))
+        Assert.Equal("1000", wo.Fields("Check_Nbr").Value)
+    End Sub
+
     ' The Post... menus are enabled from what waits in the database: unposted checks, payables of
     ' a cash-method checkbook, voided checks and miscellaneous disbursements.
     <Fact>

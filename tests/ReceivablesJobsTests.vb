@@ -225,6 +225,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(800D, Ledger("1010"))
         Assert.Equal(0D, Ledger("1200"))
         Assert.Equal(0D, Balance())
+        Assert.Equal(f.DateTimePicker1.Value.Date, CDate(Rows("SELECT DD_DateProcessed FROM Tenant WHERE ID = '" & Tenant.ToString & "'").Fields(0).Value).Date)
     End Sub
 
     ' J047, Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the
@@ -460,6 +461,8 @@ Public Class ReceivablesJobsTests
     ' saved for posting.
     <Fact>
     Public Sub MiscellaneousReceiptIsSaved()
+        AddReceipt(50D, "{guid {" & Guid.NewGuid.ToString & "}}")
+        Db.Execute("UPDATE Receipts SET PostStatus = 1")
         Dim f As New frmReceipts
         f.Group = Group
         f.SetType = "Miscellaneous Receipt"
@@ -475,11 +478,30 @@ Public Class ReceivablesJobsTests
         GetType(frmReceipts).GetMethod("Check_AmtTextBox_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Check_AmtTextBox, EventArgs.Empty})
         Assert.True(f.ReceiptsBindingNavigatorSaveItem.Enabled)
         f.ReceiptsBindingNavigatorSaveItem.PerformClick()
-        Dim r = Rows("SELECT * FROM Receipts")
+        Dim r = Rows("SELECT * FROM Receipts WHERE Type = 0")
         Assert.Equal(1, r.RecordCount)
         Assert.Equal(120D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(120D, CDec(r.Fields("Other_Amt").Value))
         Assert.Equal("Laundry machines", r.Fields("Tenant_Name").Value)
         Assert.Equal(0, CInt(r.Fields("PostStatus").Value))
+    End Sub
+
+    ' J037 as the window is bound: the tenant's name reaches its box (and EnableRecieving runs)
+    ' while the amount due is still empty; the receipt then takes its amount.
+    <Fact>
+    Public Sub TenantNameBeforeTheAmountDueIsTaken()
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Tenant Receipt"
+        f.SetNew = True
+        Shown(f)
+        f.ttlDuetxt.DataBindings.Clear()
+        f.ttlDuetxt.Text = ""
+        f.Tenant_NameTextBox.Text = "Ann Lee"
+        f.Check_AmtTextBox.Text = "800"
+        f.ttlDuetxt.Text = "$800.00"
+        GetType(frmReceipts).GetMethod("Check_AmtTextBox_Validated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.Check_AmtTextBox, EventArgs.Empty})
+        Assert.False(f.pnlSpread.Visible)
     End Sub
 
     ' Receivables > New Short-Term Receipts / New Vendor Refund or Credit: the receipt screen set up

@@ -56,8 +56,10 @@ Public Class ReportJobsTests
                    Receipt.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Court', 'Jane Doe', '1234', 1, #12/5/2026#, 600, '101')")
         Db.Execute("INSERT INTO Receipts (ID, Group_Id, Property_Id, Property_Name, Tenant_Name, Check_Nbr, PostStatus, PostDate, Check_Amt, Unit_Nbr) VALUES ('" &
                    Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Court', 'John Roe', '77', 1, #12/6/2026#, 450, '102')")
-        ' Check 1002 waits to be printed.
+        ' Check 1002 waits to be printed; 1001 was printed already.
         AddCheck("1002", 75)
+        AddCheck("1001", 40)
+        Db.Execute("UPDATE Checks SET Print = True, Print_Date = #12/1/2026# WHERE Check_Nbr = '1001'")
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
             f.Dispose()
         Next
@@ -99,8 +101,8 @@ Public Class ReportJobsTests
         Return viewer.Controls(0).Text
     End Function
 
-    ' J029, Payables > Print Checks: the unprinted check is queued, and Preview shows it on the
-    ' layout of the account's check style, with its print date saved.
+    ' J029, Payables > Print Checks: the unprinted check, and not the printed one, is queued, and
+    ' Preview shows it on the layout of the account's check style, with its print date saved.
     <Fact>
     Public Sub PrintChecksPreviewsTheUnprintedChecksOnTheirLayout()
         ' As Payables > Print Checks (DisplayCheckPrinting) shows it, without the main window around it.
@@ -121,7 +123,7 @@ Public Class ReportJobsTests
     End Sub
 
     ' J042, frmReceipts > Print Receipts: the one receipt goes to the printer on the tenant receipt
-    ' layout. This machine has no printer: the job runs to the PrintDocument, which says so.
+    ' layout. Tests run without a printer: the job runs to the PrintDocument, which says so.
     <Fact>
     Public Sub PrintTenantReceiptPrintsTheOneReceipt()
         Try
@@ -135,6 +137,45 @@ Public Class ReportJobsTests
         Assert.Contains("Jane Doe", listing)
         Assert.DoesNotContain("John Roe", listing)
         Assert.Equal("", gSQL)
+    End Sub
+
+    ' J078, Reports > Work Orders > Work Order Status: the current property's work orders in the
+    ' number range, from the WorkOrder table its layout names, though the formula names none alone.
+    <Fact>
+    Public Sub WorkOrderStatusListsThePropertysWorkOrders()
+        Db.Execute("INSERT INTO WorkOrder (ID, Group_Id, Property_ID, WO_NBR, Title, Status, Est_Cost) VALUES ('" & Guid.NewGuid.ToString & "', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', 5, 'Leaking tap', 2, 120)")
+        Db.Execute("INSERT INTO WorkOrder (ID, Group_Id, Property_ID, WO_NBR, Title, Status, Est_Cost) VALUES ('" & Guid.NewGuid.ToString & "', '" &
+                   Group.ToString & "', '" & Guid.NewGuid.ToString & "', 6, 'Broken gate', 2, 80)")
+        ' As the work order screen leaves the checkbook: the next number after the last one given.
+        Main.CheckBookBindingSource.Current("Next_WO_Nbr") = 7
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Work Order Status")
+        f.Button2.PerformClick()
+
+        Dim listing = Shown(f.CrystalReportViewer1)
+        Assert.Contains("WorkOrder: 1 rows", listing)
+        Assert.Contains("Leaking tap", listing)
+        Assert.DoesNotContain("Broken gate", listing)
+        Assert.DoesNotContain("Checks:", listing)
+    End Sub
+
+    ' J077, Reports > Vendors > Vendor List: its selection names no table, so it lists the table
+    ' its layout names, the vendors, and none of the database's other tables.
+    <Fact>
+    Public Sub VendorListListsTheVendorsAlone()
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, City) VALUES ('" & Guid.NewGuid.ToString & "', 'Acme Plumbing', 'Salem')")
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Vendor List")
+        f.Button2.PerformClick()
+
+        Dim listing = Shown(f.CrystalReportViewer1)
+        Assert.DoesNotContain("Selection:", listing)
+        Assert.Contains("Vendor: 1 rows", listing)
+        Assert.Contains("Acme Plumbing", listing)
+        Assert.DoesNotContain("Checks:", listing)
     End Sub
 
     ' J079, Reports > Ad Hoc: the definition file picked gives the report database its rows, cut

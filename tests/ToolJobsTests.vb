@@ -145,6 +145,92 @@ Public Class ToolJobsTests
         End Try
     End Sub
 
+    ' J108: Tools > Ticklers, New, weekly on Tuesday and Thursday from Tuesday 12/15/2026 until
+    ' 1/15/2027: the tickler itself and one row per later Tuesday (4) and Thursday (5), each
+    ' with the typed title and the assignee.
+    <Fact>
+    Public Sub WeeklyTicklerSavesOneRowPerDate()
+        Dim t = Opened(New frmTicklers)
+        t.BindingNavigatorAddNewItem.PerformClick()
+        t.TitleTextBox.Text = "Weekly rounds"
+        t.DateTimePicker1.Value = #12/15/2026#
+        t.CheckBox1.Checked = True
+        t.cmbOccur.SelectedIndex = 2
+        t.ckThursday.Checked = True
+        t.DateTimePicker3.Value = #1/15/2027#
+        t.BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(10, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Weekly rounds' AND Assigned_to > ''"))
+        For Each d In {#12/15/2026#, #12/17/2026#, #12/22/2026#, #12/24/2026#, #12/29/2026#, #12/31/2026#, #1/5/2027#, #1/7/2027#, #1/12/2027#, #1/14/2027#}
+            Assert.Equal(1, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Date_Event = #" & d.ToString("M/d/yyyy") & "#"))
+        Next
+    End Sub
+
+    ' J110: a reminder due today with its alarm on pops up; Mark as Done and closing save it done.
+    <Fact>
+    Public Sub AlarmMarkAsDoneCompletesTheReminder()
+        Dim db = New DAO.DBEngine().OpenDatabase(guTicklerPath)
+        db.Execute("INSERT INTO Tickler (Date_Event, Title, Use_Banner, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Call Ann', True, False)")
+        db.Close()
+        Dim alarm = Opened(New frmAlarm)
+        Assert.Equal(1, alarm.TicklerDataGridView.Rows.Count)
+        alarm.Button1.PerformClick()
+        alarm.Button4.PerformClick()
+        alarm.Close()
+        Assert.Equal(1, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Call Ann' AND Completed = True"))
+    End Sub
+
+    ' J111: the merge database for the current property holds one row per tenant, with the
+    ' fields named Table_Field, also for tenants without an alternate contact.
+    <Fact>
+    Public Sub MailMergeDatabaseHoldsEachTenantsFields()
+        Dim mm = Opened(New frmMailMerge)
+        mm.btnTenant.Checked = True
+        Dim merge = Path.Combine(Dir, "temp.mdb")
+        Assert.True(mm.BuildDatabase(DbFile, merge))
+        Assert.Equal(2, Count(merge, "SELECT * FROM Merge"))
+        Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Ann Smith' AND Tenant_Unit_Nbr = '101' AND Property_Property_Name = 'Oak Apartments'"))
+    End Sub
+
+    ' J112 through J125: Help > Error Log > Email sends the log as an attachment (Outlook stand-in).
+    <Fact>
+    Public Sub ErrorLogEmailAttachesTheLog()
+        Dim outbox = Path.Combine(Dir, "outbox")
+        Environment.SetEnvironmentVariable("OUTBOX", outbox)
+        Dim enabled = BRIDEVIK.My.MySettings.Default.EmailEnabled, outlook = BRIDEVIK.My.MySettings.Default.UseOutlook
+        BRIDEVIK.My.MySettings.Default.EmailEnabled = True
+        BRIDEVIK.My.MySettings.Default.UseOutlook = True
+        Dim log = Path.Combine(GetParentPath(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath), "system", "errors.log")
+        Directory.CreateDirectory(Path.GetDirectoryName(log))
+        Try
+            writeErrorfile(New InvalidOperationException("Posting period is closed"))
+            Dim form = Opened(BRIDEVIK.My.MyProject.Forms.frmErrors)
+            form.btnEmail.PerformClick()
+            Dim mail = Application.OpenForms.OfType(Of frmEmail).Concat(Main.MdiChildren.OfType(Of frmEmail)).First
+            mail.ToolStripButton1.PerformClick()
+            Dim sent = File.ReadAllText(Directory.GetFiles(outbox, "*.eml").Single)
+            Assert.Contains("Subject: Error Log Enclosed", sent)
+            Assert.Contains("filename=errors.log", sent)
+        Finally
+            BRIDEVIK.My.MySettings.Default.EmailEnabled = enabled
+            BRIDEVIK.My.MySettings.Default.UseOutlook = outlook
+            Environment.SetEnvironmentVariable("OUTBOX", Nothing)
+            File.Delete(log)
+        End Try
+    End Sub
+
+    ' J119: a query on the tenants is saved and opened again.
+    <Fact>
+    Public Sub QueryBuilderSavesAndOpensAQuery()
+        Dim qb = Opened(BRIDEVIK.My.MyProject.Forms.frmQueryBuilder)
+        qb.txtsql.Text = "Select * from Tenant where Status = 3"
+        Dim qry = Path.Combine(Dir, "Inactive.QRY")
+        qb.WriteQuery(qry)
+        qb.txtsql.Text = ""
+        qb.ReadQuery(qry)
+        Assert.Equal("Select * from Tenant where Status = 3", qb.txtsql.Text.Trim)
+        qb.Dispose()
+    End Sub
+
     ' J128: Help > About shows the version and the trial licence read at start-up.
     <Fact>
     Public Sub AboutShowsVersionAndLicence()

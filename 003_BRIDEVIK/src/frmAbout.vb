@@ -29,7 +29,9 @@ Public Class frmAbout
         With frmActivation
             .Owner = frmMain
             .StartPosition = FormStartPosition.CenterScreen
-            .ShowDialog()
+            ' Shown without a modal loop of its own: under Mono a modal dialog that disposes itself
+            ' (Cancel, Activate) over this modal window leaves both windows disabled.
+            .Show()
         End With
     End Sub
 

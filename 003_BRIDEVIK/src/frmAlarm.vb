@@ -56,8 +56,10 @@ Public Class frmAlarm
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim dgvr As DataGridViewRow
+        ' The tickler table marks a reminder done in its Completed column (it has no Resolution
+        ' column, and the grid no such cell); closing the form saves it.
         For Each dgvr In TicklerDataGridView.SelectedRows
-            dgvr.Cells("Resolution").Value = "Completed"
+            dgvr.DataBoundItem("Completed") = True
         Next
         TicklerDataGridView.Update()
     End Sub

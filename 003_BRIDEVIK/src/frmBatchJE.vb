@@ -125,6 +125,15 @@ Public Class frmBatchJE
     End Sub
 
     Private Sub ONjournalDataGridView_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ONjournalDataGridView.CellValueChanged, ONjournalDataGridView.RowValidated
+        ' The name or description picked in a list is stored as its key (Mono's list cell hands
+        ' back the text shown, and raises no CellParsing for it).
+        Dim col As DataGridViewComboBoxColumn = If(e.ColumnIndex < 0, Nothing, TryCast(ONjournalDataGridView.Columns(e.ColumnIndex), DataGridViewComboBoxColumn))
+        If col IsNot Nothing AndAlso e.RowIndex >= 0 Then
+            Dim cell As DataGridViewCell = ONjournalDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            For Each r As DataRow In CType(col.DataSource, DataTable).Rows
+                If cell.Value IsNot Nothing AndAlso r(col.DisplayMember).ToString = cell.Value.ToString Then cell.Value = r(col.ValueMember)
+            Next
+        End If
         TotalBatch()
     End Sub
 

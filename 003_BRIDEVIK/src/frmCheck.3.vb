@@ -110,8 +110,8 @@ Partial Public Class frmCheck
                     End If
 
                     'Use check's work order number for the entire check
-                    If Not IsDBNull(CheckItemsBindingSource.Current("WO_Number")) Then
-                        CheckItemsBindingSource.Current("WO_Number") = CheckItemsBindingSource.Current("WO_Number")
+                    If Not IsDBNull(ChecksBindingSource.Current("WO_Number")) Then
+                        CheckItemsBindingSource.Current("WO_Number") = ChecksBindingSource.Current("WO_Number")
                     End If
 
                     CheckItemsBindingSource.Current("Date_Update") = Now
@@ -272,8 +272,8 @@ Partial Public Class frmCheck
                         '----------------------------------------
 
                         'Use check's work order number for the entire check
-                        If Not IsDBNull(CheckItemsBindingSource.Current("WO_Number")) Then
-                            CheckItemsBindingSource.Current("WO_Number") = CheckItemsBindingSource.Current("WO_Number")
+                        If Not IsDBNull(ChecksBindingSource.Current("WO_Number")) Then
+                            CheckItemsBindingSource.Current("WO_Number") = ChecksBindingSource.Current("WO_Number")
                         End If
 
                         CheckItemsBindingSource.Current("Date_Update") = Now

@@ -500,7 +500,7 @@ Partial Public Class frmCheck
         frmMain.EnableMenus()
     End Sub
 
-    Private Sub frmCheck_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmCheck_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, UsrAcct1.KeyDown
         Dim sAcct, sdesc As String
 
         If IsNew Then

@@ -38,6 +38,10 @@ Partial Public Class frmCheckbook
         frmMain.EnableMenus()
     End Sub
 
+    ' Leaving the window needs no reaction: closing it saves the checkbook.
+    Private Sub Checkbook_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
+    End Sub
+
     ' A new checkbook is made on the new-checkbook panel (name and chart of accounts).
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         CheckBookBindingSource.CancelEdit()

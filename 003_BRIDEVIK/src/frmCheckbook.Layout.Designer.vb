@@ -439,7 +439,7 @@ Partial Class frmCheckbook
         Me.UserFieldsBindingSource.DataSource = Me._2008dataDataSet
         Me.OtherAcctsBindingSource.DataMember = "OtherAccts"
         Me.OtherAcctsBindingSource.DataSource = Me._2008dataDataSet
-        Me.MiscAcctsBindingSource.DataMember = "GLAccts"
+        Me.MiscAcctsBindingSource.DataMember = "OtherAccts"
         Me.MiscAcctsBindingSource.DataSource = Me._2008dataDataSet
         Me.PropertyBindingSource.DataMember = "Property"
         Me.PropertyBindingSource.DataSource = Me._2008dataDataSet
@@ -584,12 +584,28 @@ Partial Class frmCheckbook
         Me.DescriptionTextBox.Location = New System.Drawing.Point(8, 33)
         Me.DescriptionTextBox.Size = New System.Drawing.Size(160, 22)
         Me.DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckBookBindingSource, "Description", True))
+        Me.UAPrepayment.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Prepaid", True))
+        Me.UADepCash.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Dep_Cash", True))
+        Me.UATax.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_SalesTax", True))
+        Me.UAAR.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Receivable", True))
+        Me.UAAP.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Payable", True))
+        Me.UARetainedDeposit.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Retained_Deposits", True))
+        Me.UASecurity.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Security_Deposit", True))
+        Me.UAPetCleaning.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Pet_Cln_Deposit", True))
+        Me.UALMRent.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Last_Mo_Deposit", True))
+        Me.UACurrent.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Curr_Earnings", True))
+        Me.UARetainedEarnings.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Retained", True))
+        Me.UAWithdrawl.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Owner_Withdraw", True))
+        Me.UAManagement.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Mgmt_Fee", True))
+        Me.UALate.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Late_Fees", True))
+        Me.UARental.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.CheckBookBindingSource, "Acct_Rent_Income", True))
         '
         'ComboBox1
         '
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Location = New System.Drawing.Point(174, 33)
         Me.ComboBox1.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox1.Items.AddRange(New Object() {"Commercial Rentals", "Condo/HOA Association", "Manufactured Home Park", "Other", "Residential Rentals", "Self-Storage", "Slip/Fixed Base Operation"})
         '
         'LockBox_EnabledCheckBox
         '
@@ -611,6 +627,7 @@ Partial Class frmCheckbook
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Location = New System.Drawing.Point(8, 85)
         Me.ComboBox9.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox9.Items.AddRange(New Object() {"Cash", "Modified Accrual", "Accrual"})
         '
         'NumericUpDown1
         '
@@ -687,6 +704,7 @@ Partial Class frmCheckbook
         Me.cmbTinType.Name = "cmbTinType"
         Me.cmbTinType.Location = New System.Drawing.Point(8, 241)
         Me.cmbTinType.Size = New System.Drawing.Size(160, 22)
+        Me.cmbTinType.Items.AddRange(New Object() {"Social Security Nbr:", "Tax ID Nbr:"})
         '
         'MaskedTextBox1
         '
@@ -699,6 +717,7 @@ Partial Class frmCheckbook
         Me.Fiscal_Yr_Start_MoComboBox.Name = "Fiscal_Yr_Start_MoComboBox"
         Me.Fiscal_Yr_Start_MoComboBox.Location = New System.Drawing.Point(8, 267)
         Me.Fiscal_Yr_Start_MoComboBox.Size = New System.Drawing.Size(160, 22)
+        Me.Fiscal_Yr_Start_MoComboBox.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12"})
         Me.Fiscal_Yr_Start_MoComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CheckBookBindingSource, "Fiscal_Yr_Start_Mo", True))
         '
         'gbLockbox
@@ -740,8 +759,8 @@ Partial Class frmCheckbook
         'GLAcctsDataGridView
         '
         Me.GLAcctsDataGridView.Name = "GLAcctsDataGridView"
-        Me.GLAcctsDataGridView.Location = New System.Drawing.Point(4, 453)
-        Me.GLAcctsDataGridView.Size = New System.Drawing.Size(362, 165)
+        Me.GLAcctsDataGridView.Location = New System.Drawing.Point(4, 480)
+        Me.GLAcctsDataGridView.Size = New System.Drawing.Size(362, 138)
         Me.GLAcctsDataGridView.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.GLAcctsDataGridView.DataSource = Me.DefaultsBindingSource
         Me.GLAcctsDataGridView.AllowUserToAddRows = False
@@ -1074,6 +1093,7 @@ Partial Class frmCheckbook
         Me.ToolStripSeparator5.Visible = False
         Me.cmbPrinting.Name = "cmbPrinting"
         Me.cmbPrinting.Size = New System.Drawing.Size(121, 25)
+        Me.cmbPrinting.Items.AddRange(New Object() {"Manual", "Computer Generated"})
         Me.ToolStripButton19.Name = "ToolStripButton19"
         Me.ToolStripButton19.Text = "ToolStripButton19"
         Me.ToolStripButton19.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
@@ -1713,6 +1733,7 @@ Partial Class frmCheckbook
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Location = New System.Drawing.Point(184, 34)
         Me.ComboBox8.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox8.Items.AddRange(New Object() {"MM/DD/YYYY", "DD/MM/YYYY", "YYYY/MM/DD", "MM/DD/YY", "DD/MM/YY"})
         '
         'btnMicrTest
         '
@@ -1950,12 +1971,14 @@ Partial Class frmCheckbook
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Location = New System.Drawing.Point(114, 34)
         Me.TextBox8.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OtherAcctsBindingSource, "CAM_TITLE", True))
         '
         'TextBox9
         '
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Location = New System.Drawing.Point(8, 60)
         Me.TextBox9.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OtherAcctsBindingSource, "Description", True))
         '
         'Label7
         '
@@ -2104,6 +2127,8 @@ Partial Class frmCheckbook
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Location = New System.Drawing.Point(160, 8)
         Me.ComboBox3.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox3.Items.AddRange(New Object() {"Operating Statement Accounts", "Management Accounts", "Balance Sheet Accounts"})
         '
         'lblinfo
         '
@@ -2236,7 +2261,7 @@ Partial Class frmCheckbook
         'Label127
         '
         Me.Label127.Name = "Label127"
-        Me.Label127.Location = New System.Drawing.Point(480, 8)
+        Me.Label127.Location = New System.Drawing.Point(240, 453)
         Me.Label127.Size = New System.Drawing.Size(120, 22)
         Me.Label127.Text = ""
         Me.Label127.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2244,7 +2269,7 @@ Partial Class frmCheckbook
         'UACash
         '
         Me.UACash.Name = "UACash"
-        Me.UACash.Location = New System.Drawing.Point(8, 34)
+        Me.UACash.Location = New System.Drawing.Point(4, 453)
         Me.UACash.Size = New System.Drawing.Size(230, 22)
         '
         'Label42
@@ -2816,8 +2841,8 @@ Partial Class frmCheckbook
         Me.TabControl4.Controls.Add(Me.tbDefaults)
         Me.pnlDefaults.Controls.Add(Me.UAPrepayment)
         Me.pnlDefaults.Controls.Add(Me.UADepCash)
-        Me.pnlDefaults.Controls.Add(Me.Label127)
-        Me.pnlDefaults.Controls.Add(Me.UACash)
+        Me.SplitContainer7.Panel1.Controls.Add(Me.Label127)
+        Me.SplitContainer7.Panel1.Controls.Add(Me.UACash)
         Me.pnlDefaults.Controls.Add(Me.Label42)
         Me.pnlDefaults.Controls.Add(Me.UATax)
         Me.pnlDefaults.Controls.Add(Me.Label43)

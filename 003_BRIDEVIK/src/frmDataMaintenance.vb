@@ -366,7 +366,7 @@ Public Class frmDataMaintenance
 
     End Sub
 
-    Private Sub TabControl1_TabIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_TabIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged, TabControl1.TabIndexChanged
         If TabControl1.SelectedIndex = 1 Then
             ' A cancelled prompt returns an empty string, which also sends the user back to the
             ' first tab.

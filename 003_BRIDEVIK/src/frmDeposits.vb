@@ -124,6 +124,8 @@ Public Class frmDeposits
         ' Validate commits a pending cell edit and EndEdit pushes it into the DataTable before
         ' Update writes it. Fill then reloads, and ClearBeforeFill drops the old rows.
         ValidateActive(Me)
+        ' Mono leaves the position past the end when numbered receipts leave the Undeposited list.
+        If ReceiptsBindingSource.Position >= ReceiptsBindingSource.Count Then ReceiptsBindingSource.Position = ReceiptsBindingSource.Count - 1
         Me.ReceiptsBindingSource.EndEdit()
         Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
         Me.ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)

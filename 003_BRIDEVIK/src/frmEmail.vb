@@ -7,7 +7,12 @@ Public Class frmEmail
 
         ' The form is disposed only when sendemail returns True, so a failed send keeps the
         ' message on screen.
-        If sendemail(txtTo.Text, txtSubject.Text, txtContent.Text, ToolStripButton4.Checked, Nothing) Then
+        ' The files listed by Attach go with the message.
+        Dim files As New Collection
+        For Each item As ListViewItem In ListView1.Items
+            files.Add(item.Text)
+        Next
+        If sendemail(txtTo.Text, txtSubject.Text, txtContent.Text, ToolStripButton4.Checked, files) Then
             If My.Settings.EmailEnabled = False Then
                 My.Settings.EmailEnabled = True
             End If

@@ -10,9 +10,9 @@ Public Class frmErrors
         Try
             ' Cleared first so a repeated call does not append a second copy.
             ListBox1.Items.Clear()
-            ' Must match the path built in btnDelete_Click. Both resolve system\Errors.log under
-            ' the parent of the application folder.
-            Dim strFile As String = IO.Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "system\Errors.log")
+            ' The file writeErrorfile writes (system\errors.log under the parent of the application
+            ' folder; the name's case counts outside Windows), as btnDelete_Click deletes it.
+            Dim strFile As String = IO.Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "system\errors.log")
             If System.IO.File.Exists(strFile) Then
                 Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(strFile)
                     Dim allFields As String()  'Array
@@ -50,12 +50,11 @@ Public Class frmErrors
     Private Sub frmErrors_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Cursor = Cursors.Default
 
-        ' Both counts are read before ReadErrorFile fills the list below, so they reflect the list
-        ' as it stands at load, not the log contents.
+        ' The log is read first, so the buttons follow the entries it holds.
+        Call ReadErrorFile()
         btnEmail.Enabled = My.Settings.EmailEnabled And ListBox1.Items.Count > 0
         btnDelete.Enabled = ListBox1.Items.Count > 0
         btnOK.Enabled = True
-        Call ReadErrorFile()
         Dim temp As String = "disabled."
         If My.Settings.LogErrors Then temp = "enabled."
         Me.ToolStripLabel1.Text = "Error logging is " & temp
@@ -98,7 +97,7 @@ Public Class frmErrors
             "Do you want to delete all entries?"
         Dim result As Microsoft.VisualBasic.MsgBoxResult
 
-        Dim strFile As String = IO.Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "system\Errors.log")
+        Dim strFile As String = IO.Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "system\errors.log")
         If File.Exists(strFile) Then
             result = MsgBox(msg, MsgBoxStyle.YesNo, "Delete Error Log")
             If result = MsgBoxResult.Yes Then
@@ -118,10 +117,6 @@ Public Class frmErrors
             With frmEmail
                 .MdiParent = frmMain
                 .txtTo.Text = "technical.support@softwarevendor.example"
-                Dim ListViewItem As String
-                For Each ListViewItem In ListBox1.Items
-                    .ListView1.Items.Add(ListViewItem)
-                Next
                 .txtSubject.Text = "Error Log Enclosed"
                 ' Message body is the user, the serial number and the edition on separate lines,
                 ' then a blank line.
@@ -130,6 +125,9 @@ Public Class frmErrors
                                          gSerialrecord.Edition.ToString & ControlChars.NewLine & ControlChars.NewLine
                 .txtContent.Text = text
                 .Show()
+                ' The log file itself is the enclosure: the e-mail form's list holds the files
+                ' it attaches (added once the form is shown: Mono's list drops earlier items).
+                .ListView1.Items.Add(IO.Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "system\errors.log"))
             End With
         End If
 

@@ -340,6 +340,17 @@ Partial Public Class frmGL
         ' Validate and EndEdit commit any pending edit before Update, or the last change typed
         ' would not be saved.
         ValidateActive(Me)
+        ' Mono's EndEdit doesn't pull the bound boxes' values as .NET's does, so what code put in
+        ' them (Spread, projected budget) would go unsaved: the account's bindings are written first,
+        ' currency text ("$100.00", which Mono's parse refuses and .NET's takes) as its amount.
+        Dim d As Decimal
+        For Each b As Binding In CType(BindingContext(GLAcctsBindingSource), CurrencyManager).Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+                If Decimal.TryParse(b.Control.Text, Globalization.NumberStyles.Currency, Nothing, d) Then GLAcctsBindingSource.Current(b.BindingMemberInfo.BindingField) = d
+            End Try
+        Next
         Me.GLAcctsBindingSource.EndEdit()
         ' Accounts are saved before the checkbook row.
         Me.GLAcctsTableAdapter.Update(Me._2008dataDataSet.GLAccts)

@@ -414,8 +414,10 @@ Partial Public Class frmGL
                 ' EndEdit commits pending grid edits so that Update writes them.
                 Me.GLAcctsBindingSource.EndEdit()
                 Me.GLAcctsTableAdapter.Update(Me._2008dataDataSet.GLAccts)
-                ' This assignment comes after Update, so it is not part of that save.
+                ' CreateStartingJE has already stored the amount: the row takes it as saved, or the
+                ' next Update finds the stored row changed (concurrency violation).
                 GLAcctsBindingSource.Current("Fiscal_Start_Balance") = amt
+                CType(GLAcctsBindingSource.Current, DataRowView).Row.AcceptChanges()
                 UpdateEverything()
                 Me.Fiscal_Start_BalanceTextBox.Text = amt.ToString("c2")
             End If

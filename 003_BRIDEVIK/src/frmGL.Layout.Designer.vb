@@ -732,7 +732,7 @@ Partial Class frmGL
         '
         Me.lblq3.Name = "lblq3"
         Me.lblq3.Location = New System.Drawing.Point(8, 8)
-        Me.lblq3.Size = New System.Drawing.Size(120, 22)
+        Me.lblq3.Size = New System.Drawing.Size(80, 22)
         Me.lblq3.Text = ""
         Me.lblq3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -740,7 +740,7 @@ Partial Class frmGL
         '
         Me.Label4.Name = "Label4"
         Me.Label4.Location = New System.Drawing.Point(134, 8)
-        Me.Label4.Size = New System.Drawing.Size(120, 22)
+        Me.Label4.Size = New System.Drawing.Size(80, 22)
         Me.Label4.Text = ""
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -748,7 +748,7 @@ Partial Class frmGL
         '
         Me.lblq4.Name = "lblq4"
         Me.lblq4.Location = New System.Drawing.Point(260, 8)
-        Me.lblq4.Size = New System.Drawing.Size(120, 22)
+        Me.lblq4.Size = New System.Drawing.Size(80, 22)
         Me.lblq4.Text = ""
         Me.lblq4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -756,7 +756,7 @@ Partial Class frmGL
         '
         Me.lblq2.Name = "lblq2"
         Me.lblq2.Location = New System.Drawing.Point(8, 34)
-        Me.lblq2.Size = New System.Drawing.Size(120, 22)
+        Me.lblq2.Size = New System.Drawing.Size(80, 22)
         Me.lblq2.Text = "Q4:"
         Me.lblq2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -782,7 +782,7 @@ Partial Class frmGL
         '
         Me.Label12.Name = "Label12"
         Me.Label12.Location = New System.Drawing.Point(174, 60)
-        Me.Label12.Size = New System.Drawing.Size(120, 22)
+        Me.Label12.Size = New System.Drawing.Size(80, 22)
         Me.Label12.Text = ""
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -790,7 +790,7 @@ Partial Class frmGL
         '
         Me.Label6.Name = "Label6"
         Me.Label6.Location = New System.Drawing.Point(300, 60)
-        Me.Label6.Size = New System.Drawing.Size(120, 22)
+        Me.Label6.Size = New System.Drawing.Size(80, 22)
         Me.Label6.Text = ""
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -798,7 +798,7 @@ Partial Class frmGL
         '
         Me.Label9.Name = "Label9"
         Me.Label9.Location = New System.Drawing.Point(426, 60)
-        Me.Label9.Size = New System.Drawing.Size(120, 22)
+        Me.Label9.Size = New System.Drawing.Size(80, 22)
         Me.Label9.Text = ""
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -806,7 +806,7 @@ Partial Class frmGL
         '
         Me.Label10.Name = "Label10"
         Me.Label10.Location = New System.Drawing.Point(8, 86)
-        Me.Label10.Size = New System.Drawing.Size(120, 22)
+        Me.Label10.Size = New System.Drawing.Size(80, 22)
         Me.Label10.Text = ""
         Me.Label10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -814,7 +814,7 @@ Partial Class frmGL
         '
         Me.Label8.Name = "Label8"
         Me.Label8.Location = New System.Drawing.Point(134, 86)
-        Me.Label8.Size = New System.Drawing.Size(120, 22)
+        Me.Label8.Size = New System.Drawing.Size(80, 22)
         Me.Label8.Text = ""
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -822,7 +822,7 @@ Partial Class frmGL
         '
         Me.Label7.Name = "Label7"
         Me.Label7.Location = New System.Drawing.Point(260, 86)
-        Me.Label7.Size = New System.Drawing.Size(120, 22)
+        Me.Label7.Size = New System.Drawing.Size(80, 22)
         Me.Label7.Text = ""
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -830,7 +830,7 @@ Partial Class frmGL
         '
         Me.Label11.Name = "Label11"
         Me.Label11.Location = New System.Drawing.Point(386, 86)
-        Me.Label11.Size = New System.Drawing.Size(120, 22)
+        Me.Label11.Size = New System.Drawing.Size(80, 22)
         Me.Label11.Text = ""
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -838,7 +838,7 @@ Partial Class frmGL
         '
         Me.Label5.Name = "Label5"
         Me.Label5.Location = New System.Drawing.Point(8, 112)
-        Me.Label5.Size = New System.Drawing.Size(120, 22)
+        Me.Label5.Size = New System.Drawing.Size(80, 22)
         Me.Label5.Text = "Hist Apr:"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -846,49 +846,49 @@ Partial Class frmGL
         '
         Me.Hist_AprTextBox.Name = "Hist_AprTextBox"
         Me.Hist_AprTextBox.Location = New System.Drawing.Point(134, 112)
-        Me.Hist_AprTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_AprTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_AprTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Apr", True))
         '
         'Hist_MayTextBox
         '
         Me.Hist_MayTextBox.Name = "Hist_MayTextBox"
         Me.Hist_MayTextBox.Location = New System.Drawing.Point(300, 112)
-        Me.Hist_MayTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_MayTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_MayTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_May", True))
         '
         'Hist_JunTextBox
         '
         Me.Hist_JunTextBox.Name = "Hist_JunTextBox"
         Me.Hist_JunTextBox.Location = New System.Drawing.Point(8, 138)
-        Me.Hist_JunTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_JunTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_JunTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Jun", True))
         '
         'Hist_JulTextBox
         '
         Me.Hist_JulTextBox.Name = "Hist_JulTextBox"
         Me.Hist_JulTextBox.Location = New System.Drawing.Point(174, 138)
-        Me.Hist_JulTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_JulTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_JulTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Jul", True))
         '
         'Hist_AugTextBox
         '
         Me.Hist_AugTextBox.Name = "Hist_AugTextBox"
         Me.Hist_AugTextBox.Location = New System.Drawing.Point(340, 138)
-        Me.Hist_AugTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_AugTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_AugTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Aug", True))
         '
         'Hist_DecTextBox
         '
         Me.Hist_DecTextBox.Name = "Hist_DecTextBox"
         Me.Hist_DecTextBox.Location = New System.Drawing.Point(8, 164)
-        Me.Hist_DecTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_DecTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_DecTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Dec", True))
         '
         'Hist_SepTextBox
         '
         Me.Hist_SepTextBox.Name = "Hist_SepTextBox"
         Me.Hist_SepTextBox.Location = New System.Drawing.Point(174, 164)
-        Me.Hist_SepTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_SepTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_SepTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Sep", True))
         '
         'q1
@@ -901,28 +901,28 @@ Partial Class frmGL
         '
         Me.Hist_MarTextBox.Name = "Hist_MarTextBox"
         Me.Hist_MarTextBox.Location = New System.Drawing.Point(8, 190)
-        Me.Hist_MarTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_MarTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_MarTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Mar", True))
         '
         'Hist_FebTextBox
         '
         Me.Hist_FebTextBox.Name = "Hist_FebTextBox"
         Me.Hist_FebTextBox.Location = New System.Drawing.Point(174, 190)
-        Me.Hist_FebTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_FebTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_FebTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Feb", True))
         '
         'Hist_JanTextBox
         '
         Me.Hist_JanTextBox.Name = "Hist_JanTextBox"
         Me.Hist_JanTextBox.Location = New System.Drawing.Point(340, 190)
-        Me.Hist_JanTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_JanTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_JanTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Jan", True))
         '
         'lblq1
         '
         Me.lblq1.Name = "lblq1"
         Me.lblq1.Location = New System.Drawing.Point(8, 216)
-        Me.lblq1.Size = New System.Drawing.Size(120, 22)
+        Me.lblq1.Size = New System.Drawing.Size(80, 22)
         Me.lblq1.Text = ""
         Me.lblq1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -930,7 +930,7 @@ Partial Class frmGL
         '
         Me.Label3.Name = "Label3"
         Me.Label3.Location = New System.Drawing.Point(134, 216)
-        Me.Label3.Size = New System.Drawing.Size(120, 22)
+        Me.Label3.Size = New System.Drawing.Size(80, 22)
         Me.Label3.Text = ""
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -938,7 +938,7 @@ Partial Class frmGL
         '
         Me.Label2.Name = "Label2"
         Me.Label2.Location = New System.Drawing.Point(260, 216)
-        Me.Label2.Size = New System.Drawing.Size(120, 22)
+        Me.Label2.Size = New System.Drawing.Size(80, 22)
         Me.Label2.Text = ""
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -946,7 +946,7 @@ Partial Class frmGL
         '
         Me.Label1.Name = "Label1"
         Me.Label1.Location = New System.Drawing.Point(8, 242)
-        Me.Label1.Size = New System.Drawing.Size(120, 22)
+        Me.Label1.Size = New System.Drawing.Size(80, 22)
         Me.Label1.Text = "Hist Nov:"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -954,14 +954,14 @@ Partial Class frmGL
         '
         Me.Hist_NovTextBox.Name = "Hist_NovTextBox"
         Me.Hist_NovTextBox.Location = New System.Drawing.Point(134, 242)
-        Me.Hist_NovTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_NovTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_NovTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Nov", True))
         '
         'Hist_OctTextBox
         '
         Me.Hist_OctTextBox.Name = "Hist_OctTextBox"
         Me.Hist_OctTextBox.Location = New System.Drawing.Point(300, 242)
-        Me.Hist_OctTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Hist_OctTextBox.Size = New System.Drawing.Size(90, 22)
         Me.Hist_OctTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Hist_Oct", True))
         Me.Actuals.AutoScroll = True
         '
@@ -3072,16 +3072,16 @@ Partial Class frmGL
         Me.TableLayoutPanel6.Controls.Add(Me.Label82)
         Me.TableLayoutPanel6.Controls.Add(Me.Label83)
         Me.Budget.Controls.Add(Me.TableLayoutPanel6)
-        Me.Budget.Controls.Add(Me.Label30)
-        Me.Budget.Controls.Add(Me.Label32)
-        Me.Budget.Controls.Add(Me.Label33)
-        Me.Budget.Controls.Add(Me.Label34)
-        Me.Budget.Controls.Add(Me.Label35)
-        Me.Budget.Controls.Add(Me.Label36)
-        Me.Budget.Controls.Add(Me.Label37)
-        Me.Budget.Controls.Add(Me.Label38)
-        Me.Budget.Controls.Add(Me.Label39)
-        Me.Budget.Controls.Add(Me.Label40)
+        Me.Projected.Controls.Add(Me.Label30)
+        Me.Projected.Controls.Add(Me.Label32)
+        Me.Projected.Controls.Add(Me.Label33)
+        Me.Projected.Controls.Add(Me.Label34)
+        Me.Projected.Controls.Add(Me.Label35)
+        Me.Projected.Controls.Add(Me.Label36)
+        Me.Projected.Controls.Add(Me.Label37)
+        Me.Projected.Controls.Add(Me.Label38)
+        Me.Projected.Controls.Add(Me.Label39)
+        Me.Projected.Controls.Add(Me.Label40)
         Me.Budget.Controls.Add(Me.Label14)
         Me.Budget.Controls.Add(Me.Label13)
         Me.Budget.Controls.Add(Me.NumericUpDown1)
@@ -3120,7 +3120,7 @@ Partial Class frmGL
         Me.Budget.Controls.Add(Me.Budg_DecTextBox)
         Me.Budget.Controls.Add(Me.Budg_NovTextBox)
         Me.Budget.Controls.Add(Me.Budg_OctTextBox)
-        Me.Budget.Controls.Add(Me.Label31)
+        Me.Projected.Controls.Add(Me.Label31)
         Me.Budget.Controls.Add(Me.ShapeContainer1)
         Me.Budget.Controls.Add(Me.ShapeContainer3)
         Me.TabControl1.Controls.Add(Me.History)
@@ -3200,9 +3200,9 @@ Partial Class frmGL
         Me.History.Controls.Add(Me.Prev_Hist_MarTextBox)
         Me.History.Controls.Add(Me.Prev_Hist_FebTextBox)
         Me.History.Controls.Add(Me.Prev_Hist_AprTextBox)
-        Me.History.Controls.Add(Me.Label28)
-        Me.History.Controls.Add(Me.Label26)
-        Me.History.Controls.Add(Me.Label27)
+        Me.Budget.Controls.Add(Me.Label28)
+        Me.Budget.Controls.Add(Me.Label26)
+        Me.Budget.Controls.Add(Me.Label27)
         Me.History.Controls.Add(Me.ShapeContainer4)
         Me.TabControl1.Controls.Add(Me.PrevBudget)
         Me.PrevBudget.Controls.Add(Me.LBLQ3PB)

@@ -197,7 +197,7 @@ Partial Public Class frmImport
                         bridevikRs.MoveFirst()
 
                         Do Until bridevikRs.EOF
-                            If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Then
+                            If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Or bridevikTable.Name = "VendorYTD" Then
                                 strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                 & ".ID =" & SqlNumber(bridevikRs.Fields("ID").Value)
                             ElseIf bridevikTable.Name = "Closes" Then

@@ -141,5 +141,8 @@ Public Class frmListAccounts
         Me.GLAcctsTableAdapter.Fill(Me._2008dataDataSet.GLAccts)
         Me.CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
         FillTree()
+        ' Mono gives a Fill column the grid's whole width, which pushes the balances out of
+        ' sight (and its grid doesn't scroll them back): the property column takes its names' width.
+        ColProp.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
     End Sub
 End Class

@@ -329,6 +329,7 @@ Partial Public Class frmMailMerge
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         frmQueryBuilder.ShowDialog(Me)
+        frmQueryBuilder.Dispose()
         ' The filter and the visible controls are refreshed after the query builder, because it
         ' may have set or cleared gSQL.
         SetFilter(Me.UsrPropSelect1.ComboBox1.SelectedIndex)

@@ -41,7 +41,8 @@ Partial Public Class frmMailMerge
 
             If btnTenant.Checked Then
                 SQL = "SELECT Tenant.*, TenantAlternates.*, Property.* "
-                SQL &= "FROM TenantAlternates, Tenant INNER JOIN Property ON Tenant.property_ID = Property.ID "
+                ' Alternates are joined to their own tenant, so a tenant without one is merged too.
+                SQL &= "FROM (Tenant INNER JOIN Property ON Tenant.property_ID = Property.ID) LEFT JOIN TenantAlternates ON Tenant.ID = TenantAlternates.Tenant_ID "
                 If Not bMerge Then
                     SQL &= " WHERE Tenant.property_ID = '" & MergeID.ToString & "'"
                 Else
@@ -570,8 +571,8 @@ Partial Public Class frmMailMerge
 
     Private Sub dgtenant_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgtenant.CellFormatting
         ' Column 1 shows the property name looked up from the row's Property_Id instead of the
-        ' stored value.
-        If e.ColumnIndex = 1 Then
+        ' stored value. Mono formats a new row before its cells hold their values.
+        If e.ColumnIndex = 1 AndAlso dgtenant.Rows(e.RowIndex).Cells("Property_Id").Value IsNot Nothing Then
             e.Value = FindPropertyname(PropertyBindingSource, dgtenant.Rows(e.RowIndex).Cells("Property_Id").Value.ToString)
         End If
     End Sub

@@ -389,17 +389,9 @@ Partial Public Class frmMoveIn
     End Sub
 
     Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
-        ' The new tenant, moved in on the wizard's date, and its alternate contact are written.
-        ValidateActive(Me)
-        TenantBindingSource.Current("MoveInDate") = MoveInDateTimePicker.Value.Date
-        ' The name built from the name fields is set in code, which doesn't commit its binding.
-        TenantBindingSource.Current("DisplayName") = displayname.Text
-        ' The status is stored as the index of cmbStatus, in GetFilter's order, as the move-out does.
-        TenantBindingSource.Current("Status") = Math.Max(cmbStatus.SelectedIndex, 0)
-        TenantBindingSource.EndEdit()
-        TenantAlternatesBindingSource.EndEdit()
-        TenantTableAdapter.Update(_2008dataDataSet.Tenant)
-        TenantAlternatesTableAdapter.Update(_2008dataDataSet.TenantAlternates)
+        ' The new tenant, its charges, deposits and first receipt are written, unless Receive
+        ' already wrote them.
+        ReceiveMoveIn()
         frmMain.TenantTableAdapter.Fill(frmMain._2008dataDataSet.Tenant)
         Me.Close()
     End Sub
@@ -466,7 +458,7 @@ Partial Public Class frmMoveIn
     End Sub
 
     Private Sub cmbTenType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTenType.SelectedIndexChanged
-        Select Case ComboBox2.Text
+        Select Case cmbTenType.Text
             Case "Individual"
                 TenantBindingSource.Current("OccType") = 0
             Case "Business"

@@ -351,6 +351,7 @@ Partial Class frmMoveIn
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel3.Location = New System.Drawing.Point(0, 314)
+        Me.Panel3.Visible = False
         Me.Panel3.Size = New System.Drawing.Size(777, 150)
         '
         'Button3
@@ -479,336 +480,340 @@ Partial Class frmMoveIn
         'Address2TextBox
         '
         Me.Address2TextBox.Name = "Address2TextBox"
-        Me.Address2TextBox.Location = New System.Drawing.Point(8, 8)
-        Me.Address2TextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Address2TextBox.Location = New System.Drawing.Point(350, 138)
+        Me.Address2TextBox.Size = New System.Drawing.Size(150, 22)
         Me.Address2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Address2", True))
         '
         'Label56
         '
         Me.Label56.Name = "Label56"
-        Me.Label56.Location = New System.Drawing.Point(174, 8)
-        Me.Label56.Size = New System.Drawing.Size(120, 22)
-        Me.Label56.Text = ""
+        Me.Label56.Location = New System.Drawing.Point(258, 138)
+        Me.Label56.Size = New System.Drawing.Size(88, 22)
+        Me.Label56.Text = "Address 2:"
         Me.Label56.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label44
         '
         Me.Label44.Name = "Label44"
-        Me.Label44.Location = New System.Drawing.Point(300, 8)
-        Me.Label44.Size = New System.Drawing.Size(120, 22)
-        Me.Label44.Text = ""
+        Me.Label44.Location = New System.Drawing.Point(258, 112)
+        Me.Label44.Size = New System.Drawing.Size(88, 22)
+        Me.Label44.Text = "Comp:"
         Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label47
         '
         Me.Label47.Name = "Label47"
-        Me.Label47.Location = New System.Drawing.Point(426, 8)
-        Me.Label47.Size = New System.Drawing.Size(120, 22)
-        Me.Label47.Text = ""
+        Me.Label47.Location = New System.Drawing.Point(4, 112)
+        Me.Label47.Size = New System.Drawing.Size(88, 22)
+        Me.Label47.Text = "Last name:"
         Me.Label47.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox2
         '
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Location = New System.Drawing.Point(552, 8)
-        Me.TextBox2.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox2.Location = New System.Drawing.Point(350, 112)
+        Me.TextBox2.Size = New System.Drawing.Size(80, 22)
         Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Complement2", True))
         '
         'cmbStatus
         '
         Me.cmbStatus.Name = "cmbStatus"
-        Me.cmbStatus.Location = New System.Drawing.Point(8, 34)
-        Me.cmbStatus.Size = New System.Drawing.Size(160, 22)
+        Me.cmbStatus.Location = New System.Drawing.Point(350, 8)
+        Me.cmbStatus.Size = New System.Drawing.Size(150, 22)
         Me.cmbStatus.Items.AddRange(New Object() {"Active", "Application", "Bankrupt", "Eviction", "Inactive"})
         '
         'Label45
         '
         Me.Label45.Name = "Label45"
-        Me.Label45.Location = New System.Drawing.Point(174, 34)
-        Me.Label45.Size = New System.Drawing.Size(120, 22)
-        Me.Label45.Text = "Comp:"
+        Me.Label45.Location = New System.Drawing.Point(512, 86)
+        Me.Label45.Size = New System.Drawing.Size(88, 22)
+        Me.Label45.Text = "Middle initial:"
         Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'comp
         '
         Me.comp.Name = "comp"
-        Me.comp.Location = New System.Drawing.Point(300, 34)
-        Me.comp.Size = New System.Drawing.Size(160, 22)
+        Me.comp.Location = New System.Drawing.Point(350, 60)
+        Me.comp.Size = New System.Drawing.Size(80, 22)
         Me.comp.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Complement", True))
         '
         'Label46
         '
         Me.Label46.Name = "Label46"
-        Me.Label46.Location = New System.Drawing.Point(466, 34)
-        Me.Label46.Size = New System.Drawing.Size(120, 22)
-        Me.Label46.Text = "Business Name:"
+        Me.Label46.Location = New System.Drawing.Point(258, 86)
+        Me.Label46.Size = New System.Drawing.Size(88, 22)
+        Me.Label46.Text = "First name:"
         Me.Label46.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Business_NameTextBox
         '
         Me.Business_NameTextBox.Name = "Business_NameTextBox"
-        Me.Business_NameTextBox.Location = New System.Drawing.Point(592, 34)
-        Me.Business_NameTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Business_NameTextBox.Location = New System.Drawing.Point(96, 34)
+        Me.Business_NameTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Business_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Business_Name", True))
         '
         'Label43
         '
         Me.Label43.Name = "Label43"
-        Me.Label43.Location = New System.Drawing.Point(8, 60)
-        Me.Label43.Size = New System.Drawing.Size(120, 22)
+        Me.Label43.Location = New System.Drawing.Point(4, 86)
+        Me.Label43.Size = New System.Drawing.Size(88, 22)
         Me.Label43.Text = "and"
         Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblName
         '
         Me.lblName.Name = "lblName"
-        Me.lblName.Location = New System.Drawing.Point(134, 60)
-        Me.lblName.Size = New System.Drawing.Size(120, 22)
-        Me.lblName.Text = "Middle Initial:"
+        Me.lblName.Location = New System.Drawing.Point(4, 34)
+        Me.lblName.Size = New System.Drawing.Size(88, 22)
+        Me.lblName.Text = "Title:"
         Me.lblName.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'MiddleInitial
         '
         Me.MiddleInitial.Name = "MiddleInitial"
-        Me.MiddleInitial.Location = New System.Drawing.Point(260, 60)
-        Me.MiddleInitial.Size = New System.Drawing.Size(160, 22)
+        Me.MiddleInitial.Location = New System.Drawing.Point(604, 34)
+        Me.MiddleInitial.Size = New System.Drawing.Size(40, 22)
         Me.MiddleInitial.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "MI", True))
         '
         'Label17
         '
         Me.Label17.Name = "Label17"
-        Me.Label17.Location = New System.Drawing.Point(426, 60)
-        Me.Label17.Size = New System.Drawing.Size(120, 22)
-        Me.Label17.Text = "Name:"
+        Me.Label17.Location = New System.Drawing.Point(512, 8)
+        Me.Label17.Size = New System.Drawing.Size(88, 22)
+        Me.Label17.Text = "Display name:"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox4
         '
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Location = New System.Drawing.Point(552, 60)
-        Me.TextBox4.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox4.Location = New System.Drawing.Point(604, 86)
+        Me.TextBox4.Size = New System.Drawing.Size(40, 22)
         Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "MI2", True))
         '
         'TextBox3
         '
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Location = New System.Drawing.Point(8, 86)
-        Me.TextBox3.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox3.Location = New System.Drawing.Point(96, 34)
+        Me.TextBox3.Size = New System.Drawing.Size(150, 22)
         '
         'FirstName
         '
         Me.FirstName.Name = "FirstName"
-        Me.FirstName.Location = New System.Drawing.Point(174, 86)
-        Me.FirstName.Size = New System.Drawing.Size(160, 22)
+        Me.FirstName.Location = New System.Drawing.Point(350, 34)
+        Me.FirstName.Size = New System.Drawing.Size(150, 22)
         Me.FirstName.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "First_name", True))
         '
         'displayname
         '
         Me.displayname.Name = "displayname"
-        Me.displayname.Location = New System.Drawing.Point(340, 86)
-        Me.displayname.Size = New System.Drawing.Size(160, 22)
+        Me.displayname.Location = New System.Drawing.Point(604, 8)
+        Me.displayname.Size = New System.Drawing.Size(165, 22)
         Me.displayname.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "DisplayName", True))
         '
         'TextBox5
         '
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Location = New System.Drawing.Point(506, 86)
-        Me.TextBox5.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox5.Location = New System.Drawing.Point(96, 86)
+        Me.TextBox5.Size = New System.Drawing.Size(150, 22)
         Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Title2", True))
         '
         'LastName
         '
         Me.LastName.Name = "LastName"
-        Me.LastName.Location = New System.Drawing.Point(8, 112)
-        Me.LastName.Size = New System.Drawing.Size(160, 22)
+        Me.LastName.Location = New System.Drawing.Point(96, 60)
+        Me.LastName.Size = New System.Drawing.Size(150, 22)
         Me.LastName.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Surname", True))
         '
         'TextBox11
         '
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Location = New System.Drawing.Point(174, 112)
-        Me.TextBox11.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox11.Location = New System.Drawing.Point(96, 112)
+        Me.TextBox11.Size = New System.Drawing.Size(150, 22)
         Me.TextBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Surname2", True))
         '
         'TextBox36
         '
         Me.TextBox36.Name = "TextBox36"
-        Me.TextBox36.Location = New System.Drawing.Point(340, 112)
-        Me.TextBox36.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox36.Location = New System.Drawing.Point(350, 86)
+        Me.TextBox36.Size = New System.Drawing.Size(150, 22)
         Me.TextBox36.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "First_name2", True))
         '
         'Employer_TitleTextBox
         '
         Me.Employer_TitleTextBox.Name = "Employer_TitleTextBox"
-        Me.Employer_TitleTextBox.Location = New System.Drawing.Point(506, 112)
-        Me.Employer_TitleTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Employer_TitleTextBox.Location = New System.Drawing.Point(350, 242)
+        Me.Employer_TitleTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Employer_TitleTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Title", True))
         '
         'Employer_NameTextBox
         '
         Me.Employer_NameTextBox.Name = "Employer_NameTextBox"
-        Me.Employer_NameTextBox.Location = New System.Drawing.Point(8, 138)
-        Me.Employer_NameTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Employer_NameTextBox.Location = New System.Drawing.Point(96, 242)
+        Me.Employer_NameTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Employer_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Name", True))
         '
         'UsrState3
         '
         Me.UsrState3.Name = "UsrState3"
         Me.UsrState3.Location = New System.Drawing.Point(174, 138)
+        Me.UsrState3.Visible = False
         Me.UsrState3.Size = New System.Drawing.Size(60, 22)
         '
         'MaskedTextBox8
         '
         Me.MaskedTextBox8.Name = "MaskedTextBox8"
         Me.MaskedTextBox8.Location = New System.Drawing.Point(240, 138)
+        Me.MaskedTextBox8.Visible = False
         Me.MaskedTextBox8.Size = New System.Drawing.Size(120, 22)
         '
         'Employer_CityTextBox
         '
         Me.Employer_CityTextBox.Name = "Employer_CityTextBox"
-        Me.Employer_CityTextBox.Location = New System.Drawing.Point(366, 138)
-        Me.Employer_CityTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Employer_CityTextBox.Location = New System.Drawing.Point(350, 268)
+        Me.Employer_CityTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Employer_CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "City", True))
         '
         'MaskedTextBox7
         '
         Me.MaskedTextBox7.Name = "MaskedTextBox7"
-        Me.MaskedTextBox7.Location = New System.Drawing.Point(532, 138)
+        Me.MaskedTextBox7.Location = New System.Drawing.Point(604, 268)
         Me.MaskedTextBox7.Size = New System.Drawing.Size(120, 22)
         '
         'Employer_EmailTextBox
         '
         Me.Employer_EmailTextBox.Name = "Employer_EmailTextBox"
-        Me.Employer_EmailTextBox.Location = New System.Drawing.Point(8, 164)
-        Me.Employer_EmailTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Employer_EmailTextBox.Location = New System.Drawing.Point(604, 242)
+        Me.Employer_EmailTextBox.Size = New System.Drawing.Size(165, 22)
         Me.Employer_EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Email", True))
         '
         'Employer_AddrTextBox
         '
         Me.Employer_AddrTextBox.Name = "Employer_AddrTextBox"
-        Me.Employer_AddrTextBox.Location = New System.Drawing.Point(174, 164)
-        Me.Employer_AddrTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Employer_AddrTextBox.Location = New System.Drawing.Point(96, 268)
+        Me.Employer_AddrTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Employer_AddrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantAlternatesBindingSource, "Address", True))
         '
         'cmbTin
         '
         Me.cmbTin.Name = "cmbTin"
-        Me.cmbTin.Location = New System.Drawing.Point(340, 164)
-        Me.cmbTin.Size = New System.Drawing.Size(160, 22)
+        Me.cmbTin.Location = New System.Drawing.Point(4, 216)
+        Me.cmbTin.Size = New System.Drawing.Size(88, 22)
         Me.cmbTin.Items.AddRange(New Object() {"Soc Sec Number", "Tax ID Number"})
         '
         'Drivers_LicTextBox
         '
         Me.Drivers_LicTextBox.Name = "Drivers_LicTextBox"
-        Me.Drivers_LicTextBox.Location = New System.Drawing.Point(506, 164)
-        Me.Drivers_LicTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Drivers_LicTextBox.Location = New System.Drawing.Point(350, 216)
+        Me.Drivers_LicTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Drivers_LicTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Drivers_Lic", True))
         '
         'MaskedTextBox3
         '
         Me.MaskedTextBox3.Name = "MaskedTextBox3"
-        Me.MaskedTextBox3.Location = New System.Drawing.Point(8, 190)
+        Me.MaskedTextBox3.Location = New System.Drawing.Point(350, 190)
         Me.MaskedTextBox3.Size = New System.Drawing.Size(120, 22)
         '
         'EmailTextBox
         '
         Me.EmailTextBox.Name = "EmailTextBox"
-        Me.EmailTextBox.Location = New System.Drawing.Point(134, 190)
-        Me.EmailTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.EmailTextBox.Location = New System.Drawing.Point(604, 164)
+        Me.EmailTextBox.Size = New System.Drawing.Size(165, 22)
         Me.EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Email", True))
         '
         'MskSSN
         '
         Me.MskSSN.Name = "MskSSN"
-        Me.MskSSN.Location = New System.Drawing.Point(300, 190)
+        Me.MskSSN.Location = New System.Drawing.Point(96, 216)
         Me.MskSSN.Size = New System.Drawing.Size(120, 22)
         '
         'MaskedTextBox2
         '
         Me.MaskedTextBox2.Name = "MaskedTextBox2"
-        Me.MaskedTextBox2.Location = New System.Drawing.Point(426, 190)
+        Me.MaskedTextBox2.Location = New System.Drawing.Point(96, 190)
         Me.MaskedTextBox2.Size = New System.Drawing.Size(120, 22)
         '
         'Label55
         '
         Me.Label55.Name = "Label55"
-        Me.Label55.Location = New System.Drawing.Point(8, 216)
-        Me.Label55.Size = New System.Drawing.Size(120, 22)
-        Me.Label55.Text = "Ten Type:"
+        Me.Label55.Location = New System.Drawing.Point(4, 8)
+        Me.Label55.Size = New System.Drawing.Size(88, 22)
+        Me.Label55.Text = "Tenant type:"
         Me.Label55.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmbTenType
         '
         Me.cmbTenType.Name = "cmbTenType"
-        Me.cmbTenType.Location = New System.Drawing.Point(134, 216)
-        Me.cmbTenType.Size = New System.Drawing.Size(160, 22)
+        Me.cmbTenType.Location = New System.Drawing.Point(96, 8)
+        Me.cmbTenType.Size = New System.Drawing.Size(150, 22)
         Me.cmbTenType.Items.AddRange(New Object() {"Individual", "Couple", "Business"})
         '
         'UsrZip1
         '
         Me.UsrZip1.Name = "UsrZip1"
-        Me.UsrZip1.Location = New System.Drawing.Point(300, 216)
+        Me.UsrZip1.Location = New System.Drawing.Point(258, 164)
         Me.UsrZip1.Size = New System.Drawing.Size(110, 22)
         '
         'Label34
         '
         Me.Label34.Name = "Label34"
-        Me.Label34.Location = New System.Drawing.Point(416, 216)
-        Me.Label34.Size = New System.Drawing.Size(120, 22)
-        Me.Label34.Text = ""
+        Me.Label34.Location = New System.Drawing.Point(4, 190)
+        Me.Label34.Size = New System.Drawing.Size(88, 22)
+        Me.Label34.Text = "Home phone:"
         Me.Label34.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox12
         '
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Location = New System.Drawing.Point(542, 216)
+        Me.TextBox12.Visible = False
         Me.TextBox12.Size = New System.Drawing.Size(160, 22)
         '
         'Label35
         '
         Me.Label35.Name = "Label35"
-        Me.Label35.Location = New System.Drawing.Point(8, 242)
-        Me.Label35.Size = New System.Drawing.Size(120, 22)
-        Me.Label35.Text = ""
+        Me.Label35.Location = New System.Drawing.Point(258, 190)
+        Me.Label35.Size = New System.Drawing.Size(88, 22)
+        Me.Label35.Text = "Work phone:"
         Me.Label35.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox13
         '
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Location = New System.Drawing.Point(134, 242)
+        Me.TextBox13.Visible = False
         Me.TextBox13.Size = New System.Drawing.Size(160, 22)
         '
         'CityTextBox
         '
         Me.CityTextBox.Name = "CityTextBox"
-        Me.CityTextBox.Location = New System.Drawing.Point(300, 242)
-        Me.CityTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.CityTextBox.Location = New System.Drawing.Point(604, 138)
+        Me.CityTextBox.Size = New System.Drawing.Size(165, 22)
         Me.CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "City", True))
         '
         'MaskedTextBox4
         '
         Me.MaskedTextBox4.Name = "MaskedTextBox4"
-        Me.MaskedTextBox4.Location = New System.Drawing.Point(466, 242)
+        Me.MaskedTextBox4.Location = New System.Drawing.Point(604, 190)
         Me.MaskedTextBox4.Size = New System.Drawing.Size(120, 22)
         '
         'UsrState1
         '
         Me.UsrState1.Name = "UsrState1"
-        Me.UsrState1.Location = New System.Drawing.Point(592, 242)
+        Me.UsrState1.Location = New System.Drawing.Point(96, 164)
         Me.UsrState1.Size = New System.Drawing.Size(60, 22)
         '
         'AddressTextBox
         '
         Me.AddressTextBox.Name = "AddressTextBox"
-        Me.AddressTextBox.Location = New System.Drawing.Point(8, 268)
-        Me.AddressTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.AddressTextBox.Location = New System.Drawing.Point(96, 138)
+        Me.AddressTextBox.Size = New System.Drawing.Size(150, 22)
         Me.AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Address", True))
         '
         'CommentsTextBox
         '
         Me.CommentsTextBox.Name = "CommentsTextBox"
-        Me.CommentsTextBox.Location = New System.Drawing.Point(4, 300)
-        Me.CommentsTextBox.Size = New System.Drawing.Size(769, 50)
+        Me.CommentsTextBox.Location = New System.Drawing.Point(96, 294)
+        Me.CommentsTextBox.Size = New System.Drawing.Size(673, 60)
         Me.CommentsTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.CommentsTextBox.Multiline = True
         Me.CommentsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -871,7 +876,7 @@ Partial Class frmMoveIn
         Me.Label20.Name = "Label20"
         Me.Label20.Location = New System.Drawing.Point(8, 8)
         Me.Label20.Size = New System.Drawing.Size(120, 22)
-        Me.Label20.Text = ""
+        Me.Label20.Text = "Moving into:"
         Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblProperty
@@ -892,8 +897,8 @@ Partial Class frmMoveIn
         '
         Me.Label36.Name = "Label36"
         Me.Label36.Location = New System.Drawing.Point(8, 34)
-        Me.Label36.Size = New System.Drawing.Size(120, 22)
-        Me.Label36.Text = ""
+        Me.Label36.Size = New System.Drawing.Size(400, 22)
+        Me.Label36.Text = "Choose a vacant unit in the list on the left."
         Me.Label36.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'SplitContainer2
@@ -916,96 +921,97 @@ Partial Class frmMoveIn
         '
         Me.Day_Rent_DueTextBox1.Name = "Day_Rent_DueTextBox1"
         Me.Day_Rent_DueTextBox1.Location = New System.Drawing.Point(8, 8)
+        Me.Day_Rent_DueTextBox1.Visible = False
         Me.Day_Rent_DueTextBox1.Size = New System.Drawing.Size(160, 22)
         '
         'cmbRentType
         '
         Me.cmbRentType.Name = "cmbRentType"
-        Me.cmbRentType.Location = New System.Drawing.Point(174, 8)
-        Me.cmbRentType.Size = New System.Drawing.Size(160, 22)
+        Me.cmbRentType.Location = New System.Drawing.Point(604, 4)
+        Me.cmbRentType.Size = New System.Drawing.Size(130, 22)
         Me.cmbRentType.Items.AddRange(New Object() {"Weekly", "Bi-Weekly", "Monthly", "Bi-Monthly", "Quarterly", "Semi-Annually", "Annually", "Other"})
         '
         'Date_Next_DueDateTimePicker1
         '
         Me.Date_Next_DueDateTimePicker1.Name = "Date_Next_DueDateTimePicker1"
-        Me.Date_Next_DueDateTimePicker1.Location = New System.Drawing.Point(340, 8)
-        Me.Date_Next_DueDateTimePicker1.Size = New System.Drawing.Size(140, 22)
+        Me.Date_Next_DueDateTimePicker1.Location = New System.Drawing.Point(350, 4)
+        Me.Date_Next_DueDateTimePicker1.Size = New System.Drawing.Size(150, 22)
         Me.Date_Next_DueDateTimePicker1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TenantBindingSource, "Date_Next_Due", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'Late_Fee_ChargeTextBox
         '
         Me.Late_Fee_ChargeTextBox.Name = "Late_Fee_ChargeTextBox"
-        Me.Late_Fee_ChargeTextBox.Location = New System.Drawing.Point(8, 34)
-        Me.Late_Fee_ChargeTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Late_Fee_ChargeTextBox.Location = New System.Drawing.Point(96, 32)
+        Me.Late_Fee_ChargeTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Late_Fee_ChargeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Late_Fee_Charge", True))
         '
         'NumericUpDown1
         '
         Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Location = New System.Drawing.Point(174, 34)
-        Me.NumericUpDown1.Size = New System.Drawing.Size(70, 22)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(350, 32)
+        Me.NumericUpDown1.Size = New System.Drawing.Size(60, 22)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         '
         'Rent_ChargeTextBox
         '
         Me.Rent_ChargeTextBox.Name = "Rent_ChargeTextBox"
-        Me.Rent_ChargeTextBox.Location = New System.Drawing.Point(250, 34)
-        Me.Rent_ChargeTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Rent_ChargeTextBox.Location = New System.Drawing.Point(96, 4)
+        Me.Rent_ChargeTextBox.Size = New System.Drawing.Size(150, 22)
         Me.Rent_ChargeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Rent_Charge", True))
         '
         'ComboBox5
         '
         Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Location = New System.Drawing.Point(8, 8)
-        Me.ComboBox5.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox5.Location = New System.Drawing.Point(350, 4)
+        Me.ComboBox5.Size = New System.Drawing.Size(150, 22)
         '
         'Label22
         '
         Me.Label22.Name = "Label22"
-        Me.Label22.Location = New System.Drawing.Point(174, 8)
-        Me.Label22.Size = New System.Drawing.Size(120, 22)
+        Me.Label22.Location = New System.Drawing.Point(4, 4)
+        Me.Label22.Size = New System.Drawing.Size(88, 22)
         Me.Label22.Text = "Rent:"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmbRent
         '
         Me.cmbRent.Name = "cmbRent"
-        Me.cmbRent.Location = New System.Drawing.Point(300, 8)
-        Me.cmbRent.Size = New System.Drawing.Size(160, 22)
+        Me.cmbRent.Location = New System.Drawing.Point(96, 4)
+        Me.cmbRent.Size = New System.Drawing.Size(150, 22)
         Me.cmbRent.Items.AddRange(New Object() {"Month-to-Month", "Lease"})
         '
         'Label60
         '
         Me.Label60.Name = "Label60"
-        Me.Label60.Location = New System.Drawing.Point(8, 34)
-        Me.Label60.Size = New System.Drawing.Size(120, 22)
-        Me.Label60.Text = ""
+        Me.Label60.Location = New System.Drawing.Point(512, 28)
+        Me.Label60.Size = New System.Drawing.Size(240, 22)
+        Me.Label60.Text = "Month to month: no lease is signed."
         Me.Label60.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label72
         '
         Me.Label72.Name = "Label72"
-        Me.Label72.Location = New System.Drawing.Point(134, 34)
-        Me.Label72.Size = New System.Drawing.Size(120, 22)
-        Me.Label72.Text = ""
+        Me.Label72.Location = New System.Drawing.Point(4, 28)
+        Me.Label72.Size = New System.Drawing.Size(88, 22)
+        Me.Label72.Text = "Move-in date:"
         Me.Label72.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'DateTimePicker9
         '
         Me.DateTimePicker9.Name = "DateTimePicker9"
-        Me.DateTimePicker9.Location = New System.Drawing.Point(260, 34)
-        Me.DateTimePicker9.Size = New System.Drawing.Size(140, 22)
+        Me.DateTimePicker9.Location = New System.Drawing.Point(350, 28)
+        Me.DateTimePicker9.Size = New System.Drawing.Size(150, 22)
         '
         'MoveInDateTimePicker
         '
         Me.MoveInDateTimePicker.Name = "MoveInDateTimePicker"
-        Me.MoveInDateTimePicker.Location = New System.Drawing.Point(8, 60)
-        Me.MoveInDateTimePicker.Size = New System.Drawing.Size(140, 22)
+        Me.MoveInDateTimePicker.Location = New System.Drawing.Point(96, 28)
+        Me.MoveInDateTimePicker.Size = New System.Drawing.Size(150, 22)
         '
         'UsrAcct4
         '
         Me.UsrAcct4.Name = "UsrAcct4"
-        Me.UsrAcct4.Location = New System.Drawing.Point(154, 60)
+        Me.UsrAcct4.Location = New System.Drawing.Point(350, 216)
         Me.UsrAcct4.Size = New System.Drawing.Size(230, 22)
         Me.SplitContainer2.Panel1.AutoScroll = True
         '
@@ -1343,6 +1349,7 @@ Partial Class frmMoveIn
         '
         Me.Label52.Name = "Label52"
         Me.Label52.Location = New System.Drawing.Point(184, 8)
+        Me.Label52.Visible = False
         Me.Label52.Size = New System.Drawing.Size(120, 22)
         Me.Label52.Text = ""
         Me.Label52.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1351,27 +1358,30 @@ Partial Class frmMoveIn
         '
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Location = New System.Drawing.Point(310, 8)
+        Me.ComboBox2.Visible = False
         Me.ComboBox2.Size = New System.Drawing.Size(160, 22)
         '
         'NumericUpDown2
         '
         Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Location = New System.Drawing.Point(8, 8)
-        Me.NumericUpDown2.Size = New System.Drawing.Size(70, 22)
-        Me.NumericUpDown2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown2.Location = New System.Drawing.Point(604, 8)
+        Me.NumericUpDown2.Size = New System.Drawing.Size(60, 22)
+        Me.NumericUpDown2.Maximum = New Decimal(New Integer() {28, 0, 0, 0})
         '
         'Label25
         '
         Me.Label25.Name = "Label25"
         Me.Label25.Location = New System.Drawing.Point(84, 8)
+        Me.Label25.Visible = False
         Me.Label25.Size = New System.Drawing.Size(120, 22)
-        Me.Label25.Text = ""
+        Me.Label25.Text = "Rent due day:"
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'NumericUpDown3
         '
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.Location = New System.Drawing.Point(210, 8)
+        Me.NumericUpDown3.Visible = False
         Me.NumericUpDown3.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown3.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         '
@@ -1379,202 +1389,205 @@ Partial Class frmMoveIn
         '
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Location = New System.Drawing.Point(286, 8)
+        Me.TextBox15.Visible = False
         Me.TextBox15.Size = New System.Drawing.Size(160, 22)
         '
         'TextBox14
         '
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Location = New System.Drawing.Point(452, 8)
+        Me.TextBox14.Visible = False
         Me.TextBox14.Size = New System.Drawing.Size(160, 22)
         '
         'txtOneTime
         '
         Me.txtOneTime.Name = "txtOneTime"
-        Me.txtOneTime.Location = New System.Drawing.Point(8, 34)
-        Me.txtOneTime.Size = New System.Drawing.Size(160, 22)
+        Me.txtOneTime.Location = New System.Drawing.Point(604, 112)
+        Me.txtOneTime.Size = New System.Drawing.Size(110, 22)
         '
         'btnOneTime
         '
         Me.btnOneTime.Name = "btnOneTime"
-        Me.btnOneTime.Location = New System.Drawing.Point(174, 34)
-        Me.btnOneTime.Size = New System.Drawing.Size(100, 22)
+        Me.btnOneTime.Location = New System.Drawing.Point(258, 112)
+        Me.btnOneTime.Size = New System.Drawing.Size(150, 22)
         Me.btnOneTime.Text = "One-Time Charges..."
         Me.btnOneTime.UseVisualStyleBackColor = True
         '
         'Label69
         '
         Me.Label69.Name = "Label69"
-        Me.Label69.Location = New System.Drawing.Point(280, 34)
-        Me.Label69.Size = New System.Drawing.Size(120, 22)
-        Me.Label69.Text = "Dailyrate:"
+        Me.Label69.Location = New System.Drawing.Point(258, 8)
+        Me.Label69.Size = New System.Drawing.Size(88, 22)
+        Me.Label69.Text = "Daily rate:"
         Me.Label69.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblDailyrate
         '
         Me.lblDailyrate.Name = "lblDailyrate"
-        Me.lblDailyrate.Location = New System.Drawing.Point(406, 34)
-        Me.lblDailyrate.Size = New System.Drawing.Size(160, 22)
+        Me.lblDailyrate.Location = New System.Drawing.Point(350, 8)
+        Me.lblDailyrate.Size = New System.Drawing.Size(110, 22)
         '
         'lblDepWarning
         '
         Me.lblDepWarning.Name = "lblDepWarning"
-        Me.lblDepWarning.Location = New System.Drawing.Point(572, 34)
-        Me.lblDepWarning.Size = New System.Drawing.Size(120, 22)
+        Me.lblDepWarning.Location = New System.Drawing.Point(258, 250)
+        Me.lblDepWarning.Size = New System.Drawing.Size(400, 22)
         Me.lblDepWarning.Text = ""
         Me.lblDepWarning.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label80
         '
         Me.Label80.Name = "Label80"
-        Me.Label80.Location = New System.Drawing.Point(8, 60)
-        Me.Label80.Size = New System.Drawing.Size(120, 22)
-        Me.Label80.Text = "Taxes:"
+        Me.Label80.Location = New System.Drawing.Point(4, 138)
+        Me.Label80.Size = New System.Drawing.Size(88, 22)
+        Me.Label80.Text = "Tax rate (%):"
         Me.Label80.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'nudTaxes
         '
         Me.nudTaxes.Name = "nudTaxes"
-        Me.nudTaxes.Location = New System.Drawing.Point(134, 60)
-        Me.nudTaxes.Size = New System.Drawing.Size(70, 22)
+        Me.nudTaxes.Location = New System.Drawing.Point(96, 138)
+        Me.nudTaxes.Size = New System.Drawing.Size(60, 22)
         Me.nudTaxes.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         '
         'lblPercent
         '
         Me.lblPercent.Name = "lblPercent"
-        Me.lblPercent.Location = New System.Drawing.Point(210, 60)
-        Me.lblPercent.Size = New System.Drawing.Size(120, 22)
-        Me.lblPercent.Text = ""
+        Me.lblPercent.Location = New System.Drawing.Point(160, 138)
+        Me.lblPercent.Size = New System.Drawing.Size(30, 22)
+        Me.lblPercent.Text = "%"
         Me.lblPercent.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label65
         '
         Me.Label65.Name = "Label65"
-        Me.Label65.Location = New System.Drawing.Point(336, 60)
-        Me.Label65.Size = New System.Drawing.Size(120, 22)
-        Me.Label65.Text = ""
+        Me.Label65.Location = New System.Drawing.Point(258, 138)
+        Me.Label65.Size = New System.Drawing.Size(88, 22)
+        Me.Label65.Text = "Tax:"
         Me.Label65.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox42
         '
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Location = New System.Drawing.Point(462, 60)
-        Me.TextBox42.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox42.Location = New System.Drawing.Point(350, 138)
+        Me.TextBox42.Size = New System.Drawing.Size(110, 22)
         '
         'Label33
         '
         Me.Label33.Name = "Label33"
-        Me.Label33.Location = New System.Drawing.Point(8, 86)
-        Me.Label33.Size = New System.Drawing.Size(120, 22)
-        Me.Label33.Text = ""
+        Me.Label33.Location = New System.Drawing.Point(4, 86)
+        Me.Label33.Size = New System.Drawing.Size(88, 22)
+        Me.Label33.Text = "Application fee:"
         Me.Label33.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox21
         '
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Location = New System.Drawing.Point(134, 86)
-        Me.TextBox21.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox21.Location = New System.Drawing.Point(96, 86)
+        Me.TextBox21.Size = New System.Drawing.Size(110, 22)
         '
         'UsrAcct1
         '
         Me.UsrAcct1.Name = "UsrAcct1"
-        Me.UsrAcct1.Location = New System.Drawing.Point(300, 86)
+        Me.UsrAcct1.Location = New System.Drawing.Point(350, 86)
         Me.UsrAcct1.Size = New System.Drawing.Size(230, 22)
         '
         'Label31
         '
         Me.Label31.Name = "Label31"
-        Me.Label31.Location = New System.Drawing.Point(8, 112)
-        Me.Label31.Size = New System.Drawing.Size(120, 22)
-        Me.Label31.Text = ""
+        Me.Label31.Location = New System.Drawing.Point(4, 164)
+        Me.Label31.Size = New System.Drawing.Size(88, 22)
+        Me.Label31.Text = "Security dep.:"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox20
         '
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Location = New System.Drawing.Point(134, 112)
-        Me.TextBox20.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox20.Location = New System.Drawing.Point(96, 164)
+        Me.TextBox20.Size = New System.Drawing.Size(110, 22)
         '
         'Label30
         '
         Me.Label30.Name = "Label30"
-        Me.Label30.Location = New System.Drawing.Point(300, 112)
-        Me.Label30.Size = New System.Drawing.Size(120, 22)
-        Me.Label30.Text = ""
+        Me.Label30.Location = New System.Drawing.Point(4, 190)
+        Me.Label30.Size = New System.Drawing.Size(88, 22)
+        Me.Label30.Text = "Last month:"
         Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox19
         '
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Location = New System.Drawing.Point(426, 112)
-        Me.TextBox19.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox19.Location = New System.Drawing.Point(96, 190)
+        Me.TextBox19.Size = New System.Drawing.Size(110, 22)
         '
         'Label28
         '
         Me.Label28.Name = "Label28"
-        Me.Label28.Location = New System.Drawing.Point(8, 138)
-        Me.Label28.Size = New System.Drawing.Size(120, 22)
-        Me.Label28.Text = ""
+        Me.Label28.Location = New System.Drawing.Point(4, 216)
+        Me.Label28.Size = New System.Drawing.Size(88, 22)
+        Me.Label28.Text = "Pet/cleaning:"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox17
         '
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Location = New System.Drawing.Point(134, 138)
-        Me.TextBox17.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox17.Location = New System.Drawing.Point(96, 216)
+        Me.TextBox17.Size = New System.Drawing.Size(110, 22)
         '
         'Label29
         '
         Me.Label29.Name = "Label29"
-        Me.Label29.Location = New System.Drawing.Point(300, 138)
-        Me.Label29.Size = New System.Drawing.Size(120, 22)
-        Me.Label29.Text = ""
+        Me.Label29.Location = New System.Drawing.Point(4, 112)
+        Me.Label29.Size = New System.Drawing.Size(88, 22)
+        Me.Label29.Text = "Other fees:"
         Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox18
         '
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Location = New System.Drawing.Point(426, 138)
-        Me.TextBox18.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox18.Location = New System.Drawing.Point(96, 112)
+        Me.TextBox18.Size = New System.Drawing.Size(110, 22)
         '
         'Label27
         '
         Me.Label27.Name = "Label27"
-        Me.Label27.Location = New System.Drawing.Point(8, 164)
-        Me.Label27.Size = New System.Drawing.Size(120, 22)
-        Me.Label27.Text = ""
+        Me.Label27.Location = New System.Drawing.Point(4, 8)
+        Me.Label27.Size = New System.Drawing.Size(88, 22)
+        Me.Label27.Text = "Monthly rent:"
         Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox16
         '
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Location = New System.Drawing.Point(134, 164)
-        Me.TextBox16.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox16.Location = New System.Drawing.Point(96, 8)
+        Me.TextBox16.Size = New System.Drawing.Size(110, 22)
         '
         'Label26
         '
         Me.Label26.Name = "Label26"
-        Me.Label26.Location = New System.Drawing.Point(300, 164)
-        Me.Label26.Size = New System.Drawing.Size(120, 22)
-        Me.Label26.Text = "Prorated Rent:"
+        Me.Label26.Location = New System.Drawing.Point(4, 34)
+        Me.Label26.Size = New System.Drawing.Size(88, 22)
+        Me.Label26.Text = "Prorated rent:"
         Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtProratedRent
         '
         Me.txtProratedRent.Name = "txtProratedRent"
-        Me.txtProratedRent.Location = New System.Drawing.Point(426, 164)
-        Me.txtProratedRent.Size = New System.Drawing.Size(160, 22)
+        Me.txtProratedRent.Location = New System.Drawing.Point(96, 34)
+        Me.txtProratedRent.Size = New System.Drawing.Size(110, 22)
         '
         'ckRounding
         '
         Me.ckRounding.Name = "ckRounding"
-        Me.ckRounding.Location = New System.Drawing.Point(592, 164)
-        Me.ckRounding.Size = New System.Drawing.Size(170, 22)
-        Me.ckRounding.Text = "Round"
+        Me.ckRounding.Location = New System.Drawing.Point(258, 34)
+        Me.ckRounding.Size = New System.Drawing.Size(180, 22)
+        Me.ckRounding.Text = "Round to whole dollars"
         '
         'Label24
         '
         Me.Label24.Name = "Label24"
         Me.Label24.Location = New System.Drawing.Point(8, 190)
+        Me.Label24.Visible = False
         Me.Label24.Size = New System.Drawing.Size(120, 22)
         Me.Label24.Text = ""
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1582,59 +1595,63 @@ Partial Class frmMoveIn
         'btnRecalc
         '
         Me.btnRecalc.Name = "btnRecalc"
-        Me.btnRecalc.Location = New System.Drawing.Point(134, 190)
-        Me.btnRecalc.Size = New System.Drawing.Size(100, 22)
+        Me.btnRecalc.Location = New System.Drawing.Point(512, 34)
+        Me.btnRecalc.Size = New System.Drawing.Size(120, 22)
         Me.btnRecalc.Text = "Recalculate"
         Me.btnRecalc.UseVisualStyleBackColor = True
         '
         'Label23
         '
         Me.Label23.Name = "Label23"
-        Me.Label23.Location = New System.Drawing.Point(240, 190)
-        Me.Label23.Size = New System.Drawing.Size(120, 22)
-        Me.Label23.Text = "Daysto Due:"
+        Me.Label23.Location = New System.Drawing.Point(4, 60)
+        Me.Label23.Size = New System.Drawing.Size(88, 22)
+        Me.Label23.Text = "Days to due:"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TxtDaystoDue
         '
         Me.TxtDaystoDue.Name = "TxtDaystoDue"
-        Me.TxtDaystoDue.Location = New System.Drawing.Point(366, 190)
-        Me.TxtDaystoDue.Size = New System.Drawing.Size(160, 22)
+        Me.TxtDaystoDue.Location = New System.Drawing.Point(96, 60)
+        Me.TxtDaystoDue.Size = New System.Drawing.Size(60, 22)
         '
         'UsrAcct3
         '
         Me.UsrAcct3.Name = "UsrAcct3"
-        Me.UsrAcct3.Location = New System.Drawing.Point(532, 190)
+        Me.UsrAcct3.Location = New System.Drawing.Point(350, 190)
         Me.UsrAcct3.Size = New System.Drawing.Size(230, 22)
         '
         'UsrAcct2
         '
         Me.UsrAcct2.Name = "UsrAcct2"
-        Me.UsrAcct2.Location = New System.Drawing.Point(8, 216)
+        Me.UsrAcct2.Location = New System.Drawing.Point(350, 164)
         Me.UsrAcct2.Size = New System.Drawing.Size(230, 22)
         '
         'ComboBox1
         '
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Location = New System.Drawing.Point(244, 216)
+        Me.ComboBox1.Visible = False
         Me.ComboBox1.Size = New System.Drawing.Size(160, 22)
         '
         'ComboBox7
         '
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Location = New System.Drawing.Point(410, 216)
+        Me.ComboBox7.Visible = False
         Me.ComboBox7.Size = New System.Drawing.Size(160, 22)
         '
         'ComboBox10
         '
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Location = New System.Drawing.Point(576, 216)
+        Me.ComboBox10.Visible = False
         Me.ComboBox10.Size = New System.Drawing.Size(160, 22)
         '
         'Button13
         '
         Me.Button13.Name = "Button13"
         Me.Button13.Location = New System.Drawing.Point(8, 242)
+        Me.Button13.Visible = False
         Me.Button13.Size = New System.Drawing.Size(100, 22)
         Me.Button13.Text = "Button13"
         Me.Button13.UseVisualStyleBackColor = True
@@ -1643,6 +1660,7 @@ Partial Class frmMoveIn
         '
         Me.Button14.Name = "Button14"
         Me.Button14.Location = New System.Drawing.Point(114, 242)
+        Me.Button14.Visible = False
         Me.Button14.Size = New System.Drawing.Size(100, 22)
         Me.Button14.Text = "Button14"
         Me.Button14.UseVisualStyleBackColor = True
@@ -1650,21 +1668,22 @@ Partial Class frmMoveIn
         'Label38
         '
         Me.Label38.Name = "Label38"
-        Me.Label38.Location = New System.Drawing.Point(220, 242)
-        Me.Label38.Size = New System.Drawing.Size(120, 22)
-        Me.Label38.Text = ""
+        Me.Label38.Location = New System.Drawing.Point(4, 250)
+        Me.Label38.Size = New System.Drawing.Size(88, 22)
+        Me.Label38.Text = "Total due:"
         Me.Label38.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox22
         '
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Location = New System.Drawing.Point(346, 242)
-        Me.TextBox22.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox22.Location = New System.Drawing.Point(96, 250)
+        Me.TextBox22.Size = New System.Drawing.Size(110, 22)
         '
         'DataGridView2
         '
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Location = New System.Drawing.Point(4, 274)
+        Me.DataGridView2.Visible = False
         Me.DataGridView2.Size = New System.Drawing.Size(769, 156)
         Me.DataGridView2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1})
@@ -1701,21 +1720,21 @@ Partial Class frmMoveIn
         '
         Me.gbOutOfBalance.Name = "gbOutOfBalance"
         Me.gbOutOfBalance.Location = New System.Drawing.Point(480, 4)
-        Me.gbOutOfBalance.Size = New System.Drawing.Size(280, 120)
+        Me.gbOutOfBalance.Size = New System.Drawing.Size(290, 110)
         Me.gbOutOfBalance.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'lblNot
         '
         Me.lblNot.Name = "lblNot"
-        Me.lblNot.Location = New System.Drawing.Point(8, 8)
-        Me.lblNot.Size = New System.Drawing.Size(120, 22)
+        Me.lblNot.Location = New System.Drawing.Point(4, 4)
+        Me.lblNot.Size = New System.Drawing.Size(270, 22)
         Me.lblNot.Text = "Out of balance"
         Me.lblNot.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblBalance
         '
         Me.lblBalance.Name = "lblBalance"
-        Me.lblBalance.Location = New System.Drawing.Point(8, 34)
+        Me.lblBalance.Location = New System.Drawing.Point(4, 30)
         Me.lblBalance.Size = New System.Drawing.Size(120, 22)
         Me.lblBalance.Text = "Difference:"
         Me.lblBalance.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1723,43 +1742,44 @@ Partial Class frmMoveIn
         'difference
         '
         Me.difference.Name = "difference"
-        Me.difference.Location = New System.Drawing.Point(8, 60)
-        Me.difference.Size = New System.Drawing.Size(160, 22)
+        Me.difference.Location = New System.Drawing.Point(130, 30)
+        Me.difference.Size = New System.Drawing.Size(120, 22)
         '
         'Label66
         '
         Me.Label66.Name = "Label66"
-        Me.Label66.Location = New System.Drawing.Point(8, 86)
-        Me.Label66.Size = New System.Drawing.Size(120, 22)
-        Me.Label66.Text = ""
+        Me.Label66.Location = New System.Drawing.Point(4, 56)
+        Me.Label66.Size = New System.Drawing.Size(126, 22)
+        Me.Label66.Text = "Amount received:"
         Me.Label66.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label67
         '
         Me.Label67.Name = "Label67"
-        Me.Label67.Location = New System.Drawing.Point(8, 112)
+        Me.Label67.Location = New System.Drawing.Point(4, 56)
         Me.Label67.Size = New System.Drawing.Size(120, 22)
-        Me.Label67.Text = "Amtspread:"
+        Me.Label67.Text = "Amount spread:"
         Me.Label67.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'amtspread
         '
         Me.amtspread.Name = "amtspread"
-        Me.amtspread.Location = New System.Drawing.Point(8, 138)
-        Me.amtspread.Size = New System.Drawing.Size(160, 22)
+        Me.amtspread.Location = New System.Drawing.Point(130, 56)
+        Me.amtspread.Size = New System.Drawing.Size(120, 22)
         '
         'amtrcvd
         '
         Me.amtrcvd.Name = "amtrcvd"
         Me.amtrcvd.Location = New System.Drawing.Point(8, 164)
+        Me.amtrcvd.Visible = False
         Me.amtrcvd.Size = New System.Drawing.Size(160, 22)
         '
         'Label68
         '
         Me.Label68.Name = "Label68"
-        Me.Label68.Location = New System.Drawing.Point(8, 190)
-        Me.Label68.Size = New System.Drawing.Size(120, 22)
-        Me.Label68.Text = ""
+        Me.Label68.Location = New System.Drawing.Point(4, 166)
+        Me.Label68.Size = New System.Drawing.Size(160, 22)
+        Me.Label68.Text = "Taxes:"
         Me.Label68.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.gbOutOfBalance.AutoScroll = True
         '
@@ -1779,219 +1799,218 @@ Partial Class frmMoveIn
         '
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Location = New System.Drawing.Point(4, 4)
-        Me.Panel5.Size = New System.Drawing.Size(470, 140)
+        Me.Panel5.Size = New System.Drawing.Size(470, 222)
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'btnReceipt
         '
         Me.btnReceipt.Name = "btnReceipt"
-        Me.btnReceipt.Location = New System.Drawing.Point(8, 8)
-        Me.btnReceipt.Size = New System.Drawing.Size(100, 22)
-        Me.btnReceipt.Text = "Receipt"
+        Me.btnReceipt.Location = New System.Drawing.Point(134, 8)
+        Me.btnReceipt.Size = New System.Drawing.Size(120, 24)
+        Me.btnReceipt.Text = "Print Receipt"
         Me.btnReceipt.UseVisualStyleBackColor = True
         '
         'apprcvd
         '
         Me.apprcvd.Name = "apprcvd"
-        Me.apprcvd.Location = New System.Drawing.Point(114, 8)
-        Me.apprcvd.Size = New System.Drawing.Size(160, 22)
+        Me.apprcvd.Location = New System.Drawing.Point(300, 46)
+        Me.apprcvd.Size = New System.Drawing.Size(120, 22)
         '
         'cleaningrcvd
         '
         Me.cleaningrcvd.Name = "cleaningrcvd"
-        Me.cleaningrcvd.Location = New System.Drawing.Point(280, 8)
-        Me.cleaningrcvd.Size = New System.Drawing.Size(160, 22)
+        Me.cleaningrcvd.Location = New System.Drawing.Point(300, 142)
+        Me.cleaningrcvd.Size = New System.Drawing.Size(120, 22)
         '
         'secRcvd
         '
         Me.secRcvd.Name = "secRcvd"
-        Me.secRcvd.Location = New System.Drawing.Point(8, 34)
-        Me.secRcvd.Size = New System.Drawing.Size(160, 22)
+        Me.secRcvd.Location = New System.Drawing.Point(300, 94)
+        Me.secRcvd.Size = New System.Drawing.Size(120, 22)
         '
         'lastmoRcvd
         '
         Me.lastmoRcvd.Name = "lastmoRcvd"
-        Me.lastmoRcvd.Location = New System.Drawing.Point(174, 34)
-        Me.lastmoRcvd.Size = New System.Drawing.Size(160, 22)
+        Me.lastmoRcvd.Location = New System.Drawing.Point(300, 118)
+        Me.lastmoRcvd.Size = New System.Drawing.Size(120, 22)
         '
         'ttlrcvd
         '
         Me.ttlrcvd.Name = "ttlrcvd"
-        Me.ttlrcvd.Location = New System.Drawing.Point(8, 60)
-        Me.ttlrcvd.Size = New System.Drawing.Size(160, 22)
+        Me.ttlrcvd.Location = New System.Drawing.Point(300, 190)
+        Me.ttlrcvd.Size = New System.Drawing.Size(120, 22)
         '
         'rentrcvd
         '
         Me.rentrcvd.Name = "rentrcvd"
-        Me.rentrcvd.Location = New System.Drawing.Point(174, 60)
-        Me.rentrcvd.Size = New System.Drawing.Size(160, 22)
+        Me.rentrcvd.Location = New System.Drawing.Point(300, 22)
+        Me.rentrcvd.Size = New System.Drawing.Size(120, 22)
         '
         'feesrcvd
         '
         Me.feesrcvd.Name = "feesrcvd"
-        Me.feesrcvd.Location = New System.Drawing.Point(8, 86)
-        Me.feesrcvd.Size = New System.Drawing.Size(160, 22)
+        Me.feesrcvd.Location = New System.Drawing.Point(300, 70)
+        Me.feesrcvd.Size = New System.Drawing.Size(120, 22)
         '
         'Label57
         '
         Me.Label57.Name = "Label57"
-        Me.Label57.Location = New System.Drawing.Point(174, 86)
-        Me.Label57.Size = New System.Drawing.Size(120, 22)
-        Me.Label57.Text = ""
+        Me.Label57.Location = New System.Drawing.Point(4, 22)
+        Me.Label57.Size = New System.Drawing.Size(160, 22)
+        Me.Label57.Text = "Rent:"
         Me.Label57.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox23
         '
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Location = New System.Drawing.Point(300, 86)
-        Me.TextBox23.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox23.Location = New System.Drawing.Point(170, 142)
+        Me.TextBox23.Size = New System.Drawing.Size(120, 22)
         '
         'Label58
         '
         Me.Label58.Name = "Label58"
-        Me.Label58.Location = New System.Drawing.Point(8, 112)
-        Me.Label58.Size = New System.Drawing.Size(120, 22)
-        Me.Label58.Text = ""
+        Me.Label58.Location = New System.Drawing.Point(4, 46)
+        Me.Label58.Size = New System.Drawing.Size(160, 22)
+        Me.Label58.Text = "Application fee:"
         Me.Label58.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox27
         '
         Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.Location = New System.Drawing.Point(134, 112)
-        Me.TextBox27.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox27.Location = New System.Drawing.Point(170, 22)
+        Me.TextBox27.Size = New System.Drawing.Size(120, 22)
         '
         'Label59
         '
         Me.Label59.Name = "Label59"
-        Me.Label59.Location = New System.Drawing.Point(8, 138)
-        Me.Label59.Size = New System.Drawing.Size(120, 22)
-        Me.Label59.Text = ""
+        Me.Label59.Location = New System.Drawing.Point(4, 70)
+        Me.Label59.Size = New System.Drawing.Size(160, 22)
+        Me.Label59.Text = "Other fees:"
         Me.Label59.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox28
         '
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Location = New System.Drawing.Point(134, 138)
-        Me.TextBox28.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox28.Location = New System.Drawing.Point(170, 46)
+        Me.TextBox28.Size = New System.Drawing.Size(120, 22)
         '
         'TextBox29
         '
         Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.Location = New System.Drawing.Point(300, 138)
-        Me.TextBox29.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox29.Location = New System.Drawing.Point(170, 70)
+        Me.TextBox29.Size = New System.Drawing.Size(120, 22)
         '
         'Label61
         '
         Me.Label61.Name = "Label61"
-        Me.Label61.Location = New System.Drawing.Point(8, 164)
-        Me.Label61.Size = New System.Drawing.Size(120, 22)
-        Me.Label61.Text = ""
+        Me.Label61.Location = New System.Drawing.Point(4, 94)
+        Me.Label61.Size = New System.Drawing.Size(160, 22)
+        Me.Label61.Text = "Security deposit:"
         Me.Label61.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox30
         '
         Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.Location = New System.Drawing.Point(134, 164)
-        Me.TextBox30.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox30.Location = New System.Drawing.Point(170, 94)
+        Me.TextBox30.Size = New System.Drawing.Size(120, 22)
         '
         'Label62
         '
         Me.Label62.Name = "Label62"
-        Me.Label62.Location = New System.Drawing.Point(8, 190)
-        Me.Label62.Size = New System.Drawing.Size(120, 22)
-        Me.Label62.Text = ""
+        Me.Label62.Location = New System.Drawing.Point(4, 118)
+        Me.Label62.Size = New System.Drawing.Size(160, 22)
+        Me.Label62.Text = "Last month's deposit:"
         Me.Label62.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox32
         '
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Location = New System.Drawing.Point(134, 190)
-        Me.TextBox32.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox32.Location = New System.Drawing.Point(170, 118)
+        Me.TextBox32.Size = New System.Drawing.Size(120, 22)
         '
         'Label63
         '
         Me.Label63.Name = "Label63"
-        Me.Label63.Location = New System.Drawing.Point(8, 216)
-        Me.Label63.Size = New System.Drawing.Size(120, 22)
-        Me.Label63.Text = "Taxesrcvd:"
+        Me.Label63.Location = New System.Drawing.Point(4, 142)
+        Me.Label63.Size = New System.Drawing.Size(160, 22)
+        Me.Label63.Text = "Cleaning/pet deposit:"
         Me.Label63.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'taxesrcvd
         '
         Me.taxesrcvd.Name = "taxesrcvd"
-        Me.taxesrcvd.Location = New System.Drawing.Point(134, 216)
-        Me.taxesrcvd.Size = New System.Drawing.Size(160, 22)
+        Me.taxesrcvd.Location = New System.Drawing.Point(300, 166)
+        Me.taxesrcvd.Size = New System.Drawing.Size(120, 22)
         Me.Panel5.AutoScroll = True
         '
         'Panel6
         '
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Location = New System.Drawing.Point(4, 148)
+        Me.Panel6.Location = New System.Drawing.Point(4, 230)
         Me.Panel6.Size = New System.Drawing.Size(470, 120)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ckPost
         '
         Me.ckPost.Name = "ckPost"
-        Me.ckPost.Location = New System.Drawing.Point(8, 8)
-        Me.ckPost.Size = New System.Drawing.Size(170, 22)
-        Me.ckPost.Text = "Post"
+        Me.ckPost.Location = New System.Drawing.Point(8, 4)
+        Me.ckPost.Size = New System.Drawing.Size(200, 22)
+        Me.ckPost.Text = "Post the receipt"
         '
         'chkTax
         '
         Me.chkTax.Name = "chkTax"
         Me.chkTax.Location = New System.Drawing.Point(184, 8)
+        Me.chkTax.Visible = False
         Me.chkTax.Size = New System.Drawing.Size(170, 22)
         Me.chkTax.Text = "Tax"
         '
         'lblTtl
         '
         Me.lblTtl.Name = "lblTtl"
-        Me.lblTtl.Location = New System.Drawing.Point(8, 34)
-        Me.lblTtl.Size = New System.Drawing.Size(120, 22)
-        Me.lblTtl.Text = "Total due:"
+        Me.lblTtl.Location = New System.Drawing.Point(4, 190)
+        Me.lblTtl.Size = New System.Drawing.Size(160, 22)
+        Me.lblTtl.Text = "Total:"
         Me.lblTtl.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'ttlDuetxt
         '
         Me.ttlDuetxt.Name = "ttlDuetxt"
-        Me.ttlDuetxt.Location = New System.Drawing.Point(134, 34)
-        Me.ttlDuetxt.Size = New System.Drawing.Size(160, 22)
+        Me.ttlDuetxt.Location = New System.Drawing.Point(170, 190)
+        Me.ttlDuetxt.Size = New System.Drawing.Size(120, 22)
         '
         'lblPmtType
         '
         Me.lblPmtType.Name = "lblPmtType"
-        Me.lblPmtType.Location = New System.Drawing.Point(8, 60)
-        Me.lblPmtType.Size = New System.Drawing.Size(120, 22)
+        Me.lblPmtType.Location = New System.Drawing.Point(4, 30)
+        Me.lblPmtType.Size = New System.Drawing.Size(126, 22)
         Me.lblPmtType.Text = "Payment type:"
         Me.lblPmtType.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmbPmtType
         '
         Me.cmbPmtType.Name = "cmbPmtType"
-        Me.cmbPmtType.Location = New System.Drawing.Point(134, 60)
-        Me.cmbPmtType.Size = New System.Drawing.Size(160, 22)
+        Me.cmbPmtType.Location = New System.Drawing.Point(134, 30)
+        Me.cmbPmtType.Size = New System.Drawing.Size(120, 22)
         Me.cmbPmtType.Items.AddRange(New Object() {"Cash", "Check", "Money Order", "Credit Card", "Electronic Transfer", "Other"})
         '
         'Check_NbrTextBox
         '
         Me.Check_NbrTextBox.Name = "Check_NbrTextBox"
-        Me.Check_NbrTextBox.Location = New System.Drawing.Point(300, 60)
-        Me.Check_NbrTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Check_NbrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Check_Nbr", True))
+        Me.Check_NbrTextBox.Location = New System.Drawing.Point(260, 30)
+        Me.Check_NbrTextBox.Size = New System.Drawing.Size(120, 22)
         '
         'Check_AmtTextBox
         '
         Me.Check_AmtTextBox.Name = "Check_AmtTextBox"
-        Me.Check_AmtTextBox.Location = New System.Drawing.Point(8, 86)
-        Me.Check_AmtTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.Check_AmtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Check_Amt", True))
+        Me.Check_AmtTextBox.Location = New System.Drawing.Point(134, 56)
+        Me.Check_AmtTextBox.Size = New System.Drawing.Size(120, 22)
         '
         'NoteTextBox
         '
         Me.NoteTextBox.Name = "NoteTextBox"
-        Me.NoteTextBox.Location = New System.Drawing.Point(4, 118)
-        Me.NoteTextBox.Size = New System.Drawing.Size(462, 22)
+        Me.NoteTextBox.Location = New System.Drawing.Point(4, 84)
+        Me.NoteTextBox.Size = New System.Drawing.Size(460, 30)
         Me.NoteTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.NoteTextBox.Multiline = True
         Me.NoteTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
@@ -2023,70 +2042,74 @@ Partial Class frmMoveIn
         'Panel4
         '
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Location = New System.Drawing.Point(480, 130)
-        Me.Panel4.Size = New System.Drawing.Size(280, 130)
+        Me.Panel4.Location = New System.Drawing.Point(480, 118)
+        Me.Panel4.Size = New System.Drawing.Size(290, 232)
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'btnReceive
         '
         Me.btnReceive.Name = "btnReceive"
         Me.btnReceive.Location = New System.Drawing.Point(8, 8)
-        Me.btnReceive.Size = New System.Drawing.Size(100, 22)
+        Me.btnReceive.Size = New System.Drawing.Size(120, 24)
         Me.btnReceive.Text = "Receive"
         Me.btnReceive.UseVisualStyleBackColor = True
         '
         'UsrAcct6
         '
         Me.UsrAcct6.Name = "UsrAcct6"
-        Me.UsrAcct6.Location = New System.Drawing.Point(8, 34)
-        Me.UsrAcct6.Size = New System.Drawing.Size(230, 22)
+        Me.UsrAcct6.Location = New System.Drawing.Point(8, 64)
+        Me.UsrAcct6.Size = New System.Drawing.Size(250, 22)
         '
         'ProgressBar1
         '
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Location = New System.Drawing.Point(8, 60)
+        Me.ProgressBar1.Visible = False
         Me.ProgressBar1.Size = New System.Drawing.Size(200, 22)
         '
         'lblStatus
         '
         Me.lblStatus.Name = "lblStatus"
-        Me.lblStatus.Location = New System.Drawing.Point(8, 86)
-        Me.lblStatus.Size = New System.Drawing.Size(120, 22)
+        Me.lblStatus.Location = New System.Drawing.Point(8, 96)
+        Me.lblStatus.Size = New System.Drawing.Size(270, 22)
         Me.lblStatus.Text = ""
         Me.lblStatus.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label37
         '
         Me.Label37.Name = "Label37"
-        Me.Label37.Location = New System.Drawing.Point(134, 86)
+        Me.Label37.Location = New System.Drawing.Point(8, 40)
         Me.Label37.Size = New System.Drawing.Size(120, 22)
-        Me.Label37.Text = ""
+        Me.Label37.Text = "Cash account:"
         Me.Label37.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'UsrAcct8
         '
         Me.UsrAcct8.Name = "UsrAcct8"
         Me.UsrAcct8.Location = New System.Drawing.Point(8, 112)
+        Me.UsrAcct8.Visible = False
         Me.UsrAcct8.Size = New System.Drawing.Size(230, 22)
         '
         'UsrAcct7
         '
         Me.UsrAcct7.Name = "UsrAcct7"
         Me.UsrAcct7.Location = New System.Drawing.Point(8, 138)
+        Me.UsrAcct7.Visible = False
         Me.UsrAcct7.Size = New System.Drawing.Size(230, 22)
         '
         'UsrAcct5
         '
         Me.UsrAcct5.Name = "UsrAcct5"
         Me.UsrAcct5.Location = New System.Drawing.Point(8, 164)
+        Me.UsrAcct5.Visible = False
         Me.UsrAcct5.Size = New System.Drawing.Size(230, 22)
         Me.Panel4.AutoScroll = True
         '
         'dgOneTimePaid
         '
         Me.dgOneTimePaid.Name = "dgOneTimePaid"
-        Me.dgOneTimePaid.Location = New System.Drawing.Point(4, 272)
-        Me.dgOneTimePaid.Size = New System.Drawing.Size(756, 120)
+        Me.dgOneTimePaid.Location = New System.Drawing.Point(4, 354)
+        Me.dgOneTimePaid.Size = New System.Drawing.Size(766, 106)
         Me.dgOneTimePaid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Description1, Me.Amount1, Me.Received, Me.Account1, Me.ID})
         Me.Description1.Name = "Description1"
         Me.Description1.HeaderText = "Description1"
@@ -2105,7 +2128,7 @@ Partial Class frmMoveIn
         Me.pnlOneTime.Name = "pnlOneTime"
         Me.pnlOneTime.Visible = False
         Me.pnlOneTime.Location = New System.Drawing.Point(180, 120)
-        Me.pnlOneTime.Size = New System.Drawing.Size(420, 260)
+        Me.pnlOneTime.Size = New System.Drawing.Size(420, 236)
         Me.pnlOneTime.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ToolStrip2
@@ -2122,74 +2145,75 @@ Partial Class frmMoveIn
         'txtDesc
         '
         Me.txtDesc.Name = "txtDesc"
-        Me.txtDesc.Location = New System.Drawing.Point(8, 33)
-        Me.txtDesc.Size = New System.Drawing.Size(160, 22)
+        Me.txtDesc.Location = New System.Drawing.Point(96, 146)
+        Me.txtDesc.Size = New System.Drawing.Size(150, 22)
         '
         'UsrAcct9
         '
         Me.UsrAcct9.Name = "UsrAcct9"
-        Me.UsrAcct9.Location = New System.Drawing.Point(174, 33)
-        Me.UsrAcct9.Size = New System.Drawing.Size(230, 22)
+        Me.UsrAcct9.Location = New System.Drawing.Point(96, 172)
+        Me.UsrAcct9.Size = New System.Drawing.Size(250, 22)
         '
         'Button7
         '
         Me.Button7.Name = "Button7"
-        Me.Button7.Location = New System.Drawing.Point(8, 59)
-        Me.Button7.Size = New System.Drawing.Size(100, 22)
+        Me.Button7.Location = New System.Drawing.Point(202, 204)
+        Me.Button7.Size = New System.Drawing.Size(100, 24)
         Me.Button7.Text = "Close"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button6
         '
         Me.Button6.Name = "Button6"
-        Me.Button6.Location = New System.Drawing.Point(114, 59)
-        Me.Button6.Size = New System.Drawing.Size(100, 22)
+        Me.Button6.Location = New System.Drawing.Point(96, 204)
+        Me.Button6.Size = New System.Drawing.Size(100, 24)
         Me.Button6.Text = "Add"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Label73
         '
         Me.Label73.Name = "Label73"
-        Me.Label73.Location = New System.Drawing.Point(220, 59)
-        Me.Label73.Size = New System.Drawing.Size(120, 22)
-        Me.Label73.Text = ""
+        Me.Label73.Location = New System.Drawing.Point(4, 146)
+        Me.Label73.Size = New System.Drawing.Size(88, 22)
+        Me.Label73.Text = "Description:"
         Me.Label73.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label76
         '
         Me.Label76.Name = "Label76"
-        Me.Label76.Location = New System.Drawing.Point(8, 85)
-        Me.Label76.Size = New System.Drawing.Size(120, 22)
-        Me.Label76.Text = ""
+        Me.Label76.Location = New System.Drawing.Point(4, 172)
+        Me.Label76.Size = New System.Drawing.Size(88, 22)
+        Me.Label76.Text = "Account:"
         Me.Label76.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label75
         '
         Me.Label75.Name = "Label75"
-        Me.Label75.Location = New System.Drawing.Point(8, 111)
-        Me.Label75.Size = New System.Drawing.Size(120, 22)
-        Me.Label75.Text = "New Amount:"
+        Me.Label75.Location = New System.Drawing.Point(250, 146)
+        Me.Label75.Size = New System.Drawing.Size(58, 22)
+        Me.Label75.Text = "Amount:"
         Me.Label75.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtNewAmount
         '
         Me.txtNewAmount.Name = "txtNewAmount"
-        Me.txtNewAmount.Location = New System.Drawing.Point(134, 111)
-        Me.txtNewAmount.Size = New System.Drawing.Size(160, 22)
+        Me.txtNewAmount.Location = New System.Drawing.Point(312, 146)
+        Me.txtNewAmount.Size = New System.Drawing.Size(100, 22)
         '
         'Label77
         '
         Me.Label77.Name = "Label77"
         Me.Label77.Location = New System.Drawing.Point(8, 137)
+        Me.Label77.Visible = False
         Me.Label77.Size = New System.Drawing.Size(120, 22)
-        Me.Label77.Text = ""
+        Me.Label77.Text = "One-time charges"
         Me.Label77.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'DGOneTime
         '
         Me.DGOneTime.Name = "DGOneTime"
-        Me.DGOneTime.Location = New System.Drawing.Point(4, 30)
-        Me.DGOneTime.Size = New System.Drawing.Size(410, 120)
+        Me.DGOneTime.Location = New System.Drawing.Point(4, 28)
+        Me.DGOneTime.Size = New System.Drawing.Size(410, 110)
         Me.DGOneTime.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Description, Me.Amount, Me.Account})
         Me.Description.Name = "Description"
         Me.Description.HeaderText = "Description"
@@ -2289,7 +2313,7 @@ Partial Class frmMoveIn
         Me.SplitContainer2.Panel1.Controls.Add(Me.Label72)
         Me.SplitContainer2.Panel1.Controls.Add(Me.DateTimePicker9)
         Me.SplitContainer2.Panel1.Controls.Add(Me.MoveInDateTimePicker)
-        Me.SplitContainer2.Panel1.Controls.Add(Me.UsrAcct4)
+        Me.wpFees.Controls.Add(Me.UsrAcct4)
         Me.pnlLease.Controls.Add(Me.Button2)
         Me.pnlLease.Controls.Add(Me.Label49)
         Me.pnlLease.Controls.Add(Me.Button1)
@@ -2388,13 +2412,13 @@ Partial Class frmMoveIn
         Me.gbOutOfBalance.Controls.Add(Me.lblNot)
         Me.gbOutOfBalance.Controls.Add(Me.lblBalance)
         Me.gbOutOfBalance.Controls.Add(Me.difference)
-        Me.gbOutOfBalance.Controls.Add(Me.Label66)
+        Me.Panel6.Controls.Add(Me.Label66)
         Me.gbOutOfBalance.Controls.Add(Me.Label67)
         Me.gbOutOfBalance.Controls.Add(Me.amtspread)
         Me.gbOutOfBalance.Controls.Add(Me.amtrcvd)
-        Me.gbOutOfBalance.Controls.Add(Me.Label68)
+        Me.Panel5.Controls.Add(Me.Label68)
         Me.gbOutOfBalance.Controls.Add(Me.ShapeContainer3)
-        Me.Panel5.Controls.Add(Me.btnReceipt)
+        Me.Panel4.Controls.Add(Me.btnReceipt)
         Me.Panel5.Controls.Add(Me.apprcvd)
         Me.Panel5.Controls.Add(Me.cleaningrcvd)
         Me.Panel5.Controls.Add(Me.secRcvd)
@@ -2417,8 +2441,8 @@ Partial Class frmMoveIn
         Me.Panel5.Controls.Add(Me.taxesrcvd)
         Me.Panel6.Controls.Add(Me.ckPost)
         Me.Panel6.Controls.Add(Me.chkTax)
-        Me.Panel6.Controls.Add(Me.lblTtl)
-        Me.Panel6.Controls.Add(Me.ttlDuetxt)
+        Me.Panel5.Controls.Add(Me.lblTtl)
+        Me.Panel5.Controls.Add(Me.ttlDuetxt)
         Me.Panel6.Controls.Add(Me.lblPmtType)
         Me.Panel6.Controls.Add(Me.cmbPmtType)
         Me.Panel6.Controls.Add(Me.NoteTextBox)
@@ -2450,6 +2474,39 @@ Partial Class frmMoveIn
         Me.pnlOneTime.Controls.Add(Me.txtNewAmount)
         Me.pnlOneTime.Controls.Add(Me.Label77)
         Me.pnlOneTime.Controls.Add(Me.ToolStrip2)
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Status:", .Location = New System.Drawing.Point(258, 8), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "First name:", .Location = New System.Drawing.Point(258, 34), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Middle initial:", .Location = New System.Drawing.Point(512, 34), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Last name:", .Location = New System.Drawing.Point(4, 60), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Comp:", .Location = New System.Drawing.Point(258, 60), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Address:", .Location = New System.Drawing.Point(4, 138), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "City:", .Location = New System.Drawing.Point(512, 138), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "State:", .Location = New System.Drawing.Point(4, 164), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "E-mail:", .Location = New System.Drawing.Point(512, 164), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Cell phone:", .Location = New System.Drawing.Point(512, 190), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "License nbr:", .Location = New System.Drawing.Point(258, 216), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Employer:", .Location = New System.Drawing.Point(4, 242), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Job title:", .Location = New System.Drawing.Point(258, 242), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Emp. e-mail:", .Location = New System.Drawing.Point(512, 242), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Emp. address:", .Location = New System.Drawing.Point(4, 268), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Emp. city:", .Location = New System.Drawing.Point(258, 268), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Emp. phone:", .Location = New System.Drawing.Point(512, 268), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpTenant.Controls.Add(New System.Windows.Forms.Label With {.Text = "Comments:", .Location = New System.Drawing.Point(4, 294), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.SplitContainer2.Panel1.Controls.Add(New System.Windows.Forms.Label With {.Text = "Rent period:", .Location = New System.Drawing.Point(258, 4), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.SplitContainer2.Panel1.Controls.Add(New System.Windows.Forms.Label With {.Text = "Lease start:", .Location = New System.Drawing.Point(258, 28), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlRent.Controls.Add(New System.Windows.Forms.Label With {.Text = "Monthly rent:", .Location = New System.Drawing.Point(4, 4), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlRent.Controls.Add(New System.Windows.Forms.Label With {.Text = "Next rent due:", .Location = New System.Drawing.Point(258, 4), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlRent.Controls.Add(New System.Windows.Forms.Label With {.Text = "Pay period:", .Location = New System.Drawing.Point(512, 4), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlRent.Controls.Add(New System.Windows.Forms.Label With {.Text = "Late fee:", .Location = New System.Drawing.Point(4, 32), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlRent.Controls.Add(New System.Windows.Forms.Label With {.Text = "Grace days:", .Location = New System.Drawing.Point(258, 32), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpFees.Controls.Add(New System.Windows.Forms.Label With {.Text = "Rent due day:", .Location = New System.Drawing.Point(512, 8), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpFees.Controls.Add(New System.Windows.Forms.Label With {.Text = "Fee account:", .Location = New System.Drawing.Point(258, 86), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpFees.Controls.Add(New System.Windows.Forms.Label With {.Text = "One-time:", .Location = New System.Drawing.Point(512, 112), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpFees.Controls.Add(New System.Windows.Forms.Label With {.Text = "Held in:", .Location = New System.Drawing.Point(258, 164), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpFees.Controls.Add(New System.Windows.Forms.Label With {.Text = "Held in:", .Location = New System.Drawing.Point(258, 190), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.wpFees.Controls.Add(New System.Windows.Forms.Label With {.Text = "Held in:", .Location = New System.Drawing.Point(258, 216), .Size = New System.Drawing.Size(88, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.Panel5.Controls.Add(New System.Windows.Forms.Label With {.Text = "Due", .Location = New System.Drawing.Point(170, 0), .Size = New System.Drawing.Size(120, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.Panel5.Controls.Add(New System.Windows.Forms.Label With {.Text = "Received", .Location = New System.Drawing.Point(300, 0), .Size = New System.Drawing.Size(120, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
         Me.Controls.Add(Me.pnlOneTime)
         Me.Controls.Add(Me.WizardTemplate1)
         '

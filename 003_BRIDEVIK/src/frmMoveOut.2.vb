@@ -74,7 +74,8 @@ Partial Public Class frmMoveOut
                             If iamt > 0 Then
                                 ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                                 ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
-                                ReceiptItemsBindingSource.Current("CAM_Id") = drv("CAMID")
+                                ' The item names the charge it pays (its ID), as the receipt form's items do.
+                                ReceiptItemsBindingSource.Current("CAM_Id") = drv("ID")
                                 ReceiptItemsBindingSource.Current("Check_nbr") = Check_NbrTextBox.Text
                                 ReceiptItemsBindingSource.Current("Cam_Description") = drv("Description")
                                 ReceiptItemsBindingSource.Current("CAM_Account") = drv("Account")
@@ -93,15 +94,19 @@ Partial Public Class frmMoveOut
             ReceiptsBindingSource.EndEdit()
             ReceiptsTableAdapter.Update(_2008dataDataSet.Receipts)
             If ckPost2.Checked Then
-                Dim ir As Object
                 Dim irs As DAO.Recordset
-                ' Posting runs only if the new receipt is found by its ID.
-                ir = ReceiptsBindingSource.Find("ID", gRID)
-                If ir > -1 Then
-                    ReceiptsBindingSource.Position = CInt(ir)
-                    irs = ReceiptsBindingSource.Current
-                    PostReceipts(irs, DateTimePicker1.Value)
+                ' Posting runs only if the new receipt is found by its ID; PostReceipts reads it
+                ' through DAO, as the receipt form posts one.
+                Dim db As DAO.Database = guDBE.OpenDatabase(gBRIDEVIKDatabase)
+                irs = db.OpenRecordset("Select * from Receipts where ID = {guid {" & gRID.ToString & "}}")
+                If irs.RecordCount = 1 AndAlso PostReceipts(irs, DateTimePicker1.Value) Then
+                    irs.Edit()
+                    irs.Fields("PostDate").Value = DateTimePicker1.Value.Date
+                    irs.Fields("PostStatus").Value = 1
+                    irs.Update()
                 End If
+                irs.Close()
+                db.Close()
             End If
         End If
         TChargeDataGridView1.Enabled = True

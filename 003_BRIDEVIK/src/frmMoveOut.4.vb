@@ -151,8 +151,16 @@ Partial Public Class frmMoveOut
     Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
         ' When the tenant has been deleted there is no row to update, so only Dispose runs.
         If Not bDeleted Then
-            Me.TenantBindingSource.Current("Status") = cmbStatus.SelectedIndex
             ValidateActive(Me)
+            ' The ledger routines rewrote the tenant's balance in the database behind this form: the
+            ' row is read again and the wizard's status and remaining deposits put on it.
+            Dim t As DataRowView = Me.TenantBindingSource.Current
+            Dim keep() As Object = {t("ID"), t("Security_Deposit"), t("Cleaning_Fee"), t("Last_Mo_Deposit"), cmbStatus.SelectedIndex}
+            Me.TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
+            Me.TenantBindingSource.Position = Me.TenantBindingSource.Find("ID", keep(0))
+            t = Me.TenantBindingSource.Current
+            t("Security_Deposit") = keep(1) : t("Cleaning_Fee") = keep(2) : t("Last_Mo_Deposit") = keep(3)
+            t("Status") = keep(4)
             Me.TenantBindingSource.EndEdit()
             Me.TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
             ' Refilling reloads the Tenant table from the database after the update.

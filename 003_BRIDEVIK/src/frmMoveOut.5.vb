@@ -84,13 +84,13 @@ Partial Public Class frmMoveOut
     ' cmbItemType's items), posted when ckPost is checked; the tenant's items are then reread.
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim types() As ChargeType = {ChargeType.Base, ChargeType.CAM, ChargeType.Late, ChargeType.OneTime, ChargeType.Taxes}
-        ValidateActive(Me)
-        TChargeBindingSource.EndEdit()
-        Dim r As DataRowView = TChargeBindingSource.Current
-        Dim amt As Decimal = IIf(IsDBNull(r("Charge")), 0D, r("Charge")) - IIf(IsDBNull(r("Payment")), 0D, r("Payment"))
-        Dim sDesc As String = r("Description").ToString
-        r.Delete()
-        CreateCharge(TenantBindingSource.Current, UsrAcct1.Account, amt, sDesc, types(Math.Max(cmbItemType.SelectedIndex, 0)), DateTimePicker1.Value.Date, ckPost.Checked)
+        ' Read from the boxes before anything refreshes them: under Mono the grid may have made
+        ' another row current, and the bindings would write the panel into it.
+        Dim amt As Decimal = If(IsNumeric(ChargeTextBox.Text), CDec(ChargeTextBox.Text), 0D) - If(IsNumeric(PaymentTextBox.Text), CDec(PaymentTextBox.Text), 0D)
+        Dim sDesc As String = DescriptionTextBox.Text
+        Dim dt As Date = If(IsDate(Chg_DateTextBox.Text), CDate(Chg_DateTextBox.Text), DateTimePicker1.Value.Date)
+        TChargeBindingSource.CancelEdit()
+        CreateCharge(TenantBindingSource.Current, UsrAcct1.Account, amt, sDesc, types(Math.Max(cmbItemType.SelectedIndex, 0)), dt, ckPost.Checked)
         pnlLedgerItem.Visible = False
         Dim id As Object = TenantBindingSource.Current("ID")
         TChargeTableAdapter.Fill(_2008dataDataSet.TCharge)

@@ -23,7 +23,7 @@ Partial Public Class frmOptions
     End Sub
 
     ' The confirmation is checked as it is typed.
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged
+    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged, User_PasswordTextBox.TextChanged
         If TextBox7.Visible Then ValidatePassword()
     End Sub
 

@@ -662,7 +662,7 @@ Partial Class frmOptions
         Me.Label33.Name = "Label33"
         Me.Label33.Location = New System.Drawing.Point(290, 8)
         Me.Label33.Size = New System.Drawing.Size(120, 22)
-        Me.Label33.Text = ""
+        Me.Label33.Text = "E-mail account:"
         Me.Label33.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox5
@@ -670,13 +670,14 @@ Partial Class frmOptions
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Location = New System.Drawing.Point(416, 8)
         Me.TextBox5.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.BRIDEVIK.My.MySettings.Default, "EmailAccount", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'Label32
         '
         Me.Label32.Name = "Label32"
         Me.Label32.Location = New System.Drawing.Point(8, 34)
         Me.Label32.Size = New System.Drawing.Size(120, 22)
-        Me.Label32.Text = ""
+        Me.Label32.Text = "SMTP server:"
         Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox4
@@ -684,26 +685,31 @@ Partial Class frmOptions
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Location = New System.Drawing.Point(134, 34)
         Me.TextBox4.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.BRIDEVIK.My.MySettings.Default, "EmailServer", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'TextBox3
         '
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Location = New System.Drawing.Point(300, 34)
         Me.TextBox3.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox3.UseSystemPasswordChar = True
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.BRIDEVIK.My.MySettings.Default, "EmailPassword", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'RadioButton10
         '
         Me.RadioButton10.Name = "RadioButton10"
         Me.RadioButton10.Location = New System.Drawing.Point(466, 34)
         Me.RadioButton10.Size = New System.Drawing.Size(150, 22)
-        Me.RadioButton10.Text = "Radio"
+        Me.RadioButton10.Text = "Send through Outlook"
+        Me.RadioButton10.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.BRIDEVIK.My.MySettings.Default, "UseOutlook", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'RadioButton9
         '
         Me.RadioButton9.Name = "RadioButton9"
         Me.RadioButton9.Location = New System.Drawing.Point(8, 60)
         Me.RadioButton9.Size = New System.Drawing.Size(150, 22)
-        Me.RadioButton9.Text = "Radio"
+        Me.RadioButton9.Text = "Send by SMTP"
+        Me.RadioButton9.Checked = Not Global.BRIDEVIK.My.MySettings.Default.UseOutlook
         '
         'Label12
         '
@@ -959,7 +965,6 @@ Partial Class frmOptions
         Me.BindingNavigator1.PositionItem = Me.BindingNavigatorPositionItem
         Me.BindingNavigator1.MoveNextItem = Me.BindingNavigatorMoveNextItem
         Me.BindingNavigator1.MoveLastItem = Me.BindingNavigatorMoveLastItem
-        Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
         Me.BindingNavigatorCountItem.Text = "of {0}"
         Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
@@ -2062,7 +2067,6 @@ Partial Class frmOptions
         Me.pnlEvent.Controls.Add(Me.cmbStep)
         Me.pnlEvent.Controls.Add(Me.lblEvent)
         Me.pnlEvent.Controls.Add(Me.btnEventOK)
-        Me.SplitContainer5.Panel1.Controls.Add(Me.pnlEvent)
         Me.SplitContainer5.Panel1.Controls.Add(Me.ViolationMasterDataGridView)
         Me.SplitContainer11.Panel1.Controls.Add(Me.Label24)
         Me.SplitContainer11.Panel1.Controls.Add(Me.TITLETextBox)
@@ -2071,6 +2075,7 @@ Partial Class frmOptions
         Me.SplitContainer11.Panel2.Controls.Add(Me.dgSteps)
         Me.SplitContainer11.Panel2.Controls.Add(Me.BindingNavigator4)
         Me.SplitContainer5.Panel2.Controls.Add(Me.SplitContainer11)
+        Me.pnlEvents.Controls.Add(Me.pnlEvent)
         Me.pnlEvents.Controls.Add(Me.SplitContainer5)
         Me.pnlEvents.Controls.Add(Me.Label10)
         Me.pnlEvents.Controls.Add(Me.BindingNavigator3)

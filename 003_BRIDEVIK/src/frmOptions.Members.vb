@@ -25,6 +25,7 @@ Partial Public Class frmOptions
         UserNameTextBox.Enabled = bAdmin
         cmbUser.Enabled = bAdmin
         cmbStatus.Enabled = bAdmin
+        ShowRights()
     End Sub
 
     ''' <summary>

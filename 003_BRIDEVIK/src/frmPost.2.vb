@@ -269,6 +269,12 @@ Partial Public Class frmPost
                     DDcnt = DDcnt + 1
                     ' Sets the processing date on the tenant only when its receipt was created.
                     TenantBindingSource.Current("DD_DateProcessed") = PDate
+                    ' The posting has just written the tenant through DAO, so the date is written
+                    ' the same way: the row here is stale and can't be saved over it.
+                    Dim tdb As DAO.Database = guDBE.OpenDatabase(gBRIDEVIKDatabase)
+                    Dim trs As DAO.Recordset = OpenQuery(tdb, "SELECT * FROM Tenant WHERE ID = [p0]", TenantBindingSource.Current("ID").ToString)
+                    trs.Edit() : trs.Fields("DD_DateProcessed").Value = PDate : trs.Update()
+                    tdb.Close()
                     ToolStripStatusLabel1.Text = ("Posted.")
                 Else
                     Processed = Processed + 1
@@ -280,10 +286,7 @@ Partial Public Class frmPost
             ProgressBar1.Value = Min(Count, I + 1)
         Next I
 
-        ONjournalBindingSource.EndEdit()
-        ONjournalTableAdapter.Update(_2008dataDataSet.ONjournal)
-
-        ONjournalTableAdapter.Fill(_2008dataDataSet.ONjournal)
+        TenantBindingSource.EndEdit()
 
         TenantBindingSource.Filter = strFilter
         TenantBindingSource.RaiseListChangedEvents = True

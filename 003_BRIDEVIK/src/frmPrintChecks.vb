@@ -109,6 +109,8 @@ Public Class frmPrintChecks
             frmMain.CheckBookTableAdapter.Update(frmMain._2008dataDataSet.CheckBook)
             frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
             frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
+            ' Mono's checkbook list draws its items from the rows, which the Fill replaced.
+            frmMain.CheckBookBindingSource.ResetBindings(False)
         End If
 
         ' The new print dates are saved before printing. Fill reloads the table (ClearBeforeFill
@@ -207,6 +209,10 @@ Public Class frmPrintChecks
         pnlPrinted.Visible = False
         ' Turned off so the three tables can be filled separately without constraint errors.
         _2008dataDataSet.EnforceConstraints = False
+        ' Mono: when the current check changes, the check items source chained to ChecksBindingSource
+        ' takes the checks' own view as its list and clears its filter (the Unprinted view then
+        ' listed printed checks). Nothing reads that source, so it is unchained.
+        CheckItemsBindingSource1.DataSource = Nothing
         ChecksTableAdapter.Connection.ConnectionString = DataConnection
         CheckItemsTableAdapter.Connection.ConnectionString = DataConnection
         MICRTableAdapter.Connection.ConnectionString = DataConnection

@@ -418,7 +418,7 @@ Partial Public Class frmProperties
         Me.cmbShowWO.SelectedIndex = 0
         ' The Guid is quoted as a string inside the filter expression.
         Me.FindOwnerBindingSource1.Filter = "Group_ID = '" + guGroupID.ToString + "'"
-        Me.WorkOrderDataGridView.Columns("status1").Visible = False
+        Me.WorkOrderDataGridView.Columns("Status1").Visible = False
         Me.WorkOrderDataGridView.Columns("ID").Visible = False
 
     End Sub

@@ -1775,13 +1775,13 @@ Partial Class frmProperties
         Me.InsuranceDataGridView.Size = New System.Drawing.Size(330, 430)
         Me.InsuranceDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn18, Me.TypeCol})
         Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Type"
-        Me.DataGridViewTextBoxColumn20.HeaderText = "Type"
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Policy_Number"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "Policy Number"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Policy_Number"
-        Me.DataGridViewTextBoxColumn18.HeaderText = "Policy Number"
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Type"
+        Me.DataGridViewTextBoxColumn18.Visible = False
         Me.TypeCol.Name = "TypeCol"
-        Me.TypeCol.HeaderText = "Type Col"
+        Me.TypeCol.HeaderText = "Type"
         Me.InsuranceDataGridView.DataSource = Me.InsuranceBindingSource
         Me.InsuranceDataGridView.AllowUserToAddRows = False
         '
@@ -1790,6 +1790,7 @@ Partial Class frmProperties
         Me.Annual_CostTextBox.Name = "Annual_CostTextBox"
         Me.Annual_CostTextBox.Location = New System.Drawing.Point(8, 8)
         Me.Annual_CostTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Annual_CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Annual Cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'AgentTextBox
         '
@@ -1810,19 +1811,21 @@ Partial Class frmProperties
         Me.UsrState4.Name = "UsrState4"
         Me.UsrState4.Location = New System.Drawing.Point(174, 34)
         Me.UsrState4.Size = New System.Drawing.Size(60, 22)
+        Me.UsrState4.DataBindings.Add(New System.Windows.Forms.Binding("State", Me.InsuranceBindingSource, "State", True))
         '
         'UsrZip4
         '
         Me.UsrZip4.Name = "UsrZip4"
         Me.UsrZip4.Location = New System.Drawing.Point(240, 34)
         Me.UsrZip4.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip4.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.InsuranceBindingSource, "Zip", True))
         '
         'CityTextBox2
         '
         Me.CityTextBox2.Name = "CityTextBox2"
         Me.CityTextBox2.Location = New System.Drawing.Point(8, 60)
         Me.CityTextBox2.Size = New System.Drawing.Size(160, 22)
-        Me.CityTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PropertyBindingSource, "City", True))
+        Me.CityTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "City", True))
         '
         'Address1TextBox
         '
@@ -1843,18 +1846,21 @@ Partial Class frmProperties
         Me.MaskedTextBox7.Name = "MaskedTextBox7"
         Me.MaskedTextBox7.Location = New System.Drawing.Point(174, 86)
         Me.MaskedTextBox7.Size = New System.Drawing.Size(120, 22)
+        Me.MaskedTextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Emergency", True))
         '
         'MaskedTextBox6
         '
         Me.MaskedTextBox6.Name = "MaskedTextBox6"
         Me.MaskedTextBox6.Location = New System.Drawing.Point(8, 112)
         Me.MaskedTextBox6.Size = New System.Drawing.Size(120, 22)
+        Me.MaskedTextBox6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Fax", True))
         '
         'ComboBox1
         '
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Location = New System.Drawing.Point(134, 112)
         Me.ComboBox1.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox1.Items.AddRange(New Object() {"D&O", "Flood", "General", "HOA Master", "Home Warranty", "Liability", "Other", "Rental", "Title", "Workers Comp"})
         '
         'lblIns
         '
@@ -1869,30 +1875,35 @@ Partial Class frmProperties
         Me.Insurance_Co_PhoneTextBox.Name = "Insurance_Co_PhoneTextBox"
         Me.Insurance_Co_PhoneTextBox.Location = New System.Drawing.Point(134, 138)
         Me.Insurance_Co_PhoneTextBox.Size = New System.Drawing.Size(120, 22)
+        Me.Insurance_Co_PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Phone", True))
         '
         'Insured_ValueTextBox
         '
         Me.Insured_ValueTextBox.Name = "Insured_ValueTextBox"
         Me.Insured_ValueTextBox.Location = New System.Drawing.Point(8, 164)
         Me.Insured_ValueTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Insured_ValueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Value", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'Policy_NbrTextBox
         '
         Me.Policy_NbrTextBox.Name = "Policy_NbrTextBox"
         Me.Policy_NbrTextBox.Location = New System.Drawing.Point(174, 164)
         Me.Policy_NbrTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Policy_NbrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Policy_Number", True))
         '
         'Insurance_CoTextBox
         '
         Me.Insurance_CoTextBox.Name = "Insurance_CoTextBox"
         Me.Insurance_CoTextBox.Location = New System.Drawing.Point(8, 190)
         Me.Insurance_CoTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Insurance_CoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Company", True))
         '
         'Policy_Expiration_DateDateTimePicker
         '
         Me.Policy_Expiration_DateDateTimePicker.Name = "Policy_Expiration_DateDateTimePicker"
         Me.Policy_Expiration_DateDateTimePicker.Location = New System.Drawing.Point(174, 190)
         Me.Policy_Expiration_DateDateTimePicker.Size = New System.Drawing.Size(140, 22)
+        Me.Policy_Expiration_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InsuranceBindingSource, "Expiration", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'NotesTextBox
         '

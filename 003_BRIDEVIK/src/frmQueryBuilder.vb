@@ -477,7 +477,8 @@ Public Class frmQueryBuilder
         QueryPath = System.IO.Path.Combine(QueryPath, "Queries\")
         'default path to queries
 
-        Me.dgResults.DataSource = ""
+        ' A grid takes a list or Nothing as its source; an empty string throws.
+        Me.dgResults.DataSource = Nothing
         Me.btnRemAll_Click(sender, e)
         Me.btnSave.Enabled = False
         Me.btnPreview.Enabled = False
@@ -684,19 +685,21 @@ Public Class frmQueryBuilder
 
     End Sub
 
+    ' The builder is always shown modal: Close ends the dialog (under Mono a modal window that
+    ' disposes itself leaves its owner and the main window disabled); the caller disposes it.
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         gSQL = Me.txtsql.Text
         frmReports.lblSql.Text = Me.txtsql.Text
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub txtsql_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtsql.TextChanged
         If Trim(txtsql.Text) = "" Then
-            dgResults.DataSource = ""
+            dgResults.DataSource = Nothing
 
         End If
         EnableButtons()

@@ -3,8 +3,8 @@ Partial Public Class frmReceipts
 
     ''' <summary>
     ''' Recomputes the over/underpayment warnings, the tax split and which buttons are enabled.
-    ''' Check_AmtTextBox and ttlDuetxt must hold numbers whenever this runs, because they are
-    ''' converted with CDec and by implicit conversion.
+    ''' Check_AmtTextBox must hold a number whenever this runs, because it is converted with CDec
+    ''' and by implicit conversion; the amount due is compared only once ttlDuetxt shows it.
     ''' </summary>
     Private Sub EnableRecieving()
 
@@ -19,7 +19,7 @@ Partial Public Class frmReceipts
         ' "Short", and all other receipt types, go to the Else branch.
         If Not Me.ToolStripTextBox2.Text.Contains("Short") And (Me.ToolStripTextBox2.Text.Contains("Member") Or Me.ToolStripTextBox2.Text.Contains("Tenant")) Then
 
-            If Trim(Me.Tenant_NameTextBox.Text) > "" Then
+            If Trim(Me.Tenant_NameTextBox.Text) > "" And Me.ttlDuetxt.Text > "" Then
                 Dim pay As Decimal
                 enableCancel = True
                 ' The amount due is taken net of unposted. A zero payment shows no warning panel.

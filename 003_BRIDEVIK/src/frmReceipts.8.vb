@@ -91,6 +91,9 @@ Partial Public Class frmReceipts
         frmMain.SuspendLayout()
         Me.SuspendLayout()
         If SetNew Then
+            ' Mono's CurrencyManager keeps its position through the reset of UpdateFormat's filter
+            ' (past the end: MoveLast throws), so the new row is added under that filter already.
+            If SetType = "Miscellaneous Receipt" Then ReceiptsBindingSource.Filter = "PostStatus= 0 And Type = 0"
             StartNewReceipt(SetType)
             If SetType = "Miscellaneous Receipt" Then
                 UpdateFormat()

@@ -11,6 +11,10 @@ Partial Public Class frmReconciliation
         Dim p As Panel
 
         bIniting = True
+        ' The ticks are turned by the CellClick handlers alone: Mono's check box cell turned them
+        ' back when its own edit ended.
+        dgChecks.Columns(0).ReadOnly = True
+        dgdeposits.Columns(0).ReadOnly = True
         Prop1.Items.Clear()
         prop2.Items.Clear()
 

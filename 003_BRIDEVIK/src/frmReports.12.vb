@@ -426,6 +426,10 @@ Partial Public Class frmReports
             End If
             Exit Sub
         End If
+        If sender Is Button1 And ReportName.Contains("Billing") Then
+            ShowBillingOptions()
+            Exit Sub
+        End If
         frmQueryBuilder.ShowDialog(Me)
     End Sub
 

@@ -66,12 +66,17 @@ Partial Public Class frmTicklers
         Return XDay.Date
     End Function
     ''' <summary>
-    ''' Each occurrence is saved and the table reloaded before the next one is added, so a series
-    ''' costs one database round trip per record.
+    ''' Each occurrence is saved before the next one is added, so a series costs one database
+    ''' round trip per record. The row that was Current is made Current again, so the bound
+    ''' controls that the next weekday's series reads keep the series' values and start date.
     ''' </summary>
     Sub clonetickler(ByVal Newdate As Date, ByVal Assigned As String, ByVal Details As String, ByVal resolution As Boolean, ByVal Activity As String, ByVal title As String, ByVal Priority As String, ByVal Banner As Boolean, ByVal Time As Date, ByVal SpecTime As Boolean, ByVal Alarm As Integer)
+        ' UPDATING keeps CurrentChanged from resetting the series' settings between clones, and
+        ' the new row is made Current (Mono's AddNew leaves Current where it was).
+        UPDATING = True
         With TicklerBindingSource
-            .AddNew()
+            Dim first As Object = .Current
+            .Position = .IndexOf(.AddNew())
             .Current("Date_Created") = Now.Date
             .Current("Date_Event") = Newdate
             .Current("Assigned_to") = Assigned
@@ -81,16 +86,18 @@ Partial Public Class frmTicklers
             .Current("Title") = title
             .Current("Priority") = Priority
             .Current("Use_Banner") = Banner
-            ' SpecificTime and AlarmTime are written only when SpecTime is set. Otherwise the new
+            ' SpecificTime, AlarmTime and Time are written only when SpecTime is set. Otherwise the new
             ' row keeps whatever defaults the table gives it.
             If SpecTime = True Then
                 .Current("SpecificTime") = SpecTime
                 .Current("AlarmTime") = Alarm
+                .Current("Time") = Time
             End If
             .EndEdit()
+            TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
+            .Position = .IndexOf(first)
         End With
-        TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
-        TicklerTableAdapter.Fill(Me.TicklersDataSet.Tickler)
+        UPDATING = False
     End Sub
     ''' <summary>
     ''' The day codes are: 0 plain interval, 9 weekdays only, 1 to 7 one weekday (7 is Sunday via

@@ -412,6 +412,18 @@ Partial Public Class frmTicklers
 
     Private Sub TicklerBindingSource1BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSaveItem.Click
 
+        ' Mono's EndEdit doesn't pull the bound controls into the row as .NET does (the assignee
+        ' set by CreateNewTickler, the text typed last), so the form's values are written first.
+        For Each b As Binding In TicklerBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+
+        ' The date is written without its time before CreateTicklers saves and reloads the
+        ' table, so it lands on the tickler being saved and not on the first row after the reload.
+        Me.TicklerBindingSource.Current("date_event") = "#" & Me.DateTimePicker1.Value.ToShortDateString & "#"
 
         ' bNew is cleared before the series is created, so EnableInterface below sees a normal
         ' record.
@@ -421,7 +433,6 @@ Partial Public Class frmTicklers
             btnCancel.Enabled = False
         End If
 
-        Me.TicklerBindingSource.Current("date_event") = "#" & Me.DateTimePicker1.Value.ToShortDateString & "#"
         Me.TicklerBindingSource.EndEdit()
         Me.TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
         Me.TicklerTableAdapter.Fill(Me.TicklersDataSet.Tickler)

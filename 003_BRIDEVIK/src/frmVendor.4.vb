@@ -332,6 +332,11 @@ Partial Public Class frmVendor
       AddVendorYTD(cbid, id, "")
     Next
     AddAllUserFields(VendorBindingSource.Current, "Vendor")
+    ' Under Mono the sources bound to the relations of an empty vendor list lose their relation
+    ' and list the vendors themselves, and the first row added doesn't restore it; set it again.
+    VendorYTDBindingSource.DataMember = "Vendor_VendorYTD"
+    VendorInsuranceBindingSource.DataMember = "Vendor_Insurance"
+    InsuranceBindingSource.DataMember = "Vendor_Insurance"
 
 
   End Sub

@@ -180,7 +180,10 @@ Public Module modGeneral
     ''' <summary>Opens a document, web page or program the way the desktop does.</summary>
     Public Sub RunExecute(ByVal FileName As String, ByVal Arguments As String)
         Try
-            Process.Start(New ProcessStartInfo(FileName, Arguments) With {.UseShellExecute = True})
+            Dim info As New ProcessStartInfo(FileName, Arguments) With {.UseShellExecute = True}
+            ' Mono runs the file itself; on Linux the desktop opens documents and pages through xdg-open.
+            If Environment.OSVersion.Platform = PlatformID.Unix AndAlso Not FileName.EndsWith(".exe", StringComparison.OrdinalIgnoreCase) Then info = New ProcessStartInfo("xdg-open", Chr(34) & FileName.Replace("\", "/") & Chr(34))
+            Process.Start(info)
         Catch ex As Exception
             MsgBox("Unable to open " & FileName & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -375,17 +378,26 @@ Public Module modGeneral
 
     ''' <summary>Mono binds a BindingSource to a relation of its parent BindingSource only if the
     ''' parent has rows at that moment; otherwise it drops the relation and lists the parent's own
-    ''' rows. This binds it to the relation again once the parent has rows.</summary>
+    ''' rows. This binds it to the relation again once the parent has rows. Nor does Mono's child
+    ''' follow the parent's current row: it is bound again whenever that row changes.</summary>
     Friend Sub BindRelation(ByVal child As BindingSource, ByVal relation As String)
         Dim parent As BindingSource = CType(child.DataSource, BindingSource)
+        Dim bound As Object = Nothing
         Dim bind As System.ComponentModel.ListChangedEventHandler = Sub(s, e)
-                                                  If child.List Is parent AndAlso parent.Count > 0 Then
-                                                      ' Setting the same DataMember again does nothing.
-                                                      child.DataMember = ""
-                                                      child.DataMember = relation
+                                                  If parent.Current IsNot Nothing AndAlso (Not TypeOf child.List Is DataView OrElse parent.Current.Row IsNot bound) Then
+                                                      bound = parent.Current.Row
+                                                      ' Setting the same DataMember again does nothing, and
+                                                      ' going through "" shows the child's handlers the
+                                                      ' parent's rows; the relation is found in any case. The
+                                                      ' child's filter names its own columns, so it waits.
+                                                      Dim keep As String = child.Filter
+                                                      child.Filter = Nothing
+                                                      child.DataMember = If(child.DataMember = relation, relation.ToUpperInvariant, relation)
+                                                      child.Filter = keep
                                                   End If
                                               End Sub
         AddHandler parent.ListChanged, bind
+        AddHandler parent.CurrentChanged, Sub(s, e) bind(s, Nothing)
         bind(parent, Nothing)
     End Sub
 

@@ -84,8 +84,11 @@ Module modPosting
             Amt = CDbl(-Checkrs("Amt").Value)
             ' The final True marks these rows as reversals, which gives them the "-REV" check
             ' number.
-            CreatePostRecord(Checkrs, ChargeRecordset, DefaultCashAcct, Amt, False, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"), True)
-            ChargeRecordset.Update()
+            If CreatePostRecord(Checkrs, ChargeRecordset, DefaultCashAcct, Amt, False, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"), True) Then
+               ChargeRecordset.Update()
+            Else
+               ChargeRecordset.CancelUpdate()
+            End If
 
 
             If Valuecheck(Checkrs("Account").Value) = True Then
@@ -94,9 +97,11 @@ Module modPosting
                   Amt = CDbl(-Checkrs("amt").Value)
 
                   ChargeRecordset.AddNew()
-                  CreatePostRecord(Checkrs, ChargeRecordset, DefaultCashAcct, Amt, True, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"), True)
-
-                  ChargeRecordset.Update()
+                  If CreatePostRecord(Checkrs, ChargeRecordset, DefaultCashAcct, Amt, True, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"), True) Then
+                     ChargeRecordset.Update()
+                  Else
+                     ChargeRecordset.CancelUpdate()
+                  End If
                End If
             Else
                MsgBox("Expense Account not defined!")
@@ -283,8 +288,11 @@ Module modPosting
 
                      Amt = CDbl(Checkrs("Amt").Value)
                      ChargeRecordset.AddNew()
-                     CreatePostRecord(Checkrs, ChargeRecordset, PayableAcct, Amt, False, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"))
-                     ChargeRecordset.Update()
+                     If CreatePostRecord(Checkrs, ChargeRecordset, PayableAcct, Amt, False, Postdate, dr.Item("Type"), dr.Item("Vendor_Name")) Then
+                        ChargeRecordset.Update()
+                     Else
+                        ChargeRecordset.CancelUpdate()
+                     End If
 
                      ' The expense debit and the tenant, work order and invoice updates run when
                      ' PostStatus is 3 with a payable account, or 0 without one. PostStatus 0 with
@@ -297,9 +305,11 @@ Module modPosting
                               Amt = CDbl(Checkrs("amt").Value)
 
                               ChargeRecordset.AddNew()
-                              CreatePostRecord(Checkrs, ChargeRecordset, PayableAcct, Amt, True, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"))
-
-                              ChargeRecordset.Update()
+                              If CreatePostRecord(Checkrs, ChargeRecordset, PayableAcct, Amt, True, Postdate, dr.Item("Type"), dr.Item("Vendor_Name")) Then
+                                 ChargeRecordset.Update()
+                              Else
+                                 ChargeRecordset.CancelUpdate()
+                              End If
                            End If
                         Else
                            MsgBox("Expense Account not defined!")
@@ -383,8 +393,11 @@ Module modPosting
                         ' Debits the payable account with the same item amount just credited to
                         ' cash, so the two rows balance.
                         ChargeRecordset.AddNew()
-                        CreatePostRecord(Checkrs, ChargeRecordset, bpostType, Amt, True, Postdate, dr.Item("Type"), dr.Item("Vendor_Name"))
-                        ChargeRecordset.Update()
+                        If CreatePostRecord(Checkrs, ChargeRecordset, bpostType, Amt, True, Postdate, dr.Item("Type"), dr.Item("Vendor_Name")) Then
+                           ChargeRecordset.Update()
+                        Else
+                           ChargeRecordset.CancelUpdate()
+                        End If
                      End If
                      Checkrs.MoveNext()
                   End While

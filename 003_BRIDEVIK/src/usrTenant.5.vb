@@ -184,8 +184,9 @@ Partial Public Class usrTenant
             ' 200 and Top 30.
             pnlLedgerItem.Left = (TabControl1.Width - pnlLedgerItem.Width) * 0.5
             pnlLedgerItem.Top = (TabControl1.Height - pnlLedgerItem.Height) * 0.1
-            ' A tenant with no occupancy type shows "Individual".
-            If IsDBNull(TenantBindingSource.Current("Occtype")) Then
+            ' A tenant with no occupancy type shows "Individual". Under Mono this Load runs before
+            ' the tenants are filled, with no tenant current.
+            If TenantBindingSource.Current IsNot Nothing AndAlso IsDBNull(TenantBindingSource.Current("Occtype")) Then
                 ComboBox2.Text = "Individual"
             End If
             cmbPayment.SelectedIndex = 0

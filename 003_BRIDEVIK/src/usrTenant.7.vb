@@ -210,7 +210,7 @@ Partial Public Class usrTenant
 
         UpdateSecondName()
     End Sub
-    Private Sub LastName2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles LastName2.GotFocus
+    Private Sub LastName2_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles LastName2.GotFocus, Title2.GotFocus
         bInterfaceNameChanging = True
     End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class usrTenant
 #End Region
 
 #Region "Attachments"
-    Private Sub BindingNavigatorAddNewItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem4.Click
+    Private Sub BindingNavigatorAddNewItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem4.Click, btnBrowse.Click
         Dim sFile As String, sDescription As String
         If AddAttachement("Find Attachments", sFile, sDescription) = True Then
             ' A row is added only when AddAttachement returns True. Tenant_ID ties the file to the
@@ -308,7 +308,7 @@ Partial Public Class usrTenant
         ' This opens whatever path is stored in the current attachment's File field.
         RunExecute(AttachmentsBindingSource.Current("File").ToString, "")
     End Sub
-    Private Sub ToolStripButton27_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton27.Click
         RunExecute(AttachmentsBindingSource.Current("File").ToString, "")
     End Sub
 #End Region
@@ -419,7 +419,7 @@ Partial Public Class usrTenant
         End Try
     End Sub
 
-    Private Sub btnLeaseOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseOK.Click
+    Private Sub btnLeaseOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseOK.Click, btnNewLeaseOk.Click
         pnlNewLease.Visible = False
         ' The unit's lease picked in the list becomes the tenant's.
         If UnitLeaseBindingSource.Current IsNot Nothing Then NewLease(False)

@@ -672,7 +672,7 @@ Partial Class usrTenant
         'lblAccrual
         '
         Me.lblAccrual.Name = "lblAccrual"
-        Me.lblAccrual.Location = New System.Drawing.Point(466, 8)
+        Me.lblAccrual.Location = New System.Drawing.Point(632, 60)
         Me.lblAccrual.Size = New System.Drawing.Size(120, 22)
         Me.lblAccrual.Text = "Status:"
         Me.lblAccrual.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1259,8 +1259,10 @@ Partial Class usrTenant
         'TextBox37
         '
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Location = New System.Drawing.Point(8, 8)
-        Me.TextBox37.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox37.Location = New System.Drawing.Point(466, 8)
+        Me.TextBox37.Size = New System.Drawing.Size(50, 22)
+        Me.TextBox37.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Unit_Nbr", True))
+        Me.TextBox37.ReadOnly = True
         '
         'TextBox8
         '
@@ -1271,9 +1273,9 @@ Partial Class usrTenant
         'Button3
         '
         Me.Button3.Name = "Button3"
-        Me.Button3.Location = New System.Drawing.Point(340, 8)
-        Me.Button3.Size = New System.Drawing.Size(100, 22)
-        Me.Button3.Text = "Button3"
+        Me.Button3.Location = New System.Drawing.Point(520, 8)
+        Me.Button3.Size = New System.Drawing.Size(70, 22)
+        Me.Button3.Text = "Move..."
         Me.Button3.UseVisualStyleBackColor = True
         '
         'TextBox14
@@ -1778,6 +1780,7 @@ Partial Class usrTenant
         Me.ToolStripButton8.Text = "by"
         Me.cmbSortField.Name = "cmbSortField"
         Me.cmbSortField.Size = New System.Drawing.Size(121, 25)
+        Me.cmbSortField.Items.AddRange(New Object() {"Type", "Date"})
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripButton4.Name = "ToolStripButton4"
         Me.ToolStripButton4.Text = "Print Ledger"
@@ -1892,14 +1895,12 @@ Partial Class usrTenant
         Me.ChargeTextBox.Name = "ChargeTextBox"
         Me.ChargeTextBox.Location = New System.Drawing.Point(134, 86)
         Me.ChargeTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.ChargeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TChargeBindingSource, "Charge", True))
         '
         'DescriptionTextBox
         '
         Me.DescriptionTextBox.Name = "DescriptionTextBox"
         Me.DescriptionTextBox.Location = New System.Drawing.Point(8, 112)
         Me.DescriptionTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.DescriptionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UnitBindingSource, "Description", True))
         '
         'TaxableCheckBox
         '
@@ -1935,7 +1936,6 @@ Partial Class usrTenant
         Me.AmtAppliedTextBox.Name = "AmtAppliedTextBox"
         Me.AmtAppliedTextBox.Location = New System.Drawing.Point(134, 164)
         Me.AmtAppliedTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.AmtAppliedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TChargeBindingSource, "AmtApplied", True))
         Me.pnlLedgerItem.AutoScroll = True
         '
         'pnlTruncate
@@ -2044,7 +2044,7 @@ Partial Class usrTenant
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Location = New System.Drawing.Point(8, 30)
         Me.ComboBox1.Size = New System.Drawing.Size(160, 22)
-        Me.ComboBox1.Items.AddRange(New Object() {"Lease", "Month to Month"})
+        Me.ComboBox1.Items.AddRange(New Object() {"Month to Month", "Lease"})
         '
         'Label52
         '
@@ -2295,7 +2295,7 @@ Partial Class usrTenant
         Me.BindingNavigator5.BindingSource = Me.Lease_AdjustmentsBindingSource
         Me.BindingNavigator5.AddNewItem = Nothing
         Me.BindingNavigator5.DeleteItem = Nothing
-        Me.BindingNavigator5.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.BindingNavigator5.AddNewItem = Nothing
         Me.BindingNavigator5.CountItem = Me.BindingNavigatorCountItem
         Me.BindingNavigator5.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.BindingNavigator5.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
@@ -2457,6 +2457,7 @@ Partial Class usrTenant
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Location = New System.Drawing.Point(134, 8)
         Me.ComboBox7.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox7.Items.AddRange(New Object() {"Current Lease", "New Lease"})
         '
         'Button1
         '
@@ -2657,7 +2658,7 @@ Partial Class usrTenant
         Me.ToolStripLabel4.Name = "ToolStripLabel4"
         Me.ToolStripLabel4.Text = ""
         Me.ToolStripButton27.Name = "ToolStripButton27"
-        Me.ToolStripButton27.Text = "ToolStripButton27"
+        Me.ToolStripButton27.Text = "Open"
         Me.ToolStripButton27.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripButton28.Name = "ToolStripButton28"
         Me.ToolStripButton28.Text = "ToolStripButton28"
@@ -2675,17 +2676,17 @@ Partial Class usrTenant
         Me.ToolStripButton33.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
         Me.ToolStripButton34.Name = "ToolStripButton34"
-        Me.ToolStripButton34.Text = "ToolStripButton34"
+        Me.ToolStripButton34.Text = "Add"
         Me.ToolStripButton34.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripButton35.Name = "ToolStripButton35"
-        Me.ToolStripButton35.Text = "ToolStripButton35"
+        Me.ToolStripButton35.Text = "Save"
         Me.ToolStripButton35.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripSeparator14.Name = "ToolStripSeparator14"
         Me.ToolStripButton36.Name = "ToolStripButton36"
-        Me.ToolStripButton36.Text = "ToolStripButton36"
+        Me.ToolStripButton36.Text = "Delete"
         Me.ToolStripButton36.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripButton37.Name = "ToolStripButton37"
-        Me.ToolStripButton37.Text = "ToolStripButton37"
+        Me.ToolStripButton37.Text = "E-mail"
         Me.ToolStripButton37.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.BindingNavigator3.Dock = System.Windows.Forms.DockStyle.Top
         Me.BindingNavigator3.Location = New System.Drawing.Point(0, 0)
@@ -3133,6 +3134,7 @@ Partial Class usrTenant
         Me.cmbPayment.Name = "cmbPayment"
         Me.cmbPayment.Location = New System.Drawing.Point(134, 34)
         Me.cmbPayment.Size = New System.Drawing.Size(160, 22)
+        Me.cmbPayment.Items.AddRange(New Object() {"Beginning of Period", "End of Period"})
         '
         'Loan_1TextBox
         '
@@ -3380,6 +3382,7 @@ Partial Class usrTenant
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Location = New System.Drawing.Point(516, 8)
         Me.ComboBox4.Size = New System.Drawing.Size(160, 22)
+        Me.ComboBox4.Items.AddRange(New Object() {"Open", "Closed"})
         '
         'Date_Next_InspectDateTimePicker
         '
@@ -3518,7 +3521,7 @@ Partial Class usrTenant
         Me.Button6.Name = "Button6"
         Me.Button6.Location = New System.Drawing.Point(134, 34)
         Me.Button6.Size = New System.Drawing.Size(100, 22)
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Close"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'LockBoxDD
@@ -3814,9 +3817,9 @@ Partial Class usrTenant
         Me.SplitContainer3.Panel1.Controls.Add(Me.Alt_CityTextBox)
         Me.SplitContainer3.Panel1.Controls.Add(Me.Alt_AddressTextBox)
         Me.SplitContainer3.Panel1.Controls.Add(Me.Alt_NameTextBox)
-        Me.SplitContainer3.Panel2.Controls.Add(Me.TextBox37)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.TextBox37)
         Me.SplitContainer3.Panel2.Controls.Add(Me.TextBox8)
-        Me.SplitContainer3.Panel2.Controls.Add(Me.Button3)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.Button3)
         Me.SplitContainer3.Panel2.Controls.Add(Me.TextBox14)
         Me.SplitContainer3.Panel2.Controls.Add(Me.TextBox17)
         Me.SplitContainer3.Panel2.Controls.Add(Me.Label57)

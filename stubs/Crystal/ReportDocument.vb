@@ -1,9 +1,10 @@
 ' Stand-in for Crystal Reports' CrystalDecisions.CrystalReports.Engine (ReportDocument and what the code reaches
-' through it). Crystal Reports is a report engine and is not rebuilt here: the .rpt layouts are blank placeholders.
+' through it). Crystal Reports is a report engine and is not rebuilt here: the .rpt layouts are placeholders.
 ' A ReportDocument takes what the code gives it (the .rpt path, the .mdb of SetConnection, the parameter values, the
 ' selection formula, the sort fields) and renders a plain listing of the report's data from that database, read
-' through the Jet stand-in's DAO: the rows of the tables that the formula and the sort fields name, or, when they
-' name none, of every table of the database (the temporary report databases the code builds for a report). The
+' through the Jet stand-in's DAO: the rows of the tables that the layout, the formula and the sort fields name, or,
+' when they name none, of every table of the database (the temporary report databases the code builds for a report).
+' A placeholder layout names the tables it reads from the program's own database on a line "Tables: A, B". The
 ' listing is what the viewer shows, ExportToDisk writes as a simple PDF and PrintToPrinter prints.
 Imports System.Drawing.Printing
 Imports System.IO
@@ -16,6 +17,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument
         Private mFileName As String = ""
+        Private ReadOnly mLayoutTables As New List(Of String)
         Private ReadOnly mParameters As New SortedDictionary(Of Integer, Object)
         Private ReadOnly mConnections As New DataSourceConnections
         Private ReadOnly mDataDefinition As New DataDefinition
@@ -26,6 +28,12 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Public Sub Load(ByVal filename As String)
             If Not File.Exists(filename) Then Throw New FileNotFoundException("Load report failed.", filename)
             mFileName = filename
+            mLayoutTables.Clear()
+            For Each line As String In File.ReadAllLines(filename)
+                If line.StartsWith("Tables:", StringComparison.OrdinalIgnoreCase) Then
+                    mLayoutTables.AddRange(line.Substring(7).Split(","c).Select(Function(t) t.Trim).Where(Function(t) t <> ""))
+                End If
+            Next
         End Sub
 
         Public Sub Close()
@@ -131,8 +139,9 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             Next
             If mdb = "" Then Return lines
 
-            ' The tables that the formula and the sort fields name; none named means every table of the database.
-            Dim tables As New List(Of String)
+            ' The tables that the layout, the formula and the sort fields name; none named means every table of the
+            ' database.
+            Dim tables As New List(Of String)(mLayoutTables)
             Dim conditions As List(Of String) = Conjuncts(formula)
             For Each c As String In conditions
                 For Each name As String In TablesOf(c)

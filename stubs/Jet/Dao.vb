@@ -174,7 +174,7 @@ Namespace Global.DAO
 
         Public Sub Execute(ByVal Query As String, Optional ByVal Options As Object = Nothing)
             Using conn As SqliteConnection = Connect()
-                mRecordsAffected = JetSql.Execute(conn, Query)
+                mRecordsAffected = JetSql.Execute(conn, Query, Options Is Nothing OrElse (CInt(Options) And 128) = 0)
             End Using
             mTableDefs = Nothing
         End Sub

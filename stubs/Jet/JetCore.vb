@@ -97,10 +97,12 @@ Namespace Global.JetStandIn
             Return New SqliteCommand(sql, conn)
         End Function
 
-        ' Runs a Jet statement that returns no rows; the number of rows it touched.
-        Public Function Execute(ByVal conn As SqliteConnection, ByVal jetSql As String) As Integer
+        ' Runs a Jet statement that returns no rows; the number of rows it touched. Without
+        ' dbFailOnError (skipKeyViolations), Jet skips the appended rows that break a key.
+        Public Function Execute(ByVal conn As SqliteConnection, ByVal jetSql As String, Optional ByVal skipKeyViolations As Boolean = False) As Integer
             Try
                 Using cmd = NewCommand(conn, jetSql)
+                    If skipKeyViolations Then cmd.CommandText = Regex.Replace(cmd.CommandText, "^\s*INSERT\s+INTO\b", "INSERT OR IGNORE INTO", RegexOptions.IgnoreCase)
                     Return cmd.ExecuteNonQuery()
                 End Using
             Finally

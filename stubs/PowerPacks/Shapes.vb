@@ -1,6 +1,7 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks' shapes (ShapeContainer, ShapeCollection, Shape, LineShape,
 ' RectangleShape, BackStyle, FillGradientStyle), which Mono lacks: small working controls on Windows Forms.
-' A ShapeContainer draws its shapes on its parent's surface, behind the parent's controls, and takes no clicks.
+' A ShapeContainer draws its shapes on its parent's surface, behind the parent's controls, and passes clicks on
+' its parent to the rectangles they fall in.
 Namespace Global.Microsoft.VisualBasic.PowerPacks
 
     Public Enum BackStyle
@@ -38,9 +39,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
         Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
             MyBase.OnParentChanged(e)
             If mHost IsNot Nothing Then RemoveHandler mHost.Paint, AddressOf PaintHost
+            If mHost IsNot Nothing Then RemoveHandler mHost.MouseClick, AddressOf ClickHost
             mHost = Parent
             If mHost IsNot Nothing Then
                 AddHandler mHost.Paint, AddressOf PaintHost
+                AddHandler mHost.MouseClick, AddressOf ClickHost
                 mHost.Invalidate()
             End If
         End Sub
@@ -56,6 +59,12 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
                 s.Draw(e.Graphics)
             Next
             e.Graphics.Restore(state)
+        End Sub
+
+        Private Sub ClickHost(ByVal sender As Object, ByVal e As MouseEventArgs)
+            For Each s As Shape In mShapes
+                If TypeOf s Is RectangleShape Then CType(s, RectangleShape).ClickAt(New Point(e.X - Left, e.Y - Top))
+            Next
         End Sub
     End Class
 
@@ -168,6 +177,11 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
         Public Property FillGradientColor() As Color
         Public Property FillGradientStyle() As FillGradientStyle
         Public Property Tag() As Object
+        Public Event Click As EventHandler
+
+        Friend Sub ClickAt(ByVal p As Point)
+            If mBounds.Contains(p) Then RaiseEvent Click(Me, EventArgs.Empty)
+        End Sub
 
         Public Property BackColor() As Color
             Get

@@ -684,6 +684,7 @@ CREATE TABLE [Reports] (
     [NumericUpDown2] LONG,
     [ckPageBreak] YESNO DEFAULT 0,
     [rbLastname] YESNO DEFAULT 0,
+    [Date_Update] DATETIME,
     CONSTRAINT [PrimaryKey] PRIMARY KEY ([ID])
 );
 
@@ -792,7 +793,7 @@ CREATE TABLE [Tenant] (
     [CAM_DUE] CURRENCY,
     [CAM_Charge] TEXT(10),
     [Late_Cam_Due] CURRENCY,
-    [Current_Balance] CURRENCY,
+    [Current_Balance] CURRENCY DEFAULT 0,
     [Late_Balance] CURRENCY,
     [TaxesDue] CURRENCY,
     [LateTaxes] CURRENCY,

@@ -5,15 +5,16 @@ Namespace My
     Partial Friend NotInheritable Class MySettings
 
         ''' <summary>
-        ''' Page settings can be written only while a printer is installed. Without one (a machine
-        ''' with no printer), the two page settings are left out of the save and kept in memory;
-        ''' the main window creates them again at the next start.
+        ''' Page settings can be written only where the runtime can serialize them (on a machine
+        ''' with no printer, and under Mono, it can't). Then the two page settings are left out of
+        ''' the save and kept in memory; the main window creates them again at the next start.
         ''' </summary>
         Public Overrides Sub Save()
-            If System.Drawing.Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
+            Try
                 MyBase.Save()
                 Exit Sub
-            End If
+            Catch ex As InvalidOperationException
+            End Try
             Dim check As System.Drawing.Printing.PageSettings = CheckPageSettings
             Dim report As System.Drawing.Printing.PageSettings = ReportPageSettings
             CheckPageSettings = Nothing

@@ -1,0 +1,106 @@
+Imports System.Linq
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' Handlers joined for issue 9 that a job rests on: Tools > Preferences (J118) adds an event's
+''' step from the step panel and sets a custom user's rights, saved when the window closes. On a
+''' database made from Model.sql and opened as File > Open does. Needs a display.
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class EventsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "eventstest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly DbFile As String
+    Private Const Group As String = "11111111-1111-1111-1111-111111111111"
+    Private Const Clerk As String = "66666666-6666-6666-6666-666666666666"
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Private Shared ReadOnly Seed() As String = {
+        "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &
+            "VALUES ('" & Group & "', 'Oak Street', 0, 0, 1, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#)",
+        "INSERT INTO ViolationRules (RuleName, Days, Fine, Account) VALUES ('Late Notice', 5, 20, '4100')",
+        "INSERT INTO ViolationMaster (ID, TITLE) VALUES ('77777777-7777-7777-7777-777777777777', 'Delinquency')",
+        "INSERT INTO Users (ID, UserName, Level, Active, Access_Payables, Edit_Payables) VALUES ('" & Clerk & "', 'Clerk', 3, True, False, False)",
+        "UPDATE dbDefault SET Last_CkBook = 'Oak Street', PostingDate = #12/15/2026#"}
+
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(Dir, "bin"))
+        InitPaths(Path.Combine(Dir, "bin", "BRIDEVIK"))
+        Directory.CreateDirectory(guSystemPath)
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "ticklers.sql")), guTicklerPath}))
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), Path.Combine(guSystemPath, "Model.mdb")}))
+        DbFile = Path.Combine(Dir, "Rentals.mdb")
+        File.Copy(Path.Combine(guSystemPath, "Model.mdb"), DbFile)
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        For Each s In Seed
+            db.Execute(s)
+        Next
+        db.Close()
+        CloseForms()
+        Main.SetTicklers()
+        Assert.True(Main.ValidateDatabase(DbFile))
+    End Sub
+
+    Private Shared Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Main.MdiChildren).ToList
+            If Not TypeOf f Is frmMain Then f.Dispose()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseForms()
+        gBRIDEVIKDatabase = ""
+        Directory.Delete(Dir, True)
+    End Sub
+
+    ' J118: Add Step takes the event's first free step; OK fills it from the panel and the rule's
+    ' account. An access box and the change right beside it go to the user's row. Closing saves.
+    <Fact>
+    Public Sub PreferencesSavesAnEventStepAndAUsersRights()
+        Dim f As New frmOptions
+        f.Show()
+        Application.DoEvents()
+        f.Tabcontrol1.SelectTab("pnlEvents")
+        f.btnEventAddStep.PerformClick()
+        Assert.True(f.pnlEvent.Visible)
+        Assert.Equal("Step 1:", f.lblEvent.Text)
+        f.cmbStep.Text = "Late Notice"
+        f.NUDDays.Value = 10
+        f.txtFine.Text = "25"
+        f.btnEventOK.PerformClick()
+        Assert.False(f.pnlEvent.Visible)
+        Assert.Equal(1, f.dgSteps.Rows.Count)
+
+        f.Tabcontrol1.SelectTab("pnlSecurity")
+        Application.DoEvents()
+        f.UserBindingSource.Position = f.UserBindingSource.Find("UserName", "Clerk")
+        f.Access_PayablesCheckBox.Checked = True
+        Assert.True(f.cmbPayable.Enabled)
+        f.cmbPayable.SelectedIndex = 1
+        f.Close()
+
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        Dim rs = db.OpenRecordset("SELECT * FROM ViolationMaster WHERE TITLE = 'Delinquency'")
+        Assert.Equal("Late Notice", rs.Fields("STEP0").Value)
+        Assert.Equal(10, CInt(rs.Fields("Days0").Value))
+        Assert.Equal(25D, CDec(rs.Fields("FINE0").Value))
+        Assert.Equal("4100", rs.Fields("Account0").Value)
+        rs.Close()
+        rs = db.OpenRecordset("SELECT * FROM Users WHERE UserName = 'Clerk'")
+        Assert.True(CBool(rs.Fields("Access_Payables").Value))
+        Assert.True(CBool(rs.Fields("Edit_Payables").Value))
+        rs.Close()
+        db.Close()
+    End Sub
+End Class

@@ -1,0 +1,220 @@
+Imports System.Windows.Forms
+Imports BRIDEVIK
+
+''' <summary>
+''' Moving tenants in, out and between units (J096, J101, J102) through BRIDEVIK's own forms, on a
+''' database made from Model.sql with a checkbook whose chart comes from the default template and
+''' whose default accounts are set, one property, units 101 and 102 and a tenant in 101. Needs a
+''' display (xvfb-run), as the forms build their controls.
+''' </summary>
+<Collection("BRIDEVIK globals")>
+Public Class MoveJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "mvtest-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly Group As Guid
+    Private ReadOnly Prop As Guid = Guid.NewGuid()
+    Private ReadOnly Unit As Guid = Guid.NewGuid()
+    Private ReadOnly Unit2 As Guid = Guid.NewGuid()
+    Private ReadOnly Tenant As Guid = Guid.NewGuid()
+    Private ReadOnly Db As DAO.Database
+    Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
+        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
+    End Function
+
+    Private Shared ReadOnly Property Main As frmMain
+        Get
+            Return BRIDEVIK.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub New()
+        Directory.CreateDirectory(Dir)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Dim file = Path.Combine(Dir, "data.mdb")
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
+        gBRIDEVIKDatabase = file
+        Main.ToString()
+        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
+        gUser.Name = "Tester"
+        gUser.Edit_Posting = True
+        gPostingDate = #4/21/2026#
+        Using ck As New frmCheckbook
+            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
+        End Using
+        Db = New DAO.DBEngine().OpenDatabase(file)
+        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
+        guGroupID = Group
+        guPropertyID = Prop
+        Db.Execute("UPDATE CheckBook SET Acct_Cash = '1010', Acct_Receivable = '1100', Acct_Rent_Income = '4100', Acct_Other_Fees = '4300', Acct_SalesTax = '2400', " &
+                   "Acct_Security_Deposit = '2200', Acct_Pet_Cln_Deposit = '2210', Acct_Last_Mo_Deposit = '2220', Accounting_Method = 0")
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")
+        ' The property's own copy of the chart, as a property added on its screen gets.
+        Db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, ParentAccount, Account, Description, [Level], DefaultCash) SELECT Group_ID, '" & Prop.ToString & "', ParentAccount, Account, Description, [Level], DefaultCash FROM GLAccts")
+        For Each u In {New With {.Id = Unit, .Nbr = "101"}, New With {.Id = Unit2, .Nbr = "102"}}
+            Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Potential_Rent, Status) VALUES ('" & u.Id.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & u.Nbr & "', 900, 3)")
+        Next
+        Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status, Rent_Charge, Security_Deposit, Cleaning_Fee, Last_Mo_Deposit) VALUES ('" &
+                   Tenant.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Lee, Ann', 'Lee', 'Ann', 0, 900, 500, 100, 0)")
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Main._2008dataDataSet.EnforceConstraints = False
+        Main._2008dataDataSet.Clear()
+        For Each ta In New Object() {Main.dbDefaultTableAdapter, Main.CheckBookTableAdapter, Main.PropertyTableAdapter, Main.UnitTableAdapter, Main.TenantTableAdapter}
+            ta.Connection.ConnectionString = DataConnection
+        Next
+        Main.dbDefaultTableAdapter.Fill(Main._2008dataDataSet.dbDefault)
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
+        ' The main window makes the shared engine (guDBE) when it is activated.
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {EventArgs.Empty})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+        Db.Close()
+        Directory.Delete(Dir, True)
+        Threading.Thread.CurrentThread.CurrentCulture = Culture
+    End Sub
+
+    Private Function Rows(ByVal sql As String) As DAO.Recordset
+        Return Db.OpenRecordset(sql)
+    End Function
+
+    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Presses one of the wizard's own buttons (Next, Finish).
+    Private Shared Sub Press(ByVal w As GNWizardFrameWork.WizardTemplate, ByVal name As String)
+        CType(w.GetType.GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(w), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' J101, Toolbar Move In: a tenant moved into 101 on the 21st of a 30-day month with rent 900,
+    ' a 50 application fee and deposits of 900 (security) and 150 (cleaning); Finish writes the
+    ' prorated rent and the fee on the ledger, the deposits on the tenant, and one posted receipt
+    ' of 1,400 that pays both charges and carries the deposits.
+    <Fact>
+    Public Sub MoveInWritesDepositsAndTheFirstReceipt()
+        Dim mi = Shown(New frmMoveIn)
+        mi.LastName.Text = "Cho"
+        mi.FirstName.Text = "Kim"
+        mi.ckPost.Checked = True
+        Press(mi.WizardTemplate1, "btnNext")
+        mi.Rent_ChargeTextBox.Text = "900"
+        mi.MoveInDateTimePicker.Value = #4/21/2026#
+        Press(mi.WizardTemplate1, "btnNext")
+        Assert.Contains("300.00", mi.txtProratedRent.Text)
+        mi.TextBox21.Text = "50"
+        mi.TextBox20.Text = "900"
+        mi.TextBox17.Text = "150"
+        Assert.Contains("1,400.00", mi.TextBox22.Text)
+        Press(mi.WizardTemplate1, "btnNext")
+        Assert.Contains("1,400.00", mi.ttlrcvd.Text)
+        mi.Check_NbrTextBox.Text = "2001"
+        Press(mi.WizardTemplate1, "btnFinish")
+        Dim t = Rows("SELECT * FROM Tenant WHERE DisplayName LIKE 'Cho, Kim*'")
+        Dim tid = t.Fields("ID").Value.ToString
+        Assert.Equal(900D, CDec(t.Fields("Security_Deposit").Value))
+        Assert.Equal(150D, CDec(t.Fields("Cleaning_Fee").Value))
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(1, r.RecordCount)
+        Assert.Equal(1400D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(900D, CDec(r.Fields("Security_Deposit").Value))
+        Assert.Equal(1, CInt(r.Fields("PostStatus").Value))
+        Assert.Equal(2, Rows("SELECT * FROM ReceiptItems").RecordCount)
+        Dim rent = Rows("SELECT * FROM TCharge WHERE Description = 'Prorated rent'")
+        Assert.Equal(300D, CDec(rent.Fields("Charge").Value))
+        Assert.Equal(300D, CDec(rent.Fields("AmtApplied").Value))
+        Assert.Equal(900D, CDec(Rows("SELECT Charge FROM TCharge WHERE Type = 11").Fields(0).Value))
+        ' Cash 1,400 in; deposits held 900 and 150; rent 300 and fee 50 earned.
+        Dim gl = Rows("SELECT Account, SUM(Debit) AS D, SUM(Credit) AS C FROM Trans GROUP BY Account ORDER BY Account")
+        Dim sums As New Dictionary(Of String, Decimal)
+        While Not gl.EOF
+            sums(gl.Fields("Account").Value.ToString) = CDec(If(IsDBNull(gl.Fields("D").Value), 0, gl.Fields("D").Value)) - CDec(If(IsDBNull(gl.Fields("C").Value), 0, gl.Fields("C").Value))
+            gl.MoveNext()
+        End While
+        Assert.Equal(1400D, sums("1010"))
+        Assert.Equal(-900D, sums("2200"))
+        Assert.Equal(-150D, sums("2210"))
+        Assert.Equal(-300D, sums("4100"))
+        Assert.Equal(-50D, sums("4300"))
+    End Sub
+
+    ' J096, Tenants > Move... beside the unit: the button opens the tenant screen's Move panel,
+    ' whose OK takes the tenant to unit 102.
+    <Fact>
+    Public Sub MoveButtonOpensThePanelThatTransfersTheTenant()
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        tf.UsrTenant11.TenantBindingSource.Position = tf.UsrTenant11.TenantBindingSource.Find("ID", Tenant)
+        Assert.False(tf.pnlMove.Visible)
+        tf.UsrTenant11.Button3.PerformClick()
+        Assert.True(tf.pnlMove.Visible)
+        tf.RadioButton1.Checked = True
+        tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", Unit2)
+        tf.btnMoveOK.PerformClick()
+        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant").Fields(0).Value)
+    End Sub
+
+    ' J102, Toolbar Move Out, tenant owes: 800 owed less deposits of 500 and 100 leaves 200; the
+    ' wizard passes over the refund check to the receipt, which is posted against the charge, and
+    ' Finish stores the tenant as Inactive though posting rewrote its balance meanwhile.
+    <Fact>
+    Public Sub MoveOutReceivesWhatIsOwedAfterDeposits()
+        Dim charge = Guid.NewGuid
+        Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Account, Type, CAMID, Description, Chg_Date, Post_Date, PostStatus, Charge, Payment, AmtApplied, Balance) VALUES ('" &
+                   charge.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', '4100', 9, 0, 'Rent', #4/1/2026#, #4/1/2026#, 1, 800, 0, 0, 800)")
+        Db.Execute("UPDATE Tenant SET Current_Balance = 800")
+        Dim mo = Shown(New frmMoveOut)
+        mo.TreeView1.SelectedNode = mo.TreeView1.Nodes.Find(Tenant.ToString, True)(0)
+        Press(mo.WizardTemplate1, "btnNext")
+        Press(mo.WizardTemplate1, "btnNext")
+        Assert.Same(mo.WizardPage5, mo.WizardTemplate1.CurrentPage)
+        Assert.Contains("200.00", mo.txtTtlDue2.Text)
+        mo.Check_NbrTextBox.Text = "3001"
+        mo.Check_AmtTextBox.Text = "200"
+        mo.UsrAcct5.GroupID = Group
+        mo.UsrAcct5.PropertyID = Prop
+        mo.UsrAcct5.Account = "1010"
+        mo.ckPost2.Checked = True
+        mo.btnReceive.PerformClick()
+        Dim r = Rows("SELECT * FROM Receipts")
+        Assert.Equal(200D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(1, CInt(r.Fields("PostStatus").Value))
+        Assert.Equal(charge.ToString.ToUpper, Rows("SELECT CAM_ID FROM ReceiptItems").Fields(0).Value.ToString.Substring(7, 36))
+        Assert.Equal(200D, CDec(Rows("SELECT Debit FROM Trans WHERE Account = '1010'").Fields(0).Value))
+        Press(mo.WizardTemplate1, "btnNext")
+        Assert.Same(mo.WizardPage6, mo.WizardTemplate1.CurrentPage)
+        mo.cmbStatus.SelectedIndex = 4
+        Press(mo.WizardTemplate1, "btnFinish")
+        Assert.Equal(4, CInt(Rows("SELECT Status FROM Tenant").Fields(0).Value))
+    End Sub
+
+    ' J101 rules: rounding takes the prorated rent to whole dollars (900 for the 17 days left of
+    ' December is 493.55, rounded 494); the rent due day sets the next due date and the days to
+    ' it; the tax rate is taken of the prorated rent; the total due adds rent, tax and deposits.
+    <Fact>
+    Public Sub MoveInAmountsFollowRoundingDueDayTaxAndDeposits()
+        Dim mi = Shown(New frmMoveIn)
+        mi.Rent_ChargeTextBox.Text = "900"
+        mi.MoveInDateTimePicker.Value = #12/15/2026#
+        Assert.Contains("493.55", mi.txtProratedRent.Text)
+        mi.ckRounding.Checked = True
+        Assert.Contains("494.00", mi.txtProratedRent.Text)
+        mi.NumericUpDown2.Value = 1
+        Assert.Equal(#1/1/2027#, mi.Date_Next_DueDateTimePicker1.Value.Date)
+        Assert.Equal("17", mi.TxtDaystoDue.Text)
+        mi.nudTaxes.Value = 10
+        Assert.Contains("49.40", mi.TextBox42.Text)
+        mi.TextBox20.Text = "300"
+        Assert.Contains("843.40", mi.TextBox22.Text)
+    End Sub
+End Class
