@@ -142,6 +142,8 @@ Public Class usrPropSelect
                         .Group = gGroup
                         .Props(colProps)
                         .ShowDialog()
+                        ' Mono leaves the main window disabled when a dialog hides itself.
+                        frmMain.Enabled = True
                     End With
                 End If
                 RaiseEvent SelectionChanged(ComboBox1.SelectedIndex)
