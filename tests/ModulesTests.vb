@@ -158,6 +158,7 @@ Public Class ModulesTests
         File.Copy(modGeneral.gBRIDEVIKDatabase, Path.Combine(app, "System", "Model.mdb"))
         File.Copy(modGeneral.gBRIDEVIKDatabase, Path.Combine(app, "System", "ticklers.mdb"))
 
+        BRIDEVIK.My.MySettings.Default.BackupPath = ""
         InitPaths(Path.Combine(app, "bin"))
         Assert.Equal(app, guBasePath)
         Assert.True(File.Exists(Path.Combine(guSystemPath, "Model.mdb")))
