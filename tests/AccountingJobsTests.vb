@@ -8,6 +8,7 @@ Imports BRIDEVIK
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class AccountingJobsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "acctest-" & Guid.NewGuid().ToString("N"))
@@ -15,16 +16,6 @@ Public Class AccountingJobsTests
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Db As DAO.Database
     Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Public Sub New()
         ' The screens show and read amounts in the currency of a US machine ("$0.00").

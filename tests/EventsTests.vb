@@ -9,22 +9,13 @@ Imports BRIDEVIK
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class EventsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "eventstest-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly DbFile As String
     Private Const Group As String = "11111111-1111-1111-1111-111111111111"
     Private Const Clerk As String = "66666666-6666-6666-6666-666666666666"
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Private Shared ReadOnly Seed() As String = {
         "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &

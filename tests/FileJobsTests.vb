@@ -9,22 +9,13 @@ Imports BRIDEVIK
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class FileJobsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "filetest-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly DbFile As String
     Private Const Group As String = "11111111-1111-1111-1111-111111111111"
     Private Const Tenant As String = "44444444-4444-4444-4444-444444444444"
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     ' A database from Model.sql holding the rows the jobs work on (the seed SQL is the data a user
     ' enters through the checkbook, property, unit, tenant and vendor screens).

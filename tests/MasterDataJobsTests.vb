@@ -9,6 +9,7 @@ Imports BRIDEVIK
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class MasterDataJobsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "mdtest-" & Guid.NewGuid().ToString("N"))
@@ -17,16 +18,6 @@ Public Class MasterDataJobsTests
     Private ReadOnly Unit As Guid = Guid.NewGuid()
     Private ReadOnly Tenant As Guid = Guid.NewGuid()
     Private ReadOnly Db As DAO.Database
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Public Sub New()
         Directory.CreateDirectory(Dir)

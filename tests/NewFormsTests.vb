@@ -9,19 +9,10 @@ Imports BRIDEVIK
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class NewFormsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "newforms-" & Guid.NewGuid().ToString("N"))
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(Dir, "bin", "Backups"))

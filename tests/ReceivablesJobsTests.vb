@@ -8,6 +8,7 @@ Imports BRIDEVIK
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class ReceivablesJobsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "rcvtest-" & Guid.NewGuid().ToString("N"))
@@ -20,12 +21,6 @@ Public Class ReceivablesJobsTests
     Private Shared Function ModelSql(<Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
         Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", "System", "Model.sql")
     End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Public Sub New()
         ' The forms write and read amounts as US currency text ("$0.00").

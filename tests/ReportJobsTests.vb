@@ -11,6 +11,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class ReportJobsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "rptjobs-" & Guid.NewGuid().ToString("N"))
@@ -18,16 +19,6 @@ Public Class ReportJobsTests
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Receipt As Guid = Guid.NewGuid()
     Private ReadOnly Db As DAO.Database
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Public Sub New()
         Directory.CreateDirectory(Dir)

@@ -47,20 +47,11 @@ End Module
 ''' </summary>
 <Collection("BRIDEVIK globals")>
 Public Class StartJobsTests
+    Inherits TestData
     Implements IDisposable
 
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "starttest-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Licence As modActivation.SerialFormat = gSerialrecord
-
-    Private Shared Function DataFile(ByVal name As String, <Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
-    End Function
-
-    Private Shared ReadOnly Property Main As frmMain
-        Get
-            Return BRIDEVIK.My.MyProject.Forms.frmMain
-        End Get
-    End Property
 
     Private Shared ReadOnly Property LicenseFile As String
         Get
