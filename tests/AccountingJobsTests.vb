@@ -20,22 +20,10 @@ Public Class AccountingJobsTests
     Public Sub New()
         ' The screens show and read amounts in the currency of a US machine ("$0.00").
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-        Directory.CreateDirectory(Dir)
-        Dim file = Path.Combine(Dir, "data.mdb")
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
-        gBRIDEVIKDatabase = file
-        Main.ToString()
-        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
-        gUser.Name = "Tester"
-        gUser.Edit_Posting = True
+        Dim file = NewTestDatabase(Dir, #3/15/2026#)
         gUser.Edit_Accounting = True
-        gPostingDate = #3/15/2026#
-        Using ck As New frmCheckbook
-            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
-        End Using
         Db = New DAO.DBEngine().OpenDatabase(file)
-        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
-        guGroupID = Group
+        Group = NewDefaultCheckbook(Db)
         Db.Execute("UPDATE CheckBook SET Acct_Cash = '1010', Acct_Rent_Income = '4100', Acct_Retained = '3900', Acct_Curr_Earnings = '3950', " &
                    "Fiscal_Year = 2026, Fiscal_Begin = #1/1/2026#, Fiscal_End = #12/31/2026#, PostAfterDate = #12/31/2025#")
         Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")

@@ -26,27 +26,7 @@ Public Class EventsTests
         "UPDATE dbDefault SET Last_CkBook = 'Oak Street', PostingDate = #12/15/2026#"}
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(Dir, "bin"))
-        InitPaths(Path.Combine(Dir, "bin", "BRIDEVIK"))
-        Directory.CreateDirectory(guSystemPath)
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "ticklers.sql")), guTicklerPath}))
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), Path.Combine(guSystemPath, "Model.mdb")}))
-        DbFile = Path.Combine(Dir, "Rentals.mdb")
-        File.Copy(Path.Combine(guSystemPath, "Model.mdb"), DbFile)
-        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
-        For Each s In Seed
-            db.Execute(s)
-        Next
-        db.Close()
-        CloseForms()
-        Main.SetTicklers()
-        Assert.True(Main.ValidateDatabase(DbFile))
-    End Sub
-
-    Private Shared Sub CloseForms()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Main.MdiChildren).ToList
-            If Not TypeOf f Is frmMain Then f.Dispose()
-        Next
+        DbFile = NewProgramDatabase(Dir, Seed)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

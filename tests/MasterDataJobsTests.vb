@@ -20,21 +20,9 @@ Public Class MasterDataJobsTests
     Private ReadOnly Db As DAO.Database
 
     Public Sub New()
-        Directory.CreateDirectory(Dir)
-        Dim file = Path.Combine(Dir, "data.mdb")
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
-        gBRIDEVIKDatabase = file
-        Main.ToString()
-        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
-        gUser.Name = "Tester"
-        gUser.Edit_Posting = True
-        gPostingDate = #3/15/2026#
-        Using ck As New frmCheckbook
-            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
-        End Using
+        Dim file = NewTestDatabase(Dir, #3/15/2026#)
         Db = New DAO.DBEngine().OpenDatabase(file)
-        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
-        guGroupID = Group
+        Group = NewDefaultCheckbook(Db)
         guPropertyID = Prop
         Db.Execute("UPDATE CheckBook SET Acct_Receivable = '1100', Acct_Rent_Income = '4100', Acct_Security_Deposit = '2200'")
         Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")

@@ -22,22 +22,10 @@ Public Class MoveJobsTests
     Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
-        Directory.CreateDirectory(Dir)
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-        Dim file = Path.Combine(Dir, "data.mdb")
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
-        gBRIDEVIKDatabase = file
-        Main.ToString()
-        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
-        gUser.Name = "Tester"
-        gUser.Edit_Posting = True
-        gPostingDate = #4/21/2026#
-        Using ck As New frmCheckbook
-            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
-        End Using
+        Dim file = NewTestDatabase(Dir, #4/21/2026#)
         Db = New DAO.DBEngine().OpenDatabase(file)
-        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
-        guGroupID = Group
+        Group = NewDefaultCheckbook(Db)
         guPropertyID = Prop
         Db.Execute("UPDATE CheckBook SET Acct_Cash = '1010', Acct_Receivable = '1100', Acct_Rent_Income = '4100', Acct_Other_Fees = '4300', Acct_SalesTax = '2400', " &
                    "Acct_Security_Deposit = '2200', Acct_Pet_Cln_Deposit = '2210', Acct_Last_Mo_Deposit = '2220', Accounting_Method = 0")

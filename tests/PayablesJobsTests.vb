@@ -18,25 +18,12 @@ Public Class PayablesJobsTests
     Private ReadOnly Db As DAO.Database
 
     Public Sub New()
-        Directory.CreateDirectory(Dir)
-        Dim file = Path.Combine(Dir, "data.mdb")
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
-        gBRIDEVIKDatabase = file
-        ' The main window sets its own connection string when it is made, so it comes first.
-        Main.ToString()
-        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
-        gUser.Name = "Tester"
-        gUser.Edit_Posting = True
+        Dim file = NewTestDatabase(Dir, #3/15/2026#)
         gUser.Edit_Payables = True
         gUser.Edit_Accounting = True
-        gPostingDate = #3/15/2026#
         ' File > New checkbook, "Default chart of accounts"; then the default accounts the user sets.
-        Using ck As New frmCheckbook
-            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
-        End Using
         Db = New DAO.DBEngine().OpenDatabase(file)
-        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
-        guGroupID = Group
+        Group = NewDefaultCheckbook(Db)
         Db.Execute("UPDATE CheckBook SET Acct_Payable = '2100', Acct_Mgmt_Fee = '5200', Acct_Owner_Withdraw = '3200', Acct_Security_Deposit = '2200', Acct_Receivable = '1100', Acct_Rent_Income = '4100'")
         Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")
         Db.Execute("INSERT INTO Vendor (ID, Group_ID, Vendor_Name, Address, City, State, Zip_Code, Status) VALUES ('" & Vendor.ToString & "', '" & Group.ToString & "', 'Acme Plumbing', '1 Main St', 'Dayton', 'OH', '45402', 0)")

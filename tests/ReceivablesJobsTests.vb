@@ -18,23 +18,11 @@ Public Class ReceivablesJobsTests
     Private ReadOnly Tenant As Guid = Guid.NewGuid()
     Private ReadOnly Db As DAO.Database
 
-    Private Shared Function ModelSql(<Runtime.CompilerServices.CallerFilePath> Optional ByVal here As String = "") As String
-        Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", "System", "Model.sql")
-    End Function
-
     Public Sub New()
         ' The forms write and read amounts as US currency text ("$0.00").
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
-        Directory.CreateDirectory(Dir)
-        Dim file = Path.Combine(Dir, "data.mdb")
-        Assert.Equal(0, MakeDb.Main({ModelSql(), file}))
-        gBRIDEVIKDatabase = file
-        Main.ToString()
-        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
-        gUser.Name = "Tester"
+        Dim file = NewTestDatabase(Dir, #3/15/2026#)
         gUser.Edit_Receivables = True
-        gUser.Edit_Posting = True
-        gPostingDate = #3/15/2026#
         guGroupID = Group
         guPropertyID = Prop
         ' The DAO engine of the program, as frmMain's activation makes it (closing frmMain drops it).

@@ -21,23 +21,10 @@ Public Class ReportJobsTests
     Private ReadOnly Db As DAO.Database
 
     Public Sub New()
-        Directory.CreateDirectory(Dir)
-        Dim dbFile = Path.Combine(Dir, "data.mdb")
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), dbFile}))
-        gBRIDEVIKDatabase = dbFile
-        ' The main window sets its own connection string when it is made, so it comes first.
-        Main.ToString()
-        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & dbFile & "';Jet OLEDB:System Database=system.mdw"
-        gUser.Name = "Tester"
-        gUser.Edit_Posting = True
-        gPostingDate = #12/15/2026#
+        Dim dbFile = NewTestDatabase(Dir, #12/15/2026#)
         gSQL = ""
-        Using ck As New frmCheckbook
-            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
-        End Using
         Db = New DAO.DBEngine().OpenDatabase(dbFile)
-        Group = New Guid(Db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
-        guGroupID = Group
+        Group = NewDefaultCheckbook(Db)
         guPropertyID = Prop
         Db.Execute("UPDATE CheckBook SET Fiscal_End = #12/31/2026#, Acct_Cash = '1010'")
         Db.Execute("DELETE FROM MICR")

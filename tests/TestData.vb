@@ -10,6 +10,64 @@ Public MustInherit Class TestData
         Return Path.Combine(Path.GetDirectoryName(here), "..", "003_BRIDEVIK", "data", name)
     End Function
 
+    ''' <summary>
+    ''' A database made from Model.sql in dir, with the program pointed at it as opening a database and
+    ''' logging in do: a user "Tester" who may post, and the posting date given.
+    ''' </summary>
+    Protected Shared Function NewTestDatabase(ByVal dir As String, ByVal postingDate As Date) As String
+        Directory.CreateDirectory(dir)
+        Dim file = Path.Combine(dir, "data.mdb")
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), file}))
+        gBRIDEVIKDatabase = file
+        ' The main window sets its own connection string when it is made, so it comes first.
+        Main.ToString()
+        DataConnection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & file & "';Jet OLEDB:System Database=system.mdw"
+        gUser.Name = "Tester"
+        gUser.Edit_Posting = True
+        gPostingDate = postingDate
+        Return file
+    End Function
+
+    ''' <summary>File > New checkbook with the default chart of accounts; the new checkbook becomes the current one.</summary>
+    Protected Shared Function NewDefaultCheckbook(ByVal db As DAO.Database) As Guid
+        Using ck As New frmCheckbook
+            ck.NewDefaultChartofAccounts(DataFile(Path.Combine("Templates", "CA", "glDef.ca")))
+        End Using
+        guGroupID = New Guid(db.OpenRecordset("SELECT ID FROM CheckBook").Fields("ID").Value.ToString.Substring(7, 36))
+        Return guGroupID
+    End Function
+
+    ''' <summary>
+    ''' The program's folders laid out under dir (bin/BRIDEVIK beside System, as InitPaths finds them), the tickler
+    ''' database and Model.mdb in System, and Rentals.mdb copied from Model.mdb with the seed rows; the main window
+    ''' then opens it as the File menu does.
+    ''' </summary>
+    Protected Shared Function NewProgramDatabase(ByVal dir As String, ByVal seed() As String) As String
+        Directory.CreateDirectory(Path.Combine(dir, "bin"))
+        InitPaths(Path.Combine(dir, "bin", "BRIDEVIK"))
+        Directory.CreateDirectory(guSystemPath)
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "ticklers.sql")), guTicklerPath}))
+        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), Path.Combine(guSystemPath, "Model.mdb")}))
+        Dim file = Path.Combine(dir, "Rentals.mdb")
+        IO.File.Copy(Path.Combine(guSystemPath, "Model.mdb"), file)
+        Dim db = New DAO.DBEngine().OpenDatabase(file)
+        For Each s In seed
+            db.Execute(s)
+        Next
+        db.Close()
+        CloseForms()
+        Main.SetTicklers()
+        Assert.True(Main.ValidateDatabase(file))
+        Return file
+    End Function
+
+    ''' <summary>Closes every window but the main one.</summary>
+    Protected Shared Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Main.MdiChildren).ToList
+            If Not TypeOf f Is frmMain Then f.Dispose()
+        Next
+    End Sub
+
     Protected Shared ReadOnly Property Main As frmMain
         Get
             Return BRIDEVIK.My.MyProject.Forms.frmMain

@@ -30,30 +30,10 @@ Public Class ToolJobsTests
         "UPDATE dbDefault SET Last_CkBook = 'Oak Street', PostingDate = #12/15/2026#"}
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(Dir, "bin"))
-        InitPaths(Path.Combine(Dir, "bin", "BRIDEVIK"))
-        Directory.CreateDirectory(guSystemPath)
+        DbFile = NewProgramDatabase(Dir, Seed)
         Directory.CreateDirectory(guArchivesPath)
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "ticklers.sql")), guTicklerPath}))
-        Assert.Equal(0, MakeDb.Main({DataFile(Path.Combine("System", "Model.sql")), Path.Combine(guSystemPath, "Model.mdb")}))
         Diagnostics.Process.Start("ln", "-s System """ & Path.Combine(guBasePath, "system") & """").WaitForExit()
         Diagnostics.Process.Start("ln", "-s Model.mdb """ & Path.Combine(guSystemPath, "model.mdb") & """").WaitForExit()
-        DbFile = Path.Combine(Dir, "Rentals.mdb")
-        File.Copy(Path.Combine(guSystemPath, "Model.mdb"), DbFile)
-        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
-        For Each s In Seed
-            db.Execute(s)
-        Next
-        db.Close()
-        CloseForms()
-        Main.SetTicklers()
-        Assert.True(Main.ValidateDatabase(DbFile))
-    End Sub
-
-    Private Shared Sub CloseForms()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Main.MdiChildren).ToList
-            If Not TypeOf f Is frmMain Then f.Dispose()
-        Next
     End Sub
 
     ' The menus open their forms inside the main window (Display... in frmMain), which the tests
