@@ -267,13 +267,12 @@ Public Class AccountingJobsTests
         Assert.Equal(5500D, CDec(f.StartingCash.Text))
         Assert.Equal(1, f.dgdeposits.Rows.Count)
         Assert.Equal(2, f.dgChecks.Rows.Count)
+        ' The ticks are left unsaved: finishing the reconciliation writes them.
         f.btnSelectDep.PerformClick()
-        f.btnSaveDeps.PerformClick()
         For Each r As DataGridViewRow In f.dgChecks.Rows
             r.Cells(0).Value = CType(r.DataBoundItem, DataRowView)("Check_Nbr").ToString = "101"
         Next
         f.CalculateTotals()
-        f.btnSaveChecks.PerformClick()
         f.Interest.Text = "5"
         f.BankChgs.Text = "10"
         f.BANK.Text = "5695"
@@ -320,8 +319,12 @@ Public Class AccountingJobsTests
         Assert.Equal(2, f.ReceiptsBindingSource.Count)
         For Each r As DataRowView In f.ReceiptsBindingSource.List.Cast(Of DataRowView).ToList
             r("DepositNumber") = 12
+            r.EndEdit()
         Next
+        ' Numbered receipts stay listed until Save, then leave the Undeposited view.
+        Assert.Equal(2, f.ReceiptsBindingSource.Count)
         f.ReceiptsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(0, f.ReceiptsBindingSource.Count)
         Assert.Equal(2, Rows("SELECT * FROM Receipts WHERE DepositNumber = 12").RecordCount)
         f.ToolStripComboBox1.Text = "Deposited"
         Assert.Equal("12", f.dgDeposits.Rows(0).Cells("DepNum").Value)
@@ -354,6 +357,9 @@ Public Class AccountingJobsTests
         ' Leaving the formatted amount again keeps it.
         f.ValidateChildren()
         f.ONjournalBindingNavigatorSaveItem.PerformClick()
+        ' Closed, the window is gone for good: the menu opens a fresh one next time.
+        f.Close()
+        Assert.True(f.IsDisposed)
         Dim je = Rows("SELECT * FROM ONjournal ORDER BY Entry_Nbr")
         Assert.Equal(2, je.RecordCount)
         Assert.Equal("5300", je.Fields("Account").Value)

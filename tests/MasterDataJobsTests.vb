@@ -89,6 +89,15 @@ Public Class MasterDataJobsTests
     Public Sub NewCheckbookGetsTheDefaultChart()
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount > 20)
         Assert.Equal("1010", GetDefaultAccount(Group, AcctType.Cash))
+        ' Add new > Copy from another checkbook: the chart of the checkbook picked is copied.
+        Dim ck = Shown(New frmCheckbook)
+        ck.BindingNavigatorAddNewItem.PerformClick()
+        Assert.True(ck.rbca2.Enabled)
+        ck.rbca2.Checked = True
+        ck.cmbDefCK.SelectedIndex = 0
+        ck.btnNewCheckbook.PerformClick()
+        Assert.Equal(2, Rows("SELECT * FROM CheckBook").RecordCount)
+        Assert.Equal(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount, Rows("SELECT * FROM GLAccts WHERE Group_ID <> '" & Group.ToString & "'").RecordCount)
     End Sub
 
     ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved.
@@ -104,6 +113,19 @@ Public Class MasterDataJobsTests
         Assert.Equal(1, rs.RecordCount)
         Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)
+    End Sub
+
+    ' J090, Properties > Building > Find Image: the picture found is saved with the property.
+    <Fact>
+    Public Sub PropertyPictureIsSaved()
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        Shown(pf)
+        pf.UsrPicBar1.PictureBox1.Image = New Drawing.Bitmap(4, 4)
+        pf.UsrPicBar1.FilePath = "front.jpg"
+        pf.btnSave.PerformClick()
+        Assert.False(IsDBNull(Rows("SELECT Picture1 FROM Property").Fields(0).Value))
+        Assert.True(IsDBNull(Rows("SELECT Picture2 FROM Property").Fields(0).Value))
     End Sub
 
     ' J092, Toolbar Units: a unit added to the current property and saved.
@@ -157,6 +179,25 @@ Public Class MasterDataJobsTests
         vf.SaveVendor()
         Assert.Equal(1, Rows("SELECT * FROM Vendor WHERE Vendor_Name = 'Acme Plumbing'").RecordCount)
         Assert.Equal(1, Rows("SELECT * FROM VendorYTD WHERE Group_ID = '" & Group.ToString & "'").RecordCount)
+        Assert.NotEqual("System.Data.DataRowView", vf.Vendor_AccountTextBox.Text)
+    End Sub
+
+    ' J105, Vendors > Insurance > New: a policy saved under the vendor; the property's policy
+    ' stays out of the vendor's list.
+    <Fact>
+    Public Sub VendorInsurancePolicyIsSaved()
+        Db.Execute("INSERT INTO Insurance (ID, Group_ID, Property_ID, Company) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Mutual')")
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & Guid.NewGuid.ToString & "', 'Temp Supply', -1)")
+        Dim vf = Shown(New frmVendor)
+        vf.BindingNavigatorAddNewItem.PerformClick()
+        vf.VendorBindingSource.Current("Vendor_Name") = "Acme Plumbing"
+        vf.SaveVendor()
+        Assert.Equal(0, vf.InsuranceBindingSource.Count)
+        vf.btnInsAdd.PerformClick()
+        vf.InsuranceBindingSource.Current("Company") = "Acme Assurance"
+        vf.btnInsSave.PerformClick()
+        Dim r = Rows("SELECT * FROM Insurance WHERE Company = 'Acme Assurance'")
+        Assert.Equal(vf.VendorBindingSource.Current("ID"), ToGuid(r.Fields("Vendor_ID").Value))
     End Sub
 
     ' J106, Tools > Work Orders > Add: a new work order numbered from the checkbook and saved.
@@ -283,6 +324,10 @@ Public Class MasterDataJobsTests
         ck.btnSaveCash.PerformClick()
         Assert.Equal(1, Rows("SELECT * FROM MICR").RecordCount)
         Assert.True(CBool(Rows("SELECT DefaultCash FROM GLAccts WHERE Account = '1020' AND Property_ID = '" & Guid.Empty.ToString & "'").Fields(0).Value))
+        ' The check stock listed first is the layout style 0 prints.
+        ck.cmbCheckStyle.SelectedIndex = 0
+        Assert.Equal(0, ck.GetCheckIndex())
+        Assert.Equal(ck.cmbCheckStyle.Text, GetCheckStyle(0))
     End Sub
 
     ' J088, Properties > Owner: a new owner linked to the property and saved with it.

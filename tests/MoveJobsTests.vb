@@ -177,6 +177,22 @@ Public Class MoveJobsTests
         Assert.Equal(4, CInt(Rows("SELECT Status FROM Tenant").Fields(0).Value))
     End Sub
 
+    ' J098, Tenants > Tracking > Add new, then Save: the violation is kept under the tenant shown
+    ' (Charge Fine then bills it: MasterDataJobsTests).
+    <Fact>
+    Public Sub ViolationIsKeptUnderTheTenant()
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim ut = tf.UsrTenant11
+        ut.TenantBindingSource.Position = ut.TenantBindingSource.Find("ID", Tenant)
+        ut.BindingNavigatorAddNewItem1.PerformClick()
+        ut.VIOLATIONSBindingSource.Current("Fine") = 75
+        ut.VIOLATIONSBindingSource.Current("Step") = "Noise, first notice"
+        tf.btnSave.PerformClick()
+        Dim v = Rows("SELECT * FROM VIOLATIONS")
+        Assert.Equal(Tenant.ToString.ToUpper, v.Fields("Tenant_ID").Value.ToString.Substring(7, 36))
+        Assert.Equal(75D, CDec(v.Fields("Fine").Value))
+    End Sub
+
     ' J101 rules: rounding takes the prorated rent to whole dollars (900 for the 17 days left of
     ' December is 493.55, rounded 494); the rent due day sets the next due date and the days to
     ' it; the tax rate is taken of the prorated rent; the total due adds rent, tax and deposits.

@@ -397,6 +397,46 @@ Public Class PayablesJobsTests
         Assert.Equal(75D, Sum("SELECT Amt FROM CheckItems WHERE Account = '5400'"))
     End Sub
 
+    ' J026: a manual check edited and saved stays manual; a printed check may be voided or marked
+    ' for reprint; a Show choice that lists nothing leaves nothing to void or save.
+    <Fact>
+    Public Sub EditedCheckKeepsItsPrintChoiceAndAnEmptyListOffersNoVoid()
+        AddCheck("1000", 0, "5300", 100D)
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = False
+        Shown(f)
+        Assert.True(f.RadioButton2.Checked)
+        f.btnSave.PerformClick()
+        Assert.False(CBool(Rows("SELECT SystemPrint FROM Checks").Fields(0).Value))
+        Db.Execute("UPDATE Checks SET PostStatus = 1, Print = True, SystemPrint = True")
+        f.ChecksTableAdapter.Fill(f._2008dataDataSet.Checks)
+        f.ToolStripDropDownButton1.Text = "Posted Items"
+        Assert.True(f.btnVoid.Enabled)
+        Assert.True(f.btnReprint.Available)
+        f.ToolStripDropDownButton1.Text = "Unprinted Items"
+        Assert.Equal(0, f.ChecksBindingSource.Count)
+        Assert.False(f.btnVoid.Enabled)
+        Assert.False(f.btnSave.Enabled)
+    End Sub
+
+    ' Payables > Edit or Delete Vendors: the vendor's checks posted this calendar and fiscal year
+    ' are its year-to-date payments, a voided one counts in neither, an unposted one is pending.
+    <Fact>
+    Public Sub VendorYearToDateCountsThePostedChecks()
+        Dim y = Now.Year
+        Db.Execute("UPDATE CheckBook SET Fiscal_Begin = #1/1/" & y & "#, Fiscal_End = #12/31/" & y & "#")
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        AddCheck("1000", 1, "5300", 290D)
+        AddCheck("1001", 2, "5300", 120D)
+        AddCheck("1002", 0, "5300", 200D)
+        Db.Execute("UPDATE Checks SET Post_date = #6/1/" & y & "# WHERE PostStatus > 0")
+        Dim f = Shown(New frmVendor)
+        Assert.Equal(290D, CDec(f.VendorYTDBindingSource.Current("Calendar_YTD_Pmts")))
+        Assert.Equal(290D, CDec(f.VendorYTDBindingSource.Current("Fiscal_YTD_Pmts")))
+        Assert.Equal(200D.ToString("c2"), f.txtPending.Text)
+    End Sub
+
     ' J024, a check paying an invoice: the invoice picked gives the vendor and one line for each of
     ' its items; the check keeps the invoice's number and ID, which the invoice's payment history
     ' reads once the check is posted.
@@ -501,6 +541,17 @@ Public Class PayablesJobsTests
         Assert.Equal(4, Rows("SELECT * FROM Trans").RecordCount)
         Assert.Equal(0D, Balance("1010"))
         Assert.Equal(0D, Balance("5300"))
+    End Sub
+
+    ' J024: the 0.00 line that tabbing out of the last amount adds (Additem) is not saved.
+    <Fact>
+    Public Sub LineAddedByTheTabKeyIsNotSaved()
+        Dim f = NewCheck("Regular", "120.00")
+        f.Additem()
+        f.ckPost.Checked = False
+        f.btnSave.PerformClick()
+        Assert.Equal(1, CInt(Rows("SELECT Item_Count FROM Checks").Fields(0).Value))
+        Assert.Equal(1, Rows("SELECT * FROM CheckItems").RecordCount)
     End Sub
 
     ' J024 work-order check, then J031: the completed work order picked gives the line (its

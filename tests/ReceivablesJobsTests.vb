@@ -90,15 +90,15 @@ Public Class ReceivablesJobsTests
     End Function
 
     ' A one-time charge entered as Receivables > New One-Time Charge or Credits does, pre-filled as
-    ' DisplayCharges hands it on, saved with Post ticked.
-    Private Function NewCharge(ByVal amount As Decimal, ByVal account As String) As frmCharges
+    ' DisplayCharges hands it on, saved with Post ticked (or not).
+    Private Function NewCharge(ByVal amount As Decimal, ByVal account As String, Optional ByVal post As Boolean = True) As frmCharges
         Dim f As New frmCharges
         f.SetNew = True
         f.CreateCharge = New frmCharges.newCharge With {.TenantID = Tenant.ToString, .Amount = amount, .Description = "Key replacement"}
         Shown(f)
         f.UsrAcct1.Account = account
         f.TChargeBindingSource.Current("Charge") = amount
-        f.ckPost.Checked = True
+        f.ckPost.Checked = post
         f.BindingNavigatorSaveItem.PerformClick()
         Return f
     End Function
@@ -154,6 +154,19 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
     End Sub
 
+    ' J044, Receivables > Edit or Reverse Charges or Credits > Delete: an unposted charge is
+    ' removed and the tenant owes nothing.
+    <Fact>
+    Public Sub DeletingAnUnpostedChargeRemovesIt()
+        NewCharge(40D, "4300", False).Dispose()
+        Dim f = Shown(New frmCharges)
+        f.ToolStripComboBox1.Text = "Unposted"
+        f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Charge", 40D)
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
+        Assert.Equal(0D, Balance())
+    End Sub
+
     ' J045, Receivables > Create Late Charges: the tenant's late fee is charged and posted to the
     ' late-fee account.
     <Fact>
@@ -174,12 +187,18 @@ Public Class ReceivablesJobsTests
         Assert.Equal(830D, Ledger("1200"))
     End Sub
 
-    ' J049, Receivables > Post Charges and Credits: an unposted charge is posted from the post
-    ' screen; the row is marked posted.
+    ' J049, Receivables > Post Charges and Credits: a mass charge saved unposted (J047) is listed
+    ' on the post screen and posted from there; the row is marked posted.
     <Fact>
     Public Sub PostChargesWritesTheLedger()
-        Db.Execute("INSERT INTO TCharge (ID, Group_Id, Property_Id, Unit_ID, Tenant_ID, Tenant_Name, Account, Type, Description, Chg_Date, Charge, Payment, AmtApplied, PostStatus) " &
-                   "VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', 'Ann Lee', '4200', 3, 'Pool key', #3/10/2026#, 40, 0, 0, 0)")
+        Dim m As New frmMassCharges
+        m.SetNew = True
+        Shown(m)
+        m.cmbCharge.Text = "Charge"
+        m.DescriptionTextBox.Text = "Pool key"
+        m.txtboxCredit.Text = "40"
+        m.UsrAcct1.Account = "4200"
+        m.BindingNavigatorSaveItem.PerformClick()
         Dim f As New frmPost
         f.SetType = "Charges and Credits"
         Shown(f)
@@ -300,6 +319,21 @@ Public Class ReceivablesJobsTests
         Assert.Equal(800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE CAM_ID = '" & Rows("SELECT ID FROM TCharge").Fields(0).Value.ToString.Substring(7, 36) & "'"))
     End Sub
 
+    ' J037: while a receipt is still unposted, the amount offered is the balance less that receipt.
+    <Fact>
+    Public Sub UnpostedReceiptsLowerTheAmountOffered()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        AddReceipt(300D, Rows("SELECT ID FROM TCharge").Fields(0).Value)
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Tenant Receipt"
+        f.SetNew = True
+        Shown(f)
+        f.SelectTenant(f.TreeView1.Nodes(0).Nodes(0))
+        Assert.Equal("$500.00", f.Check_AmtTextBox.Text)
+    End Sub
+
     ' A posted receipt paying the March rent in full, as J037 and J048 leave it.
     Private Function PostedReceipt() As Guid
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
@@ -316,6 +350,8 @@ Public Class ReceivablesJobsTests
     ' receipt is posted, the tenant owes the rent again and the NSF fee is charged.
     <Fact>
     Public Sub NsfReceiptIsReversedWithAFee()
+        ' Another tenant listed before Ann (unit 100) leaves the tenant list's position off hers.
+        Db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '100', 'Bob Day', 0, 0)")
         Dim id = PostedReceipt()
         Dim f As New frmReceipts
         f.Group = Group

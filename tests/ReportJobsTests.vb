@@ -184,18 +184,19 @@ Public Class ReportJobsTests
     End Sub
 
     ' J081, favorites: a report added to a group keeps its options, the group's reports move up
-    ' and down, and printing the group to PDF writes each report's PDF in the reports folder.
+    ' and down, and printing the group to PDF writes each report's PDF in the reports folder ("/"
+    ' in a report's name made no file).
     <Fact>
     Public Sub FavoriteGroupPrintsItsReportsToPdf()
         Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
         f.Show()
-        For Each name In {"Chart of Accounts", "Trial Balance"}
+        For Each name In {"Chart of Accounts", "Trial Balance", "NSF/Reversed Receipts"}
             f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, name)
             f.btnAdd.PerformClick()
             f.txtGroup2.Text = "Month end"
             f.btnAddToGroup2.PerformClick()
         Next
-        Assert.Equal(2, f.ReportsBindingSource.Count)
+        Assert.Equal(3, f.ReportsBindingSource.Count)
         Assert.Equal("Trial Balance", f.ReportsBindingSource(1)("ReportName"))
         f.ReportsBindingSource.Position = 1
         f.btnUp1.PerformClick()
@@ -208,6 +209,49 @@ Public Class ReportJobsTests
         f.ComboBox1.Text = "PDF"
         f.Button5.PerformClick()
         Assert.True(File.Exists(Path.Combine(guReportsPath, "Chart of Accounts.pdf")))
+        Assert.True(File.Exists(Path.Combine(guReportsPath, "NSF-Reversed Receipts.pdf")))
         Assert.Contains("GLAccts", File.ReadAllText(Path.Combine(guReportsPath, "Trial Balance.pdf")))
+    End Sub
+
+    ' J073, Reports > Payables > All Disbursements: the cash account's checks entered in the
+    ' period, whatever their status, and no check template; Send to PDF writes that listing.
+    <Fact>
+    Public Sub AllDisbursementsListsThePeriodsChecks()
+        Db.Execute("UPDATE Checks SET Entry_Date = #12/10/2026# WHERE Check_Nbr = '1002'")
+        Db.Execute("UPDATE Checks SET Entry_Date = #11/2/2026# WHERE Check_Nbr = '1001'")
+        AddCheck("", 55)
+        Db.Execute("UPDATE Checks SET Type = 3, Entry_Date = #12/10/2026# WHERE Check_Amt = 55")
+        ' The cash account is picked from the checkbook's own chart: the test's property has none.
+        guPropertyID = Guid.Empty
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "All Disbursements")
+        f.Button2.PerformClick()
+
+        Dim listing = Shown(f.CrystalReportViewer1)
+        Assert.Contains("Checks: 1 rows", listing)
+        Assert.Contains("1002", listing)
+        Assert.DoesNotContain("1001", listing)
+        f.PreviewReport("PDF")
+        Assert.Contains("1002", File.ReadAllText(Directory.GetFiles(guReportsPath, "All Disbursements*.pdf").Single))
+    End Sub
+
+    ' J077, Reports > Vendors > Vendor Labels after a check report: the first label is row 1,
+    ' column 1 again (the boxes held check numbers), so the sheet holds the vendors and no blanks.
+    <Fact>
+    Public Sub VendorLabelsStartOnTheSheetsFirstLabel()
+        Db.Execute("INSERT INTO Vendor (ID, Group_Id, Vendor_Name, City) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Acme Plumbing', 'Salem')")
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Checks by Number")
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Vendor Labels")
+        Assert.Equal(1D, f.NumericUpDown1.Value)
+        Assert.Equal(1D, f.NumericUpDown2.Value)
+        f.Button2.PerformClick()
+
+        Dim labels = New DAO.DBEngine().OpenDatabase(Path.Combine(guReportsPath, "Temp", "Temp.mdb")).OpenRecordset("SELECT Name FROM Vendor")
+        Assert.Equal("Acme Plumbing", labels.Fields(0).Value)
+        labels.MoveNext()
+        Assert.True(labels.EOF)
     End Sub
 End Class

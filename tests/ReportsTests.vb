@@ -99,6 +99,41 @@ Public Class ReportsTests
         Assert.Equal(5900D, Total(file, "Working", "Amount", "Description = 'Total Liabilities and Equity'"))
     End Sub
 
+    ''' <summary>Income and expense totals with no subtotal before them and the net line, as in the default chart; a March budget of 250 on repairs.</summary>
+    Private Sub AddTotalsAndBudget()
+        For Each t In {"4999', 'Total 4999', 1, True, False", "5999', 'Total 5999', 1, True, False", "9999', 'Net 9999', 0, False, True"}
+            Db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, [Level], Total, Net) VALUES ('" & Group.ToString & "', '" & Prop.ToString & "', '" & t & ")")
+        Next
+        Db.Execute("UPDATE GLAccts SET Budg_Mar = 250 WHERE Account = '5000'")
+        Ctl("UsrPropSelect1").Group = Group
+    End Sub
+
+    <Fact>
+    Public Sub BudgetingTotalsIncomeAndExpensesAgainstTheirBudget()
+        AddTotalsAndBudget()
+        Ctl("dtStart").Value = #1/1/2026#
+        Ctl("dtEnd").Value = #3/31/2026#
+        Dim file = Form.BuildBudgeting(ReportBase)
+        Assert.Equal(1200D, Total(file, "Working", "Total_2", "Description = 'Total 4999'"))
+        Assert.Equal(300D, Total(file, "Working", "Total_2", "Description = 'Total 5999'"))
+        Assert.Equal(250D, Total(file, "Working", "Budget_2", "Description = 'Total 5999'"))
+        Assert.Equal(900D, Total(file, "Working", "Total_2", "RecordType = 'TN'"))
+    End Sub
+
+    <Fact>
+    Public Sub TwelveMonthStatementsTotalIncomeExpensesAndNet()
+        AddTotalsAndBudget()
+        ' The statements run from the first income account on, as the report window sets them.
+        Form.UsrAcct1.ComboBox1.Items.Add("4000 - Account 4000")
+        Form.UsrAcct1.ComboBox1.SelectedIndex = 0
+        Dim file = Form.Build12MonPandL(ReportBase)
+        Assert.Equal(1200D, Total(file, "Working", "Month_3", "Description = 'Total 4999'"))
+        Assert.Equal(300D, Total(file, "Working", "Month_3", "Description = 'Total 5999'"))
+        Assert.Equal(900D, Total(file, "Working", "Total", "Description = 'Net 9999'"))
+        file = Form.Build12MonBudgeting(ReportBase)
+        Assert.Equal(-250D, Total(file, "Working", "Month_3", "Description = 'Net 9999'"))
+    End Sub
+
     <Fact>
     Public Sub GeneralLedgerRunsFromTheOpeningBalance()
         Ctl("dtStart").Value = #3/1/2026#
@@ -167,8 +202,9 @@ Public Class ReportsTests
     Public Sub VendorReportsTakeTheChecksOfTheirPeriod()
         Dim vendor = Guid.NewGuid, year = Now.Year
         Db.Execute("INSERT INTO Vendor (ID, Group_Id, Vendor_Name) VALUES ('" & vendor.ToString & "', '" & Group.ToString & "', 'Ace Plumbing')")
-        For Each c In {"#3/10/" & year & "#, 300", "#3/20/" & year & "#, 200", "#12/20/" & (year - 1) & "#, 700"}
-            Db.Execute("INSERT INTO Checks (ID, Group_Id, Vendor_Id, Post_Date, Check_Amt) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & vendor.ToString & "', " & c & ")")
+        ' Posted checks (status 1), and a voided one (status 2) that pays nothing.
+        For Each c In {"#3/10/" & year & "#, 300, 1", "#3/20/" & year & "#, 200, 1", "#12/20/" & (year - 1) & "#, 700, 1", "#3/12/" & year & "#, 400, 2"}
+            Db.Execute("INSERT INTO Checks (ID, Group_Id, Vendor_Id, Post_Date, Check_Amt, PostStatus, Type) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & vendor.ToString & "', " & c & ", 0)")
         Next
         Dim sTo = "", sFrom = ""
         Dim file = Form.UpdateVendorYTD(ReportBase, sTo, sFrom)

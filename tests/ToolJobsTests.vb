@@ -189,17 +189,31 @@ Public Class ToolJobsTests
         End Try
     End Sub
 
-    ' J119: a query on the tenants is saved and opened again.
+    ' J119 then J111: a query on the inactive tenants is saved, opened again and handed to the
+    ' mail merge (OK), whose database then holds that tenant alone.
     <Fact>
-    Public Sub QueryBuilderSavesAndOpensAQuery()
+    Public Sub QueryBuilderSavesAQueryThatTheMergeUses()
+        Dim mm = Opened(New frmMailMerge)
+        mm.btnTenant.Checked = True
         Dim qb = Opened(BRIDEVIK.My.MyProject.Forms.frmQueryBuilder)
         qb.txtsql.Text = "Select * from Tenant where Status = 3"
         Dim qry = Path.Combine(Dir, "Inactive.QRY")
         qb.WriteQuery(qry)
         qb.txtsql.Text = ""
         qb.ReadQuery(qry)
-        Assert.Equal("Select * from Tenant where Status = 3", qb.txtsql.Text.Trim)
-        qb.Dispose()
+        qb.Button2.PerformClick()
+        Try
+            Assert.Equal("Select * from Tenant where Status = 3", gSQL.Trim)
+            Dim merge = Path.Combine(Dir, "temp.mdb")
+            Assert.True(mm.BuildDatabase(DbFile, merge))
+            Assert.Equal(1, Count(merge, "SELECT * FROM Merge"))
+            Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Bob Gone'"))
+        Finally
+            gSQL = ""
+            qb.Dispose()
+            ' OK wrote the statement into the report screen too.
+            BRIDEVIK.My.MyProject.Forms.frmReports = Nothing
+        End Try
     End Sub
 
     ' J128: Help > About shows the version and the trial licence read at start-up.

@@ -19,6 +19,11 @@ Partial Public Class frmCheck
         Dim uRowItem As usrRowItems
 
         PullBoundValues()
+        ' The line the Tab key adds after the last one (Additem) is left at 0.00 when nothing more
+        ' is entered: it is no item of the check.
+        Do While UsrCheckItems2.RowCount > 1 AndAlso UsrCheckItems2.Item(UsrCheckItems2.RowCount) IsNot Nothing AndAlso UsrCheckItems2.Item(UsrCheckItems2.RowCount).Amount = 0
+            UsrCheckItems2.Delete(UsrCheckItems2.RowCount)
+        Loop
         'Update check
         If Not (IsNew) Then
             Me.SuspendLayout()

@@ -297,6 +297,7 @@ Partial Public Class frmCheck
                 btnAddItem.Enabled = True
                 btnDeleteItem.Enabled = True
                 btnPrintCheck.Visible = True
+                btnReprint.Visible = True
                 btnPrintCheck.Enabled = True
                 txtStatus.Text = "Not Posted but Printed"
                 LblStatus.Text = "It can be voided or reprinted."
@@ -328,6 +329,7 @@ Partial Public Class frmCheck
                 btnVoid.Enabled = bEnabled And gUser.Edit_Payables
             Else
                 btnPrintCheck.Visible = True
+                btnReprint.Visible = True
                 btnPrintCheck.Enabled = True
 
                 txtStatus.Text = "Posted and Printed"

@@ -404,13 +404,21 @@ Partial Public Class frmCheck
     ''' status, as SaveCheck and UpdateFormat expect.
     ''' </summary>
     Private Sub ChecksBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChecksBindingSource.CurrentChanged
-        If IsNew Or ChecksBindingSource.Current Is Nothing Then Exit Sub
+        If IsNew Then Exit Sub
+        ' A list left empty (by its Show choice) has no check to void, delete or save.
+        btnVoid.Enabled = ChecksBindingSource.Current IsNot Nothing
+        BindingNavigatorDeleteItem.Enabled = btnVoid.Enabled
+        btnSave.Enabled = btnVoid.Enabled
+        If ChecksBindingSource.Current Is Nothing Then Exit Sub
         If IsDBNull(ChecksBindingSource.Current("ID")) Then Exit Sub
         CheckItemsBindingSource.Filter = "Check_ID = '" & ChecksBindingSource.Current("ID").ToString & "'"
         UsrCheckItems2.updatefromDatabase(CheckItemsBindingSource)
         If Not IsDBNull(ChecksBindingSource.Current("Type")) AndAlso ChecksBindingSource.Current("Type") >= 0 AndAlso ChecksBindingSource.Current("Type") < ComboBox1.Items.Count Then
             txtType.Text = ComboBox1.Items(ChecksBindingSource.Current("Type"))
         End If
+        ' The print choice shows the check's own, as Save writes it back.
+        RadioButton1.Checked = (ChecksBindingSource.Current("SystemPrint").ToString = "True")
+        RadioButton2.Checked = Not RadioButton1.Checked
         UpdateFormat()
     End Sub
 

@@ -31,6 +31,8 @@ Partial Class frmCheck
             Case "Voided Items" : f &= " and Poststatus = 2"
         End Select
         ChecksBindingSource.Filter = f
+        ' Mono raises no CurrentChanged when the filter leaves the list empty.
+        ChecksBindingSource_CurrentChanged(Nothing, Nothing)
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged, RadioButton1.CheckedChanged

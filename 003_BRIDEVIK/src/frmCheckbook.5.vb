@@ -464,7 +464,7 @@ Partial Public Class frmCheckbook
         'Initialize MICR Format Combo Box
         With cmbCheckStyle.Items
             .Clear()
-            .Add("Deluxe 81604")
+            .Add("Deluxe 81064")
             .Add("Generic Check On Top")
             .Add("Generic Check In Middle")
             .Add("Generic Check On Bottom")

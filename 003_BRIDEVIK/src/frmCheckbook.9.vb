@@ -45,6 +45,13 @@ Partial Public Class frmCheckbook
     ' A new checkbook is made on the new-checkbook panel (name and chart of accounts).
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         CheckBookBindingSource.CancelEdit()
+        ' The chart may be copied from any checkbook on file (option 2 names it by its name).
+        cmbDefCK.Items.Clear()
+        For Each dr As DataRowView In CheckBookBindingSource
+            cmbDefCK.Items.Add(dr("Checkbook_Name"))
+        Next
+        rbca2.Enabled = cmbDefCK.Items.Count > 0
+        cmbDefCK.Enabled = rbca2.Enabled
         pnlNew.Visible = True
         pnlNew.BringToFront()
     End Sub

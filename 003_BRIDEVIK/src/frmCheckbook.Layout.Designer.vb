@@ -466,7 +466,7 @@ Partial Class frmCheckbook
         Me.btnEdit.Text = "Edit Prepaid"
         Me.btnEdit.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Text = "New Field"
+        Me.ToolStripButton2.Text = "Edit Field"
         Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Text = "Save"

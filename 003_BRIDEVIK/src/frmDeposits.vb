@@ -124,11 +124,10 @@ Public Class frmDeposits
         ' Validate commits a pending cell edit and EndEdit pushes it into the DataTable before
         ' Update writes it. Fill then reloads, and ClearBeforeFill drops the old rows.
         ValidateActive(Me)
-        ' Mono leaves the position past the end when numbered receipts leave the Undeposited list.
-        If ReceiptsBindingSource.Position >= ReceiptsBindingSource.Count Then ReceiptsBindingSource.Position = ReceiptsBindingSource.Count - 1
         Me.ReceiptsBindingSource.EndEdit()
         Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
         Me.ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
+        ToolStripComboBox1_SelectedIndexChanged(sender, e)
 
     End Sub
 
@@ -222,7 +221,8 @@ Public Class frmDeposits
                                             "'"
                 ReceiptsDataGridView.Columns(1).Visible = True
                 ReceiptsDataGridView.Columns("Description").Visible = True
-                ReceiptsBindingSource.Sort = "DepositNumber ASC, PostDate Desc"
+                ' Listed by date, as Undeposited: a renumbered receipt keeps its place while edited.
+                ReceiptsBindingSource.Sort = "PostDate Desc"
                 ToolStripComboBox2.Visible = False
                 ReceiptsDataGridView.ReadOnly = False
                 ReceiptsDataGridView.Columns(1).ReadOnly = False
@@ -235,14 +235,17 @@ Public Class frmDeposits
 
                 listDeposits()
             Case "Undeposited"
+                ' The receipts are fixed by ID and listed by date when the view is chosen: a receipt given
+                ' a number stays in place until Save (Mono's grid threw when the edited row moved or left).
+                Dim ids As String = String.Join("','", (From r In _2008dataDataSet.Receipts.Select("DepositNumber is null") Select id = r("ID").ToString).ToArray)
                 ReceiptsBindingSource.Filter = "Group_Id = '" & _
                         frmMain.CheckBookBindingSource.Current("ID").ToString & _
-                                                "' and (DepositNumber is null)"
+                                                "' and Convert(ID, 'System.String') in ('" & ids & "')"
                 ReceiptsDataGridView.ReadOnly = False
                 ReceiptsDataGridView.Columns(1).ReadOnly = False
                 ReceiptsDataGridView.Columns("Description").Visible = True
                 ReceiptsDataGridView.Columns("Description").ReadOnly = False
-                ReceiptsBindingSource.Sort = "DepositNumber ASC, PostDate Desc"
+                ReceiptsBindingSource.Sort = "PostDate Desc"
                 ToolStripComboBox2.Visible = False
         End Select
         ' Save shows only when the range list is hidden, which is in the All and Undeposited

@@ -470,7 +470,7 @@ Partial Class frmGL
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel5.Location = New System.Drawing.Point(0, 0)
-        Me.Panel5.Size = New System.Drawing.Size(606, 150)
+        Me.Panel5.Size = New System.Drawing.Size(606, 196)
         '
         'UsrAcct2
         '
@@ -519,7 +519,7 @@ Partial Class frmGL
         'AccountTextBox1
         '
         Me.AccountTextBox1.Name = "AccountTextBox1"
-        Me.AccountTextBox1.Location = New System.Drawing.Point(366, 34)
+        Me.AccountTextBox1.Location = New System.Drawing.Point(8, 112)
         Me.AccountTextBox1.Size = New System.Drawing.Size(160, 22)
         Me.AccountTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Account", True))
         '
@@ -566,7 +566,7 @@ Partial Class frmGL
         'Fiscal_Start_BalanceTextBox
         '
         Me.Fiscal_Start_BalanceTextBox.Name = "Fiscal_Start_BalanceTextBox"
-        Me.Fiscal_Start_BalanceTextBox.Location = New System.Drawing.Point(8, 112)
+        Me.Fiscal_Start_BalanceTextBox.Location = New System.Drawing.Point(366, 34)
         Me.Fiscal_Start_BalanceTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Fiscal_Start_BalanceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GLAcctsBindingSource, "Fiscal_Start_Balance", True))
         '
@@ -587,7 +587,7 @@ Partial Class frmGL
         'lblDefault
         '
         Me.lblDefault.Name = "lblDefault"
-        Me.lblDefault.Location = New System.Drawing.Point(8, 138)
+        Me.lblDefault.Location = New System.Drawing.Point(560, 150)
         Me.lblDefault.Size = New System.Drawing.Size(160, 22)
         Me.Panel5.AutoScroll = True
         '
@@ -658,7 +658,7 @@ Partial Class frmGL
         '
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.ColumnCount = 4
-        Me.TableLayoutPanel1.Location = New System.Drawing.Point(4, 90)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(4, 138)
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(540, 54)
         '
         'PotentialCheckBox

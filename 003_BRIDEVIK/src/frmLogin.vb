@@ -6,6 +6,8 @@ Public Class frmLogin
 
     Private Sub frmLogin_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         cmbUser.Items.Clear()
+        ' The users as the database holds them now: Preferences may have added one since it opened.
+        frmMain.UsersTableAdapter.Fill(frmMain._2008dataDataSet.Users)
         For Each row As DataRowView In frmMain.UsersBindingSource.List
             If Not IsDBNull(row("UserName")) Then cmbUser.Items.Add(row("UserName"))
         Next

@@ -50,7 +50,8 @@ Partial Public Class frmMailMerge
                 End If
                 strCommand = "Tenant"
                 strTable = "Tenant"
-                strTableKey = "Tenant_ID"
+                ' The tenant's own ID: a tenant without alternates has no TenantAlternates.Tenant_ID.
+                strTableKey = "Tenant.ID"
 
             ElseIf btnLease.Checked Then
 
@@ -103,6 +104,8 @@ Partial Public Class frmMailMerge
             ' A non-empty gSQL replaces the query built above. The form's Load handler clears it.
             If gSQL.Trim.Length > 0 Then
                 SQL = gSQL
+                ' A query-builder statement reads one table, whose own key is ID.
+                strTableKey = "ID"
             End If
 
             ' The DAO workgroup file has to be set before the first OpenDatabase or CreateDatabase

@@ -523,10 +523,13 @@ Partial Public Class frmMain
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         ' Contents and Search open the same help file and differ only in the navigator used.
         Help.ShowHelp(Me, Path.Combine(guDocumentationPath, "BRIDEVIK10.chm"), HelpNavigator.TableOfContents)
+        ' Mono's Help.ShowHelp shows nothing: on Linux the desktop opens the help file.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then RunExecute(Path.Combine(guDocumentationPath, "BRIDEVIK10.chm"), "")
     End Sub
 
     Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchToolStripMenuItem.Click
         Help.ShowHelp(Me, Path.Combine(guDocumentationPath, "BRIDEVIK10.chm"), HelpNavigator.Index)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then RunExecute(Path.Combine(guDocumentationPath, "BRIDEVIK10.chm"), "")
     End Sub
 
 

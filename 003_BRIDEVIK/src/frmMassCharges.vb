@@ -693,6 +693,8 @@ Public Class frmMassCharges
             .Fields("Chg_Date").Value = CDate(Me.Chg_DateDateTimePicker.Value.ToShortDateString)
             .Fields("account").Value = acctnum.Trim
             .Fields("Type").Value = type
+            ' Unposted, as the posting list finds it (PostStatus = 0), unless posted below.
+            .Fields("poststatus").Value = 0
             ' Accrual books (Accounting_Method > 0) are posted while the new record is still in
             ' its edit buffer, before Update. After that it is stamped with the post date and
             ' poststatus 1.

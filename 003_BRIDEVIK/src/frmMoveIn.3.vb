@@ -162,6 +162,9 @@ Partial Public Class frmMoveIn
     End Sub
 
     Private Sub frmMoveIn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono validates every bound box on closing and cancels the close when an empty amount box
+        ' doesn't parse; Finish and Cancel close the wizard.
+        e.Cancel = False
         frmMain.EnableMenus()
     End Sub
 

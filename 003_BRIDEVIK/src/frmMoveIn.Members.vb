@@ -96,6 +96,11 @@ Partial Public Class frmMoveIn
             ' The status is stored as the index of cmbStatus, in GetFilter's order, as the move-out does.
             .Current("Status") = Math.Max(cmbStatus.SelectedIndex, 0)
             .Current("Date_Next_Due") = Date_Next_DueDateTimePicker1.Value.Date
+            ' The rent period, coded as the tenant screen codes it (Monthly 2, Other 9), and the
+            ' grace days: the tenant screen reads both.
+            Dim iPeriod As Integer = cmbRentType.Items.IndexOf(ComboBox5.Text)
+            .Current("Payment_type") = If(iPeriod < 0, 2, If(iPeriod = 7, 9, iPeriod))
+            .Current("GraceDays") = NumericUpDown1.Value
             .Current("Security_Deposit") = TextAmount(secRcvd)
             .Current("Last_Mo_Deposit") = TextAmount(lastmoRcvd)
             .Current("Cleaning_Fee") = TextAmount(cleaningrcvd)
@@ -105,6 +110,9 @@ Partial Public Class frmMoveIn
         TenantAlternatesBindingSource.EndEdit()
         TenantTableAdapter.Update(_2008dataDataSet.Tenant)
         TenantAlternatesTableAdapter.Update(_2008dataDataSet.TenantAlternates)
+        ' The unit moved into shows as Occupied (status 1 of the unit tree) from now on.
+        Dim u As Integer = UnitBindingSource.Find("ID", TenantBindingSource.Current("Unit_ID"))
+        If u >= 0 Then UnitBindingSource(u)("Status") = 1 : UnitBindingSource.EndEdit() : UnitTableAdapter.Update(_2008dataDataSet.Unit)
     End Sub
 
     ''' <summary>

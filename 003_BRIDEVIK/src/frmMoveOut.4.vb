@@ -161,6 +161,13 @@ Partial Public Class frmMoveOut
             t = Me.TenantBindingSource.Current
             t("Security_Deposit") = keep(1) : t("Cleaning_Fee") = keep(2) : t("Last_Mo_Deposit") = keep(3)
             t("Status") = keep(4)
+            ' A tenant made Inactive leaves the unit Vacant (status 3 of the move-in's unit tree).
+            If keep(4) = 4 Then
+                Dim db As DAO.Database = guDBE.OpenDatabase(gBRIDEVIKDatabase)
+                Dim u As DAO.Recordset = OpenQuery(db, "Select * from Unit where ID = [p0]", ToGuid(t("Unit_ID")).ToString)
+                If u.RecordCount = 1 Then u.Edit() : u.Fields("Status").Value = 3 : u.Update()
+                u.Close() : db.Close()
+            End If
             Me.TenantBindingSource.EndEdit()
             Me.TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
             ' Refilling reloads the Tenant table from the database after the update.

@@ -297,9 +297,8 @@ Partial Public Class frmOptions
 
     Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
 
-        ' e.Node.Index is the position within the node's parent. Tree node order must match tab
-        ' page order, and a child node selects the tab at its sibling index.
-        Tabcontrol1.SelectedTab = Tabcontrol1.TabPages(e.Node.Index)
+        ' Each node is named after its tab page; the two group nodes show the cover page.
+        Tabcontrol1.SelectedTab = If(Tabcontrol1.TabPages(e.Node.Name), pnlCover)
     End Sub
 
     Private Sub AutoUpdateCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -876,7 +876,8 @@ Partial Class frmOptions
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Location = New System.Drawing.Point(8, 34)
         Me.CheckBox2.Size = New System.Drawing.Size(170, 22)
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Check for updates every"
+        Me.CheckBox2.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.BRIDEVIK.My.MySettings.Default, "CheckForUpdates", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'NumericUpDown1
         '
@@ -884,20 +885,23 @@ Partial Class frmOptions
         Me.NumericUpDown1.Location = New System.Drawing.Point(184, 34)
         Me.NumericUpDown1.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Global.BRIDEVIK.My.MySettings.Default, "DaysToUpdate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'CheckBox4
         '
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Location = New System.Drawing.Point(8, 60)
         Me.CheckBox4.Size = New System.Drawing.Size(170, 22)
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Back up when closing"
+        Me.CheckBox4.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.BRIDEVIK.My.MySettings.Default, "AutoBackup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'CheckBox5
         '
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Location = New System.Drawing.Point(8, 86)
         Me.CheckBox5.Size = New System.Drawing.Size(170, 22)
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Ask before backing up"
+        Me.CheckBox5.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Global.BRIDEVIK.My.MySettings.Default, "PromptBackup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         '
         'Label50
         '
@@ -1041,72 +1045,74 @@ Partial Class frmOptions
         'lblSecInfo
         '
         Me.lblSecInfo.Name = "lblSecInfo"
-        Me.lblSecInfo.Location = New System.Drawing.Point(8, 8)
-        Me.lblSecInfo.Size = New System.Drawing.Size(120, 22)
-        Me.lblSecInfo.Text = ""
+        Me.lblSecInfo.Location = New System.Drawing.Point(0, 8)
+        Me.lblSecInfo.Size = New System.Drawing.Size(82, 22)
+        Me.lblSecInfo.Text = "User Name:"
         Me.lblSecInfo.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Button7
         '
         Me.Button7.Name = "Button7"
-        Me.Button7.Location = New System.Drawing.Point(134, 8)
-        Me.Button7.Size = New System.Drawing.Size(100, 22)
+        Me.Button7.Location = New System.Drawing.Point(234, 34)
+        Me.Button7.Size = New System.Drawing.Size(120, 22)
         Me.Button7.Text = "Change Password"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Label40
         '
         Me.Label40.Name = "Label40"
-        Me.Label40.Location = New System.Drawing.Point(8, 34)
-        Me.Label40.Size = New System.Drawing.Size(120, 22)
-        Me.Label40.Text = ""
+        Me.Label40.Location = New System.Drawing.Point(0, 60)
+        Me.Label40.Size = New System.Drawing.Size(82, 22)
+        Me.Label40.Text = "Confirm:"
         Me.Label40.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox7
         '
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Location = New System.Drawing.Point(134, 34)
-        Me.TextBox7.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox7.Location = New System.Drawing.Point(88, 60)
+        Me.TextBox7.Size = New System.Drawing.Size(140, 22)
+        Me.TextBox7.UseSystemPasswordChar = True
         '
         'User_PasswordTextBox
         '
         Me.User_PasswordTextBox.Name = "User_PasswordTextBox"
-        Me.User_PasswordTextBox.Location = New System.Drawing.Point(8, 60)
-        Me.User_PasswordTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.User_PasswordTextBox.Location = New System.Drawing.Point(88, 34)
+        Me.User_PasswordTextBox.Size = New System.Drawing.Size(140, 22)
+        Me.User_PasswordTextBox.UseSystemPasswordChar = True
         Me.User_PasswordTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UserBindingSource, "User_Password", True))
         '
         'lblPwd
         '
         Me.lblPwd.Name = "lblPwd"
-        Me.lblPwd.Location = New System.Drawing.Point(8, 86)
-        Me.lblPwd.Size = New System.Drawing.Size(120, 22)
-        Me.lblPwd.Text = "Status:"
+        Me.lblPwd.Location = New System.Drawing.Point(0, 34)
+        Me.lblPwd.Size = New System.Drawing.Size(82, 22)
+        Me.lblPwd.Text = "Password:"
         Me.lblPwd.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmbStatus
         '
         Me.cmbStatus.Name = "cmbStatus"
-        Me.cmbStatus.Location = New System.Drawing.Point(134, 86)
-        Me.cmbStatus.Size = New System.Drawing.Size(160, 22)
+        Me.cmbStatus.Location = New System.Drawing.Point(88, 86)
+        Me.cmbStatus.Size = New System.Drawing.Size(140, 22)
         '
         'cmbUser
         '
         Me.cmbUser.Name = "cmbUser"
-        Me.cmbUser.Location = New System.Drawing.Point(8, 112)
-        Me.cmbUser.Size = New System.Drawing.Size(160, 22)
+        Me.cmbUser.Location = New System.Drawing.Point(234, 8)
+        Me.cmbUser.Size = New System.Drawing.Size(120, 22)
         '
         'UserNameTextBox
         '
         Me.UserNameTextBox.Name = "UserNameTextBox"
-        Me.UserNameTextBox.Location = New System.Drawing.Point(174, 112)
-        Me.UserNameTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.UserNameTextBox.Location = New System.Drawing.Point(88, 8)
+        Me.UserNameTextBox.Size = New System.Drawing.Size(140, 22)
         Me.UserNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.UserBindingSource, "UserName", True))
         '
         'PasswordsEnabledCheckBox
         '
         Me.PasswordsEnabledCheckBox.Name = "PasswordsEnabledCheckBox"
-        Me.PasswordsEnabledCheckBox.Location = New System.Drawing.Point(8, 138)
-        Me.PasswordsEnabledCheckBox.Size = New System.Drawing.Size(170, 22)
+        Me.PasswordsEnabledCheckBox.Location = New System.Drawing.Point(234, 86)
+        Me.PasswordsEnabledCheckBox.Size = New System.Drawing.Size(150, 22)
         Me.PasswordsEnabledCheckBox.Text = "Passwords enabled"
         Me.SplitContainer2.Panel1.AutoScroll = True
         '
@@ -1588,13 +1594,14 @@ Partial Class frmOptions
         'UsrAcct3
         '
         Me.UsrAcct3.Name = "UsrAcct3"
-        Me.UsrAcct3.Location = New System.Drawing.Point(8, 8)
+        Me.UsrAcct3.Location = New System.Drawing.Point(84, 116)
         Me.UsrAcct3.Size = New System.Drawing.Size(230, 22)
+        Me.UsrAcct3.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.ViolationRulesBindingSource, "Account", True))
         '
         'Button2
         '
         Me.Button2.Name = "Button2"
-        Me.Button2.Location = New System.Drawing.Point(244, 8)
+        Me.Button2.Location = New System.Drawing.Point(244, 142)
         Me.Button2.Size = New System.Drawing.Size(100, 22)
         Me.Button2.Text = "Browse..."
         Me.Button2.UseVisualStyleBackColor = True
@@ -1602,37 +1609,36 @@ Partial Class frmOptions
         'NumericUpDown2
         '
         Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Location = New System.Drawing.Point(8, 34)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(244, 90)
         Me.NumericUpDown2.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ViolationRulesBindingSource, "Days", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         '
         'LetterTextBox
         '
         Me.LetterTextBox.Name = "LetterTextBox"
-        Me.LetterTextBox.Location = New System.Drawing.Point(84, 34)
-        Me.LetterTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.LetterTextBox.Location = New System.Drawing.Point(8, 142)
+        Me.LetterTextBox.Size = New System.Drawing.Size(230, 22)
         Me.LetterTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViolationRulesBindingSource, "Letter", True))
         '
         'Label25
         '
         Me.Label25.Name = "Label25"
-        Me.Label25.Location = New System.Drawing.Point(8, 60)
-        Me.Label25.Size = New System.Drawing.Size(120, 22)
-        Me.Label25.Text = "Fine:"
-        Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label25.Location = New System.Drawing.Point(8, 8)
+        Me.Label25.Size = New System.Drawing.Size(340, 74)
         '
         'FineTextBox
         '
         Me.FineTextBox.Name = "FineTextBox"
-        Me.FineTextBox.Location = New System.Drawing.Point(134, 60)
-        Me.FineTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.FineTextBox.Location = New System.Drawing.Point(8, 116)
+        Me.FineTextBox.Size = New System.Drawing.Size(70, 22)
         Me.FineTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViolationRulesBindingSource, "Fine", True))
         '
         'RuleNameTextBox
         '
         Me.RuleNameTextBox.Name = "RuleNameTextBox"
-        Me.RuleNameTextBox.Location = New System.Drawing.Point(8, 86)
-        Me.RuleNameTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.RuleNameTextBox.Location = New System.Drawing.Point(8, 90)
+        Me.RuleNameTextBox.Size = New System.Drawing.Size(230, 22)
         Me.RuleNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViolationRulesBindingSource, "RuleName", True))
         '
         'pnlEvents

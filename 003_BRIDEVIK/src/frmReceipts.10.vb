@@ -73,7 +73,8 @@ Partial Public Class frmReceipts
                     TenantBindingSource.Filter = "ID = '" & ReceiptsBindingSource.Current.Item("Tenant_ID").ToString & "'"
                     ' The fee is charged only when exactly one tenant matches Tenant_ID.
                     If TenantBindingSource.Count = 1 Then
-                        Call CreateCharge(TenantBindingSource.Current, UsrAcct4.Account, CDec(NSF_ChargeTextBox.Text), "NSF Charge: Check #" & cRecord.Item("Check_nbr").ToString, ChargeType.OneTime, DateTimePicker1.Value, ckPosting2.Checked, 0, "")
+                        ' The filtered row by index: Mono keeps the position the tenant had before the filter.
+                        Call CreateCharge(TenantBindingSource(0), UsrAcct4.Account, CDec(NSF_ChargeTextBox.Text), "NSF Charge: Check #" & cRecord.Item("Check_nbr").ToString, ChargeType.OneTime, DateTimePicker1.Value, ckPosting2.Checked, 0, "")
                     End If
                 End If
             End If

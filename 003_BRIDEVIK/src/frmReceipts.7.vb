@@ -265,7 +265,8 @@ Partial Public Class frmReceipts
             'Tenant receipt
             ReceiptItemsBindingSource.Filter = "Receipt_ID ='" & ReceiptsBindingSource.Current("ID").ToString & "'"
             TChargeDataGridView.Rows.Clear()
-
+            ' As in SelectTenant, the saved items are shown as stored, with no currency format on the account.
+            bSelecting = True
             For Each drv As DataRowView In ReceiptItemsBindingSource
                 TChargeDataGridView.Rows.Add()
                 With TChargeDataGridView.Rows(TChargeDataGridView.Rows.Count - 1)
@@ -281,6 +282,7 @@ Partial Public Class frmReceipts
                     .Cells(6).Value = drv("Id")
                 End With
             Next
+            bSelecting = False
             ' A null PmtType leaves index 1. A stored PmtType is used directly as the list index,
             ' so the order of cmbPmtType's items must match the stored values.
             cmbPmtType.SelectedIndex = 1

@@ -251,7 +251,7 @@ Partial Public Class frmReceipts
         If unposted > 0 Then
             ' Suggested check is the balance less unposted receipts, floored at zero, e.g. 900
             ' less 250 gives $650.00.
-            Check_AmtTextBox.Text = Max(0, CDec(TenantBindingSource.Current("current_Balance")) - unposted).ToString("C2")
+            Check_AmtTextBox.Text = CDec(Max(0, CDec(TenantBindingSource.Current("current_Balance")) - unposted)).ToString("C2")
         End If
 
         bSelecting = False

@@ -770,35 +770,33 @@ Partial Class frmReceipts
         'UsrAcct4
         '
         Me.UsrAcct4.Name = "UsrAcct4"
-        Me.UsrAcct4.Location = New System.Drawing.Point(8, 34)
+        Me.UsrAcct4.Location = New System.Drawing.Point(8, 108)
         Me.UsrAcct4.Size = New System.Drawing.Size(230, 22)
         '
         'Label17
         '
         Me.Label17.Name = "Label17"
-        Me.Label17.Location = New System.Drawing.Point(8, 60)
-        Me.Label17.Size = New System.Drawing.Size(120, 22)
+        Me.Label17.Location = New System.Drawing.Point(8, 34)
+        Me.Label17.Size = New System.Drawing.Size(360, 44)
         Me.Label17.Text = ""
-        Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label19
         '
         Me.Label19.Name = "Label19"
-        Me.Label19.Location = New System.Drawing.Point(8, 86)
-        Me.Label19.Size = New System.Drawing.Size(120, 22)
+        Me.Label19.Location = New System.Drawing.Point(8, 134)
+        Me.Label19.Size = New System.Drawing.Size(360, 44)
         Me.Label19.Text = ""
-        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'DateTimePicker1
         '
         Me.DateTimePicker1.Name = "DateTimePicker1"
-        Me.DateTimePicker1.Location = New System.Drawing.Point(8, 112)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(8, 182)
         Me.DateTimePicker1.Size = New System.Drawing.Size(140, 22)
         '
         'ckPosting2
         '
         Me.ckPosting2.Name = "ckPosting2"
-        Me.ckPosting2.Location = New System.Drawing.Point(8, 138)
+        Me.ckPosting2.Location = New System.Drawing.Point(160, 182)
         Me.ckPosting2.Size = New System.Drawing.Size(170, 22)
         Me.ckPosting2.Text = "Post"
         '
@@ -1148,53 +1146,52 @@ Partial Class frmReceipts
         Me.pnlNSF.Name = "pnlNSF"
         Me.pnlNSF.Visible = False
         Me.pnlNSF.Location = New System.Drawing.Point(300, 200)
-        Me.pnlNSF.Size = New System.Drawing.Size(380, 150)
+        Me.pnlNSF.Size = New System.Drawing.Size(380, 250)
         Me.pnlNSF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'NSF_ChargeTextBox
         '
         Me.NSF_ChargeTextBox.Name = "NSF_ChargeTextBox"
-        Me.NSF_ChargeTextBox.Location = New System.Drawing.Point(8, 8)
+        Me.NSF_ChargeTextBox.Location = New System.Drawing.Point(134, 82)
         Me.NSF_ChargeTextBox.Size = New System.Drawing.Size(160, 22)
         '
         'btnOk
         '
         Me.btnOk.Name = "btnOk"
-        Me.btnOk.Location = New System.Drawing.Point(174, 8)
-        Me.btnOk.Size = New System.Drawing.Size(100, 22)
+        Me.btnOk.Location = New System.Drawing.Point(174, 214)
+        Me.btnOk.Size = New System.Drawing.Size(75, 23)
         Me.btnOk.Text = "OK"
         Me.btnOk.UseVisualStyleBackColor = True
         '
         'btnCancel2
         '
         Me.btnCancel2.Name = "btnCancel2"
-        Me.btnCancel2.Location = New System.Drawing.Point(8, 34)
-        Me.btnCancel2.Size = New System.Drawing.Size(100, 22)
+        Me.btnCancel2.Location = New System.Drawing.Point(260, 214)
+        Me.btnCancel2.Size = New System.Drawing.Size(75, 23)
         Me.btnCancel2.Text = "Cancel"
         Me.btnCancel2.UseVisualStyleBackColor = True
         '
         'btnNo
         '
         Me.btnNo.Name = "btnNo"
-        Me.btnNo.Location = New System.Drawing.Point(114, 34)
-        Me.btnNo.Size = New System.Drawing.Size(100, 22)
+        Me.btnNo.Location = New System.Drawing.Point(180, 214)
+        Me.btnNo.Size = New System.Drawing.Size(75, 23)
         Me.btnNo.Text = "No"
         Me.btnNo.UseVisualStyleBackColor = True
         '
         'lblNSFCaption
         '
         Me.lblNSFCaption.Name = "lblNSFCaption"
-        Me.lblNSFCaption.Location = New System.Drawing.Point(220, 34)
-        Me.lblNSFCaption.Size = New System.Drawing.Size(120, 22)
-        Me.lblNSFCaption.Text = "NSF charge:"
-        Me.lblNSFCaption.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblNSFCaption.Location = New System.Drawing.Point(8, 8)
+        Me.lblNSFCaption.Size = New System.Drawing.Size(360, 22)
+        Me.lblNSFCaption.Text = ""
         '
         'Label20
         '
         Me.Label20.Name = "Label20"
-        Me.Label20.Location = New System.Drawing.Point(8, 60)
+        Me.Label20.Location = New System.Drawing.Point(8, 82)
         Me.Label20.Size = New System.Drawing.Size(120, 22)
-        Me.Label20.Text = ""
+        Me.Label20.Text = "NSF charge:"
         Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SplitContainer1.Panel1.Controls.Add(Me.TreeView1)
         Me.SplitContainer1.Panel1.Controls.Add(Me.TenantDataGrid)
@@ -1244,11 +1241,11 @@ Partial Class frmReceipts
         Me.Panel2.Controls.Add(Me.label7)
         Me.Panel1.Controls.Add(Me.Label13)
         Me.Panel1.Controls.Add(Me.Label6)
-        Me.Panel1.Controls.Add(Me.UsrAcct4)
-        Me.Panel1.Controls.Add(Me.Label17)
-        Me.Panel1.Controls.Add(Me.Label19)
-        Me.Panel1.Controls.Add(Me.DateTimePicker1)
-        Me.Panel1.Controls.Add(Me.ckPosting2)
+        Me.pnlNSF.Controls.Add(Me.UsrAcct4)
+        Me.pnlNSF.Controls.Add(Me.Label17)
+        Me.pnlNSF.Controls.Add(Me.Label19)
+        Me.pnlNSF.Controls.Add(Me.DateTimePicker1)
+        Me.pnlNSF.Controls.Add(Me.ckPosting2)
         Me.SplitContainer3.Panel2.Controls.Add(Me.Panel1)
         Me.SplitContainer3.Panel2.Controls.Add(Me.Panel2)
         Me.SplitContainer2.Panel1.Controls.Add(Me.SplitContainer3)

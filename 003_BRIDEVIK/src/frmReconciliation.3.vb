@@ -344,6 +344,9 @@ Partial Public Class frmReconciliation
         ' Validate commits any pending grid cell edit and EndEdit commits the current row. Both
         ' must run before Update, or the last change is not saved.
         ValidateActive(Me)
+        ' The ticks stand in unbound columns: finishing writes them as the grids' Save buttons do.
+        ReconcileDeposit()
+        ReconcileChecks()
         Me.ReceiptsBindingSource.EndEdit()
         Me.ChecksBindingSource.EndEdit()
         Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)

@@ -1507,6 +1507,10 @@ Partial Public Class frmReports
                 lblEnd.Visible = True
                 NumericUpDown1.Visible = True
                 NumericUpDown2.Visible = True
+                ' A sheet's row and column start at 1 (the boxes otherwise keep another report's
+                ' number range, and the labels skipped before the first one come from them).
+                NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 10 : NumericUpDown1.Value = 1
+                NumericUpDown2.Minimum = 1 : NumericUpDown2.Maximum = 3 : NumericUpDown2.Value = 1
 
 
             Case "Vendor Ledger"

@@ -1075,8 +1075,8 @@ Partial Public Class frmReports
                     ' not printed.
                     reportDocument1.PrintToPrinter(1, False, 1, 999)
                 ElseIf Target = "PDF" Then
-                    ' The PDF is named after the report and placed in the reports folder.
-                    reportDocument1.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, guReportsPath & "\" & ReportName & ".pdf")
+                    ' The PDF is named after the report ("/" as in "NSF/Reversed Receipts" becomes "-") and placed in the reports folder.
+                    reportDocument1.ExportToDisk(CrystalDecisions.Shared.ExportFormatType.PortableDocFormat, guReportsPath & "\" & Replace(ReportName, "/", "-") & ".pdf")
                 Else
 
                     ' if it's a grid preview not in a separate window

@@ -293,9 +293,16 @@ Partial Public Class frmReports
                             End If
 
                         ElseIf tblGL.Fields("Total").Value Then
-                            ' Income and expense totals always read the level 0 bucket. Income
+                            ' Income and expense totals read the level 0 bucket, into which the
+                            ' accounts no subtotal has rolled up are folded first. Income
                             ' adds to the net figures and expense subtracts, so net = income -
                             ' expense. For example, 5000 - 3000 gives 2000.
+                            For l As Integer = 1 To 6
+                                For k As Integer = 1 To 4
+                                    curTTS(k, 0) += curTTS(k, l)
+                                    curTTS(k, l) = 0
+                                Next
+                            Next
                             intLevel = 0
                             If strLevel = "IT" Then
                                 ttlImGL = ttlImGL + curTTS(1, intLevel)

@@ -446,7 +446,7 @@ Partial Public Class frmReports
         Dim ven As DAO.Recordset = src.OpenRecordset(VendorSql(Filter))
         Do While Not ven.EOF
             Dim cTotal As Decimal = 0
-            Dim chk As DAO.Recordset = OpenQuery(src, "Select * from Checks where Vendor_ID = [p0] and Group_ID = [p1] and Post_Date >= [p2] and Post_Date < [p3] order by Post_Date, Check_Nbr", _
+            Dim chk As DAO.Recordset = OpenQuery(src, "Select * from Checks where Vendor_ID = [p0] and Group_ID = [p1] and PostStatus = 1 and Type <> 3 and Post_Date >= [p2] and Post_Date < [p3] order by Post_Date, Check_Nbr", _
                 ToGuid(ven.Fields("ID").Value).ToString, guGroupID.ToString, dtStart.Value.Date, dtEnd.Value.Date.AddDays(1))
             Do While Not chk.EOF
                 cTotal += Dec(chk.Fields("Check_Amt").Value)
@@ -491,7 +491,7 @@ Partial Public Class frmReports
         Dim ven As DAO.Recordset = src.OpenRecordset("Select * from Vendor order by Vendor_Name")
         Do While Not ven.EOF
             Dim cTotal As Decimal = 0
-            Dim chk As DAO.Recordset = OpenQuery(src, "Select Check_Amt from Checks where Vendor_ID = [p0] and Group_ID = [p1] and Post_Date >= [p2] and Post_Date < [p3]", _
+            Dim chk As DAO.Recordset = OpenQuery(src, "Select Check_Amt from Checks where Vendor_ID = [p0] and Group_ID = [p1] and PostStatus = 1 and Type <> 3 and Post_Date >= [p2] and Post_Date < [p3]", _
                 ToGuid(ven.Fields("ID").Value).ToString, guGroupID.ToString, dFrom, dFrom.AddYears(1))
             Do While Not chk.EOF
                 cTotal += Dec(chk.Fields("Check_Amt").Value)

@@ -218,7 +218,9 @@ Partial Public Class frmReports
 
     ''' <summary>
     ''' Rows of a twelve-month table: each account from UsrAcct1 to UsrAcct2 with Month_1 to
-    ''' Month_12 (from the first month) and their Total, as Months gives them for an account.
+    ''' Month_12 (from the first month) and their Total, as Months gives them for an account; a
+    ''' subtotal or total row sums the accounts before it, an operating or net row takes the income
+    ''' totals less the expenses.
     ''' </summary>
     Private Function BuildTwelveMonths(ByVal ReportBase As String, ByVal Months As Func(Of DAO.Database, DAO.Recordset, List(Of Guid), Decimal())) As String
         Dim WorkFile As String = ""
@@ -231,12 +233,40 @@ Partial Public Class frmReports
         Dim db As DAO.Database = CreateReportDb(ReportBase, WorkFile, NewTable("Working", spec.ToArray))
         Dim rsOut As DAO.Recordset = db.OpenRecordset("Working")
         Dim sLow As String = UsrAcct1.Account.ToString.Trim, sHigh As String = UsrAcct2.Account.ToString.Trim
+        Dim ck As DAO.Recordset = CheckBookRow(src)
+        Dim sIncLow As String = ck.Fields("Income_Low").Value.ToString, sIncHigh As String = ck.Fields("Income_High").Value.ToString
+        ck.Close()
         For Each sec In ReportSections(src)
+            ' Per month: the accounts since the last subtotal or total, since the last total, and income totals less expense totals.
+            Dim cSub(11) As Decimal, cSection(11) As Decimal, cNet(11) As Decimal
             Dim gl As DAO.Recordset = Chart(src, sec.Value)
             Do While Not gl.EOF
                 Dim sAcct As String = gl.Fields("Account").Value.ToString.Trim
                 If sLow = "" OrElse InRange(sAcct, sLow, IIf(sHigh = "", sAcct, sHigh)) Then
                     Dim values() As Decimal = Months(src, gl, sec.Value)
+                    If gl.Fields("Subtotal").Value = True Then
+                        values = cSub
+                        cSub = New Decimal(11) {}
+                    ElseIf gl.Fields("Total").Value = True Then
+                        values = cSection
+                        For i As Integer = 0 To 11
+                            cNet(i) += IIf(InRange(sAcct, sIncLow, sIncHigh), 1, -1) * values(i)
+                        Next
+                        cSub = New Decimal(11) {}
+                        cSection = New Decimal(11) {}
+                    ElseIf gl.Fields("Net").Value = True Then
+                        values = cNet.Clone()
+                    ElseIf gl.Fields("Operating").Value = True Then
+                        ' Operating income, as on the operating statements: income less the expenses before it.
+                        For i As Integer = 0 To 11
+                            values(i) = cNet(i) - cSection(i)
+                        Next
+                    ElseIf Not IsCaption(gl) Then
+                        For i As Integer = 0 To 11
+                            cSub(i) += values(i)
+                            cSection(i) += values(i)
+                        Next
+                    End If
                     rsOut.AddNew()
                     rsOut.Fields("RecID").Value = rsOut.RecordCount
                     rsOut.Fields("PropertyName").Value = sec.Key

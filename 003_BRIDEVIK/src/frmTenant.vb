@@ -845,7 +845,10 @@ Public Class frmTenant
         UsrTenant11.SetUnit = UnitBindingSource.Current("UNit_nbr")
         UsrTenant11.SetPropertyID = UnitBindingSource.Current("Property_ID")
         UsrTenant11.NewProperty = PropertyBindingSource
+        ' The refill doesn't reload the detail control, which now holds the new tenant.
+        Initing = True
         TenantTableAdapter.Fill(_2008dataDataSet.Tenant)
+        Initing = False
         pnlNew.Visible = False
 
         ' Turns on Save and Cancel for the new record.

@@ -87,7 +87,7 @@ Partial Public Class frmVendor
     ' the shorter month before it.
     frmMain.DisplayTickler(True, DateAdd(DateInterval.Month, -1, Policy_Expiration_DateDateTimePicker.Value), _
     "Insurance Expires -" & Insurance_CoTextBox.Text, _
-    ComboBox1.Text & " Insurance Policy # " & Policy_NbrTextBox.Text & " Expires " & Policy_Expiration_DateDateTimePicker.Value.ToString("d"), "Task")
+    ComboBox2.Text & " Insurance Policy # " & Policy_NbrTextBox.Text & " Expires " & Policy_Expiration_DateDateTimePicker.Value.ToString("d"), "Task")
 
   End Sub
 

@@ -100,7 +100,7 @@ Partial Public Class frmWorkOrders
             .Current("Title") = ""
         End With
         cmbStatus.Text = "Open"
-        cmbVendor.Text = ""
+        cmbVendor.SelectedIndex = -1 ' no vendor picked (Mono kept the index, so picking the same vendor showed nothing)
         CheckBookBindingSource.Filter = "ID = '" & ck("ID").ToString & "'"
         TreeView1.Visible = True
         FillTreeview()

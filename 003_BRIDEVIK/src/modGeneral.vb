@@ -378,8 +378,9 @@ Public Module modGeneral
 
     ''' <summary>Mono binds a BindingSource to a relation of its parent BindingSource only if the
     ''' parent has rows at that moment; otherwise it drops the relation and lists the parent's own
-    ''' rows. This binds it to the relation again once the parent has rows. Nor does Mono's child
-    ''' follow the parent's current row: it is bound again whenever that row changes.</summary>
+    ''' rows. This binds it to the relation again once the parent has rows, and at once if the
+    ''' relation was dropped (controls bound to it meanwhile show "System.Data.DataRowView"). Nor
+    ''' does Mono's child follow the parent's current row: it is bound again whenever that row changes.</summary>
     Friend Sub BindRelation(ByVal child As BindingSource, ByVal relation As String)
         Dim parent As BindingSource = CType(child.DataSource, BindingSource)
         Dim bound As Object = Nothing
@@ -398,6 +399,7 @@ Public Module modGeneral
                                               End Sub
         AddHandler parent.ListChanged, bind
         AddHandler parent.CurrentChanged, Sub(s, e) bind(s, Nothing)
+        If child.DataMember = "" Then child.DataMember = relation
         bind(parent, Nothing)
     End Sub
 

@@ -122,6 +122,7 @@ Partial Public Class usrTenant
             UpdateToolbar(ToolStrip1, bShowCaption)
             UpdateToolbar(ToolStrip3, bShowCaption)
             pnlTruncate.Visible = False
+            EmptyTextIsNull(Me)
 
 
 

@@ -194,6 +194,11 @@ Partial Public Class usrTenant
                 ' Newest postings come first, matching the "Descending" and "Date" shown in the
                 ' sort combos.
                 TChargeBindingSource.Sort = "Post_Date Desc, Type Asc, Recnum Desc"
+                ' The ledger lists this tenant's items, filtered as Show Applied sets it, and the
+                ' Tracking and Attachments tabs this tenant's violations and files.
+                btnShowApplied_CheckedChanged(btnShowApplied, EventArgs.Empty)
+                VIOLATIONSBindingSource.Filter = "Tenant_ID = '" & TenantBindingSource.Current("ID").ToString & "'"
+                AttachmentsBindingSource.Filter = VIOLATIONSBindingSource.Filter
                 UserFieldsBindingSource.Filter = "Tenant_ID = '" & TenantBindingSource.Current("ID").ToString & "' and tenant =true"
                 ' The list is rebuilt on every move. The fixed items always come first, then a CAM
                 ' item and its Prepaid twin for each other account. Index 0 is "Adjusted Balance".

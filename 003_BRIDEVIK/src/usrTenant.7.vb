@@ -308,7 +308,7 @@ Partial Public Class usrTenant
         ' This opens whatever path is stored in the current attachment's File field.
         RunExecute(AttachmentsBindingSource.Current("File").ToString, "")
     End Sub
-    Private Sub ToolStripButton27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton27.Click
+    Private Sub ToolStripButton27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton27.Click, btnRun.Click
         RunExecute(AttachmentsBindingSource.Current("File").ToString, "")
     End Sub
 #End Region

@@ -21,6 +21,32 @@ Partial Public Class usrTenant
     End Sub
 
     ''' <summary>
+    ''' Under Mono an emptied box bound to a number or date column doesn't parse, and keeps the
+    ''' focus (the tabs then don't change): its empty text is stored as Null instead.
+    ''' </summary>
+    Private Sub EmptyTextIsNull(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso e.Value = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+            Next
+            EmptyTextIsNull(c)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A violation added on the Tracking tab gets its key and belongs to the tenant shown, as an
+    ''' attachment does.
+    ''' </summary>
+    Private Sub VIOLATIONSBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VIOLATIONSBindingSource.ListChanged
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse TenantBindingSource.Current Is Nothing Then Exit Sub
+        Dim v As DataRowView = VIOLATIONSBindingSource(e.NewIndex)
+        If Not IsDBNull(v("ID")) Then Exit Sub
+        Dim t As DataRowView = TenantBindingSource.Current
+        v("ID") = Guid.NewGuid : v("Tenant_ID") = t("ID") : v("Group_ID") = t("Group_ID") : v("Property_ID") = t("Property_ID")
+        v("TENANT") = t("DisplayName") : v("Unit_Nbr") = t("Unit_Nbr") : v("Date_Created") = Today
+    End Sub
+
+    ''' <summary>
     ''' The insurance fields are enabled only when a current insurance row exists. Add stays off
     ''' while bNewIns is set.
     ''' </summary>

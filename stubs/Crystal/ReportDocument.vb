@@ -105,7 +105,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
                 AddHandler doc.BeginPrint, Sub() current = first
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
-                        Using f As New Font(FontFamily.GenericMonospace, 7)
+                        Using f As New Font(FontFamily.GenericMonospace, 6)
                             Dim y As Single = e.MarginBounds.Top
                             For Each line As String In pages(current - 1)
                                 e.Graphics.DrawString(line, f, Brushes.Black, e.MarginBounds.Left, y)
@@ -216,7 +216,8 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             Return rows
         End Function
 
-        ' Rows as text columns, each as wide as its widest value (at most 36 characters).
+        ' Rows as text columns, each as wide as its widest value (at most 36 characters); the columns that don't fit on
+        ' a page's line follow in further bands of the same rows.
         Private Shared Function Columns(ByVal rows As List(Of String())) As List(Of String)
             Dim widths(rows(0).Length - 1) As Integer
             For Each r As String() In rows
@@ -225,14 +226,24 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
                 Next
             Next
             Dim result As New List(Of String)
-            For Each r As String() In rows
-                Dim sb As New StringBuilder
-                For i As Integer = 0 To r.Length - 1
-                    Dim v As String = If(r(i).Length > widths(i), r(i).Substring(0, widths(i)), r(i))
-                    sb.Append(v.PadRight(widths(i))).Append("  ")
+            Dim first As Integer = 0
+            Do While first < widths.Length
+                Dim last As Integer = first, used As Integer = widths(first) + 2
+                Do While last + 1 < widths.Length AndAlso used + widths(last + 1) + 2 <= SimplePdf.CharsPerLine
+                    last += 1
+                    used += widths(last) + 2
+                Loop
+                If first > 0 Then result.Add("")
+                For Each r As String() In rows
+                    Dim sb As New StringBuilder
+                    For i As Integer = first To last
+                        Dim v As String = If(r(i).Length > widths(i), r(i).Substring(0, widths(i)), r(i))
+                        sb.Append(v.PadRight(widths(i))).Append("  ")
+                    Next
+                    result.Add(sb.ToString.TrimEnd())
                 Next
-                result.Add(sb.ToString.TrimEnd())
-            Next
+                first = last + 1
+            Loop
             Return result
         End Function
 
@@ -442,7 +453,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
     ' Writes lines of text as a PDF of landscape letter pages in Courier.
     Friend Module SimplePdf
         Private Const LinesPerPage As Integer = 54
-        Private Const CharsPerLine As Integer = 150
+        Friend Const CharsPerLine As Integer = 150
 
         Public Function Paginate(ByVal lines As List(Of String)) As List(Of List(Of String))
             Dim pages As New List(Of List(Of String))
