@@ -30,9 +30,7 @@ Public Class AccountingJobsTests
         Using p As New frmProperties
             p.CopyGLaccounts(Group, Prop, Nothing)
         End Using
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         ReloadMain()
     End Sub
 
@@ -50,9 +48,7 @@ Public Class AccountingJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Db.Close()
         Directory.Delete(Dir, True)
         Threading.Thread.CurrentThread.CurrentCulture = Culture
@@ -83,18 +79,12 @@ Public Class AccountingJobsTests
     ' Answers the next message box with the button of that caption (Mono's message box is a form
     ' that the timer finds while the box waits).
     Private Shared Sub Answer(ByVal button As String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If f.GetType.Name = "MessageBoxForm" Then
-                                       t.Stop()
-                                       For Each c As Control In f.Controls
-                                           If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = button Then CType(c, Button).PerformClick()
-                                       Next
-                                   End If
+        ModalAnswer.Answer(Function(f) f.GetType.Name = "MessageBoxForm",
+                           Sub(f)
+                               For Each c As Control In f.Controls
+                                   If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = button Then CType(c, Button).PerformClick()
                                Next
-                           End Sub
-        t.Start()
+                           End Sub)
     End Sub
 
     ' The chart of accounts opened on the property, on account Account.

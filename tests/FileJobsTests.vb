@@ -53,16 +53,12 @@ Public Class FileJobsTests
         ' The code spells the folder "System" and "system": the build links the two, and so does this.
         Diagnostics.Process.Start("ln", "-s System """ & Path.Combine(guBasePath, "system") & """").WaitForExit()
         DbFile = NewDatabase("Rentals.mdb", Seed)
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not TypeOf f Is frmMain Then f.Dispose()
-        Next
+        CloseForms()
         Assert.True(Main.ValidateDatabase(DbFile))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not TypeOf f Is frmMain Then f.Dispose()
-        Next
+        CloseForms()
         gBRIDEVIKDatabase = ""
         Directory.Delete(Dir, True)
     End Sub

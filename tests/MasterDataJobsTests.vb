@@ -29,9 +29,7 @@ Public Class MasterDataJobsTests
         Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Potential_Rent, Status) VALUES ('" & Unit.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '101', 900, 1)")
         Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status, Rent_Charge) VALUES ('" & Tenant.ToString & "', '" &
                    Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Ann Lee', 'Lee', 'Ann', 0, 900)")
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
         Main.dbDefaultTableAdapter.Connection.ConnectionString = DataConnection
@@ -47,9 +45,7 @@ Public Class MasterDataJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Db.Close()
         Directory.Delete(Dir, True)
     End Sub

@@ -37,9 +37,7 @@ Public Class MoveJobsTests
         Next
         Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status, Rent_Charge, Security_Deposit, Cleaning_Fee, Last_Mo_Deposit) VALUES ('" &
                    Tenant.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Lee, Ann', 'Lee', 'Ann', 0, 900, 500, 100, 0)")
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
         For Each ta In New Object() {Main.dbDefaultTableAdapter, Main.CheckBookTableAdapter, Main.PropertyTableAdapter, Main.UnitTableAdapter, Main.TenantTableAdapter}
@@ -53,9 +51,7 @@ Public Class MoveJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Db.Close()
         Directory.Delete(Dir, True)
         Threading.Thread.CurrentThread.CurrentCulture = Culture
@@ -79,8 +75,8 @@ Public Class MoveJobsTests
 
     ' J101, Toolbar Move In: a tenant moved into 101 on the 21st of a 30-day month with rent 900,
     ' a 50 application fee and deposits of 900 (security) and 150 (cleaning); Finish writes the
-    ' prorated rent and the fee on the ledger, the deposits on the tenant, and one posted receipt
-    ' of 1,400 that pays both charges and carries the deposits.
+    ' prorated rent and the fee on the ledger, the deposits on the tenant (monthly), one posted
+    ' receipt of 1,400 that pays both charges and carries the deposits, and unit 101 Occupied.
     <Fact>
     Public Sub MoveInWritesDepositsAndTheFirstReceipt()
         Dim mi = Shown(New frmMoveIn)
@@ -102,6 +98,8 @@ Public Class MoveJobsTests
         Press(mi.WizardTemplate1, "btnFinish")
         Dim t = Rows("SELECT * FROM Tenant WHERE DisplayName LIKE 'Cho, Kim*'")
         Dim tid = t.Fields("ID").Value.ToString
+        Assert.Equal(2, CInt(t.Fields("Payment_type").Value))
+        Assert.Equal(1, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
         Assert.Equal(900D, CDec(t.Fields("Security_Deposit").Value))
         Assert.Equal(150D, CDec(t.Fields("Cleaning_Fee").Value))
         Dim r = Rows("SELECT * FROM Receipts")
@@ -129,9 +127,12 @@ Public Class MoveJobsTests
     End Sub
 
     ' J096, Tenants > Move... beside the unit: the button opens the tenant screen's Move panel,
-    ' whose OK takes the tenant to unit 102.
+    ' whose OK takes the tenant to unit 102. A second tenant, in 102, makes the panel depend on
+    ' the list being narrowed to the tenant shown (Mono lost that filter).
     <Fact>
     Public Sub MoveButtonOpensThePanelThatTransfersTheTenant()
+        Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Status) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit2.ToString & "', '102', 'Day, Bob', 0)")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
         tf.UsrTenant11.TenantBindingSource.Position = tf.UsrTenant11.TenantBindingSource.Find("ID", Tenant)
         Assert.False(tf.pnlMove.Visible)
@@ -140,18 +141,20 @@ Public Class MoveJobsTests
         tf.RadioButton1.Checked = True
         tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", Unit2)
         tf.btnMoveOK.PerformClick()
-        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant").Fields(0).Value)
+        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant WHERE DisplayName = 'Lee, Ann'").Fields(0).Value)
     End Sub
 
     ' J102, Toolbar Move Out, tenant owes: 800 owed less deposits of 500 and 100 leaves 200; the
     ' wizard passes over the refund check to the receipt, which is posted against the charge, and
-    ' Finish stores the tenant as Inactive though posting rewrote its balance meanwhile.
+    ' Finish stores the tenant as Inactive though posting rewrote its balance meanwhile, and the
+    ' unit as Vacant.
     <Fact>
     Public Sub MoveOutReceivesWhatIsOwedAfterDeposits()
         Dim charge = Guid.NewGuid
         Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Account, Type, CAMID, Description, Chg_Date, Post_Date, PostStatus, Charge, Payment, AmtApplied, Balance) VALUES ('" &
                    charge.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', '4100', 9, 0, 'Rent', #4/1/2026#, #4/1/2026#, 1, 800, 0, 0, 800)")
         Db.Execute("UPDATE Tenant SET Current_Balance = 800")
+        Db.Execute("UPDATE Unit SET Status = 1")
         Dim mo = Shown(New frmMoveOut)
         mo.TreeView1.SelectedNode = mo.TreeView1.Nodes.Find(Tenant.ToString, True)(0)
         Press(mo.WizardTemplate1, "btnNext")
@@ -175,6 +178,7 @@ Public Class MoveJobsTests
         mo.cmbStatus.SelectedIndex = 4
         Press(mo.WizardTemplate1, "btnFinish")
         Assert.Equal(4, CInt(Rows("SELECT Status FROM Tenant").Fields(0).Value))
+        Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
     ' J098, Tenants > Tracking > Add new, then Save: the violation is kept under the tenant shown

@@ -27,9 +27,7 @@ Public Class NewFormsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         StopAnswers()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not TypeOf f Is frmMain Then f.Dispose()
-        Next
+        CloseForms()
         gBRIDEVIKDatabase = ""
         ' The settings the tests changed go back to the saved ones.
         BRIDEVIK.My.MySettings.Default.Reload()

@@ -32,9 +32,7 @@ Public Class PayablesJobsTests
         End Using
         AddVendorYTD(Group, Vendor, "")
         Db.Execute("UPDATE VendorYTD SET GLAccount = '5300', Description = 'Repairs', Terms = 5")
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
         Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
@@ -46,9 +44,7 @@ Public Class PayablesJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Db.Close()
         Directory.Delete(Dir, True)
     End Sub
@@ -271,6 +267,23 @@ Public Class PayablesJobsTests
         Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
         Assert.Equal(-80D, Balance("1010"))
         Assert.Equal(80D, Balance("5300"))
+    End Sub
+
+    ' J024 with Post ticked on a cash-method checkbook with another check on file: only the new
+    ' check is posted, to the payable and then to cash, and it ends posted.
+    <Fact>
+    Public Sub PostTickedOnACashCheckbookPostsOnlyTheNewCheck()
+        AddCheck("0990", 1, "5300", 100D)
+        Db.Execute("UPDATE CheckBook SET Accounting_Method = 1")
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Dim f = NewCheck("Regular", "80.00")
+        f.ckPost.Checked = True
+        f.btnSave.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM Trans WHERE Check_Nbr = '0990'").RecordCount)
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr <> '0990'").Fields(0).Value))
+        Assert.Equal(-80D, Balance("1010"))
+        Assert.Equal(80D, Balance("5300"))
+        Assert.Equal(0D, Balance("2100"))
     End Sub
 
     ' J024 template check, then J028, Payables > Set Up Template (Permanent) Checks > Create: the

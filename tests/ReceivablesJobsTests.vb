@@ -44,9 +44,7 @@ Public Class ReceivablesJobsTests
         Db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Id, Unit_Nbr, DisplayName, Status, Rent_Charge, Late_Fee_Charge, GraceDays, " &
                    "Current_Balance, Lease, Payment_type, Date_Next_Due, DD_Enabled, DD_Amount, Taxable, taxrate, NoLateFee) VALUES ('" & Tenant.ToString & "', '" &
                    Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Ann Lee', 0, 800, 25, 5, 0, False, 2, #3/1/2026#, True, 800, False, 0, False)")
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
         Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
@@ -58,9 +56,7 @@ Public Class ReceivablesJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         Db.Close()
         Directory.Delete(Dir, True)
     End Sub
@@ -398,7 +394,7 @@ Public Class ReceivablesJobsTests
     End Sub
 
     ' The tenant's balance after each step: the rent is owed, a part payment lowers it, and a new
-    ' charge within its grace days is not owed yet.
+    ' posted charge adds to it as to the ledger.
     <Fact>
     Public Sub TenantBalanceAfterEachStep()
         gPostingDate = #3/31/2026#
@@ -412,9 +408,8 @@ Public Class ReceivablesJobsTests
         f.btnPost.PerformClick()
         Assert.Equal(300D, Balance())
         Assert.Equal(300D, Ledger("1200"))
-        ' A charge dated within the grace days is not owed yet, though it is on the ledger.
         NewCharge(75D, "4200")
-        Assert.Equal(300D, Balance())
+        Assert.Equal(375D, Balance())
         Assert.Equal(375D, Ledger("1200"))
     End Sub
 
@@ -502,6 +497,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(120D, CDec(r.Fields("Check_Amt").Value))
         Assert.Equal(120D, CDec(r.Fields("Other_Amt").Value))
         Assert.Equal("Laundry machines", r.Fields("Tenant_Name").Value)
+        Assert.Equal("4200", r.Fields("Other_Account").Value)
         Assert.Equal(0, CInt(r.Fields("PostStatus").Value))
     End Sub
 
@@ -571,5 +567,6 @@ Public Class ReceivablesJobsTests
         Assert.Equal(1, r.RecordCount)
         Assert.Equal("Ace Plumbing", r.Fields("Tenant_Name").Value)
         Assert.Equal(45D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(3, CInt(r.Fields("Type").Value))
     End Sub
 End Class

@@ -38,9 +38,7 @@ Public Class ReportJobsTests
         AddCheck("1002", 75)
         AddCheck("1001", 40)
         Db.Execute("UPDATE Checks SET Print = True, Print_Date = #12/1/2026# WHERE Check_Nbr = '1001'")
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         ' As ValidateDatabase opens the database in the main window.
         Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
@@ -60,9 +58,7 @@ Public Class ReportJobsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            f.Dispose()
-        Next
+        CloseAllForms()
         BRIDEVIK.My.MyProject.Forms.frmReports = Nothing
         gSQL = ""
         Db.Close()

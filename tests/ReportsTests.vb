@@ -132,6 +132,11 @@ Public Class ReportsTests
         Assert.Equal(900D, Total(file, "Working", "Total", "Description = 'Net 9999'"))
         file = Form.Build12MonBudgeting(ReportBase)
         Assert.Equal(-250D, Total(file, "Working", "Month_3", "Description = 'Net 9999'"))
+        ' The previous year's scope reads the previous budget.
+        Db.Execute("UPDATE GLAccts SET Prev_Budg_Mar = 200 WHERE Account = '5000'")
+        Form.cmbopt3.Items.Add("Previous Calendar Year")
+        Form.cmbopt3.SelectedIndex = 0
+        Assert.Equal(-200D, Total(Form.Build12MonBudgeting(ReportBase), "Working", "Month_3", "Description = 'Net 9999'"))
     End Sub
 
     <Fact>

@@ -88,12 +88,6 @@ Public Class StartJobsTests
         Directory.Delete(Dir, True)
     End Sub
 
-    Private Shared Sub CloseForms()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-            If Not TypeOf f Is frmMain Then f.Dispose()
-        Next
-    End Sub
-
     ' The licence as a first start reads it: no License.dll yet, so a new trial is written.
     Private Shared Sub FreshTrial()
         IO.File.Delete(LicenseFile)

@@ -68,6 +68,13 @@ Public MustInherit Class TestData
         Next
     End Sub
 
+    ''' <summary>Closes every window, the main one too: the next use of frmMain makes it anew.</summary>
+    Protected Shared Sub CloseAllForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Dispose()
+        Next
+    End Sub
+
     Protected Shared ReadOnly Property Main As frmMain
         Get
             Return BRIDEVIK.My.MyProject.Forms.frmMain

@@ -611,6 +611,9 @@ Public Class frmCharges
                 cmbCharge.Text = "Charge"
                 txtboxDebit.Text = tCharge.Amount.ToString
                 DescriptionTextBox.Text = tCharge.Description
+                ' Text set in code doesn't reach the bound row until the box is left.
+                txtboxDebit.DataBindings("Text").WriteValue()
+                DescriptionTextBox.DataBindings("Text").WriteValue()
 
             End If
         Else

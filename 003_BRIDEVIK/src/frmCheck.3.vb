@@ -327,29 +327,30 @@ Partial Public Class frmCheck
                 ' Posting needs the box visible, checked, and the user's posting permission.
                 ' Templates never reach this point.
                 If ckPost.Visible And ckPost.Checked And gUser.Edit_Posting Then
-
+                    ' The saved row may have moved in the sorted list: the check is found by its ID.
+                    ChecksBindingSource.Filter = "id = '" & ID.ToString & "'"
                     If ChecksBindingSource.Count > 0 Then
-                        CheckDataRow = ChecksBindingSource.Current
+                        CheckDataRow = ChecksBindingSource(0) ' Mono keeps Current past the filtered list
                         If PostPayable(CheckDataRow, Due_DateDateTimePicker.Value) Then
 
                             ' Cash basis posts twice: post, reset status to 0, reload, re-find the
                             ' check, post again. Accrual sets status 1 after one post.
                             If frmMain.CheckBookBindingSource.Current("Accounting_Method") = 1 Then
                                 ' cash basis
-                                SetPostStatus(ChecksBindingSource.Current("ID"), 0, CheckDate)
+                                SetPostStatus(ID, 0, CheckDate)
                                 ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
                                 ' The refill moves Current, so the check is re-selected by the ID
                                 ' saved before any write. The filter is removed at the end of the
                                 ' new path.
                                 ChecksBindingSource.Filter = "id = '" & ID.ToString & "'"
                                 If ChecksBindingSource.Count > 0 Then
-                                    CheckDataRow = ChecksBindingSource.Current
-                                    Call PostPayable(CheckDataRow, Due_DateDateTimePicker.Value)
+                                    CheckDataRow = ChecksBindingSource(0)
+                                    If PostPayable(CheckDataRow, Due_DateDateTimePicker.Value) Then SetPostStatus(ID, 1, CheckDate) ' posted, as Post Checks marks it
                                 End If
 
                             Else
                                 'accrual basis
-                                SetPostStatus(ChecksBindingSource.Current("ID"), 1, CheckDate)
+                                SetPostStatus(ID, 1, CheckDate)
                             End If
 
                         End If

@@ -2249,14 +2249,14 @@ Partial Class frmCheckbook
         'UAPrepayment
         '
         Me.UAPrepayment.Name = "UAPrepayment"
-        Me.UAPrepayment.Location = New System.Drawing.Point(8, 8)
-        Me.UAPrepayment.Size = New System.Drawing.Size(230, 22)
+        Me.UAPrepayment.Location = New System.Drawing.Point(184, 36)
+        Me.UAPrepayment.Size = New System.Drawing.Size(407, 22)
         '
         'UADepCash
         '
         Me.UADepCash.Name = "UADepCash"
-        Me.UADepCash.Location = New System.Drawing.Point(244, 8)
-        Me.UADepCash.Size = New System.Drawing.Size(230, 22)
+        Me.UADepCash.Location = New System.Drawing.Point(184, 64)
+        Me.UADepCash.Size = New System.Drawing.Size(407, 22)
         '
         'Label127
         '
@@ -2275,104 +2275,104 @@ Partial Class frmCheckbook
         'Label42
         '
         Me.Label42.Name = "Label42"
-        Me.Label42.Location = New System.Drawing.Point(244, 34)
-        Me.Label42.Size = New System.Drawing.Size(120, 22)
-        Me.Label42.Text = ""
+        Me.Label42.Location = New System.Drawing.Point(8, 92)
+        Me.Label42.Size = New System.Drawing.Size(170, 22)
+        Me.Label42.Text = "Sales tax:"
         Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'UATax
         '
         Me.UATax.Name = "UATax"
-        Me.UATax.Location = New System.Drawing.Point(370, 34)
-        Me.UATax.Size = New System.Drawing.Size(230, 22)
+        Me.UATax.Location = New System.Drawing.Point(184, 92)
+        Me.UATax.Size = New System.Drawing.Size(407, 22)
         '
         'Label43
         '
         Me.Label43.Name = "Label43"
-        Me.Label43.Location = New System.Drawing.Point(606, 34)
-        Me.Label43.Size = New System.Drawing.Size(120, 22)
-        Me.Label43.Text = ""
+        Me.Label43.Location = New System.Drawing.Point(8, 148)
+        Me.Label43.Size = New System.Drawing.Size(170, 22)
+        Me.Label43.Text = "Accounts payable:"
         Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label112
         '
         Me.Label112.Name = "Label112"
-        Me.Label112.Location = New System.Drawing.Point(8, 60)
-        Me.Label112.Size = New System.Drawing.Size(120, 22)
+        Me.Label112.Location = New System.Drawing.Point(8, 8)
+        Me.Label112.Size = New System.Drawing.Size(720, 22)
         Me.Label112.Text = ""
-        Me.Label112.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label112.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'UAAR
         '
         Me.UAAR.Name = "UAAR"
-        Me.UAAR.Location = New System.Drawing.Point(134, 60)
-        Me.UAAR.Size = New System.Drawing.Size(230, 22)
+        Me.UAAR.Location = New System.Drawing.Point(184, 120)
+        Me.UAAR.Size = New System.Drawing.Size(407, 22)
         '
         'UAAP
         '
         Me.UAAP.Name = "UAAP"
-        Me.UAAP.Location = New System.Drawing.Point(370, 60)
-        Me.UAAP.Size = New System.Drawing.Size(230, 22)
+        Me.UAAP.Location = New System.Drawing.Point(184, 148)
+        Me.UAAP.Size = New System.Drawing.Size(407, 22)
         '
         'UARetainedDeposit
         '
         Me.UARetainedDeposit.Name = "UARetainedDeposit"
-        Me.UARetainedDeposit.Location = New System.Drawing.Point(8, 86)
-        Me.UARetainedDeposit.Size = New System.Drawing.Size(230, 22)
+        Me.UARetainedDeposit.Location = New System.Drawing.Point(184, 176)
+        Me.UARetainedDeposit.Size = New System.Drawing.Size(407, 22)
         '
         'UASecurity
         '
         Me.UASecurity.Name = "UASecurity"
-        Me.UASecurity.Location = New System.Drawing.Point(244, 86)
-        Me.UASecurity.Size = New System.Drawing.Size(230, 22)
+        Me.UASecurity.Location = New System.Drawing.Point(184, 204)
+        Me.UASecurity.Size = New System.Drawing.Size(407, 22)
         '
         'UAPetCleaning
         '
         Me.UAPetCleaning.Name = "UAPetCleaning"
-        Me.UAPetCleaning.Location = New System.Drawing.Point(480, 86)
-        Me.UAPetCleaning.Size = New System.Drawing.Size(230, 22)
+        Me.UAPetCleaning.Location = New System.Drawing.Point(184, 232)
+        Me.UAPetCleaning.Size = New System.Drawing.Size(407, 22)
         '
         'UALMRent
         '
         Me.UALMRent.Name = "UALMRent"
-        Me.UALMRent.Location = New System.Drawing.Point(8, 112)
-        Me.UALMRent.Size = New System.Drawing.Size(230, 22)
+        Me.UALMRent.Location = New System.Drawing.Point(184, 260)
+        Me.UALMRent.Size = New System.Drawing.Size(407, 22)
         '
         'UACurrent
         '
         Me.UACurrent.Name = "UACurrent"
-        Me.UACurrent.Location = New System.Drawing.Point(244, 112)
-        Me.UACurrent.Size = New System.Drawing.Size(230, 22)
+        Me.UACurrent.Location = New System.Drawing.Point(184, 288)
+        Me.UACurrent.Size = New System.Drawing.Size(407, 22)
         '
         'UARetainedEarnings
         '
         Me.UARetainedEarnings.Name = "UARetainedEarnings"
-        Me.UARetainedEarnings.Location = New System.Drawing.Point(480, 112)
-        Me.UARetainedEarnings.Size = New System.Drawing.Size(230, 22)
+        Me.UARetainedEarnings.Location = New System.Drawing.Point(184, 316)
+        Me.UARetainedEarnings.Size = New System.Drawing.Size(407, 22)
         '
         'UAWithdrawl
         '
         Me.UAWithdrawl.Name = "UAWithdrawl"
-        Me.UAWithdrawl.Location = New System.Drawing.Point(8, 138)
-        Me.UAWithdrawl.Size = New System.Drawing.Size(230, 22)
+        Me.UAWithdrawl.Location = New System.Drawing.Point(184, 344)
+        Me.UAWithdrawl.Size = New System.Drawing.Size(407, 22)
         '
         'UAManagement
         '
         Me.UAManagement.Name = "UAManagement"
-        Me.UAManagement.Location = New System.Drawing.Point(244, 138)
-        Me.UAManagement.Size = New System.Drawing.Size(230, 22)
+        Me.UAManagement.Location = New System.Drawing.Point(184, 372)
+        Me.UAManagement.Size = New System.Drawing.Size(407, 22)
         '
         'UALate
         '
         Me.UALate.Name = "UALate"
-        Me.UALate.Location = New System.Drawing.Point(480, 138)
-        Me.UALate.Size = New System.Drawing.Size(230, 22)
+        Me.UALate.Location = New System.Drawing.Point(184, 400)
+        Me.UALate.Size = New System.Drawing.Size(407, 22)
         '
         'UARental
         '
         Me.UARental.Name = "UARental"
-        Me.UARental.Location = New System.Drawing.Point(8, 164)
-        Me.UARental.Size = New System.Drawing.Size(230, 22)
+        Me.UARental.Location = New System.Drawing.Point(184, 428)
+        Me.UARental.Size = New System.Drawing.Size(407, 22)
         '
         'tbStructure
         '
@@ -2859,6 +2859,19 @@ Partial Class frmCheckbook
         Me.pnlDefaults.Controls.Add(Me.UAManagement)
         Me.pnlDefaults.Controls.Add(Me.UALate)
         Me.pnlDefaults.Controls.Add(Me.UARental)
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Prepaid rent:", .Location = New System.Drawing.Point(8, 36), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Deposit cash:", .Location = New System.Drawing.Point(8, 64), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Accounts receivable:", .Location = New System.Drawing.Point(8, 120), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Retained deposits:", .Location = New System.Drawing.Point(8, 176), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Security deposits:", .Location = New System.Drawing.Point(8, 204), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Pet/cleaning deposits:", .Location = New System.Drawing.Point(8, 232), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Last month's rent:", .Location = New System.Drawing.Point(8, 260), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Current earnings:", .Location = New System.Drawing.Point(8, 288), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Retained earnings:", .Location = New System.Drawing.Point(8, 316), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Owner withdrawals:", .Location = New System.Drawing.Point(8, 344), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Management fees:", .Location = New System.Drawing.Point(8, 372), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Late fees:", .Location = New System.Drawing.Point(8, 400), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
+        Me.pnlDefaults.Controls.Add(New System.Windows.Forms.Label With {.Text = "Rent income:", .Location = New System.Drawing.Point(8, 428), .Size = New System.Drawing.Size(170, 22), .TextAlign = System.Drawing.ContentAlignment.MiddleRight})
         Me.tbDefaults.Controls.Add(Me.pnlDefaults)
         Me.TabControl4.Controls.Add(Me.tbStructure)
         Me.pnlStruct.Controls.Add(Me.Label44)

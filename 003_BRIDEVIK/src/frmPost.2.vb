@@ -255,7 +255,9 @@ Partial Public Class frmPost
         strFilter = TenantBindingSource.Filter
         TenantBindingSource.RaiseListChangedEvents = False
 
-        ' Search all tenants, not just the filtered view, so each collected ID can be found.
+        ' Search all tenants, not just the filtered view, so each collected ID can be found. The grid
+        ' lets go of the list meanwhile (Mono's grid threw on the rows that left and came back).
+        dgTenant.DataSource = Nothing
         TenantBindingSource.RemoveFilter()
 
         For I = 0 To J
@@ -288,8 +290,9 @@ Partial Public Class frmPost
 
         TenantBindingSource.EndEdit()
 
-        TenantBindingSource.Filter = strFilter
         TenantBindingSource.RaiseListChangedEvents = True
+        dgTenant.DataSource = TenantBindingSource
+        TenantBindingSource.Filter = strFilter
 
         If Processed > 0 Then
             st = "item"

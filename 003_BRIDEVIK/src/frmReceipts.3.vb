@@ -184,7 +184,6 @@ Partial Public Class frmReceipts
             End If
             UpdateTreeview(PropID, ReceiptAmt)
         ElseIf ToolStripTextBox2.Text.Contains("Vendor") Then
-            ReceiptsBindingSource.Current("TYPE") = ChargeType.Payment
             ReceiptsBindingSource.Current("Property_Name") = cmbProperty.Text
             ' Vendor receipts carry an empty tenant ID.
             ReceiptsBindingSource.Current("Tenant_ID") = System.Guid.Empty

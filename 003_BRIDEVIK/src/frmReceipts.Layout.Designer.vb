@@ -917,6 +917,8 @@ Partial Class frmReceipts
         Me.cmbOther.Name = "cmbOther"
         Me.cmbOther.Location = New System.Drawing.Point(8, 112)
         Me.cmbOther.Size = New System.Drawing.Size(230, 22)
+        ' Its children are docked, so an auto-sized picker gets no room in the table under Mono.
+        Me.cmbOther.AutoSize = False
         '
         'ckPrintReceipt
         '

@@ -210,10 +210,11 @@ Partial Public Class frmReports
 #End Region
 
 #Region " Twelve-month and potential income statements "
-    ''' <summary>The first month of the twelve: the fiscal year's start (cmbopt3 "Fiscal"), else January of the posting date's year.</summary>
+    ''' <summary>The first month of the twelve: the fiscal year's start (cmbopt3 "Fiscal"), else January, of the posting date's year, the year before ("Previous") or after ("Projected").</summary>
     Private Function TwelveMonthStart() As Date
-        If cmbopt3.Text.Contains("Fiscal") Then Return StartOfMonth(FiscalBegin())
-        Return New Date(gPostingDate.Year, 1, 1)
+        Dim nYears As Integer = IIf(cmbopt3.Text.StartsWith("Previous"), -1, IIf(cmbopt3.Text.StartsWith("Projected"), 1, 0))
+        If cmbopt3.Text.Contains("Fiscal") Then Return StartOfMonth(FiscalBegin()).AddYears(nYears)
+        Return New Date(gPostingDate.Year + nYears, 1, 1)
     End Function
 
     ''' <summary>
@@ -318,16 +319,21 @@ Partial Public Class frmReports
             End Function)
     End Function
 
-    ''' <summary>Ledger budget figures: each account's monthly budget (Budg_Jan ... Budg_Dec) from the first month on, summed over the section's properties.</summary>
+    ''' <summary>Ledger budget figures: each account's monthly budget (Budg_Jan ... Budg_Dec; the previous or projected budget for those scopes) from the first month on, summed over the section's properties.</summary>
     Public Function Build12MonBudgeting(ByVal ReportBase As String) As String
         Dim dFirst As Date = TwelveMonthStart()
+        Dim sScope As String = cmbopt3.Text
         Return BuildTwelveMonths(ReportBase, _
             Function(src, gl, ids)
                 Dim values(11) As Decimal
                 For Each id As Guid In ids
                     For i As Integer = 0 To 11
                         Dim d As Date = dFirst.AddMonths(i)
-                        values(i) += GetBudgetTotal(d, d, gl.Fields("Account").Value, guGroupID, id, False)
+                        If sScope.StartsWith("Previous") Then
+                            values(i) += GetPreviousTTl(gl.Fields("Account").Value, d, d, guGroupID, id, "Budget")
+                        Else
+                            values(i) += GetBudgetTotal(d, d, gl.Fields("Account").Value, guGroupID, id, sScope.StartsWith("Projected"))
+                        End If
                     Next
                 Next
                 Return values

@@ -352,6 +352,9 @@ Public Class frmTenant
         ' With constraints off, the fills below do not fail on tenant or unit rows whose related
         ' rows are absent.
         _2008dataDataSet.EnforceConstraints = False
+        ' Nothing here reads the alternates; under Mono, while the tenant list has no current row,
+        ' this child source takes the list itself and strips its filter (the status and Move filters).
+        TenantAlternatesBindingSource.DataSource = Nothing
         PropertyTableAdapter.Connection.ConnectionString = DataConnection
         UnitTableAdapter.Connection.ConnectionString = DataConnection
         OtherAcctsTableAdapter.Connection.ConnectionString = DataConnection

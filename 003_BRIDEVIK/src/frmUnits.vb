@@ -22,9 +22,13 @@ Public Class frmUnits
             UnitTableAdapter.Connection.ConnectionString = DataConnection
             PropertyTableAdapter.Fill(_2008dataDataSet._Property)
             UnitTableAdapter.Fill(_2008dataDataSet.Unit)
+            ' The units are loaded in number order rather than kept sorted: a renumbered unit keeps
+            ' its place until the form is reopened (Mono's grid threw when the edited row moved).
+            Dim byNumber = _2008dataDataSet.Unit.Select("", "Unit_Nbr ASC").Select(Function(r) r.ItemArray).ToList
+            _2008dataDataSet.Unit.Clear()
+            byNumber.ForEach(Sub(a) _2008dataDataSet.Unit.LoadDataRow(a, True))
             PropertyBindingSource.Filter = "Group_ID = '" & guGroupID.ToString & "'"
             PropertyBindingSource.Sort = "Property_Name ASC"
-            UnitBindingSource.Sort = "Unit_Nbr ASC"
             Dim pos As Integer = PropertyBindingSource.Find("ID", PropertyID)
             If pos > -1 Then PropertyBindingSource.Position = pos
             ShowUnits()

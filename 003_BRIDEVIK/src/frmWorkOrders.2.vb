@@ -209,9 +209,13 @@ Partial Public Class frmWorkOrders
             Exit Sub
         End If
 
-        If IsDBNull(WorkOrderBindingSource.Current("GL_Acct")) Then
-            ' An order without a GL account takes the account of the vendor currently selected.
-            UsrAcct1.Account = VendorBindingSource.Current("GLAcct")
+        If IsDBNull(WorkOrderBindingSource.Current("GL_Account")) AndAlso VendorBindingSource.Current IsNot Nothing Then
+            ' An order without a GL account takes the account of the vendor currently selected
+            ' (its VendorYTD default for the order's checkbook).
+            Dim db As DAO.Database = OpenBRIDEVIKDatabase()
+            Dim rs As DAO.Recordset = OpenQuery(db, "Select GLAccount from VendorYTD where Vendor_ID = [p0] and Group_ID = [p1]", VendorBindingSource.Current("ID").ToString, WorkOrderBindingSource.Current("Group_Id").ToString)
+            If rs.RecordCount > 0 Then UsrAcct1.Account = rs.Fields("GLAccount").Value & ""
+            db.Close()
         End If
     End Sub
 

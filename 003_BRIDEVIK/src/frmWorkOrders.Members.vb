@@ -55,6 +55,7 @@ Partial Public Class frmWorkOrders
         AddHandler btnAll.Click, AddressOf AllProperties_Click_2
         AddHandler ToolStripComboBox1.SelectedIndexChanged, AddressOf ToolStripComboBox1_SelectedIndexChanged
         AddHandler cmbStatus.SelectedIndexChanged, AddressOf ComboBox1_SelectedIndexChanged
+        AddHandler cmbVendor.SelectedIndexChanged, AddressOf ComboBox4_SelectedIndexChanged
         AddHandler WorkOrderDataGridView.CellFormatting, AddressOf WorkOrderDataGridView_CellFormatting
         AddHandler btnPrintWO.Click, AddressOf btnPrintWO_Click
         AddHandler btnReports.Click, AddressOf btnReports_Click

@@ -67,6 +67,8 @@ Partial Module modTenLedger
                 UseTenantCredit(CRS)
                 CRS.Update()
                 CRS.Close()
+                ' As CreateCharge does once a posted charge is saved.
+                UpdateTenantLedgerBalance(New Guid(drw("Tenant_ID").ToString))
             End If
         Catch ex As Exception
             ' Errors are handed to HandleError and not rethrown, so the caller cannot tell that

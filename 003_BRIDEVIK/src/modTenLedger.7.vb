@@ -96,7 +96,7 @@ Rebalance:
                 dSecDepositDate = "01/01/1900"
                 System.Diagnostics.Debug.Print("ledger start")
                 While Not rsTen.EOF
-                    System.Diagnostics.Debug.Print(rsTen.Fields("Description").Value)
+                    System.Diagnostics.Debug.Print(rsTen.Fields("Description").Value.ToString)
                     GetChargeTotal(rsTen, bal, dAmtDue, tntPmt, dPostingDate)
                     If Not IsDBNull(rsTen.Fields("CamID").Value) Then
                         System.Diagnostics.Debug.Print(rsTen.Fields("type").Value.ToString & ":" & rsTen.Fields("CamID").Value.ToString)
