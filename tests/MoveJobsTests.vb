@@ -127,13 +127,16 @@ Public Class MoveJobsTests
     End Sub
 
     ' J096, Tenants > Move... beside the unit: the button opens the tenant screen's Move panel,
-    ' whose OK takes the tenant to unit 102. A second tenant, in 102, makes the panel depend on
-    ' the list being narrowed to the tenant shown (Mono lost that filter).
+    ' whose OK takes the tenant to unit 102. A second, inactive tenant in 102 is left out of the
+    ' Active tree and makes the panel depend on the list being narrowed to the tenant shown (under
+    ' Mono both filters were lost).
     <Fact>
     Public Sub MoveButtonOpensThePanelThatTransfersTheTenant()
         Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Status) VALUES ('" &
-                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit2.ToString & "', '102', 'Day, Bob', 0)")
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit2.ToString & "', '102', 'Day, Bob', 4)")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Assert.Equal("Active", tf.cmbfrmStatus.Text)
+        Assert.DoesNotContain(tf.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode), Function(n) n.Text.Contains("Day, Bob"))
         tf.UsrTenant11.TenantBindingSource.Position = tf.UsrTenant11.TenantBindingSource.Find("ID", Tenant)
         Assert.False(tf.pnlMove.Visible)
         tf.UsrTenant11.Button3.PerformClick()

@@ -501,6 +501,19 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0, CInt(r.Fields("PostStatus").Value))
     End Sub
 
+    ' The receipt window closes although its empty amount boxes show "$0.00" (Mono's bindings
+    ' fail to read that back, and their validation cancelled the close).
+    <Fact>
+    Public Sub ReceiptWindowCloses()
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Miscellaneous Receipt"
+        f.SetNew = True
+        Shown(f)
+        f.Close()
+        Assert.True(f.IsDisposed)
+    End Sub
+
     ' J037 as the window is bound: the tenant's name reaches its box (and EnableRecieving runs)
     ' while the amount due is still empty; the receipt then takes its amount.
     <Fact>

@@ -378,6 +378,8 @@ Partial Public Class frmReceipts
     End Sub
 
     Private Sub frmReceipts_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's bindings can't read their own "$0.00" back, so its validation cancels every close.
+        e.Cancel = False
         Try
             ' Hide is wrapped so that EnableMenus still runs. The close itself is never cancelled
             ' here.

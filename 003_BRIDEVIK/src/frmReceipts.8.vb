@@ -295,7 +295,7 @@ Partial Public Class frmReceipts
     End Sub
 
     Private Sub cmbOther_ValueChanged(ByVal Acct As String, ByVal Desc As String) Handles cmbOther.ValueChanged
-        If ReceiptsBindingSource.Current IsNot Nothing Then ReceiptsBindingSource.Current("Other_Account") = cmbOther.Account
+        If Not bLoad AndAlso ReceiptsBindingSource.Current IsNot Nothing Then ReceiptsBindingSource.Current("Other_Account") = cmbOther.Account
     End Sub
 
     Private Sub cmbCash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbCash.Load

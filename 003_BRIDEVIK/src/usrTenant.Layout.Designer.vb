@@ -1529,7 +1529,7 @@ Partial Class usrTenant
         'txtLateTaxes
         '
         Me.txtLateTaxes.Name = "txtLateTaxes"
-        Me.txtLateTaxes.Location = New System.Drawing.Point(134, 60)
+        Me.txtLateTaxes.Location = New System.Drawing.Point(174, 216)
         Me.txtLateTaxes.Size = New System.Drawing.Size(160, 22)
         '
         'Late_OneTimeTextBox
@@ -1600,8 +1600,9 @@ Partial Class usrTenant
         'Base_RentTextBox
         '
         Me.Base_RentTextBox.Name = "Base_RentTextBox"
-        Me.Base_RentTextBox.Location = New System.Drawing.Point(174, 216)
+        Me.Base_RentTextBox.Location = New System.Drawing.Point(134, 60)
         Me.Base_RentTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Base_RentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Rent_Charge", True))
         '
         'Current_BalanceTextBox
         '
