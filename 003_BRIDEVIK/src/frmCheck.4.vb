@@ -497,7 +497,8 @@ Partial Public Class frmCheck
 
     End Sub
     Private Sub frmCheck_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
+        ' Mono's validation of the bound boxes cancels the close, which left the window hidden and stale.
+        e.Cancel = False
         Me.Hide()
         frmMain.EnableMenus()
     End Sub

@@ -38,7 +38,6 @@ Public Class frmMiscDisbursement
         _2008dataDataSet.EnforceConstraints = True
         ONjournalTableAdapter.Connection.ConnectionString = DataConnection
         ONjournalBindingSource.Filter = "JE_Type = 'MD'"
-        Me.ONjournalTableAdapter.Fill(Me._2008dataDataSet.ONjournal)
         ComboBox2.Items.Clear()
         ' Row 0 holds property names and row 1 their IDs as strings, in binding-source order.
         ReDim aryProperty(2, frmMain.PropertyBindingSource.Count - 1)
@@ -63,6 +62,9 @@ Public Class frmMiscDisbursement
         End If
         UsrAcct2.GroupID = If(frmMain.CheckBookBindingSource.Current("ID"), strGroupID)
         UsrAcct2.Type = usrAcct.uType.DefaultCash
+        ' Filled once the account pickers hold their lists: Mono writes a picker's first account
+        ' into the current row when the list moves (the first entry took 1010 on the next save).
+        Me.ONjournalTableAdapter.Fill(Me._2008dataDataSet.ONjournal)
         ' Both the default Autopost setting and the user's posting right must be true.
         ckpost.Checked = frmMain.dbDefaultBindingSource.Current("Autopost") And gUser.Edit_Posting
     End Sub

@@ -162,7 +162,7 @@ Partial Public Class frmMoveIn
                 .Current("Cash_Account") = UsrAcct6.Account
                 .Current("Security_Deposit") = TextAmount(secRcvd)
                 .Current("Acct_Security_Dep") = UsrAcct2.Account
-                .Current("Last_Mo_Deposit") = TextAmount(lastmoRcvd)
+                If TextAmount(lastmoRcvd) <> 0 Then .Current("Last_Mo_Deposit") = TextAmount(lastmoRcvd)
                 .Current("Acct_Last_Mo_Dep") = UsrAcct3.Account
                 .Current("Cleaning_Deposit") = TextAmount(cleaningrcvd)
                 .Current("Acct_Cleaning_Dep") = UsrAcct4.Account
