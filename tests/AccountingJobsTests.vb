@@ -14,7 +14,6 @@ Public Class AccountingJobsTests
     Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "acctest-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly Group As Guid
     Private ReadOnly Prop As Guid = Guid.NewGuid()
-    Private ReadOnly Db As DAO.Database
     Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
@@ -54,27 +53,10 @@ Public Class AccountingJobsTests
         Threading.Thread.CurrentThread.CurrentCulture = Culture
     End Sub
 
-    Private Function Rows(ByVal sql As String) As DAO.Recordset
-        Return Db.OpenRecordset(sql)
-    End Function
-
-    Private Function Sum(ByVal sql As String) As Decimal
-        Dim v = Db.OpenRecordset(sql).Fields(0).Value
-        Return If(IsDBNull(v), 0D, CDec(v))
-    End Function
-
     Private Sub AddTrans(ByVal account As String, ByVal day As Date, ByVal debit As Decimal, ByVal credit As Decimal, Optional ByVal source As String = "JE")
         Db.Execute("INSERT INTO Trans (ID, Group_id, Property_Id, Account, Trans_Date, Source_Cd, Debit, Credit) VALUES ('" & Guid.NewGuid.ToString & "', '" &
                    Group.ToString & "', '" & Prop.ToString & "', '" & account & "', #" & day.ToString("M/d/yyyy") & "#, '" & source & "', " & debit & ", " & credit & ")")
     End Sub
-
-    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
-    ' don't show; the form is set up as that routine does and shown on its own.
-    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
 
     ' Answers the next message box with the button of that caption (Mono's message box is a form
     ' that the timer finds while the box waits).

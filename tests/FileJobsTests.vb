@@ -63,7 +63,7 @@ Public Class FileJobsTests
         Directory.Delete(Dir, True)
     End Sub
 
-    Private Shared Function Rows(ByVal file As String, ByVal sql As String) As DAO.Recordset
+    Private Shared Overloads Function Rows(ByVal file As String, ByVal sql As String) As DAO.Recordset
         Return New DAO.DBEngine().OpenDatabase(file).OpenRecordset(sql)
     End Function
 

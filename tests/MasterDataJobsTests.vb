@@ -17,7 +17,6 @@ Public Class MasterDataJobsTests
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Unit As Guid = Guid.NewGuid()
     Private ReadOnly Tenant As Guid = Guid.NewGuid()
-    Private ReadOnly Db As DAO.Database
 
     Public Sub New()
         Dim file = NewTestDatabase(Dir, #3/15/2026#)
@@ -54,18 +53,6 @@ Public Class MasterDataJobsTests
     Private Shared Sub Raise(ByVal c As Control, ByVal onEvent As String)
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
-
-    Private Function Rows(ByVal sql As String) As DAO.Recordset
-        Return Db.OpenRecordset(sql)
-    End Function
-
-    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
-    ' don't show; the form is set up as that routine does and shown on its own.
-    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
 
     ' J082, Toolbar Checkbooks: the checkbook's settings are edited on the form and Save writes them.
     <Fact>

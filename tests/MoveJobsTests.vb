@@ -18,7 +18,6 @@ Public Class MoveJobsTests
     Private ReadOnly Unit As Guid = Guid.NewGuid()
     Private ReadOnly Unit2 As Guid = Guid.NewGuid()
     Private ReadOnly Tenant As Guid = Guid.NewGuid()
-    Private ReadOnly Db As DAO.Database
     Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
@@ -56,16 +55,6 @@ Public Class MoveJobsTests
         Directory.Delete(Dir, True)
         Threading.Thread.CurrentThread.CurrentCulture = Culture
     End Sub
-
-    Private Function Rows(ByVal sql As String) As DAO.Recordset
-        Return Db.OpenRecordset(sql)
-    End Function
-
-    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
 
     ' Presses one of the wizard's own buttons (Next, Finish).
     Private Shared Sub Press(ByVal w As GNWizardFrameWork.WizardTemplate, ByVal name As String)

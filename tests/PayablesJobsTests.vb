@@ -15,7 +15,6 @@ Public Class PayablesJobsTests
     Private ReadOnly Group As Guid
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Vendor As Guid = Guid.NewGuid()
-    Private ReadOnly Db As DAO.Database
 
     Public Sub New()
         Dim file = NewTestDatabase(Dir, #3/15/2026#)
@@ -48,23 +47,6 @@ Public Class PayablesJobsTests
         Db.Close()
         Directory.Delete(Dir, True)
     End Sub
-
-    Private Function Rows(ByVal sql As String) As DAO.Recordset
-        Return Db.OpenRecordset(sql)
-    End Function
-
-    Private Function Sum(ByVal sql As String) As Decimal
-        Dim v = Db.OpenRecordset(sql).Fields(0).Value
-        Return If(IsDBNull(v), 0D, CDec(v))
-    End Function
-
-    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
-    ' don't show; the form is set up as that routine does and shown on its own.
-    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
 
     ' Payables > New Invoices (DisplayInvoices(True)): the vendor picked fills the invoice, its
     ' terms the due date, its account the first line; Save writes the invoice and its items.

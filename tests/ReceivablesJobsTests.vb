@@ -16,7 +16,6 @@ Public Class ReceivablesJobsTests
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Unit As Guid = Guid.NewGuid()
     Private ReadOnly Tenant As Guid = Guid.NewGuid()
-    Private ReadOnly Db As DAO.Database
 
     Public Sub New()
         ' The forms write and read amounts as US currency text ("$0.00").
@@ -61,15 +60,6 @@ Public Class ReceivablesJobsTests
         Directory.Delete(Dir, True)
     End Sub
 
-    Private Function Rows(ByVal sql As String) As DAO.Recordset
-        Return Db.OpenRecordset(sql)
-    End Function
-
-    Private Function Sum(ByVal sql As String) As Decimal
-        Dim v = Db.OpenRecordset(sql).Fields(0).Value
-        Return If(IsDBNull(v), 0D, CDec(v))
-    End Function
-
     ' Debits less credits on an account of the ledger.
     Private Function Ledger(ByVal account As String) As Decimal
         Return Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans WHERE Account = '" & account & "'")
@@ -77,12 +67,6 @@ Public Class ReceivablesJobsTests
 
     Private Function Balance() As Decimal
         Return Sum("SELECT Current_Balance FROM Tenant WHERE ID = '" & Tenant.ToString & "'")
-    End Function
-
-    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
-        f.Show()
-        Application.DoEvents()
-        Return f
     End Function
 
     ' A one-time charge entered as Receivables > New One-Time Charge or Credits does, pre-filled as

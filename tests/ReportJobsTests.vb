@@ -18,7 +18,6 @@ Public Class ReportJobsTests
     Private ReadOnly Group As Guid
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Receipt As Guid = Guid.NewGuid()
-    Private ReadOnly Db As DAO.Database
 
     Public Sub New()
         Dim dbFile = NewTestDatabase(Dir, #12/15/2026#)
@@ -71,7 +70,7 @@ Public Class ReportJobsTests
     End Sub
 
     ''' <summary>What a viewer shows: the listing of its report.</summary>
-    Private Shared Function Shown(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String
+    Private Shared Overloads Function Shown(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String
         Return viewer.Controls(0).Text
     End Function
 

@@ -75,6 +75,28 @@ Public MustInherit Class TestData
         Next
     End Sub
 
+    ''' <summary>The test's own connection to its database, for the rows it enters and checks.</summary>
+    Protected Db As DAO.Database
+
+    Protected Function Rows(ByVal sql As String) As DAO.Recordset
+        Return Db.OpenRecordset(sql)
+    End Function
+
+    ''' <summary>The first field of the query's first row as an amount, 0 for Null.</summary>
+    Protected Function Sum(ByVal sql As String) As Decimal
+        Dim v = Db.OpenRecordset(sql).Fields(0).Value
+        Return If(IsDBNull(v), 0D, CDec(v))
+    End Function
+
+    ''' <summary>
+    ''' A form shown on its own: the menus open their forms inside the main window, which the tests don't show.
+    ''' </summary>
+    Protected Shared Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
     Protected Shared ReadOnly Property Main As frmMain
         Get
             Return BRIDEVIK.My.MyProject.Forms.frmMain

@@ -36,14 +36,6 @@ Public Class ToolJobsTests
         Diagnostics.Process.Start("ln", "-s Model.mdb """ & Path.Combine(guSystemPath, "model.mdb") & """").WaitForExit()
     End Sub
 
-    ' The menus open their forms inside the main window (Display... in frmMain), which the tests
-    ' don't show; the form is set up as that routine does and shown on its own.
-    Private Shared Function Opened(Of T As Form)(ByVal f As T) As T
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseForms()
         gBRIDEVIKDatabase = ""
@@ -62,7 +54,7 @@ Public Class ToolJobsTests
     ' archive; Tools > Retrieve > Inactive Tenants brings the same rows back.
     <Fact>
     Public Sub ArchiveThenRetrieveGivesBackTheSameTenant()
-        Dim arc = Opened(BRIDEVIK.My.MyProject.Forms.frmArchive)
+        Dim arc = Shown(BRIDEVIK.My.MyProject.Forms.frmArchive)
         ' Retrieve reads the archive beside the program's own folder.
         Dim archive = Path.Combine(GetParentPath(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath), "Archives", "Tenant Archive.arc")
         Directory.CreateDirectory(Path.GetDirectoryName(archive))
@@ -75,7 +67,7 @@ Public Class ToolJobsTests
             Assert.Equal(1, Count(DbFile, "SELECT * FROM Tenant"))
             Assert.Equal(1, Count(archive, "SELECT * FROM Tenant WHERE DisplayName = 'Bob Gone'"))
 
-            Dim ret = Opened(BRIDEVIK.My.MyProject.Forms.frmRetrieve)
+            Dim ret = Shown(BRIDEVIK.My.MyProject.Forms.frmRetrieve)
             Assert.Equal(1, ret.DataGridView1.Rows.Count)
             ret.Button2.PerformClick()
             ret.btnOk.PerformClick()
@@ -92,7 +84,7 @@ Public Class ToolJobsTests
         Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
         db.Execute("UPDATE Tenant SET Status = 1")
         db.Close()
-        Dim arc = Opened(BRIDEVIK.My.MyProject.Forms.frmArchive)
+        Dim arc = Shown(BRIDEVIK.My.MyProject.Forms.frmArchive)
         arc.txtArchiveLocation.Text = Path.Combine(guArchivesPath, "Tenant Archive.arc")
         arc.btnOk.PerformClick()
         Assert.Equal("Archiving function failed.", arc.lblStatus.Text)
@@ -108,7 +100,7 @@ Public Class ToolJobsTests
         Diagnostics.Process.Start("ln", "-sfn errors.log """ & Path.Combine(Path.GetDirectoryName(log), "Errors.log") & """").WaitForExit()
         Try
             writeErrorfile(New InvalidOperationException("Posting period is closed"))
-            Dim form = Opened(BRIDEVIK.My.MyProject.Forms.frmErrors)
+            Dim form = Shown(BRIDEVIK.My.MyProject.Forms.frmErrors)
             Assert.Equal(1, form.ListBox1.Items.Count)
             Assert.Contains("Posting period is closed", form.ListBox1.Items(0).ToString)
         Finally
@@ -121,7 +113,7 @@ Public Class ToolJobsTests
     ' with the typed title and the assignee.
     <Fact>
     Public Sub WeeklyTicklerSavesOneRowPerDate()
-        Dim t = Opened(New frmTicklers)
+        Dim t = Shown(New frmTicklers)
         t.BindingNavigatorAddNewItem.PerformClick()
         t.TitleTextBox.Text = "Weekly rounds"
         t.DateTimePicker1.Value = #12/15/2026#
@@ -142,7 +134,7 @@ Public Class ToolJobsTests
         Dim db = New DAO.DBEngine().OpenDatabase(guTicklerPath)
         db.Execute("INSERT INTO Tickler (Date_Event, Title, Use_Banner, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Call Ann', True, False)")
         db.Close()
-        Dim alarm = Opened(New frmAlarm)
+        Dim alarm = Shown(New frmAlarm)
         Assert.Equal(1, alarm.TicklerDataGridView.Rows.Count)
         alarm.Button1.PerformClick()
         alarm.Button4.PerformClick()
@@ -154,7 +146,7 @@ Public Class ToolJobsTests
     ' fields named Table_Field, also for tenants without an alternate contact.
     <Fact>
     Public Sub MailMergeDatabaseHoldsEachTenantsFields()
-        Dim mm = Opened(New frmMailMerge)
+        Dim mm = Shown(New frmMailMerge)
         mm.btnTenant.Checked = True
         Dim merge = Path.Combine(Dir, "temp.mdb")
         Assert.True(mm.BuildDatabase(DbFile, merge))
@@ -174,7 +166,7 @@ Public Class ToolJobsTests
         Directory.CreateDirectory(Path.GetDirectoryName(log))
         Try
             writeErrorfile(New InvalidOperationException("Posting period is closed"))
-            Dim form = Opened(BRIDEVIK.My.MyProject.Forms.frmErrors)
+            Dim form = Shown(BRIDEVIK.My.MyProject.Forms.frmErrors)
             form.btnEmail.PerformClick()
             Dim mail = Application.OpenForms.OfType(Of frmEmail).Concat(Main.MdiChildren.OfType(Of frmEmail)).First
             mail.ToolStripButton1.PerformClick()
@@ -193,9 +185,9 @@ Public Class ToolJobsTests
     ' mail merge (OK), whose database then holds that tenant alone.
     <Fact>
     Public Sub QueryBuilderSavesAQueryThatTheMergeUses()
-        Dim mm = Opened(New frmMailMerge)
+        Dim mm = Shown(New frmMailMerge)
         mm.btnTenant.Checked = True
-        Dim qb = Opened(BRIDEVIK.My.MyProject.Forms.frmQueryBuilder)
+        Dim qb = Shown(BRIDEVIK.My.MyProject.Forms.frmQueryBuilder)
         qb.txtsql.Text = "Select * from Tenant where Status = 3"
         Dim qry = Path.Combine(Dir, "Inactive.QRY")
         qb.WriteQuery(qry)
@@ -219,7 +211,7 @@ Public Class ToolJobsTests
     ' J128: Help > About shows the version and the trial licence read at start-up.
     <Fact>
     Public Sub AboutShowsVersionAndLicence()
-        Dim about = Opened(BRIDEVIK.My.MyProject.Forms.frmAbout)
+        Dim about = Shown(BRIDEVIK.My.MyProject.Forms.frmAbout)
         Assert.Equal("Version " & GetVersionString(), about.lblVersion.Text)
         Assert.Contains("Edition:", about.lblLicense.Text)
     End Sub
@@ -227,7 +219,7 @@ Public Class ToolJobsTests
     ' J117: Tools > Show Database Users lists this computer as holding the database.
     <Fact>
     Public Sub ShowDatabaseUsersListsThisComputer()
-        Dim users = Opened(BRIDEVIK.My.MyProject.Forms.frmUsers)
+        Dim users = Shown(BRIDEVIK.My.MyProject.Forms.frmUsers)
         Assert.NotNull(users.dgvUsers.DataSource)
         Assert.True(users.dgvUsers.Rows.Count >= 1)
     End Sub
