@@ -186,19 +186,7 @@ Partial Public Class frmMoveIn
             ReceiptsBindingSource.EndEdit()
             ReceiptsTableAdapter.Update(_2008dataDataSet.Receipts)
             ReceiptItemsTableAdapter.Update(_2008dataDataSet.ReceiptItems)
-            If ckPost.Checked Then
-                ' Posted as the receipt form posts a receipt: reopened through DAO by its ID.
-                Dim db As DAO.Database = guDBE.OpenDatabase(gBRIDEVIKDatabase)
-                Dim rs As DAO.Recordset = db.OpenRecordset("Select * from Receipts where ID = {guid {" & gRID.ToString & "}}")
-                If rs.RecordCount = 1 AndAlso PostReceipts(rs, dt) Then
-                    rs.Edit()
-                    rs.Fields("Postdate").Value = dt
-                    rs.Fields("PostStatus").Value = 1
-                    rs.Update()
-                End If
-                rs.Close()
-                db.Close()
-            End If
+            If ckPost.Checked Then PostSavedReceipt(gRID, dt)
         End If
         UpdateTenantLedgerBalance(t("ID"))
         bReceived = True

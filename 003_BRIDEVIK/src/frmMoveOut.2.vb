@@ -93,21 +93,7 @@ Partial Public Class frmMoveOut
             End With
             ReceiptsBindingSource.EndEdit()
             ReceiptsTableAdapter.Update(_2008dataDataSet.Receipts)
-            If ckPost2.Checked Then
-                Dim irs As DAO.Recordset
-                ' Posting runs only if the new receipt is found by its ID; PostReceipts reads it
-                ' through DAO, as the receipt form posts one.
-                Dim db As DAO.Database = guDBE.OpenDatabase(gBRIDEVIKDatabase)
-                irs = db.OpenRecordset("Select * from Receipts where ID = {guid {" & gRID.ToString & "}}")
-                If irs.RecordCount = 1 AndAlso PostReceipts(irs, DateTimePicker1.Value) Then
-                    irs.Edit()
-                    irs.Fields("PostDate").Value = DateTimePicker1.Value.Date
-                    irs.Fields("PostStatus").Value = 1
-                    irs.Update()
-                End If
-                irs.Close()
-                db.Close()
-            End If
+            If ckPost2.Checked Then PostSavedReceipt(gRID, DateTimePicker1.Value)
         End If
         TChargeDataGridView1.Enabled = True
         Me.ResumeLayout()

@@ -105,6 +105,23 @@ Partial Module modTenLedger
 
     End Sub
 
+    ''' <summary>
+    ''' Posts a saved receipt as the receipts screen does: PostReceipts reads it through DAO by its ID, and
+    ''' its post date and status are written only when the posting succeeds.
+    ''' </summary>
+    Friend Sub PostSavedReceipt(ByVal receiptID As Guid, ByVal postDate As Date)
+        Dim db As DAO.Database = OpenBRIDEVIKDatabase()
+        Dim rs As DAO.Recordset = OpenQuery(db, "Select * from Receipts where ID = [p0]", receiptID.ToString)
+        If rs.RecordCount = 1 AndAlso PostReceipts(rs, postDate) Then
+            rs.Edit()
+            rs.Fields("Postdate").Value = postDate.Date
+            rs.Fields("PostStatus").Value = 1
+            rs.Update()
+        End If
+        rs.Close()
+        db.Close()
+    End Sub
+
     Public Sub CreateLBPayment(ByVal TenantID As Guid, ByVal Description As String, ByVal CheckNbr As String, ByVal Amount As Decimal, ByVal Postdate As DateTime, ByVal Post As Boolean)
 
         Dim ds As New _2008dataDataSet
@@ -259,19 +276,7 @@ Partial Module modTenLedger
         ReceiptItemAdapter.Update(ds.ReceiptItems)
         ReceiptAdapter.Update(ds.Receipts)
 
-        ' PostReceipts takes the saved receipt as a DAO recordset, as the receipts screen hands it on.
-        If Post Then
-            Dim db As DAO.Database = OpenBRIDEVIKDatabase()
-            Dim rs As DAO.Recordset = OpenQuery(db, "Select * from Receipts where ID = [p0]", recid.ToString)
-            If rs.RecordCount = 1 AndAlso PostReceipts(rs, Postdate) Then
-                rs.Edit()
-                rs.Fields("Postdate").Value = CDate(Postdate.ToShortDateString)
-                rs.Fields("PostStatus").Value = 1
-                rs.Update()
-            End If
-            rs.Close()
-            db.Close()
-        End If
+        If Post Then PostSavedReceipt(recid, Postdate)
 
         tennants.Dispose()
         ten.Dispose()
