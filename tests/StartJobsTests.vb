@@ -215,15 +215,21 @@ Public Class StartJobsTests
         Assert.Equal({"All", "Ann", "Bob"}, Main.tsddAssigned.Items.Cast(Of String).ToArray)
     End Sub
 
-    ' J132: the trial splash waits for the user (nothing preloaded); Continue Trial closes it.
+    ' J132: the trial splash waits for the user (nothing preloaded); Activate, then Cancel on the
+    ' activation window, brings the user back to it, still on the trial, and Continue Trial closes it.
     <Fact>
     Public Sub J132_TrialSplashContinues()
         FreshTrial()
         Dim splash As New frmSplashScreen
         splash.Trial = True
-        Answer(Function(f) f Is splash, Sub(f) splash.btnContinue.PerformClick())
+        Answer(Function(f) TypeOf f Is frmActivation, Sub(f) CType(f, frmActivation).Button3.PerformClick())
+        Answer(Function(f) f Is splash, Sub(f)
+                                            splash.btnActivate.PerformClick()
+                                            If splash.Enabled Then splash.btnContinue.PerformClick() Else splash.Hide()
+                                        End Sub)
         splash.ShowDialog()
         Assert.True(splash.IsDisposed)
+        Assert.Equal(modActivation.Edition.DEMONSTRATION, gSerialrecord.Edition)
     End Sub
 
     ' J131: a first start writes a fresh 60-day trial licence, and the main window's banner counts

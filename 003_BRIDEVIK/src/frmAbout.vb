@@ -29,9 +29,7 @@ Public Class frmAbout
         With frmActivation
             .Owner = frmMain
             .StartPosition = FormStartPosition.CenterScreen
-            ' Shown without a modal loop of its own: under Mono a modal dialog that disposes itself
-            ' (Cancel, Activate) over this modal window leaves both windows disabled.
-            .Show()
+            .ShowDialog()
         End With
     End Sub
 

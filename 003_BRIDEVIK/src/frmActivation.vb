@@ -53,7 +53,7 @@ Public Class frmActivation
                         frmSplashScreen.Trial = False
                         frmSplashScreen.Dispose()
                     End If
-                    Me.Dispose()
+                    Me.Close()
                 End If
             End If
 
@@ -85,7 +85,7 @@ Public Class frmActivation
                 If Not gSerialrecord.Edition = Edition.INVALID Or _
                      gSerialrecord.Edition = Edition.INVALIDCODE Or _
                      gSerialrecord.Edition = Edition.INVALIDDATEORSN Then
-                    Me.Dispose()
+                    Me.Close()
                 End If
 
             Else
@@ -216,7 +216,9 @@ Public Class frmActivation
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Me.Dispose()
+        ' Close, not Dispose, ends the modal loop that shows this window: under Mono a window
+        ' disposed in its own ShowDialog leaves its owner and the trial screen disabled.
+        Me.Close()
     End Sub
 
     Private Sub TextBox6_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
