@@ -33,8 +33,8 @@ Public Class FileJobsTests
     Private Shared ReadOnly Seed() As String = {
         "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Acct_Cash, Acct_Rent_Income, Acct_Other_Fees, Income_Low, Income_High, Date_Update) " &
             "VALUES ('" & Group & "', 'Oak Street', 0, 0, 1, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, '1010', '4100', '4300', '4000', '4999', #1/2/2026#)",
-        "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &
-            "VALUES ('77777777-7777-7777-7777-777777777777', 'Birch Lane', 0, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#)",
+        "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &
+            "VALUES ('77777777-7777-7777-7777-777777777777', 'Birch Lane', 0, 0, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#)",
         "INSERT INTO Property (ID, Group_Id, Property_Name, Date_Update) VALUES ('22222222-2222-2222-2222-222222222222', '" & Group & "', 'Oak Apartments', #1/2/2026#)",
         "INSERT INTO Unit (ID, Group_Id, Property_Id, Unit_Nbr, Status, Date_Update) VALUES ('33333333-3333-3333-3333-333333333333', '" & Group & "', '22222222-2222-2222-2222-222222222222', '101', 1, #1/2/2026#)",
         "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Id, Unit_Nbr, DisplayName, Status, LegacyID, Current_Balance, Date_Update) VALUES ('" & Tenant & "', '" & Group & "', " &
@@ -237,9 +237,11 @@ Public Class FileJobsTests
     End Sub
 
     ' J020: a posting date past the fiscal year end, answered "Change Fiscal Year", rolls the
-    ' checkbook's fiscal year forward one year.
+    ' checkbook's fiscal year forward one year; a date before it, answered Yes, re-opens the
+    ' previous year. The toolbar's list keeps showing the checkbook after each.
     <Fact>
     Public Sub PostingDatePastTheYearRollsTheFiscalYear()
+        Main.ddCheckbooks.ComboBox.BindingContext = Main.BindingContext
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                If BRIDEVIK.My.MyProject.Forms.frmChangeDate.Visible Then BRIDEVIK.My.MyProject.Forms.frmChangeDate.btnNo.PerformClick()
@@ -252,14 +254,21 @@ Public Class FileJobsTests
         Assert.Equal(#1/1/2027#, ck.Fields("Fiscal_Begin").Value)
         Assert.Equal(#12/31/2027#, ck.Fields("Fiscal_End").Value)
         Assert.Equal(#12/31/2026#, ck.Fields("PostAfterDate").Value)
+        Assert.Equal("Oak Street", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
         ' Inside the (new) year the date is simply taken, and remembered in dbDefault.
         Main.ChangePostingDate(#3/1/2027#)
         Assert.Equal(#3/1/2027#, gPostingDate)
         Assert.Equal(#3/1/2027#, Rows(DbFile, "SELECT PostingDate FROM dbDefault").Fields(0).Value)
         Assert.Equal(2027, CInt(Rows(DbFile, "SELECT Fiscal_Year FROM CheckBook WHERE ID = '" & Group & "'").Fields(0).Value))
+        Answer(Function(f) IsMessage(f, "Change Posting Date"), Sub(f) f.DialogResult = DialogResult.Yes)
+        Main.ChangePostingDate(#12/1/2026#)
+        Assert.Equal(2026, CInt(Rows(DbFile, "SELECT Fiscal_Year FROM CheckBook WHERE ID = '" & Group & "'").Fields(0).Value))
+        Assert.Equal("Oak Street", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
     End Sub
 
     ' J021: choosing another checkbook on the toolbar makes it current; its ID becomes guGroupID.
+    ' J082: the Checkbooks window opens on it (handed the toolbar's position, as DisplayCheckbook
+    ' does), and saving there leaves the toolbar on it.
     <Fact>
     Public Sub ChoosingACheckbookMakesItCurrent()
         Assert.Equal("Oak Street", Main.CheckBookBindingSource.Current("CheckBook_Name"))
@@ -268,6 +277,11 @@ Public Class FileJobsTests
         Main.ddCheckbooks.ComboBox.SelectedIndex = Main.ddCheckbooks.ComboBox.FindStringExact("Birch Lane")
         Assert.Equal("Birch Lane", Main.CheckBookBindingSource.Current("CheckBook_Name"))
         Assert.Equal(New Guid("77777777-7777-7777-7777-777777777777"), guGroupID)
+        Dim ck = Shown(New frmCheckbook With {.Position = Main.CheckBookBindingSource.Position})
+        Assert.Equal("Birch Lane", ck.CheckBookBindingSource.Current("CheckBook_Name"))
+        ck.CheckBookBindingSource.Current("Description") = "Second account"
+        ck.btnSave.PerformClick()
+        Assert.Equal("Birch Lane", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
     End Sub
 
     Private Function Template(ByVal name As String, ByVal ParamArray lines() As String) As String

@@ -135,8 +135,7 @@ Partial Public Class frmCheckbook
             frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
             frmMain.CheckBookBindingSource.Position = nPos
             frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
-            ' The refill replaced the rows the toolbar's list shows; Mono reads them from the list.
-            frmMain.CheckBookBindingSource.ResetBindings(False)
+            frmMain.RebindCheckbooks()
             frmMain.ResumeLayout()
         Catch ex As Exception
             HandleError(ex)

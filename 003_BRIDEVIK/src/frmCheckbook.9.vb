@@ -22,6 +22,9 @@ Partial Public Class frmCheckbook
         ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
         PropertyTableAdapter.Fill(Me._2008dataDataSet._Property)
         CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
+        ' Position is the row of the main window's list, which is in name order: the window opens on
+        ' that checkbook's row of its own list.
+        If DefaultPosition < frmMain.CheckBookBindingSource.Count Then DefaultPosition = CheckBookBindingSource.Find("ID", frmMain.CheckBookBindingSource(DefaultPosition)("ID"))
     End Sub
 
     Private Sub Checkbook_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated

@@ -95,8 +95,7 @@ Partial Public Class frmMain
                             CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
                             CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
                             CheckBookBindingSource.RaiseListChangedEvents = True
-                            ' The refill replaced the rows the toolbar's list shows; Mono repaints them from the list.
-                            CheckBookBindingSource.ResetBindings(False)
+                            RebindCheckbooks()
 
                         Else
                             ControlDate = NewDate
@@ -120,7 +119,7 @@ Partial Public Class frmMain
                             CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
                             CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
                             CheckBookBindingSource.RaiseListChangedEvents = True
-                            CheckBookBindingSource.ResetBindings(False)
+                            RebindCheckbooks()
 
                             ControlDate = NewDate
 
@@ -271,6 +270,18 @@ Partial Public Class frmMain
         End If
     End Sub
 
+
+    ''' <summary>
+    ''' Binds the toolbar's checkbook list again after the CheckBook table was refilled with its
+    ''' list events off. Mono's list keeps the removed rows until then (drawing one throws
+    ''' RowNotInTableException), and a reset of the binding source reads them before it selects
+    ''' none of the new ones; bound again, the list holds the new rows with the current one selected.
+    ''' </summary>
+    Friend Sub RebindCheckbooks()
+        ddCheckbooks.ComboBox.DataSource = Nothing
+        ddCheckbooks.ComboBox.DisplayMember = "Checkbook_Name"
+        ddCheckbooks.ComboBox.DataSource = CheckBookBindingSource
+    End Sub
 
     Private Sub CheckbookValue_Changed(sender As Object, e As EventArgs)
 
