@@ -202,6 +202,17 @@ Public Class StartJobsTests
         Assert.Equal(gSize.Width / 1280, gSize.Xfactor)
     End Sub
 
+    ' J130: the start installs a pending updater.exe.new over updater.exe, and Check for Updates starts
+    ' Updater.exe: the build writes the updater beside BRIDEVIK.exe as updater.exe, and Updater.exe links to
+    ' it, so that the update installed is the one started.
+    <Fact>
+    Public Sub J130_UpdaterAnswersToTheNamesTheStartUses()
+        Dim bin = DataFile(Path.Combine("..", "app", "bin"))
+        Assert.True(IO.File.Exists(Path.Combine(bin, "updater.exe")))
+        Dim link = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("readlink", Path.Combine(bin, "Updater.exe")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Assert.Equal("updater.exe", link.StandardOutput.ReadToEnd.Trim)
+    End Sub
+
     ' J136: the ticklers database is loaded into the tickler panel, and its assignees into the
     ' "For" list after "All".
     <Fact>

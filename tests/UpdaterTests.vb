@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The vendor's web-service stand-in (stubs/WebService) on a free localhost port, with the updater's
-''' setting updater_FHWebservice_WebService pointed at it, as Updater.exe.config does for port 8731.
+''' setting updater_FHWebservice_WebService pointed at it, as updater.exe.config does for port 8731.
 ''' </summary>
 Public Class VendorServiceFixture
     Implements IDisposable
