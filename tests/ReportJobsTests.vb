@@ -4,7 +4,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
 ''' The report jobs beside the builders' figures (ReportsTests): check printing (J029), the tenant
-''' receipt (J042), ad hoc reports (J079) and favorite reports (J081), through BRIDEVIK's own forms
+''' receipt (J042), journal, tenant, ad hoc, custom and favorite reports (J067, J076, J079-J081), through BRIDEVIK's own forms
 ''' on a database made from Model.sql with the default chart of accounts, one property, one
 ''' tenant's receipt and two checks. The layouts are the placeholders of data/Reports, beside the
 ''' program's folder as the build lays them out. Needs a display (xvfb-run).
@@ -176,6 +176,69 @@ Public Class ReportJobsTests
         Assert.Equal("Jane D600     ", lines.Fields(0).Value)
         lines.MoveNext()
         Assert.Equal("John R450     ", lines.Fields(0).Value)
+    End Sub
+
+    ' J076, Reports > Tenants after a work order report: Delinquent Tenants starts at 5 days late
+    ' (fewer work orders had lowered the box's maximum), and Lease Expiration lists the leases that
+    ' end within the coming year.
+    <Fact>
+    Public Sub TenantReportsAfterAWorkOrderReport()
+        Main.CheckBookBindingSource.Current("Next_WO_Nbr") = 3
+        For Each lease In {"'Elm lease', #" & Today.AddDays(60).ToString("M/d/yyyy") & "#", "'Old lease', #" & Today.AddDays(-30).ToString("M/d/yyyy") & "#"}
+            Db.Execute("INSERT INTO Leases (ID, Group_ID, Property_ID, Lease_Name, Lease_Expir_Date) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', " & lease & ")")
+        Next
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Work Order Status")
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Delinquent Tenants")
+        Assert.Equal(5D, f.NumericUpDown1.Value)
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Lease Expiration")
+        f.Button2.PerformClick()
+
+        Dim listing = Shown(f.CrystalReportViewer1)
+        Assert.Contains("Leases: 1 rows", listing)
+        Assert.Contains("Elm lease", listing)
+    End Sub
+
+    ' J067, Accounting > Journal Reports: the report the menu names is the tree's List Journals, which
+    ' the window opens on with its options.
+    <Fact>
+    Public Sub JournalReportsOpenOnListJournals()
+        Main.JournalReportsToolStripMenuItem.PerformClick()
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        Assert.Equal("List Journals", f.TreeView1.Nodes(f.SetType).Nodes(f.SetSubType).Text)
+    End Sub
+
+    ' J080, Reports > Custom Reports, in reach on the trial: Preview with no definition picked gives
+    ' Preview back; the ad hoc file picked before is not read as one; the definition picked (the
+    ' current, selected and all-properties fields, then its layout beside it) previews the layout on
+    ' the current property's rows.
+    <Fact>
+    Public Sub CustomReportPreviewsItsDefinitionsLayout()
+        modActivation.Readlicense()
+        Dim def = Path.Combine(Dir, "Rent.def")
+        File.WriteAllLines(def, {"{Tenant.Property_Id}", "{Tenant.Property_Id}", "{Tenant.Group_Id}", "\Rent.rpt"})
+        File.WriteAllText(Path.Combine(Dir, "Rent.rpt"), "Tables: Tenant")
+        For Each tenant In {"'" & Prop.ToString & "', 'Jane Doe'", "'" & Guid.NewGuid.ToString & "', 'Sam Elsewhere'"}
+            Db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, DisplayName) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', " & tenant & ")")
+        Next
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Custom Reports")
+        f.Button2.PerformClick()
+        Assert.True(f.Button2.Enabled)
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Ad Hoc")
+        ' What "Open..." (and "..." for a custom report) puts on the screen once a file is picked in its dialog.
+        f.TextBox3.Text = "receipts.adh" : f.TextBox4.Text = "receipts.adh"
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Custom Reports")
+        Assert.Equal("", f.TextBox4.Text)
+        f.TextBox3.Text = def : f.TextBox4.Text = def
+        f.Button2.PerformClick()
+
+        Assert.EndsWith("Rent.rpt", f.reportDocument1.FileName)
+        Dim listing = Shown(f.CrystalReportViewer1)
+        Assert.Contains("Tenant: 1 rows", listing)
+        Assert.Contains("Jane Doe", listing)
     End Sub
 
     ' J081, favorites: a report added to a group keeps its options, the group's reports move up

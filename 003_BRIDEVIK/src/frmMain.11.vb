@@ -88,7 +88,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub JournalReportsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles JournalReportsToolStripMenuItem.Click
-        DisplayReports("Accounting", "Journal", "", False, -1, -1, -1, False)
+        DisplayReports("Accounting", "ListJournals", "", False, -1, -1, -1, False)
     End Sub
 
     Private Sub ReceivableReportsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReceivableReportsToolStripMenuItem.Click

@@ -120,6 +120,8 @@ Partial Public Class frmReports
         TextBox1.Visible = False
         TextBox2.Visible = False
         TextBox3.Visible = False
+        ' The custom and ad hoc reports' file and the bill message share these boxes: each report starts with them empty.
+        TextBox3.Text = "" : TextBox4.Text = ""
         btnAdHoc.Visible = False
         Button2.Enabled = True
         Button1.Left = 218
@@ -277,9 +279,9 @@ Partial Public Class frmReports
                 cmbOpt2.Visible = False
                 NumericUpDown1.Top = cmbOpt2.Top
                 ' Days late defaults to 5, with a range of 1 to 365.
-                NumericUpDown1.Value = 5
                 NumericUpDown1.Maximum = 365
                 NumericUpDown1.Minimum = 1
+                NumericUpDown1.Value = 5
                 NumericUpDown1.Visible = True
                 lblOpt2.Text = "Min. Days Late:"
                 ckConsolidate.Visible = True

@@ -98,9 +98,10 @@ Partial Public Class frmReports
                 lParams(0).ParamVal = ReportName.Trim
 
             Case "Custom Reports"
-                ' An empty custom report selection leaves before the report is built.
+                ' An empty custom report selection leaves before the report is built, with Preview
+                ' given back at the end.
                 If TextBox4.Text = "" Then
-                    Exit Sub
+                    Exit Select
                 End If
                 Try
                     If File.Exists(TextBox4.Text) Then
@@ -122,7 +123,7 @@ Partial Public Class frmReports
                         ifs = Nothing
                     Else
                         MsgBox("Custom Report ' " & TextBox4.Text & "' does not exist or is incomplete.", Title:="Custom Reports")
-                        Exit Sub
+                        Exit Select
                     End If
                     ' Any error while reading the definition is swallowed and leaves lPath unset,
                     ' so no report is shown.

@@ -825,7 +825,7 @@ Partial Public Class frmReports
 
                 Else
                     strFilter &= " and {Leases.lease_Expir_Date} >= #" & dtStart.Value.ToShortDateString _
-                        & "# and {Leases .lease_Expir_Date}  <= #" & dtEnd.Value.ToShortDateString & "#"
+                        & "# and {Leases.lease_Expir_Date}  <= #" & dtEnd.Value.ToShortDateString & "#"
                 End If
             Case "Tenant List", "Member List", "Directory", "Rent Roll", "Rent Recap", "Rent Detail", "Security Deposits", "Occupant Status", "Assessment Roll", "Assessment Recap", "Assessment Detail"
                 ' Name and unit limits go onto both forms, so the report can use either.
