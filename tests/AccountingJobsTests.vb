@@ -80,8 +80,8 @@ Public Class AccountingJobsTests
         Return f
     End Function
 
-    ' J052, Accounting > Chart of Accounts: the tree lists the checkbook's accounts; a new account
-    ' goes to the checkbook and to every property, and Delete takes it from all of them.
+    ' J052, Accounting > Chart of Accounts: the tree lists the checkbook's accounts; a new category
+    ' chosen on the Add panel goes to the checkbook and to every property, and Delete takes it from all of them.
     <Fact>
     Public Sub ChartOfAccountsAddsAnAccountToEveryProperty()
         Dim f As New frmGL
@@ -89,7 +89,7 @@ Public Class AccountingJobsTests
         Shown(f)
         Assert.True(f.TreeView1.GetNodeCount(True) > 10)
         f.BindingNavigatorAddNewItem.PerformClick()
-        f.RadioButton1.Checked = True
+        f.pnlNewAccount.Controls.OfType(Of RadioButton).Single(Function(r) r.Text = "A new category").Checked = True
         f.AccountTextBox.Text = "1015"
         f.DescriptionTextBox1.Text = "Petty Cash"
         f.ValidateChildren()
@@ -102,7 +102,8 @@ Public Class AccountingJobsTests
         Assert.Equal(0, Rows("SELECT * FROM GLAccts WHERE Account = '1015'").RecordCount)
     End Sub
 
-    ' J052, the account's transactions: the grid lists the fiscal year's journal rows of the account.
+    ' J052, the account's transactions: the grid lists the fiscal year's journal rows of the account,
+    ' and the previous fiscal year's when that period is picked in the Transactions tab's list.
     <Fact>
     Public Sub ChartOfAccountsListsTheAccountsTransactions()
         AddTrans("1010", #2/3/2026#, 500, 0)
@@ -112,6 +113,9 @@ Public Class AccountingJobsTests
         Dim f = ChartOn("1010")
         Assert.Equal(2, f.TransBindingSource.Count)
         Assert.Equal("1010", f.GLAcctsBindingSource.Current("Account").ToString.Trim)
+        f.ToolStripComboBox2.SelectedItem = "Previous Fiscal Year"
+        Assert.Equal(99D, CDec(f.TransBindingSource(0)("Credit")))
+        Assert.Equal(1, f.TransBindingSource.Count)
     End Sub
 
     ' J053, budgets: the annual budget spread over 12 months, the projected budget raised by a
@@ -377,12 +381,15 @@ Public Class AccountingJobsTests
         Assert.Equal(150D, CDec(je.Fields("Debit").Value))
     End Sub
 
-    ' J064, Batch Journal Entries: two balanced lines saved together, the journal number moved on.
+    ' J064, Batch Journal Entries: two balanced lines saved together, the journal number moved on;
+    ' once the window closes, Post Journal Entries is offered.
     <Fact>
     Public Sub BatchJournalEntriesAreSavedTogether()
         Db.Execute("UPDATE CheckBook SET Next_Journal_Nbr = 2000")
         ReloadMain()
         Main.PropertyBindingSource.Position = 0
+        gUser.Access_Posting = True
+        WithMainShown(AddressOf Main.EnableMenus)
         Dim f As New frmBatchJE
         f.SetNew = True
         Shown(f)
@@ -399,6 +406,10 @@ Public Class AccountingJobsTests
         Assert.Equal(60D, Sum("SELECT Credit FROM ONjournal WHERE Entry_Nbr = 2001 AND Type = 1"))
         Assert.Equal(60D, Sum("SELECT Debit FROM ONjournal WHERE Entry_Nbr = 2000 AND Account = '5400'"))
         Assert.Equal(2002, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
+        WithMainShown(Sub()
+                          f.btnClose.PerformClick()
+                          Assert.True(Main.PostJournalEntriesToolStripMenuItem.Enabled)
+                      End Sub)
     End Sub
 
     Private Function Post(ByVal type As String) As frmPost

@@ -79,30 +79,25 @@ Public Class EventsTests
     ' Checkbooks menu the administrator had.
     <Fact>
     Public Sub UserWithoutARightDoesNotGetItsMenu()
-        ' EnableMenus works only on a shown main window; showing it would run the start-up, so
-        ' the window is marked visible as Mono's Control keeps it.
-        Dim shown = GetType(Control).GetField("is_visible", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        shown.SetValue(Main, True)
-        Try
-            Main.EnableMenus()
-            Assert.True(Main.CheckbooksToolStripMenuItem.Enabled)
-            Dim f As New frmOptions
-            f.Show()
-            Application.DoEvents()
-            f.Tabcontrol1.SelectTab("pnlSecurity")
-            f.BindingNavigatorAddNewItem.PerformClick()
-            f.UserNameTextBox.Text = "Cashier"
-            f.Close()
-            Using login As New frmLogin
-                login.Show()
-                login.cmbUser.Text = "Cashier"
-                login.btnOK.PerformClick()
-            End Using
-            Assert.Equal("Logged in: Cashier, Custom", Main.lblLogin.Text)
-            Main.EnableMenus()
-            Assert.False(Main.CheckbooksToolStripMenuItem.Enabled)
-        Finally
-            shown.SetValue(Main, False)
-        End Try
+        WithMainShown(
+            Sub()
+                Main.EnableMenus()
+                Assert.True(Main.CheckbooksToolStripMenuItem.Enabled)
+                Dim f As New frmOptions
+                f.Show()
+                Application.DoEvents()
+                f.Tabcontrol1.SelectTab("pnlSecurity")
+                f.BindingNavigatorAddNewItem.PerformClick()
+                f.UserNameTextBox.Text = "Cashier"
+                f.Close()
+                Using login As New frmLogin
+                    login.Show()
+                    login.cmbUser.Text = "Cashier"
+                    login.btnOK.PerformClick()
+                End Using
+                Assert.Equal("Logged in: Cashier, Custom", Main.lblLogin.Text)
+                Main.EnableMenus()
+                Assert.False(Main.CheckbooksToolStripMenuItem.Enabled)
+            End Sub)
     End Sub
 End Class

@@ -97,6 +97,20 @@ Public MustInherit Class TestData
         Return f
     End Function
 
+    ''' <summary>
+    ''' Runs the steps with the main window taken as shown, as EnableMenus needs: showing it would run the start-up,
+    ''' so it is marked visible as Mono's Control keeps it.
+    ''' </summary>
+    Protected Shared Sub WithMainShown(ByVal steps As Action)
+        Dim visible = GetType(Control).GetField("is_visible", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        visible.SetValue(Main, True)
+        Try
+            steps()
+        Finally
+            visible.SetValue(Main, False)
+        End Try
+    End Sub
+
     Protected Shared ReadOnly Property Main As frmMain
         Get
             Return BRIDEVIK.My.MyProject.Forms.frmMain

@@ -226,4 +226,10 @@ Public Class frmBatchJE
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
+
+    ' As the journal window does, closing puts the main menus right for the entries now waiting
+    ' (Post and Edit or Delete Journal Entries).
+    Private Sub frmBatchJE_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        frmMain.EnableMenus()
+    End Sub
 End Class

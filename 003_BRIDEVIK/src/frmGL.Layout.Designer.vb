@@ -443,7 +443,7 @@ Partial Class frmGL
         'BindingNavigator1
         '
         Me.BindingNavigator1.Name = "BindingNavigator1"
-        Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnRecalc, Me.ToolStripLabel2, Me.ToolStripComboBox2})
+        Me.BindingNavigator1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel2, Me.ToolStripComboBox2, Me.btnRecalc})
         Me.BindingNavigator1.BindingSource = Me.TransBindingSource
         Me.BindingNavigator1.AddNewItem = Nothing
         Me.BindingNavigator1.DeleteItem = Nothing
@@ -451,12 +451,13 @@ Partial Class frmGL
         Me.btnRecalc.Text = "Recalculate"
         Me.btnRecalc.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ToolStripLabel2.Name = "ToolStripLabel2"
-        Me.ToolStripLabel2.Text = "Property:"
+        Me.ToolStripLabel2.Text = "Period:"
         Me.ToolStripComboBox2.Name = "ToolStripComboBox2"
-        Me.ToolStripComboBox2.Size = New System.Drawing.Size(121, 25)
+        Me.ToolStripComboBox2.Items.AddRange(New Object() {"All", "Current Fiscal Year", "Previous Fiscal Year", "Previous Calendar Year", "Current Month", "Custom Dates..."})
+        Me.ToolStripComboBox2.Size = New System.Drawing.Size(160, 25)
         Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.Top
         Me.BindingNavigator1.Location = New System.Drawing.Point(0, 0)
-        Me.BindingNavigator1.Size = New System.Drawing.Size(250, 25)
+        Me.BindingNavigator1.Size = New System.Drawing.Size(598, 25)
         '
         'TreeView1
         '
@@ -475,7 +476,7 @@ Partial Class frmGL
         'UsrAcct2
         '
         Me.UsrAcct2.Name = "UsrAcct2"
-        Me.UsrAcct2.Location = New System.Drawing.Point(8, 8)
+        Me.UsrAcct2.Location = New System.Drawing.Point(214, 72)
         Me.UsrAcct2.Size = New System.Drawing.Size(230, 22)
         '
         'DefaultCashCheckBox
@@ -526,16 +527,16 @@ Partial Class frmGL
         'RadioButton2
         '
         Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.Location = New System.Drawing.Point(8, 60)
-        Me.RadioButton2.Size = New System.Drawing.Size(150, 22)
-        Me.RadioButton2.Text = "Credit"
+        Me.RadioButton2.Location = New System.Drawing.Point(214, 46)
+        Me.RadioButton2.Size = New System.Drawing.Size(230, 22)
+        Me.RadioButton2.Text = "Under the account:"
         '
         'RadioButton1
         '
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.Location = New System.Drawing.Point(164, 60)
-        Me.RadioButton1.Size = New System.Drawing.Size(150, 22)
-        Me.RadioButton1.Text = "Debit"
+        Me.RadioButton1.Location = New System.Drawing.Point(8, 46)
+        Me.RadioButton1.Size = New System.Drawing.Size(200, 22)
+        Me.RadioButton1.Text = "A new category"
         '
         'TextBox1
         '
@@ -2847,7 +2848,7 @@ Partial Class frmGL
         'Label110
         '
         Me.Label110.Name = "Label110"
-        Me.Label110.Location = New System.Drawing.Point(8, 8)
+        Me.Label110.Location = New System.Drawing.Point(8, 150)
         Me.Label110.Size = New System.Drawing.Size(120, 22)
         Me.Label110.Text = ""
         Me.Label110.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2855,21 +2856,21 @@ Partial Class frmGL
         'Label109
         '
         Me.Label109.Name = "Label109"
-        Me.Label109.Location = New System.Drawing.Point(134, 8)
-        Me.Label109.Size = New System.Drawing.Size(120, 22)
+        Me.Label109.Location = New System.Drawing.Point(8, 4)
+        Me.Label109.Size = New System.Drawing.Size(444, 42)
         Me.Label109.Text = ""
-        Me.Label109.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Label109.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'ProgressBar1
         '
         Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Location = New System.Drawing.Point(8, 34)
+        Me.ProgressBar1.Location = New System.Drawing.Point(8, 124)
         Me.ProgressBar1.Size = New System.Drawing.Size(200, 22)
         '
         'btnCancel
         '
         Me.btnCancel.Name = "btnCancel"
-        Me.btnCancel.Location = New System.Drawing.Point(214, 34)
+        Me.btnCancel.Location = New System.Drawing.Point(214, 124)
         Me.btnCancel.Size = New System.Drawing.Size(100, 22)
         Me.btnCancel.Text = "Cancel"
         Me.btnCancel.UseVisualStyleBackColor = True
@@ -2877,7 +2878,7 @@ Partial Class frmGL
         'btnAdd
         '
         Me.btnAdd.Name = "btnAdd"
-        Me.btnAdd.Location = New System.Drawing.Point(320, 34)
+        Me.btnAdd.Location = New System.Drawing.Point(320, 124)
         Me.btnAdd.Size = New System.Drawing.Size(100, 22)
         Me.btnAdd.Text = "Add"
         Me.btnAdd.UseVisualStyleBackColor = True
@@ -2885,19 +2886,19 @@ Partial Class frmGL
         'DescriptionTextBox1
         '
         Me.DescriptionTextBox1.Name = "DescriptionTextBox1"
-        Me.DescriptionTextBox1.Location = New System.Drawing.Point(8, 60)
+        Me.DescriptionTextBox1.Location = New System.Drawing.Point(174, 98)
         Me.DescriptionTextBox1.Size = New System.Drawing.Size(160, 22)
         '
         'AccountTextBox
         '
         Me.AccountTextBox.Name = "AccountTextBox"
-        Me.AccountTextBox.Location = New System.Drawing.Point(174, 60)
+        Me.AccountTextBox.Location = New System.Drawing.Point(8, 98)
         Me.AccountTextBox.Size = New System.Drawing.Size(160, 22)
         '
         'Button1
         '
         Me.Button1.Name = "Button1"
-        Me.Button1.Location = New System.Drawing.Point(340, 60)
+        Me.Button1.Location = New System.Drawing.Point(340, 98)
         Me.Button1.Size = New System.Drawing.Size(100, 22)
         Me.Button1.Text = "Validate"
         Me.Button1.UseVisualStyleBackColor = True
@@ -2905,13 +2906,13 @@ Partial Class frmGL
         'UsrAcct1
         '
         Me.UsrAcct1.Name = "UsrAcct1"
-        Me.UsrAcct1.Location = New System.Drawing.Point(8, 86)
+        Me.UsrAcct1.Location = New System.Drawing.Point(8, 8)
         Me.UsrAcct1.Size = New System.Drawing.Size(230, 22)
         '
         'Label111
         '
         Me.Label111.Name = "Label111"
-        Me.Label111.Location = New System.Drawing.Point(244, 86)
+        Me.Label111.Location = New System.Drawing.Point(244, 150)
         Me.Label111.Size = New System.Drawing.Size(120, 22)
         Me.Label111.Text = ""
         Me.Label111.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2919,7 +2920,7 @@ Partial Class frmGL
         'ParentAccountLabel
         '
         Me.ParentAccountLabel.Name = "ParentAccountLabel"
-        Me.ParentAccountLabel.Location = New System.Drawing.Point(8, 112)
+        Me.ParentAccountLabel.Location = New System.Drawing.Point(134, 150)
         Me.ParentAccountLabel.Size = New System.Drawing.Size(120, 22)
         Me.ParentAccountLabel.Text = ""
         Me.ParentAccountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2970,7 +2971,6 @@ Partial Class frmGL
         Me.txtAmount.Location = New System.Drawing.Point(8, 60)
         Me.txtAmount.Size = New System.Drawing.Size(160, 22)
         Me.SplitContainer1.Panel1.Controls.Add(Me.TreeView1)
-        Me.SplitContainer1.Panel1.Controls.Add(Me.BindingNavigator1)
         Me.Totals.Controls.Add(Me.NetCheckBox)
         Me.Totals.Controls.Add(Me.PotentialCheckBox1)
         Me.Totals.Controls.Add(Me.OperatingCheckBox1)
@@ -2984,15 +2984,13 @@ Partial Class frmGL
         Me.TableLayoutPanel1.Controls.Add(Me.HeaderCheckBox)
         Me.Panel5.Controls.Add(Me.Totals)
         Me.Panel5.Controls.Add(Me.TableLayoutPanel1)
-        Me.Panel5.Controls.Add(Me.UsrAcct2)
+        Me.Panel5.Controls.Add(Me.UsrAcct1)
         Me.Panel5.Controls.Add(Me.DefaultCashCheckBox)
         Me.Panel5.Controls.Add(Me.cmbProperty)
         Me.Panel5.Controls.Add(Me.DefaultCashLabel)
         Me.Panel5.Controls.Add(Me.btnSet)
         Me.Panel5.Controls.Add(Me.Label15)
         Me.Panel5.Controls.Add(Me.AccountTextBox1)
-        Me.Panel5.Controls.Add(Me.RadioButton2)
-        Me.Panel5.Controls.Add(Me.RadioButton1)
         Me.Panel5.Controls.Add(Me.TextBox1)
         Me.Panel5.Controls.Add(Me.Label115)
         Me.Panel5.Controls.Add(Me.CheckBook_NameTextBox)
@@ -3267,6 +3265,7 @@ Partial Class frmGL
         Me.Projected.Controls.Add(Me.ShapeContainer6)
         Me.TabControl1.Controls.Add(Me.Transactions)
         Me.SplitContainer2.Panel1.Controls.Add(Me.TransDataGridView)
+        Me.SplitContainer2.Panel1.Controls.Add(Me.BindingNavigator1)
         Me.Panel2.Controls.Add(Me.txtCredits)
         Me.Panel2.Controls.Add(Me.txtDebits)
         Me.Panel1.Controls.Add(Me.txtTotal)
@@ -3294,7 +3293,9 @@ Partial Class frmGL
         Me.pnlNewAccount.Controls.Add(Me.DescriptionTextBox1)
         Me.pnlNewAccount.Controls.Add(Me.AccountTextBox)
         Me.pnlNewAccount.Controls.Add(Me.Button1)
-        Me.pnlNewAccount.Controls.Add(Me.UsrAcct1)
+        Me.pnlNewAccount.Controls.Add(Me.UsrAcct2)
+        Me.pnlNewAccount.Controls.Add(Me.RadioButton1)
+        Me.pnlNewAccount.Controls.Add(Me.RadioButton2)
         Me.pnlNewAccount.Controls.Add(Me.Label111)
         Me.pnlNewAccount.Controls.Add(Me.ParentAccountLabel)
         Me.pnlChangeStart.Controls.Add(Me.Label16)
