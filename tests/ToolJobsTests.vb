@@ -27,6 +27,8 @@ Public Class ToolJobsTests
         "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance, Date_Update) VALUES ('" & Gone & "', '" & Group & "', " &
             "'22222222-2222-2222-2222-222222222222', '102', 'Bob Gone', 3, 0, #1/2/2026#)",
         "INSERT INTO TCharge (ID, Group_Id, Tenant_ID, Description, Charge) VALUES ('99999999-9999-9999-9999-999999999999', '" & Group & "', '" & Gone & "', 'Parking', 25)",
+        "INSERT INTO Owner (ID, Group_Id, Name, City) VALUES ('55555555-5555-5555-5555-555555555555', '" & Group & "', 'Pat Owner', 'Salem')",
+        "INSERT INTO Owner_Property (Group_ID, Property_ID, Owner_ID, Interest_in_Property) VALUES ('" & Group & "', '22222222-2222-2222-2222-222222222222', '55555555-5555-5555-5555-555555555555', 100)",
         "UPDATE dbDefault SET Last_CkBook = 'Oak Street', PostingDate = #12/15/2026#"}
 
     Public Sub New()
@@ -143,7 +145,8 @@ Public Class ToolJobsTests
     End Sub
 
     ' J111: the merge database for the current property holds one row per tenant, with the
-    ' fields named Table_Field, also for tenants without an alternate contact.
+    ' fields named Table_Field, also for tenants without an alternate contact; an owner's holds the
+    ' owner-property fields under their own table's name.
     <Fact>
     Public Sub MailMergeDatabaseHoldsEachTenantsFields()
         Dim mm = Shown(New frmMailMerge)
@@ -152,6 +155,9 @@ Public Class ToolJobsTests
         Assert.True(mm.BuildDatabase(DbFile, merge))
         Assert.Equal(2, Count(merge, "SELECT * FROM Merge"))
         Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Ann Smith' AND Tenant_Unit_Nbr = '101' AND Property_Property_Name = 'Oak Apartments'"))
+        mm.btnOwner.Checked = True
+        Assert.True(mm.BuildDatabase(DbFile, merge))
+        Assert.Equal(1, Count(merge, "SELECT Owner_Property_Interest_in_Property FROM Merge WHERE Owner_Name = 'Pat Owner'"))
     End Sub
 
     ' J112 through J125: Help > Error Log > Email sends the log as an attachment (Outlook stand-in).
@@ -206,6 +212,22 @@ Public Class ToolJobsTests
             ' OK wrote the statement into the report screen too.
             BRIDEVIK.My.MyProject.Forms.frmReports = Nothing
         End Try
+    End Sub
+
+    ' J118: Tools > Preferences shows on its Paths panel the data folder the program uses (and the
+    ' backup folder on its Backups panel), and Tools > Change Selections turns the open window to
+    ' its General panel.
+    <Fact>
+    Public Sub PreferencesShowThePathsInUseAndChangeSelectionsTheGeneralPanel()
+        WithMainShown(Sub()
+                          Main.OptionsToolStripMenuItem.PerformClick()
+                          Dim f = BRIDEVIK.My.MyProject.Forms.frmOptions
+                          f.Tabcontrol1.SelectTab("pnlPaths")
+                          Assert.Equal(guDataPath, f.DataPathTextBox.Text)
+                          Assert.Equal(guBackupPath, f.BackupPathTextBox.Text)
+                          Main.ChangeSelectionsToolStripMenuItem.PerformClick()
+                          Assert.Same(f.pnlGeneral, f.Tabcontrol1.SelectedTab)
+                      End Sub)
     End Sub
 
     ' J128: Help > About shows the version and the trial licence read at start-up.

@@ -33,6 +33,8 @@ Partial Public Class frmOptions
     Public WriteOnly Property ShowPanel() As String
         Set(ByVal value As String)
             strPanel = value
+            ' Chosen at once on the window already up; a new window chooses it when it is shown.
+            If Visible AndAlso Tabcontrol1.TabPages.ContainsKey("pnl" & value) Then Tabcontrol1.SelectTab("pnl" & value)
         End Set
     End Property
 

@@ -197,12 +197,12 @@ Partial Public Class frmOptions
         ComboBox3.SelectedIndex = ComboBox3.FindStringExact(ComboBox3.Text)
         txtBackgroundImagePath.Text = My.Settings.BackgroundImagePath
         cbEnabled.Checked = My.Settings.EmailEnabled
-        DataPathTextBox.Text = My.Settings.DataPath
-        BackupPathTextBox.Text = My.Settings.BackupPath
+        DataPathTextBox.Text = guDataPath
+        BackupPathTextBox.Text = guBackupPath
         cbEnabled_CheckedChanged(Nothing, Nothing)
         ComboBox3_SelectedIndexChanged(Nothing, Nothing)
         bInit = False
-        If strPanel > "" AndAlso Tabcontrol1.TabPages.ContainsKey("pnl" & strPanel) Then Tabcontrol1.SelectTab("pnl" & strPanel)
+        ShowPanel = strPanel
     End Sub
 
     Private Sub cmbMovein_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbMovein.SelectedIndexChanged

@@ -104,7 +104,8 @@ Namespace Global.DAO
                     ReDim mWritable(n - 1)
                     Dim seen As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
                     For i As Integer = 0 To n - 1
-                        mNames(i) = r.GetName(i + first)
+                        ' SQLite numbers a name repeated within a parenthesized join ("ID:1"); Jet keeps the name.
+                        mNames(i) = Regex.Replace(r.GetName(i + first), ":\d+$", "")
                         mTypes(i) = r.GetDataTypeName(i + first)
                         seen(mNames(i)) = If(seen.ContainsKey(mNames(i)), seen(mNames(i)), 0) + 1
                     Next
