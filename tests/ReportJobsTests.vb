@@ -200,13 +200,17 @@ Public Class ReportJobsTests
         Assert.Contains("Elm lease", listing)
     End Sub
 
-    ' J067, Accounting > Journal Reports: the report the menu names is the tree's List Journals, which
-    ' the window opens on with its options.
+    ' J067, Accounting > Journal Reports, and J060, the Deposits window's report button: the report each
+    ' names is a node of the tree (List Journals, Deposit Slips), which the window opens on with its options.
     <Fact>
     Public Sub JournalReportsOpenOnListJournals()
         Main.JournalReportsToolStripMenuItem.PerformClick()
         Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
         Assert.Equal("List Journals", f.TreeView1.Nodes(f.SetType).Nodes(f.SetSubType).Text)
+        Using d = Shown(New frmDeposits)
+            d.ToolStripButton3.PerformClick()
+        End Using
+        Assert.Equal("Deposit Slips", f.TreeView1.Nodes(f.SetType).Nodes(f.SetSubType).Text)
     End Sub
 
     ' J080, Reports > Custom Reports, in reach on the trial: Preview with no definition picked gives

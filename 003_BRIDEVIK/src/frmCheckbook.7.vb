@@ -98,7 +98,7 @@ Partial Public Class frmCheckbook
 
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        frmMain.DisplayReports("Receivables", "Receipts", "", False, -1, -1, -1, False)
+        frmMain.DisplayReports("Receivables", "AllReceipts", "", False, -1, -1, -1, False)
     End Sub
 
     Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click

@@ -349,7 +349,7 @@ Partial Public Class frmReceipts
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
 
-        frmMain.DisplayReports("Receivables", "DepositSlip", "", False, -1, -1, -1, False)
+        frmMain.DisplayReports("Receivables", "DepositSlips", "", False, -1, -1, -1, False)
 
 
     End Sub
