@@ -439,6 +439,7 @@ Partial Class frmCheckbook
         Me.UserFieldsBindingSource.DataSource = Me._2008dataDataSet
         Me.OtherAcctsBindingSource.DataMember = "OtherAccts"
         Me.OtherAcctsBindingSource.DataSource = Me._2008dataDataSet
+        Me.OtherAcctsBindingSource.Filter = "CAM = True AND Property_Id = Group_Id"
         Me.MiscAcctsBindingSource.DataMember = "OtherAccts"
         Me.MiscAcctsBindingSource.DataSource = Me._2008dataDataSet
         Me.PropertyBindingSource.DataMember = "Property"
@@ -661,8 +662,9 @@ Partial Class frmCheckbook
         'UsrAcct2
         '
         Me.UsrAcct2.Name = "UsrAcct2"
-        Me.UsrAcct2.Location = New System.Drawing.Point(134, 137)
+        Me.UsrAcct2.Location = New System.Drawing.Point(134, 164)
         Me.UsrAcct2.Size = New System.Drawing.Size(230, 22)
+        Me.UsrAcct2.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.OtherAcctsBindingSource, "Account", True))
         '
         'Label4
         '
@@ -688,7 +690,7 @@ Partial Class frmCheckbook
         'lblPrepaid
         '
         Me.lblPrepaid.Name = "lblPrepaid"
-        Me.lblPrepaid.Location = New System.Drawing.Point(174, 189)
+        Me.lblPrepaid.Location = New System.Drawing.Point(8, 190)
         Me.lblPrepaid.Size = New System.Drawing.Size(120, 22)
         Me.lblPrepaid.Text = ""
         Me.lblPrepaid.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -696,8 +698,9 @@ Partial Class frmCheckbook
         'UsrAcct3
         '
         Me.UsrAcct3.Name = "UsrAcct3"
-        Me.UsrAcct3.Location = New System.Drawing.Point(8, 215)
+        Me.UsrAcct3.Location = New System.Drawing.Point(134, 190)
         Me.UsrAcct3.Size = New System.Drawing.Size(230, 22)
+        Me.UsrAcct3.DataBindings.Add(New System.Windows.Forms.Binding("Account", Me.OtherAcctsBindingSource, "PrepaidAccount", True))
         '
         'cmbTinType
         '
@@ -711,6 +714,7 @@ Partial Class frmCheckbook
         Me.MaskedTextBox1.Name = "MaskedTextBox1"
         Me.MaskedTextBox1.Location = New System.Drawing.Point(174, 241)
         Me.MaskedTextBox1.Size = New System.Drawing.Size(120, 22)
+        Me.MaskedTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Taxid", True))
         '
         'Fiscal_Yr_Start_MoComboBox
         '
@@ -787,42 +791,49 @@ Partial Class frmCheckbook
         Me.MaskedTextBox3.Name = "MaskedTextBox3"
         Me.MaskedTextBox3.Location = New System.Drawing.Point(8, 8)
         Me.MaskedTextBox3.Size = New System.Drawing.Size(120, 22)
+        Me.MaskedTextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Phone", True))
         '
         'Bank_Addr1TextBox
         '
         Me.Bank_Addr1TextBox.Name = "Bank_Addr1TextBox"
         Me.Bank_Addr1TextBox.Location = New System.Drawing.Point(134, 8)
         Me.Bank_Addr1TextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Bank_Addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_Addr1", True))
         '
         'Bank_Addr2TextBox
         '
         Me.Bank_Addr2TextBox.Name = "Bank_Addr2TextBox"
         Me.Bank_Addr2TextBox.Location = New System.Drawing.Point(8, 34)
         Me.Bank_Addr2TextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Bank_Addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_Addr2", True))
         '
         'TextBox4
         '
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Location = New System.Drawing.Point(174, 34)
         Me.TextBox4.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Website", True))
         '
         'TextBox3
         '
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Location = New System.Drawing.Point(8, 60)
         Me.TextBox3.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Email", True))
         '
         'Bank_NameTextBox
         '
         Me.Bank_NameTextBox.Name = "Bank_NameTextBox"
         Me.Bank_NameTextBox.Location = New System.Drawing.Point(174, 60)
         Me.Bank_NameTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Bank_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_Name", True))
         '
         'TextBox1
         '
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Location = New System.Drawing.Point(8, 86)
         Me.TextBox1.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Contact", True))
         '
         'Bank_IdTextBox
         '
@@ -844,30 +855,35 @@ Partial Class frmCheckbook
         Me.Acct_NameTextBox.Name = "Acct_NameTextBox"
         Me.Acct_NameTextBox.Location = New System.Drawing.Point(8, 8)
         Me.Acct_NameTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Acct_NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Name", True))
         '
         'Acct_Name1TextBox
         '
         Me.Acct_Name1TextBox.Name = "Acct_Name1TextBox"
         Me.Acct_Name1TextBox.Location = New System.Drawing.Point(174, 8)
         Me.Acct_Name1TextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Acct_Name1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Name1", True))
         '
         'Acct_MiscTextBox
         '
         Me.Acct_MiscTextBox.Name = "Acct_MiscTextBox"
         Me.Acct_MiscTextBox.Location = New System.Drawing.Point(8, 34)
         Me.Acct_MiscTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Acct_MiscTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_MISC", True))
         '
         'Acct_Addr1TextBox
         '
         Me.Acct_Addr1TextBox.Name = "Acct_Addr1TextBox"
         Me.Acct_Addr1TextBox.Location = New System.Drawing.Point(174, 34)
         Me.Acct_Addr1TextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Acct_Addr1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Addr1", True))
         '
         'Acct_Addr2TextBox
         '
         Me.Acct_Addr2TextBox.Name = "Acct_Addr2TextBox"
         Me.Acct_Addr2TextBox.Location = New System.Drawing.Point(8, 60)
         Me.Acct_Addr2TextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Acct_Addr2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Addr2", True))
         '
         'btnEmail
         '
@@ -1147,18 +1163,21 @@ Partial Class frmCheckbook
         Me.txtBankadd2.Name = "txtBankadd2"
         Me.txtBankadd2.Location = New System.Drawing.Point(8, 8)
         Me.txtBankadd2.Size = New System.Drawing.Size(160, 22)
+        Me.txtBankadd2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_Addr2", True))
         '
         'txtBankAdd1
         '
         Me.txtBankAdd1.Name = "txtBankAdd1"
         Me.txtBankAdd1.Location = New System.Drawing.Point(174, 8)
         Me.txtBankAdd1.Size = New System.Drawing.Size(160, 22)
+        Me.txtBankAdd1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_Addr1", True))
         '
         'txtBankName
         '
         Me.txtBankName.Name = "txtBankName"
         Me.txtBankName.Location = New System.Drawing.Point(340, 8)
         Me.txtBankName.Size = New System.Drawing.Size(160, 22)
+        Me.txtBankName.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_Name", True))
         '
         'lblAmt
         '
@@ -1476,6 +1495,7 @@ Partial Class frmCheckbook
         Me.NumericUpDown3.Location = New System.Drawing.Point(8, 34)
         Me.NumericUpDown3.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown3.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FKCheckBookMICRBindingSource, "NextCheckNbr", True))
         '
         'NumericUpDown10
         '
@@ -1517,6 +1537,7 @@ Partial Class frmCheckbook
         Me.Print_Check_NumberCheckBox.Name = "Print_Check_NumberCheckBox"
         Me.Print_Check_NumberCheckBox.Location = New System.Drawing.Point(8, 112)
         Me.Print_Check_NumberCheckBox.Size = New System.Drawing.Size(170, 22)
+        Me.Print_Check_NumberCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.FKCheckBookMICRBindingSource, "Print_Check_Number", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Print_Check_NumberCheckBox.Text = "Print Check Number"
         '
         'btnBrowse
@@ -1532,6 +1553,7 @@ Partial Class frmCheckbook
         Me.CustomCheckTextBox.Name = "CustomCheckTextBox"
         Me.CustomCheckTextBox.Location = New System.Drawing.Point(8, 138)
         Me.CustomCheckTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.CustomCheckTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "CustomCheck", True))
         '
         'Bill_Credit_PromptTextBox
         '
@@ -1629,30 +1651,35 @@ Partial Class frmCheckbook
         Me.txtName.Name = "txtName"
         Me.txtName.Location = New System.Drawing.Point(8, 8)
         Me.txtName.Size = New System.Drawing.Size(160, 22)
+        Me.txtName.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Name", True))
         '
         'txtAdd2
         '
         Me.txtAdd2.Name = "txtAdd2"
         Me.txtAdd2.Location = New System.Drawing.Point(8, 34)
         Me.txtAdd2.Size = New System.Drawing.Size(160, 22)
+        Me.txtAdd2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Addr2", True))
         '
         'txtAdd1
         '
         Me.txtAdd1.Name = "txtAdd1"
         Me.txtAdd1.Location = New System.Drawing.Point(8, 60)
         Me.txtAdd1.Size = New System.Drawing.Size(160, 22)
+        Me.txtAdd1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Addr1", True))
         '
         'txtMisc
         '
         Me.txtMisc.Name = "txtMisc"
         Me.txtMisc.Location = New System.Drawing.Point(8, 86)
         Me.txtMisc.Size = New System.Drawing.Size(160, 22)
+        Me.txtMisc.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_MISC", True))
         '
         'txtTitle
         '
         Me.txtTitle.Name = "txtTitle"
         Me.txtTitle.Location = New System.Drawing.Point(8, 112)
         Me.txtTitle.Size = New System.Drawing.Size(160, 22)
+        Me.txtTitle.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Acct_Name1", True))
         '
         'tbBank
         '
@@ -1667,18 +1694,21 @@ Partial Class frmCheckbook
         Me.On_Us_NumberTextBox.Name = "On_Us_NumberTextBox"
         Me.On_Us_NumberTextBox.Location = New System.Drawing.Point(8, 8)
         Me.On_Us_NumberTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.On_Us_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "On_Us_Number", True))
         '
         'Bank_ABA_NumberTextBox
         '
         Me.Bank_ABA_NumberTextBox.Name = "Bank_ABA_NumberTextBox"
         Me.Bank_ABA_NumberTextBox.Location = New System.Drawing.Point(8, 34)
         Me.Bank_ABA_NumberTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Bank_ABA_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Bank_ABA_Number", True))
         '
         'Transit_NumberTextBox
         '
         Me.Transit_NumberTextBox.Name = "Transit_NumberTextBox"
         Me.Transit_NumberTextBox.Location = New System.Drawing.Point(8, 60)
         Me.Transit_NumberTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Transit_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKCheckBookMICRBindingSource, "Transit_Number", True))
         '
         'tbSettings
         '
@@ -1933,7 +1963,7 @@ Partial Class frmCheckbook
         Me.pnlCAM.Name = "pnlCAM"
         Me.pnlCAM.Visible = False
         Me.pnlCAM.Location = New System.Drawing.Point(200, 60)
-        Me.pnlCAM.Size = New System.Drawing.Size(440, 200)
+        Me.pnlCAM.Size = New System.Drawing.Size(440, 220)
         Me.pnlCAM.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'lblCaption1
@@ -2669,12 +2699,9 @@ Partial Class frmCheckbook
         Me.SplitContainer7.Panel1.Controls.Add(Me.Fiscal_EndTextBox)
         Me.SplitContainer7.Panel1.Controls.Add(Me.Fiscal_BeginTextBox)
         Me.SplitContainer7.Panel1.Controls.Add(Me.lblinfo1)
-        Me.SplitContainer7.Panel1.Controls.Add(Me.UsrAcct2)
         Me.SplitContainer7.Panel1.Controls.Add(Me.Label4)
         Me.SplitContainer7.Panel1.Controls.Add(Me.NumericUpDown8)
         Me.SplitContainer7.Panel1.Controls.Add(Me.TextBox7)
-        Me.SplitContainer7.Panel1.Controls.Add(Me.lblPrepaid)
-        Me.SplitContainer7.Panel1.Controls.Add(Me.UsrAcct3)
         Me.SplitContainer7.Panel1.Controls.Add(Me.cmbTinType)
         Me.SplitContainer7.Panel1.Controls.Add(Me.MaskedTextBox1)
         Me.SplitContainer7.Panel1.Controls.Add(Me.Fiscal_Yr_Start_MoComboBox)
@@ -2815,6 +2842,9 @@ Partial Class frmCheckbook
         Me.pnlCAM.Controls.Add(Me.TextBox2)
         Me.pnlCAM.Controls.Add(Me.TextBox5)
         Me.pnlCAM.Controls.Add(Me.TextBox6)
+        Me.pnlCAM.Controls.Add(Me.UsrAcct2)
+        Me.pnlCAM.Controls.Add(Me.lblPrepaid)
+        Me.pnlCAM.Controls.Add(Me.UsrAcct3)
         Me.CAM.Controls.Add(Me.pnlCAM)
         Me.CAM.Controls.Add(Me.OtherAcctsDataGridView)
         Me.CAM.Controls.Add(Me.BindingNavigator4)
