@@ -381,7 +381,12 @@ Partial Public Class frmProperties
                     ' its stream for as long as the image is used.
                     Dim ms As New System.IO.MemoryStream(arrImage)
                     Me.UsrPicBar7.PictureBox1.Image = Image.FromStream(ms)
+                    Me.UsrPicBar7.PictureBox1.DataBindings("Image").WriteValue()
                 End If
+                ' Text set in code doesn't reach the bound row until the box is left.
+                For Each c As Control In New Control() {Mgmt_NameTextBox, Mgmt_AddressTextBox, Mgmt_CityTextBox, UsrZip2, Report_HeadingTextBox, Mgmt_PhoneTextBox, MskMGMTSSN}
+                    c.DataBindings(0).WriteValue()
+                Next
                 Exit For
             End If
 

@@ -927,6 +927,7 @@ Partial Class frmProperties
         Me.UsrZip2.Name = "UsrZip2"
         Me.UsrZip2.Location = New System.Drawing.Point(506, 34)
         Me.UsrZip2.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip2.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.PropertyBindingSource, "Mgmt_Zip", True))
         '
         'UsrPicBar7
         '
@@ -998,6 +999,7 @@ Partial Class frmProperties
         Me.MskMGMTSSN.Name = "MskMGMTSSN"
         Me.MskMGMTSSN.Location = New System.Drawing.Point(8, 210)
         Me.MskMGMTSSN.Size = New System.Drawing.Size(120, 22)
+        Me.MskMGMTSSN.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PropertyBindingSource, "Mgmt_TIN", True))
         '
         'ComboBox2
         '
@@ -2274,7 +2276,7 @@ Partial Class frmProperties
         'btnCopy
         '
         Me.btnCopy.Name = "btnCopy"
-        Me.btnCopy.Location = New System.Drawing.Point(8, 8)
+        Me.btnCopy.Location = New System.Drawing.Point(300, 210)
         Me.btnCopy.Size = New System.Drawing.Size(100, 22)
         Me.btnCopy.Text = "Copy"
         Me.btnCopy.UseVisualStyleBackColor = True
@@ -2354,6 +2356,7 @@ Partial Class frmProperties
         Me.Management.Controls.Add(Me.Mgmt_PhoneTextBox)
         Me.Management.Controls.Add(Me.MskMGMTSSN)
         Me.Management.Controls.Add(Me.ComboBox2)
+        Me.Management.Controls.Add(Me.btnCopy)
         Me.TabControl1.Controls.Add(Me.Owner)
         Me.SplitContainer1.Panel1.Controls.Add(Me.Owner_PropertyDataGridView)
         Me.SplitContainer1.Panel1.Controls.Add(Me.BindingNavigator3)
@@ -2461,7 +2464,6 @@ Partial Class frmProperties
         Me.WorkOrders.Controls.Add(Me.WorkOrderDataGridView)
         Me.WorkOrders.Controls.Add(Me.BindingNavigator2)
         Me.SplitContainer4.Panel2.Controls.Add(Me.TabControl1)
-        Me.pnlCopy.Controls.Add(Me.btnCopy)
         Me.pnlCopy.Controls.Add(Me.btnCopyCancel)
         Me.pnlCopy.Controls.Add(Me.lstProps)
         Me.SplitContainer3.Panel2.Controls.Add(Me.pnlCopy)
