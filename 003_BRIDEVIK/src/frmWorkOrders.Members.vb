@@ -99,6 +99,8 @@ Partial Public Class frmWorkOrders
             .Current("Est_Comp_Date") = gPostingDate
             .Current("Status") = 2
             .Current("Title") = ""
+            ' Mono's boxes don't show values set on a row being added until told to read it again.
+            .ResetBindings(False)
         End With
         cmbStatus.Text = "Open"
         cmbVendor.SelectedIndex = -1 ' no vendor picked (Mono kept the index, so picking the same vendor showed nothing)
