@@ -86,6 +86,7 @@ Public Class MasterDataJobsTests
     ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved.
     <Fact>
     Public Sub PropertyIsAddedWithItsAccounts()
+        gUser.Edit_Property = True
         Dim pf = New frmProperties
         pf.GroupID = Group
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
@@ -96,6 +97,16 @@ Public Class MasterDataJobsTests
         Assert.Equal(1, rs.RecordCount)
         Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)
+        ' Management > Copy: the management settings of the property picked are copied.
+        Db.Execute("UPDATE Property SET Mgmt_Name = 'Elm Management' WHERE Property_Name = 'Elm Court'")
+        pf.PropertyTableAdapter.Fill(pf._2008dataDataSet._Property)
+        pf.PropertyBindingSource.Position = pf.PropertyBindingSource.Find("ID", New Guid(id))
+        pf.TabControl1.SelectedTab = pf.Management
+        pf.btnCopy.PerformClick()
+        Assert.True(pf.pnlCopy.Visible)
+        pf.lstProps.SelectedIndex = 0
+        pf.btnSave.PerformClick()
+        Assert.Equal("Elm Management", Rows("SELECT Mgmt_Name FROM Property WHERE ID = '" & id & "'").Fields(0).Value)
     End Sub
 
     ' J090, Properties > Building > Find Image: the picture found is saved with the property.
@@ -183,16 +194,30 @@ Public Class MasterDataJobsTests
         Assert.Equal(vf.VendorBindingSource.Current("ID"), ToGuid(r.Fields("Vendor_ID").Value))
     End Sub
 
-    ' J106, Tools > Work Orders > Add: a new work order numbered from the checkbook and saved.
+    ' J106, Tools > Work Orders > New beside an order made before: a new work order for a unit picked
+    ' in the tree, numbered from the checkbook, its cost saved; Bill is then offered for the unit's
+    ' tenant.
     <Fact>
     Public Sub WorkOrderIsCreated()
-        Dim wf = Shown(New frmWorkOrders With {.SetNew = True})
-        wf.StartNewWO()
-        wf.WorkOrderBindingSource.Current("Title") = "Leaking tap"
-        wf.WorkOrderBindingSource.Current("Unit_ID") = Unit
+        Db.Execute("INSERT INTO WorkOrder (ID, Group_Id, Property_ID, Unit_id, WO_NBR, Title, Status) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', 7, 'Broken window', 2)")
+        Main.PropertyBindingSource.Position = 0
+        Dim wf = Shown(New frmWorkOrders)
+        wf.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal("1", wf.WO_NbrTextBox.Text)
+        wf.TreeView1.SelectedNode = wf.TreeView1.Nodes(0).Nodes(0)
+        wf.TitleTextBox.Text = "Leaking tap"
+        wf.ValidateChildren()
+        wf.TabControl1.SelectedTab = wf.TabPage2
+        Application.DoEvents()
+        wf.Act_CostTextBox.Select()
+        wf.Act_CostTextBox.Text = "75"
         wf.WorkOrderBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal(1, Rows("SELECT * FROM WorkOrder WHERE Title = 'Leaking tap' AND WO_Nbr = 1").RecordCount)
+        Dim r = Rows("SELECT * FROM WorkOrder WHERE Title = 'Leaking tap' AND WO_Nbr = 1")
+        Assert.Equal(1, r.RecordCount)
+        Assert.Equal(75D, CDec(r.Fields("Act_Cost").Value))
+        Assert.Equal(Unit, ToGuid(r.Fields("Unit_ID").Value))
         Assert.Equal(2, CInt(Rows("SELECT Next_WO_Nbr FROM CheckBook").Fields(0).Value))
+        Assert.True(wf.btnBill.Enabled)
     End Sub
 
     ' J107, Tools > Mass Maintenance: one field set on every tenant of the checkbook.
@@ -284,9 +309,9 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' J086, Checkbooks > User Fields: a tenant user field defined for the checkbook is given to
-    ' every tenant of it.
+    ' every tenant of it; so is a C.A.M. field added after a management account.
     <Fact>
-    Public Sub TenantUserFieldReachesEveryTenant()
+    Public Sub TenantUserFieldAndCamFieldReachEveryTenant()
         Dim ck = Shown(New frmCheckbook)
         ck.ToolStripComboBox3.SelectedIndex = 0
         ck.BindingNavigatorAddNewItem1.PerformClick()
@@ -295,6 +320,20 @@ Public Class MasterDataJobsTests
         Dim rs = Rows("SELECT * FROM UserFields WHERE Tenant AND Tenant_ID = '" & Tenant.ToString & "'")
         Assert.Equal(1, rs.RecordCount)
         Assert.Equal("Tenant User Field 1", rs.Fields("User_Title").Value)
+        ck.TabControl1.SelectedTab = ck.OtherAccounts
+        ck.ComboBox3.Text = "Management Accounts"
+        ck.ToolStripButton7.PerformClick()
+        ck.UsrAcct1.Account = "4300"
+        ck.btnOkOther.PerformClick()
+        ck.TabControl1.SelectedTab = ck.CAM
+        ck.BindingNavigatorAddNewItem2.PerformClick()
+        ck.TextBox8.Text = "CAM Fee"
+        ck.TextBox9.Text = "Common area"
+        ck.UsrAcct2.Account = "4400"
+        ck.ValidateChildren()
+        ck.Button21.PerformClick()
+        rs = Rows("SELECT * FROM OtherAccts WHERE CAM AND Tenant_ID = '" & Tenant.ToString & "'")
+        Assert.Equal("CAM Fee 4400 1", rs.Fields("CAM_TITLE").Value & " " & rs.Fields("Account").Value & " " & rs.Fields("MasterID").Value)
     End Sub
 
     ' J085, Checkbooks > Cash accounts: an account added becomes a default cash account; the
@@ -306,6 +345,18 @@ Public Class MasterDataJobsTests
         ck.UACash.Account = "1020"
         ck.btnSaveCash.PerformClick()
         Assert.Equal(1, Rows("SELECT * FROM MICR").RecordCount)
+        ' Accounting > Account and Printing > Check: the account holder and the next check number
+        ' typed are saved with the check settings.
+        ck.Acct_NameTextBox.Text = "Oak Books LLC"
+        ck.Acct_Addr1TextBox.Text = "1 Elm St"
+        ck.ValidateChildren()
+        ck.TabControl1.SelectedTab = ck.Printing
+        Application.DoEvents()
+        ck.NumericUpDown3.Value = 1001
+        ck.ValidateChildren()
+        ck.btnSave.PerformClick()
+        Dim m = Rows("SELECT * FROM MICR")
+        Assert.Equal("Oak Books LLC|1 Elm St|1001", m.Fields("Acct_Name").Value & "|" & m.Fields("Acct_Addr1").Value & "|" & m.Fields("NextCheckNbr").Value)
         Assert.True(CBool(Rows("SELECT DefaultCash FROM GLAccts WHERE Account = '1020' AND Property_ID = '" & Guid.Empty.ToString & "'").Fields(0).Value))
         ' The check stock listed first is the layout style 0 prints.
         ck.cmbCheckStyle.SelectedIndex = 0
