@@ -118,6 +118,33 @@ Public Class ReceivablesJobsTests
         Assert.Equal(-75D, Ledger("4200"))
     End Sub
 
+    ' J043, Receivables > New One-Time Charge or Credits > Credit: the tenant clicked in the tree, the
+    ' open charge picked in the list and 35 typed against its 20 is held to the charge; posted, the
+    ' credit takes A/R off the account to charge and settles the charge.
+    <Fact>
+    Public Sub CreditIsHeldToItsChargeAndPostedBothSides()
+        NewCharge(20D, "4200").Dispose()
+        Dim f = Shown(New frmCharges With {.SetNew = True})
+        GetType(frmCharges).GetMethod("TreeView1_NodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f,
+            {f.TreeView1, New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes(0).Nodes(0), MouseButtons.Left, 1, 0, 0)})
+        f.cmbCharge.Text = "Credit"
+        f.DescriptionTextBox.Text = "Waive the fee"
+        f.txtboxCredit.Text = "35"
+        GetType(frmCharges).GetMethod("txtboxCredit_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.txtboxCredit, New System.ComponentModel.CancelEventArgs})
+        Assert.Equal("$20.00", f.txtboxCredit.Text)
+        f.txtboxCredit.DataBindings("Text").WriteValue()
+        f.UsrAcct2.Account = "4200"
+        f.ckPost.Checked = True
+        f.BindingNavigatorSaveItem.PerformClick()
+        Dim c = Rows("SELECT * FROM TCharge WHERE Type = 2")
+        Assert.Equal(20D, CDec(c.Fields("Payment").Value))
+        Assert.Equal("4200", c.Fields("Account").Value)
+        Assert.Equal(20D, Sum("SELECT AmtApplied FROM TCharge WHERE Type = 3"))
+        Assert.Equal(Sum("SELECT SUM(Debit) FROM Trans"), Sum("SELECT SUM(Credit) FROM Trans"))
+        Assert.Equal(0D, Ledger("1200"))
+        Assert.Equal(0D, Balance())
+    End Sub
+
     ' J044, Receivables > Edit or Reverse Charges or Credits: reversing a posted charge adds the
     ' opposite charge, posted, and the tenant owes nothing again.
     <Fact>

@@ -95,10 +95,10 @@ Public Class frmCharges
                                 TChargeBindingSource.Current("Cr_Account") = UsrAcct2.Account.Trim
 
                             Else
-                                ' The credit settles one open charge picked in cmbType. A stays
-                                ' Nothing, so the charge's Account is not overwritten.
+                                ' The credit settles one open charge picked in cmbType. Its Account is
+                                ' the account to charge (UsrAcct2), which the posting debits against A/R.
                                 Accounttype = 2
-                                A = Nothing
+                                A = UsrAcct2.Account.Trim
                                 ' aryCharge has Charges.Count + 1 slots, so UBound - 1 covers
                                 ' exactly the filled range.
                                 For lngIndex = 0 To UBound(aryCharge) - 1
@@ -117,6 +117,8 @@ Public Class frmCharges
                                 ' the charge. Example: Charge 500, AmtApplied 300, Payment 250
                                 ' gives Min(500, 550) = 500.
                                 If ckPost.Checked Then Charges.Current("AmtApplied") = CDec(Min(Charges.Current("Charge"), CDec(Charges.Current("AmtApplied") + TChargeBindingSource.Current("Payment"))))
+                                ' Mono leaves the row in edit until EndEdit, and the Update below would not see it.
+                                Charges.EndEdit()
                             End If
                     End Select
                 Else
@@ -528,6 +530,9 @@ Public Class frmCharges
         Me.OtherAcctsTableAdapter.Fill(Me._2008dataDataSet.OtherAccts)
         ckPost.Checked = frmMain.dbDefaultBindingSource.Current("Autopost")
         UsrAcct1.Type = usrAcct.uType.All
+        ' Mono's binding can't read back currency text, such as the "$20.00" a credit is held to in
+        ' txtboxCredit_Validating, which .NET's parses: the credit amount is read as currency.
+        AddHandler txtboxCredit.DataBindings("Text").Parse, Sub(s, ce) ce.Value = Decimal.Parse(ce.Value.ToString, Globalization.NumberStyles.Currency, Nothing)
         ' Paired controls share one location, and updateformat shows only one of each pair:
         ' txtCharge/cmbCharge, Chg_DateTextBox/date picker, txtProperty/cmbProperty,
         ' cmbType/UsrAcct1.
