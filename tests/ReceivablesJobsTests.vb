@@ -156,9 +156,12 @@ Public Class ReceivablesJobsTests
         f.ckPost.Checked = True
         f.btnVoid.PerformClick()
         Assert.Equal(-75D, Sum("SELECT Charge FROM TCharge WHERE Charge < 0"))
+        Assert.Equal(Sum("SELECT SUM(Debit) FROM Trans"), Sum("SELECT SUM(Credit) FROM Trans"))
         Assert.Equal(0D, Ledger("1200"))
         Assert.Equal(0D, Ledger("4200"))
         Assert.Equal(0D, Balance())
+        ' J037: a receipt's spread no longer offers the reversed charge.
+        Assert.Equal("Prepaid Rent", NewReceipt("75").TChargeDataGridView.Rows(0).Cells("Title").Value)
     End Sub
 
     ' J044, Receivables > Edit or Reverse Charges or Credits > Delete: an unposted charge is
@@ -377,6 +380,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(1, CInt(nsf.Fields("PostStatus").Value))
         Assert.Equal(-800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE Check_Nbr = '1001-NSF'"))
         Assert.Equal(25D, Sum("SELECT Charge FROM TCharge WHERE Description = 'NSF Charge: Check #1001'"))
+        Assert.Equal(Sum("SELECT SUM(Debit) FROM Trans"), Sum("SELECT SUM(Credit) FROM Trans"))
         Assert.Equal(0D, Ledger("1010"))
         Assert.Equal(825D, Ledger("1200"))
         Assert.Equal(825D, Balance())

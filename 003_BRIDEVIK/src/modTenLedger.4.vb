@@ -51,6 +51,9 @@ Partial Module modTenLedger
             drw("Balance") = 0
 
             If Post Then drw("Post_Date") = PDate
+            ' A posted reversal settles the charge: it and the reversal are fully applied (as the
+            ' ledger marks settled rows, zeroOutPrevious), so no receipt or direct deposit pays it again.
+            If Post Then ds.TCharge.FindByRecnum(TCharge("Recnum")).AmtApplied = TCharge("Charge")
             drw("Date_Update") = Now
             drw("Updated_by") = gUser.Name
             drw.EndEdit() : bs.EndEdit()
@@ -65,6 +68,7 @@ Partial Module modTenLedger
                 CRS.Edit()
                 modPosting.PostAccrualCharges(CRS, PDate)
                 UseTenantCredit(CRS)
+                CRS.Fields("AmtApplied").Value = CRS.Fields("Charge").Value
                 CRS.Update()
                 CRS.Close()
                 ' As CreateCharge does once a posted charge is saved.
