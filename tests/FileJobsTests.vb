@@ -310,19 +310,20 @@ Public Class FileJobsTests
             f.ComboBox3.Items.Add("Lockbox")
             f.ComboBox3.Text = "Lockbox"
             f.ReadImportTemplate(Template("bank.lit", "First Bank", "1010", "5", "Name,LegacyID,Postdate,Amount,CheckNbr"))
-            f.txtImportFile.Text = Template("bank.lbx", "Ann Smith,T-101,121526,850.00,1234", "Bob Jones,X-999,121526,10.00,77")
+            f.txtImportFile.Text = Template("bank.lbx", "Ann Smith,T-101,121526,850.00,1234", "Bob Jones,X-999,121526,10.00,77", "Ann Smith,T-101,121526,20.00,1235")
             f.ImportLockboxData()
             f.CreateLegacyLockboxGrid()
             Assert.Equal("Record 2: Bob Jones, X-999, 121526, 10.00, 77", f.lstError.Items(0).ToString)
             Assert.Equal("1 record failed to import.", f.Label23.Text)
             f.CreateLockboxReceipts()
         End Using
-        Dim rc = Rows(DbFile, "SELECT * FROM Receipts")
-        Assert.Equal(1, rc.RecordCount)
+        Dim rc = Rows(DbFile, "SELECT * FROM Receipts ORDER BY Check_Nbr")
+        Assert.Equal(2, rc.RecordCount)
         Assert.Equal(850D, CDec(rc.Fields("Check_Amt").Value))
-        ' Autopost is on in this database: the receipt is posted to the cash account.
+        ' Autopost is on in this database: the receipts are posted to the cash account.
         Assert.Equal(1, CInt(rc.Fields("PostStatus").Value))
-        Assert.Equal(850D, CDec(Rows(DbFile, "SELECT SUM(Debit) FROM Trans WHERE Account = '1010'").Fields(0).Value))
+        Assert.Equal(2, Rows(DbFile, "SELECT DISTINCT Receipt_ID FROM ReceiptItems").RecordCount)
+        Assert.Equal(870D, CDec(Rows(DbFile, "SELECT SUM(Debit) FROM Trans WHERE Account = '1010'").Fields(0).Value))
     End Sub
 
     ' The old (BRIDEVIK 2007/Classic) layout as the import reads it: each table with the columns

@@ -180,7 +180,7 @@ Partial Module modTenLedger
 
         With receipt
 
-            .AddNew()
+            .Position = .IndexOf(.AddNew())
             .Current("ID") = recid
             .Current("Group_ID") = groupid
             .Current("Property_ID") = ten.Current("Property_ID")
@@ -215,7 +215,7 @@ Partial Module modTenLedger
                     charges += 1
                     amt = Min(amtpaid, (row("Charge") - row("AmtApplied")))
                     With receiptdetail
-                        .AddNew()
+                        .Position = .IndexOf(.AddNew())
 
                         .Current("Receipt_Id") = recid
                         .Current("CAM_Id") = row("ID")
@@ -249,7 +249,7 @@ Partial Module modTenLedger
         If amtpaid > 0 Then
             charges += 1
             With receiptdetail
-                .AddNew()
+                .Position = .IndexOf(.AddNew())
 
                 .Current("Receipt_Id") = recid
                 .Current("Check_nbr") = CheckNbr
