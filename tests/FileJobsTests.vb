@@ -183,7 +183,8 @@ Public Class FileJobsTests
         Dim exp = Path.Combine(Dir, "remote.exp")
         IO.File.Copy(DbFile, exp)
         Dim db = New DAO.DBEngine().OpenDatabase(exp)
-        db.Execute("UPDATE Tenant SET DisplayName = 'Ann Smith-Jones'")
+        ' The city, empty here, is filled there.
+        db.Execute("UPDATE Tenant SET DisplayName = 'Ann Smith-Jones', City = 'Salem'")
         db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('88888888-8888-8888-8888-888888888888', 'Birch Electric', 0)")
         db.Close()
         Using f As New frmImport
@@ -196,6 +197,7 @@ Public Class FileJobsTests
             f.AppendRemoteUpdates()
         End Using
         Assert.Equal("Ann Smith-Jones", Rows(DbFile, "SELECT DisplayName FROM Tenant").Fields(0).Value)
+        Assert.Equal("Salem", Rows(DbFile, "SELECT City FROM Tenant").Fields(0).Value)
         Assert.Equal(2, Rows(DbFile, "SELECT * FROM Vendor").RecordCount)
     End Sub
 

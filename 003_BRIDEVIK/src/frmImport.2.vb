@@ -105,11 +105,11 @@ Partial Public Class frmImport
                                 If bridevikRs1.RecordCount > 0 Then
                                     'Records exist: Update records
                                     For Each myfield As DAO.Field In bridevikRs1.Fields
-                                        ' A remote Null never overwrites a local value. Each
-                                        ' differing field gets its own Edit/Update on the first
-                                        ' matching local row.
+                                        ' A remote Null never overwrites a local value; a local
+                                        ' Null takes the remote one. Each differing field gets its
+                                        ' own Edit/Update on the first matching local row.
                                         If Not IsDBNull(bridevikRstable.Fields(myfield.Name).Value) Then
-                                            If myfield.Value <> bridevikRstable.Fields(myfield.Name).Value Then
+                                            If IsDBNull(myfield.Value) OrElse myfield.Value <> bridevikRstable.Fields(myfield.Name).Value Then
                                                 bridevikRs1.Edit()
                                                 myfield.Value = bridevikRstable.Fields(myfield.Name).Value
                                                 bridevikRs1.Update()
