@@ -183,7 +183,8 @@ Public Class FileJobsTests
         Dim exp = Path.Combine(Dir, "remote.exp")
         IO.File.Copy(DbFile, exp)
         Dim db = New DAO.DBEngine().OpenDatabase(exp)
-        db.Execute("UPDATE Tenant SET DisplayName = 'Ann Smith-Jones'")
+        ' The city, empty here, is filled there.
+        db.Execute("UPDATE Tenant SET DisplayName = 'Ann Smith-Jones', City = 'Salem'")
         db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('88888888-8888-8888-8888-888888888888', 'Birch Electric', 0)")
         db.Close()
         Using f As New frmImport
@@ -196,6 +197,7 @@ Public Class FileJobsTests
             f.AppendRemoteUpdates()
         End Using
         Assert.Equal("Ann Smith-Jones", Rows(DbFile, "SELECT DisplayName FROM Tenant").Fields(0).Value)
+        Assert.Equal("Salem", Rows(DbFile, "SELECT City FROM Tenant").Fields(0).Value)
         Assert.Equal(2, Rows(DbFile, "SELECT * FROM Vendor").RecordCount)
     End Sub
 
@@ -324,19 +326,20 @@ Public Class FileJobsTests
             f.ComboBox3.Items.Add("Lockbox")
             f.ComboBox3.Text = "Lockbox"
             f.ReadImportTemplate(Template("bank.lit", "First Bank", "1010", "5", "Name,LegacyID,Postdate,Amount,CheckNbr"))
-            f.txtImportFile.Text = Template("bank.lbx", "Ann Smith,T-101,121526,850.00,1234", "Bob Jones,X-999,121526,10.00,77")
+            f.txtImportFile.Text = Template("bank.lbx", "Ann Smith,T-101,121526,850.00,1234", "Bob Jones,X-999,121526,10.00,77", "Ann Smith,T-101,121526,20.00,1235")
             f.ImportLockboxData()
             f.CreateLegacyLockboxGrid()
             Assert.Equal("Record 2: Bob Jones, X-999, 121526, 10.00, 77", f.lstError.Items(0).ToString)
             Assert.Equal("1 record failed to import.", f.Label23.Text)
             f.CreateLockboxReceipts()
         End Using
-        Dim rc = Rows(DbFile, "SELECT * FROM Receipts")
-        Assert.Equal(1, rc.RecordCount)
+        Dim rc = Rows(DbFile, "SELECT * FROM Receipts ORDER BY Check_Nbr")
+        Assert.Equal(2, rc.RecordCount)
         Assert.Equal(850D, CDec(rc.Fields("Check_Amt").Value))
-        ' Autopost is on in this database: the receipt is posted to the cash account.
+        ' Autopost is on in this database: the receipts are posted to the cash account.
         Assert.Equal(1, CInt(rc.Fields("PostStatus").Value))
-        Assert.Equal(850D, CDec(Rows(DbFile, "SELECT SUM(Debit) FROM Trans WHERE Account = '1010'").Fields(0).Value))
+        Assert.Equal(2, Rows(DbFile, "SELECT DISTINCT Receipt_ID FROM ReceiptItems").RecordCount)
+        Assert.Equal(870D, CDec(Rows(DbFile, "SELECT SUM(Debit) FROM Trans WHERE Account = '1010'").Fields(0).Value))
     End Sub
 
     ' The old (BRIDEVIK 2007/Classic) layout as the import reads it: each table with the columns
