@@ -145,27 +145,32 @@ Public Class PayablesJobsTests
     End Sub
 
     ' J033, Payables > Post Voided Checks: a posted check that was voided (status 4) is reversed,
-    ' so its accounts come back to what they were.
+    ' so its accounts come back to what they were; a Semi-Annually template (its period 4 kept in
+    ' PostStatus) is no voided check.
     <Fact>
     Public Sub PostVoidedChecksReversesTheEntries()
         AddCheck("1000", 0, "5300", 250D)
         Post("Disbursements")
         Assert.Equal(-250D, Balance("1010"))
         Db.Execute("UPDATE Checks SET PostStatus = 4")
+        NewTemplate("Semi-Annually", "60.00")
         Dim f = Post("VoidChecks")
         Assert.Equal("Post Void Checks", f.Text)
         Assert.Equal(0D, Balance("1010"))
         Assert.Equal(0D, Balance("5300"))
         Assert.Equal(2, Rows("SELECT * FROM Trans WHERE Check_Nbr LIKE '%REV%'").RecordCount)
-        Assert.Equal(2, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+        Assert.Equal(2, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr = '1000'").Fields(0).Value))
+        Assert.Equal(4, CInt(Rows("SELECT PostStatus FROM Checks WHERE Type = 3").Fields(0).Value))
     End Sub
 
     ' J030, Payables > Post Accounts Payable on a cash-method checkbook: the payable (status 3)
-    ' credits the checkbook's payable account, not cash, and debits the expense.
+    ' credits the checkbook's payable account, not cash, and debits the expense; a Quarterly
+    ' template (its period 3 kept in PostStatus) is no payable.
     <Fact>
     Public Sub PostAccountsPayableCreditsThePayableAccount()
         Db.Execute("UPDATE CheckBook SET Accounting_Method = 1")
         Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        NewTemplate("Quarterly", "210.00")
         AddCheck("1000", 3, "5300", 120D)
         Dim f = Post("Payables")
         Assert.Equal("Post Accounts Payable", f.Text)
@@ -173,7 +178,8 @@ Public Class PayablesJobsTests
         Assert.Equal(120D, Balance("5300"))
         Assert.Equal(0D, Balance("1010"))
         ' Status 0: the check is now listed for Post Checks, which pays the payable from cash.
-        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr = '1000'").Fields(0).Value))
+        Assert.Equal(3, CInt(Rows("SELECT PostStatus FROM Checks WHERE Type = 3").Fields(0).Value))
     End Sub
 
     ' J032, Payables > Post Miscellaneous Disbursements: the disbursement debits its account and
@@ -268,14 +274,19 @@ Public Class PayablesJobsTests
         Assert.Equal(0D, Balance("2100"))
     End Sub
 
+    ' J024, a template check: its period is picked instead of a number.
+    Private Sub NewTemplate(ByVal period As String, ByVal amount As String)
+        Dim f = NewCheck("Permanent (Template)", amount)
+        Assert.True(f.cmbPeriod.Visible)
+        f.cmbPeriod.Text = period
+        f.btnSave.PerformClick()
+    End Sub
+
     ' J024 template check, then J028, Payables > Set Up Template (Permanent) Checks > Create: the
     ' template (type 3, a period instead of a number) gives a regular check with the next number.
     <Fact>
     Public Sub ChecksAreCreatedFromTemplates()
-        Dim f = NewCheck("Permanent (Template)", "500.00")
-        Assert.True(f.cmbPeriod.Visible)
-        f.cmbPeriod.Text = "Monthly"
-        f.btnSave.PerformClick()
+        NewTemplate("Monthly", "500.00")
         Dim tpl = Rows("SELECT * FROM Checks")
         Assert.Equal(1, tpl.RecordCount)
         Assert.Equal(3, CInt(tpl.Fields("Type").Value))
@@ -393,9 +404,11 @@ Public Class PayablesJobsTests
     End Sub
 
     ' J026: a manual check edited and saved stays manual; a printed check may be voided or marked
-    ' for reprint; a Show choice that lists nothing leaves nothing to void or save.
+    ' for reprint; a Show choice that lists nothing leaves nothing to void or save; a Monthly
+    ' template (its period 2 kept in PostStatus) is no voided check.
     <Fact>
     Public Sub EditedCheckKeepsItsPrintChoiceAndAnEmptyListOffersNoVoid()
+        NewTemplate("Monthly", "75.00")
         AddCheck("1000", 0, "5300", 100D)
         Dim f As New frmCheck
         f.SetType = "Check"
@@ -403,8 +416,8 @@ Public Class PayablesJobsTests
         Shown(f)
         Assert.True(f.RadioButton2.Checked)
         f.btnSave.PerformClick()
-        Assert.False(CBool(Rows("SELECT SystemPrint FROM Checks").Fields(0).Value))
-        Db.Execute("UPDATE Checks SET PostStatus = 1, Print = True, SystemPrint = True")
+        Assert.False(CBool(Rows("SELECT SystemPrint FROM Checks WHERE Type = 4").Fields(0).Value))
+        Db.Execute("UPDATE Checks SET PostStatus = 1, Print = True, SystemPrint = True WHERE Type = 4")
         f.ChecksTableAdapter.Fill(f._2008dataDataSet.Checks)
         f.ToolStripDropDownButton1.Text = "Posted Items"
         Assert.True(f.btnVoid.Enabled)
@@ -413,6 +426,8 @@ Public Class PayablesJobsTests
         Assert.Equal(0, f.ChecksBindingSource.Count)
         Assert.False(f.btnVoid.Enabled)
         Assert.False(f.btnSave.Enabled)
+        f.ToolStripDropDownButton1.Text = "Voided Items"
+        Assert.Equal(0, f.ChecksBindingSource.Count)
     End Sub
 
     ' Payables > Edit or Delete Vendors: the vendor's checks posted this calendar and fiscal year
@@ -507,6 +522,13 @@ Public Class PayablesJobsTests
         Assert.Equal("5200", f.UsrCheckItems2.Item(1).UsrAcct1.Account)
         Assert.Equal(125D, f.UsrCheckItems2.Item(1).Amount)
         Assert.Equal("Elm Court", f.UsrCheckItems2.Item(1).cmbProperty.Text)
+        ' The payee typed after the calculation lets the check be saved.
+        Assert.False(f.btnSave.Enabled)
+        f.Vendor_NameTextBox1.Text = "Oak Realty"
+        Assert.True(f.btnSave.Enabled)
+        f.ckPost.Checked = False
+        f.btnSave.PerformClick()
+        Assert.Equal(125D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE Vendor_Name = 'Oak Realty'").Fields(0).Value))
     End Sub
 
     ' J024 Cancel: the check not saved is dropped and its window goes for good, so the menu's
@@ -573,13 +595,15 @@ Public Class PayablesJobsTests
     End Sub
 
     ' The Post... menus are enabled from what waits in the database: unposted checks, payables of
-    ' a cash-method checkbook, voided checks and miscellaneous disbursements.
+    ' a cash-method checkbook, voided checks and miscellaneous disbursements; templates are none.
     <Fact>
     Public Sub PostMenusCountWhatWaits()
         Dim ds = Main._2008dataDataSet
         AddCheck("1000", 0, "5300", 100D)
         AddCheck("1001", 3, "5300", 40D)
         AddCheck("1002", 4, "5300", 25D)
+        NewTemplate("Quarterly", "40.00")
+        NewTemplate("Semi-Annually", "25.00")
         Dim total As Decimal
         Assert.Equal(1, CountPostableDisbursements(Group, ds, total, 0, 0))
         Assert.Equal(100D, total)

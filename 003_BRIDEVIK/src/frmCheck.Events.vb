@@ -28,7 +28,7 @@ Partial Class frmCheck
             Case "Posted Items" : f &= " and Poststatus = 1 and Type <> 3"
             Case "Unposted Items" : f &= " and (Poststatus = 0 or Poststatus is null) and Type <> 3"
             Case "Unprinted Items" : f &= " and SystemPrint = true and Print = false and Type <> 3"
-            Case "Voided Items" : f &= " and Poststatus = 2"
+            Case "Voided Items" : f &= " and Poststatus = 2 and Type <> 3"
         End Select
         ChecksBindingSource.Filter = f
         ' Mono raises no CurrentChanged when the filter leaves the list empty.
@@ -78,12 +78,17 @@ Partial Class frmCheck
         End If
     End Sub
 
+    ' A payee typed in lets the check be saved, as a payee picked does.
+    Private Sub Vendor_NameTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Vendor_NameTextBox1.TextChanged
+        EnableSave()
+    End Sub
+
     ' These events need no reaction: paint, clicks on labels, a group box entered, the
     ' owner grid's other clicks (CellClick reacts), the list's drop-down button (its selection
-    ' filters), and boxes that only show values (balances, words, type, payee).
+    ' filters), and boxes that only show values (balances, words, type).
     Private Sub NoReaction() Handles BindingNavigator1.RefreshItems, GroupBox2.Enter, OwnerDataGridView.CellContentClick, _
             OwnerDataGridView.CellMouseClick, Panel1.Paint, RectangleShape3.Click, SplitContainer1.Paint, TextBox1.TextChanged, _
-            TextBox2.TextChanged, ToolStripDropDownButton1.Click, ToolStripLabel1.Click, UsrAcct1.Load, Vendor_NameTextBox1.TextChanged, _
+            TextBox2.TextChanged, ToolStripDropDownButton1.Click, ToolStripLabel1.Click, UsrAcct1.Load, _
             lblwords.Click, lblwords.TextChanged, txtType.TextChanged
     End Sub
 End Class

@@ -74,11 +74,12 @@ Partial Public Class frmPost
         ' Every filter limits rows to the checkbook current on frmMain, compared as a quoted
         ' string. For example, an ID of 12 gives "Group_ID ='12' and ...". The PostStatus value
         ' picked out differs by kind: 4 for void checks, 3 for payables, 0 for receivables,
-        ' disbursements and charges.
+        ' disbursements and charges. A template check (type 3) keeps its period there, so the
+        ' check lists leave templates out.
         Select Case NewType
             Case "VoidChecks"
 
-                ChecksBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and poststatus =4 "
+                ChecksBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and poststatus =4 and type<> 3"
                 PostDataType = "Void Checks"
 
 
@@ -89,7 +90,7 @@ Partial Public Class frmPost
 
                 RowCount = ReceiptsDataGridView.RowCount > 0
             Case "Payables"
-                ChecksBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and (PostStatus =3)"
+                ChecksBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and (PostStatus =3) and type<> 3"
                 PostDataType = "Accounts Payable"
                 ' Payables and Disbursements relabel RadioButton1 as "Due Date".
                 RadioButton1.Text = "Due Date"

@@ -530,9 +530,9 @@ Public Module modGLFunctions
         Return CountRows(ds.Receipts, Function(r) IsGroup(r, GroupID) AndAlso Amount(r("PostStatus")) = 0, "Check_Amt", TotalAmount, SmallestAmount, LargestAmount)
     End Function
 
-    ''' <summary>Payables of the checkbook waiting to be posted (PostStatus 3).</summary>
+    ''' <summary>Payables of the checkbook waiting to be posted (PostStatus 3), templates aside.</summary>
     Public Function CountPostableAccountsPayables(ByVal GroupID As Object, ByVal ds As _2008dataDataSet, ByRef TotalAmount As Decimal, ByRef SmallestAmount As Decimal, ByRef LargestAmount As Decimal) As Integer
-        Return CountRows(ds.Checks, Function(r) IsGroup(r, GroupID) AndAlso Amount(r("PostStatus")) = 3, "Check_Amt", TotalAmount, SmallestAmount, LargestAmount)
+        Return CountRows(ds.Checks, Function(r) IsGroup(r, GroupID) AndAlso Amount(r("PostStatus")) = 3 AndAlso Amount(r("Type")) <> 3, "Check_Amt", TotalAmount, SmallestAmount, LargestAmount)
     End Function
 
     ''' <summary>Checks of the checkbook to post (PostStatus 0, printed when the system prints them), templates aside.</summary>
@@ -541,9 +541,9 @@ Public Module modGLFunctions
                              AndAlso (Flag(r("Print")) OrElse Not Flag(r("SystemPrint"))), "Check_Amt", TotalAmount, SmallestAmount, LargestAmount)
     End Function
 
-    ''' <summary>Voided or changed checks of the checkbook waiting to be posted (PostStatus 4).</summary>
+    ''' <summary>Voided or changed checks of the checkbook waiting to be posted (PostStatus 4), templates aside.</summary>
     Public Function CountPostableChangevoid(ByVal GroupID As Object, ByVal ds As _2008dataDataSet, ByRef TotalAmount As Decimal, ByRef SmallestAmount As Decimal, ByRef LargestAmount As Decimal) As Integer
-        Return CountRows(ds.Checks, Function(r) IsGroup(r, GroupID) AndAlso Amount(r("PostStatus")) = 4, "Check_Amt", TotalAmount, SmallestAmount, LargestAmount)
+        Return CountRows(ds.Checks, Function(r) IsGroup(r, GroupID) AndAlso Amount(r("PostStatus")) = 4 AndAlso Amount(r("Type")) <> 3, "Check_Amt", TotalAmount, SmallestAmount, LargestAmount)
     End Function
 
     ''' <summary>Tenant charges and credits of the checkbook not posted yet.</summary>
