@@ -118,6 +118,14 @@ Public Class StartJobsTests
         Assert.Equal("Logged in: Admin, Administrator", Main.lblLogin.Text)
         Dim rs = New DAO.DBEngine().OpenDatabase(file).OpenRecordset("SELECT Version FROM dbDefault")
         Assert.Equal("10.0.0.0", rs.Fields("Version").Value)
+        ' Toolbar Checkbooks on the new database opens the window on its new-checkbook choices, with
+        ' nothing thrown (in the running program a throw there began its closing).
+        Dim thrown As Exception = Nothing
+        Dim onThrow As Threading.ThreadExceptionEventHandler = Sub(s, e) thrown = e.Exception
+        AddHandler Application.ThreadException, onThrow
+        Assert.True(Shown(New frmCheckbook With {.Position = Main.CheckBookBindingSource.Position}).pnlNew.Visible)
+        RemoveHandler Application.ThreadException, onThrow
+        Assert.Null(thrown)
     End Sub
 
     ' J001 and J129: the database opened last is reopened at the next start (the history read back

@@ -24,7 +24,7 @@ Partial Public Class frmCheckbook
         CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
         ' Position is the row of the main window's list, which is in name order: the window opens on
         ' that checkbook's row of its own list.
-        If DefaultPosition < frmMain.CheckBookBindingSource.Count Then DefaultPosition = CheckBookBindingSource.Find("ID", frmMain.CheckBookBindingSource(DefaultPosition)("ID"))
+        If DefaultPosition >= 0 AndAlso DefaultPosition < frmMain.CheckBookBindingSource.Count Then DefaultPosition = CheckBookBindingSource.Find("ID", frmMain.CheckBookBindingSource(DefaultPosition)("ID"))
     End Sub
 
     Private Sub Checkbook_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
