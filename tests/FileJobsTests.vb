@@ -282,6 +282,18 @@ Public Class FileJobsTests
         ck.CheckBookBindingSource.Current("Description") = "Second account"
         ck.btnSave.PerformClick()
         Assert.Equal("Birch Lane", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
+        ' Add new (the chart copied from a checkbook) and Delete leave it on the toolbar's checkbook too.
+        ck.BindingNavigatorAddNewItem.PerformClick()
+        ck.rbca2.Checked = True
+        ck.cmbDefCK.SelectedIndex = 0
+        ck.btnNewCheckbook.PerformClick()
+        Assert.Equal(3, Rows(DbFile, "SELECT * FROM CheckBook").RecordCount)
+        Assert.Equal("Birch Lane", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
+        ck.CheckBookBindingSource.Position = ck.CheckBookBindingSource.Find("CheckBook_Name", "New Checkbook")
+        Answer(Function(f) IsMessage(f, "Delete Checkbook 'New Checkbook'"), Sub(f) f.DialogResult = DialogResult.Yes)
+        ck.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal(2, Rows(DbFile, "SELECT * FROM CheckBook").RecordCount)
+        Assert.Equal("Birch Lane", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
     End Sub
 
     Private Function Template(ByVal name As String, ByVal ParamArray lines() As String) As String

@@ -411,6 +411,7 @@ Partial Public Class frmCheckbook
         ' bInitDate is held True only while frmMain's checkbook table is refilled.
         My.Forms.frmMain.bInitDate = True
         My.Forms.frmMain.CheckBookTableAdapter.Fill(My.Forms.frmMain._2008dataDataSet.CheckBook)
+        My.Forms.frmMain.RebindCheckbooks()
         SetDefaultInterface()
         pnlNew.Visible = False
         My.Forms.frmMain.bInitDate = False
@@ -442,6 +443,7 @@ Partial Public Class frmCheckbook
                 ' refill.
                 My.Forms.frmMain.bInitDate = True
                 My.Forms.frmMain.CheckBookTableAdapter.Fill(My.Forms.frmMain._2008dataDataSet.CheckBook)
+                My.Forms.frmMain.RebindCheckbooks()
                 My.Forms.frmMain.bInitDate = False
                 My.Forms.frmMain.PropertyTableAdapter.Fill(My.Forms.frmMain._2008dataDataSet._Property)
                 CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
