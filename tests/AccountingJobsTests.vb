@@ -312,11 +312,12 @@ Public Class AccountingJobsTests
     End Function
 
     ' J061, New Journal Entries: a debit with its offsetting credit saved as two unposted entries
-    ' numbered from the checkbook's next journal number.
+    ' numbered from the checkbook's next journal number; the toolbar keeps showing the checkbook.
     <Fact>
     Public Sub NewJournalEntryWithOffset()
         Db.Execute("UPDATE CheckBook SET Next_Journal_Nbr = 1000")
         ReloadMain()
+        Main.ddCheckbooks.ComboBox.BindingContext = Main.BindingContext
         Dim f = Journal(True)
         f.UsrAcct1.Account = "5300"
         f.ComboBox1.Text = "Debit"
@@ -341,6 +342,7 @@ Public Class AccountingJobsTests
         Assert.Equal("1010", je.Fields("Account").Value)
         Assert.Equal(75D, CDec(je.Fields("Credit").Value))
         Assert.Equal(1002, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
+        Assert.Equal(Group, Main.ddCheckbooks.ComboBox.SelectedItem("ID"))
     End Sub
 
     Private Sub AddJournal(ByVal nbr As Integer, ByVal account As String, ByVal debit As Decimal, ByVal credit As Decimal, Optional ByVal recur As Boolean = False)

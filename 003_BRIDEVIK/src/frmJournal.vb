@@ -415,8 +415,7 @@ Public Class frmJournal
                         frmMain.CheckBookTableAdapter.Update(frmMain._2008dataDataSet.CheckBook)
                         frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
                         frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
-                        ' Mono's checkbook list draws its items from the rows, which the Fill replaced.
-                        frmMain.CheckBookBindingSource.ResetBindings(False)
+                        frmMain.RebindCheckbooks()
                     End If
 
                 End If
