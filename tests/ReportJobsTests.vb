@@ -25,7 +25,8 @@ Public Class ReportJobsTests
         Db = New DAO.DBEngine().OpenDatabase(dbFile)
         Group = NewDefaultCheckbook(Db)
         guPropertyID = Prop
-        Db.Execute("UPDATE CheckBook SET Fiscal_End = #12/31/2026#, Acct_Cash = '1010'")
+        ' No date format, as a checkbook imported from BRIDEVIK 2007 has.
+        Db.Execute("UPDATE CheckBook SET Fiscal_End = #12/31/2026#, Acct_Cash = '1010', DateFormat = Null")
         Db.Execute("DELETE FROM MICR")
         Db.Execute("INSERT INTO MICR (Group_ID, Account, Acct_Name, Bank_Name, Check_Style, NextCheckNbr) VALUES ('" & Group.ToString & "', '1010', 'Elm Court LLC', 'First Bank', 12, 1003)")
         Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop.ToString & "', '" & Group.ToString & "', 'Elm Court')")
@@ -75,9 +76,11 @@ Public Class ReportJobsTests
     End Function
 
     ' J029, Payables > Print Checks: the unprinted check, and not the printed one, is queued, and
-    ' Preview shows it on the layout of the account's check style, with its print date saved.
+    ' Preview shows it on the layout of the account's check style, with its print date saved. The
+    ' checkbook's missing date format is saved, and the toolbar keeps showing the checkbook.
     <Fact>
     Public Sub PrintChecksPreviewsTheUnprintedChecksOnTheirLayout()
+        Main.ddCheckbooks.ComboBox.BindingContext = Main.BindingContext
         ' As Payables > Print Checks (DisplayCheckPrinting) shows it, without the main window around it.
         Dim f = BRIDEVIK.My.MyProject.Forms.frmPrintChecks
         f.Show()
@@ -93,6 +96,8 @@ Public Class ReportJobsTests
         Assert.Contains("Elm Court LLC", listing)
         Assert.Contains("75", listing)
         Assert.Equal(Today, CDate(Db.OpenRecordset("SELECT Print_Date FROM Checks WHERE Check_Nbr = '1002'").Fields(0).Value))
+        Assert.Equal("MM/DD/YYYY", Rows("SELECT DateFormat FROM CheckBook").Fields(0).Value)
+        Assert.Equal(Group, Main.ddCheckbooks.ComboBox.SelectedItem("ID"))
     End Sub
 
     ' J042, frmReceipts > Print Receipts: the one receipt goes to the printer on the tenant receipt

@@ -109,8 +109,7 @@ Public Class frmPrintChecks
             frmMain.CheckBookTableAdapter.Update(frmMain._2008dataDataSet.CheckBook)
             frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
             frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
-            ' Mono's checkbook list draws its items from the rows, which the Fill replaced.
-            frmMain.CheckBookBindingSource.ResetBindings(False)
+            frmMain.RebindCheckbooks()
         End If
 
         ' The new print dates are saved before printing. Fill reloads the table (ClearBeforeFill
