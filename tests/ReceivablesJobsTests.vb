@@ -220,23 +220,27 @@ Public Class ReceivablesJobsTests
     End Sub
 
     ' J050, Receivables > Post Direct Deposits: each direct-deposit tenant gets a receipt of the
-    ' deposit amount, spread over the open rent, and posted (cash debit, A/R credit).
+    ' deposit amount, spread over the open rent, the rest kept as prepaid rent, and posted (cash
+    ' debit, A/R credit); the rent is paid.
     <Fact>
     Public Sub DirectDepositBecomesAPostedReceipt()
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Db.Execute("UPDATE Tenant SET DD_Amount = 850")
         Dim f As New frmPost
         f.SetType = "DirectDeposits"
         Shown(f)
         f.btnPost.PerformClick()
         Dim r = Rows("SELECT * FROM Receipts")
         Assert.Equal(1, r.RecordCount)
-        Assert.Equal(800D, CDec(r.Fields("Check_Amt").Value))
+        Assert.Equal(850D, CDec(r.Fields("Check_Amt").Value))
         Assert.Equal(1, CInt(r.Fields("PostStatus").Value))
         Assert.Equal(800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE CAM_Description = 'Rent for March 2026'"))
-        Assert.Equal(800D, Ledger("1010"))
-        Assert.Equal(0D, Ledger("1200"))
-        Assert.Equal(0D, Balance())
+        Assert.Equal(800D, Sum("SELECT AmtApplied FROM TCharge WHERE Description = 'Rent for March 2026'"))
+        Assert.Equal(-50D, Sum("SELECT AmtApplied FROM TCharge WHERE Type = -1"))
+        Assert.Equal(850D, Ledger("1010"))
+        Assert.Equal(-50D, Ledger("1200"))
+        Assert.Equal(-50D, Balance())
         Assert.Equal(f.DateTimePicker1.Value.Date, CDate(Rows("SELECT DD_DateProcessed FROM Tenant WHERE ID = '" & Tenant.ToString & "'").Fields(0).Value).Date)
     End Sub
 

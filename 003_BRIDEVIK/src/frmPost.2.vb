@@ -176,6 +176,8 @@ Partial Public Class frmPost
                                 ReceiptItemsBindingSource.Current("Cam_Description") = tdrv("Description")
                                 ReceiptItemsBindingSource.Current("CAM_Account") = tdrv("Account")
                                 ReceiptItemsBindingSource.Current("CAM_Amount") = CamAmount
+                                ' Typed as the receipt window types a line paying a charge (posting reads the type).
+                                ReceiptItemsBindingSource.Current("Type") = ChargeType.Payment
                                 AmtLeft = AmtLeft - CamAmount
                                 ReceiptItemsBindingSource.EndEdit()
                             End If
@@ -192,6 +194,9 @@ Partial Public Class frmPost
                     ReceiptItemsBindingSource.Current("Cam_Description") = "Prepaid"
                     ReceiptItemsBindingSource.Current("CAM_Account") = GetDefaultAccount(Trec("Group_ID"), AcctType.Rent)
                     ReceiptItemsBindingSource.Current("CAM_Amount") = AmtLeft
+                    ' A prepaid line, as the receipt window writes one: no charge and type Prepaid.
+                    ReceiptItemsBindingSource.Current("CAM_Id") = Guid.Empty
+                    ReceiptItemsBindingSource.Current("Type") = ChargeType.Prepaid
 
                     ReceiptItemsBindingSource.EndEdit()
                 End If
