@@ -132,16 +132,19 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
-    ' J093/J094, Toolbar Tenants > New: a tenant added to unit 101 and saved.
+    ' J093/J094, Toolbar Tenants > New: a tenant added to unit 101 and saved, with its alternate
+    ' contact and its employment as two rows.
     <Fact>
     Public Sub TenantIsAddedToAUnit()
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        tf.BindingNavigatorAddNewItem.PerformClick()
         tf.cmNewTenUnit.Text = "101"
         tf.btnNewTen.PerformClick()
-        tf.UsrTenant11.TenantBindingSource.Current("Surname") = "Park"
-        tf.UsrTenant11.TenantBindingSource.Current("DisplayName") = "Bo Park"
+        tf.UsrTenant11.LastName.Text = "Park"
+        tf.UsrTenant11.LastName.DataBindings("Text").WriteValue()
         tf.btnSave.PerformClick()
         Assert.Equal(Unit.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
+        Assert.Equal(2, Rows("SELECT * FROM TenantAlternates WHERE Alternate <> Employment").RecordCount)
     End Sub
 
     ' J095: deleting a tenant removes it and its ledger.

@@ -13,7 +13,7 @@ Partial Module modTenLedger
     Public Sub AddAlternates(ByVal tenantrow As DataRowView, ByRef Tenalts As BindingSource, ByRef ds As DataSet)
 
         With Tenalts
-            .AddNew()
+            .Position = .IndexOf(.AddNew())
             .Current("ID") = System.Guid.NewGuid
             .Current("Tenant_ID") = tenantrow("ID")
             .Current("Group_ID") = tenantrow("Group_ID")
@@ -25,7 +25,7 @@ Partial Module modTenLedger
             .Current("Date_Update") = CDate(Now.ToShortDateString)
             .Current("Updated_by") = gUser.Name
 
-            .AddNew()
+            .Position = .IndexOf(.AddNew())
             .Current("ID") = System.Guid.NewGuid
             .Current("Tenant_ID") = tenantrow("ID")
             .Current("Group_ID") = tenantrow("Group_ID")
