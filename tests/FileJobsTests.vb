@@ -340,6 +340,8 @@ Public Class FileJobsTests
         Assert.Equal(1, CInt(rc.Fields("PostStatus").Value))
         Assert.Equal(2, Rows(DbFile, "SELECT DISTINCT Receipt_ID FROM ReceiptItems").RecordCount)
         Assert.Equal(870D, CDec(Rows(DbFile, "SELECT SUM(Debit) FROM Trans WHERE Account = '1010'").Fields(0).Value))
+        ' With no charge open, each receipt is kept as prepaid rent.
+        Assert.Equal(-870D, CDec(Rows(DbFile, "SELECT SUM(AmtApplied) FROM TCharge WHERE Type = -1").Fields(0).Value))
     End Sub
 
     ' The old (BRIDEVIK 2007/Classic) layout as the import reads it: each table with the columns

@@ -223,6 +223,8 @@ Partial Module modTenLedger
                         .Current("Cam_Description") = row("Description")
                         .Current("CAM_Account") = row("Account")
                         .Current("CAM_Amount") = amt
+                        ' Typed as the receipt window types a line paying a charge (posting reads the type).
+                        .Current("Type") = ChargeType.Payment
                         .Current("Date_Update") = Now
                         .Current("Updated_By") = gUser.Name
 
@@ -245,13 +247,15 @@ Partial Module modTenLedger
                 End If
             End If
         Next
-        ' The remainder becomes a Rent item with no CAM_Id.
+        ' The remainder becomes a prepaid Rent item with an empty CAM_Id, as the receipt window writes one.
         If amtpaid > 0 Then
             charges += 1
             With receiptdetail
                 .Position = .IndexOf(.AddNew())
 
                 .Current("Receipt_Id") = recid
+                .Current("CAM_Id") = Guid.Empty
+                .Current("Type") = ChargeType.Prepaid
                 .Current("Check_nbr") = CheckNbr
                 .Current("Cam_Description") = "Prepaid Rent"
                 .Current("CAM_Account") = GetDefaultAccount(groupid, AcctType.Rent)
