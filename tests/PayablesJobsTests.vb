@@ -532,10 +532,12 @@ Public Class PayablesJobsTests
     End Sub
 
     ' J024 Cancel: the check not saved is dropped and its window goes for good, so the menu's
-    ' next New Checks starts a new check instead of bringing back this one over a check on file.
+    ' next New Checks starts a new check instead of bringing back this one over a check on file,
+    ' here another checkbook's.
     <Fact>
     Public Sub CancelledCheckLeavesItsWindowAndTheChecksOnFile()
         Dim other = AddCheck("1000", 3, "5300", 100D)
+        Db.Execute("UPDATE Checks SET Group_Id = '" & Guid.NewGuid.ToString & "'")
         Dim f = NewCheck("Regular", "75.00")
         f.btnClear.PerformClick()
         Assert.True(f.IsDisposed)

@@ -144,6 +144,9 @@ Partial Public Class frmCheck
         OwnerTableAdapter.Fill(Me._2008dataDataSet.Owner)
         ComboBox1.Text = "Regular"
 
+        ' Set before the cash account below starts the new check: Mono keeps a new row's position
+        ' when a later filter moves the row up, so that it would point past the list's end.
+        ChecksBindingSource.Filter = "Group_ID ='" & FrmMain.CheckBookBindingSource.Current("ID").ToString & "'"
 
         UsrAcct1.GroupID = FrmMain.CheckBookBindingSource.Current("ID")
         UsrAcct1.PropertyID = FrmMain.PropertyBindingSource.Current("ID")
@@ -153,8 +156,6 @@ Partial Public Class frmCheck
 
         ToolStripDropDownButton1.Text = "All Items"
 
-
-        ChecksBindingSource.Filter = "Group_ID ='" & FrmMain.CheckBookBindingSource.Current("ID").ToString & "'"
 
         ' The due date text box shares the date picker's spot as well.
         Due_DateTextBox.Location = Due_DateDateTimePicker.Location
