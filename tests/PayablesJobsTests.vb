@@ -129,10 +129,12 @@ Public Class PayablesJobsTests
         Return Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans WHERE Account = '" & account & "'")
     End Function
 
-    ' J031, Payables > Post Checks: each unposted check credits cash and debits each item's
-    ' account; the check becomes posted.
+    ' J031, Payables > Post Checks: each unposted check of the checkbook credits cash and debits each
+    ' item's account; the check becomes posted; another checkbook's check is not listed.
     <Fact>
     Public Sub PostChecksWritesBalancedLedgerEntries()
+        Dim other = AddCheck("2000", 0, "5300", 75D)
+        Db.Execute("UPDATE Checks SET Group_Id = '" & Guid.NewGuid.ToString & "'")
         Dim id = AddCheck("1000", 0, "5300", 250D, "5400", 40D)
         Dim f = Post("Disbursements")
         Assert.Equal("Post Checks", f.Text)
@@ -141,7 +143,8 @@ Public Class PayablesJobsTests
         Assert.Equal(40D, Balance("5400"))
         Assert.Equal(Sum("SELECT SUM(Debit) FROM Trans"), Sum("SELECT SUM(Credit) FROM Trans"))
         Assert.Equal(4, Rows("SELECT * FROM Trans WHERE Check_Nbr = '1000' AND Property_Id = '" & Prop.ToString & "'").RecordCount)
-        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks").Fields(0).Value))
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks WHERE ID = '" & id.ToString & "'").Fields(0).Value))
+        Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks WHERE ID = '" & other.ToString & "'").Fields(0).Value))
     End Sub
 
     ' J033, Payables > Post Voided Checks: a posted check that was voided (status 4) is reversed,

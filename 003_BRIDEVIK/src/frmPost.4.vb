@@ -97,7 +97,7 @@ Partial Public Class frmPost
 
                 RowCount = ChecksDataGridView.RowCount > 0
             Case "Disbursements"
-                ChecksBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and (PostStatus =0 and Print and systemprint) or ( poststatus =0 and not systemprint ) and type<> 3"
+                ChecksBindingSource.Filter = "Group_ID ='" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and ((PostStatus =0 and Print and systemprint) or ( poststatus =0 and not systemprint )) and type<> 3"
                 PostDataType = "Checks"
 
                 RowCount = ChecksDataGridView.RowCount > 0
