@@ -105,8 +105,16 @@ Public Class MasterDataJobsTests
         pf.btnCopy.PerformClick()
         Assert.True(pf.pnlCopy.Visible)
         pf.lstProps.SelectedIndex = 0
+        ' The fee format, fixed amount and percent typed on the tab are saved with it, and Add new's
+        ' default grace days.
+        pf.cmbFormat.SelectedIndex = 1
+        pf.Mgmt_FeesTextBox.Select()
+        pf.Mgmt_FeesTextBox.Text = "150"
+        pf.NumericUpDown2.Select()
+        pf.NumericUpDown2.Value = 5
         pf.btnSave.PerformClick()
-        Assert.Equal("Elm Management", Rows("SELECT Mgmt_Name FROM Property WHERE ID = '" & id & "'").Fields(0).Value)
+        Dim r = Rows("SELECT * FROM Property WHERE ID = '" & id & "'")
+        Assert.Equal("Elm Management|1|150|5|3", r.Fields("Mgmt_Name").Value & "|" & r.Fields("mgmt_Format").Value & "|" & r.Fields("Mgmt_Fixed").Value & "|" & r.Fields("Mgmt_Percent").Value & "|" & r.Fields("DefaultGraceDays").Value)
     End Sub
 
     ' J090, Properties > Building > Find Image: the picture found is saved with the property.

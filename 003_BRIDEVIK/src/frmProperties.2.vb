@@ -174,6 +174,8 @@ Partial Public Class frmProperties
         Me.AutoBillCheckBox.Checked = False
         Me.AutoLateCheckBox.Checked = False
         Me.NumericUpDown3.Value = 3
+        ' The default grace days go to the row too: Mono writes a bound box only when it is left.
+        PropertyBindingSource.Current("DefaultGraceDays") = Me.NumericUpDown3.Value
         Me.TabControl1.Enabled = False
         ' This runs with the new ID before the property row is written by the Update below.
         CopyGLaccounts(GroupID, NextID, _2008dataDataSet)

@@ -921,6 +921,7 @@ Partial Class frmProperties
         Me.Mgmt_FeesTextBox.Name = "Mgmt_FeesTextBox"
         Me.Mgmt_FeesTextBox.Location = New System.Drawing.Point(340, 34)
         Me.Mgmt_FeesTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Mgmt_FeesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PropertyBindingSource, "Mgmt_Fixed", True))
         '
         'UsrZip2
         '
@@ -948,6 +949,7 @@ Partial Class frmProperties
         Me.NumericUpDown3.Location = New System.Drawing.Point(340, 60)
         Me.NumericUpDown3.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown3.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PropertyBindingSource, "DefaultGraceDays", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0D))
         '
         'DefaultLateFeeTextBox
         '
@@ -1037,6 +1039,8 @@ Partial Class frmProperties
         Me.NumericUpDown2.Location = New System.Drawing.Point(300, 8)
         Me.NumericUpDown2.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown2.DecimalPlaces = 2
+        Me.NumericUpDown2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PropertyBindingSource, "Mgmt_Percent", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0D))
         '
         'Label6
         '
@@ -1067,6 +1071,7 @@ Partial Class frmProperties
         Me.formula.Name = "formula"
         Me.formula.Location = New System.Drawing.Point(134, 34)
         Me.formula.Size = New System.Drawing.Size(160, 22)
+        Me.formula.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PropertyBindingSource, "Mgmt_Formula", True))
         '
         'Label14
         '
