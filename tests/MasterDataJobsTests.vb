@@ -121,16 +121,36 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
-    ' J093/J094, Toolbar Tenants > New: a tenant added to unit 101 and saved.
+    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 101
+    ' beside Ann Lee shows in the tree; Ann picked there is shown, and he, picked again, goes to
+    ' unit 102 through Move... (the list kept the new row's position past the saved one, and the
+    ' row, stale once his ledger was recalculated, failed the move).
     <Fact>
     Public Sub TenantIsAddedToAUnit()
+        Dim other = Guid.NewGuid
+        Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) VALUES ('" & other.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '102', 0)")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim ut = tf.UsrTenant11
+        tf.BindingNavigatorAddNewItem.PerformClick()
         tf.cmNewTenUnit.Text = "101"
         tf.btnNewTen.PerformClick()
-        tf.UsrTenant11.TenantBindingSource.Current("Surname") = "Park"
-        tf.UsrTenant11.TenantBindingSource.Current("DisplayName") = "Bo Park"
+        ut.FirstName.Focus() : ut.FirstName.Text = "Bo"
+        ut.LastName.Focus() : ut.LastName.Text = "Park"
+        ut.Title.Focus()
         tf.btnSave.PerformClick()
         Assert.Equal(Unit.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
+        Dim unit101 = tf.TreeView1.Nodes(0).Nodes(0)
+        Assert.Equal("Park, Bo", unit101.Nodes(0).Text)
+        tf.TreeView1.SelectedNode = unit101
+        Assert.Equal("Ann Lee", ut.displayname.Text)
+        tf.TreeView1.SelectedNode = unit101.Nodes(0)
+        ModalAnswer.Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.Close())
+        ut.Button3.PerformClick()
+        tf.RadioButton1.Checked = True
+        tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", other)
+        tf.btnMoveOK.PerformClick()
+        StopAnswers()
+        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
     End Sub
 
     ' J095: deleting a tenant removes it and its ledger.

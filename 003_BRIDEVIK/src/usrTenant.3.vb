@@ -191,7 +191,9 @@ Partial Public Class usrTenant
             End Try
 
             ' The filter is set before the refill so that, after reloading, the list shows only
-            ' the saved tenant.
+            ' the saved tenant. With list events off, Mono keeps the position through the filter
+            ' (a new tenant's, past the one-row list), so the list is first moved to its top.
+            TenantBindingSource.MoveFirst()
             TenantBindingSource.RemoveFilter()
             Me.TenantBindingSource.Filter = "ID='" + vid.ToString + "'"
 

@@ -53,6 +53,14 @@ Partial Public Class usrTenant
                     'need this for upgraded db, dbnull losses info here
                     If IsDBNull(TenantBindingSource.Current("Payment_type")) Then TenantBindingSource.Current("Payment_type") = 2
                 End If
+                ' The ledger balance is recalculated first, then the whole TCharge table is
+                ' refilled so the charges reflect it, and a saved tenant's row takes the balances
+                ' and deposits just written (a stale row fails the next save or move).
+                If My.Settings.UpdateTenants Then
+                    UpdateTenantLedgerBalance(TenantBindingSource.Current("ID"), True)
+                    Me.TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
+                    If Not bNew Then TenantBindingSource.EndEdit() : _2008dataDataSet.Tenant.LoadDataRow(TenantTableAdapter.GetData().FindByID(TenantBindingSource.Current("ID")).ItemArray, LoadOption.OverwriteChanges)
+                End If
                 ' TINCD True selects index 1, the tax ID choice. A null TINCD is written back as
                 ' False, so the row holds a value from here on.
                 If Not (IsDBNull(TenantBindingSource.Current("TINCD"))) Then
@@ -239,12 +247,6 @@ Partial Public Class usrTenant
                 DisableInterface(True)
                 'this select new record if allowed
                 CheckBookBindingSource.Filter = "ID ='" & TenantBindingSource.Current("GROUP_id").ToString & "'"
-                ' The ledger balance is recalculated first, then the whole TCharge table is
-                ' refilled so the charges reflect it.
-                If My.Settings.UpdateTenants Then
-                    UpdateTenantLedgerBalance(TenantBindingSource.Current("ID"), True)
-                    Me.TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
-                End If
 
             Else
                 'if no records
