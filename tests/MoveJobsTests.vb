@@ -173,18 +173,21 @@ Public Class MoveJobsTests
         Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
-    ' J098, Tenants > Tracking > Add new, then Save: the violation is kept under the tenant shown
-    ' (Charge Fine then bills it: MasterDataJobsTests).
+    ' J098, Tenants > Tracking > Add new, fine typed, then Save, twice: both violations are kept
+    ' under the tenant shown (the second replaced the first while Mono kept the first current).
+    ' Charge Fine then bills one: MasterDataJobsTests.
     <Fact>
     Public Sub ViolationIsKeptUnderTheTenant()
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
         Dim ut = tf.UsrTenant11
-        ut.TenantBindingSource.Position = ut.TenantBindingSource.Find("ID", Tenant)
-        ut.BindingNavigatorAddNewItem1.PerformClick()
-        ut.VIOLATIONSBindingSource.Current("Fine") = 75
-        ut.VIOLATIONSBindingSource.Current("Step") = "Noise, first notice"
-        tf.btnSave.PerformClick()
-        Dim v = Rows("SELECT * FROM VIOLATIONS")
+        ut.TabControl1.SelectedTab = ut.Tracking
+        For Each fine In {"75", "80"}
+            ut.BindingNavigatorAddNewItem1.PerformClick()
+            ut.FineTextBox.Focus() : ut.FineTextBox.Text = fine
+            tf.btnSave.PerformClick()
+        Next
+        Dim v = Rows("SELECT * FROM VIOLATIONS ORDER BY Fine")
+        Assert.Equal(2, v.RecordCount)
         Assert.Equal(Tenant.ToString.ToUpper, v.Fields("Tenant_ID").Value.ToString.Substring(7, 36))
         Assert.Equal(75D, CDec(v.Fields("Fine").Value))
     End Sub

@@ -280,6 +280,8 @@ Partial Public Class usrTenant
             ' A row is added only when AddAttachement returns True. Tenant_ID ties the file to the
             ' current tenant, and the row key is a new GUID made here.
             Dim newRow As DataRowView = AttachmentsBindingSource.AddNew
+            ' Mono leaves Current where it was, and EndEdit below commits only the current row.
+            AttachmentsBindingSource.Position = AttachmentsBindingSource.IndexOf(newRow)
             newRow("Tenant_ID") = TenantBindingSource.Current("ID")
             newRow("File") = sFile
             newRow("ID") = System.Guid.NewGuid

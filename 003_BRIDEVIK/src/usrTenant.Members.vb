@@ -35,7 +35,7 @@ Partial Public Class usrTenant
 
     ''' <summary>
     ''' A violation added on the Tracking tab gets its key and belongs to the tenant shown, as an
-    ''' attachment does.
+    ''' attachment does, and becomes the current one (Mono's Add new leaves Current where it was).
     ''' </summary>
     Private Sub VIOLATIONSBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VIOLATIONSBindingSource.ListChanged
         If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse TenantBindingSource.Current Is Nothing Then Exit Sub
@@ -44,6 +44,7 @@ Partial Public Class usrTenant
         Dim t As DataRowView = TenantBindingSource.Current
         v("ID") = Guid.NewGuid : v("Tenant_ID") = t("ID") : v("Group_ID") = t("Group_ID") : v("Property_ID") = t("Property_ID")
         v("TENANT") = t("DisplayName") : v("Unit_Nbr") = t("Unit_Nbr") : v("Date_Created") = Today
+        VIOLATIONSBindingSource.Position = e.NewIndex
     End Sub
 
     ''' <summary>
