@@ -167,6 +167,7 @@ Public Class MoveJobsTests
         Assert.Equal(200D, CDec(Rows("SELECT Debit FROM Trans WHERE Account = '1010'").Fields(0).Value))
         Press(mo.WizardTemplate1, "btnNext")
         Assert.Same(mo.WizardPage6, mo.WizardTemplate1.CurrentPage)
+        Assert.True(mo.btnDeleteTenant.Enabled)
         mo.cmbStatus.SelectedIndex = 4
         Press(mo.WizardTemplate1, "btnFinish")
         Assert.Equal(4, CInt(Rows("SELECT Status FROM Tenant").Fields(0).Value))

@@ -129,6 +129,12 @@ Partial Public Class frmMoveOut
         End If
     End Sub
 
+    ' The last page offers to delete the tenant once nothing is owed: nothing was due after the
+    ' deposits, or the whole of it was received (a partial payment keeps the tenant, Inactive).
+    Private Sub WizardPage6_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WizardPage6.VisibleChanged
+        If WizardPage6.Visible And Not bDeleted Then btnDeleteTenant.Enabled = bTotalReceived Or (IsNumeric(txtTtlDue2.Text) AndAlso CDec(txtTtlDue2.Text) = 0)
+    End Sub
+
     Private Sub frmMoveOut_MinimumSizeChanged(sender As Object, e As System.EventArgs) Handles Me.MinimumSizeChanged
 
     End Sub
