@@ -424,13 +424,19 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
-    ' J099 rule: a pending lease adjustment changes the rent charged once it falls due, and the new
-    ' rent stays the tenant's rent; it is then marked done.
+    ' J099, Tenants > Lease: choosing Lease lists the unit's leases (it listed the tenant's own,
+    ' none) and OK makes the one picked the tenant's; a pending adjustment of it changes the rent
+    ' charged once it falls due, and the new rent stays the tenant's rent; it is then marked done.
     <Fact>
     Public Sub LeaseAdjustmentRaisesTheRent()
         Dim lease = Guid.NewGuid
         Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & lease.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', 'L')")
-        Db.Execute("UPDATE Tenant SET Lease = True, Lease_ID = '" & lease.ToString & "', Payment_Type = 1")
+        Db.Execute("UPDATE Tenant SET Payment_Type = 1")
+        Dim ut = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop}).UsrTenant11
+        ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
+        ut.ComboBox1.SelectedIndex = 1
+        ut.btnLeaseOK.PerformClick()
+        Assert.Equal(lease.ToString.ToUpper, Rows("SELECT Lease_ID FROM Tenant").Fields(0).Value.ToString.Substring(7, 36))
         Db.Execute("INSERT INTO Lease_Adjustments (Lease_ID, Lease_Adj_Date, Adj_Type, adj_val, adj_Completed) VALUES ('" & lease.ToString & "', #3/1/2026#, 1, 50, False)")
         CreateRecurringCharges(Tenant, #4/1/2026#, False)
         Assert.Equal(950D, CDec(Rows("SELECT Charge FROM TCharge WHERE Type = 9").Fields(0).Value))

@@ -50,8 +50,9 @@ Partial Public Class usrTenant
 
                     ' These filters read the current tenant row, so they must run after the Fill
                     ' calls above. For tenant ID g, the second filter becomes "Tenant_ID='g' and
-                    ' CAM = TRUE", which shows only that tenant's CAM accounts.
-                    UnitLeaseBindingSource.Filter = "ID = '" + TenantBindingSource.Current("Lease_ID").ToString + "'"
+                    ' CAM = TRUE", which shows only that tenant's CAM accounts. The tenant's own lease
+                    ' is the Leases list's; the unit's lease list keeps the unit CurrentChanged gave it.
+                    LeasesBindingSource.Filter = "ID = '" + TenantBindingSource.Current("Lease_ID").ToString + "'"
                     OtherAcctsBindingSource.Filter = "Tenant_ID='" + TenantBindingSource.Current("ID").ToString + "' and CAM = TRUE"
                     txtProperty.Text = FindPropertyname(TenantBindingSource.Current("Property_ID").ToString)
                 Else
