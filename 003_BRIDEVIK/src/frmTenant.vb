@@ -536,11 +536,9 @@ Public Class frmTenant
         Me.Cursor = Cursors.Default
         enabletoolbar(Enable:=False)
         Me.UseWaitCursor = False
-        Try
-            My.Application.DoEvents()
-
-        Catch ex As Exception
-        End Try
+        ' No DoEvents here: under Mono the first click on the tree selects the top node as the tree
+        ' takes the focus, and events handled from here took in that click, so its tenant was never
+        ' selected.
 
     End Sub
 
