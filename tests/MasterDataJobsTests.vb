@@ -122,9 +122,10 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 101
-    ' beside Ann Lee shows in the tree; Ann picked there is shown, and he, picked again, goes to
-    ' unit 102 through Move... (the list kept the new row's position past the saved one, and the
-    ' row, stale once his ledger was recalculated, failed the move).
+    ' beside Ann Lee shows in the tree; after a Move... cancelled Ann picked there is shown, and
+    ' he, picked again, goes to unit 102 through Move... (the list kept the new row's position past
+    ' the saved one; the table view kept the cancelled move's one row; the row, stale once his
+    ' ledger was recalculated, failed the move).
     <Fact>
     Public Sub TenantIsAddedToAUnit()
         Dim other = Guid.NewGuid
@@ -141,6 +142,8 @@ Public Class MasterDataJobsTests
         Assert.Equal(Unit.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
         Dim unit101 = tf.TreeView1.Nodes(0).Nodes(0)
         Assert.Equal("Park, Bo", unit101.Nodes(0).Text)
+        ut.Button3.PerformClick()
+        tf.btnMoveCancel.PerformClick()
         tf.TreeView1.SelectedNode = unit101
         Assert.Equal("Ann Lee", ut.displayname.Text)
         tf.TreeView1.SelectedNode = unit101.Nodes(0)

@@ -507,6 +507,9 @@ Public Class frmTenant
                     TenantBindingSource.RaiseListChangedEvents = False
                     TenantBindingSource.RemoveFilter()
                     TenantBindingSource.RaiseListChangedEvents = True
+                    ' Mono's table view and list position still count the filtered rows (the status
+                    ' filter's, or the Move panel's one tenant): they are told of the whole list.
+                    TenantBindingSource.ResetBindings(False)
                     Dim iGuid As Integer = TenantBindingSource.Find("ID", fGuid)
                     If iGuid > -1 Then
                         ' When the position is already on this row, CurrentChanged does not fire,
