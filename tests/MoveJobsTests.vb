@@ -193,6 +193,26 @@ Public Class MoveJobsTests
         Assert.Equal(75D, CDec(v.Fields("Fine").Value))
     End Sub
 
+    ' J100, Tenants > Attachments > Add new, twice: a file picked and described each time is kept
+    ' under the tenant (the second, never made current under Mono, was not stored).
+    <Fact>
+    Public Sub AttachmentsAreKeptUnderTheTenant()
+        Dim ut = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop}).UsrTenant11
+        For Each name In {"lease.txt", "inspection.txt"}
+            Dim file = Path.Combine(Dir, name)
+            IO.File.WriteAllText(file, name)
+            ' The file dialog (its file name box is the empty combo box), then the description box.
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachments" AndAlso f.Controls.OfType(Of ComboBox).Any,
+                               Sub(f)
+                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
+                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                               End Sub)
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachments" AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
+            ut.BindingNavigatorAddNewItem4.PerformClick()
+        Next
+        Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Tenant_ID = '" & Tenant.ToString & "'").RecordCount)
+    End Sub
+
     ' J101 rules: rounding takes the prorated rent to whole dollars (900 for the 17 days left of
     ' December is 493.55, rounded 494); the rent due day sets the next due date and the days to
     ' it; the tax rate is taken of the prorated rent; the total due adds rent, tax and deposits.
