@@ -140,19 +140,40 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
-    ' J093/J094, Toolbar Tenants > New: a tenant added to unit 101 and saved, with its alternate
-    ' contact and its employment as two rows.
+    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 101
+    ' beside Ann Lee, with his alternate contact and employment as two rows, shows in the tree;
+    ' after a Move... cancelled Ann picked there is shown, and he, picked again, goes to unit 102
+    ' through Move... (the list kept the new row's position past the saved one; the table view kept
+    ' the cancelled move's one row; the row, stale once his ledger was recalculated, failed the move).
     <Fact>
     Public Sub TenantIsAddedToAUnit()
+        Dim other = Guid.NewGuid
+        Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) VALUES ('" & other.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '102', 0)")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim ut = tf.UsrTenant11
         tf.BindingNavigatorAddNewItem.PerformClick()
         tf.cmNewTenUnit.Text = "101"
         tf.btnNewTen.PerformClick()
-        tf.UsrTenant11.LastName.Text = "Park"
-        tf.UsrTenant11.LastName.DataBindings("Text").WriteValue()
+        ut.FirstName.Focus() : ut.FirstName.Text = "Bo"
+        ut.LastName.Focus() : ut.LastName.Text = "Park"
+        ut.Title.Focus()
         tf.btnSave.PerformClick()
         Assert.Equal(Unit.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(2, Rows("SELECT * FROM TenantAlternates WHERE Alternate <> Employment").RecordCount)
+        Dim unit101 = tf.TreeView1.Nodes(0).Nodes(0)
+        Assert.Equal("Park, Bo", unit101.Nodes(0).Text)
+        ut.Button3.PerformClick()
+        tf.btnMoveCancel.PerformClick()
+        tf.TreeView1.SelectedNode = unit101
+        Assert.Equal("Ann Lee", ut.displayname.Text)
+        tf.TreeView1.SelectedNode = unit101.Nodes(0)
+        ModalAnswer.Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.Close())
+        ut.Button3.PerformClick()
+        tf.RadioButton1.Checked = True
+        tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", other)
+        tf.btnMoveOK.PerformClick()
+        StopAnswers()
+        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
     End Sub
 
     ' J095: deleting a tenant removes it and its ledger.
@@ -466,13 +487,19 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
-    ' J099 rule: a pending lease adjustment changes the rent charged once it falls due, and the new
-    ' rent stays the tenant's rent; it is then marked done.
+    ' J099, Tenants > Lease: choosing Lease lists the unit's leases (it listed the tenant's own,
+    ' none) and OK makes the one picked the tenant's; a pending adjustment of it changes the rent
+    ' charged once it falls due, and the new rent stays the tenant's rent; it is then marked done.
     <Fact>
     Public Sub LeaseAdjustmentRaisesTheRent()
         Dim lease = Guid.NewGuid
         Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & lease.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', 'L')")
-        Db.Execute("UPDATE Tenant SET Lease = True, Lease_ID = '" & lease.ToString & "', Payment_Type = 1")
+        Db.Execute("UPDATE Tenant SET Payment_Type = 1")
+        Dim ut = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop}).UsrTenant11
+        ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
+        ut.ComboBox1.SelectedIndex = 1
+        ut.btnLeaseOK.PerformClick()
+        Assert.Equal(lease.ToString.ToUpper, Rows("SELECT Lease_ID FROM Tenant").Fields(0).Value.ToString.Substring(7, 36))
         Db.Execute("INSERT INTO Lease_Adjustments (Lease_ID, Lease_Adj_Date, Adj_Type, adj_val, adj_Completed) VALUES ('" & lease.ToString & "', #3/1/2026#, 1, 50, False)")
         CreateRecurringCharges(Tenant, #4/1/2026#, False)
         Assert.Equal(950D, CDec(Rows("SELECT Charge FROM TCharge WHERE Type = 9").Fields(0).Value))

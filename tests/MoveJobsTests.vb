@@ -167,26 +167,50 @@ Public Class MoveJobsTests
         Assert.Equal(200D, CDec(Rows("SELECT Debit FROM Trans WHERE Account = '1010'").Fields(0).Value))
         Press(mo.WizardTemplate1, "btnNext")
         Assert.Same(mo.WizardPage6, mo.WizardTemplate1.CurrentPage)
+        Assert.True(mo.btnDeleteTenant.Enabled)
         mo.cmbStatus.SelectedIndex = 4
         Press(mo.WizardTemplate1, "btnFinish")
         Assert.Equal(4, CInt(Rows("SELECT Status FROM Tenant").Fields(0).Value))
         Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
-    ' J098, Tenants > Tracking > Add new, then Save: the violation is kept under the tenant shown
-    ' (Charge Fine then bills it: MasterDataJobsTests).
+    ' J098, Tenants > Tracking > Add new, fine typed, then Save, twice: both violations are kept
+    ' under the tenant shown (the second replaced the first while Mono kept the first current).
+    ' Charge Fine then bills one: MasterDataJobsTests.
     <Fact>
     Public Sub ViolationIsKeptUnderTheTenant()
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
         Dim ut = tf.UsrTenant11
-        ut.TenantBindingSource.Position = ut.TenantBindingSource.Find("ID", Tenant)
-        ut.BindingNavigatorAddNewItem1.PerformClick()
-        ut.VIOLATIONSBindingSource.Current("Fine") = 75
-        ut.VIOLATIONSBindingSource.Current("Step") = "Noise, first notice"
-        tf.btnSave.PerformClick()
-        Dim v = Rows("SELECT * FROM VIOLATIONS")
+        ut.TabControl1.SelectedTab = ut.Tracking
+        For Each fine In {"75", "80"}
+            ut.BindingNavigatorAddNewItem1.PerformClick()
+            ut.FineTextBox.Focus() : ut.FineTextBox.Text = fine
+            tf.btnSave.PerformClick()
+        Next
+        Dim v = Rows("SELECT * FROM VIOLATIONS ORDER BY Fine")
+        Assert.Equal(2, v.RecordCount)
         Assert.Equal(Tenant.ToString.ToUpper, v.Fields("Tenant_ID").Value.ToString.Substring(7, 36))
         Assert.Equal(75D, CDec(v.Fields("Fine").Value))
+    End Sub
+
+    ' J100, Tenants > Attachments > Add new, twice: a file picked and described each time is kept
+    ' under the tenant (the second, never made current under Mono, was not stored).
+    <Fact>
+    Public Sub AttachmentsAreKeptUnderTheTenant()
+        Dim ut = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop}).UsrTenant11
+        For Each name In {"lease.txt", "inspection.txt"}
+            Dim file = Path.Combine(Dir, name)
+            IO.File.WriteAllText(file, name)
+            ' The file dialog (its file name box is the empty combo box), then the description box.
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachments" AndAlso f.Controls.OfType(Of ComboBox).Any,
+                               Sub(f)
+                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
+                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                               End Sub)
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachments" AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
+            ut.BindingNavigatorAddNewItem4.PerformClick()
+        Next
+        Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Tenant_ID = '" & Tenant.ToString & "'").RecordCount)
     End Sub
 
     ' J101 rules: rounding takes the prorated rent to whole dollars (900 for the 17 days left of
