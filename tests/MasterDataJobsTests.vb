@@ -164,16 +164,33 @@ Public Class MasterDataJobsTests
         Assert.Equal("Ann Lee", nl.TenantBindingSource.Current("DisplayName"))
     End Sub
 
-    ' J104, Toolbar Vendors > Add new: a vendor saved with its year-to-date row for the checkbook.
+    ' J104, Toolbar Vendors > Add new with a second checkbook the current one: a vendor saved with a
+    ' year-to-date row for each checkbook; the account number typed then goes into the current one's.
     <Fact>
     Public Sub VendorIsAdded()
+        Dim second = Guid.NewGuid
+        Db.Execute("INSERT INTO CheckBook (ID, Checkbook_Name, Fiscal_Begin, Fiscal_End) SELECT '" & second.ToString & "', 'Second', Fiscal_Begin, Fiscal_End FROM CheckBook")
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        Main.CheckBookBindingSource.Position = Main.CheckBookBindingSource.Find("ID", second)
         Dim vf = Shown(New frmVendor)
         vf.BindingNavigatorAddNewItem.PerformClick()
         vf.VendorBindingSource.Current("Vendor_Name") = "Acme Plumbing"
-        vf.SaveVendor()
+        vf.VendorBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1, Rows("SELECT * FROM Vendor WHERE Vendor_Name = 'Acme Plumbing'").RecordCount)
         Assert.Equal(1, Rows("SELECT * FROM VendorYTD WHERE Group_ID = '" & Group.ToString & "'").RecordCount)
         Assert.NotEqual("System.Data.DataRowView", vf.Vendor_AccountTextBox.Text)
+        ' The row behind the Vendor Account box: the form's bindings don't engage in the test host.
+        vf.VendorYTDBindingSource.Current("Vendor_Account") = "A-100"
+        vf.VendorBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("A-100", Rows("SELECT Vendor_Account FROM VendorYTD WHERE Group_ID = '" & second.ToString & "'").Fields(0).Value.ToString)
+        ' Delete: a second vendor deleted leaves the first showing its row; the last one deleted leaves none.
+        vf.BindingNavigatorAddNewItem.PerformClick()
+        vf.VendorBindingSource.Current("Vendor_Name") = "Zed Supply"
+        vf.VendorBindingNavigatorSaveItem.PerformClick()
+        vf.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal("A-100", vf.VendorYTDBindingSource.Current("Vendor_Account"))
+        vf.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM Vendor").RecordCount + Rows("SELECT * FROM VendorYTD").RecordCount)
     End Sub
 
     ' J105, Vendors > Insurance > New: a policy saved under the vendor; the property's policy

@@ -64,6 +64,7 @@ Partial Public Class frmVendor
         Me.VendorTableAdapter.Fill(Me._2008dataDataSet.Vendor)
         Me.VendorYTDTableAdapter.Fill(Me._2008dataDataSet.VendorYTD)
         BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
+        VendorYTDBindingSource.Filter = "Group_Id = '" & frmMain.CheckBookBindingSource.Current("ID").ToString & "'"
 
         Me.UserFieldsTableAdapter.Fill(Me._2008dataDataSet.UserFields)
         Me.AttachmentsTableAdapter.Fill(Me._2008dataDataSet.Attachments)
@@ -226,6 +227,9 @@ Partial Public Class frmVendor
         ' While a new vendor is being added, this skips loading and defaulting, so the new row's
         ' values are not overwritten.
         If bIsNew = True Then Return
+        ' The year-to-date rows shown are the current checkbook's (as set on opening), also after a
+        ' delete filtered them by the deleted vendor; values typed went into another checkbook's row.
+        VendorYTDBindingSource.Filter = "Group_Id = '" & frmMain.CheckBookBindingSource.Current("ID").ToString & "'"
 
         If VendorBindingSource.Current Is Nothing Then
             Try
@@ -239,8 +243,6 @@ Partial Public Class frmVendor
             ' When VendorYTD has no current row, the child filters, defaults and display fields
             ' are left as they were for the previous vendor.
             If VendorYTDBindingSource.Current Is Nothing Then Return
-
-            VendorYTDBindingSource.Filter = "Group_Id = '" & frmMain.CheckBookBindingSource.Current("ID").ToString & "'"
 
             UserFieldsBindingSource.Filter = "Vendor_ID='" & VendorBindingSource.Current("ID").ToString & "'"
             AttachmentsBindingSource.Filter = "Vendor_ID ='" & VendorBindingSource.Current("ID").ToString & "' "

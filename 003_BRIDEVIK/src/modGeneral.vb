@@ -389,11 +389,13 @@ Public Module modGeneral
                                                       bound = parent.Current.Row
                                                       ' Setting the same DataMember again does nothing, and
                                                       ' going through "" shows the child's handlers the
-                                                      ' parent's rows; the relation is found in any case. The
+                                                      ' parent's rows; the relation is found in any case, but
+                                                      ' left in upper case an emptied parent throws on it. The
                                                       ' child's filter names its own columns, so it waits.
                                                       Dim keep As String = child.Filter
                                                       child.Filter = Nothing
-                                                      child.DataMember = If(child.DataMember = relation, relation.ToUpperInvariant, relation)
+                                                      If child.DataMember = relation Then child.DataMember = relation.ToUpperInvariant
+                                                      child.DataMember = relation
                                                       child.Filter = keep
                                                   End If
                                               End Sub
