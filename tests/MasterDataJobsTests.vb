@@ -381,9 +381,13 @@ Public Class MasterDataJobsTests
         Assert.Equal(ck.cmbCheckStyle.Text, GetCheckStyle(0))
     End Sub
 
-    ' J088, Properties > Owner: a new owner linked to the property and saved with it.
+    ' J088, Properties > Owner: a new owner linked to the property and saved with it; the owner's
+    ' tabs (Name, Address...) open on that owner, not on another in the database.
     <Fact>
     Public Sub NewOwnerIsLinkedToTheProperty()
+        gUser.Edit_Property = True
+        gUser.Edit_Owner = True
+        Db.Execute("INSERT INTO Owner (ID, Group_ID, Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Other Owner')")
         Dim pf = New frmProperties
         pf.GroupID = Group
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
@@ -392,8 +396,10 @@ Public Class MasterDataJobsTests
         pf.RadioButton1.Checked = True
         pf.txtNewOwner.Text = "Pat Owner"
         Raise(pf.btnNewOwnerOK, "OnClick")
+        Assert.True(pf.TabControl2.Enabled)
+        Assert.Equal("Pat Owner", pf.OwnerBindingSource.Current("Name"))
         pf.btnSave.PerformClick()
-        Assert.Equal("Pat Owner", Rows("SELECT Name FROM Owner").Fields(0).Value)
+        Assert.Equal(1, Rows("SELECT * FROM Owner WHERE Name = 'Pat Owner'").RecordCount)
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Owner_Property WHERE Owner_Name = 'Pat Owner'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 

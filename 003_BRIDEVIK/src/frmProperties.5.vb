@@ -55,7 +55,9 @@ Partial Public Class frmProperties
             NewOwnerBindingSource.EndEdit()
         Else 'existing organization, nothing to set
         End If
-
+        ' Mono raises no CurrentChanged when the owner enters the new link's empty owner list, which
+        ' left the owner's tabs (Address, Contract...) disabled.
+        OwnerBindingSource_CurrentChanged1(OwnerBindingSource, EventArgs.Empty)
 
         pnlNewOwner.Visible = False
 

@@ -420,8 +420,8 @@ Partial Class frmProperties
         Me.LeasesBindingSource.DataSource = Me._2008dataDataSet
         Me.Owner_PropertyBindingSource.DataMember = "Owner_Property"
         Me.Owner_PropertyBindingSource.DataSource = Me._2008dataDataSet
-        Me.OwnerBindingSource.DataMember = "Owner"
-        Me.OwnerBindingSource.DataSource = Me._2008dataDataSet
+        Me.OwnerBindingSource.DataMember = "FK_Owner_Property_Owner"
+        Me.OwnerBindingSource.DataSource = Me.Owner_PropertyBindingSource
         Me.InsuranceBindingSource.DataMember = "Insurance"
         Me.InsuranceBindingSource.DataSource = Me._2008dataDataSet
         Me.NewOwnerBindingSource.DataMember = "Owner"
