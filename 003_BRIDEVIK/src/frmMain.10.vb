@@ -145,6 +145,7 @@ Partial Public Class frmMain
 			' to that group.
 			guGroupID = Me.CheckBookBindingSource.Current.Item("ID")
 			PropertyBindingSource.Filter = "Group_ID ='" & guGroupID.ToString & "'"
+			RebindProperties()
 			Try
 				' The posting date is checked only after a database is open and startup has
 				' finished. It is moved only when it falls outside the checkbook's fiscal range,

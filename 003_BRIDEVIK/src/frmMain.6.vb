@@ -283,6 +283,17 @@ Partial Public Class frmMain
         ddCheckbooks.ComboBox.DataSource = CheckBookBindingSource
     End Sub
 
+    ''' <summary>
+    ''' Binds the toolbar's property list again, as RebindCheckbooks does, after the Property table
+    ''' was refilled or filtered to another checkbook: under Mono the list was left blank (and its
+    ''' name, which closing saves as the last property, empty) or listing removed rows.
+    ''' </summary>
+    Friend Sub RebindProperties()
+        ddProperties.ComboBox.DataSource = Nothing
+        ddProperties.ComboBox.DisplayMember = "Property_Name"
+        ddProperties.ComboBox.DataSource = PropertyBindingSource
+    End Sub
+
     Private Sub CheckbookValue_Changed(sender As Object, e As EventArgs)
 
         If sender.text = "" Then Exit Sub

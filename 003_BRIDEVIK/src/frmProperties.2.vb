@@ -106,6 +106,7 @@ Partial Public Class frmProperties
         frmMain.SuspendLayout()
         frmMain.PropertyTableAdapter.Fill(frmMain._2008dataDataSet._Property)
         frmMain.PropertyBindingSource.Position = Position
+        frmMain.RebindProperties()
         frmMain.ResumeLayout()
         bNew = False
     End Sub

@@ -100,6 +100,7 @@ Partial Public Class frmProperties
             ' DeleteEverything returns. This keeps the two lists matching the database after a
             ' full or partial delete.
             frmMain.PropertyTableAdapter.Fill(frmMain._2008dataDataSet._Property)
+            frmMain.RebindProperties()
             PropertyTableAdapter.Fill(_2008dataDataSet._Property)
             frmMain.progressbar.Value = 0
             frmMain.StatusStrip1.Refresh()
