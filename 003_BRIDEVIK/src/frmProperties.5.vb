@@ -55,7 +55,9 @@ Partial Public Class frmProperties
             NewOwnerBindingSource.EndEdit()
         Else 'existing organization, nothing to set
         End If
-
+        ' Mono raises no CurrentChanged when the owner enters the new link's empty owner list, which
+        ' left the owner's tabs (Address, Contract...) disabled.
+        OwnerBindingSource_CurrentChanged1(OwnerBindingSource, EventArgs.Empty)
 
         pnlNewOwner.Visible = False
 
@@ -98,6 +100,7 @@ Partial Public Class frmProperties
             ' DeleteEverything returns. This keeps the two lists matching the database after a
             ' full or partial delete.
             frmMain.PropertyTableAdapter.Fill(frmMain._2008dataDataSet._Property)
+            frmMain.RebindProperties()
             PropertyTableAdapter.Fill(_2008dataDataSet._Property)
             frmMain.progressbar.Value = 0
             frmMain.StatusStrip1.Refresh()
