@@ -506,11 +506,12 @@ Public Class PayablesJobsTests
     End Sub
 
     ' J024, a management fee check: picking the type shows the properties with their fee terms; OK
-    ' adds one line a property, the fee (10% of this month's income) to the checkbook's management
-    ' fee account.
+    ' adds one line a property with a fee, the fee (10% of this month's income) to the checkbook's
+    ' management fee account. Saved while the list is on the other property, which has no fee.
     <Fact>
     Public Sub ManagementFeeIsComputedFromTheMonthsIncome()
         Db.Execute("UPDATE Property SET mgmt_Format = 4, Mgmt_Percent = 10, Mgmt_Fixed = 0")
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Pine Court')")
         Db.Execute("INSERT INTO Trans (ID, Group_id, Property_Id, Account, Trans_Date, Source_Cd, Debit, Credit) VALUES ('" & Guid.NewGuid.ToString & "', '" &
                    Group.ToString & "', '" & Prop.ToString & "', '4100', #3/5/2026#, 'CR', 0, 1250)")
         Dim f As New frmCheck
@@ -519,7 +520,8 @@ Public Class PayablesJobsTests
         Shown(f)
         f.ComboBox1.Text = "Management"
         Assert.True(f.pnlManagement.Visible)
-        Assert.Equal(1, f.dgvManagement.Rows.Count)
+        Assert.Equal(2, f.dgvManagement.Rows.Count)
+        f.dgvManagement.CurrentCell = f.dgvManagement.Rows(1).Cells(1)
         f.btnMgtOK.PerformClick()
         Assert.Equal(1, f.UsrCheckItems2.RowCount)
         Assert.Equal("5200", f.UsrCheckItems2.Item(1).UsrAcct1.Account)

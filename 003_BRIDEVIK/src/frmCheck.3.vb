@@ -244,8 +244,8 @@ Partial Public Class frmCheck
                             PropertyBindingSource.Filter = sFilter
                             Exit Sub 'do not post unless property is found...
                         End If
-                        PropertyID = PropertyBindingSource.Current("ID")
-                        CheckItemsBindingSource.Current("Property_ID") = PropertyBindingSource.Current("ID")
+                        PropertyID = PropertyBindingSource(0)("ID") ' Mono keeps Current past the filtered list
+                        CheckItemsBindingSource.Current("Property_ID") = PropertyID
 
                         PropertyBindingSource.Filter = sFilter
 
