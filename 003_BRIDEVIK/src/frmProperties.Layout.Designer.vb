@@ -919,7 +919,7 @@ Partial Class frmProperties
         'Mgmt_FeesTextBox
         '
         Me.Mgmt_FeesTextBox.Name = "Mgmt_FeesTextBox"
-        Me.Mgmt_FeesTextBox.Location = New System.Drawing.Point(340, 34)
+        Me.Mgmt_FeesTextBox.Location = New System.Drawing.Point(426, 20)
         Me.Mgmt_FeesTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Mgmt_FeesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PropertyBindingSource, "Mgmt_Fixed", True))
         '
@@ -1016,27 +1016,27 @@ Partial Class frmProperties
         Me.GroupBox1.Location = New System.Drawing.Point(4, 242)
         Me.GroupBox1.Size = New System.Drawing.Size(730, 120)
         Me.GroupBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox1.Text = "Group Box1"
+        Me.GroupBox1.Text = "Management Fee"
         '
         'lblAmount
         '
         Me.lblAmount.Name = "lblAmount"
-        Me.lblAmount.Location = New System.Drawing.Point(8, 8)
+        Me.lblAmount.Location = New System.Drawing.Point(300, 20)
         Me.lblAmount.Size = New System.Drawing.Size(120, 22)
-        Me.lblAmount.Text = "Format:"
+        Me.lblAmount.Text = "Fixed Amount:"
         Me.lblAmount.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmbFormat
         '
         Me.cmbFormat.Name = "cmbFormat"
-        Me.cmbFormat.Location = New System.Drawing.Point(134, 8)
+        Me.cmbFormat.Location = New System.Drawing.Point(134, 20)
         Me.cmbFormat.Size = New System.Drawing.Size(160, 22)
         Me.cmbFormat.Items.AddRange(New Object() {"Fixed Amount", "Fixed + Percentage", "Fixed + Percentage (2)", "Fixed + Percentage (3)", "Percentage"})
         '
         'NumericUpDown2
         '
         Me.NumericUpDown2.Name = "NumericUpDown2"
-        Me.NumericUpDown2.Location = New System.Drawing.Point(300, 8)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(134, 46)
         Me.NumericUpDown2.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.NumericUpDown2.DecimalPlaces = 2
@@ -1045,9 +1045,9 @@ Partial Class frmProperties
         'Label6
         '
         Me.Label6.Name = "Label6"
-        Me.Label6.Location = New System.Drawing.Point(376, 8)
+        Me.Label6.Location = New System.Drawing.Point(8, 20)
         Me.Label6.Size = New System.Drawing.Size(120, 22)
-        Me.Label6.Text = ""
+        Me.Label6.Text = "Format:"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label5
@@ -1061,24 +1061,24 @@ Partial Class frmProperties
         'lblPercent
         '
         Me.lblPercent.Name = "lblPercent"
-        Me.lblPercent.Location = New System.Drawing.Point(8, 34)
+        Me.lblPercent.Location = New System.Drawing.Point(8, 46)
         Me.lblPercent.Size = New System.Drawing.Size(120, 22)
-        Me.lblPercent.Text = "Formula:"
+        Me.lblPercent.Text = "Percent:"
         Me.lblPercent.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'formula
         '
         Me.formula.Name = "formula"
-        Me.formula.Location = New System.Drawing.Point(134, 34)
+        Me.formula.Location = New System.Drawing.Point(426, 46)
         Me.formula.Size = New System.Drawing.Size(160, 22)
         Me.formula.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.PropertyBindingSource, "Mgmt_Formula", True))
         '
         'Label14
         '
         Me.Label14.Name = "Label14"
-        Me.Label14.Location = New System.Drawing.Point(300, 34)
+        Me.Label14.Location = New System.Drawing.Point(300, 46)
         Me.Label14.Size = New System.Drawing.Size(120, 22)
-        Me.Label14.Text = ""
+        Me.Label14.Text = "Formula:"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label11
@@ -2331,6 +2331,7 @@ Partial Class frmProperties
         Me.Building.Controls.Add(Me.Parking_SpacesTextBox)
         Me.TabControl1.Controls.Add(Me.Management)
         Me.GroupBox1.Controls.Add(Me.lblAmount)
+        Me.GroupBox1.Controls.Add(Me.Mgmt_FeesTextBox)
         Me.GroupBox1.Controls.Add(Me.cmbFormat)
         Me.GroupBox1.Controls.Add(Me.NumericUpDown2)
         Me.GroupBox1.Controls.Add(Me.Label6)
@@ -2347,7 +2348,6 @@ Partial Class frmProperties
         Me.Management.Controls.Add(Me.Report_HeadingTextBox)
         Me.Management.Controls.Add(Me.Mgmt_AddressTextBox)
         Me.Management.Controls.Add(Me.Mgmt_CityTextBox)
-        Me.Management.Controls.Add(Me.Mgmt_FeesTextBox)
         Me.Management.Controls.Add(Me.UsrZip2)
         Me.Management.Controls.Add(Me.UsrPicBar7)
         Me.Management.Controls.Add(Me.Mgmt_NameTextBox)
