@@ -42,7 +42,7 @@ Public Class ReceivablesJobsTests
         Db.Execute("INSERT INTO Unit (ID, Group_Id, Property_Id, Unit_Nbr, Status) VALUES ('" & Unit.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '101', 1)")
         Db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Id, Unit_Nbr, DisplayName, Status, Rent_Charge, Late_Fee_Charge, GraceDays, " &
                    "Current_Balance, Lease, Payment_type, Date_Next_Due, DD_Enabled, DD_Amount, Taxable, taxrate, NoLateFee) VALUES ('" & Tenant.ToString & "', '" &
-                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Ann Lee', 0, 800, 25, 5, 0, False, 2, #3/1/2026#, True, 800, False, 0, False)")
+                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Ann Lee', 0, 800, 25, 5, 0, False, 2, #3/1/2026#, False, 0, False, 0, False)")
         CloseAllForms()
         Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
@@ -221,12 +221,21 @@ Public Class ReceivablesJobsTests
 
     ' J050, Receivables > Post Direct Deposits: each direct-deposit tenant gets a receipt of the
     ' deposit amount, spread over the open rent, the rest kept as prepaid rent, and posted (cash
-    ' debit, A/R credit); the rent is paid.
+    ' debit, A/R credit); the rent is paid. The deposit and the lockbox ID (J011) are typed on the
+    ' tenant's Lockbox / DD tab and saved (its boxes were bound to nothing).
     <Fact>
     Public Sub DirectDepositBecomesAPostedReceipt()
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
-        Db.Execute("UPDATE Tenant SET DD_Amount = 850")
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim ut = tf.UsrTenant11
+        ut.TabControl1.SelectedTab = ut.LockBoxDD
+        ut.CheckBox4.Focus() : ut.CheckBox4.Checked = True
+        ut.TextBox7.Focus() : ut.TextBox7.Text = "850"
+        ut.TextBox33.Focus() : ut.TextBox33.Text = "T-101"
+        ut.IDTextBox.Focus()
+        tf.btnSave.PerformClick()
+        Assert.Equal("T-101", Rows("SELECT LegacyID FROM Tenant").Fields(0).Value)
         Dim f As New frmPost
         f.SetType = "DirectDeposits"
         Shown(f)

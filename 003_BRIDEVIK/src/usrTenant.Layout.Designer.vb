@@ -3553,7 +3553,8 @@ Partial Class usrTenant
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Location = New System.Drawing.Point(8, 8)
         Me.CheckBox4.Size = New System.Drawing.Size(170, 22)
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Direct Deposit"
+        Me.CheckBox4.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TenantBindingSource, "DD_Enabled", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         '
         'IDTextBox
         '
@@ -3567,7 +3568,7 @@ Partial Class usrTenant
         Me.Label60.Name = "Label60"
         Me.Label60.Location = New System.Drawing.Point(8, 34)
         Me.Label60.Size = New System.Drawing.Size(120, 22)
-        Me.Label60.Text = ""
+        Me.Label60.Text = "Amount:"
         Me.Label60.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'TextBox7
@@ -3575,6 +3576,7 @@ Partial Class usrTenant
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Location = New System.Drawing.Point(134, 34)
         Me.TextBox7.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "DD_Amount", True))
         '
         'Label42
         '
@@ -3594,8 +3596,9 @@ Partial Class usrTenant
         'TextBox33
         '
         Me.TextBox33.Name = "TextBox33"
-        Me.TextBox33.Location = New System.Drawing.Point(8, 8)
+        Me.TextBox33.Location = New System.Drawing.Point(134, 8)
         Me.TextBox33.Size = New System.Drawing.Size(160, 22)
+        Me.TextBox33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "LegacyID", True))
         '
         'Date_Last_DelinquentTextBox
         '
@@ -3607,9 +3610,9 @@ Partial Class usrTenant
         'Lockbox
         '
         Me.Lockbox.Name = "Lockbox"
-        Me.Lockbox.Location = New System.Drawing.Point(174, 34)
+        Me.Lockbox.Location = New System.Drawing.Point(8, 8)
         Me.Lockbox.Size = New System.Drawing.Size(120, 22)
-        Me.Lockbox.Text = "Lockbox"
+        Me.Lockbox.Text = "Lockbox ID:"
         Me.Lockbox.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Attachments
