@@ -218,6 +218,11 @@ Partial Public Class frmMain
         If Modal Then
             frmAnnualClose.StartPosition = FormStartPosition.CenterScreen
             frmAnnualClose.ShowDialog()
+            ' Disposed once its modal loop has ended, and the menus set again now that this window is
+            ' enabled: under Mono the toolbar reads as disabled while the dialog is up, so the
+            ' EnableMenus of its FormClosing leaves the checkbook and property lists disabled.
+            frmAnnualClose.Dispose()
+            EnableMenus()
         Else
             frmAnnualClose.MdiParent = Me
             frmAnnualClose.StartPosition = FormStartPosition.CenterScreen
