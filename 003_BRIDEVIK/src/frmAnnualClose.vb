@@ -357,9 +357,7 @@ Public Class frmAnnualClose
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Close, not Dispose, ends the modal loop that shows this window at a fiscal-year roll: under
-        ' Mono a window disposed in its own ShowDialog leaves the main window disabled.
-        Me.Close()
+        Me.Dispose()
     End Sub
 
     Public Sub UpdateDates()

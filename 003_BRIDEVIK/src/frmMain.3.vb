@@ -218,10 +218,9 @@ Partial Public Class frmMain
         If Modal Then
             frmAnnualClose.StartPosition = FormStartPosition.CenterScreen
             frmAnnualClose.ShowDialog()
-            ' Disposed once its modal loop has ended, and the menus set again now that this window is
-            ' enabled: under Mono the toolbar reads as disabled while the dialog is up, so the
-            ' EnableMenus of its FormClosing leaves the checkbook and property lists disabled.
-            frmAnnualClose.Dispose()
+            ' Mono leaves the main window disabled when a dialog disposes itself (Close), and the
+            ' menus set while it was up leave the toolbar's checkbook and property lists disabled.
+            Enabled = True
             EnableMenus()
         Else
             frmAnnualClose.MdiParent = Me
