@@ -270,14 +270,20 @@ Public Class FileJobsTests
 
     ' J021: choosing another checkbook on the toolbar makes it current; its ID becomes guGroupID.
     ' J082: the Checkbooks window opens on it (handed the toolbar's position, as DisplayCheckbook
-    ' does), and saving there leaves the toolbar on it. Back on the first, the toolbar's property
-    ' list shows its property again.
+    ' does), and saving there leaves the toolbar on it, as do Add new and Delete there, which also
+    ' leaves the toolbar's property list on a property. Back on the first, the list shows its property again.
     <Fact>
     Public Sub ChoosingACheckbookMakesItCurrent()
         Assert.Equal("Oak Street", Main.CheckBookBindingSource.Current("CheckBook_Name"))
         ' The toolbar's lists bind once they have the window's binding context (the window is not shown).
         Main.ddCheckbooks.ComboBox.BindingContext = Main.BindingContext
         Main.ddProperties.ComboBox.BindingContext = Main.BindingContext
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group & "', 'Aspen Court')")
+        db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '77777777-7777-7777-7777-777777777777', 'Birch Court')")
+        db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '77777777-7777-7777-7777-777777777777', 'Birch Annex')")
+        db.Close()
+        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
         Main.ddCheckbooks.ComboBox.SelectedIndex = Main.ddCheckbooks.ComboBox.FindStringExact("Birch Lane")
         Assert.Equal("Birch Lane", Main.CheckBookBindingSource.Current("CheckBook_Name"))
         Assert.Equal(New Guid("77777777-7777-7777-7777-777777777777"), guGroupID)
@@ -298,10 +304,8 @@ Public Class FileJobsTests
         ck.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal(2, Rows(DbFile, "SELECT * FROM CheckBook").RecordCount)
         Assert.Equal("Birch Lane", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
-        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
-        db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group & "', 'Aspen Court')")
-        db.Close()
-        Main.PropertyTableAdapter.Fill(Main._2008dataDataSet._Property)
+        ' The delete refills the property list, which stays on the toolbar checkbook's first property.
+        Assert.Equal("Birch Annex", Main.ddProperties.ComboBox.SelectedItem("Property_Name"))
         Main.ddCheckbooks.ComboBox.SelectedIndex = Main.ddCheckbooks.ComboBox.FindStringExact("Oak Street")
         Assert.Equal(2, Main.ddProperties.ComboBox.Items.Count)
         Assert.Same(Main.PropertyBindingSource.Current, Main.ddProperties.ComboBox.SelectedItem)

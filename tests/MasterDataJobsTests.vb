@@ -81,19 +81,32 @@ Public Class MasterDataJobsTests
         ck.btnNewCheckbook.PerformClick()
         Assert.Equal(2, Rows("SELECT * FROM CheckBook").RecordCount)
         Assert.Equal(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount, Rows("SELECT * FROM GLAccts WHERE Group_ID <> '" & Group.ToString & "'").RecordCount)
+        ' The window stands on the checkbook made: the name typed is its own, the first keeps its name.
+        ck.CheckBook_NameTextBox.Select()
+        ck.CheckBook_NameTextBox.Text = "Second Bank"
+        ck.btnSave.PerformClick()
+        Assert.Equal("New Checkbook", Rows("SELECT CheckBook_Name FROM CheckBook WHERE ID = '" & Group.ToString & "'").Fields(0).Value)
+        Assert.Equal("Second Bank", Rows("SELECT CheckBook_Name FROM CheckBook WHERE ID <> '" & Group.ToString & "'").Fields(0).Value)
     End Sub
 
-    ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved.
+    ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved
+    ' under the name typed; the window stays on it, so a further Save leaves the other its name.
     <Fact>
     Public Sub PropertyIsAddedWithItsAccounts()
         gUser.Edit_Property = True
         Dim pf = New frmProperties
         pf.GroupID = Group
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
+        ' In name order, as the toolbar's Properties opens it.
+        pf.PropertyBindingSource.Sort = "Property_Name ASC"
         Shown(pf)
         pf.BindingNavigatorAddNewItem.PerformClick()
+        pf.Property_NameTextBox.Select()
+        pf.Property_NameTextBox.Text = "Ash Court"
         pf.btnSave.PerformClick()
-        Dim rs = Rows("SELECT ID FROM Property WHERE Property_Name <> 'Elm Court'")
+        pf.btnSave.PerformClick()
+        Assert.Equal("Elm Court", Rows("SELECT Property_Name FROM Property WHERE ID = '" & Prop.ToString & "'").Fields(0).Value)
+        Dim rs = Rows("SELECT ID FROM Property WHERE Property_Name = 'Ash Court'")
         Assert.Equal(1, rs.RecordCount)
         Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)

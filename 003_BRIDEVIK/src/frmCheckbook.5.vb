@@ -407,6 +407,8 @@ Partial Public Class frmCheckbook
             CheckBookBindingSource.ResetBindings(False)
         Catch ex As Exception
         End Try
+        ' The checkbook was written apart from the list, so the window is moved onto it by its ID.
+        CheckBookBindingSource.Position = CheckBookBindingSource.Find("ID", CreatedID)
         MICRTableAdapter.Fill(Me._2008dataDataSet.MICR)
         ' bInitDate is held True only while frmMain's checkbook table is refilled.
         My.Forms.frmMain.bInitDate = True
@@ -446,6 +448,7 @@ Partial Public Class frmCheckbook
                 My.Forms.frmMain.RebindCheckbooks()
                 My.Forms.frmMain.bInitDate = False
                 My.Forms.frmMain.PropertyTableAdapter.Fill(My.Forms.frmMain._2008dataDataSet._Property)
+                My.Forms.frmMain.RebindProperties()
                 CheckBookTableAdapter.Fill(Me._2008dataDataSet.CheckBook)
                 CheckBookBindingSource.ResetBindings(False)
                 My.Forms.frmMain.progressbar.Value = 0

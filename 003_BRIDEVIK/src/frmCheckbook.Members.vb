@@ -171,6 +171,9 @@ Partial Public Class frmCheckbook
         "Acct_Late_Fees", "Acct_Last_Mo_Deposit", "Acct_Pet_Cln_Deposit", "Acct_Security_Deposit", "Acct_Curr_Earnings", "Acct_Payable", _
         "Acct_Receivable", "Acct_Mgmt_Fee", "Acct_Owner_Withdraw", "Acct_Retained_Deposits", "Acct_SalesTax", "Acct_Retained"}
 
+    ' The checkbook the last Create wrote, which the window moves onto after the list is refilled.
+    Private CreatedID As Guid
+
     ''' <summary>
     ''' The checkbook that gets the new chart: the row just added on the navigator (saved here), or
     ''' else a new checkbook for the fiscal year of the posting date.
@@ -186,6 +189,7 @@ Partial Public Class frmCheckbook
             Return ToGuid(rv("ID"))
         End If
         Dim ID As Guid = Guid.NewGuid
+        CreatedID = ID
         Dim dBegin As New Date(gPostingDate.Year, 1, 1)
         Dim rs As DAO.Recordset = OpenQuery(db, "Select * from CheckBook where ID = [p0]", ID.ToString)
         rs.AddNew()

@@ -21,6 +21,7 @@ Partial Public Class frmProperties
     Public Sub SaveProperties()
         Dim Position As Integer
         Dim i As Object = Me.PropertyBindingSource.Current()
+        Dim ID As Object = i("ID")
         ' The property's Date_Update keeps only the date part, because the short date string is
         ' converted back to a Date. Owner_Property's Date_Update keeps the full time from Now.
         i("Date_Update") = CDate(Now.ToShortDateString())
@@ -98,6 +99,9 @@ Partial Public Class frmProperties
         Me.OtherAcctsBindingSource.RaiseListChangedEvents = True
         Me.UUSerFieldsBindingSource.RaiseListChangedEvents = True
         Me.InsuranceBindingSource.RaiseListChangedEvents = True
+        ' The list is in name order, so a property named anew moves in it: the form is moved back
+        ' onto its property by ID.
+        Me.PropertyBindingSource.Position = Me.PropertyBindingSource.Find("ID", ID)
         ' The main form's position is read before its Property table is refilled and set again
         ' afterward. Position is an index, so it lands on the same row only if the reload keeps
         ' the row order.
