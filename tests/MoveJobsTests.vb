@@ -174,8 +174,9 @@ Public Class MoveJobsTests
         Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
-    ' J098, Tenants > Tracking > Add new, fine typed, then Save, twice: both violations are kept
-    ' under the tenant shown (the second replaced the first while Mono kept the first current).
+    ' J098, Tenants > Tracking > Add new, title, status and fine typed, then Save, twice: both
+    ' violations are kept under the tenant shown (the second replaced the first while Mono kept
+    ' the first current), and the title and status are the violation's, not the tenant's.
     ' Charge Fine then bills one: MasterDataJobsTests.
     <Fact>
     Public Sub ViolationIsKeptUnderTheTenant()
@@ -184,6 +185,8 @@ Public Class MoveJobsTests
         ut.TabControl1.SelectedTab = ut.Tracking
         For Each fine In {"75", "80"}
             ut.BindingNavigatorAddNewItem1.PerformClick()
+            ut.TITLETextBox.Focus() : ut.TITLETextBox.Text = "Noise " & fine
+            ut.StatusTextBox.Focus() : ut.StatusTextBox.Text = "Open"
             ut.FineTextBox.Focus() : ut.FineTextBox.Text = fine
             tf.btnSave.PerformClick()
         Next
@@ -191,6 +194,11 @@ Public Class MoveJobsTests
         Assert.Equal(2, v.RecordCount)
         Assert.Equal(Tenant.ToString.ToUpper, v.Fields("Tenant_ID").Value.ToString.Substring(7, 36))
         Assert.Equal(75D, CDec(v.Fields("Fine").Value))
+        Assert.Equal("Noise 75", v.Fields("TITLE").Value)
+        Assert.Equal("Open", v.Fields("Status").Value)
+        Dim t = Rows("SELECT Title, Status FROM Tenant")
+        Assert.True(IsDBNull(t.Fields("Title").Value))
+        Assert.Equal(0, CInt(t.Fields("Status").Value))
     End Sub
 
     ' J100, Tenants > Attachments > Add new, twice: a file picked and described each time is kept

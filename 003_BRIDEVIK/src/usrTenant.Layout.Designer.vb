@@ -2868,7 +2868,7 @@ Partial Class usrTenant
         Me.EmailTextBox1.Name = "EmailTextBox1"
         Me.EmailTextBox1.Location = New System.Drawing.Point(8, 241)
         Me.EmailTextBox1.Size = New System.Drawing.Size(160, 22)
-        Me.EmailTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Email", True))
+        Me.EmailTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Email", True))
         '
         'UsrZip4
         '
@@ -2881,7 +2881,7 @@ Partial Class usrTenant
         Me.CityTextBox2.Name = "CityTextBox2"
         Me.CityTextBox2.Location = New System.Drawing.Point(8, 267)
         Me.CityTextBox2.Size = New System.Drawing.Size(160, 22)
-        Me.CityTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "City", True))
+        Me.CityTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "City", True))
         '
         'Address1TextBox
         '
@@ -3424,14 +3424,14 @@ Partial Class usrTenant
         Me.StatusTextBox.Name = "StatusTextBox"
         Me.StatusTextBox.Location = New System.Drawing.Point(174, 60)
         Me.StatusTextBox.Size = New System.Drawing.Size(160, 22)
-        Me.StatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Status", True))
+        Me.StatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Status", True))
         '
         'TITLETextBox
         '
         Me.TITLETextBox.Name = "TITLETextBox"
         Me.TITLETextBox.Location = New System.Drawing.Point(340, 60)
         Me.TITLETextBox.Size = New System.Drawing.Size(160, 22)
-        Me.TITLETextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Title", True))
+        Me.TITLETextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "TITLE", True))
         '
         'StepTextBox
         '
@@ -3475,7 +3475,7 @@ Partial Class usrTenant
         Me.CommentsTextBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.CommentsTextBox.Multiline = True
         Me.CommentsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.CommentsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Comments", True))
+        Me.CommentsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "Comments", True))
         '
         'HistoryTextBox
         '
@@ -3507,7 +3507,7 @@ Partial Class usrTenant
         Me.VERBIAGETextBox1.Name = "VERBIAGETextBox1"
         Me.VERBIAGETextBox1.Location = New System.Drawing.Point(174, 8)
         Me.VERBIAGETextBox1.Size = New System.Drawing.Size(160, 22)
-        Me.VERBIAGETextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LeasesBindingSource, "Verbiage", True))
+        Me.VERBIAGETextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VIOLATIONSBindingSource, "VERBIAGE", True))
         '
         'Label71
         '
