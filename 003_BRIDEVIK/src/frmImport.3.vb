@@ -290,7 +290,7 @@ debugger:
   End Sub
 
   Private Sub WizardTemplate1_CancelClick() Handles WizardTemplate1.CancelClick
-    Dispose()
+    Close()
 
   End Sub
   Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
@@ -317,8 +317,8 @@ debugger:
     ElseIf RadioButton4.Checked Then
       AppendRemoteUpdates()
     End If
-    ' Every option ends by disposing the wizard.
-    Dispose()
+    ' Every option ends by closing the wizard.
+    Close()
 
   End Sub
 

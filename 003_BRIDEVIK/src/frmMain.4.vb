@@ -44,7 +44,9 @@ Partial Public Class frmMain
                 'Dont do anything if people close with x
 
             End Try
-            Enabled = True
+            ' The lists closing the wizard enabled were read while this window was still
+            ' disabled under Mono, so they are set again now that it is enabled.
+            EnableMenus()
 
         End With
     End Sub
