@@ -162,6 +162,14 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
         ' J037: a receipt's spread no longer offers the reversed charge.
         Assert.Equal("Prepaid Rent", NewReceipt("75").TChargeDataGridView.Rows(0).Cells("Title").Value)
+        ' Nor one reversed with Automatically Post off (a posted row's box holds the database's default).
+        NewCharge(40D, "4300").Dispose()
+        f = Shown(New frmCharges)
+        f.ToolStripComboBox1.Text = "All"
+        f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Charge", 40D)
+        f.ckPost.Checked = False
+        f.btnVoid.PerformClick()
+        Assert.Equal("Prepaid Rent", NewReceipt("40").TChargeDataGridView.Rows(0).Cells("Title").Value)
     End Sub
 
     ' J044, Receivables > Edit or Reverse Charges or Credits > Delete: an unposted charge is

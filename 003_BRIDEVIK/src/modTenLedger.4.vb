@@ -51,9 +51,10 @@ Partial Module modTenLedger
             drw("Balance") = 0
 
             If Post Then drw("Post_Date") = PDate
-            ' A posted reversal settles the charge: it and the reversal are fully applied (as the
-            ' ledger marks settled rows, zeroOutPrevious), so no receipt or direct deposit pays it again.
-            If Post Then ds.TCharge.FindByRecnum(TCharge("Recnum")).AmtApplied = TCharge("Charge")
+            ' A reversal settles the charge, posted now or later from Post Charges and Credits: the
+            ' charge (and a posted reversal) are fully applied (as the ledger marks settled rows,
+            ' zeroOutPrevious), so no receipt or direct deposit pays it again.
+            ds.TCharge.FindByRecnum(TCharge("Recnum")).AmtApplied = TCharge("Charge")
             drw("Date_Update") = Now
             drw("Updated_by") = gUser.Name
             drw.EndEdit() : bs.EndEdit()
