@@ -80,9 +80,9 @@ Partial Public Class usrTenant
         pnlNewAdj.Visible = False
     End Sub
 
-    ' The insurance navigator: Add starts a policy of this tenant, Save writes it, Delete removes
+    ' The insurance navigators: Add starts a policy of this tenant, Save writes it, Delete removes
     ' it, E-mail writes to its agent.
-    Private Sub ToolStripButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton34.Click
+    Private Sub ToolStripButton34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton34.Click, btnInsAdd.Click
         If TenantBindingSource.Current Is Nothing Then Exit Sub
         InsuranceBindingSource.Position = InsuranceBindingSource.IndexOf(InsuranceBindingSource.AddNew())
         InsuranceBindingSource.Current("id") = Guid.NewGuid
@@ -92,7 +92,7 @@ Partial Public Class usrTenant
         EnableInsurance()
     End Sub
 
-    Private Sub ToolStripButton35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton35.Click
+    Private Sub ToolStripButton35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton35.Click, btnInsSave.Click
         If InsuranceBindingSource.Current Is Nothing Then Exit Sub
         ValidateActive(Me)
         InsuranceBindingSource.Current("Date_Update") = Now
@@ -103,7 +103,7 @@ Partial Public Class usrTenant
         EnableInsurance()
     End Sub
 
-    Private Sub ToolStripButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton36.Click
+    Private Sub ToolStripButton36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton36.Click, btnInsDel.Click
         If InsuranceBindingSource.Current Is Nothing Then Exit Sub
         InsuranceBindingSource.RemoveCurrent()
         InsuranceTableAdapter.Update(_2008dataDataSet.Insurance)
