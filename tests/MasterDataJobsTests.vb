@@ -67,20 +67,33 @@ Public Class MasterDataJobsTests
         Assert.Contains("PostDate >= #01/01/2026#", ck.ReceiptsBindingSource.Filter)
     End Sub
 
-    ' J083: the default template gives the new checkbook its chart of accounts and default accounts.
+    ' J083, Add new > Default chart of accounts > Create, then renamed and saved: the template gives
+    ' the new checkbook its chart of accounts and default accounts, and Save keeps them.
     <Fact>
     Public Sub NewCheckbookGetsTheDefaultChart()
-        Assert.True(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount > 20)
-        Assert.Equal("1010", GetDefaultAccount(Group, AcctType.Cash))
-        ' Add new > Copy from another checkbook: the chart of the checkbook picked is copied.
+        ' The program's folder, where the Templates folder is.
+        guBasePath = DataFile("")
         Dim ck = Shown(New frmCheckbook)
+        ck.BindingNavigatorAddNewItem.PerformClick()
+        ck.rbCA1.Checked = True
+        ck.btnNewCheckbook.PerformClick()
+        Dim id = Rows("SELECT ID FROM CheckBook WHERE ID <> '" & Group.ToString & "'").Fields(0).Value.ToString.Substring(7, 36)
+        Assert.True(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & id & "'").RecordCount > 20)
+        ck.CheckBookBindingSource.Position = ck.CheckBookBindingSource.Find("ID", New Guid(id))
+        ck.CheckBook_NameTextBox.Select()
+        ck.CheckBook_NameTextBox.Text = "Lake Book"
+        ck.btnSave.PerformClick()
+        Dim r = Rows("SELECT * FROM CheckBook WHERE ID = '" & id & "'")
+        Assert.Equal("Lake Book|1010|4100|1100|2300|2200|4200", r.Fields("CheckBook_Name").Value & "|" & r.Fields("Acct_Cash").Value & "|" & r.Fields("Acct_Rent_Income").Value & "|" &
+                     r.Fields("Acct_Receivable").Value & "|" & r.Fields("Acct_Prepaid").Value & "|" & r.Fields("Acct_Security_Deposit").Value & "|" & r.Fields("Acct_Late_Fees").Value)
+        ' Add new > Copy from another checkbook: the chart of the checkbook picked is copied.
         ck.BindingNavigatorAddNewItem.PerformClick()
         Assert.True(ck.rbca2.Enabled)
         ck.rbca2.Checked = True
         ck.cmbDefCK.SelectedIndex = 0
         ck.btnNewCheckbook.PerformClick()
-        Assert.Equal(2, Rows("SELECT * FROM CheckBook").RecordCount)
-        Assert.Equal(Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount, Rows("SELECT * FROM GLAccts WHERE Group_ID <> '" & Group.ToString & "'").RecordCount)
+        Assert.Equal(3, Rows("SELECT * FROM CheckBook").RecordCount)
+        Assert.Equal(3 * Rows("SELECT * FROM GLAccts WHERE Group_ID = '" & Group.ToString & "'").RecordCount, Rows("SELECT * FROM GLAccts").RecordCount)
     End Sub
 
     ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved.

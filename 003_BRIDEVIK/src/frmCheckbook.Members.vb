@@ -225,8 +225,10 @@ Partial Public Class frmCheckbook
     ''' <summary>
     ''' Creates a checkbook whose chart of accounts is read from a template (.ca): comma-separated
     ''' text, a header line of GLAccts column names, then one account a line, True/False for the
-    ''' Yes/No columns. The chart's top accounts (no parent) take level 0 and each account one level
-    ''' below its parent, as the chart tree and new accounts of frmGL read them. Where
+    ''' Yes/No columns, and a Default column naming the checkbook's default account (such as
+    ''' Acct_Rent_Income) that the line's account becomes. The chart's top accounts (no parent)
+    ''' take level 0 and each account one level below its parent, as the chart tree and new
+    ''' accounts of frmGL read them. Where
     ''' the checkbook has no structure yet, the account ranges follow the template's top headers in
     ''' order (assets, liabilities, equity, income, expenses), each up to its total account; default
     ''' cash accounts get their check settings and the first is the checkbook's cash account.
@@ -237,6 +239,7 @@ Partial Public Class frmCheckbook
             Exit Sub
         End If
         Dim rows As New List(Of Dictionary(Of String, Object))
+        Dim defaults As New Dictionary(Of String, Object)
         Using parser As New FileIO.TextFieldParser(sPath)
             parser.TextFieldType = FileIO.FieldType.Delimited
             parser.SetDelimiters(",")
@@ -252,6 +255,8 @@ Partial Public Class frmCheckbook
                             row("Level") = CInt(Val(s))
                         Case "ACCOUNT", "DESCRIPTION", "PARENTACCOUNT"
                             row(names(i).Trim) = s
+                        Case "DEFAULT"
+                            If s <> "" Then defaults(s) = row("Account")
                         Case Else
                             row(names(i).Trim) = (s.ToUpper = "TRUE" Or s.ToUpper = "YES" Or s = "1" Or s = "-1")
                     End Select
@@ -303,6 +308,9 @@ Partial Public Class frmCheckbook
                         ck.Fields(ranges(i) & "_Low").Value = headers(i)
                         ck.Fields(ranges(i) & "_High").Value = sHigh
                     End If
+                Next
+                For Each kv As KeyValuePair(Of String, Object) In defaults
+                    ck.Fields(kv.Key).Value = kv.Value
                 Next
                 If IsDBNull(ck.Fields("Num_Digits").Value) Then ck.Fields("Num_Digits").Value = rows(0)("Account").ToString.Length
                 If cash.Count > 0 AndAlso (IsDBNull(ck.Fields("Acct_Cash").Value) OrElse ck.Fields("Acct_Cash").Value.ToString = "") Then
