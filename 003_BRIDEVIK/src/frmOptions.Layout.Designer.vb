@@ -804,7 +804,7 @@ Partial Class frmOptions
         'Label17
         '
         Me.Label17.Name = "Label17"
-        Me.Label17.Location = New System.Drawing.Point(8, 8)
+        Me.Label17.Location = New System.Drawing.Point(8, 86)
         Me.Label17.Size = New System.Drawing.Size(120, 22)
         Me.Label17.Text = ""
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -828,7 +828,7 @@ Partial Class frmOptions
         'Button1
         '
         Me.Button1.Name = "Button1"
-        Me.Button1.Location = New System.Drawing.Point(8, 86)
+        Me.Button1.Location = New System.Drawing.Point(8, 8)
         Me.Button1.Size = New System.Drawing.Size(100, 22)
         Me.Button1.Text = "Browse..."
         Me.Button1.UseVisualStyleBackColor = True
@@ -836,8 +836,8 @@ Partial Class frmOptions
         'BackupPathTextBox
         '
         Me.BackupPathTextBox.Name = "BackupPathTextBox"
-        Me.BackupPathTextBox.Location = New System.Drawing.Point(8, 112)
-        Me.BackupPathTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.BackupPathTextBox.Location = New System.Drawing.Point(114, 8)
+        Me.BackupPathTextBox.Size = New System.Drawing.Size(100, 22)
         '
         'Label9
         '
