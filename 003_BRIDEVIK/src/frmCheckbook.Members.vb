@@ -171,7 +171,8 @@ Partial Public Class frmCheckbook
         "Acct_Late_Fees", "Acct_Last_Mo_Deposit", "Acct_Pet_Cln_Deposit", "Acct_Security_Deposit", "Acct_Curr_Earnings", "Acct_Payable", _
         "Acct_Receivable", "Acct_Mgmt_Fee", "Acct_Owner_Withdraw", "Acct_Retained_Deposits", "Acct_SalesTax", "Acct_Retained"}
 
-    ' The checkbook the last Create wrote, which the window moves onto after the list is refilled.
+    ' The checkbook the last Create wrote (or saved from the navigator), which the window moves onto
+    ' after the list is refilled.
     Private CreatedID As Guid
 
     ''' <summary>
@@ -186,7 +187,8 @@ Partial Public Class frmCheckbook
             rv("Date_Update") = Now
             CheckBookBindingSource.EndEdit()
             CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
-            Return ToGuid(rv("ID"))
+            CreatedID = ToGuid(rv("ID"))
+            Return CreatedID
         End If
         Dim ID As Guid = Guid.NewGuid
         CreatedID = ID
