@@ -22,8 +22,8 @@ Public Class ToolJobsTests
         "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &
             "VALUES ('" & Group & "', 'Oak Street', 0, 0, 1, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#)",
         "INSERT INTO Property (ID, Group_Id, Property_Name, Date_Update) VALUES ('22222222-2222-2222-2222-222222222222', '" & Group & "', 'Oak Apartments', #1/2/2026#)",
-        "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance, Date_Update) VALUES ('33333333-3333-3333-3333-333333333333', '" & Group & "', " &
-            "'22222222-2222-2222-2222-222222222222', '101', 'Ann Smith', 1, 0, #1/2/2026#)",
+        "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance, NoLateFee, Date_Last_Charge, Date_Update) VALUES ('33333333-3333-3333-3333-333333333333', '" & Group & "', " &
+            "'22222222-2222-2222-2222-222222222222', '101', 'Ann Smith', 1, 150, True, #11/15/2026#, #1/2/2026#)",
         "INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Nbr, DisplayName, Status, Current_Balance, Date_Update) VALUES ('" & Gone & "', '" & Group & "', " &
             "'22222222-2222-2222-2222-222222222222', '102', 'Bob Gone', 3, 0, #1/2/2026#)",
         "INSERT INTO TCharge (ID, Group_Id, Tenant_ID, Description, Charge) VALUES ('99999999-9999-9999-9999-999999999999', '" & Group & "', '" & Gone & "', 'Parking', 25)",
@@ -144,17 +144,28 @@ Public Class ToolJobsTests
         Assert.Equal(1, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Call Ann' AND Completed = True"))
     End Sub
 
-    ' J111: the merge database for the current property holds one row per tenant, with the
-    ' fields named Table_Field, also for tenants without an alternate contact; an owner's holds the
-    ' owner-property fields under their own table's name.
+    ' J111: Tenant, an existing letter, all statuses, Finish: Word merges one page per tenant, with the
+    ' fields named Table_Field, also for tenants without an alternate contact, and the numbers, dates
+    ' and yes/no values as the tenant holds them; an owner's merge database holds the owner-property
+    ' fields under their own table's name.
     <Fact>
     Public Sub MailMergeDatabaseHoldsEachTenantsFields()
+        Directory.CreateDirectory(Path.Combine(guBasePath, "Documents", "Temp"))
+        Dim letter = Path.Combine(Dir, "Balance.Doc")
+        File.WriteAllText(letter, "«Tenant_DisplayName» («Tenant_Unit_Nbr», «Property_Property_Name»): «Tenant_Status», «Tenant_Current_Balance», «Tenant_NoLateFee», «Tenant_Date_Last_Charge».")
         Dim mm = Shown(New frmMailMerge)
+        Dim press = Sub(text As String) mm.WizardTemplate1.Controls.OfType(Of Button).First(Function(b) b.Text = text).PerformClick()
         mm.btnTenant.Checked = True
+        press("Next >")
+        mm.TextBox1.Text = letter
+        press("Next >")
+        mm.cmbStatus.SelectedItem = "All"
+        press("Finish")
+        Dim merged = File.ReadAllText(Path.Combine(Dir, "Balance-Merged.Doc")).Split(ChrW(12))
+        Assert.Equal(2, merged.Length)
+        Assert.Contains(merged, Function(p) p.StartsWith("Ann Smith (101, Oak Apartments): 1, 150, True, 11/15/2026"))
+        Assert.Contains("Bob Gone (102, Oak Apartments): 3, 0, False, .", merged)
         Dim merge = Path.Combine(Dir, "temp.mdb")
-        Assert.True(mm.BuildDatabase(DbFile, merge))
-        Assert.Equal(2, Count(merge, "SELECT * FROM Merge"))
-        Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Ann Smith' AND Tenant_Unit_Nbr = '101' AND Property_Property_Name = 'Oak Apartments'"))
         mm.btnOwner.Checked = True
         Assert.True(mm.BuildDatabase(DbFile, merge))
         Assert.Equal(1, Count(merge, "SELECT Owner_Property_Interest_in_Property FROM Merge WHERE Owner_Name = 'Pat Owner'"))

@@ -139,8 +139,25 @@ Namespace Global.DAO
             mLive = mRows.Count
             mPos = 0
             mMode = 0
-            mFields = New Fields(Me, mNames)
+            mFields = New Fields(Me, mNames, mTypes)
         End Sub
+
+        ' The Jet type of a column without a declared type (an expression), from its first value.
+        Friend Function ValueType(ByVal i As Integer) As String
+            For Each row As Object() In mRows
+                Select Case System.Type.GetTypeCode(row(i).GetType())
+                    Case TypeCode.DBNull : Continue For
+                    Case TypeCode.Boolean : Return "YESNO"
+                    Case TypeCode.DateTime : Return "DATETIME"
+                    Case TypeCode.Int32, TypeCode.Int64 : Return "LONG"
+                    Case TypeCode.Double : Return "DOUBLE"
+                    Case TypeCode.Decimal : Return "CURRENCY"
+                    Case TypeCode.Object : Return "LONGBINARY"
+                End Select
+                Exit For
+            Next
+            Return "TEXT"
+        End Function
 
         ' Column name -> declared type, names compared without regard to case.
         Friend Shared Function TableColumns(ByVal conn As SqliteConnection, ByVal table As String) As Dictionary(Of String, String)
@@ -562,9 +579,10 @@ Namespace Global.DAO
         Private mList As New List(Of Field)
         Private mTable As TableDef
 
-        Friend Sub New(ByVal owner As Recordset, ByVal names As String())
+        ' As in DAO, each field reports its column's type; an expression's, the type of its first value.
+        Friend Sub New(ByVal owner As Recordset, ByVal names As String(), ByVal types As String())
             For i As Integer = 0 To names.Length - 1
-                mList.Add(New Field(owner, i, names(i)))
+                mList.Add(TableDef.FieldOf(names(i), If(types(i) <> "", types(i), owner.ValueType(i)), New Field(owner, i, names(i))))
             Next
         End Sub
 

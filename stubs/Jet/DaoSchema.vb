@@ -171,9 +171,9 @@ Namespace Global.DAO
             End Using
         End Sub
 
-        ' A field described by a declared Jet type such as TEXT(50), LONG, COUNTER or YESNO.
-        Friend Shared Function FieldOf(ByVal name As String, ByVal declared As String) As Field
-            Dim f As New Field
+        ' A field (a new one unless given) described by a declared Jet type such as TEXT(50), LONG, COUNTER or YESNO.
+        Friend Shared Function FieldOf(ByVal name As String, ByVal declared As String, Optional ByVal f As Field = Nothing) As Field
+            If f Is Nothing Then f = New Field
             f.Name = name
             Dim m As Match = Regex.Match(declared.ToUpperInvariant(), "^\s*(\w+)\s*(\(\s*(\d+))?")
             Dim size As Integer = If(m.Groups(3).Success, CInt(m.Groups(3).Value), 0)
