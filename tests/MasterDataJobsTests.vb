@@ -251,8 +251,9 @@ Public Class MasterDataJobsTests
         Assert.Equal(0, Rows("SELECT * FROM Vendor").RecordCount + Rows("SELECT * FROM VendorYTD").RecordCount)
     End Sub
 
-    ' J105, Vendors > Insurance > New: a policy saved under the vendor; the property's policy
-    ' stays out of the vendor's list.
+    ' J105, Vendors > Insurance > New, twice: two policies saved under the vendor; the property's
+    ' policy stays out of the vendor's list. The policy picked again is deleted alone, and the
+    ' vendor's Save keeps the other.
     <Fact>
     Public Sub VendorInsurancePolicyIsSaved()
         Db.Execute("INSERT INTO Insurance (ID, Group_ID, Property_ID, Company) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', 'Elm Mutual')")
@@ -262,11 +263,21 @@ Public Class MasterDataJobsTests
         vf.VendorBindingSource.Current("Vendor_Name") = "Acme Plumbing"
         vf.SaveVendor()
         Assert.Equal(0, vf.InsuranceBindingSource.Count)
-        vf.btnInsAdd.PerformClick()
-        vf.InsuranceBindingSource.Current("Company") = "Acme Assurance"
-        vf.btnInsSave.PerformClick()
+        For Each company In {"Acme Assurance", "Beta Mutual"}
+            vf.btnInsAdd.PerformClick()
+            vf.InsuranceBindingSource.Current("Company") = company
+            vf.btnInsSave.PerformClick()
+        Next
         Dim r = Rows("SELECT * FROM Insurance WHERE Company = 'Acme Assurance'")
         Assert.Equal(vf.VendorBindingSource.Current("ID"), ToGuid(r.Fields("Vendor_ID").Value))
+        ' The other vendor and back, as the list is clicked: the policy shown can be deleted.
+        Dim acme = vf.VendorBindingSource.Position
+        vf.VendorBindingSource.Position = 1 - acme
+        vf.VendorBindingSource.Position = acme
+        vf.btnInsDel.PerformClick()
+        Assert.Equal(1, vf.InsuranceBindingSource.Count)
+        vf.VendorBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM Insurance WHERE Vendor_ID IS NOT NULL").RecordCount)
     End Sub
 
     ' J106, Tools > Work Orders > New beside an order made before: a new work order for a unit picked

@@ -74,6 +74,7 @@ Partial Public Class frmVendor
   End Sub
 
   Private Sub btnInsSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsSave.Click
+    ValidateActive(Me)
     InsuranceBindingSource.EndEdit()
     Me.InsuranceTableAdapter.Update(Me._2008dataDataSet.Insurance)
 

@@ -1867,7 +1867,7 @@ Partial Class frmVendor
         Me.BindingNavigator1.AddNewItem = Nothing
         Me.BindingNavigator1.BindingSource = Me.VendorInsuranceBindingSource
         Me.BindingNavigator1.CountItem = Me.ToolStripLabel6
-        Me.BindingNavigator1.DeleteItem = Me.btnInsDel
+        Me.BindingNavigator1.DeleteItem = Nothing
         Me.BindingNavigator1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.CNetHelpProvider.SetHelpKeyword(Me.BindingNavigator1, "2008Prototype_Form_frmVendor.htm#frmVendor_BindingNavigator1")
         Me.CNetHelpProvider.SetHelpNavigator(Me.BindingNavigator1, System.Windows.Forms.HelpNavigator.Topic)
