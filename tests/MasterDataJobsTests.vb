@@ -306,14 +306,21 @@ Public Class MasterDataJobsTests
         Assert.True(wf.btnBill.Enabled)
     End Sub
 
-    ' J107, Tools > Mass Maintenance: one field set on every tenant of the checkbook.
+    ' J107, Tools > Mass Maintenance: one field set on every tenant of the checkbook, then on the
+    ' vendors the Vendors screen lists: this checkbook's and those available globally.
     <Fact>
     Public Sub MassMaintenanceSetsAField()
+        Db.Execute("INSERT INTO Vendor (ID, Group_ID, Vendor_Name, Status) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Acme Plumbing', 0)")
+        Db.Execute("INSERT INTO Vendor (ID, Group_ID, Vendor_Name, Status) VALUES ('" & Guid.NewGuid.ToString & "', '" & Guid.Empty.ToString & "', 'City Water Co.', -1)")
         Dim mm = Shown(New frmMassMaintenance)
         mm.cmbField.Text = "City"
         mm.txtNewValue.Text = "Dayton"
         Assert.Equal(1, mm.ApplyChange())
         Assert.Equal("Dayton", Rows("SELECT City FROM Tenant").Fields(0).Value)
+        mm.cmbTable.Text = "Vendors"
+        mm.cmbField.Text = "City"
+        Assert.Equal(2, mm.ApplyChange())
+        Assert.Equal(2, Rows("SELECT * FROM Vendor WHERE City = 'Dayton'").RecordCount)
     End Sub
 
     ' J101, Toolbar Move In: the wizard starts a tenant in the first unit; Finish saves it.

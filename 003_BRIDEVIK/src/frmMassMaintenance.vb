@@ -66,7 +66,8 @@ Public Class frmMassMaintenance
     End Sub
 
     ''' <summary>
-    ''' The rows the change applies to: the current checkbook's, of the chosen property, and, with
+    ''' The rows the change applies to: the current checkbook's (and the vendors available globally,
+    ''' Status -1, as the Vendors screen lists them), of the chosen property, and, with
     ''' "Only where", those whose field reads as the text given (an empty field as "").
     ''' </summary>
     Public Function MatchingRows() As List(Of DataRow)
@@ -76,7 +77,7 @@ Public Class frmMassMaintenance
         Dim PropertyColumn As String = IIf(Table Is _2008dataDataSet._Property, "ID", "Property_Id")
         For Each r As DataRow In Table.Rows
             If r.RowState = DataRowState.Deleted Then Continue For
-            If IsDBNull(r("Group_Id")) OrElse Not r("Group_Id").Equals(guGroupID) Then Continue For
+            If (IsDBNull(r("Group_Id")) OrElse Not r("Group_Id").Equals(guGroupID)) AndAlso Not (Table Is _2008dataDataSet.Vendor AndAlso r("Status").Equals(-1)) Then Continue For
             If PropertyID <> Guid.Empty AndAlso (IsDBNull(r(PropertyColumn)) OrElse Not r(PropertyColumn).Equals(PropertyID)) Then Continue For
             If ckOnly.Checked AndAlso String.Compare(r(cmbField.Text).ToString.Trim, txtOldValue.Text.Trim, True) <> 0 Then Continue For
             rows.Add(r)
