@@ -54,7 +54,7 @@ Public Class PayablesJobsTests
         Dim f As New frmInvoices
         f.StartNewInvoice()
         Shown(f)
-        f.VendorBindingSource.Position = 0
+        f.VendorBindingSource.Position = If(number.StartsWith("C"), 1, 0)
         f.PopulateInvoice()
         f.Invoice_NbrTextBox.Text = number
         For i = 0 To amounts.Length - 1
@@ -79,25 +79,39 @@ Public Class PayablesJobsTests
         ' Net 30 from the posting date.
         Assert.Equal(#4/14/2026#, CDate(inv.Fields("Due_Date").Value).Date)
         Assert.Equal(150.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems WHERE Account = '5300' AND Property_Name = 'Elm Court' AND Property_ID = '" & Prop.ToString & "'"))
+        Assert.Equal(150.5D, CDec(inv.Fields("Ttl_Amt").Value))
+        Assert.True(f.UsrCheckItems1.Item(2).txtAmount.Enabled)
     End Sub
 
-    ' J023, Payables > Edit or Delete Invoices: the saved invoice's lines are shown, an edited line
-    ' replaces the old ones on Save, and Delete removes the invoice with its lines.
+    ' J023, Payables > Edit or Delete Invoices on two vendors' invoices, each window closed after
+    ' use: the saved invoice's lines are shown, an edited line replaces the old ones on Save and
+    ' the invoice keeps its vendor; Delete removes the invoice with its lines.
     <Fact>
     Public Sub InvoiceIsEditedAndDeleted()
-        NewInvoice("A-18", "120.00", "30.50").Dispose()
+        Dim water = Guid.NewGuid
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & water.ToString & "', 'City Water Co.', -1)")
+        AddVendorYTD(Group, water, "")
+        NewInvoice("A-18", "120.00", "30.50").Close()
+        Dim n = NewInvoice("C-7", "40.00")
+        n.Close()
+        Assert.True(n.IsDisposed)
         Dim f As New frmInvoices
         Shown(f)
         Assert.Equal("Edit or Delete Invoices", f.Text)
         Assert.True(f.BtnDelete.Enabled)
-        Assert.Equal(2, f.UsrCheckItems1.RowCount)
-        f.UsrCheckItems1.Item(2).txtAmount.Text = "45.00"
+        f.InvoicesBindingSource.Position = f.InvoicesBindingSource.Find("Invoice_Nbr", "C-7")
+        Assert.Equal(1, f.UsrCheckItems1.RowCount)
+        f.UsrCheckItems1.Item(1).txtAmount.Text = "45.00"
         f.btnSave.PerformClick()
-        Assert.Equal(165D, Sum("SELECT SUM(Amt) FROM InvoiceItems"))
-        Assert.Equal(2, Rows("SELECT * FROM InvoiceItems").RecordCount)
+        Dim inv = Rows("SELECT * FROM Invoices WHERE Invoice_Nbr = 'C-7'")
+        Assert.Equal(water, ToGuid(inv.Fields("Vendor_ID").Value))
+        Assert.Equal(45D, CDec(inv.Fields("Ttl_Amt").Value))
+        Assert.Equal(195.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems"))
+        Assert.Equal(3, Rows("SELECT * FROM InvoiceItems").RecordCount)
+        f.InvoicesBindingSource.Position = f.InvoicesBindingSource.Find("Invoice_Nbr", "A-18")
         f.BtnDelete.PerformClick()
-        Assert.Equal(0, Rows("SELECT * FROM Invoices").RecordCount)
-        Assert.Equal(0, Rows("SELECT * FROM InvoiceItems").RecordCount)
+        Assert.Equal(1, Rows("SELECT * FROM Invoices").RecordCount)
+        Assert.Equal(1, Rows("SELECT * FROM InvoiceItems").RecordCount)
     End Sub
 
     ' A check as Payables > New Checks saves it: the check row and its item rows (account, amount).

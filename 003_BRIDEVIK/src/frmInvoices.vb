@@ -139,11 +139,15 @@ Public Class frmInvoices
 
             End If
         Next
-        If Not IsDBNull(VendorBindingSource.Current("ID")) Then
+        ' The vendor grid and the zip box serve a new invoice; an edited one keeps its vendor (the grid,
+        ' hidden, still stood on the first or the last vendor picked).
+        If IsNew And Not IsDBNull(VendorBindingSource.Current("ID")) Then
             InvoicesBindingSource.Current("Vendor_ID") = VendorBindingSource.Current("ID")
         End If
 
-        InvoicesBindingSource.Current("Vendor_Zip") = UsrZip1.Zip
+        If IsNew Then InvoicesBindingSource.Current("Vendor_Zip") = UsrZip1.Zip
+        ' Mono's binding can't read the total box's own "$150.00" back, as .NET's does.
+        InvoicesBindingSource.Current("Ttl_Amt") = UsrCheckItems1.Total
 
         InvoiceItemsBindingSource.EndEdit()
         InvoiceItemsTableAdapter.Update(Me._2008dataDataSet.InvoiceItems)
@@ -231,6 +235,12 @@ Public Class frmInvoices
             cmStatus.SelectedIndex = 0
         End If
 
+    End Sub
+
+    Private Sub Invoices_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono's bindings can't read their own "$0.00" back, so its validation cancelled the close and
+        ' the window, kept, came back on the next Edit or New Invoices.
+        e.Cancel = False
     End Sub
 
     Private Sub Invoices_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

@@ -54,6 +54,10 @@ Public Class usrCheckItems
         End Set
     End Property
 
+    ''' <summary>
+    ''' Locks or frees the lines shown; a line added later can be typed into, as the invoice form,
+    ''' whose designer sets False, needs.
+    ''' </summary>
     Public Property Enable() As Boolean
         Get
             Return bEnable
@@ -102,7 +106,6 @@ Public Class usrCheckItems
         Rows.Add(r)
         r.SetValues(Rows.Count, Account & "", Description & "", Amount, PropertyName & "", UnitNbr & "")
         r.ID.Text = ItemID
-        r.Enable = bEnable
         AddHandler r.AmountChanged, AddressOf Row_AmountChanged
         AddHandler r.RowEntered, AddressOf Row_Entered
         AddHandler r.RowTabbed, AddressOf Row_Tabbed
