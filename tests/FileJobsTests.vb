@@ -163,17 +163,36 @@ Public Class FileJobsTests
         db.Execute("UPDATE Tenant SET DisplayName = 'Ann Smith-Jones', Date_Update = #12/10/2026#")
         db.Close()
         Directory.CreateDirectory(Path.Combine(Dir, "Exports"))
-        Using f As New frmExport
-            f.Show()
-            f.RadioButton1.Checked = True
-            f.txtFilePath.Text = Path.Combine(Dir, "Exports")
-            f.txtExportFile.Text = name
-            f.DateTimePicker1.Value = #12/1/2026#
-            f.Button2.PerformClick()
-            ' Reports (saved report settings) has no Date_Update column: the only table left out.
-            Assert.Equal("Export function complete.", f.lblStatus.Text)
-        End Using
+        Dim status = ThroughFileExport(Sub(f)
+                                           f.RadioButton1.Checked = True
+                                           f.txtFilePath.Text = Path.Combine(Dir, "Exports")
+                                           f.txtExportFile.Text = name
+                                           f.DateTimePicker1.Value = #12/1/2026#
+                                           f.Button2.PerformClick()
+                                       End Sub)
+        ' Reports (saved report settings) has no Date_Update column: the only table left out.
+        Assert.Equal("Export function complete.", status)
         Return Path.Combine(Dir, "Exports", name)
+    End Function
+
+    ''' <summary>File > Export beside the open Welcome window, the steps taken on the dialog it
+    ''' shows; the dialog's last status once it closes. The Welcome window is enabled again.</summary>
+    Private Function ThroughFileExport(ByVal steps As Action(Of frmExport)) As String
+        Dim welcome = BRIDEVIK.My.MyProject.Forms.frmWelcome
+        welcome.Show()
+        Dim dialog As frmExport = Nothing
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If dialog Is Nothing AndAlso BRIDEVIK.My.MyProject.Forms.frmExport.Visible Then
+                                   dialog = BRIDEVIK.My.MyProject.Forms.frmExport
+                                   steps(dialog)
+                               End If
+                           End Sub
+        t.Start()
+        Main.ExportToolStripMenuItem.PerformClick()
+        t.Stop()
+        Assert.True(welcome.Enabled)
+        Return dialog.lblStatus.Text
     End Function
 
     ' J013: Import updates from another workstation counts, then applies, the changed and new rows
@@ -226,13 +245,12 @@ Public Class FileJobsTests
     Public Sub VendorExportCopiesVendorsIntoAnotherDatabase()
         Dim other = NewDatabase("Branch.mdb",
             "INSERT INTO CheckBook (ID, CheckBook_Name) VALUES ('99999999-9999-9999-9999-999999999999', 'Branch')")
-        Using f As New frmExport
-            f.Show()
-            f.RadioButton3.Checked = True
-            f.txtFilePath.Text = other
-            f.Button2.PerformClick()
-            Assert.Equal("Done!", f.lblStatus.Text)
-        End Using
+        Assert.Equal("Done!", ThroughFileExport(Sub(f)
+                                                    f.RadioButton3.Checked = True
+                                                    f.txtFilePath.Text = other
+                                                    f.Button2.PerformClick()
+                                                    f.Button1.PerformClick()
+                                                End Sub))
         Assert.Equal("Acme Plumbing", Rows(other, "SELECT Vendor_Name FROM Vendor").Fields(0).Value)
         Dim ytd = Rows(other, "SELECT * FROM VendorYTD WHERE Group_Id = '99999999-9999-9999-9999-999999999999' AND Vendor_Id = '55555555-5555-5555-5555-555555555555'")
         Assert.Equal(1, ytd.RecordCount)

@@ -69,7 +69,7 @@ Public Class frmExport
             Dim i As Integer
             For i = 0 To 50000
             Next
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 
@@ -82,7 +82,7 @@ Public Class frmExport
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -25,8 +25,9 @@ Partial Public Class frmMain
         Cursor.Current = Cursors.WaitCursor
         frmExport.StartPosition = FormStartPosition.CenterScreen
         frmExport.ShowDialog()
-        ' Mono leaves the main window disabled when a dialog disposes itself (Cancel, Finish).
-        Enabled = True
+        ' Cancel and Finish close the dialog, which ends Mono's modal loop and enables the other
+        ' windows again; disposing it then gives the next export a new form.
+        frmExport.Dispose()
     End Sub
     Public Sub Displayimport()
 
