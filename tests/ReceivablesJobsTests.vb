@@ -259,6 +259,13 @@ Public Class ReceivablesJobsTests
         Assert.Equal(-50D, Ledger("1200"))
         Assert.Equal(-50D, Balance())
         Assert.Equal(f.DateTimePicker1.Value.Date, CDate(Rows("SELECT DD_DateProcessed FROM Tenant WHERE ID = '" & Tenant.ToString & "'").Fields(0).Value).Date)
+        ' J051: Aged Receivables shows the tenant's balance, the prepaid counted once.
+        Using reports As New frmReports
+            reports.cmbOpt1.Text = "All"
+            Dim aged = New DAO.DBEngine().OpenDatabase(reports.BuildAged(Path.Combine(Dir, "Reports") & Path.DirectorySeparatorChar)).OpenRecordset("Aged")
+            Assert.Equal(-50D, CDec(aged.Fields("Prepaid").Value))
+            Assert.Equal(-50D, CDec(aged.Fields("Balance").Value))
+        End Using
     End Sub
 
     ' J047, Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the

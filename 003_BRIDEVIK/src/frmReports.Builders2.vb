@@ -33,7 +33,9 @@ Partial Public Class frmReports
                         Dim charges As New List(Of KeyValuePair(Of Date, Decimal))
                         Do While Not chg.EOF
                             Dim c As Decimal = Dec(chg.Fields("Charge").Value)
-                            cCredit += Dec(chg.Fields("Payment").Value)
+                            ' A prepaid row off any CAM (CamID below 1) repeats part of the payment posted beside it:
+                            ' the tenant ledger's balance leaves it out, and so does this.
+                            If Dec(chg.Fields("Type").Value) <> ChargeType.Prepaid OrElse IsDBNull(chg.Fields("CamID").Value) OrElse chg.Fields("CamID").Value >= 1 Then cCredit += Dec(chg.Fields("Payment").Value)
                             If c > 0 Then charges.Add(New KeyValuePair(Of Date, Decimal)(chg.Fields("Chg_Date").Value, c)) Else cCredit -= c
                             chg.MoveNext()
                         Loop
