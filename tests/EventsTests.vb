@@ -75,6 +75,27 @@ Public Class EventsTests
         db.Close()
     End Sub
 
+    ' J118: Preferences, Steps: Add new beside the step there is, its Fine box left empty, Save: the
+    ' step is kept with no fine, the window closes, and Tools > Change Selections then opens a new
+    ' one on the General panel.
+    <Fact>
+    Public Sub StepWithNoFineIsSavedAndTheWindowCloses()
+        Dim f = Shown(BRIDEVIK.My.MyProject.Forms.frmOptions)
+        f.Tabcontrol1.SelectTab("pnlSteps")
+        f.BindingNavigatorAddNewItem1.PerformClick()
+        f.ActiveControl = f.RuleNameTextBox : f.RuleNameTextBox.Text = "Final Notice"
+        f.BindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        Assert.True(f.IsDisposed)
+        WithMainShown(Sub() Main.ChangeSelectionsToolStripMenuItem.PerformClick())
+        Dim g = BRIDEVIK.My.MyProject.Forms.frmOptions
+        Assert.Same(g.pnlGeneral, g.Tabcontrol1.SelectedTab)
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        Assert.Equal(1, db.OpenRecordset("SELECT * FROM ViolationRules WHERE RuleName = 'Final Notice' AND Fine IS NULL").RecordCount)
+        Assert.Equal(1, db.OpenRecordset("SELECT * FROM ViolationRules WHERE RuleName = 'Late Notice' AND Fine = 20").RecordCount)
+        db.Close()
+    End Sub
+
     ' J118: a user added in Preferences without the checkbook right logs in (Log In) and loses the
     ' Checkbooks menu the administrator had.
     <Fact>

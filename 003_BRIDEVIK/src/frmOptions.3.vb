@@ -336,6 +336,17 @@ Partial Public Class frmOptions
 
     End Sub
 
+    ' An empty Fine box is a step with no fine (Null), which the box's Decimal binding can't parse:
+    ' the failed binding kept the window from closing (Mono validates every box on closing).
+    Private Sub FineTextBox_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value.ToString = "" Then e.Value = DBNull.Value
+    End Sub
+
+    ' Add new: the new step is made Current (Mono's AddNew leaves Current on the row before).
+    Private Sub BindingNavigatorAddNewItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem1.Click
+        ViolationRulesBindingSource.Position = ViolationRulesBindingSource.IndexOf(ViolationRulesBindingSource.AddNew())
+    End Sub
+
     Private Sub FineLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub

@@ -1529,7 +1529,6 @@ Partial Class frmOptions
         Me.BindingNavigator2.BindingSource = Me.ViolationRulesBindingSource
         Me.BindingNavigator2.AddNewItem = Nothing
         Me.BindingNavigator2.DeleteItem = Nothing
-        Me.BindingNavigator2.AddNewItem = Me.BindingNavigatorAddNewItem1
         Me.BindingNavigator2.CountItem = Me.BindingNavigatorCountItem1
         Me.BindingNavigator2.DeleteItem = Me.BindingNavigatorDeleteItem1
         Me.BindingNavigator2.MoveFirstItem = Me.BindingNavigatorMoveFirstItem1
@@ -2091,6 +2090,7 @@ Partial Class frmOptions
         Me.SplitContainer12.Panel2.Controls.Add(Me.Tabcontrol1)
         Me.Controls.Add(Me.SplitContainer12)
         AddHandler Me.BindingNavigatorSaveItem.Click, AddressOf Me.BindingNavigatorSaveItem_Click
+        AddHandler Me.FineTextBox.DataBindings("Text").Parse, AddressOf Me.FineTextBox_Parse
         '
         'frmOptions
         '
