@@ -556,6 +556,34 @@ Public Class MasterDataJobsTests
         Assert.True(CBool(Rows("SELECT adj_Completed FROM Lease_Adjustments").Fields(0).Value))
     End Sub
 
+    ' J099/J093: Ann Lee and Bo Park of unit 101 each take its lease (Lease tab > Lease > OK > Save);
+    ' a Tenants screen opened afterwards shows each of them as they are picked in the tree (the
+    ' row read again on each pick broke the table's indexes when the second key sorted first).
+    <Fact>
+    Public Sub TenantsOnOneLeaseArePickedInTheTree()
+        Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status, Rent_Charge) VALUES ('00000000-0000-0000-0000-0000000000b0', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '101', 'Bo Park', 'Park', 'Bo', 0, 800)")
+        Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', 'L')")
+        Db.Execute("UPDATE Tenant SET OccType = 0, Payment_Type = 2")
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim unit101 = tf.TreeView1.Nodes(0).Nodes(0)
+        For Each node In {unit101, unit101.Nodes(0)}
+            tf.TreeView1.SelectedNode = node
+            tf.UsrTenant11.TabControl1.SelectedTab = tf.UsrTenant11.TabControl1.TabPages("Lease")
+            tf.UsrTenant11.ComboBox1.SelectedIndex = 1
+            tf.UsrTenant11.btnLeaseOK.PerformClick()
+            tf.btnSave.PerformClick()
+        Next
+        Assert.Equal(2, Rows("SELECT * FROM Tenant WHERE Lease_ID IN (SELECT ID FROM Leases)").RecordCount)
+        tf.Dispose()
+        tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        unit101 = tf.TreeView1.Nodes(0).Nodes(0)
+        For Each node In {unit101.Nodes(0), unit101, unit101.Nodes(0)}
+            tf.TreeView1.SelectedNode = node
+            Assert.EndsWith(tf.UsrTenant11.displayname.Text, node.Text)
+        Next
+    End Sub
+
     ' Error paths the routines check: a charge of nothing or to no account is not written, a delete
     ' with nothing named deletes nothing, and a work order can't be billed without a tenant.
     <Fact>

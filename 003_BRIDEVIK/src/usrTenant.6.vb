@@ -55,11 +55,17 @@ Partial Public Class usrTenant
                 End If
                 ' The ledger balance is recalculated first, then the whole TCharge table is
                 ' refilled so the charges reflect it, and a saved tenant's row takes the balances
-                ' and deposits just written (a stale row fails the next save or move).
+                ' and deposits just written (a stale row fails the next save or move), in place: a
+                ' LoadDataRow here broke the table's indexes under the lease's list of its tenants.
                 If My.Settings.UpdateTenants Then
                     UpdateTenantLedgerBalance(TenantBindingSource.Current("ID"), True)
                     Me.TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
-                    If Not bNew Then TenantBindingSource.EndEdit() : _2008dataDataSet.Tenant.LoadDataRow(TenantTableAdapter.GetData().FindByID(TenantBindingSource.Current("ID")).ItemArray, LoadOption.OverwriteChanges)
+                    If Not bNew Then
+                        TenantBindingSource.EndEdit()
+                        Dim row As DataRow = TenantBindingSource.Current.Row
+                        row.ItemArray = TenantTableAdapter.GetData().FindByID(row("ID")).ItemArray
+                        row.AcceptChanges()
+                    End If
                 End If
                 ' TINCD True selects index 1, the tax ID choice. A null TINCD is written back as
                 ' False, so the row holds a value from here on.
