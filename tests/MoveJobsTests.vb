@@ -174,9 +174,10 @@ Public Class MoveJobsTests
         Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
-    ' J098, Tenants > Tracking > Add new, title, status and fine typed, then Save, twice: both
-    ' violations are kept under the tenant shown (the second replaced the first while Mono kept
-    ' the first current), and the title and status are the violation's, not the tenant's.
+    ' J098, Tenants > Tracking > Add new, title, status, fine and wording typed, then Save, twice:
+    ' both violations are kept under the tenant shown (the second replaced the first while Mono kept
+    ' the first current), the title and status are the violation's, not the tenant's, and so is
+    ' the wording (its panel was hidden).
     ' Charge Fine then bills one: MasterDataJobsTests.
     <Fact>
     Public Sub ViolationIsKeptUnderTheTenant()
@@ -188,6 +189,7 @@ Public Class MoveJobsTests
             ut.TITLETextBox.Focus() : ut.TITLETextBox.Text = "Noise " & fine
             ut.StatusTextBox.Focus() : ut.StatusTextBox.Text = "Open"
             ut.FineTextBox.Focus() : ut.FineTextBox.Text = fine
+            ut.VERBIAGETextBox1.Focus() : ut.VERBIAGETextBox1.Text = "Quiet after 10 pm " & fine
             tf.btnSave.PerformClick()
         Next
         Dim v = Rows("SELECT * FROM VIOLATIONS ORDER BY Fine")
@@ -196,6 +198,7 @@ Public Class MoveJobsTests
         Assert.Equal(75D, CDec(v.Fields("Fine").Value))
         Assert.Equal("Noise 75", v.Fields("TITLE").Value)
         Assert.Equal("Open", v.Fields("Status").Value)
+        Assert.Equal("Quiet after 10 pm 75", v.Fields("VERBIAGE").Value)
         Dim t = Rows("SELECT Title, Status FROM Tenant")
         Assert.True(IsDBNull(t.Fields("Title").Value))
         Assert.Equal(0, CInt(t.Fields("Status").Value))

@@ -3490,7 +3490,6 @@ Partial Class usrTenant
         'pnlVerbiage
         '
         Me.pnlVerbiage.Name = "pnlVerbiage"
-        Me.pnlVerbiage.Visible = False
         Me.pnlVerbiage.Location = New System.Drawing.Point(150, 60)
         Me.pnlVerbiage.Size = New System.Drawing.Size(440, 220)
         Me.pnlVerbiage.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
