@@ -383,6 +383,33 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Insurance WHERE Company = 'Elm Mutual'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
+    ' J093, Tenants > Insurance > Add, company and policy number typed, Save, twice: both policies
+    ' are kept under the tenant, each with its own (the boxes were bound to nothing, and the second
+    ' Add moved the lists past their rows); Delete removes the one shown.
+    <Fact>
+    Public Sub TenantInsurancePoliciesAreSavedAndDeleted()
+        Db.Execute("UPDATE Tenant SET OccType = 0, Payment_Type = 2")
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        Dim ut = tf.UsrTenant11
+        ut.TabControl1.SelectedTab = ut.Insurance
+        For Each co In {"Acme Mutual", "Bay Assurance"}
+            ut.btnInsAdd.PerformClick()
+            ut.Insurance_CoTextBox.Focus() : ut.Insurance_CoTextBox.Text = co
+            ut.Policy_NbrTextBox.Focus() : ut.Policy_NbrTextBox.Text = "P-" & co.Length
+            ut.AgentTextBox.Focus()
+            ut.btnInsSave.PerformClick()
+        Next
+        Dim r = Rows("SELECT Company, Policy_Number FROM Insurance WHERE Tenant_ID = '" & Tenant.ToString & "' ORDER BY Company")
+        Assert.Equal(2, r.RecordCount)
+        Assert.Equal("Acme Mutual", r.Fields("Company").Value)
+        Assert.Equal("P-11", r.Fields("Policy_Number").Value)
+        Dim shownCo = ut.Insurance_CoTextBox.Text
+        ut.btnInsDel.PerformClick()
+        r = Rows("SELECT Company FROM Insurance")
+        Assert.Equal(1, r.RecordCount)
+        Assert.NotEqual(shownCo, r.Fields(0).Value)
+    End Sub
+
     ' J086, Checkbooks > User Fields: a tenant user field defined for the checkbook is given to
     ' every tenant of it; so is a C.A.M. field added after a management account.
     <Fact>

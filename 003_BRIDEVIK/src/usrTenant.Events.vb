@@ -99,6 +99,9 @@ Partial Public Class usrTenant
         InsuranceBindingSource.Current("Updated_by") = gUser.Name
         InsuranceBindingSource.EndEdit()
         InsuranceTableAdapter.Update(_2008dataDataSet.Insurance)
+        ' The lists are told of the saved rows: Mono's grids kept the added one twice, and the
+        ' next Add moved them onto a row they didn't have.
+        InsuranceBindingSource.ResetBindings(False)
         bNewIns = False
         EnableInsurance()
     End Sub

@@ -2875,6 +2875,7 @@ Partial Class usrTenant
         Me.UsrZip4.Name = "UsrZip4"
         Me.UsrZip4.Location = New System.Drawing.Point(174, 241)
         Me.UsrZip4.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip4.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.InsuranceBindingSource, "Zip", True))
         '
         'CityTextBox2
         '
@@ -2919,30 +2920,35 @@ Partial Class usrTenant
         Me.Insurance_Co_PhoneTextBox.Name = "Insurance_Co_PhoneTextBox"
         Me.Insurance_Co_PhoneTextBox.Location = New System.Drawing.Point(174, 319)
         Me.Insurance_Co_PhoneTextBox.Size = New System.Drawing.Size(120, 22)
+        Me.Insurance_Co_PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Phone", True))
         '
         'Insured_ValueTextBox
         '
         Me.Insured_ValueTextBox.Name = "Insured_ValueTextBox"
         Me.Insured_ValueTextBox.Location = New System.Drawing.Point(8, 345)
         Me.Insured_ValueTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Insured_ValueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Value", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'Policy_NbrTextBox
         '
         Me.Policy_NbrTextBox.Name = "Policy_NbrTextBox"
         Me.Policy_NbrTextBox.Location = New System.Drawing.Point(174, 345)
         Me.Policy_NbrTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Policy_NbrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Policy_Number", True))
         '
         'Insurance_CoTextBox
         '
         Me.Insurance_CoTextBox.Name = "Insurance_CoTextBox"
         Me.Insurance_CoTextBox.Location = New System.Drawing.Point(8, 371)
         Me.Insurance_CoTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Insurance_CoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Company", True))
         '
         'Policy_Expiration_DateDateTimePicker
         '
         Me.Policy_Expiration_DateDateTimePicker.Name = "Policy_Expiration_DateDateTimePicker"
         Me.Policy_Expiration_DateDateTimePicker.Location = New System.Drawing.Point(174, 371)
         Me.Policy_Expiration_DateDateTimePicker.Size = New System.Drawing.Size(140, 22)
+        Me.Policy_Expiration_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InsuranceBindingSource, "Expiration", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         '
         'Label78
         '
@@ -2957,6 +2963,7 @@ Partial Class usrTenant
         Me.Annual_CostTextBox1.Name = "Annual_CostTextBox1"
         Me.Annual_CostTextBox1.Location = New System.Drawing.Point(134, 397)
         Me.Annual_CostTextBox1.Size = New System.Drawing.Size(160, 22)
+        Me.Annual_CostTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Annual Cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         '
         'NotesTextBox
         '
