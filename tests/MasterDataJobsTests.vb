@@ -103,10 +103,12 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved
-    ' under the name typed; the window stays on it, so a further Save leaves the other its name.
+    ' under the name typed, which moves it in the name-ordered list; the window stays on it, so the
+    ' address typed next is its own and the others keep their names.
     <Fact>
     Public Sub PropertyIsAddedWithItsAccounts()
         gUser.Edit_Property = True
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Oak Row')")
         Dim pf = New frmProperties
         pf.GroupID = Group
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
@@ -115,12 +117,15 @@ Public Class MasterDataJobsTests
         Shown(pf)
         pf.BindingNavigatorAddNewItem.PerformClick()
         pf.Property_NameTextBox.Select()
-        pf.Property_NameTextBox.Text = "Ash Court"
+        pf.Property_NameTextBox.Text = "Ash Lane"
+        pf.Address_1TextBox.Select()
         pf.btnSave.PerformClick()
+        pf.Address_1TextBox.Text = "1 Ash Lane"
         pf.btnSave.PerformClick()
         Assert.Equal("Elm Court", Rows("SELECT Property_Name FROM Property WHERE ID = '" & Prop.ToString & "'").Fields(0).Value)
-        Dim rs = Rows("SELECT ID FROM Property WHERE Property_Name = 'Ash Court'")
+        Dim rs = Rows("SELECT ID, Address_1 FROM Property WHERE Property_Name = 'Ash Lane'")
         Assert.Equal(1, rs.RecordCount)
+        Assert.Equal("1 Ash Lane", rs.Fields(1).Value)
         Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)
         ' Management > Copy: the management settings of the property picked are copied.

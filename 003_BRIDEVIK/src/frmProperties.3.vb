@@ -86,6 +86,15 @@ Partial Public Class frmProperties
 
     End Sub
 
+    ''' <summary>
+    ''' The list is in name order, so a property given a new name moves in it once its box is left.
+    ''' Mono's window keeps the old index, which then holds another property: it is moved onto the
+    ''' property it showed, as .NET's is.
+    ''' </summary>
+    Private Sub PropertyBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PropertyBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = PropertyBindingSource.Position Then PropertyBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub frmProperties_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
 
     End Sub
