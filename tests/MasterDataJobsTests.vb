@@ -161,6 +161,29 @@ Public Class MasterDataJobsTests
         Assert.True(IsDBNull(Rows("SELECT Picture2 FROM Property").Fields(0).Value))
     End Sub
 
+    ' J090, Properties > Attachments > Add new, twice: a file picked and described each time is
+    ' kept under the property (the second, never made current under Mono, was not stored).
+    <Fact>
+    Public Sub PropertyAttachmentsAreKept()
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        Shown(pf)
+        pf.TabControl1.SelectedTab = pf.Attachments
+        For Each name In {"deed.txt", "survey.txt"}
+            Dim file = Path.Combine(Dir, name)
+            IO.File.WriteAllText(file, name)
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachements" AndAlso f.Controls.OfType(Of ComboBox).Any,
+                               Sub(f)
+                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
+                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                               End Sub)
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachements" AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
+            pf.ToolStripButton15.PerformClick()
+        Next
+        pf.btnSave.PerformClick()
+        Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Property_ID = '" & Prop.ToString & "'").RecordCount)
+    End Sub
+
     ' J092, Toolbar Units: a unit added to the current property and saved.
     <Fact>
     Public Sub UnitIsAdded()

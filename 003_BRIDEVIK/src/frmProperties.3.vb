@@ -228,6 +228,8 @@ Partial Public Class frmProperties
             ' The row gets a new Guid here. EndEdit commits it to the table, and Update writes it
             ' to the database at once.
             Dim drv As DataRowView = AttachmentsBindingSource.AddNew()
+            ' Mono leaves Current where it was, and EndEdit below commits only the current row.
+            AttachmentsBindingSource.Position = AttachmentsBindingSource.IndexOf(drv)
             drv("Property_ID") = PropertyBindingSource.Current("ID")
             drv("File") = strFile
             drv("Date_Update") = Now()
