@@ -148,7 +148,8 @@ Public Class MasterDataJobsTests
         Assert.Equal("Elm Management|1|150|5|3", r.Fields("Mgmt_Name").Value & "|" & r.Fields("mgmt_Format").Value & "|" & r.Fields("Mgmt_Fixed").Value & "|" & r.Fields("Mgmt_Percent").Value & "|" & r.Fields("DefaultGraceDays").Value)
     End Sub
 
-    ' J090, Properties > Building > Find Image: the picture found is saved with the property.
+    ' J090, Properties > Building > Find Image: the picture found is saved with the property, and
+    ' so is one copied and pasted into another bar (Paste gives it no file); empty bars stay empty.
     <Fact>
     Public Sub PropertyPictureIsSaved()
         Dim pf = New frmProperties
@@ -156,9 +157,14 @@ Public Class MasterDataJobsTests
         Shown(pf)
         pf.UsrPicBar1.PictureBox1.Image = New Drawing.Bitmap(4, 4)
         pf.UsrPicBar1.FilePath = "front.jpg"
+        pf.UsrPicBar1.CopyToolStripMenuItem.PerformClick()
+        Raise(pf.UsrPicBar2.PictureBox1, "OnClick")
+        pf.UsrPicBar2.PasteToolStripMenuItem.PerformClick()
         pf.btnSave.PerformClick()
-        Assert.False(IsDBNull(Rows("SELECT Picture1 FROM Property").Fields(0).Value))
-        Assert.True(IsDBNull(Rows("SELECT Picture2 FROM Property").Fields(0).Value))
+        Dim r = Rows("SELECT * FROM Property")
+        Assert.False(IsDBNull(r.Fields("Picture1").Value))
+        Assert.False(IsDBNull(r.Fields("Picture2").Value))
+        Assert.True(IsDBNull(r.Fields("Picture3").Value))
     End Sub
 
     ' J090, Properties > Attachments > Add new, twice: a file picked and described each time is

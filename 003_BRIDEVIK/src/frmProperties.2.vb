@@ -45,9 +45,10 @@ Partial Public Class frmProperties
         End If 'end new
         ValidateActive(Me)
         ' Mono writes a binding only when its control is validated, which a picture box never is:
-        ' a picture found with Find Image is written to its column here.
+        ' a picture found with Find Image or pasted is written to its column here. The blank one
+        ' an empty column shows (the binding's NullValue) is not, as .NET reads it back as Null.
         For Each pb As usrPicBar In New usrPicBar() {UsrPicBar1, UsrPicBar2, UsrPicBar3, UsrPicBar4, UsrPicBar5, UsrPicBar6, UsrPicBar7}
-            If pb.FilePath > "" Then pb.PictureBox1.DataBindings("Image").WriteValue()
+            If pb.PictureBox1.Image IsNot pb.PictureBox1.DataBindings("Image").NullValue Then pb.PictureBox1.DataBindings("Image").WriteValue()
         Next
         ' List-changed events stay off while rows are committed, written and reloaded, so bound
         ' grids and controls don't react to every row. They are switched back on only after all

@@ -116,7 +116,7 @@ Public Class usrPicBar
             Me.CopyToolStripMenuItem.Enabled = Me.SaveImageToolStripMenuItem.Enabled
             ' If reading the clipboard throws, the empty Catch leaves Paste as it was. Save and
             ' Copy have already been set by then.
-            Me.PasteToolStripMenuItem.Enabled = Clipboard.GetDataObject().GetDataPresent(DataFormats.Bitmap)
+            Me.PasteToolStripMenuItem.Enabled = Clipboard.ContainsData(DataFormats.Bitmap)
         Catch ex As Exception
 
         End Try
@@ -230,12 +230,17 @@ Public Class usrPicBar
         ' Clear first so the clipboard holds only the bitmap put there next.
         Clipboard.Clear()
         Clipboard.SetData(DataFormats.Bitmap, Me.PictureBox1.Image)
+        CopiedImage = Me.PictureBox1.Image
     End Sub
 
+    ' Mono's clipboard tells that it holds the bitmap copied but gives none back: Paste takes the
+    ' picture last copied here instead.
+    Private Shared CopiedImage As Image
+
     Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
-        If Clipboard.GetDataObject().GetDataPresent(DataFormats.Bitmap) Then
+        If Clipboard.ContainsData(DataFormats.Bitmap) Then
             ' GetData returns Object, and the assignment converts it to Image at run time.
-            Me.PictureBox1.Image = Clipboard.GetDataObject().GetData(DataFormats.Bitmap)
+            Me.PictureBox1.Image = If(Clipboard.GetData(DataFormats.Bitmap), CopiedImage)
 
         End If
     End Sub
