@@ -103,10 +103,12 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved
-    ' under the name typed; the window stays on it, so a further Save leaves the other its name.
+    ' under the name typed, which moves it in the name-ordered list; the window stays on it, so the
+    ' address typed next is its own and the others keep their names.
     <Fact>
     Public Sub PropertyIsAddedWithItsAccounts()
         gUser.Edit_Property = True
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Oak Row')")
         Dim pf = New frmProperties
         pf.GroupID = Group
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
@@ -115,12 +117,15 @@ Public Class MasterDataJobsTests
         Shown(pf)
         pf.BindingNavigatorAddNewItem.PerformClick()
         pf.Property_NameTextBox.Select()
-        pf.Property_NameTextBox.Text = "Ash Court"
+        pf.Property_NameTextBox.Text = "Ash Lane"
+        pf.Address_1TextBox.Select()
         pf.btnSave.PerformClick()
+        pf.Address_1TextBox.Text = "1 Ash Lane"
         pf.btnSave.PerformClick()
         Assert.Equal("Elm Court", Rows("SELECT Property_Name FROM Property WHERE ID = '" & Prop.ToString & "'").Fields(0).Value)
-        Dim rs = Rows("SELECT ID FROM Property WHERE Property_Name = 'Ash Court'")
+        Dim rs = Rows("SELECT ID, Address_1 FROM Property WHERE Property_Name = 'Ash Lane'")
         Assert.Equal(1, rs.RecordCount)
+        Assert.Equal("1 Ash Lane", rs.Fields(1).Value)
         Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)
         ' Management > Copy: the management settings of the property picked are copied.
@@ -143,7 +148,8 @@ Public Class MasterDataJobsTests
         Assert.Equal("Elm Management|1|150|5|3", r.Fields("Mgmt_Name").Value & "|" & r.Fields("mgmt_Format").Value & "|" & r.Fields("Mgmt_Fixed").Value & "|" & r.Fields("Mgmt_Percent").Value & "|" & r.Fields("DefaultGraceDays").Value)
     End Sub
 
-    ' J090, Properties > Building > Find Image: the picture found is saved with the property.
+    ' J090, Properties > Building > Find Image: the picture found is saved with the property, and
+    ' so is one copied and pasted into another bar (Paste gives it no file); empty bars stay empty.
     <Fact>
     Public Sub PropertyPictureIsSaved()
         Dim pf = New frmProperties
@@ -151,9 +157,37 @@ Public Class MasterDataJobsTests
         Shown(pf)
         pf.UsrPicBar1.PictureBox1.Image = New Drawing.Bitmap(4, 4)
         pf.UsrPicBar1.FilePath = "front.jpg"
+        pf.UsrPicBar1.CopyToolStripMenuItem.PerformClick()
+        Raise(pf.UsrPicBar2.PictureBox1, "OnClick")
+        pf.UsrPicBar2.PasteToolStripMenuItem.PerformClick()
         pf.btnSave.PerformClick()
-        Assert.False(IsDBNull(Rows("SELECT Picture1 FROM Property").Fields(0).Value))
-        Assert.True(IsDBNull(Rows("SELECT Picture2 FROM Property").Fields(0).Value))
+        Dim r = Rows("SELECT * FROM Property")
+        Assert.False(IsDBNull(r.Fields("Picture1").Value))
+        Assert.False(IsDBNull(r.Fields("Picture2").Value))
+        Assert.True(IsDBNull(r.Fields("Picture3").Value))
+    End Sub
+
+    ' J090, Properties > Attachments > Add new, twice: a file picked and described each time is
+    ' kept under the property (the second, never made current under Mono, was not stored).
+    <Fact>
+    Public Sub PropertyAttachmentsAreKept()
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        Shown(pf)
+        pf.TabControl1.SelectedTab = pf.Attachments
+        For Each name In {"deed.txt", "survey.txt"}
+            Dim file = Path.Combine(Dir, name)
+            IO.File.WriteAllText(file, name)
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachements" AndAlso f.Controls.OfType(Of ComboBox).Any,
+                               Sub(f)
+                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
+                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                               End Sub)
+            ModalAnswer.Answer(Function(f) f.Text = "Find Attachements" AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
+            pf.ToolStripButton15.PerformClick()
+        Next
+        pf.btnSave.PerformClick()
+        Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Property_ID = '" & Prop.ToString & "'").RecordCount)
     End Sub
 
     ' J092, Toolbar Units: a unit added to the current property and saved.
