@@ -16,10 +16,13 @@ Public Class EventsTests
     Private ReadOnly DbFile As String
     Private Const Group As String = "11111111-1111-1111-1111-111111111111"
     Private Const Clerk As String = "66666666-6666-6666-6666-666666666666"
+    Private Const Prop As String = "22222222-2222-2222-2222-222222222222"
 
     Private Shared ReadOnly Seed() As String = {
-        "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update) " &
-            "VALUES ('" & Group & "', 'Oak Street', 0, 0, 1, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#)",
+        "INSERT INTO CheckBook (ID, CheckBook_Name, Business, Accounting_Method, Fiscal_Yr_Start_Mo, Fiscal_Year, Fiscal_Begin, Fiscal_End, PostAfterDate, Date_Update, Income_Low, Income_High) " &
+            "VALUES ('" & Group & "', 'Oak Street', 0, 0, 1, 2026, #1/1/2026#, #12/31/2026#, #12/31/2025#, #1/2/2026#, '4000', '4999')",
+        "INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Prop & "', '" & Group & "', 'Elm Court')",
+        "INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, Level) VALUES ('" & Group & "', '" & Prop & "', '4100', 'Rent Income', 1)",
         "INSERT INTO ViolationRules (RuleName, Days, Fine, Account) VALUES ('Late Notice', 5, 20, '4100')",
         "INSERT INTO ViolationMaster (ID, TITLE) VALUES ('77777777-7777-7777-7777-777777777777', 'Delinquency')",
         "INSERT INTO Users (ID, UserName, Level, Active, Access_Payables, Edit_Payables) VALUES ('" & Clerk & "', 'Clerk', 3, True, False, False)",
@@ -75,23 +78,29 @@ Public Class EventsTests
         db.Close()
     End Sub
 
-    ' J118: Preferences, Steps: Add new beside the step there is, its Fine box left empty, Save: the
-    ' step is kept with no fine, the window closes, and Tools > Change Selections then opens a new
-    ' one on the General panel.
+    ' J118: Preferences, Steps: Add new beside the step there is, its days typed and then set right
+    ' with one key, its Fine box left empty, Save: the step is kept as the screen shows it (those
+    ' days, no fine, the account its box shows), the window closes, and Tools > Change Selections
+    ' then opens a new one on the General panel.
     <Fact>
     Public Sub StepWithNoFineIsSavedAndTheWindowCloses()
         Dim f = Shown(BRIDEVIK.My.MyProject.Forms.frmOptions)
         f.Tabcontrol1.SelectTab("pnlSteps")
         f.BindingNavigatorAddNewItem1.PerformClick()
         f.ActiveControl = f.RuleNameTextBox : f.RuleNameTextBox.Text = "Final Notice"
+        f.ActiveControl = f.NumericUpDown2 : f.NumericUpDown2.Text = "10"
+        f.ActiveControl = f.FineTextBox
+        f.ActiveControl = f.NumericUpDown2 : f.NumericUpDown2.Text = "7"
+        f.ActiveControl = f.FineTextBox
+        Assert.Equal("4100 - Rent Income", f.UsrAcct3.ComboBox1.Text)
         f.BindingNavigatorSaveItem.PerformClick()
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        Assert.Equal(1, db.OpenRecordset("SELECT * FROM ViolationRules WHERE RuleName = 'Final Notice' AND Days = 7 AND Fine IS NULL AND Account = '4100'").RecordCount)
         f.Close()
         Assert.True(f.IsDisposed)
         WithMainShown(Sub() Main.ChangeSelectionsToolStripMenuItem.PerformClick())
         Dim g = BRIDEVIK.My.MyProject.Forms.frmOptions
         Assert.Same(g.pnlGeneral, g.Tabcontrol1.SelectedTab)
-        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
-        Assert.Equal(1, db.OpenRecordset("SELECT * FROM ViolationRules WHERE RuleName = 'Final Notice' AND Fine IS NULL").RecordCount)
         Assert.Equal(1, db.OpenRecordset("SELECT * FROM ViolationRules WHERE RuleName = 'Late Notice' AND Fine = 20").RecordCount)
         db.Close()
     End Sub

@@ -342,6 +342,12 @@ Partial Public Class frmOptions
         If e.Value.ToString = "" Then e.Value = DBNull.Value
     End Sub
 
+    ' The days the box shows are written: Mono's box can keep its old Value after a one-key change
+    ' (a rewrite of the same text leaves its changing-text flag set, which swallows the next change).
+    Private Sub NumericUpDown2_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If IsNumeric(NumericUpDown2.Text) Then e.Value = CDec(NumericUpDown2.Text)
+    End Sub
+
     ' Add new: the new step is made Current (Mono's AddNew leaves Current on the row before).
     Private Sub BindingNavigatorAddNewItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem1.Click
         ViolationRulesBindingSource.Position = ViolationRulesBindingSource.IndexOf(ViolationRulesBindingSource.AddNew())
@@ -374,6 +380,14 @@ Partial Public Class frmOptions
 
         ' This saves only the steps table. Users, events and defaults wait for the form to close.
         ValidateActive(Me)
+        ' Mono's EndEdit doesn't pull the bound boxes into the step as .NET's does (the account the
+        ' box shows), so they are written first.
+        For Each b As Binding In ViolationRulesBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
         Me.ViolationRulesBindingSource.EndEdit()
         Me.ViolationRulesTableAdapter.Update(Me._2008dataDataSet.ViolationRules)
 

@@ -2091,6 +2091,7 @@ Partial Class frmOptions
         Me.Controls.Add(Me.SplitContainer12)
         AddHandler Me.BindingNavigatorSaveItem.Click, AddressOf Me.BindingNavigatorSaveItem_Click
         AddHandler Me.FineTextBox.DataBindings("Text").Parse, AddressOf Me.FineTextBox_Parse
+        AddHandler Me.NumericUpDown2.DataBindings("Value").Parse, AddressOf Me.NumericUpDown2_Parse
         '
         'frmOptions
         '
