@@ -166,40 +166,50 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
-    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 101
-    ' beside Ann Lee, with his alternate contact and employment as two rows, shows in the tree;
-    ' after a Move... cancelled Ann picked there is shown, and he, picked again, goes to unit 102
-    ' through Move... (the list kept the new row's position past the saved one; the table view kept
-    ' the cancelled move's one row; the row, stale once his ledger was recalculated, failed the move).
+    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 102,
+    ' beside Ann Lee of unit 101 and each unit's lease, with his alternate contact and employment
+    ' as two rows, takes his unit's lease (Lease tab > Lease > OK) and shows in the tree; after a
+    ' Move... cancelled Ann picked there is shown, and he, picked again, goes to unit 101 through
+    ' Move... (his screen's lease list stayed on 101's, so he took 101's lease; the list kept the
+    ' new row's position past the saved one; the table view kept the cancelled move's one row;
+    ' the row, stale once his ledger was recalculated, failed the move).
     <Fact>
     Public Sub TenantIsAddedToAUnit()
         Dim other = Guid.NewGuid
+        Dim lease = Guid.NewGuid
         Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) VALUES ('" & other.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '102', 0)")
+        Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', '101')")
+        Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & lease.ToString & "', '" & Group.ToString & "', '" & other.ToString & "', '" & Prop.ToString & "', '102')")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
         Dim ut = tf.UsrTenant11
         tf.BindingNavigatorAddNewItem.PerformClick()
-        tf.cmNewTenUnit.Text = "101"
+        tf.cmNewTenUnit.Text = "102"
         tf.btnNewTen.PerformClick()
         ut.FirstName.Focus() : ut.FirstName.Text = "Bo"
         ut.LastName.Focus() : ut.LastName.Text = "Park"
         ut.Title.Focus()
         tf.btnSave.PerformClick()
-        Assert.Equal(Unit.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
+        Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(2, Rows("SELECT * FROM TenantAlternates WHERE Alternate <> Employment").RecordCount)
+        ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
+        ut.ComboBox1.SelectedIndex = 1
+        ut.btnLeaseOK.PerformClick()
+        Assert.Equal(lease.ToString.ToUpper, Rows("SELECT Lease_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
         Dim unit101 = tf.TreeView1.Nodes(0).Nodes(0)
-        Assert.Equal("Park, Bo", unit101.Nodes(0).Text)
+        Dim unit102 = tf.TreeView1.Nodes(0).Nodes(1)
+        Assert.Equal("102 - Park, Bo", unit102.Text)
         ut.Button3.PerformClick()
         tf.btnMoveCancel.PerformClick()
         tf.TreeView1.SelectedNode = unit101
         Assert.Equal("Ann Lee", ut.displayname.Text)
-        tf.TreeView1.SelectedNode = unit101.Nodes(0)
+        tf.TreeView1.SelectedNode = unit102
         ModalAnswer.Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.Close())
         ut.Button3.PerformClick()
         tf.RadioButton1.Checked = True
-        tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", other)
+        tf.srcUnitBindingSource.Position = tf.srcUnitBindingSource.Find("ID", Unit)
         tf.btnMoveOK.PerformClick()
         StopAnswers()
-        Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
+        Assert.Equal("101", Rows("SELECT Unit_Nbr FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
     End Sub
 
     ' J095: deleting a tenant removes it and its ledger.

@@ -849,10 +849,13 @@ Public Class frmTenant
         UsrTenant11.SetUnit = UnitBindingSource.Current("UNit_nbr")
         UsrTenant11.SetPropertyID = UnitBindingSource.Current("Property_ID")
         UsrTenant11.NewProperty = PropertyBindingSource
-        ' The refill doesn't reload the detail control, which now holds the new tenant.
+        ' The refill doesn't reload the detail control, which now holds the new tenant; its lists
+        ' (the unit's leases, ...) are set again for the unit handed in above, as the refill's
+        ' change of Current did under .NET.
         Initing = True
         TenantTableAdapter.Fill(_2008dataDataSet.Tenant)
         Initing = False
+        UsrTenant11.TenantBindingSource_CurrentChanged(Nothing, Nothing)
         pnlNew.Visible = False
 
         ' Turns on Save and Cancel for the new record.
