@@ -170,8 +170,8 @@ Public Class MasterDataJobsTests
     ' beside Ann Lee of unit 101 and each unit's lease, with his alternate contact and employment
     ' as two rows, takes his unit's lease (Lease tab > Lease > OK) and shows in the tree; after a
     ' Move... cancelled Ann picked there is shown, and he, picked again, goes to unit 101 through
-    ' Move... (his screen's lease list stayed on 101's, so he took 101's lease; the list kept the
-    ' new row's position past the saved one; the table view kept the cancelled move's one row;
+    ' Move... (his screen's unit and its lease list stayed on 101, so he took 101's lease and his
+    ' closes row went to 101; the list kept the new row's position past the saved one; the table view kept the cancelled move's one row;
     ' the row, stale once his ledger was recalculated, failed the move).
     <Fact>
     Public Sub TenantIsAddedToAUnit()
@@ -190,6 +190,7 @@ Public Class MasterDataJobsTests
         ut.Title.Focus()
         tf.btnSave.PerformClick()
         Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
+        Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Closes").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(2, Rows("SELECT * FROM TenantAlternates WHERE Alternate <> Employment").RecordCount)
         ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
         ut.ComboBox1.SelectedIndex = 1

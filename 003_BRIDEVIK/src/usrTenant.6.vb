@@ -140,11 +140,12 @@ Partial Public Class usrTenant
                 Else
                     UsrPicBar1.PictureBox1.Image = Nothing
                 End If
-                ' Units are limited to the tenant's group before the position lookup.
+                ' Units are limited to the tenant's group before the position lookup, which finds the
+                ' tenant's own unit (its save files the unit's closes under it).
                 UnitBindingSource.Filter = "Group_ID = '" & TenantBindingSource.Current("Group_ID").ToString & "'"
                 If UnitBindingSource.Count <> 0 Then
                     Dim imyPosition As Integer
-                    imyPosition = UnitBindingSource.Find("id", TenantBindingSource.Current("id"))
+                    imyPosition = UnitBindingSource.Find("id", TenantBindingSource.Current("Unit_ID"))
                     UnitBindingSource.Position = imyPosition
 
                 End If
