@@ -175,17 +175,7 @@ Public Class MasterDataJobsTests
         pf.GroupID = Group
         Shown(pf)
         pf.TabControl1.SelectedTab = pf.Attachments
-        For Each name In {"deed.txt", "survey.txt"}
-            Dim file = Path.Combine(Dir, name)
-            IO.File.WriteAllText(file, name)
-            ModalAnswer.Answer(Function(f) f.Text = "Find Attachements" AndAlso f.Controls.OfType(Of ComboBox).Any,
-                               Sub(f)
-                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
-                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                               End Sub)
-            ModalAnswer.Answer(Function(f) f.Text = "Find Attachements" AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
-            pf.ToolStripButton15.PerformClick()
-        Next
+        AddAttachments(Dir, "Find Attachements", pf.ToolStripButton15, "deed.txt", "survey.txt")
         pf.btnSave.PerformClick()
         Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Property_ID = '" & Prop.ToString & "'").RecordCount)
     End Sub

@@ -209,18 +209,7 @@ Public Class MoveJobsTests
     <Fact>
     Public Sub AttachmentsAreKeptUnderTheTenant()
         Dim ut = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop}).UsrTenant11
-        For Each name In {"lease.txt", "inspection.txt"}
-            Dim file = Path.Combine(Dir, name)
-            IO.File.WriteAllText(file, name)
-            ' The file dialog (its file name box is the empty combo box), then the description box.
-            ModalAnswer.Answer(Function(f) f.Text = "Find Attachments" AndAlso f.Controls.OfType(Of ComboBox).Any,
-                               Sub(f)
-                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
-                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                               End Sub)
-            ModalAnswer.Answer(Function(f) f.Text = "Find Attachments" AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
-            ut.BindingNavigatorAddNewItem4.PerformClick()
-        Next
+        AddAttachments(Dir, "Find Attachments", ut.BindingNavigatorAddNewItem4, "lease.txt", "inspection.txt")
         Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Tenant_ID = '" & Tenant.ToString & "'").RecordCount)
     End Sub
 
