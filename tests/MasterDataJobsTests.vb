@@ -260,6 +260,7 @@ Public Class MasterDataJobsTests
     ' year-to-date row for each checkbook; the account number typed then goes into the current one's.
     <Fact>
     Public Sub VendorIsAdded()
+        gUser.Edit_Vendor = True
         Dim second = Guid.NewGuid
         Db.Execute("INSERT INTO CheckBook (ID, Checkbook_Name, Fiscal_Begin, Fiscal_End) SELECT '" & second.ToString & "', 'Second', Fiscal_Begin, Fiscal_End FROM CheckBook")
         Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
@@ -279,6 +280,18 @@ Public Class MasterDataJobsTests
         vf.BindingNavigatorAddNewItem.PerformClick()
         vf.VendorBindingSource.Current("Vendor_Name") = "Zed Supply"
         vf.VendorBindingNavigatorSaveItem.PerformClick()
+        ' Renamed Able Supply, it moves first in the name-ordered list once its box is left; the
+        ' window stays on it, so the address typed next is its own. The two boxes are bound as
+        ' when the main window takes the form in, which a form shown on its own is not.
+        For Each box In {vf.Vendor_NameTextBox, vf.AddressTextBox}
+            box.BindingContext = New BindingContext
+        Next
+        vf.Vendor_NameTextBox.Select()
+        vf.Vendor_NameTextBox.Text = "Able Supply"
+        vf.AddressTextBox.Select()
+        vf.AddressTextBox.Text = "1 Able Road"
+        vf.VendorBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("1 Able Road", Rows("SELECT Address FROM Vendor WHERE Vendor_Name = 'Able Supply'").Fields(0).Value)
         vf.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal("A-100", vf.VendorYTDBindingSource.Current("Vendor_Account"))
         vf.BindingNavigatorDeleteItem.PerformClick()

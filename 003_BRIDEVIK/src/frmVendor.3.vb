@@ -223,6 +223,15 @@ Partial Public Class frmVendor
     End Sub
 
 
+    ''' <summary>
+    ''' The list is in name order, so a vendor given a new name moves in it once its box is left.
+    ''' Mono's window keeps the old index, which then holds another vendor: it is moved onto the
+    ''' vendor it showed, as .NET's is.
+    ''' </summary>
+    Private Sub VendorBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles VendorBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = VendorBindingSource.Position Then VendorBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub VendorBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorBindingSource.CurrentChanged
         ' While a new vendor is being added, this skips loading and defaulting, so the new row's
         ' values are not overwritten.
