@@ -75,12 +75,7 @@ Public Class frmInvoices
         ' Mono's Validate and EndEdit don't pull the bound controls' text into the row as .NET
         ' does, so what the form shows is written into the row before the save changes it; empty
         ' text, and text that doesn't parse, leave the value as it was.
-        For Each b As Binding In InvoicesBindingSource.CurrencyManager.Bindings
-            Try
-                If Not CallByName(b.Control, b.PropertyName, CallType.Get).Equals("") Then b.WriteValue()
-            Catch ex As Exception
-            End Try
-        Next
+        WriteBindings(InvoicesBindingSource, True)
         If Not IsNew Then
             For Each drv As DataRowView In InvoiceItemsBindingSource
                 drv.Delete()

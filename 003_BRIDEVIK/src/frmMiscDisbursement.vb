@@ -109,12 +109,7 @@ Public Class frmMiscDisbursement
         GID = ONjournalBindingSource.Current("ID")
         ' Mono's Validate and EndEdit don't pull the bound controls' values (the accounts) into
         ' the row as .NET does, so they are written in before the save changes it.
-        For Each b As Binding In ONjournalBindingSource.CurrencyManager.Bindings
-            Try
-                If Not CallByName(b.Control, b.PropertyName, CallType.Get).Equals("") Then b.WriteValue()
-            Catch ex As Exception
-            End Try
-        Next
+        WriteBindings(ONjournalBindingSource, True)
         TROW2 = UBound(aryProperty, 2)
         strpropID = ""
         Try

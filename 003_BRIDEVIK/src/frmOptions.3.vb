@@ -382,12 +382,7 @@ Partial Public Class frmOptions
         ValidateActive(Me)
         ' Mono's EndEdit doesn't pull the bound boxes into the step as .NET's does (the account the
         ' box shows), so they are written first.
-        For Each b As Binding In ViolationRulesBindingSource.CurrencyManager.Bindings
-            Try
-                b.WriteValue()
-            Catch ex As Exception
-            End Try
-        Next
+        WriteBindings(ViolationRulesBindingSource)
         Me.ViolationRulesBindingSource.EndEdit()
         Me.ViolationRulesTableAdapter.Update(Me._2008dataDataSet.ViolationRules)
 

@@ -414,12 +414,7 @@ Partial Public Class frmTicklers
 
         ' Mono's EndEdit doesn't pull the bound controls into the row as .NET does (the assignee
         ' set by CreateNewTickler, the text typed last), so the form's values are written first.
-        For Each b As Binding In TicklerBindingSource.CurrencyManager.Bindings
-            Try
-                b.WriteValue()
-            Catch ex As Exception
-            End Try
-        Next
+        WriteBindings(TicklerBindingSource)
 
         ' The date is written without its time before CreateTicklers saves and reloads the
         ' table, so it lands on the tickler being saved and not on the first row after the reload.

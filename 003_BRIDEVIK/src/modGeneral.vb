@@ -405,6 +405,18 @@ Public Module modGeneral
         bind(parent, Nothing)
     End Sub
 
+    ''' <summary>Mono's EndEdit doesn't pull the bound controls into the row as .NET's does: this
+    ''' writes every binding of the source; a value that doesn't parse, and empty text when skipEmpty,
+    ''' leave the row's value as it was.</summary>
+    Friend Sub WriteBindings(ByVal source As BindingSource, Optional ByVal skipEmpty As Boolean = False)
+        For Each b As Binding In source.CurrencyManager.Bindings
+            Try
+                If Not (skipEmpty AndAlso CallByName(b.Control, b.PropertyName, CallType.Get).Equals("")) Then b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
     ''' <summary>Mono's ContainerControl.Validate does nothing, so what was typed into the control
     ''' that has the focus never reaches its row. As .NET's Validate does, this writes the bindings
     ''' of that control and of the controls holding it; empty text that the column can't take
