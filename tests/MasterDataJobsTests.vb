@@ -180,10 +180,16 @@ Public Class MasterDataJobsTests
         Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Property_ID = '" & Prop.ToString & "'").RecordCount)
     End Sub
 
-    ' J092, Toolbar Units: a unit added to the current property and saved.
+    ' J092, Toolbar Units: a unit added to the toolbar's property, after Birch Row in name order,
+    ' and saved (the fills' first property took its place); the box shows the toolbar's property,
+    ' also when it is the first (under Mono it was left blank).
     <Fact>
     Public Sub UnitIsAdded()
+        Dim birch = Guid.NewGuid
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & birch.ToString & "', '" & Group.ToString & "', 'Birch Row')")
+        Assert.Equal("Birch Row", Shown(New frmUnits With {.DefaultProperty = birch}).cmbProperty.Text)
         Dim uf = Shown(New frmUnits With {.DefaultProperty = Prop})
+        Assert.Equal("Elm Court", uf.cmbProperty.Text)
         uf.btnAdd.PerformClick()
         uf.UnitBindingSource.Current("Unit_Nbr") = "102"
         uf.btnSave.PerformClick()

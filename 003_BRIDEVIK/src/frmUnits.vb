@@ -15,6 +15,8 @@ Public Class frmUnits
     End Property
 
     Private Sub frmUnits_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The fills below make a property current, and ShowUnits takes its ID.
+        Dim defaultID As Guid = PropertyID
         Try
             ' Only some tables are read, so the DataSet's relations are not checked.
             _2008dataDataSet.EnforceConstraints = False
@@ -29,8 +31,11 @@ Public Class frmUnits
             byNumber.ForEach(Sub(a) _2008dataDataSet.Unit.LoadDataRow(a, True))
             PropertyBindingSource.Filter = "Group_ID = '" & guGroupID.ToString & "'"
             PropertyBindingSource.Sort = "Property_Name ASC"
-            Dim pos As Integer = PropertyBindingSource.Find("ID", PropertyID)
+            Dim pos As Integer = PropertyBindingSource.Find("ID", defaultID)
             If pos > -1 Then PropertyBindingSource.Position = pos
+            ' Mono's box, refilled after the fills made the first property current, shows none until
+            ' the position moves.
+            cmbProperty.SelectedIndex = PropertyBindingSource.Position
             ShowUnits()
         Catch ex As Exception
             HandleError(ex)
