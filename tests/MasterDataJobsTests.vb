@@ -150,12 +150,15 @@ Public Class MasterDataJobsTests
 
     ' J090, Properties > Building > Find Image: the picture found is saved with the property, and
     ' so is one copied and pasted into another bar (Paste gives it no file); empty bars stay empty.
+    ' The bar's Print puts its picture on the page.
     <Fact>
     Public Sub PropertyPictureIsSaved()
         Dim pf = New frmProperties
         pf.GroupID = Group
         Shown(pf)
-        pf.UsrPicBar1.PictureBox1.Image = New Drawing.Bitmap(4, 4)
+        Dim pic = New Drawing.Bitmap(4, 4)
+        Drawing.Graphics.FromImage(pic).Clear(Drawing.Color.Red)
+        pf.UsrPicBar1.PictureBox1.Image = pic
         pf.UsrPicBar1.FilePath = "front.jpg"
         pf.UsrPicBar1.CopyToolStripMenuItem.PerformClick()
         Raise(pf.UsrPicBar2.PictureBox1, "OnClick")
@@ -165,6 +168,12 @@ Public Class MasterDataJobsTests
         Assert.False(IsDBNull(r.Fields("Picture1").Value))
         Assert.False(IsDBNull(r.Fields("Picture2").Value))
         Assert.True(IsDBNull(r.Fields("Picture3").Value))
+        Dim doc = CType(GetType(usrPicBar).GetProperty("docToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf.UsrPicBar1), Drawing.Printing.PrintDocument)
+        Dim preview = New Drawing.Printing.PreviewPrintController
+        doc.PrintController = preview
+        doc.Print()
+        Dim page = New Drawing.Bitmap(preview.GetPreviewPageInfo()(0).Image)
+        Assert.Equal(Drawing.Color.Red.ToArgb, page.GetPixel(page.Width \ 2, page.Height \ 2).ToArgb)
     End Sub
 
     ' J090, Properties > Attachments > Add new, twice: a file picked and described each time is

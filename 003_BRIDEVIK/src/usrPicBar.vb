@@ -81,6 +81,15 @@ Public Class usrPicBar
         End With
     End Sub
 
+    ''' <summary>
+    ''' Prints the picture on one page, as large as the margins allow, keeping its shape.
+    ''' </summary>
+    Private Sub docToPrint_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles docToPrint.PrintPage
+        Dim pic As Image = Me.PictureBox1.Image
+        Dim scale As Single = Math.Min(e.MarginBounds.Width / pic.Width, e.MarginBounds.Height / pic.Height)
+        e.Graphics.DrawImage(pic, e.MarginBounds.Left, e.MarginBounds.Top, pic.Width * scale, pic.Height * scale)
+    End Sub
+
     Sub DisplayPic()
         Dim frmPic As New frmGenericDisplay
         With frmPic
