@@ -449,6 +449,8 @@ Public Class PayablesJobsTests
 
     ' Payables > Edit or Delete Vendors: the vendor's checks posted this calendar and fiscal year
     ' are its year-to-date payments, a voided one counts in neither, an unposted one is pending.
+    ' The account typed on the tab of each of two vendors, the other picked in the list between:
+    ' Save keeps each vendor's row with its own totals and account.
     <Fact>
     Public Sub VendorYearToDateCountsThePostedChecks()
         Dim y = Now.Year
@@ -457,11 +459,30 @@ Public Class PayablesJobsTests
         AddCheck("1000", 1, "5300", 290D)
         AddCheck("1001", 2, "5300", 120D)
         AddCheck("1002", 0, "5300", 200D)
+        Dim water = Guid.NewGuid
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & water.ToString & "', 'City Water Co.', -1)")
+        AddVendorYTD(Group, water, "")
+        Db.Execute("UPDATE Checks SET Vendor_Id = '" & water.ToString & "' WHERE ID = '" & AddCheck("1003", 1, "5300", 35D).ToString & "'")
         Db.Execute("UPDATE Checks SET Post_date = #6/1/" & y & "# WHERE PostStatus > 0")
         Dim f = Shown(New frmVendor)
         Assert.Equal(290D, CDec(f.VendorYTDBindingSource.Current("Calendar_YTD_Pmts")))
         Assert.Equal(290D, CDec(f.VendorYTDBindingSource.Current("Fiscal_YTD_Pmts")))
         Assert.Equal(200D.ToString("c2"), f.txtPending.Text)
+        f.Vendor_AccountTextBox.BindingContext = New BindingContext
+        f.Vendor_AccountTextBox.Select()
+        f.Vendor_AccountTextBox.Text = "AC-100"
+        f.DataGridView2.Select()
+        f.DataGridView2.CurrentCell = f.DataGridView2.Rows(1).Cells(0)
+        f.Vendor_AccountTextBox.Select()
+        f.Vendor_AccountTextBox.Text = "CW-9"
+        f.VendorBindingNavigatorSaveItem.PerformClick()
+        Dim r = Rows("SELECT Vendor_Name, VendorYTD.Calendar_YTD_Pmts, VendorYTD.Fiscal_YTD_Pmts, VendorYTD.Vendor_Account FROM VendorYTD INNER JOIN Vendor ON Vendor.ID = VendorYTD.Vendor_ID ORDER BY Vendor_Name")
+        Dim seen = ""
+        Do While Not r.EOF
+            seen &= r.Fields(0).Value & " " & CDec(r.Fields(1).Value) & " " & CDec(r.Fields(2).Value) & " " & r.Fields(3).Value.ToString & "|"
+            r.MoveNext()
+        Loop
+        Assert.Equal("Acme Plumbing 290 290 AC-100|City Water Co. 35 35 CW-9|", seen)
     End Sub
 
     ' J024, a check paying an invoice: the invoice picked gives the vendor and one line for each of

@@ -226,6 +226,8 @@ Partial Public Class frmVendor
     Sub UpdateCYFYTotals()
         ' Both rows are needed because results are written into the current VendorYTD row.
         If VendorBindingSource.Current Is Nothing Or VendorYTDBindingSource.Current Is Nothing Then Return
+        ' Under Mono the list still holds the previous vendor's row while the vendor picked is set up.
+        If Not VendorYTDBindingSource.Current("Vendor_ID").Equals(VendorBindingSource.Current("ID")) Then Return
 
         Dim thisdb As DAO.DBEngine
         Dim db As DAO.Database

@@ -233,6 +233,9 @@ Partial Public Class frmVendor
     End Sub
 
     Private Sub VendorBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorBindingSource.CurrentChanged
+        ' The previous vendor's year-to-date row, which the list still holds here, keeps what was
+        ' typed into it (Mono's list moves on without ending its edit, which Save then can't reach).
+        VendorYTDBindingSource.EndEdit()
         ' While a new vendor is being added, this skips loading and defaulting, so the new row's
         ' values are not overwritten.
         If bIsNew = True Then Return
