@@ -451,7 +451,9 @@ Public Class MasterDataJobsTests
 
     ' J093, Tenants > Insurance > Add, company and policy number typed, Save, twice: both policies
     ' are kept under the tenant, each with its own (the boxes were bound to nothing, and the second
-    ' Add moved the lists past their rows); Delete removes the one shown.
+    ' Add moved the lists past their rows); Delete removes the one shown. The insured value left as
+    ' it shows, "$0.00", and the annual cost typed as currency let the focus go on (Mono's bindings
+    ' read neither back, and the focus stayed in the box).
     <Fact>
     Public Sub TenantInsurancePoliciesAreSavedAndDeleted()
         Db.Execute("UPDATE Tenant SET OccType = 0, Payment_Type = 2")
@@ -462,13 +464,18 @@ Public Class MasterDataJobsTests
             ut.btnInsAdd.PerformClick()
             ut.Insurance_CoTextBox.Focus() : ut.Insurance_CoTextBox.Text = co
             ut.Policy_NbrTextBox.Focus() : ut.Policy_NbrTextBox.Text = "P-" & co.Length
+            ut.Insured_ValueTextBox.Focus()
+            ut.Annual_CostTextBox1.Focus() : ut.Annual_CostTextBox1.Text = "$240.00"
             ut.AgentTextBox.Focus()
+            Assert.True(ut.AgentTextBox.Focused)
             ut.btnInsSave.PerformClick()
         Next
-        Dim r = Rows("SELECT Company, Policy_Number FROM Insurance WHERE Tenant_ID = '" & Tenant.ToString & "' ORDER BY Company")
+        Dim r = Rows("SELECT Company, Policy_Number, [Value], [Annual Cost] FROM Insurance WHERE Tenant_ID = '" & Tenant.ToString & "' ORDER BY Company")
         Assert.Equal(2, r.RecordCount)
         Assert.Equal("Acme Mutual", r.Fields("Company").Value)
         Assert.Equal("P-11", r.Fields("Policy_Number").Value)
+        Assert.True(IsDBNull(r.Fields("Value").Value))
+        Assert.Equal(240D, CDec(r.Fields("Annual Cost").Value))
         Dim shownCo = ut.Insurance_CoTextBox.Text
         ut.btnInsDel.PerformClick()
         r = Rows("SELECT Company FROM Insurance")

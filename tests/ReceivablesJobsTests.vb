@@ -372,6 +372,32 @@ Public Class ReceivablesJobsTests
         Assert.Equal("$500.00", f.Check_AmtTextBox.Text)
     End Sub
 
+    ' J037: an amount below zero is refused and its box set back to "$0.00"; the box, left as it
+    ' shows, lets the focus go on to the check number (Mono's binding couldn't read "$0.00" back, so
+    ' the focus stayed in the amount box and the number typed was lost), and the receipt keeps it.
+    <Fact>
+    Public Sub NegativeAmountIsRefusedAndTheCheckNumberKept()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Tenant Receipt"
+        f.SetNew = True
+        Shown(f)
+        f.SelectTenant(f.TreeView1.Nodes(0).Nodes(0))
+        f.Check_AmtTextBox.Focus() : f.Check_AmtTextBox.Text = "-5"
+        Answer(Function(m) IsMessage(m, "New Receipt"), Sub(m) m.Close())
+        f.Check_NbrTextBox.Focus()
+        Assert.Equal("$0.00", f.Check_AmtTextBox.Text)
+        f.Check_NbrTextBox.Focus()
+        Assert.True(f.Check_NbrTextBox.Focused)
+        f.Check_NbrTextBox.Text = "1001"
+        f.Check_AmtTextBox.Focus() : f.Check_AmtTextBox.Text = "800"
+        f.Check_NbrTextBox.Focus()
+        f.ReceiptsBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("1001", Rows("SELECT Check_Nbr FROM Receipts").Fields(0).Value)
+    End Sub
+
     ' A posted receipt paying the March rent in full, as J037 and J048 leave it.
     Private Function PostedReceipt() As Guid
         CreateRecurringCharges(Tenant, #3/1/2026#, True)

@@ -530,9 +530,9 @@ Public Class frmCharges
         Me.OtherAcctsTableAdapter.Fill(Me._2008dataDataSet.OtherAccts)
         ckPost.Checked = frmMain.dbDefaultBindingSource.Current("Autopost")
         UsrAcct1.Type = usrAcct.uType.All
-        ' Mono's binding can't read back currency text, such as the "$20.00" a credit is held to in
-        ' txtboxCredit_Validating, which .NET's parses: the credit amount is read as currency.
-        AddHandler txtboxCredit.DataBindings("Text").Parse, Sub(s, ce) ce.Value = Decimal.Parse(ce.Value.ToString, Globalization.NumberStyles.Currency, Nothing)
+        ' The amount boxes read back currency text, such as the "$20.00" a credit is held to in
+        ' txtboxCredit_Validating.
+        ReadCurrencyText(Me)
         ' Paired controls share one location, and updateformat shows only one of each pair:
         ' txtCharge/cmbCharge, Chg_DateTextBox/date picker, txtProperty/cmbProperty,
         ' cmbType/UsrAcct1.

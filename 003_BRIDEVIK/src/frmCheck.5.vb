@@ -11,6 +11,7 @@ Partial Public Class frmCheck
     Private Sub Check_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BindRelation(OwnerPropertyfromOwnerBindingSource, "Owner_Property_from_Owner")
         BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
+        ReadCurrencyText(Me)
 
         ' The period list sits where the date picker is, so both take the same spot.
         cmbPeriod.Location = Due_DateDateTimePicker.Location

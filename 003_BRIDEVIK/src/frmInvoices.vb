@@ -31,6 +31,7 @@ Public Class frmInvoices
         End If
     End Sub
     Private Sub Invoices_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadCurrencyText(Me)
         VendorDataGridView.Dock = DockStyle.Fill
         InvoicesDataGridView.Dock = DockStyle.Fill
         ' Constraints are off, so the four tables can be filled one at a time without relation or
@@ -141,7 +142,7 @@ Public Class frmInvoices
         End If
 
         If IsNew Then InvoicesBindingSource.Current("Vendor_Zip") = UsrZip1.Zip
-        ' Mono's binding can't read the total box's own "$150.00" back, as .NET's does.
+        ' Nor does Mono's EndEdit pull the total box's own "$150.00" into the row, as .NET's does.
         InvoicesBindingSource.Current("Ttl_Amt") = UsrCheckItems1.Total
 
         InvoiceItemsBindingSource.EndEdit()
@@ -233,8 +234,8 @@ Public Class frmInvoices
     End Sub
 
     Private Sub Invoices_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono's bindings can't read their own "$0.00" back, so its validation cancelled the close and
-        ' the window, kept, came back on the next Edit or New Invoices.
+        ' Mono validates every bound box on closing (.NET the active one), and one it couldn't read
+        ' back cancelled the close: the window, kept, came back on the next Edit or New Invoices.
         e.Cancel = False
     End Sub
 

@@ -18,6 +18,7 @@ Public Class frmMiscDisbursement
         frmMain.EnableMenus()
     End Sub
     Private Sub frmMiscDisbursement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadCurrencyText(Me)
         ' Static keeps one value per form instance, so the toolbar is redrawn only when labels are
         ' switched on.
         Static v As Boolean

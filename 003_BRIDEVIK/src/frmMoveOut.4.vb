@@ -10,6 +10,7 @@ Partial Public Class frmMoveOut
         frmMain.EnableMenus()
     End Sub
     Private Sub frmMoveOut_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadCurrencyText(Me)
         ' The due date defaults to one week after DateTimePicker1. For example, the 1st gives the
         ' 8th.
         DateTimePicker2.Value = DateAdd(DateInterval.Day, 7, DateTimePicker1.Value)

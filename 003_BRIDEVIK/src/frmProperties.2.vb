@@ -298,6 +298,7 @@ Partial Public Class frmProperties
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadCurrencyText(Me)
         Me.Btype = GetBusiness(frmMain.CheckBookBindingSource.Current("ID"))
         ' The Compliance page is held before it may be removed, so it can be added back when the
         ' business type is Condo.

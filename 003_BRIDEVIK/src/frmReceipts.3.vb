@@ -201,8 +201,8 @@ Partial Public Class frmReceipts
         ReceiptsBindingSource.Current("Updated_By") = gUser.Name
         ' Validate commits pending control edits before EndEdit and the table update.
         ValidateActive(Me)
-        ' Nor does Mono's EndEdit pull the bound boxes, as .NET's does (and its binding can't read
-        ' "$120.00" back): the other amount that the spread wrote into its box reaches the row here.
+        ' Nor does Mono's EndEdit pull the bound boxes, as .NET's does: the other amount that the
+        ' spread wrote into its box ("$120.00") reaches the row here.
         If Other_AmtTextBox.Visible AndAlso IsNumeric(Other_AmtTextBox.Text) Then ReceiptsBindingSource.Current("Other_Amt") = CDec(Other_AmtTextBox.Text)
         ReceiptsBindingSource.EndEdit()
         ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)

@@ -378,7 +378,8 @@ Partial Public Class frmReceipts
     End Sub
 
     Private Sub frmReceipts_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono's bindings can't read their own "$0.00" back, so its validation cancels every close.
+        ' Mono validates every bound box on closing (.NET the active one), and one it can't read
+        ' back would cancel the close.
         e.Cancel = False
         Try
             ' Hide is wrapped so that EnableMenus still runs. The close itself is never cancelled

@@ -15,6 +15,7 @@ Partial Public Class frmReceipts
         ' sort below do not redraw receipt details; it is reset at the end of this sub.
         bLoad = True
         Me.SuspendLayout()
+        ReadCurrencyText(Me)
 
         Label17.Text = "If you charge an NSF fee, enter it here then click 'Add Fee'. If you don't add a fee, click 'Skip Fee' to NSF without a fee."
         Label19.Text = "The default date is the date the receipt was originally posted.  You may want to change it to the current posting date."

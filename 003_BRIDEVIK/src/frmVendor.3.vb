@@ -5,6 +5,7 @@ Partial Public Class frmVendor
         BindRelation(VendorYTDBindingSource, "Vendor_VendorYTD")
         BindRelation(VendorInsuranceBindingSource, "Vendor_Insurance")
         BindRelation(InsuranceBindingSource, "Vendor_Insurance")
+        ReadCurrencyText(Me)
 
         ' A single & in GroupBox text marks a mnemonic and is not shown, so each & in the
         ' checkbook name is doubled to display a literal ampersand.

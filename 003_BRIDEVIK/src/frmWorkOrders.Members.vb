@@ -30,6 +30,7 @@ Partial Public Class frmWorkOrders
     ''' its controls and lists.
     ''' </summary>
     Private Sub frmWorkOrders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReadCurrencyText(Me)
         WorkOrderTableAdapter.Connection.ConnectionString = DataConnection
         TenantTableAdapter.Connection.ConnectionString = DataConnection
         VendorTableAdapter.Connection.ConnectionString = DataConnection

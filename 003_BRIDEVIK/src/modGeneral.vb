@@ -441,6 +441,29 @@ Public Module modGeneral
         Loop
         Return True
     End Function
+
+    ''' <summary>Mono's bindings read back neither the NullValue text that a currency box shows for
+    ''' an empty amount (the "$0.00" of format C2) nor currency text such as "$20.00", as .NET's do:
+    ''' the box fails its validation and keeps the focus. This has the currency bindings of the
+    ''' controls in parent read the NullValue text as Null and currency text as its amount.</summary>
+    Friend Sub ReadCurrencyText(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                If b.FormatString.StartsWith("C") Then AddHandler b.Parse, AddressOf CurrencyTextToAmount
+            Next
+            ReadCurrencyText(c)
+        Next
+    End Sub
+
+    Private Sub CurrencyTextToAmount(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        Dim amount As Decimal
+        If Not TypeOf e.Value Is String OrElse e.DesiredType Is GetType(String) Then Return
+        If e.Value.Equals(sender.NullValue) Then
+            e.Value = DBNull.Value
+        ElseIf Decimal.TryParse(e.Value, Globalization.NumberStyles.Currency, Nothing, amount) Then
+            e.Value = amount
+        End If
+    End Sub
 #End Region
 
 End Module

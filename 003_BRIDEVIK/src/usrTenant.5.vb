@@ -124,6 +124,7 @@ Partial Public Class usrTenant
             UpdateToolbar(ToolStrip3, bShowCaption)
             pnlTruncate.Visible = False
             EmptyTextIsNull(Me)
+            ReadCurrencyText(Me)
 
 
 
