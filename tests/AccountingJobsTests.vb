@@ -283,19 +283,22 @@ Public Class AccountingJobsTests
         Assert.Equal(1, Rows("SELECT * FROM CheckItems").RecordCount)
     End Sub
 
-    ' J060, Deposits: two undeposited receipts given deposit number 12 and saved; the Deposited
-    ' view then lists deposit 12 with both.
+    ' J060, Deposits: two undeposited receipts given deposit number 12 in the grid, the last one
+    ' still in its cell when Save is clicked; the Deposited view then lists deposit 12 with both,
+    ' picking deposit 7 shows its receipt and Show opens it, and the All view lists all three.
     <Fact>
     Public Sub DepositsAssignANumberToReceipts()
         Db.Execute("UPDATE CheckBook SET Next_Dep_Nbr = 13")
         ReloadMain()
+        AddReceipt(1000, #2/5/2026#, 7)
         AddReceipt(400, #3/2/2026#, Nothing)
         AddReceipt(350, #3/3/2026#, Nothing)
         Dim f = Shown(New frmDeposits)
         Assert.Equal(2, f.ReceiptsBindingSource.Count)
-        For Each r As DataRowView In f.ReceiptsBindingSource.List.Cast(Of DataRowView).ToList
-            r("DepositNumber") = 12
-            r.EndEdit()
+        For Each r As DataGridViewRow In f.ReceiptsDataGridView.Rows
+            f.ReceiptsDataGridView.CurrentCell = r.Cells("DepositNumber")
+            f.ReceiptsDataGridView.BeginEdit(True)
+            f.ReceiptsDataGridView.EditingControl.Text = "12"
         Next
         ' Numbered receipts stay listed until Save, then leave the Undeposited view.
         Assert.Equal(2, f.ReceiptsBindingSource.Count)
@@ -305,6 +308,14 @@ Public Class AccountingJobsTests
         f.ToolStripComboBox1.Text = "Deposited"
         Assert.Equal("12", f.dgDeposits.Rows(0).Cells("DepNum").Value)
         Assert.Equal(750D, CDec(f.dgDeposits.Rows(0).Cells("TtlAmount").Value))
+        Assert.Equal(2, f.ReceiptsDataGridView.Rows.Count)
+        GetType(frmDeposits).GetMethod("dgDeposits_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.dgDeposits, New DataGridViewCellEventArgs(0, 1)})
+        Assert.Equal(1000D, CDec(f.ReceiptsDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn8").Value))
+        f.btnDrill.PerformClick()
+        Assert.Equal(Rows("SELECT ID FROM Receipts WHERE DepositNumber = 7").Fields("ID").Value.ToString.Substring(7, 36), BRIDEVIK.My.MyProject.Forms.frmReceipts.TargetReceipt.ToString.ToUpper)
+        BRIDEVIK.My.MyProject.Forms.frmReceipts = Nothing
+        f.ToolStripComboBox1.Text = "All"
+        Assert.Equal(3, f.ReceiptsDataGridView.Rows.Count)
     End Sub
 
     Private Function Journal(ByVal bNew As Boolean, Optional ByVal recurring As Boolean = False) As frmJournal

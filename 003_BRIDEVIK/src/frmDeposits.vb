@@ -121,9 +121,11 @@ Public Class frmDeposits
     End Sub
 
     Private Sub ReceiptsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptsBindingNavigatorSaveItem.Click
-        ' Validate commits a pending cell edit and EndEdit pushes it into the DataTable before
-        ' Update writes it. Fill then reloads, and ClearBeforeFill drops the old rows.
+        ' The grid's EndEdit commits a pending cell edit, which Mono's Validate leaves in the cell
+        ' (Fill would drop it and leave the list's position at -1), and EndEdit pushes it into the
+        ' DataTable before Update writes it. Fill then reloads, and ClearBeforeFill drops the old rows.
         ValidateActive(Me)
+        ReceiptsDataGridView.EndEdit()
         Me.ReceiptsBindingSource.EndEdit()
         Me.ReceiptsTableAdapter.Update(Me._2008dataDataSet.Receipts)
         Me.ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
