@@ -285,7 +285,8 @@ Public Class AccountingJobsTests
 
     ' J060, Deposits: two undeposited receipts given deposit number 12 in the grid, the last one
     ' still in its cell when Save is clicked; the Deposited view then lists deposit 12 with both,
-    ' picking deposit 7 shows its receipt and Show opens it, and the All view lists all three.
+    ' picking deposit 7 shows its receipt and Show opens it with its deposit and check numbers, and
+    ' the All view lists all three.
     <Fact>
     Public Sub DepositsAssignANumberToReceipts()
         Db.Execute("UPDATE CheckBook SET Next_Dep_Nbr = 13")
@@ -293,6 +294,7 @@ Public Class AccountingJobsTests
         AddReceipt(1000, #2/5/2026#, 7)
         AddReceipt(400, #3/2/2026#, Nothing)
         AddReceipt(350, #3/3/2026#, Nothing)
+        Db.Execute("UPDATE Receipts SET Check_Nbr = '1003', Type = 2, PmtType = 1 WHERE DepositNumber = 7")
         Dim f = Shown(New frmDeposits)
         Assert.Equal(2, f.ReceiptsBindingSource.Count)
         For Each r As DataGridViewRow In f.ReceiptsDataGridView.Rows
@@ -312,7 +314,18 @@ Public Class AccountingJobsTests
         GetType(frmDeposits).GetMethod("dgDeposits_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.dgDeposits, New DataGridViewCellEventArgs(0, 1)})
         Assert.Equal(1000D, CDec(f.ReceiptsDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn8").Value))
         f.btnDrill.PerformClick()
-        Assert.Equal(Rows("SELECT ID FROM Receipts WHERE DepositNumber = 7").Fields("ID").Value.ToString.Substring(7, 36), BRIDEVIK.My.MyProject.Forms.frmReceipts.TargetReceipt.ToString.ToUpper)
+        Dim id = BRIDEVIK.My.MyProject.Forms.frmReceipts.TargetReceipt
+        Assert.Equal(Rows("SELECT ID FROM Receipts WHERE DepositNumber = 7").Fields("ID").Value.ToString.Substring(7, 36), id.ToString.ToUpper)
+        ' The receipt window as Show sets it up (DisplayReceipt), without the main window around it,
+        ' shows the deposit number, and the check number with nothing over it.
+        Dim receipt As New frmReceipts
+        receipt.Group = Group
+        receipt.SetType = "Tenant"
+        receipt.TargetReceipt = id
+        Shown(receipt)
+        Assert.Equal("7", receipt.txtDepNum.Text)
+        Assert.Equal("1003", receipt.Check_NbrTextBox.Text)
+        Assert.Same(receipt.Check_NbrTextBox, receipt.Check_NbrTextBox.Parent.GetChildAtPoint(receipt.Check_NbrTextBox.Location + New Drawing.Size(4, 4), GetChildAtPointSkip.Invisible))
         BRIDEVIK.My.MyProject.Forms.frmReceipts = Nothing
         f.ToolStripComboBox1.Text = "All"
         Assert.Equal(3, f.ReceiptsDataGridView.Rows.Count)

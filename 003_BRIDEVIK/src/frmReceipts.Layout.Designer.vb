@@ -454,6 +454,7 @@ Partial Class frmReceipts
         Me.txtDepNum.Name = "txtDepNum"
         Me.txtDepNum.Location = New System.Drawing.Point(134, 8)
         Me.txtDepNum.Size = New System.Drawing.Size(160, 22)
+        Me.txtDepNum.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "DepositNumber", True))
         '
         'txtOther
         '
@@ -1214,7 +1215,6 @@ Partial Class frmReceipts
         Me.SplitContainer3.Panel1.Controls.Add(Me.pnlShortTerm)
         Me.SplitContainer3.Panel1.Controls.Add(Me.lblDepNum)
         Me.SplitContainer3.Panel1.Controls.Add(Me.txtDepNum)
-        Me.SplitContainer3.Panel1.Controls.Add(Me.txtOther)
         Me.SplitContainer3.Panel1.Controls.Add(Me.cmbPmtType)
         Me.SplitContainer3.Panel1.Controls.Add(Me.NoteTextBox)
         Me.SplitContainer3.Panel1.Controls.Add(Me.Check_NbrTextBox)
@@ -1265,6 +1265,7 @@ Partial Class frmReceipts
         Me.TableLayoutPanel1.Controls.Add(Me.Label14)
         Me.TableLayoutPanel1.Controls.Add(Me.cmbOther)
         Me.TableLayoutPanel1.Controls.Add(Me.ckPrintReceipt)
+        Me.TableLayoutPanel1.Controls.Add(Me.txtOther)
         Me.GroupBox3.Controls.Add(Me.TChargeDataGridView)
         Me.GroupBox3.Controls.Add(Me.TableLayoutPanel1)
         Me.SplitContainer4.Panel1.Controls.Add(Me.GroupBox3)
