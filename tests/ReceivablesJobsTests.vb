@@ -363,12 +363,7 @@ Public Class ReceivablesJobsTests
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
         AddReceipt(300D, Rows("SELECT ID FROM TCharge").Fields(0).Value)
-        Dim f As New frmReceipts
-        f.Group = Group
-        f.SetType = "Tenant Receipt"
-        f.SetNew = True
-        Shown(f)
-        f.SelectTenant(f.TreeView1.Nodes(0).Nodes(0))
+        Dim f = TenantPicked()
         Assert.Equal("$500.00", f.Check_AmtTextBox.Text)
     End Sub
 
@@ -379,12 +374,7 @@ Public Class ReceivablesJobsTests
     Public Sub NegativeAmountIsRefusedAndTheCheckNumberKept()
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
-        Dim f As New frmReceipts
-        f.Group = Group
-        f.SetType = "Tenant Receipt"
-        f.SetNew = True
-        Shown(f)
-        f.SelectTenant(f.TreeView1.Nodes(0).Nodes(0))
+        Dim f = TenantPicked()
         f.Check_AmtTextBox.Focus() : f.Check_AmtTextBox.Text = "-5"
         Answer(Function(m) IsMessage(m, "New Receipt"), Sub(m) m.Close())
         f.Check_NbrTextBox.Focus()
@@ -397,6 +387,17 @@ Public Class ReceivablesJobsTests
         f.ReceiptsBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("1001", Rows("SELECT Check_Nbr FROM Receipts").Fields(0).Value)
     End Sub
+
+    ' New Tenant Receipts with the first tenant picked in the tree.
+    Private Function TenantPicked() As frmReceipts
+        Dim f As New frmReceipts
+        f.Group = Group
+        f.SetType = "Tenant Receipt"
+        f.SetNew = True
+        Shown(f)
+        f.SelectTenant(f.TreeView1.Nodes(0).Nodes(0))
+        Return f
+    End Function
 
     ' A posted receipt paying the March rent in full, as J037 and J048 leave it.
     Private Function PostedReceipt() As Guid
