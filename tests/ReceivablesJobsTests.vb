@@ -269,7 +269,7 @@ Public Class ReceivablesJobsTests
     End Sub
 
     ' J047, Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the
-    ' checkbook, each posted once.
+    ' checkbook, each posted once, and open for a receipt.
     <Fact>
     Public Sub MassChargeReachesEveryTenant()
         Dim f As New frmMassCharges
@@ -288,6 +288,10 @@ Public Class ReceivablesJobsTests
         Assert.Equal(1, CInt(c.Fields("PostStatus").Value))
         Assert.Equal(20D, Ledger("1200"))
         Assert.Equal(-20D, Ledger("4200"))
+        ' New Tenant Receipts offers the charge (AmtApplied 0, below Charge) and spreads 20 onto it.
+        Dim r = NewReceipt("20")
+        Assert.StartsWith("Pool fee", r.TChargeDataGridView.Rows(0).Cells("Title").Value)
+        Assert.Equal("$20.00", r.TChargeDataGridView.Rows(0).Cells("Received").Value)
     End Sub
 
     ' A saved, unposted tenant receipt of 800 paying the March rent, as frmReceipts writes it.

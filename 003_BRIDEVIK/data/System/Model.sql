@@ -710,7 +710,7 @@ CREATE TABLE [TCharge] (
     [NSF_Flag] YESNO DEFAULT 0,
     [Payment] CURRENCY,
     [Charge] CURRENCY,
-    [AmtApplied] CURRENCY,
+    [AmtApplied] CURRENCY DEFAULT 0,
     [Balance] CURRENCY,
     [Paid] YESNO DEFAULT 0,
     [Post_Date] DATETIME,
