@@ -343,6 +343,21 @@ Public Class MasterDataJobsTests
         Assert.Equal(1, Rows("SELECT * FROM Insurance WHERE Vendor_ID IS NOT NULL").RecordCount)
     End Sub
 
+    ' J105 on an empty vendor list: two vendors added and saved show no policy in the Insurance
+    ' boxes, not the tenant's (the policies of no vendor).
+    <Fact>
+    Public Sub NewVendorsShowNoTenantPolicy()
+        Db.Execute("INSERT INTO Insurance (ID, Group_ID, Tenant_ID, Company, Policy_Number, [Annual Cost]) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Tenant.ToString & "', 'Renters Mutual', 'P-77', 240)")
+        Dim vf = Shown(New frmVendor)
+        For Each name In {"Acme Plumbing", "Beta Supply"}
+            vf.BindingNavigatorAddNewItem.PerformClick()
+            vf.VendorBindingSource.Current("Vendor_Name") = name
+            vf.VendorBindingNavigatorSaveItem.PerformClick()
+            Assert.Equal(0, vf.InsuranceBindingSource.Count)
+            Assert.Equal("", vf.Insurance_CoTextBox.Text)
+        Next
+    End Sub
+
     ' J106, Tools > Work Orders > New beside an order made before: a new work order for a unit picked
     ' in the tree, numbered from the checkbook, its cost saved; Bill is then offered for the unit's
     ' tenant.

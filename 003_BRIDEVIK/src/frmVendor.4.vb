@@ -303,6 +303,10 @@ Partial Public Class frmVendor
     SplitContainer2.Enabled = True
     ' The ID is created first so the new vendor row and its YTD rows share it.
     Dim id As Guid = Guid.NewGuid
+    ' The new row has its ID as it is added: Mono binds the relations' sources to it at once and
+    ' doesn't follow the ID set after, so with a Null ID they list every policy of no vendor (the
+    ' tenants'), whose text stays in the boxes once the list is emptied.
+    _2008dataDataSet.Vendor.IDColumn.DefaultValue = id
 
     VendorBindingSource.Position = VendorBindingSource.IndexOf(VendorBindingSource.AddNew())
     VendorBindingSource.Current("ID") = id
