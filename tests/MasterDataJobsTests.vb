@@ -17,8 +17,11 @@ Public Class MasterDataJobsTests
     Private ReadOnly Prop As Guid = Guid.NewGuid()
     Private ReadOnly Unit As Guid = Guid.NewGuid()
     Private ReadOnly Tenant As Guid = Guid.NewGuid()
+    Private ReadOnly Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
+        ' The money boxes show and read dollars, as under LANG=en_US.UTF-8.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Dim file = NewTestDatabase(Dir, #3/15/2026#)
         Db = New DAO.DBEngine().OpenDatabase(file)
         Group = NewDefaultCheckbook(Db)
@@ -47,6 +50,7 @@ Public Class MasterDataJobsTests
         CloseAllForms()
         Db.Close()
         Directory.Delete(Dir, True)
+        Threading.Thread.CurrentThread.CurrentCulture = Culture
     End Sub
 
     ' Raises a control's event (OnClick, OnValidated, ...) as the user's action does.
