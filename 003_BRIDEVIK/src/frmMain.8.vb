@@ -526,6 +526,8 @@ Partial Public Class frmMain
             .Show()
         End With
         PropertyBindingSource.ResetBindings(False)
+        ' Mono's toolbar list shows no property after the reset (and closing then saves none).
+        RebindProperties()
         ResumeLayout()
     End Sub
 
