@@ -362,6 +362,26 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
+    ' J105, Vendors > Insurance, from a vendor with a policy to one with none: its boxes are
+    ' emptied and locked and New is offered; back on the first vendor its policy shows again.
+    <Fact>
+    Public Sub VendorWithoutPolicyOffersNew()
+        gUser.Edit_Vendor = True
+        Dim acme = Guid.NewGuid
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & acme.ToString & "', 'Acme', -1)")
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & Guid.NewGuid.ToString & "', 'Best Roofing', -1)")
+        Db.Execute("INSERT INTO Insurance (ID, Group_ID, Vendor_ID, Company, Policy_Number) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & acme.ToString & "', 'Acme Assurance', 'V-1')")
+        Dim vf = Shown(New frmVendor)
+        Assert.Equal("Acme Assurance", vf.Insurance_CoTextBox.Text)
+        vf.VendorBindingSource.Position = 1
+        Assert.Equal("", vf.Insurance_CoTextBox.Text)
+        Assert.False(vf.Insurance_CoTextBox.Enabled)
+        Assert.True(vf.btnInsAdd.Enabled)
+        vf.VendorBindingSource.Position = 0
+        Assert.Equal("Acme Assurance", vf.Insurance_CoTextBox.Text)
+        Assert.True(vf.Insurance_CoTextBox.Enabled)
+    End Sub
+
     ' J106, Tools > Work Orders > New beside an order made before: a new work order for a unit picked
     ' in the tree, numbered from the checkbook, its cost saved; Bill is then offered for the unit's
     ' tenant.

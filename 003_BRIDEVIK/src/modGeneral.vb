@@ -380,7 +380,9 @@ Public Module modGeneral
     ''' parent has rows at that moment; otherwise it drops the relation and lists the parent's own
     ''' rows. This binds it to the relation again once the parent has rows, and at once if the
     ''' relation was dropped (controls bound to it meanwhile show "System.Data.DataRowView"). Nor
-    ''' does Mono's child follow the parent's current row: it is bound again whenever that row changes.</summary>
+    ''' does Mono's child follow the parent's current row: it is bound again whenever that row changes.
+    ''' Left with no rows, Mono's child raises no CurrentChanged and its controls keep the last row's
+    ''' values; as on .NET, the controls are emptied and CurrentChanged is raised.</summary>
     Friend Sub BindRelation(ByVal child As BindingSource, ByVal relation As String)
         Dim parent As BindingSource = CType(child.DataSource, BindingSource)
         Dim bound As Object = Nothing
@@ -397,6 +399,15 @@ Public Module modGeneral
                                                       If child.DataMember = relation Then child.DataMember = relation.ToUpperInvariant
                                                       child.DataMember = relation
                                                       child.Filter = keep
+                                                      If child.Count = 0 Then
+                                                          For Each b As Binding In child.CurrencyManager.Bindings
+                                                              Try
+                                                                  b.Control.GetType.GetProperty(b.PropertyName).SetValue(b.Control, Nothing)
+                                                              Catch ex As Exception
+                                                              End Try
+                                                          Next
+                                                          GetType(BindingSource).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(child, {EventArgs.Empty})
+                                                      End If
                                                   End If
                                               End Sub
         AddHandler parent.ListChanged, bind
