@@ -458,13 +458,22 @@ Public Module modGeneral
     ''' the box fails its validation and keeps the focus. This has the currency bindings of the
     ''' controls in parent read the NullValue text as Null and currency text as its amount.</summary>
     Friend Sub ReadCurrencyText(ByVal parent As Control)
-        For Each c As Control In parent.Controls
-            For Each b As Binding In c.DataBindings
-                If b.FormatString.StartsWith("C") Then AddHandler b.Parse, AddressOf CurrencyTextToAmount
-            Next
-            ReadCurrencyText(c)
+        For Each b As Binding In BindingsIn(parent)
+            If b.FormatString.StartsWith("C") Then AddHandler b.Parse, AddressOf CurrencyTextToAmount
         Next
     End Sub
+
+    ''' <summary>The bindings of the controls in parent, at any depth.</summary>
+    Friend Iterator Function BindingsIn(ByVal parent As Control) As IEnumerable(Of Binding)
+        For Each c As Control In parent.Controls
+            For Each b As Binding In c.DataBindings
+                Yield b
+            Next
+            For Each b As Binding In BindingsIn(c)
+                Yield b
+            Next
+        Next
+    End Function
 
     Private Sub CurrencyTextToAmount(ByVal sender As Object, ByVal e As ConvertEventArgs)
         Dim amount As Decimal

@@ -25,11 +25,8 @@ Partial Public Class usrTenant
     ''' focus (the tabs then don't change): its empty text is stored as Null instead.
     ''' </summary>
     Private Sub EmptyTextIsNull(ByVal parent As Control)
-        For Each c As Control In parent.Controls
-            For Each b As Binding In c.DataBindings
-                AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso e.Value = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
-            Next
-            EmptyTextIsNull(c)
+        For Each b As Binding In BindingsIn(parent)
+            AddHandler b.Parse, Sub(s, e) If TypeOf e.Value Is String AndAlso e.Value = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
         Next
     End Sub
 
