@@ -173,10 +173,9 @@ Public Class MasterDataJobsTests
         Assert.False(IsDBNull(r.Fields("Picture2").Value))
         Assert.True(IsDBNull(r.Fields("Picture3").Value))
         Dim doc = CType(GetType(usrPicBar).GetProperty("docToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf.UsrPicBar1), Drawing.Printing.PrintDocument)
-        Dim preview = New Drawing.Printing.PreviewPrintController
-        doc.PrintController = preview
-        doc.Print()
-        Dim page = New Drawing.Bitmap(preview.GetPreviewPageInfo()(0).Image)
+        ' The page is a bitmap, raised through the document's PrintPage: Print needs a printer installed.
+        Dim page = New Drawing.Bitmap(850, 1100)
+        GetType(Drawing.Printing.PrintDocument).GetMethod("OnPrintPage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(doc, {New Drawing.Printing.PrintPageEventArgs(Drawing.Graphics.FromImage(page), New Drawing.Rectangle(100, 100, 650, 900), New Drawing.Rectangle(0, 0, 850, 1100), doc.DefaultPageSettings)})
         Assert.Equal(Drawing.Color.Red.ToArgb, page.GetPixel(page.Width \ 2, page.Height \ 2).ToArgb)
     End Sub
 
