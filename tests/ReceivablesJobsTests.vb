@@ -323,14 +323,7 @@ Public Class ReceivablesJobsTests
     ' Receivables > New Tenant Receipts (DisplayReceipt): the tenant picked in the tree, the amount
     ' typed and spread over the open charges, then Save.
     Private Function NewReceipt(ByVal amount As String) As frmReceipts
-        Dim f As New frmReceipts
-        f.Group = Group
-        f.SetType = "Tenant Receipt"
-        f.SetNew = True
-        Shown(f)
-        Dim node = f.TreeView1.Nodes(0).Nodes(0)
-        f.TreeView1.SelectedNode = node
-        f.SelectTenant(node)
+        Dim f = TenantPicked()
         f.Check_NbrTextBox.Text = "1001"
         f.Check_AmtTextBox.Text = amount
         ' Leaving the amount box writes it to the receipt and (Validated) spreads it; a form not
@@ -399,7 +392,9 @@ Public Class ReceivablesJobsTests
         f.SetType = "Tenant Receipt"
         f.SetNew = True
         Shown(f)
-        f.SelectTenant(f.TreeView1.Nodes(0).Nodes(0))
+        Dim node = f.TreeView1.Nodes(0).Nodes(0)
+        f.TreeView1.SelectedNode = node
+        f.SelectTenant(node)
         Return f
     End Function
 
