@@ -472,7 +472,7 @@ Partial Class frmReceipts
         'Check_NbrTextBox
         '
         Me.Check_NbrTextBox.Name = "Check_NbrTextBox"
-        Me.Check_NbrTextBox.Location = New System.Drawing.Point(174, 34)
+        Me.Check_NbrTextBox.Location = New System.Drawing.Point(300, 34)
         Me.Check_NbrTextBox.Size = New System.Drawing.Size(160, 22)
         Me.Check_NbrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReceiptsBindingSource, "Check_Nbr", True))
         '
@@ -512,7 +512,7 @@ Partial Class frmReceipts
         'lblPmtType
         '
         Me.lblPmtType.Name = "lblPmtType"
-        Me.lblPmtType.Location = New System.Drawing.Point(174, 112)
+        Me.lblPmtType.Location = New System.Drawing.Point(174, 34)
         Me.lblPmtType.Size = New System.Drawing.Size(120, 22)
         Me.lblPmtType.Text = "Payment type:"
         Me.lblPmtType.TextAlign = System.Drawing.ContentAlignment.MiddleRight
