@@ -164,6 +164,8 @@ Public Class MoveJobsTests
         Assert.Equal(200D, CDec(r.Fields("Check_Amt").Value))
         Assert.Equal(1, CInt(r.Fields("PostStatus").Value))
         Assert.Equal(charge.ToString.ToUpper, Rows("SELECT CAM_ID FROM ReceiptItems").Fields(0).Value.ToString.Substring(7, 36))
+        ' Posting applies the receipt's line to the charge it pays.
+        Assert.Equal(200D, CDec(Rows("SELECT AmtApplied FROM TCharge WHERE Description = 'Rent'").Fields(0).Value))
         Assert.Equal(200D, CDec(Rows("SELECT Debit FROM Trans WHERE Account = '1010'").Fields(0).Value))
         Press(mo.WizardTemplate1, "btnNext")
         Assert.Same(mo.WizardPage6, mo.WizardTemplate1.CurrentPage)

@@ -80,6 +80,8 @@ Partial Public Class frmMoveOut
                                 ReceiptItemsBindingSource.Current("Cam_Description") = drv("Description")
                                 ReceiptItemsBindingSource.Current("CAM_Account") = drv("Account")
                                 ReceiptItemsBindingSource.Current("CAM_Amount") = iamt
+                                ' Typed as the receipt window types a line paying a charge (posting reads the type).
+                                ReceiptItemsBindingSource.Current("Type") = ChargeType.Payment
                                 ires = ires - iamt
                                 ReceiptItemsBindingSource.EndEdit()
                             End If
