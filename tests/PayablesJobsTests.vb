@@ -221,17 +221,23 @@ Public Class PayablesJobsTests
     ' Payables > New Checks (DisplayCheck): the vendor picked in the grid gives the first line its
     ' account; the lines get their amounts.
     Private Function NewCheck(ByVal type As String, ByVal ParamArray amounts() As String) As frmCheck
-        Dim f As New frmCheck
-        f.SetType = "Check"
-        f.SetNew = True
-        Shown(f)
-        If type <> "Regular" Then f.ComboBox1.Text = type
+        Dim f = OpenCheck(type)
         f.VendorBindingSource.Position = 0
         Raise(f, "VendorDataGridView_CellClick")
         For i = 0 To amounts.Length - 1
             If i > 0 Then f.UsrCheckItems2.Add("5400", "Water", 0, "Elm Court", "")
             f.UsrCheckItems2.Item(i + 1).txtAmount.Text = amounts(i)
         Next
+        Return f
+    End Function
+
+    ' Payables > New Checks (DisplayCheck) with the check type picked.
+    Private Function OpenCheck(ByVal type As String) As frmCheck
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = True
+        Shown(f)
+        If type <> "Regular" Then f.ComboBox1.Text = type
         Return f
     End Function
 
@@ -487,34 +493,46 @@ Public Class PayablesJobsTests
 
     ' J024, a check paying an invoice: the invoice picked gives the vendor and one line for each of
     ' its items; the check keeps the invoice's number and ID, which the invoice's payment history
-    ' reads once the check is posted.
+    ' reads once the check is posted. Posting (J031) marks the invoice paid and its items' paid
+    ' amounts; a later check for the invoice carries only what is still unpaid.
     <Fact>
     Public Sub InvoicePaymentCheckTakesTheInvoiceLines()
         NewInvoice("A-19", "120.00", "30.00").Dispose()
         Dim invoice = New Guid(Rows("SELECT ID FROM Invoices").Fields(0).Value.ToString.Substring(7, 36))
-        Dim f As New frmCheck
-        f.SetType = "Check"
-        f.SetNew = True
-        Shown(f)
-        f.ComboBox1.Text = "Invoice"
-        Assert.True(f.InvoicesDataGridView.Visible)
-        f.InvoicesBindingSource.Position = 0
-        Raise(f, "InvoicesDataGridView_CellClick")
+        Dim f = InvoiceCheck()
         Assert.Equal(2, f.UsrCheckItems2.RowCount)
         Assert.Equal("Acme Plumbing", f.Vendor_NameTextBox1.Text)
-        f.ckPost.Checked = True
+        f.UsrCheckItems2.Item(2).txtAmount.Text = "10.00"
+        f.ckPost.Checked = False
         f.btnSave.PerformClick()
+        Post("Disbursements")
         Dim ck = Rows("SELECT * FROM Checks")
-        Assert.Equal(150D, CDec(ck.Fields("Check_Amt").Value))
+        Assert.Equal(130D, CDec(ck.Fields("Check_Amt").Value))
         Assert.Equal(0, CInt(ck.Fields("Type").Value))
         Assert.Equal("A-19", ck.Fields("Invoice_Number").Value)
         Assert.Equal(invoice, New Guid(ck.Fields("Invoice_ID").Value.ToString.Substring(7, 36)))
         Assert.Equal(1, CInt(ck.Fields("PostStatus").Value))
+        Dim paid = Rows("SELECT * FROM Invoices")
+        Assert.Equal(CInt(InvoiceStatus.Paid), CInt(paid.Fields("Status").Value))
+        Assert.Equal("1000", paid.Fields("Check_Nbr").Value)
+        Assert.Equal(130D, Sum("SELECT SUM(Amount_Paid) FROM InvoiceItems"))
         Dim inv As New frmInvoices
         Shown(inv)
-        Assert.Equal(150D.ToString("c2"), inv.Check_AmtTextBox.Text)
+        Assert.Equal(130D.ToString("c2"), inv.Check_AmtTextBox.Text)
         Assert.Equal("1000", inv.Check_NbrTextBox.Text)
+        Dim later = InvoiceCheck()
+        Assert.Equal(0D, later.UsrCheckItems2.Item(1).Amount)
+        Assert.Equal(20D, later.UsrCheckItems2.Item(2).Amount)
     End Sub
+
+    ' Payables > New Checks of type Invoice, the first invoice picked in the grid.
+    Private Function InvoiceCheck() As frmCheck
+        Dim f = OpenCheck("Invoice")
+        Assert.True(f.InvoicesDataGridView.Visible)
+        f.InvoicesBindingSource.Position = 0
+        Raise(f, "InvoicesDataGridView_CellClick")
+        Return f
+    End Function
 
     ' Error paths: a check with no payee is not posted and stays listed, and the posting form says
     ' it failed; a miscellaneous disbursement can't be saved without an amount and a description.

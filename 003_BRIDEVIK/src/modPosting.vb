@@ -141,9 +141,9 @@ Module modPosting
             ' post.
             Try
 
-               If Not IsDBNull(Checkrs.Fields("Invoice_ID").Value) And Checkrs.Fields("Invoice_ID").Value <> System.Guid.Empty Then
+               If Not IsDBNull(dr.Item("Invoice_ID")) And dr.Item("Invoice_ID") <> System.Guid.Empty Then
                   Dim inv As DAO.Recordset
-                  inv = db.OpenRecordset("select * from Invoices where ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'")
+                  inv = db.OpenRecordset("select * from Invoices where ID ='" & dr.Item("Invoice_ID").ToString & "'")
                   If inv.RecordCount <> 1 Then
                      MsgBox("Problem with Invoice")
                   Else
@@ -345,18 +345,18 @@ Module modPosting
                         ' Errors while updating an invoice are swallowed so the remaining check
                         ' items still post.
                         Try
-                           If Not IsDBNull(Checkrs.Fields("Invoice_ID").Value) And Checkrs.Fields("Invoice_ID").Value <> System.Guid.Empty Then
+                           If Not IsDBNull(dr.Item("Invoice_ID")) And dr.Item("Invoice_ID") <> System.Guid.Empty Then
                               Dim Amt1 As Decimal = 0
                               Dim inv As DAO.Recordset
                               Dim invi As DAO.Recordset
-                              inv = db.OpenRecordset("Select * from Invoices where ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'")
+                              inv = db.OpenRecordset("Select * from Invoices where ID ='" & dr.Item("Invoice_ID").ToString & "'")
                               If inv.RecordCount <> 1 Then
                                  MsgBox("Problem with Invoice")
                               Else
                                  ' Only one matching invoice item is updated. With zero or several
                                  ' matches the items are left alone, but the invoice header is
                                  ' still marked paid.
-                                 invi = db.OpenRecordset("Select * from InvoiceItems where Invoice_ID ='" & Checkrs.Fields("Invoice_ID").Value.ToString.Substring(7, 36) & "'" & " and Item_Number = " & Checkrs.Fields("ITem_Number").Value)
+                                 invi = db.OpenRecordset("Select * from InvoiceItems where Invoice_ID ='" & dr.Item("Invoice_ID").ToString & "'" & " and Item_Number = " & Checkrs.Fields("ITem_Number").Value)
 
                                  If invi.RecordCount = 1 Then
                                     ' Amount_Paid is capped at the invoice item's amount. Example:
