@@ -152,26 +152,36 @@ Public Class MasterDataJobsTests
         Assert.Equal("Elm Management|1|150|5|3", r.Fields("Mgmt_Name").Value & "|" & r.Fields("mgmt_Format").Value & "|" & r.Fields("Mgmt_Fixed").Value & "|" & r.Fields("Mgmt_Percent").Value & "|" & r.Fields("DefaultGraceDays").Value)
     End Sub
 
-    ' J090, Properties > Building > Find Image: the picture found is saved with the property, and
-    ' so is one copied and pasted into another bar (Paste gives it no file); empty bars stay empty.
-    ' The bar's Print puts its picture on the page.
+    ' J090, Properties > Building > Find Image: the picture found is saved with the property, also
+    ' when the navigator goes to the next property (whose bar is empty) and back before Save, and
+    ' so is one copied and pasted into another bar (Paste gives it no file); empty bars stay empty
+    ' and offer only Find Image. The bar's Print puts its picture on the page.
     <Fact>
     Public Sub PropertyPictureIsSaved()
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Birch Row')")
+        gUser.Edit_Property = True
         Dim pf = New frmProperties
         pf.GroupID = Group
         Shown(pf)
+        Dim file = Path.Combine(Dir, "front.bmp")
         Dim pic = New Drawing.Bitmap(4, 4)
         Drawing.Graphics.FromImage(pic).Clear(Drawing.Color.Red)
-        pf.UsrPicBar1.PictureBox1.Image = pic
-        pf.UsrPicBar1.FilePath = "front.jpg"
+        pic.Save(file, Drawing.Imaging.ImageFormat.Bmp)
+        PickFile("Find Picture Files", file)
+        pf.UsrPicBar1.PictureBox1.WaitOnLoad = True ' as the user waits for it to show
+        pf.UsrPicBar1.btnOpen.PerformClick()
+        pf.BindingNavigatorMoveNextItem4.PerformClick()
+        Assert.Null(pf.UsrPicBar1.PictureBox1.Image)
+        pf.BindingNavigatorMovePreviousItem4.PerformClick()
         pf.UsrPicBar1.CopyToolStripMenuItem.PerformClick()
         Raise(pf.UsrPicBar2.PictureBox1, "OnClick")
         pf.UsrPicBar2.PasteToolStripMenuItem.PerformClick()
         pf.btnSave.PerformClick()
-        Dim r = Rows("SELECT * FROM Property")
+        Dim r = Rows("SELECT * FROM Property WHERE Property_Name = '" & pf.PropertyBindingSource.Current("Property_Name") & "'")
         Assert.False(IsDBNull(r.Fields("Picture1").Value))
         Assert.False(IsDBNull(r.Fields("Picture2").Value))
         Assert.True(IsDBNull(r.Fields("Picture3").Value))
+        Assert.False(pf.UsrPicBar3.btnPrint.Enabled Or pf.UsrPicBar3.btnEnlarge.Enabled Or pf.UsrPicBar3.btnRun.Enabled Or pf.UsrPicBar3.btnDelete.Enabled)
         Dim doc = CType(GetType(usrPicBar).GetProperty("docToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf.UsrPicBar1), Drawing.Printing.PrintDocument)
         ' The page is a bitmap, raised through the document's PrintPage: Print needs a printer installed.
         Dim page = New Drawing.Bitmap(850, 1100)

@@ -112,18 +112,26 @@ Public MustInherit Class TestData
     End Sub
 
     ''' <summary>
-    ''' Attachments > Add new once for each file, made in dir: the file dialog titled title is given the file (its
-    ''' file name box is the empty combo box), then the description box its OK.
+    ''' The file dialog titled title, when it opens, is given the file (its file name box is the combo box that takes
+    ''' typing) and Open.
+    ''' </summary>
+    Protected Shared Sub PickFile(ByVal title As String, ByVal file As String)
+        ModalAnswer.Answer(Function(f) f.Text = title AndAlso f.Controls.OfType(Of ComboBox).Any,
+                           Sub(f)
+                               f.Controls.OfType(Of ComboBox).First(Function(b) b.DropDownStyle <> ComboBoxStyle.DropDownList).Text = file
+                               f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                           End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Attachments > Add new once for each file, made in dir: the file dialog titled title is given the file, then
+    ''' the description box its OK.
     ''' </summary>
     Protected Shared Sub AddAttachments(ByVal dir As String, ByVal title As String, ByVal add As ToolStripItem, ByVal ParamArray names() As String)
         For Each name In names
             Dim file = Path.Combine(dir, name)
             IO.File.WriteAllText(file, name)
-            ModalAnswer.Answer(Function(f) f.Text = title AndAlso f.Controls.OfType(Of ComboBox).Any,
-                               Sub(f)
-                                   f.Controls.OfType(Of ComboBox).First(Function(b) b.Text = "").Text = file
-                                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                               End Sub)
+            PickFile(title, file)
             ModalAnswer.Answer(Function(f) f.Text = title AndAlso Not f.Controls.OfType(Of ComboBox).Any, Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick())
             add.PerformClick()
         Next

@@ -18,6 +18,26 @@ Partial Public Class frmProperties
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Mono writes a binding only when its control is validated, which a picture box never is, and
+    ''' not before the position moves, as .NET does: the bars' pictures (found with Find Image,
+    ''' pasted or deleted) are written to the property on Save and before the navigator or a click
+    ''' in the list moves to another property.
+    ''' </summary>
+    Private Sub WritePictures() Handles BindingNavigatorMoveFirstItem4.Click, BindingNavigatorMovePreviousItem4.Click, BindingNavigatorMoveNextItem4.Click, BindingNavigatorMoveLastItem4.Click, PropertyDataGridView.MouseDown
+        For Each pb As usrPicBar In New usrPicBar() {UsrPicBar1, UsrPicBar2, UsrPicBar3, UsrPicBar4, UsrPicBar5, UsrPicBar6, UsrPicBar7}
+            pb.PictureBox1.DataBindings("Image").WriteValue()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono's binding makes no picture of an empty (Null) column and leaves the bar on the one it
+    ''' showed before, another property's: the bar is emptied, as .NET's shows that column.
+    ''' </summary>
+    Private Sub PictureShown(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+        If e.BindingCompleteState <> BindingCompleteState.Success And e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then CType(e.Binding.Control, PictureBox).Image = Nothing
+    End Sub
+
     Public Sub SaveProperties()
         Dim Position As Integer
         Dim i As Object = Me.PropertyBindingSource.Current()
@@ -44,12 +64,7 @@ Partial Public Class frmProperties
             Me.TabControl1.Enabled = True
         End If 'end new
         ValidateActive(Me)
-        ' Mono writes a binding only when its control is validated, which a picture box never is:
-        ' a picture found with Find Image or pasted is written to its column here. The blank one
-        ' an empty column shows (the binding's NullValue) is not, as .NET reads it back as Null.
-        For Each pb As usrPicBar In New usrPicBar() {UsrPicBar1, UsrPicBar2, UsrPicBar3, UsrPicBar4, UsrPicBar5, UsrPicBar6, UsrPicBar7}
-            If pb.PictureBox1.Image IsNot pb.PictureBox1.DataBindings("Image").NullValue Then pb.PictureBox1.DataBindings("Image").WriteValue()
-        Next
+        WritePictures()
         ' List-changed events stay off while rows are committed, written and reloaded, so bound
         ' grids and controls don't react to every row. They are switched back on only after all
         ' the refills.
@@ -381,16 +396,17 @@ Partial Public Class frmProperties
 
 
         ' Formatting is enabled so the binding can convert each stored picture column into an
-        ' Image.
-        UsrPicBar1.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture1", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        ' Image. Mono's Binding constructor drops it, which the collection's Add sets: an empty
+        ' column then fails to format without a throw, and PictureShown empties the bar.
+        AddHandler UsrPicBar1.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Picture1", True).BindingComplete, AddressOf PictureShown
 
-        UsrPicBar2.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture2", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
-        UsrPicBar3.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture3", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
-        UsrPicBar4.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture4", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
-        UsrPicBar5.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture5", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
-        UsrPicBar6.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Picture6", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        AddHandler UsrPicBar2.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Picture2", True).BindingComplete, AddressOf PictureShown
+        AddHandler UsrPicBar3.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Picture3", True).BindingComplete, AddressOf PictureShown
+        AddHandler UsrPicBar4.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Picture4", True).BindingComplete, AddressOf PictureShown
+        AddHandler UsrPicBar5.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Picture5", True).BindingComplete, AddressOf PictureShown
+        AddHandler UsrPicBar6.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Picture6", True).BindingComplete, AddressOf PictureShown
 
-        UsrPicBar7.PictureBox1.DataBindings.Add(New Binding("Image", Me.PropertyBindingSource, "Mgmt_Logo", True, DataSourceUpdateMode.OnValidation, New Bitmap(1, 1)))
+        AddHandler UsrPicBar7.PictureBox1.DataBindings.Add("Image", Me.PropertyBindingSource, "Mgmt_Logo", True).BindingComplete, AddressOf PictureShown
 
 
         If frmMain.CheckBookBindingSource.Current("business") = uBusType.Condo Then
