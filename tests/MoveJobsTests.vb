@@ -63,9 +63,9 @@ Public Class MoveJobsTests
     End Sub
 
     ' J101, Toolbar Move In: a tenant moved into 101 on the 21st of a 30-day month with rent 900,
-    ' a 50 application fee and deposits of 900 (security) and 150 (cleaning); Finish writes the
-    ' prorated rent and the fee on the ledger, the deposits on the tenant (monthly), one posted
-    ' receipt of 1,400 that pays both charges and carries the deposits, and unit 101 Occupied.
+    ' a 50 application fee and deposits of 900 (security) and 150 (cleaning); Receive and Finish
+    ' write the prorated rent and the fee on the ledger, the deposits on the tenant (monthly), one
+    ' posted receipt of 1,400 that pays both charges and carries the deposits, and unit 101 Occupied.
     <Fact>
     Public Sub MoveInWritesDepositsAndTheFirstReceipt()
         Dim mi = Shown(New frmMoveIn)
@@ -84,6 +84,7 @@ Public Class MoveJobsTests
         Press(mi.WizardTemplate1, "btnNext")
         Assert.Contains("1,400.00", mi.ttlrcvd.Text)
         mi.Check_NbrTextBox.Text = "2001"
+        mi.btnReceive.PerformClick()
         Press(mi.WizardTemplate1, "btnFinish")
         Dim t = Rows("SELECT * FROM Tenant WHERE DisplayName LIKE 'Cho, Kim*'")
         Dim tid = t.Fields("ID").Value.ToString
@@ -113,6 +114,24 @@ Public Class MoveJobsTests
         Assert.Equal(-150D, sums("2210"))
         Assert.Equal(-300D, sums("4100"))
         Assert.Equal(-50D, sums("4300"))
+    End Sub
+
+    ' J101: Finish without Receive writes the tenant and the application fee still owed, and no
+    ' receipt (none was taken; the receipt page's amounts are only filled in).
+    <Fact>
+    Public Sub MoveInFinishedWithoutReceiveLeavesTheFeeOwed()
+        Dim mi = Shown(New frmMoveIn)
+        mi.LastName.Text = "Cho"
+        mi.ckPost.Checked = True
+        Press(mi.WizardTemplate1, "btnNext")
+        Press(mi.WizardTemplate1, "btnNext")
+        mi.TextBox21.Text = "50"
+        Press(mi.WizardTemplate1, "btnNext")
+        Press(mi.WizardTemplate1, "btnFinish")
+        Assert.Equal(0, Rows("SELECT * FROM Receipts").RecordCount)
+        Dim fee = Rows("SELECT * FROM TCharge WHERE Description = 'Application fee'")
+        Assert.Equal(50D, CDec(fee.Fields("Charge").Value))
+        Assert.Equal(0D, CDec(fee.Fields("AmtApplied").Value))
     End Sub
 
     ' J096, Tenants > Move... beside the unit: the button opens the tenant screen's Move panel,

@@ -392,9 +392,9 @@ Partial Public Class frmMoveIn
     End Sub
 
     Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
-        ' The new tenant, its charges, deposits and first receipt are written, unless Receive
-        ' already wrote them.
-        ReceiveMoveIn()
+        ' The new tenant and its charges are written, unless Receive already wrote them; the first
+        ' receipt is written by Receive alone, as the move-out's is.
+        ReceiveMoveIn(False)
         frmMain.TenantTableAdapter.Fill(frmMain._2008dataDataSet.Tenant)
         Me.Close()
     End Sub

@@ -117,10 +117,11 @@ Partial Public Class frmMoveIn
 
     ''' <summary>
     ''' Saves the tenant, puts what is due at move-in on its ledger (prorated rent, fees, one-time
-    ''' charges, tax) and writes the first receipt: the deposits on the receipt itself, the other
-    ''' amounts received as its items against those charges. Posted when Post is ticked.
+    ''' charges, tax) and, when bReceipt (Receive), writes the first receipt: the deposits on the
+    ''' receipt itself, the other amounts received as its items against those charges. Posted when
+    ''' Post is ticked.
     ''' </summary>
-    Public Sub ReceiveMoveIn()
+    Public Sub ReceiveMoveIn(Optional ByVal bReceipt As Boolean = True)
         If bReceived Then Exit Sub
         SaveTenant()
         Dim t As DataRowView = TenantBindingSource.Current
@@ -142,7 +143,7 @@ Partial Public Class frmMoveIn
         Next
         ' Read before the new receipt row takes over the boxes bound to it.
         Dim sCheck As String = If(cmbPmtType.Text = "Cash", "Cash", Check_NbrTextBox.Text)
-        If TextAmount(ttlrcvd) <> 0 Then
+        If bReceipt And TextAmount(ttlrcvd) <> 0 Then
             gRID = Guid.NewGuid
             ReceiptsBindingSource.Position = ReceiptsBindingSource.IndexOf(ReceiptsBindingSource.AddNew())
             With ReceiptsBindingSource
