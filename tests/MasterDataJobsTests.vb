@@ -154,7 +154,8 @@ Public Class MasterDataJobsTests
 
     ' J090, Properties > Building > Find Image: the picture found is saved with the property, also
     ' when the navigator goes to the next property (whose bar is empty) and back before Save, and
-    ' so is one copied and pasted into another bar (Paste gives it no file); empty bars stay empty
+    ' so is one copied and pasted into another bar (Paste gives it no file), also when the keys
+    ' Down and Up in the list go there and back before Save; empty bars stay empty
     ' and offer only Find Image. The bar's Print puts its picture on the page.
     <Fact>
     Public Sub PropertyPictureIsSaved()
@@ -176,6 +177,11 @@ Public Class MasterDataJobsTests
         pf.UsrPicBar1.CopyToolStripMenuItem.PerformClick()
         Raise(pf.UsrPicBar2.PictureBox1, "OnClick")
         pf.UsrPicBar2.PasteToolStripMenuItem.PerformClick()
+        For Each k In {Keys.Down, Keys.Up} ' in the list, as Mono hands a key to it
+            Dim m = Message.Create(pf.PropertyDataGridView.Handle, &H100, New IntPtr(k), IntPtr.Zero)
+            pf.PropertyDataGridView.PreProcessControlMessage(m)
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pf.PropertyDataGridView, {m})
+        Next
         pf.btnSave.PerformClick()
         Dim r = Rows("SELECT * FROM Property WHERE Property_Name = '" & pf.PropertyBindingSource.Current("Property_Name") & "'")
         Assert.False(IsDBNull(r.Fields("Picture1").Value))
