@@ -408,6 +408,7 @@ Partial Class frmReceipts
         Me.UnitNbrDataGridViewTextBoxColumn.DataPropertyName = "Unit_Nbr"
         Me.UnitNbrDataGridViewTextBoxColumn.HeaderText = "Unit Nbr"
         Me.DisplayName.Name = "DisplayName"
+        Me.DisplayName.DataPropertyName = "Tenant_Name"
         Me.DisplayName.HeaderText = "Display Name"
         Me.CurrentBalanceDataGridViewTextBoxColumn.Name = "CurrentBalanceDataGridViewTextBoxColumn"
         Me.CurrentBalanceDataGridViewTextBoxColumn.HeaderText = "Current Balance"
@@ -697,6 +698,7 @@ Partial Class frmReceipts
         Me.LblUnposted.Location = New System.Drawing.Point(8, 8)
         Me.LblUnposted.Size = New System.Drawing.Size(120, 22)
         Me.LblUnposted.Text = "Unposted"
+        Me.LblUnposted.Visible = False
         Me.LblUnposted.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblInfo
