@@ -168,6 +168,8 @@ Public Class MoveJobsTests
         Db.Execute("UPDATE Unit SET Status = 1")
         Dim mo = Shown(New frmMoveOut)
         mo.TreeView1.SelectedNode = mo.TreeView1.Nodes.Find(Tenant.ToString, True)(0)
+        ' The status box shows the tenant's status, though no receipt is on file yet.
+        Assert.Equal(0, mo.cmbStatus.SelectedIndex)
         Press(mo.WizardTemplate1, "btnNext")
         Press(mo.WizardTemplate1, "btnNext")
         Assert.Same(mo.WizardPage5, mo.WizardTemplate1.CurrentPage)

@@ -203,13 +203,13 @@ Partial Public Class frmMoveOut
                 'Zipcode
                 If Not IsDBNull(TenantBindingSource.Current("Zip_Code")) Then Vendor_ZipTextBox.Text = CStr(TenantBindingSource.Current("Zip_Code"))
                 UpdateTenantLedgerBalance(TenantBindingSource.Current("ID"))
-                ' This line needs a current receipt row. If there is none, it throws into the
-                ' Catch, and the status and total steps below are skipped.
-                ReceiptItemsBindingSource.Filter = "Receipt_ID ='" & ReceiptsBindingSource.Current("ID").ToString & "'"
                 ' Status is stored as the combo box index, so the item order in cmbStatus must
                 ' match the stored codes. The save in FinishClick writes it back the same way.
                 Me.cmbStatus.SelectedIndex = TenantBindingSource.Current("Status")
                 Call ttldue()
+                ' This line needs a current receipt row. If there is none, it throws into the
+                ' Catch, after the status and totals above are set.
+                ReceiptItemsBindingSource.Filter = "Receipt_ID ='" & ReceiptsBindingSource.Current("ID").ToString & "'"
             Else
                 Me.PropertyBindingSource.Filter = "id = xxx"
             End If
