@@ -6,8 +6,8 @@ Partial Public Class frmReceipts
 
         If ReceiptsBindingSource.Current Is Nothing Then Exit Sub
         ' PmtType stores the list position, not the text. Reordering the combo items changes what
-        ' saved values mean.
-        ReceiptsBindingSource.Current("PmtType") = cmbPmtType.SelectedIndex
+        ' saved values mean. Load's default ("Check") is not written into the receipt listed first.
+        If Not bLoad Then ReceiptsBindingSource.Current("PmtType") = cmbPmtType.SelectedIndex
         txtPaymentType.Text = cmbPmtType.Text
         ' Every type except Cash shows the reference field. Cash keeps the previous label text,
         ' which stays hidden.
