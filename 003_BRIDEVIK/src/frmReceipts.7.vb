@@ -286,8 +286,9 @@ Partial Public Class frmReceipts
             bSelecting = False
             ' A null PmtType leaves index 1. A stored PmtType is used directly as the list index,
             ' so the order of cmbPmtType's items must match the stored values.
-            If IsDBNull(ReceiptsBindingSource.Current("PmtType")) Then cmbPmtType.SelectedIndex = 1
-            If Not IsDBNull(ReceiptsBindingSource.Current("PmtType")) Then
+            If IsDBNull(ReceiptsBindingSource.Current("PmtType")) Then
+                cmbPmtType.SelectedIndex = 1
+            Else
                 cmbPmtType.SelectedIndex = ReceiptsBindingSource.Current("PmtType")
             End If
         ElseIf ReceiptsBindingSource.Current("Type") = 0 Then
