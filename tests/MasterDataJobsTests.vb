@@ -155,7 +155,8 @@ Public Class MasterDataJobsTests
     ' J090, Properties > Building > Find Image: the picture found is saved with the property, also
     ' when the navigator goes to the next property (whose bar is empty) and back before Save, and
     ' so is one copied and pasted into another bar (Paste gives it no file), also when the keys
-    ' Down and Up in the list go there and back before Save; empty bars stay empty
+    ' Down and Up in the list go there and back before Save, and one found before the toolbar's
+    ' Add new, whose property starts with empty bars; empty bars stay empty
     ' and offer only Find Image. The bar's Print puts its picture on the page.
     <Fact>
     Public Sub PropertyPictureIsSaved()
@@ -164,6 +165,7 @@ Public Class MasterDataJobsTests
         Dim pf = New frmProperties
         pf.GroupID = Group
         Shown(pf)
+        Dim id = pf.PropertyBindingSource.Current("ID")
         Dim file = Path.Combine(Dir, "front.bmp")
         Dim pic = New Drawing.Bitmap(4, 4)
         Drawing.Graphics.FromImage(pic).Clear(Drawing.Color.Red)
@@ -182,10 +184,21 @@ Public Class MasterDataJobsTests
             pf.PropertyDataGridView.PreProcessControlMessage(m)
             GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pf.PropertyDataGridView, {m})
         Next
+        PickFile("Find Picture Files", file)
+        pf.UsrPicBar4.PictureBox1.WaitOnLoad = True
+        pf.UsrPicBar4.btnOpen.PerformClick()
+        pf.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Null(pf.UsrPicBar4.PictureBox1.Image)
+        pf.Property_NameTextBox.Select()
+        pf.Property_NameTextBox.Text = "Dogwood Lane"
         pf.btnSave.PerformClick()
-        Dim r = Rows("SELECT * FROM Property WHERE Property_Name = '" & pf.PropertyBindingSource.Current("Property_Name") & "'")
+        Assert.Equal(1, Rows("SELECT * FROM Property WHERE Property_Name = 'Dogwood Lane' AND Picture1 IS NULL AND Picture2 IS NULL AND Picture4 IS NULL").RecordCount)
+        pf.PropertyBindingSource.Position = pf.PropertyBindingSource.Find("ID", id)
+        Assert.NotNull(pf.UsrPicBar4.PictureBox1.Image)
+        Dim r = Rows("SELECT * FROM Property WHERE ID = '" & id.ToString & "'")
         Assert.False(IsDBNull(r.Fields("Picture1").Value))
         Assert.False(IsDBNull(r.Fields("Picture2").Value))
+        Assert.False(IsDBNull(r.Fields("Picture4").Value))
         Assert.True(IsDBNull(r.Fields("Picture3").Value))
         Assert.False(pf.UsrPicBar3.btnPrint.Enabled Or pf.UsrPicBar3.btnEnlarge.Enabled Or pf.UsrPicBar3.btnRun.Enabled Or pf.UsrPicBar3.btnDelete.Enabled)
         Dim doc = CType(GetType(usrPicBar).GetProperty("docToPrint", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pf.UsrPicBar1), Drawing.Printing.PrintDocument)

@@ -21,9 +21,9 @@ Partial Public Class frmProperties
     ''' <summary>
     ''' Mono writes a binding only when its control is validated, which a picture box never is, and
     ''' not before the position moves, as .NET does: the bars' pictures (found with Find Image,
-    ''' pasted or deleted) are written to the property on Save and before the navigator, a click or
-    ''' a key in the list moves to another property. The list's RowLeave comes too late for this:
-    ''' it is also raised when a refill has already put another property under the bars.
+    ''' pasted or deleted) are written to the property on Save and before Add new, the navigator, a
+    ''' click or a key in the list moves to another property. The list's RowLeave comes too late
+    ''' for this: it is also raised when a refill has already put another property under the bars.
     ''' </summary>
     Private Sub WritePictures() Handles BindingNavigatorMoveFirstItem4.Click, BindingNavigatorMovePreviousItem4.Click, BindingNavigatorMoveNextItem4.Click, BindingNavigatorMoveLastItem4.Click, PropertyDataGridView.MouseDown, PropertyDataGridView.PreviewKeyDown
         For Each pb As usrPicBar In New usrPicBar() {UsrPicBar1, UsrPicBar2, UsrPicBar3, UsrPicBar4, UsrPicBar5, UsrPicBar6, UsrPicBar7}

@@ -171,6 +171,7 @@ Partial Public Class frmProperties
 
     End Sub
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        WritePictures()
         newproperty()
     End Sub
 
