@@ -494,7 +494,8 @@ Public Class PayablesJobsTests
     ' J024, a check paying an invoice: the invoice picked gives the vendor and one line for each of
     ' its items; the check keeps the invoice's number and ID, which the invoice's payment history
     ' reads once the check is posted. Posting (J031) marks the invoice paid and its items' paid
-    ' amounts; a later check for the invoice carries only what is still unpaid.
+    ' amounts; a later check for the invoice carries only what is still unpaid, and its payment adds
+    ' to the first, so a third check carries nothing.
     <Fact>
     Public Sub InvoicePaymentCheckTakesTheInvoiceLines()
         NewInvoice("A-19", "120.00", "30.00").Dispose()
@@ -523,6 +524,13 @@ Public Class PayablesJobsTests
         Dim later = InvoiceCheck()
         Assert.Equal(0D, later.UsrCheckItems2.Item(1).Amount)
         Assert.Equal(20D, later.UsrCheckItems2.Item(2).Amount)
+        later.ckPost.Checked = False
+        later.btnSave.PerformClick()
+        Post("Disbursements")
+        Assert.Equal(120D, Sum("SELECT Amount_Paid FROM InvoiceItems WHERE Item_Number = 1"))
+        Assert.Equal(30D, Sum("SELECT Amount_Paid FROM InvoiceItems WHERE Item_Number = 2"))
+        Dim third = InvoiceCheck()
+        Assert.Equal(0D, third.UsrCheckItems2.Item(1).Amount + third.UsrCheckItems2.Item(2).Amount)
     End Sub
 
     ' Payables > New Checks of type Invoice, the first invoice picked in the grid.

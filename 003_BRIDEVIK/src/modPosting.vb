@@ -359,9 +359,10 @@ Module modPosting
                                  invi = db.OpenRecordset("Select * from InvoiceItems where Invoice_ID ='" & dr.Item("Invoice_ID").ToString & "'" & " and Item_Number = " & Checkrs.Fields("ITem_Number").Value)
 
                                  If invi.RecordCount = 1 Then
-                                    ' Amount_Paid is capped at the invoice item's amount. Example:
-                                    ' a check line of 120 against an item of 100 records 100.
-                                    Amt1 = Min(Checkrs.Fields("Amt").Value, invi.Fields("Amt").Value)
+                                    ' The check line adds to what the item had been paid (Null as 0),
+                                    ' capped at the item's amount. Example: 60 paid and a check line
+                                    ' of 50 against an item of 100 records 100.
+                                    Amt1 = Min(Checkrs.Fields("Amt").Value + If(IsDBNull(invi.Fields("Amount_Paid").Value), 0, invi.Fields("Amount_Paid").Value), invi.Fields("Amt").Value)
                                     invi.Edit()
                                     invi.Fields("Amount_Paid").Value = Amt1
                                     invi.Update()
