@@ -443,14 +443,16 @@ Public Class ReceivablesJobsTests
     End Sub
 
     ' J041, Receivables > Edit, NSF or Reverse Receipts: the check number of an unposted receipt
-    ' is changed and saved; Ann's posted move-out receipt (PmtType 2), listed first, and Bo's Cash
-    ' receipt, looked at on the way, are left as they were.
+    ' is retyped so that it moves in the list, and saved; Ann's posted move-out receipt (PmtType 2),
+    ' listed first, Bo's Cash receipt, looked at on the way, and Cy's other receipt are left as they were.
     <Fact>
     Public Sub EditedReceiptLeavesTheOthers()
         Dim id = PostedReceipt()
         Db.Execute("UPDATE Receipts SET PmtType = 2, PostDate = #3/10/2026#")
-        Db.Execute("INSERT INTO Receipts (ID, Group_Id, Tenant_Id, Tenant_Name, Check_Nbr, PostStatus, Type, PmtType, Entry_Date, Check_Amt) VALUES ('" &
-                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Guid.NewGuid.ToString & "', 'Cy Moore', '4001', 0, 2, 1, #3/12/2026#, 100)")
+        For Each r In {"'4001', 0, 2, 1, #3/12/2026#, 650", "'4004', 0, 2, 2, #3/12/2026#, 100"}
+            Db.Execute("INSERT INTO Receipts (ID, Group_Id, Tenant_Id, Tenant_Name, Check_Nbr, PostStatus, Type, PmtType, Entry_Date, Check_Amt) VALUES ('" &
+                       Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Guid.NewGuid.ToString & "', 'Cy Moore', " & r & ")")
+        Next
         Db.Execute("INSERT INTO Receipts (ID, Group_Id, Tenant_Name, Check_Nbr, PostStatus, Type, PmtType, Entry_Date, Check_Amt) VALUES ('" &
                    Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Bo Cash', 'Cash', 1, 2, 0, #3/11/2026#, 50)")
         Dim f As New frmReceipts
@@ -458,13 +460,17 @@ Public Class ReceivablesJobsTests
         f.SetType = "Tenant Receipt"
         f.SetNew = False
         Shown(f)
-        f.ReceiptsBindingSource.Position = 1
-        f.ReceiptsBindingSource.Position = 2
-        f.Check_NbrTextBox.Focus() : f.Check_NbrTextBox.Text = "4002"
+        ' Bo's receipt clicked, then 4001 (listed after 4004); 4013 typed, Tab, Save.
+        f.ReceiptsDataGridView.CurrentCell = f.ReceiptsDataGridView.Rows(1).Cells(0)
+        f.ReceiptsDataGridView.CurrentCell = f.ReceiptsDataGridView.Rows(3).Cells(0)
+        f.Check_NbrTextBox.Focus() : f.Check_NbrTextBox.Text = "4013"
+        f.Check_AmtTextBox.Focus()
         f.ReceiptsBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(2, CInt(Rows("SELECT PmtType FROM Receipts WHERE ID = '" & id.ToString & "'").Fields(0).Value))
         Assert.Equal(0, CInt(Rows("SELECT PmtType FROM Receipts WHERE Check_Nbr = 'Cash'").Fields(0).Value))
-        Assert.Equal(1, CInt(Rows("SELECT PmtType FROM Receipts WHERE Check_Nbr = '4002'").Fields(0).Value))
+        Assert.Equal(1, CInt(Rows("SELECT PmtType FROM Receipts WHERE Check_Nbr = '4013'").Fields(0).Value))
+        Assert.Equal(650D, Sum("SELECT Check_Amt FROM Receipts WHERE Check_Nbr = '4013'"))
+        Assert.Equal(100D, Sum("SELECT Check_Amt FROM Receipts WHERE Check_Nbr = '4004'"))
     End Sub
 
     ' The spread of a receipt over the open charges: an exact payment is spread at once; a short

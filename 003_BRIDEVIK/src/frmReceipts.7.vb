@@ -301,6 +301,12 @@ Partial Public Class frmReceipts
         UpdateFormat()
     End Sub
 
+    ' A retyped check number moves the receipt in the sorted list; Mono's CurrencyManager stays on
+    ' the position, now another receipt, where .NET's follows the receipt being edited.
+    Private Sub ReceiptsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ReceiptsBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = ReceiptsBindingSource.Position Then ReceiptsBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub ToolStripTextBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox2.SelectedIndexChanged
         ' StartNewRunning keeps StartNewReceipt and UpdateFilter from running again while
         ' StartNewReceipt is already setting up a receipt.
