@@ -342,7 +342,8 @@ Public Class ReceivablesJobsTests
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
         Dim f = NewReceipt("800")
-        ' The label naming the check number stands on its box's row, just before it.
+        ' The label naming the check number says so and stands on its box's row, just before it.
+        Assert.Equal("Check Nbr:", f.lblPmtType.Text)
         Assert.True(f.lblPmtType.Top = f.Check_NbrTextBox.Top AndAlso f.lblPmtType.Right <= f.Check_NbrTextBox.Left, f.lblPmtType.Bounds.ToString)
         Assert.True(f.ReceiptsBindingNavigatorSaveItem.Enabled)
         ' The open rent is listed with its date, and the whole amount is spread onto it.

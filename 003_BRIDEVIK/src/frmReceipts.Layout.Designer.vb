@@ -515,7 +515,7 @@ Partial Class frmReceipts
         Me.lblPmtType.Name = "lblPmtType"
         Me.lblPmtType.Location = New System.Drawing.Point(174, 34)
         Me.lblPmtType.Size = New System.Drawing.Size(120, 22)
-        Me.lblPmtType.Text = "Payment type:"
+        Me.lblPmtType.Text = "Check Nbr:"
         Me.lblPmtType.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'cmbCash
