@@ -171,33 +171,49 @@ Public Class StartJobsTests
         Assert.Equal(file, Main.History(0).FullPath)
     End Sub
 
-    ' J019 and J138: closing the main window saves the posting date to dbDefault, backs the
-    ' database up to the backup folder (AutoBackup without the prompt, then the backup screen)
-    ' and makes the emergency backup when the last one is 7 days old.
+    ' J019 and J138: File > Exit saves the posting date to dbDefault, backs the database up to the
+    ' backup folder (AutoBackup without the prompt, then the backup screen) and makes the emergency
+    ' backup when the last one is 7 days old; the main window closes also when Properties, opened
+    ' from the toolbar on a new property whose number boxes (square feet, units) are empty, is open.
     <Fact>
     Public Sub J019_J138_ExitSavesAndBacksUp()
         Dim file = NewDatabaseFromMenu("Rentals")
+        NewDefaultCheckbook(New DAO.DBEngine().OpenDatabase(file))
+        Assert.True(Main.ValidateDatabase(file))
         Dim settings = BRIDEVIK.My.MySettings.Default
         settings.AutoBackup = True
         settings.PromptBackup = False
         settings.LastEmergencyBackup = Now.Date.AddDays(-8)
+        ' The main window is shown without its start-up (Load: licence, splash, update check).
+        Dim load = GetType(Form).GetField("LoadEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim events = CType(GetType(System.ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main), System.ComponentModel.EventHandlerList)
+        events.RemoveHandler(load, events(load))
+        Main.Show()
+        Application.DoEvents()
         gPostingDate = #4/2/2026#
+        ' There is no property yet: Yes to adding one.
+        Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick())
+        Main.btnProperty.PerformClick()
+        Application.DoEvents()
         ' The backup screen follows the automatic backup: it is closed unused.
         Dim shown As Boolean
         Answer(Function(f) TypeOf f Is frmBackup, Sub(f)
                                                       shown = True
                                                       f.Close()
                                                   End Sub)
-        ' File > Exit closes the main window (Me.Close); a window the tests never showed is not
-        ' closed by Mono with the event, so the event is raised as Close raises it.
-        GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {New FormClosingEventArgs(CloseReason.UserClosing, False)})
+        Dim closed As Boolean
+        AddHandler Main.FormClosed, Sub() closed = True
+        Main.ExitToolStripMenuItem.PerformClick()
+        Application.DoEvents()
 
+        Assert.True(closed)
         Assert.True(shown)
         Assert.Single(Directory.GetFiles(guBackupPath, "*-Rentals.BKU"))
         Assert.Single(Directory.GetFiles(Path.Combine(guSystemPath, "EBackup"), "*-Rentals.EBKU"))
         Assert.Equal(Now.Date, settings.LastEmergencyBackup)
-        Dim rs = New DAO.DBEngine().OpenDatabase(file).OpenRecordset("SELECT PostingDate FROM dbDefault")
-        Assert.Equal(#4/2/2026#, CDate(rs.Fields("PostingDate").Value))
+        Dim db = New DAO.DBEngine().OpenDatabase(file)
+        Assert.Equal(#4/2/2026#, CDate(db.OpenRecordset("SELECT PostingDate FROM dbDefault").Fields("PostingDate").Value))
+        Assert.Equal(1, db.OpenRecordset("SELECT * FROM Property").RecordCount)
     End Sub
 
     ' J130: the screen check reads the real screen (the user32/gdi32 stand-in): 1280x1024 is

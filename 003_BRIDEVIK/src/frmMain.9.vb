@@ -12,6 +12,15 @@ Partial Public Class frmMain
 
 
     ''' <summary>
+    ''' Mono validates every control of every open window before the main window closes, and stays
+    ''' open when one fails, as an empty number box (a property's square feet) does; .NET validates
+    ''' only the focused control (Validate), whose edit ValidateActive writes.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateActive(Me)
+    End Function
+
+    ''' <summary>
     ''' Saves the last posting date, checkbook and property to the settings row, then handles the
     ''' backups, before the window is allowed to close.
     ''' </summary>
