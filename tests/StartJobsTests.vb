@@ -174,11 +174,17 @@ Public Class StartJobsTests
     ' J019 and J138: File > Exit saves the posting date to dbDefault, backs the database up to the
     ' backup folder (AutoBackup without the prompt, then the backup screen) and makes the emergency
     ' backup when the last one is 7 days old; the main window closes also when Properties, opened
-    ' from the toolbar on a new property whose number boxes (square feet, units) are empty, is open.
+    ' from the toolbar on a new property whose number boxes (square feet, units) are empty, is open
+    ' (closed with its X, Mono's validation of those boxes keeps it open, hidden), and the e-mail
+    ' typed into Tenants, the focus left in its box, is saved.
     <Fact>
     Public Sub J019_J138_ExitSavesAndBacksUp()
         Dim file = NewDatabaseFromMenu("Rentals")
-        NewDefaultCheckbook(New DAO.DBEngine().OpenDatabase(file))
+        Dim db = New DAO.DBEngine().OpenDatabase(file)
+        NewDefaultCheckbook(db)
+        db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) SELECT '00000000-0000-0000-0000-0000000000a1', ID, 'Ivy Court' FROM CheckBook")
+        db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) SELECT '00000000-0000-0000-0000-0000000000a2', Group_ID, ID, 'I-1', 1 FROM Property")
+        db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status) SELECT '00000000-0000-0000-0000-0000000000a3', Group_ID, Property_ID, ID, 'I-1', 'Ann Reed', 'Reed', 'Ann', 0 FROM Unit")
         Assert.True(Main.ValidateDatabase(file))
         Dim settings = BRIDEVIK.My.MySettings.Default
         settings.AutoBackup = True
@@ -191,10 +197,17 @@ Public Class StartJobsTests
         Main.Show()
         Application.DoEvents()
         gPostingDate = #4/2/2026#
-        ' There is no property yet: Yes to adding one.
-        Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick())
         Main.btnProperty.PerformClick()
         Application.DoEvents()
+        Dim pf = Main.MdiChildren.OfType(Of frmProperties).Single
+        pf.BindingNavigatorAddNewItem.PerformClick()
+        pf.Close()
+        ' Tenants, with an e-mail typed and the focus left in its box.
+        Main.btnTenant.PerformClick()
+        Application.DoEvents()
+        Dim ut = Main.MdiChildren.OfType(Of frmTenant).Single.UsrTenant11
+        ut.EmailTextBox.Focus()
+        ut.EmailTextBox.Text = "ann@ivy.example"
         ' The backup screen follows the automatic backup: it is closed unused.
         Dim shown As Boolean
         Answer(Function(f) TypeOf f Is frmBackup, Sub(f)
@@ -211,9 +224,10 @@ Public Class StartJobsTests
         Assert.Single(Directory.GetFiles(guBackupPath, "*-Rentals.BKU"))
         Assert.Single(Directory.GetFiles(Path.Combine(guSystemPath, "EBackup"), "*-Rentals.EBKU"))
         Assert.Equal(Now.Date, settings.LastEmergencyBackup)
-        Dim db = New DAO.DBEngine().OpenDatabase(file)
+        db = New DAO.DBEngine().OpenDatabase(file)
         Assert.Equal(#4/2/2026#, CDate(db.OpenRecordset("SELECT PostingDate FROM dbDefault").Fields("PostingDate").Value))
-        Assert.Equal(1, db.OpenRecordset("SELECT * FROM Property").RecordCount)
+        Assert.Equal(2, db.OpenRecordset("SELECT * FROM Property").RecordCount)
+        Assert.Equal("ann@ivy.example", db.OpenRecordset("SELECT Email FROM Tenant").Fields("Email").Value)
     End Sub
 
     ' J130: the screen check reads the real screen (the user32/gdi32 stand-in): 1280x1024 is

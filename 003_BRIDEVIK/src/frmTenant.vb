@@ -282,10 +282,12 @@ Public Class frmTenant
     End Sub
 
     ''' <summary>
-    ''' Refills frmMain's tenant table so edits made here are visible there.
+    ''' Refills frmMain's tenant table so edits made here are visible there. The focused box is
+    ''' written first: at File > Exit this runs before the main window validates anything.
     ''' </summary>
     Private Sub Tenant_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
+        ValidateActive(Me)
         Me.Hide()
         UsrTenant11.Close()
         frmMain.TenantTableAdapter.Fill(frmMain._2008dataDataSet.Tenant)
