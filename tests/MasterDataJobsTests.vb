@@ -766,6 +766,24 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
+    ' J093: the second tenant picked in the tree, a name typed and the window closed with the focus
+    ' still in its box: the name is saved (the row re-read on each pick and rewritten unchanged left
+    ' the table's indexes broken, and the save at closing failed).
+    <Fact>
+    Public Sub TenantPickedInTheTreeIsSavedOnClosing()
+        Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) SELECT '00000000-0000-0000-0000-0000000000c1', Group_ID, Property_ID, '102', 0 FROM Unit")
+        Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, First_Name, Status, Rent_Charge) SELECT '00000000-0000-0000-0000-0000000000c2', Group_ID, Property_ID, ID, '102', 'Park, Bo', 'Park', 'Bo', 0, 800 FROM Unit WHERE Unit_Nbr = '102'")
+        ' As the Tenants window's New leaves them: no lease, monthly rent, a due date.
+        Db.Execute("UPDATE Tenant SET Lease_ID = '00000000-0000-0000-0000-000000000000', Payment_type = 2, Date_Next_Due = #4/1/2026#, GraceDays = 5")
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        tf.TreeView1.SelectedNode = tf.TreeView1.Nodes(0).Nodes(1)
+        Application.DoEvents()
+        Assert.Equal("Park, Bo", tf.UsrTenant11.displayname.Text)
+        tf.UsrTenant11.FirstName.Focus() : tf.UsrTenant11.FirstName.Text = "Bob"
+        tf.Close()
+        Assert.Equal("Bob", Rows("SELECT First_Name FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
+    End Sub
+
     ' Error paths the routines check: a charge of nothing or to no account is not written, a delete
     ' with nothing named deletes nothing, and a work order can't be billed without a tenant.
     <Fact>

@@ -55,16 +55,21 @@ Partial Public Class usrTenant
                 End If
                 ' The ledger balance is recalculated first, then the whole TCharge table is
                 ' refilled so the charges reflect it, and a saved tenant's row takes the balances
-                ' and deposits just written (a stale row fails the next save or move), in place: a
-                ' LoadDataRow here broke the table's indexes under the lease's list of its tenants.
+                ' and deposits just written (a stale row fails the next save or move), in place and
+                ' only when they differ: this runs inside the list's own change events, where a
+                ' LoadDataRow, or rewriting an unchanged row, left the table's indexes holding
+                ' records the row no longer had (the next edit failed, "index is corrupted").
                 If My.Settings.UpdateTenants Then
                     UpdateTenantLedgerBalance(TenantBindingSource.Current("ID"), True)
                     Me.TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
                     If Not bNew Then
                         TenantBindingSource.EndEdit()
                         Dim row As DataRow = TenantBindingSource.Current.Row
-                        row.ItemArray = TenantTableAdapter.GetData().FindByID(row("ID")).ItemArray
-                        row.AcceptChanges()
+                        Dim fresh As Object() = TenantTableAdapter.GetData().FindByID(row("ID")).ItemArray
+                        If Not fresh.Select(Function(v) v.ToString).SequenceEqual(row.ItemArray.Select(Function(v) v.ToString)) Then
+                            row.ItemArray = fresh
+                            row.AcceptChanges()
+                        End If
                     End If
                 End If
                 ' TINCD True selects index 1, the tax ID choice. A null TINCD is written back as
