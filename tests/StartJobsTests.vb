@@ -176,7 +176,8 @@ Public Class StartJobsTests
     ' backup when the last one is 7 days old; the main window closes also when Properties, opened
     ' from the toolbar on a new property whose number boxes (square feet, units) are empty, is open
     ' (closed with its X, Mono's validation of those boxes keeps it open, hidden), and the e-mail
-    ' typed into Tenants, the focus left in its box, is saved.
+    ' typed into Tenants, the focus left in its box, is saved (Tenants is the one window shown: Mono
+    ' writes the box anyway when another window is activated as Tenants closes).
     <Fact>
     Public Sub J019_J138_ExitSavesAndBacksUp()
         Dim file = NewDatabaseFromMenu("Rentals")
