@@ -237,7 +237,10 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
-    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 102,
+    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 102
+    ' takes his property's address, city, grace days and late fee, the posting date as move-in and
+    ' the first of next month as next due (Mono's EndEdit left them in the boxes) and then his own
+    ' SSN, late fee and grace days (boxes that were not bound),
     ' beside Ann Lee of unit 101 and each unit's lease, with his alternate contact and employment
     ' as two rows, takes his unit's lease (Lease tab > Lease > OK) and shows in the tree; after a
     ' Move... cancelled Ann picked there is shown, and he, picked again, goes to unit 101 through
@@ -251,6 +254,7 @@ Public Class MasterDataJobsTests
         Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) VALUES ('" & other.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '102', 0)")
         Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', '101')")
         Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & lease.ToString & "', '" & Group.ToString & "', '" & other.ToString & "', '" & Prop.ToString & "', '102')")
+        Db.Execute("UPDATE Property SET Address_1 = '12 Elm Lane', City = 'Elmton', DefaultGraceDays = 3, DefaultLateFee = 25")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
         Dim ut = tf.UsrTenant11
         tf.BindingNavigatorAddNewItem.PerformClick()
@@ -263,6 +267,18 @@ Public Class MasterDataJobsTests
         Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Closes").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(2, Rows("SELECT * FROM TenantAlternates WHERE Alternate <> Employment").RecordCount)
+        Dim park = Rows("SELECT Address, City, GraceDays, Late_Fee_Charge, MoveInDate, Date_Next_Due FROM Tenant WHERE Surname = 'Park'")
+        Assert.Equal({"12 Elm Lane", "Elmton", "3", "25", "3/15/2026 12:00:00 AM", "4/1/2026 12:00:00 AM"}, (From f As DAO.Field In park.Fields Select v = f.Value.ToString).ToArray)
+        ' His own SSN, late fee and grace days, each box left for the next, are saved.
+        ut.MskSSN.Focus() : ut.MskSSN.Text = "123456789"
+        ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Financial")
+        ut.Late_FeeTextBox.Focus() : ut.Late_FeeTextBox.Text = "30"
+        ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
+        ut.NumericUpDown3.Focus() : ut.NumericUpDown3.Value = 7
+        ut.cmbRentType.Focus()
+        tf.btnSave.PerformClick()
+        park = Rows("SELECT GraceDays, Late_Fee_Charge, Soc_Sec_Nbr FROM Tenant WHERE Surname = 'Park'")
+        Assert.Equal({"7", "30", "123-45-6789"}, (From f As DAO.Field In park.Fields Select v = f.Value.ToString).ToArray)
         ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
         ut.ComboBox1.SelectedIndex = 1
         ut.btnLeaseOK.PerformClick()

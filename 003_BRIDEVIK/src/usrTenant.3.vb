@@ -73,9 +73,11 @@ Partial Public Class usrTenant
                     PropertyBindingSource.RaiseListChangedEvents = True
                     Debug.Print(PropertyBindingSource.Current("PRoperty_Name"))
 
-                    If Not IsDBNull(PropertyBindingSource.Current("Address_1")) Then AddressTextBox.Text = PropertyBindingSource.Current("Address_1")
-                    If Not IsDBNull(PropertyBindingSource.Current("Address_2")) Then AddressTextBox2.Text = PropertyBindingSource.Current("Address_2")
-                    If Not IsDBNull(PropertyBindingSource.Current("City")) Then CityTextBox.Text = PropertyBindingSource.Current("City")
+                    ' Each default goes into the row as well as into its box: Mono's EndEdit carries no box
+                    ' into the row, and a box on a tab not yet shown isn't bound yet.
+                    If Not IsDBNull(PropertyBindingSource.Current("Address_1")) Then AddressTextBox.Text = PropertyBindingSource.Current("Address_1") : TenantBindingSource.Current("Address") = AddressTextBox.Text
+                    If Not IsDBNull(PropertyBindingSource.Current("Address_2")) Then AddressTextBox2.Text = PropertyBindingSource.Current("Address_2") : TenantBindingSource.Current("Address2") = AddressTextBox2.Text
+                    If Not IsDBNull(PropertyBindingSource.Current("City")) Then CityTextBox.Text = PropertyBindingSource.Current("City") : TenantBindingSource.Current("City") = CityTextBox.Text
                     If Not IsDBNull(PropertyBindingSource.Current("State")) Then UsrState1.State = PropertyBindingSource.Current("State")
                     If Not IsDBNull(PropertyBindingSource.Current("Zip_code")) Then
                         ' Dashes are stripped only for UsrZip2; the tenant column gets the
@@ -90,18 +92,18 @@ Partial Public Class usrTenant
                         ' Defaults apply only when positive, so a null or zero property value
                         ' leaves the form's value as it is.
                         If PropertyBindingSource.Current("DefaultGraceDays") > 0 Then
-                            NumericUpDown3.Value = PropertyBindingSource.Current("DefaultGraceDays")
+                            NumericUpDown3.Value = PropertyBindingSource.Current("DefaultGraceDays") : TenantBindingSource.Current("GraceDays") = NumericUpDown3.Value
 
                         End If
                     End If
                     If Not IsDBNull(PropertyBindingSource.Current("DefaultLateFee")) Then
                         If PropertyBindingSource.Current("DefaultLateFee") > 0 Then
-                            Late_FeeTextBox.Text = PropertyBindingSource.Current("DefaultLateFee")
+                            Late_FeeTextBox.Text = PropertyBindingSource.Current("DefaultLateFee") : TenantBindingSource.Current("Late_Fee_Charge") = PropertyBindingSource.Current("DefaultLateFee")
                         End If
                     End If
                     If Not IsDBNull(PropertyBindingSource.Current("Rent_Sq_Ft")) Then
                         If PropertyBindingSource.Current("Rent_Sq_Ft") > 0 Then
-                            Unit_sqftTextBox.Text = PropertyBindingSource.Current("Rent_Sq_Ft")
+                            Unit_sqftTextBox.Text = PropertyBindingSource.Current("Rent_Sq_Ft") : TenantBindingSource.Current("Unit_sqft") = PropertyBindingSource.Current("Rent_Sq_Ft")
                         End If
                     End If
                 End If
@@ -109,10 +111,10 @@ Partial Public Class usrTenant
 
                 ComboBox1.SelectedIndex = 0
                 cmbRentType.Text = "Monthly"
-                MoveInDateDateTimePicker.Value = gPostingDate
+                MoveInDateDateTimePicker.Value = gPostingDate : TenantBindingSource.Current("MoveInDate") = MoveInDateDateTimePicker.Value
                 ' DateAdd clamps to month end, so 31 January becomes 28 or 29 February before
                 ' FirstOfMonth is applied.
-                Date_Next_DueDateTimePicker.Value = FirstOfMonth(DateAdd(DateInterval.Month, 1, gPostingDate))
+                Date_Next_DueDateTimePicker.Value = FirstOfMonth(DateAdd(DateInterval.Month, 1, gPostingDate)) : TenantBindingSource.Current("Date_Next_Due") = Date_Next_DueDateTimePicker.Value
 
                 'add user fields
 

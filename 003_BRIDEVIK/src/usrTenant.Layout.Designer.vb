@@ -975,6 +975,7 @@ Partial Class usrTenant
         Me.MskSSN.Name = "MskSSN"
         Me.MskSSN.Location = New System.Drawing.Point(8, 164)
         Me.MskSSN.Size = New System.Drawing.Size(120, 22)
+        Me.MskSSN.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Soc_Sec_Nbr", True))
         '
         'AlertTextBox
         '
@@ -1623,6 +1624,7 @@ Partial Class usrTenant
         Me.Late_FeeTextBox.Name = "Late_FeeTextBox"
         Me.Late_FeeTextBox.Location = New System.Drawing.Point(8, 268)
         Me.Late_FeeTextBox.Size = New System.Drawing.Size(160, 22)
+        Me.Late_FeeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Late_Fee_Charge", True))
         '
         'PastDueTextBox
         '
@@ -2189,6 +2191,7 @@ Partial Class usrTenant
         Me.NumericUpDown3.Location = New System.Drawing.Point(320, 8)
         Me.NumericUpDown3.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown3.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TenantBindingSource, "GraceDays", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0D))
         '
         'lblLast
         '
