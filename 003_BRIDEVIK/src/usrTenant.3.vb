@@ -73,11 +73,11 @@ Partial Public Class usrTenant
                     PropertyBindingSource.RaiseListChangedEvents = True
                     Debug.Print(PropertyBindingSource.Current("PRoperty_Name"))
 
-                    ' Each default goes into the row as well as into its box: Mono's EndEdit carries no box
-                    ' into the row, and a box on a tab not yet shown isn't bound yet.
-                    If Not IsDBNull(PropertyBindingSource.Current("Address_1")) Then AddressTextBox.Text = PropertyBindingSource.Current("Address_1") : TenantBindingSource.Current("Address") = AddressTextBox.Text
-                    If Not IsDBNull(PropertyBindingSource.Current("Address_2")) Then AddressTextBox2.Text = PropertyBindingSource.Current("Address_2") : TenantBindingSource.Current("Address2") = AddressTextBox2.Text
-                    If Not IsDBNull(PropertyBindingSource.Current("City")) Then CityTextBox.Text = PropertyBindingSource.Current("City") : TenantBindingSource.Current("City") = CityTextBox.Text
+                    ' Each default goes into the row as well as into its box, as the ZIP code does: Mono's
+                    ' EndEdit carries no box into the row, and a box on a tab not yet shown isn't bound yet.
+                    If Not IsDBNull(PropertyBindingSource.Current("Address_1")) Then AddressTextBox.Text = PropertyBindingSource.Current("Address_1") : TenantBindingSource.Current("Address") = PropertyBindingSource.Current("Address_1")
+                    If Not IsDBNull(PropertyBindingSource.Current("Address_2")) Then AddressTextBox2.Text = PropertyBindingSource.Current("Address_2") : TenantBindingSource.Current("Address2") = PropertyBindingSource.Current("Address_2")
+                    If Not IsDBNull(PropertyBindingSource.Current("City")) Then CityTextBox.Text = PropertyBindingSource.Current("City") : TenantBindingSource.Current("City") = PropertyBindingSource.Current("City")
                     If Not IsDBNull(PropertyBindingSource.Current("State")) Then UsrState1.State = PropertyBindingSource.Current("State")
                     If Not IsDBNull(PropertyBindingSource.Current("Zip_code")) Then
                         ' Dashes are stripped only for UsrZip2; the tenant column gets the
@@ -92,7 +92,7 @@ Partial Public Class usrTenant
                         ' Defaults apply only when positive, so a null or zero property value
                         ' leaves the form's value as it is.
                         If PropertyBindingSource.Current("DefaultGraceDays") > 0 Then
-                            NumericUpDown3.Value = PropertyBindingSource.Current("DefaultGraceDays") : TenantBindingSource.Current("GraceDays") = NumericUpDown3.Value
+                            NumericUpDown3.Value = PropertyBindingSource.Current("DefaultGraceDays") : TenantBindingSource.Current("GraceDays") = PropertyBindingSource.Current("DefaultGraceDays")
 
                         End If
                     End If
