@@ -108,7 +108,8 @@ Public Class MasterDataJobsTests
 
     ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved
     ' under the name typed, which moves it in the name-ordered list; the window stays on it, so the
-    ' address typed next is its own and the others keep their names.
+    ' address and ZIP typed next are its own and the others keep their names. The management ZIP
+    ' of the property shown first is shown when its tab is (Mono's mask blanked it).
     <Fact>
     Public Sub PropertyIsAddedWithItsAccounts()
         gUser.Edit_Property = True
@@ -118,18 +119,24 @@ Public Class MasterDataJobsTests
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
         ' In name order, as the toolbar's Properties opens it.
         pf.PropertyBindingSource.Sort = "Property_Name ASC"
+        Db.Execute("UPDATE Property SET Mgmt_Zip = '85004-'")
         Shown(pf)
+        pf.TabControl1.SelectedTab = pf.Management
+        Assert.Equal("85004-", pf.UsrZip2.Zip)
+        pf.TabControl1.SelectedTab = pf.Building
         pf.BindingNavigatorAddNewItem.PerformClick()
         pf.Property_NameTextBox.Select()
         pf.Property_NameTextBox.Text = "Ash Lane"
         pf.Address_1TextBox.Select()
         pf.btnSave.PerformClick()
         pf.Address_1TextBox.Text = "1 Ash Lane"
+        pf.UsrZip1.Select() : pf.UsrZip1.Zip = "80202"
+        pf.Address_1TextBox.Select()
         pf.btnSave.PerformClick()
         Assert.Equal("Elm Court", Rows("SELECT Property_Name FROM Property WHERE ID = '" & Prop.ToString & "'").Fields(0).Value)
-        Dim rs = Rows("SELECT ID, Address_1 FROM Property WHERE Property_Name = 'Ash Lane'")
+        Dim rs = Rows("SELECT ID, Address_1, Zip_Code FROM Property WHERE Property_Name = 'Ash Lane'")
         Assert.Equal(1, rs.RecordCount)
-        Assert.Equal("1 Ash Lane", rs.Fields(1).Value)
+        Assert.Equal("1 Ash Lane|80202-", rs.Fields(1).Value & "|" & rs.Fields(2).Value)
         Dim id = rs.Fields(0).Value.ToString.Substring(7, 36)
         Assert.True(Rows("SELECT * FROM GLAccts WHERE Property_ID = '" & id & "'").RecordCount > 20)
         ' Management > Copy: the management settings of the property picked are copied.
@@ -223,7 +230,7 @@ Public Class MasterDataJobsTests
 
     ' J092, Toolbar Units: a unit added to the toolbar's property, after Birch Row in name order,
     ' and saved (the fills' first property took its place); the box shows the toolbar's property,
-    ' also when it is the first (under Mono it was left blank).
+    ' also when it is the first (under Mono it was left blank); the new unit is Vacant.
     <Fact>
     Public Sub UnitIsAdded()
         Dim birch = Guid.NewGuid
@@ -235,12 +242,13 @@ Public Class MasterDataJobsTests
         uf.UnitBindingSource.Current("Unit_Nbr") = "102"
         uf.btnSave.PerformClick()
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value.ToString.Substring(7, 36))
+        Assert.Equal(3, Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value)
     End Sub
 
     ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 102
-    ' takes his property's address, city, grace days and late fee, the posting date as move-in and
+    ' takes his property's address, city, state, grace days and late fee, the posting date as move-in and
     ' the first of next month as next due (Mono's EndEdit left them in the boxes) and then his own
-    ' SSN, late fee and grace days (boxes that were not bound),
+    ' state, ZIP, employer's state, SSN, late fee and grace days and his policy's state (boxes that were not bound),
     ' beside Ann Lee of unit 101 and each unit's lease, with his alternate contact and employment
     ' as two rows, takes his unit's lease (Lease tab > Lease > OK) and shows in the tree; after a
     ' Move... cancelled Ann picked there is shown, and he, picked again, goes to unit 101 through
@@ -254,7 +262,7 @@ Public Class MasterDataJobsTests
         Db.Execute("INSERT INTO Unit (ID, Group_ID, Property_ID, Unit_Nbr, Status) VALUES ('" & other.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '102', 0)")
         Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Unit.ToString & "', '" & Prop.ToString & "', '101')")
         Db.Execute("INSERT INTO Leases (ID, Group_ID, Unit_ID, Property_ID, Lease_Name) VALUES ('" & lease.ToString & "', '" & Group.ToString & "', '" & other.ToString & "', '" & Prop.ToString & "', '102')")
-        Db.Execute("UPDATE Property SET Address_1 = '12 Elm Lane', City = 'Elmton', DefaultGraceDays = 3, DefaultLateFee = 25")
+        Db.Execute("UPDATE Property SET Address_1 = '12 Elm Lane', City = 'Elmton', State = 'OR', DefaultGraceDays = 3, DefaultLateFee = 25")
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
         Dim ut = tf.UsrTenant11
         tf.BindingNavigatorAddNewItem.PerformClick()
@@ -267,9 +275,12 @@ Public Class MasterDataJobsTests
         Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Tenant WHERE Surname = 'Park'").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(other.ToString.ToUpper, Rows("SELECT Unit_ID FROM Closes").Fields(0).Value.ToString.Substring(7, 36))
         Assert.Equal(2, Rows("SELECT * FROM TenantAlternates WHERE Alternate <> Employment").RecordCount)
-        Dim park = Rows("SELECT Address, City, GraceDays, Late_Fee_Charge, MoveInDate, Date_Next_Due FROM Tenant WHERE Surname = 'Park'")
-        Assert.Equal({"12 Elm Lane", "Elmton", "3", "25", "3/15/2026 12:00:00 AM", "4/1/2026 12:00:00 AM"}, (From f As DAO.Field In park.Fields Select v = f.Value.ToString).ToArray)
-        ' His own SSN, late fee and grace days, each box left for the next, are saved.
+        Dim park = Rows("SELECT Address, City, State, GraceDays, Late_Fee_Charge, MoveInDate, Date_Next_Due FROM Tenant WHERE Surname = 'Park'")
+        Assert.Equal({"12 Elm Lane", "Elmton", "OR", "3", "25", "3/15/2026 12:00:00 AM", "4/1/2026 12:00:00 AM"}, (From f As DAO.Field In park.Fields Select v = f.Value.ToString).ToArray)
+        ' His own SSN, state, ZIP, employer's state, late fee and grace days, each box left for the next, are saved.
+        ut.UsrState1.Focus() : ut.UsrState1.State = "FL"
+        ut.UsrZip2.Focus() : ut.UsrZip2.Zip = "32801"
+        ut.UsrState3.Focus() : ut.UsrState3.State = "TX"
         ut.MskSSN.Focus() : ut.MskSSN.Text = "123456789"
         ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Financial")
         ut.Late_FeeTextBox.Focus() : ut.Late_FeeTextBox.Text = "30"
@@ -277,8 +288,16 @@ Public Class MasterDataJobsTests
         ut.NumericUpDown3.Focus() : ut.NumericUpDown3.Value = 7
         ut.cmbRentType.Focus()
         tf.btnSave.PerformClick()
-        park = Rows("SELECT GraceDays, Late_Fee_Charge, Soc_Sec_Nbr FROM Tenant WHERE Surname = 'Park'")
-        Assert.Equal({"7", "30", "123-45-6789"}, (From f As DAO.Field In park.Fields Select v = f.Value.ToString).ToArray)
+        park = Rows("SELECT GraceDays, Late_Fee_Charge, Soc_Sec_Nbr, State, Zip_Code FROM Tenant WHERE Surname = 'Park'")
+        Assert.Equal({"7", "30", "123-45-6789", "FL", "32801-"}, (From f As DAO.Field In park.Fields Select v = f.Value.ToString).ToArray)
+        Assert.Equal("TX", Rows("SELECT State FROM TenantAlternates WHERE Employment").Fields(0).Value)
+        ' His renter's policy's state.
+        ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Insurance")
+        ut.btnInsAdd.PerformClick()
+        ut.UsrState6.Focus() : ut.UsrState6.State = "NV"
+        ut.Insurance_CoTextBox.Focus()
+        ut.btnInsSave.PerformClick()
+        Assert.Equal("NV", Rows("SELECT State FROM Insurance").Fields(0).Value)
         ut.TabControl1.SelectedTab = ut.TabControl1.TabPages("Lease")
         ut.ComboBox1.SelectedIndex = 1
         ut.btnLeaseOK.PerformClick()
@@ -469,7 +488,8 @@ Public Class MasterDataJobsTests
         Assert.Equal(2, Rows("SELECT * FROM Vendor WHERE City = 'Dayton'").RecordCount)
     End Sub
 
-    ' J101, Toolbar Move In: the wizard starts a tenant in the first unit; Finish saves it.
+    ' J101, Toolbar Move In: the wizard starts a tenant in the first unit; Finish saves it, with
+    ' the state, ZIP and SSN typed.
     <Fact>
     Public Sub MoveInSavesTheTenant()
         Dim mi = Shown(New frmMoveIn)
@@ -477,6 +497,10 @@ Public Class MasterDataJobsTests
         mi.LastName.Text = "Cho"
         mi.FirstName.Text = "Kim"
         Assert.Equal("Cho, Kim", mi.displayname.Text.Trim)
+        mi.UsrState1.Focus() : mi.UsrState1.State = "CO"
+        mi.UsrZip1.Focus() : mi.UsrZip1.Zip = "80203"
+        mi.MskSSN.Focus() : mi.MskSSN.Text = "123456789"
+        mi.CityTextBox.Focus()
         mi.WizardTemplate1.GotoPage(mi.WizardTemplate1.Pages.Count - 1)
         CType(mi.WizardTemplate1.GetType.GetField("btnFinish", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(mi.WizardTemplate1), Button).PerformClick()
         Dim t = Rows("SELECT * FROM Tenant WHERE Surname = 'Cho'")
@@ -484,6 +508,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("Cho, Kim", t.Fields("DisplayName").Value.ToString.Trim)
         Assert.Equal(#3/15/2026#, CDate(t.Fields("MoveInDate").Value))
         Assert.Equal(mi.cmbStatus.SelectedIndex, CInt(t.Fields("Status").Value))
+        Assert.Equal("CO|80203-|123456789", t.Fields("State").Value & "|" & t.Fields("Zip_Code").Value & "|" & t.Fields("Soc_Sec_Nbr").Value)
     End Sub
     ' J096, Tenants > Move: the tenant and its ledger go to another unit.
     <Fact>
@@ -638,7 +663,7 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' J088, Properties > Owner: a new owner linked to the property and saved with it; the owner's
-    ' tabs (Name, Address...) open on that owner, not on another in the database.
+    ' tabs (Name, Address...) open on that owner, not on another in the database; the ZIP typed there is saved.
     <Fact>
     Public Sub NewOwnerIsLinkedToTheProperty()
         gUser.Edit_Property = True
@@ -654,8 +679,12 @@ Public Class MasterDataJobsTests
         Raise(pf.btnNewOwnerOK, "OnClick")
         Assert.True(pf.TabControl2.Enabled)
         Assert.Equal("Pat Owner", pf.OwnerBindingSource.Current("Name"))
+        pf.TabControl1.SelectedTab = pf.Owner
+        pf.TabControl2.SelectedTab = pf.TabPage6
+        pf.UsrZip3.Select() : pf.UsrZip3.Zip = "89501-1234"
+        pf.CityTextBox1.Select()
         pf.btnSave.PerformClick()
-        Assert.Equal(1, Rows("SELECT * FROM Owner WHERE Name = 'Pat Owner'").RecordCount)
+        Assert.Equal("89501-1234", Rows("SELECT Zip_Code FROM Owner WHERE Name = 'Pat Owner'").Fields(0).Value)
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Owner_Property WHERE Owner_Name = 'Pat Owner'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 

@@ -41,6 +41,8 @@ Public Class UsrZip
     ''' </summary>
     Private Sub UsrZip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Canada As Boolean = False
+        ' The text a binding has already put in is kept: Mono's MaskedTextBox drops it when the mask is set.
+        Dim z As String = Me.MaskedTextBox1.Text
         ' With no current defaults record, or a DBNull Canada value, the US ZIP mask is used.
         If frmMain.dbDefaultBindingSource.Current IsNot Nothing Then
 
@@ -57,6 +59,7 @@ Public Class UsrZip
             Me.Label.Text = "ZIP Code:"
             Me.MaskedTextBox1.Mask = "00000-9999"
         End If
+        Me.MaskedTextBox1.Text = z
 
 
     End Sub

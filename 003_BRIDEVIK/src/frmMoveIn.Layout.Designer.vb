@@ -725,6 +725,7 @@ Partial Class frmMoveIn
         Me.MskSSN.Name = "MskSSN"
         Me.MskSSN.Location = New System.Drawing.Point(96, 216)
         Me.MskSSN.Size = New System.Drawing.Size(120, 22)
+        Me.MskSSN.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TenantBindingSource, "Soc_Sec_Nbr", True))
         '
         'MaskedTextBox2
         '
@@ -752,6 +753,7 @@ Partial Class frmMoveIn
         Me.UsrZip1.Name = "UsrZip1"
         Me.UsrZip1.Location = New System.Drawing.Point(258, 164)
         Me.UsrZip1.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip1.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.TenantBindingSource, "Zip_Code", True))
         '
         'Label34
         '
@@ -801,6 +803,7 @@ Partial Class frmMoveIn
         Me.UsrState1.Name = "UsrState1"
         Me.UsrState1.Location = New System.Drawing.Point(96, 164)
         Me.UsrState1.Size = New System.Drawing.Size(60, 22)
+        Me.UsrState1.DataBindings.Add(New System.Windows.Forms.Binding("State", Me.TenantBindingSource, "State", True))
         '
         'AddressTextBox
         '

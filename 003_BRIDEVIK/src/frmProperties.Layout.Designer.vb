@@ -724,6 +724,7 @@ Partial Class frmProperties
         Me.UsrZip1.Name = "UsrZip1"
         Me.UsrZip1.Location = New System.Drawing.Point(506, 34)
         Me.UsrZip1.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip1.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.PropertyBindingSource, "Zip_Code", True))
         '
         'AutoBillCheckBox
         '
@@ -1334,6 +1335,7 @@ Partial Class frmProperties
         Me.UsrZip3.Name = "UsrZip3"
         Me.UsrZip3.Location = New System.Drawing.Point(174, 60)
         Me.UsrZip3.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip3.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.OwnerBindingSource, "Zip_Code", True))
         '
         'TextBox1
         '

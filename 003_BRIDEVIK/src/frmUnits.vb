@@ -69,7 +69,7 @@ Public Class frmUnits
         r("ID") = Guid.NewGuid
         r("Group_Id") = PropertyBindingSource.Current("Group_Id")
         r("Property_Id") = PropertyID
-        r("Status") = 0
+        r("Status") = 3 ' Vacant
         _2008dataDataSet.Unit.Rows.Add(r)
         UnitBindingSource.Position = UnitBindingSource.Find("ID", r("ID"))
         btnDelete.Enabled = True

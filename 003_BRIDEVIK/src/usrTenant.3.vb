@@ -78,7 +78,7 @@ Partial Public Class usrTenant
                     If Not IsDBNull(PropertyBindingSource.Current("Address_1")) Then AddressTextBox.Text = PropertyBindingSource.Current("Address_1") : TenantBindingSource.Current("Address") = PropertyBindingSource.Current("Address_1")
                     If Not IsDBNull(PropertyBindingSource.Current("Address_2")) Then AddressTextBox2.Text = PropertyBindingSource.Current("Address_2") : TenantBindingSource.Current("Address2") = PropertyBindingSource.Current("Address_2")
                     If Not IsDBNull(PropertyBindingSource.Current("City")) Then CityTextBox.Text = PropertyBindingSource.Current("City") : TenantBindingSource.Current("City") = PropertyBindingSource.Current("City")
-                    If Not IsDBNull(PropertyBindingSource.Current("State")) Then UsrState1.State = PropertyBindingSource.Current("State")
+                    If Not IsDBNull(PropertyBindingSource.Current("State")) Then UsrState1.State = PropertyBindingSource.Current("State") : TenantBindingSource.Current("State") = PropertyBindingSource.Current("State")
                     If Not IsDBNull(PropertyBindingSource.Current("Zip_code")) Then
                         ' Dashes are stripped only for UsrZip2; the tenant column gets the
                         ' property value unchanged.

@@ -872,6 +872,7 @@ Partial Class usrTenant
         Me.UsrZip2.Name = "UsrZip2"
         Me.UsrZip2.Location = New System.Drawing.Point(8, 8)
         Me.UsrZip2.Size = New System.Drawing.Size(110, 22)
+        Me.UsrZip2.DataBindings.Add(New System.Windows.Forms.Binding("Zip", Me.TenantBindingSource, "Zip_Code", True))
         '
         'UsrZip5
         '
@@ -989,6 +990,7 @@ Partial Class usrTenant
         Me.UsrState1.Name = "UsrState1"
         Me.UsrState1.Location = New System.Drawing.Point(300, 164)
         Me.UsrState1.Size = New System.Drawing.Size(60, 22)
+        Me.UsrState1.DataBindings.Add(New System.Windows.Forms.Binding("State", Me.TenantBindingSource, "State", True))
         '
         'AddressTextBox
         '
@@ -1041,6 +1043,7 @@ Partial Class usrTenant
         Me.UsrState3.Name = "UsrState3"
         Me.UsrState3.Location = New System.Drawing.Point(8, 60)
         Me.UsrState3.Size = New System.Drawing.Size(60, 22)
+        Me.UsrState3.DataBindings.Add(New System.Windows.Forms.Binding("State", Me.EmploymentAlternateBindingSource, "State", True))
         '
         'Employer_Addr2TextBox
         '
@@ -2778,6 +2781,7 @@ Partial Class usrTenant
         Me.UsrState6.Name = "UsrState6"
         Me.UsrState6.Location = New System.Drawing.Point(340, 33)
         Me.UsrState6.Size = New System.Drawing.Size(60, 22)
+        Me.UsrState6.DataBindings.Add(New System.Windows.Forms.Binding("State", Me.InsuranceBindingSource, "State", True))
         '
         'UsrZip1
         '
