@@ -684,6 +684,7 @@ Public Class MasterDataJobsTests
         pf.UsrZip3.Select() : pf.UsrZip3.Zip = "89501-1234"
         pf.CityTextBox1.Select()
         pf.btnSave.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM Owner WHERE Name = 'Pat Owner'").RecordCount)
         Assert.Equal("89501-1234", Rows("SELECT Zip_Code FROM Owner WHERE Name = 'Pat Owner'").Fields(0).Value)
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Owner_Property WHERE Owner_Name = 'Pat Owner'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
