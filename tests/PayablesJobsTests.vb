@@ -597,6 +597,36 @@ Public Class PayablesJobsTests
         Assert.Equal(125D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE Vendor_Name = 'Oak Realty'").Fields(0).Value))
     End Sub
 
+    ' J024, an owner-draw check: the owner picked shows the owner's properties, all ticked; a click
+    ' unticks Elm Court, and OK adds one line, to the owner withdrawal account, for Pine Court only:
+    ' its income since the fiscal year began times the owner's 60% interest.
+    <Fact>
+    Public Sub OwnerDrawTakesOnlyTheTickedProperties()
+        Dim pine = Guid.NewGuid, owner = Guid.NewGuid
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & pine.ToString & "', '" & Group.ToString & "', 'Pine Court')")
+        Using p As New frmProperties
+            p.CopyGLaccounts(Group, pine, Nothing)
+        End Using
+        Db.Execute("INSERT INTO Owner (ID, Group_Id, Name) VALUES ('" & owner.ToString & "', '" & Group.ToString & "', 'Pat Owner')")
+        For Each p In {Prop, pine}
+            Db.Execute("INSERT INTO Owner_Property (Group_ID, Property_ID, Owner_ID, Interest_in_Property, Property_Name) VALUES ('" & Group.ToString & "', '" & p.ToString & "', '" & owner.ToString & "', 60, '" & If(p = Prop, "Elm Court", "Pine Court") & "')")
+            Db.Execute("INSERT INTO Trans (ID, Group_id, Property_Id, Account, Trans_Date, Source_Cd, Debit, Credit) VALUES ('" & Guid.NewGuid.ToString & "', '" &
+                       Group.ToString & "', '" & p.ToString & "', '4100', #3/5/2026#, 'CR', 0, " & If(p = Prop, 1250, 800) & ")")
+        Next
+        Dim f = OpenCheck("Owner")
+        f.OwnerBindingSource.Position = 0
+        Raise(f, "OwnerDataGridView_CellClick", New DataGridViewCellEventArgs(0, 0))
+        Dim props = f.Owner_PropertyDataGridView.Rows.Cast(Of DataGridViewRow).ToList
+        Assert.Equal(2, props.Count)
+        Assert.True(props.All(Function(r) r.Cells("sel1").FormattedValue = True))
+        ClickCheckBox(props.First(Function(r) r.DataBoundItem("Property_Name") = "Elm Court").Cells("sel1"))
+        f.Button1.PerformClick()
+        Assert.Equal(1, f.UsrCheckItems2.RowCount)
+        Assert.Equal("3200", f.UsrCheckItems2.Item(1).UsrAcct1.Account)
+        Assert.Equal(480D, f.UsrCheckItems2.Item(1).Amount)
+        Assert.Equal("Pine Court", f.UsrCheckItems2.Item(1).cmbProperty.Text)
+    End Sub
+
     ' J024 Cancel: the check not saved is dropped and its window goes for good, so the menu's
     ' next New Checks starts a new check instead of bringing back this one over a check on file,
     ' here another checkbook's.

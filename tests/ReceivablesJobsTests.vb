@@ -65,6 +65,18 @@ Public Class ReceivablesJobsTests
         Return Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans WHERE Account = '" & account & "'")
     End Function
 
+    ' A second tenant, Ben Ortiz, on the property given (else the tenant's), owing 700 since 3/1, next billed 3/1.
+    Private Sub AddSecondTenant(Optional ByVal onProp As Guid = Nothing)
+        Db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, Unit_Id, Unit_Nbr, DisplayName, Status, Rent_Charge, Late_Fee_Charge, GraceDays, Current_Balance, Lease, " &
+                   "Payment_type, Date_Next_Due, Late_Date, DD_Enabled, DD_Amount, Taxable, taxrate, NoLateFee) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" &
+                   If(onProp = Guid.Empty, Prop, onProp).ToString & "', '" & Unit.ToString & "', '102', 'Ben Ortiz', 0, 700, 25, 5, 700, False, 2, #3/1/2026#, #3/1/2026#, False, 0, False, 0, False)")
+    End Sub
+
+    ' The grid's row of the tenant named.
+    Private Shared Function RowOf(ByVal grid As DataGridView, ByVal name As String) As DataGridViewRow
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem("DisplayName") = name)
+    End Function
+
     Private Function Balance() As Decimal
         Return Sum("SELECT Current_Balance FROM Tenant WHERE ID = '" & Tenant.ToString & "'")
     End Function
@@ -87,10 +99,14 @@ Public Class ReceivablesJobsTests
     ' A/R against rent income, and the tenant's next bill moves a month on.
     <Fact>
     Public Sub RecurringRentIsChargedAndPosted()
+        AddSecondTenant()
         Dim f = Shown(New frmRecurringCharges)
-        f.TenantDataGridView.Rows(0).Cells(0).Value = True
+        ' Every tenant listed is drawn checked; Ben Ortiz's box clicked off, he is not charged.
+        Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
+        ClickCheckBox(RowOf(f.TenantDataGridView, "Ben Ortiz").Cells(0))
         f.ckPost.Checked = True
         f.btnProcess.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM TCharge WHERE Tenant_ID <> '" & Tenant.ToString & "'").RecordCount)
         Dim c = Rows("SELECT * FROM TCharge WHERE Tenant_ID = '" & Tenant.ToString & "'")
         Assert.Equal(1, c.RecordCount)
         Assert.Equal("Rent for March 2026", c.Fields("Description").Value)
@@ -189,9 +205,25 @@ Public Class ReceivablesJobsTests
     ' late-fee account.
     <Fact>
     Public Sub LateChargeIsCreated()
+        Dim elm = Guid.NewGuid
+        Db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & elm.ToString & "', '" & Group.ToString & "', 'Elm Court')")
+        AddSecondTenant(elm)
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
         Dim f = Shown(New frmLateCharges)
+        ' Selected Properties with Elm Court's box clicked off lists Oak Court's tenant only.
+        ModalAnswer.Answer(Function(d) TypeOf d Is frmListProperties,
+                           Sub(d)
+                               ClickCheckBox(CType(d, frmListProperties).PropertyDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem("Property_Name") = "Elm Court").Cells(0))
+                               CType(d, frmListProperties).btnOk.PerformClick()
+                           End Sub)
+        f.UsrPropSelect1.ComboBox1.SelectedIndex = 2
+        f.Enabled = True ' Mono leaves the dialog's owner disabled; usrPropSelect enables the main window, which holds the form in the program
+        Assert.Equal("Ann Lee", f.TenantDataGridView.Rows.Cast(Of DataGridViewRow).Single.DataBoundItem("DisplayName"))
+        ' The whole checkbook lists both, drawn checked; Ben Ortiz's box clicked off, he is not charged.
+        f.UsrPropSelect1.ComboBox1.SelectedIndex = 0
+        Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
+        ClickCheckBox(RowOf(f.TenantDataGridView, "Ben Ortiz").Cells(0))
         f.RadioButton1.Checked = True
         f.txtFlat.Text = "30"
         f.ckPost.Checked = True
@@ -203,6 +235,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(30D, CDec(c.Fields("Charge").Value))
         Assert.Equal(-30D, Ledger("4300"))
         Assert.Equal(830D, Ledger("1200"))
+        Assert.Equal(0, Rows("SELECT * FROM TCharge WHERE Tenant_ID <> '" & Tenant.ToString & "'").RecordCount)
     End Sub
 
     ' J049, Receivables > Post Charges and Credits: a mass charge saved unposted (J047) is listed

@@ -137,6 +137,19 @@ Public MustInherit Class TestData
         Next
     End Sub
 
+    ''' <summary>
+    ''' A click on the check box of a shown grid's cell, through the grid's mouse handlers at the cell's middle; then the
+    ''' edit ends, as the grid ends it when the focus leaves it for the button pressed next.
+    ''' </summary>
+    Protected Shared Sub ClickCheckBox(ByVal cell As DataGridViewCell)
+        Dim grid = cell.DataGridView, box = grid.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        Dim at As New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0)
+        For Each handler In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {at})
+        Next
+        grid.EndEdit()
+    End Sub
+
     Protected Shared ReadOnly Property Main As frmMain
         Get
             Return BRIDEVIK.My.MyProject.Forms.frmMain

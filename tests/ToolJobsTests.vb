@@ -166,6 +166,13 @@ Public Class ToolJobsTests
         Assert.Contains(merged, Function(p) p.StartsWith("Ann Smith (101, Oak Apartments): 1, 150, True, 11/15/2026"))
         Assert.Contains("Bob Gone (102, Oak Apartments): 3, 0, False, .", merged)
         Dim merge = Path.Combine(Dir, "temp.mdb")
+        ' Every listed tenant is drawn ticked; Bob Gone's box clicked off leaves him out, Ann Smith in.
+        Dim tenants = mm.dgtenant.Rows.Cast(Of DataGridViewRow)
+        Assert.All(tenants, Sub(r) Assert.True(r.Cells("chkTenant").FormattedValue))
+        ClickCheckBox(tenants.First(Function(r) r.Cells("DisplayName").Value = "Bob Gone").Cells("chkTenant"))
+        Assert.True(mm.BuildDatabase(DbFile, merge))
+        Assert.Equal(1, Count(merge, "SELECT * FROM Merge"))
+        Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Ann Smith'"))
         mm.btnOwner.Checked = True
         Assert.True(mm.BuildDatabase(DbFile, merge))
         Assert.Equal(1, Count(merge, "SELECT Owner_Property_Interest_in_Property FROM Merge WHERE Owner_Name = 'Pat Owner'"))

@@ -42,6 +42,7 @@ Partial Public Class frmCheck
         CenterPanel(Me, pnlProps, 0.5)
         ' Null selection cells show as checked.
         Owner_PropertyDataGridView.Columns("sel1").DefaultCellStyle.NullValue = True
+        CheckNullCells(Owner_PropertyDataGridView)
         dgvManagement.Columns("Selected1").DefaultCellStyle.NullValue = True
         My.Application.DoEvents()
         ' Each Dock is set in its own Try so one failure does not stop the others.
@@ -143,6 +144,10 @@ Partial Public Class frmCheck
 
         GLAcctsTableAdapter.Fill(Me._2008dataDataSet.GLAccts)
         OwnerTableAdapter.Fill(Me._2008dataDataSet.Owner)
+        ' Mono bound the owner's property grid's columns while no owner was listed (to the owner's
+        ' own columns, so they stayed empty); bound again, they take the owner's properties.
+        Owner_PropertyDataGridView.DataSource = Nothing
+        Owner_PropertyDataGridView.DataSource = OwnerPropertyfromOwnerBindingSource
         ComboBox1.Text = "Regular"
 
         ' Set before the cash account below starts the new check: Mono keeps a new row's position

@@ -94,6 +94,7 @@ Public Class frmLateCharges
         ' Include cells with no value display as checked, so every listed row starts selected.
         ' CreateLateChargesInterface treats Nothing the same way.
         Me.TenantDataGridView.Columns(0).DefaultCellStyle.NullValue = True
+        CheckNullCells(Me.TenantDataGridView)
         Me.UsrPropSelect1.Group = frmMain.CheckBookBindingSource.Current("ID")
         ' bLoading is cleared before the index is set, so a selection event raised here can
         ' filter. SetFilter is also called explicitly at the end of Load.

@@ -36,6 +36,7 @@ Partial Public Class frmListProperties
         ' Rows the user never touches show as ticked. btnOk treats their empty value as selected,
         ' so these two must stay in step.
         PropertyDataGridView.Columns(0).DefaultCellStyle.NullValue = True
+        CheckNullCells(PropertyDataGridView)
         PropertyBindingSource.Sort = "Property_Name ASC"
         SetFilter()
         Me.PropertyTableAdapter.Fill(Me._2008dataDataSet._Property)

@@ -554,9 +554,13 @@ Partial Public Class frmMailMerge
 
         ' Unset checkbox cells display as ticked.
         dgOwner.Columns("chkOwner").DefaultCellStyle.NullValue = True
+        CheckNullCells(dgOwner)
         dgvendor.Columns("chkVendor").DefaultCellStyle.NullValue = True
+        CheckNullCells(dgvendor)
         dgtenant.Columns("chkTenant").DefaultCellStyle.NullValue = True
+        CheckNullCells(dgtenant)
         dgProp.Columns("chkProp").DefaultCellStyle.NullValue = True
+        CheckNullCells(dgProp)
     End Sub
 
 

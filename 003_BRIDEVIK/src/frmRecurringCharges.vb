@@ -236,6 +236,7 @@ Public Class frmRecurringCharges
 
             Label2.Text = "BRIDEVIK will create charges for all the " & scope & " selected."
             TenantDataGridView.Columns(0).DefaultCellStyle.NullValue = True
+            CheckNullCells(TenantDataGridView)
             ' Setting the text raises SelectedIndexChanged, which sets the picker date and applies
             ' the filter.
             ComboBox1.Text = "Monthly"

@@ -177,6 +177,23 @@ Public Module modGeneral
         pnl.Top = Max(0, CInt((frm.ClientSize.Height - pnl.Height) * Factor))
     End Sub
 
+    ''' <summary>Mono's DataGridViewCheckBoxCell draws a cell with no value unchecked, whatever its
+    ''' column's NullValue, and a click on it checks it. This puts True, as the forms' Select All
+    ''' buttons do, in the grid's empty check box cells whose column's NullValue is True, now and
+    ''' each time its list changes (Mono makes the rows anew), so each row listed is drawn checked
+    ''' and a click unchecks it.</summary>
+    Public Sub CheckNullCells(ByVal grid As DataGridView)
+        Dim fill = Sub()
+                       For Each row As DataGridViewRow In grid.Rows
+                           For Each c As DataGridViewCell In row.Cells
+                               If TypeOf c Is DataGridViewCheckBoxCell AndAlso c.Value Is Nothing AndAlso True.Equals(c.OwningColumn.DefaultCellStyle.NullValue) Then c.Value = True
+                           Next
+                       Next
+                   End Sub
+        fill()
+        AddHandler CType(grid.DataSource, BindingSource).ListChanged, Sub() fill()
+    End Sub
+
     ''' <summary>Opens a document, web page or program the way the desktop does.</summary>
     Public Sub RunExecute(ByVal FileName As String, ByVal Arguments As String)
         Try
