@@ -614,6 +614,7 @@ Public Class PayablesJobsTests
                        Group.ToString & "', '" & p.ToString & "', '4100', #3/5/2026#, 'CR', 0, " & If(p = Prop, 1250, 800) & ")")
         Next
         Dim f = OpenCheck("Owner")
+        BoundAgainInMain(f.Owner_PropertyDataGridView)
         f.OwnerBindingSource.Position = 0
         Raise(f, "OwnerDataGridView_CellClick", New DataGridViewCellEventArgs(0, 0))
         Dim props = f.Owner_PropertyDataGridView.Rows.Cast(Of DataGridViewRow).ToList

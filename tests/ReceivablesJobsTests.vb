@@ -101,6 +101,7 @@ Public Class ReceivablesJobsTests
     Public Sub RecurringRentIsChargedAndPosted()
         AddSecondTenant()
         Dim f = Shown(New frmRecurringCharges)
+        BoundAgainInMain(f.TenantDataGridView)
         ' Every tenant listed is drawn checked; Ben Ortiz's box clicked off, he is not charged.
         Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
         ClickCheckBox(RowOf(f.TenantDataGridView, "Ben Ortiz").Cells(0))
@@ -211,6 +212,7 @@ Public Class ReceivablesJobsTests
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         UpdateTenantLedgerBalance(Tenant, True, "", False)
         Dim f = Shown(New frmLateCharges)
+        BoundAgainInMain(f.TenantDataGridView)
         ' Selected Properties with Elm Court's box clicked off lists Oak Court's tenant only.
         ModalAnswer.Answer(Function(d) TypeOf d Is frmListProperties,
                            Sub(d)
@@ -218,7 +220,6 @@ Public Class ReceivablesJobsTests
                                CType(d, frmListProperties).btnOk.PerformClick()
                            End Sub)
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 2
-        f.Enabled = True ' Mono leaves the dialog's owner disabled; usrPropSelect enables the main window, which holds the form in the program
         Assert.Equal("Ann Lee", f.TenantDataGridView.Rows.Cast(Of DataGridViewRow).Single.DataBoundItem("DisplayName"))
         ' The whole checkbook lists both, drawn checked; Ben Ortiz's box clicked off, he is not charged.
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 0

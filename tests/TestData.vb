@@ -150,6 +150,14 @@ Public MustInherit Class TestData
         grid.EndEdit()
     End Sub
 
+    ''' <summary>
+    ''' What Mono does to a grid of a form that the menus open inside the main window, once the form is loaded: it binds
+    ''' the grid again (DataGridView.OnBindingContextChanged), which makes its rows anew.
+    ''' </summary>
+    Protected Shared Sub BoundAgainInMain(ByVal grid As DataGridView)
+        GetType(DataGridView).GetMethod("OnBindingContextChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
     Protected Shared ReadOnly Property Main As frmMain
         Get
             Return BRIDEVIK.My.MyProject.Forms.frmMain

@@ -144,10 +144,6 @@ Partial Public Class frmCheck
 
         GLAcctsTableAdapter.Fill(Me._2008dataDataSet.GLAccts)
         OwnerTableAdapter.Fill(Me._2008dataDataSet.Owner)
-        ' Mono bound the owner's property grid's columns while no owner was listed (to the owner's
-        ' own columns, so they stayed empty); bound again, they take the owner's properties.
-        Owner_PropertyDataGridView.DataSource = Nothing
-        Owner_PropertyDataGridView.DataSource = OwnerPropertyfromOwnerBindingSource
         ComboBox1.Text = "Regular"
 
         ' Set before the cash account below starts the new check: Mono keeps a new row's position

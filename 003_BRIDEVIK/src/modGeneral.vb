@@ -180,8 +180,8 @@ Public Module modGeneral
     ''' <summary>Mono's DataGridViewCheckBoxCell draws a cell with no value unchecked, whatever its
     ''' column's NullValue, and a click on it checks it. This puts True, as the forms' Select All
     ''' buttons do, in the grid's empty check box cells whose column's NullValue is True, now and
-    ''' each time its list changes (Mono makes the rows anew), so each row listed is drawn checked
-    ''' and a click unchecks it.</summary>
+    ''' each time its list changes or the grid is bound again (Mono makes the rows anew), so each
+    ''' row listed is drawn checked and a click unchecks it.</summary>
     Public Sub CheckNullCells(ByVal grid As DataGridView)
         Dim fill = Sub()
                        For Each row As DataGridViewRow In grid.Rows
@@ -192,6 +192,7 @@ Public Module modGeneral
                    End Sub
         fill()
         AddHandler CType(grid.DataSource, BindingSource).ListChanged, Sub() fill()
+        AddHandler grid.DataBindingComplete, Sub() fill()
     End Sub
 
     ''' <summary>Opens a document, web page or program the way the desktop does.</summary>

@@ -142,8 +142,9 @@ Public Class usrPropSelect
                         .Group = gGroup
                         .Props(colProps)
                         .ShowDialog()
-                        ' Mono leaves the main window disabled when a dialog hides itself.
+                        ' Mono leaves the main window and the dialog's owner disabled when a dialog hides itself.
                         frmMain.Enabled = True
+                        .Owner.Enabled = True
                     End With
                 End If
                 RaiseEvent SelectionChanged(ComboBox1.SelectedIndex)
