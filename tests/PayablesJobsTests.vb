@@ -620,7 +620,7 @@ Public Class PayablesJobsTests
         Dim props = f.Owner_PropertyDataGridView.Rows.Cast(Of DataGridViewRow).ToList
         Assert.Equal(2, props.Count)
         Assert.True(props.All(Function(r) r.Cells("sel1").FormattedValue = True))
-        ClickCheckBox(props.First(Function(r) r.DataBoundItem("Property_Name") = "Elm Court").Cells("sel1"))
+        ClickCheckBox(RowOf(f.Owner_PropertyDataGridView, "Property_Name", "Elm Court").Cells("sel1"))
         f.Button1.PerformClick()
         Assert.Equal(1, f.UsrCheckItems2.RowCount)
         Assert.Equal("3200", f.UsrCheckItems2.Item(1).UsrAcct1.Account)

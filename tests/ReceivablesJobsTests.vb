@@ -72,11 +72,6 @@ Public Class ReceivablesJobsTests
                    If(onProp = Guid.Empty, Prop, onProp).ToString & "', '" & Unit.ToString & "', '102', 'Ben Ortiz', 0, 700, 25, 5, 700, False, 2, #3/1/2026#, #3/1/2026#, False, 0, False, 0, False)")
     End Sub
 
-    ' The grid's row of the tenant named.
-    Private Shared Function RowOf(ByVal grid As DataGridView, ByVal name As String) As DataGridViewRow
-        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem("DisplayName") = name)
-    End Function
-
     Private Function Balance() As Decimal
         Return Sum("SELECT Current_Balance FROM Tenant WHERE ID = '" & Tenant.ToString & "'")
     End Function
@@ -104,7 +99,7 @@ Public Class ReceivablesJobsTests
         BoundAgainInMain(f.TenantDataGridView)
         ' Every tenant listed is drawn checked; Ben Ortiz's box clicked off, he is not charged.
         Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
-        ClickCheckBox(RowOf(f.TenantDataGridView, "Ben Ortiz").Cells(0))
+        ClickCheckBox(RowOf(f.TenantDataGridView, "DisplayName", "Ben Ortiz").Cells(0))
         f.ckPost.Checked = True
         f.btnProcess.PerformClick()
         Assert.Equal(0, Rows("SELECT * FROM TCharge WHERE Tenant_ID <> '" & Tenant.ToString & "'").RecordCount)
@@ -216,7 +211,7 @@ Public Class ReceivablesJobsTests
         ' Selected Properties with Elm Court's box clicked off lists Oak Court's tenant only.
         ModalAnswer.Answer(Function(d) TypeOf d Is frmListProperties,
                            Sub(d)
-                               ClickCheckBox(CType(d, frmListProperties).PropertyDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem("Property_Name") = "Elm Court").Cells(0))
+                               ClickCheckBox(RowOf(CType(d, frmListProperties).PropertyDataGridView, "Property_Name", "Elm Court").Cells(0))
                                CType(d, frmListProperties).btnOk.PerformClick()
                            End Sub)
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 2
@@ -224,7 +219,7 @@ Public Class ReceivablesJobsTests
         ' The whole checkbook lists both, drawn checked; Ben Ortiz's box clicked off, he is not charged.
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 0
         Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
-        ClickCheckBox(RowOf(f.TenantDataGridView, "Ben Ortiz").Cells(0))
+        ClickCheckBox(RowOf(f.TenantDataGridView, "DisplayName", "Ben Ortiz").Cells(0))
         f.RadioButton1.Checked = True
         f.txtFlat.Text = "30"
         f.ckPost.Checked = True

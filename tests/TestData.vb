@@ -150,6 +150,11 @@ Public MustInherit Class TestData
         grid.EndEdit()
     End Sub
 
+    ''' <summary>The grid's row whose record holds value in field.</summary>
+    Protected Shared Function RowOf(ByVal grid As DataGridView, ByVal field As String, ByVal value As String) As DataGridViewRow
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem(field) = value)
+    End Function
+
     ''' <summary>
     ''' What Mono does to a grid of a form that the menus open inside the main window, once the form is loaded: it binds
     ''' the grid again (DataGridView.OnBindingContextChanged), which makes its rows anew.
