@@ -664,6 +664,8 @@ Public Class MasterDataJobsTests
 
     ' J088, Properties > Owner: a new owner linked to the property and saved with it; the owner's
     ' tabs (Name, Address...) open on that owner, not on another in the database; the ZIP typed there is saved.
+    ' The owner is then linked to a second property as an existing owner, picked by a click on the name; the % typed
+    ' for each link is saved in that link.
     <Fact>
     Public Sub NewOwnerIsLinkedToTheProperty()
         gUser.Edit_Property = True
@@ -674,6 +676,7 @@ Public Class MasterDataJobsTests
         pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
         Shown(pf)
         pf.BindingNavigatorAddNewItem3.PerformClick()
+        Assert.False(pf.btnNewOwnerOK.Enabled)
         pf.RadioButton1.Checked = True
         pf.txtNewOwner.Text = "Pat Owner"
         Raise(pf.btnNewOwnerOK, "OnClick")
@@ -687,6 +690,30 @@ Public Class MasterDataJobsTests
         Assert.Equal(1, Rows("SELECT * FROM Owner WHERE Name = 'Pat Owner'").RecordCount)
         Assert.Equal("89501-1234", Rows("SELECT Zip_Code FROM Owner WHERE Name = 'Pat Owner'").Fields(0).Value)
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Owner_Property WHERE Owner_Name = 'Pat Owner'").Fields(0).Value.ToString.Substring(7, 36))
+        pf.NumericUpDown1.Value = 60
+        pf.btnSave.PerformClick()
+        pf.Close()
+        ' Opened again, in name order as the main window opens it, on a property with no owner yet.
+        Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Ash Court')")
+        pf = New frmProperties
+        pf.GroupID = Group
+        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
+        pf.PropertyBindingSource.Sort = "Property_Name ASC"
+        Shown(pf)
+        pf.TabControl1.SelectedTab = pf.Owner
+        pf.BindingNavigatorAddNewItem3.PerformClick()
+        pf.RadioButton2.Checked = True
+        ClickCell(RowOf(pf.OwnerDataGridView, "Name", "Pat Owner").Cells(0))
+        Assert.True(pf.btnNewOwnerOK.Enabled)
+        Raise(pf.btnNewOwnerOK, "OnClick")
+        Assert.Equal("Pat Owner", pf.OwnerBindingSource.Current("Name"))
+        pf.NumericUpDown1.Value = 40
+        pf.btnSave.PerformClick()
+        Dim links = Rows("SELECT Property_Name, Interest_in_Property FROM Owner_Property ORDER BY Property_Name")
+        Assert.Equal("Ash Court 40", links.Fields(0).Value & " " & links.Fields(1).Value)
+        links.MoveNext()
+        Assert.Equal("Elm Court 60", links.Fields(0).Value & " " & links.Fields(1).Value)
+        Assert.Equal(2, links.RecordCount)
     End Sub
 
     Private Sub AddCharge(ByVal type As ChargeType, ByVal day As String, ByVal charge As Decimal, ByVal payment As Decimal, Optional ByVal tenantId As Guid = Nothing)

@@ -599,7 +599,8 @@ Public Class PayablesJobsTests
 
     ' J024, an owner-draw check: the owner picked shows the owner's properties, all ticked; a click
     ' unticks Elm Court, and OK adds one line, to the owner withdrawal account, for Pine Court only:
-    ' its income since the fiscal year began times the owner's 60% interest.
+    ' its income since the fiscal year began times the owner's 60% interest, as typed for that property
+    ' on the Properties screen (J088).
     <Fact>
     Public Sub OwnerDrawTakesOnlyTheTickedProperties()
         Dim pine = Guid.NewGuid, owner = Guid.NewGuid
@@ -609,10 +610,21 @@ Public Class PayablesJobsTests
         End Using
         Db.Execute("INSERT INTO Owner (ID, Group_Id, Name) VALUES ('" & owner.ToString & "', '" & Group.ToString & "', 'Pat Owner')")
         For Each p In {Prop, pine}
-            Db.Execute("INSERT INTO Owner_Property (Group_ID, Property_ID, Owner_ID, Interest_in_Property, Property_Name) VALUES ('" & Group.ToString & "', '" & p.ToString & "', '" & owner.ToString & "', 60, '" & If(p = Prop, "Elm Court", "Pine Court") & "')")
+            Db.Execute("INSERT INTO Owner_Property (Group_ID, Property_ID, Owner_ID, Property_Name) VALUES ('" & Group.ToString & "', '" & p.ToString & "', '" & owner.ToString & "', '" & If(p = Prop, "Elm Court", "Pine Court") & "')")
             Db.Execute("INSERT INTO Trans (ID, Group_id, Property_Id, Account, Trans_Date, Source_Cd, Debit, Credit) VALUES ('" & Guid.NewGuid.ToString & "', '" &
                        Group.ToString & "', '" & p.ToString & "', '4100', #3/5/2026#, 'CR', 0, " & If(p = Prop, 1250, 800) & ")")
         Next
+        Dim pf = New frmProperties
+        pf.GroupID = Group
+        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
+        Shown(pf)
+        pf.TabControl1.SelectedTab = pf.Owner
+        For Each share In {("Elm Court", 40), ("Pine Court", 60)}
+            pf.PropertyBindingSource.Position = pf.PropertyBindingSource.Find("Property_Name", share.Item1)
+            pf.NumericUpDown1.Value = share.Item2
+            pf.btnSave.PerformClick()
+        Next
+        pf.Close()
         Dim f = OpenCheck("Owner")
         BoundAgainInMain(f.Owner_PropertyDataGridView)
         f.OwnerBindingSource.Position = 0
@@ -620,7 +632,7 @@ Public Class PayablesJobsTests
         Dim props = f.Owner_PropertyDataGridView.Rows.Cast(Of DataGridViewRow).ToList
         Assert.Equal(2, props.Count)
         Assert.True(props.All(Function(r) r.Cells("sel1").FormattedValue = True))
-        ClickCheckBox(RowOf(f.Owner_PropertyDataGridView, "Property_Name", "Elm Court").Cells("sel1"))
+        ClickCell(RowOf(f.Owner_PropertyDataGridView, "Property_Name", "Elm Court").Cells("sel1"))
         f.Button1.PerformClick()
         Assert.Equal(1, f.UsrCheckItems2.RowCount)
         Assert.Equal("3200", f.UsrCheckItems2.Item(1).UsrAcct1.Account)

@@ -99,7 +99,7 @@ Public Class ReceivablesJobsTests
         BoundAgainInMain(f.TenantDataGridView)
         ' Every tenant listed is drawn checked; Ben Ortiz's box clicked off, he is not charged.
         Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
-        ClickCheckBox(RowOf(f.TenantDataGridView, "DisplayName", "Ben Ortiz").Cells(0))
+        ClickCell(RowOf(f.TenantDataGridView, "DisplayName", "Ben Ortiz").Cells(0))
         f.ckPost.Checked = True
         f.btnProcess.PerformClick()
         Assert.Equal(0, Rows("SELECT * FROM TCharge WHERE Tenant_ID <> '" & Tenant.ToString & "'").RecordCount)
@@ -211,7 +211,7 @@ Public Class ReceivablesJobsTests
         ' Selected Properties with Elm Court's box clicked off lists Oak Court's tenant only.
         ModalAnswer.Answer(Function(d) TypeOf d Is frmListProperties,
                            Sub(d)
-                               ClickCheckBox(RowOf(CType(d, frmListProperties).PropertyDataGridView, "Property_Name", "Elm Court").Cells(0))
+                               ClickCell(RowOf(CType(d, frmListProperties).PropertyDataGridView, "Property_Name", "Elm Court").Cells(0))
                                CType(d, frmListProperties).btnOk.PerformClick()
                            End Sub)
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 2
@@ -219,7 +219,7 @@ Public Class ReceivablesJobsTests
         ' The whole checkbook lists both, drawn checked; Ben Ortiz's box clicked off, he is not charged.
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 0
         Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
-        ClickCheckBox(RowOf(f.TenantDataGridView, "DisplayName", "Ben Ortiz").Cells(0))
+        ClickCell(RowOf(f.TenantDataGridView, "DisplayName", "Ben Ortiz").Cells(0))
         f.RadioButton1.Checked = True
         f.txtFlat.Text = "30"
         f.ckPost.Checked = True

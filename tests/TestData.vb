@@ -138,10 +138,10 @@ Public MustInherit Class TestData
     End Sub
 
     ''' <summary>
-    ''' A click on the check box of a shown grid's cell, through the grid's mouse handlers at the cell's middle; then the
-    ''' edit ends, as the grid ends it when the focus leaves it for the button pressed next.
+    ''' A click on a shown grid's cell (its check box, its text), through the grid's mouse handlers at the cell's middle;
+    ''' then the edit ends, as the grid ends it when the focus leaves it for the button pressed next.
     ''' </summary>
-    Protected Shared Sub ClickCheckBox(ByVal cell As DataGridViewCell)
+    Protected Shared Sub ClickCell(ByVal cell As DataGridViewCell)
         Dim grid = cell.DataGridView, box = grid.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
         Dim at As New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0)
         For Each handler In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}

@@ -169,7 +169,7 @@ Public Class ToolJobsTests
         ' Every listed tenant is drawn ticked; Bob Gone's box clicked off leaves him out, Ann Smith in.
         Dim tenants = mm.dgtenant.Rows.Cast(Of DataGridViewRow)
         Assert.All(tenants, Sub(r) Assert.True(r.Cells("chkTenant").FormattedValue))
-        ClickCheckBox(RowOf(mm.dgtenant, "DisplayName", "Bob Gone").Cells("chkTenant"))
+        ClickCell(RowOf(mm.dgtenant, "DisplayName", "Bob Gone").Cells("chkTenant"))
         Assert.True(mm.BuildDatabase(DbFile, merge))
         Assert.Equal(1, Count(merge, "SELECT * FROM Merge"))
         Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Ann Smith'"))

@@ -33,7 +33,11 @@ Partial Public Class frmProperties
         Owner_PropertyBindingSource.Current("Owner_ID") = NewOwnerID
         Owner_PropertyBindingSource.Current("OWner_Name") = NewOwnerName
         Owner_PropertyBindingSource.Current("Property_Name") = PropertyBindingSource.Current("Property_name")
+        ' For an owner already on file Mono raises the owner's CurrentChanged inside this commit, and the handler's
+        ' role write into the row still being added threw. The handler runs once the row is in, below.
+        RemoveHandler OwnerBindingSource.CurrentChanged, AddressOf OwnerBindingSource_CurrentChanged1
         Owner_PropertyBindingSource.EndEdit()
+        AddHandler OwnerBindingSource.CurrentChanged, AddressOf OwnerBindingSource_CurrentChanged1
 
         'If adding a new owner, the Owner row also has to be added to the owner table- if it's an existing owner, 
         'it is already in the table

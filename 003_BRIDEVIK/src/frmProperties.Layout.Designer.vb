@@ -1360,9 +1360,10 @@ Partial Class frmProperties
         'NumericUpDown1
         '
         Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Location = New System.Drawing.Point(8, 8)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(134, 138)
         Me.NumericUpDown1.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Owner_PropertyBindingSource, "Interest_in_Property", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0D))
         '
         'ContractEndDateTimePicker
         '
@@ -1507,6 +1508,7 @@ Partial Class frmProperties
         Me.btnNewOwnerOK.Size = New System.Drawing.Size(100, 22)
         Me.btnNewOwnerOK.Text = "OK"
         Me.btnNewOwnerOK.UseVisualStyleBackColor = True
+        Me.btnNewOwnerOK.Enabled = False
         '
         'Label4
         '
@@ -1521,6 +1523,7 @@ Partial Class frmProperties
         Me.txtNewOwner.Name = "txtNewOwner"
         Me.txtNewOwner.Location = New System.Drawing.Point(134, 34)
         Me.txtNewOwner.Size = New System.Drawing.Size(160, 22)
+        Me.txtNewOwner.Enabled = False
         '
         'RadioButton2
         '
@@ -1549,6 +1552,8 @@ Partial Class frmProperties
         Me.OwnerDataGridView.AutoGenerateColumns = False
         Me.OwnerDataGridView.DataSource = Me.NewOwnerBindingSource
         Me.OwnerDataGridView.AllowUserToAddRows = False
+        Me.OwnerDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.OwnerDataGridView.Enabled = False
         '
         'CAM
         '
@@ -2380,6 +2385,7 @@ Partial Class frmProperties
         Me.TabPage5.Controls.Add(Me.cmbTin)
         Me.TabPage5.Controls.Add(Me.MaskedTextBox4)
         Me.TabPage5.Controls.Add(Me.TitleTextBox)
+        Me.TabPage5.Controls.Add(Me.NumericUpDown1)
         Me.TabControl2.Controls.Add(Me.TabPage6)
         Me.TabPage6.Controls.Add(Me.EmailTextBox)
         Me.TabPage6.Controls.Add(Me.Address_3TextBox)
@@ -2390,7 +2396,6 @@ Partial Class frmProperties
         Me.TabPage6.Controls.Add(Me.TextBox1)
         Me.TabPage6.Controls.Add(Me.UsrState3)
         Me.TabControl2.Controls.Add(Me.TabPage1)
-        Me.TabPage1.Controls.Add(Me.NumericUpDown1)
         Me.TabPage1.Controls.Add(Me.ContractEndDateTimePicker)
         Me.TabPage1.Controls.Add(Me.ContractStartDateTimePicker)
         Me.TabControl2.Controls.Add(Me.TabPage2)
