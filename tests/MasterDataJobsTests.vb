@@ -714,6 +714,15 @@ Public Class MasterDataJobsTests
         links.MoveNext()
         Assert.Equal("Elm Court 60", links.Fields(0).Value & " " & links.Fields(1).Value)
         Assert.Equal(2, links.RecordCount)
+        ' With the second of Ash Court's two owners picked, Elm Court then shows its own owner and %.
+        pf.BindingNavigatorAddNewItem3.PerformClick()
+        ClickCell(RowOf(pf.OwnerDataGridView, "Name", "Other Owner").Cells(0))
+        Raise(pf.btnNewOwnerOK, "OnClick")
+        pf.btnSave.PerformClick()
+        pf.Owner_PropertyBindingSource.Position = pf.Owner_PropertyBindingSource.Find("Owner_Name", "Pat Owner")
+        pf.PropertyBindingSource.Position = pf.PropertyBindingSource.Find("Property_Name", "Elm Court")
+        Assert.Equal(1, pf.Owner_PropertyBindingSource.Count)
+        Assert.Equal(60D, pf.NumericUpDown1.Value)
     End Sub
 
     Private Sub AddCharge(ByVal type As ChargeType, ByVal day As String, ByVal charge As Decimal, ByVal payment As Decimal, Optional ByVal tenantId As Guid = Nothing)

@@ -78,6 +78,8 @@ Partial Public Class frmProperties
         Me.UUSerFieldsBindingSource.RaiseListChangedEvents = False
         Me.InsuranceBindingSource.RaiseListChangedEvents = False
         Try
+            ' Writes what the link's bound boxes hold (the default % a new owner gets) as .NET's EndEdit does.
+            WriteBindings(Me.Owner_PropertyBindingSource, True)
             Me.PropertyBindingSource.EndEdit()
             Me.AttachmentsBindingSource.EndEdit()
             Me.OwnerBindingSource.EndEdit()

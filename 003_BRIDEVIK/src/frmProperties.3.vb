@@ -79,6 +79,9 @@ Partial Public Class frmProperties
                     PropertyBindingSource.Current("mgmt_Fixed") = 0
                 End If
 
+                ' Mono keeps the list's position when the filter leaves fewer owners, past the end; the % box's binding
+                ' then fails to read the current owner, and the owner list stays on the last property's owners.
+                Owner_PropertyBindingSource.Position = 0
                 Owner_PropertyBindingSource.Filter = "Property_ID = '" & PropertyBindingSource.Current("ID").ToString & "'"
                 EnableOwner()
             End If

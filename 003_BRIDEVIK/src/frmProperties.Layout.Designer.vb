@@ -1363,7 +1363,7 @@ Partial Class frmProperties
         Me.NumericUpDown1.Location = New System.Drawing.Point(134, 138)
         Me.NumericUpDown1.Size = New System.Drawing.Size(70, 22)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
-        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Owner_PropertyBindingSource, "Interest_in_Property", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0D))
+        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.Owner_PropertyBindingSource, "Interest_in_Property", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0D))
         '
         'ContractEndDateTimePicker
         '
