@@ -114,13 +114,8 @@ Public Class MasterDataJobsTests
     Public Sub PropertyIsAddedWithItsAccounts()
         gUser.Edit_Property = True
         Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Oak Row')")
-        Dim pf = New frmProperties
-        pf.GroupID = Group
-        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
-        ' In name order, as the toolbar's Properties opens it.
-        pf.PropertyBindingSource.Sort = "Property_Name ASC"
         Db.Execute("UPDATE Property SET Mgmt_Zip = '85004-'")
-        Shown(pf)
+        Dim pf = ShownProperties(Group)
         pf.TabControl1.SelectedTab = pf.Management
         Assert.Equal("85004-", pf.UsrZip2.Zip)
         pf.TabControl1.SelectedTab = pf.Building
@@ -562,10 +557,7 @@ Public Class MasterDataJobsTests
     ' J089, Properties > Insurance: a policy added and saved under the property.
     <Fact>
     Public Sub PropertyInsurancePolicyIsSaved()
-        Dim pf = New frmProperties
-        pf.GroupID = Group
-        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
-        Shown(pf)
+        Dim pf = ShownProperties(Group)
         pf.btnInsAdd.PerformClick()
         pf.InsuranceBindingSource.Current("Company") = "Elm Mutual"
         pf.btnInsSave.PerformClick()
@@ -671,10 +663,7 @@ Public Class MasterDataJobsTests
         gUser.Edit_Property = True
         gUser.Edit_Owner = True
         Db.Execute("INSERT INTO Owner (ID, Group_ID, Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Other Owner')")
-        Dim pf = New frmProperties
-        pf.GroupID = Group
-        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
-        Shown(pf)
+        Dim pf = ShownProperties(Group)
         pf.BindingNavigatorAddNewItem3.PerformClick()
         Assert.False(pf.btnNewOwnerOK.Enabled)
         pf.RadioButton1.Checked = True
@@ -695,11 +684,7 @@ Public Class MasterDataJobsTests
         pf.Close()
         ' Opened again, in name order as the main window opens it, on a property with no owner yet.
         Db.Execute("INSERT INTO Property (ID, Group_ID, Property_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Ash Court')")
-        pf = New frmProperties
-        pf.GroupID = Group
-        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
-        pf.PropertyBindingSource.Sort = "Property_Name ASC"
-        Shown(pf)
+        pf = ShownProperties(Group)
         pf.TabControl1.SelectedTab = pf.Owner
         pf.BindingNavigatorAddNewItem3.PerformClick()
         pf.RadioButton2.Checked = True

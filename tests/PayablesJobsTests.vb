@@ -614,10 +614,7 @@ Public Class PayablesJobsTests
             Db.Execute("INSERT INTO Trans (ID, Group_id, Property_Id, Account, Trans_Date, Source_Cd, Debit, Credit) VALUES ('" & Guid.NewGuid.ToString & "', '" &
                        Group.ToString & "', '" & p.ToString & "', '4100', #3/5/2026#, 'CR', 0, " & If(p = Prop, 1250, 800) & ")")
         Next
-        Dim pf = New frmProperties
-        pf.GroupID = Group
-        pf.PropertyBindingSource.Filter = "Group_ID ='" & Group.ToString & "'"
-        Shown(pf)
+        Dim pf = ShownProperties(Group)
         pf.TabControl1.SelectedTab = pf.Owner
         For Each share In {("Elm Court", 40), ("Pine Court", 60)}
             pf.PropertyBindingSource.Position = pf.PropertyBindingSource.Find("Property_Name", share.Item1)

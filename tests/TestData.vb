@@ -150,6 +150,15 @@ Public MustInherit Class TestData
         grid.EndEdit()
     End Sub
 
+    ''' <summary>The Properties screen shown as the main window opens it: the checkbook's properties in name order.</summary>
+    Protected Shared Function ShownProperties(ByVal group As Guid) As frmProperties
+        Dim pf = New frmProperties
+        pf.GroupID = group
+        pf.PropertyBindingSource.Filter = "Group_ID ='" & group.ToString & "'"
+        pf.PropertyBindingSource.Sort = "Property_Name ASC"
+        Return Shown(pf)
+    End Function
+
     ''' <summary>The grid's row whose record holds value in field.</summary>
     Protected Shared Function RowOf(ByVal grid As DataGridView, ByVal field As String, ByVal value As String) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.DataBoundItem(field) = value)
