@@ -93,13 +93,13 @@ Public Class frmMain
         daoEngine.SystemDB = "System.mdb"
 
         InFileName = System.IO.Path.GetFileNameWithoutExtension(txtDatabase.Text)
-        Chkdb = daoEngine.OpenDatabase(txtDatabase.Text)
         ' All work runs on the UI thread, so the form is repainted by hand between slow steps.
         Me.Refresh()
         My.Application.DoEvents()
 
         ' start by ensuring we ave an BRIDEVIK database, checkbook values and number of tables:
         Try
+            Chkdb = daoEngine.OpenDatabase(txtDatabase.Text)
 
             ' This only probes for the Defaults table; a failure means the file is not this kind
             ' of database.
@@ -140,6 +140,7 @@ Public Class frmMain
             PB2step = 100 / NumCheckBooks
 
             ' loop for each checkbook id:
+            Try
             While Not Chkrs.EOF
 
                 CheckbookID = Chkrs.Fields("Check_Book_Id").Value
@@ -202,9 +203,9 @@ Public Class frmMain
                                 Do While Targetrs.EOF = False
                                     Targetrs.Delete()
                                     My.Application.DoEvents()
-                                    ' Delete leaves no current record, so the cursor goes back to
-                                    ' the first row still matching the filter.
-                                    Targetrs.MoveFirst()
+                                    ' Delete leaves no current record, so the cursor moves on to
+                                    ' the next row still matching the filter.
+                                    Targetrs.MoveNext()
                                 Loop
                                 Targetrs.Close()
                                 Targetrs = Nothing
@@ -258,18 +259,22 @@ Public Class frmMain
 
                 Chkrs.MoveNext()
             End While
+            Catch ex As Exception
+                Label6.Text = ex.Message
+                GoTo lbl_CloseAndExit
+            End Try
 
         End If
 
         Label6.Text = "The database as been split."
-        txtDatabase.Enabled = True
-        txtTarget.Enabled = True
-        Button1.Enabled = True
-        Button2.Enabled = True
 
 ' Early exits land here too. Each close is wrapped because the object may be Nothing or already
 ' closed.
 lbl_CloseAndExit:
+        txtDatabase.Enabled = True
+        txtTarget.Enabled = True
+        Button1.Enabled = True
+        Button2.Enabled = True
 
         Try
             Targetrs.Close()
