@@ -13,6 +13,7 @@ Public Class ToolStripBoundDropdown
     End Property
     Public Property SelectedItem() As String
         Get
+            If Me.ComboBox.SelectedItem Is Nothing Then Return Nothing
             Return Me.ComboBox.SelectedItem.ToString
         End Get
         Set(ByVal value As String)
