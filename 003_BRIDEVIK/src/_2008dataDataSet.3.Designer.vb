@@ -93,8 +93,8 @@ Partial Public Class _2008dataDataSet
         fkc1.AcceptRejectRule = Global.System.Data.AcceptRejectRule.None
         fkc1.DeleteRule = Global.System.Data.Rule.Cascade
         fkc1.UpdateRule = Global.System.Data.Rule.Cascade
-        fkc2 = New Global.System.Data.ForeignKeyConstraint("FK_Owner_Property_Owner", New Global.System.Data.DataColumn() {Me.tableOwner_Property.Owner_IDColumn}, New Global.System.Data.DataColumn() {Me.tableOwner.IDColumn})
-        Me.tableOwner.Constraints.Add(fkc2)
+        fkc2 = New Global.System.Data.ForeignKeyConstraint("FK_Owner_Property_Owner", New Global.System.Data.DataColumn() {Me.tableOwner.IDColumn}, New Global.System.Data.DataColumn() {Me.tableOwner_Property.Owner_IDColumn})
+        Me.tableOwner_Property.Constraints.Add(fkc2)
         fkc2.AcceptRejectRule = Global.System.Data.AcceptRejectRule.None
         fkc2.DeleteRule = Global.System.Data.Rule.Cascade
         fkc2.UpdateRule = Global.System.Data.Rule.Cascade
