@@ -33,7 +33,7 @@ Public Class frmAlarm
         Me.TicklerBindingSource.EndEdit()
         Me.TicklerTableAdapter.Update(Me.TicklersDataSet.Tickler)
 
-        frmMain.TicklerTableAdapter.Fill(TicklersDataSet.Tickler)
+        frmMain.TicklerTableAdapter.Fill(frmMain.TicklersDataSet1.Tickler)
         frmMain.Timer1.Enabled = TimerStatus
     End Sub
 
@@ -46,7 +46,7 @@ Public Class frmAlarm
         Me.TicklerTableAdapter.Fill(Me.TicklersDataSet.Tickler)
 
         ' Only reminders for today that are not completed and have Use_Banner set are listed.
-        Me.TicklerBindingSource.Filter() = "Date_event = #" + Now.ToShortDateString + "#  and Completed=false and Use_Banner "
+        Me.TicklerBindingSource.Filter() = "Date_event = #" + Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "#  and Completed=false and Use_Banner "
         ComboBox1.SelectedIndex = 0
     End Sub
 
