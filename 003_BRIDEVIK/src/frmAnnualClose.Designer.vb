@@ -111,7 +111,7 @@ Partial Class frmAnnualClose
         'BtnOpen
         '
         Me.BtnOpen.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.CNetHelpProvider.SetHelpKeyword(Me.BtnOpen, "2008Prototype_Form_frmAnnualClose.htm#frmAnnualClose_btnClose")
+        Me.CNetHelpProvider.SetHelpKeyword(Me.BtnOpen, "2008Prototype_Form_frmAnnualClose.htm#frmAnnualClose_BtnOpen")
         Me.CNetHelpProvider.SetHelpNavigator(Me.BtnOpen, System.Windows.Forms.HelpNavigator.Topic)
         Me.BtnOpen.Location = New System.Drawing.Point(18, 69)
         Me.BtnOpen.Name = "BtnOpen"
