@@ -82,10 +82,12 @@ Public Class frmAnnualClose
         End If
 
         Dim sCOAGroupID As Guid
+        Dim dbsMain As DAO.Database = Nothing
         Try
 
 
             dbs = dbEngine.OpenDatabase(gBRIDEVIKDatabase)  'Open the database
+            dbsMain = dbs
             rs = dbs.OpenRecordset("select * from property where Group_ID = '" & guGroupID.ToString & "' order by Property_Name ASC")  'Open the list of units
             ' Every opening JE is dated exactly one year after the current Fiscal_Begin.
             dtStartNewYear = DateAdd(DateInterval.Year, 1, frmMain.CheckBookBindingSource.Current("Fiscal_Begin"))
@@ -107,6 +109,7 @@ Public Class frmAnnualClose
                 ' blocks the date change.
                 sCOAGroupID = New Guid(rs.Fields("ID").Value.ToString.Substring(7, 36))
 
+                If Not dbs Is dbsMain Then dbs.Close()
                 dbs = dbEngine.OpenDatabase(gBRIDEVIKDatabase)  'Open the database
                 'rsAccts contains the accounts of the property
                 rsAccts = dbs.OpenRecordset("Select * from GLAccts where Property_Id = '" & sCOAGroupID.ToString & "' order by Account ASC")
@@ -199,10 +202,10 @@ Public Class frmAnnualClose
 
                             dBalance = GetBalance(dStartDate, dEndDate, True, sAcct, guGroupID, sCOAGroupID, False) 'get the starting amount for next year
 
-                            If (sAcct >= strAssetLow) And (sAcct < strAssetHigh) Then 'Track the change in A for the year
+                            If (sAcct >= strAssetLow) And (sAcct <= strAssetHigh) Then 'Track the change in A for the year
                                 CreateStartingJE(guGroupID, sCOAGroupID, sAcct, dBalance, dtStartNewYear)
                                 decAsset = decAsset + dBalance
-                            ElseIf (sAcct >= strLiabilityLow) And (sAcct < strLiabilityHigh) Then
+                            ElseIf (sAcct >= strLiabilityLow) And (sAcct <= strLiabilityHigh) Then
                                 ' Liability balances are sign-reversed before posting and before
                                 ' being added to decLiab, so decLiab holds them as positive
                                 ' amounts.
@@ -210,7 +213,7 @@ Public Class frmAnnualClose
                                 CreateStartingJE(guGroupID, sCOAGroupID, sAcct, dBalance, dtStartNewYear)
                                 Debug.Print(dBalance.ToString)
                                 decLiab = decLiab + dBalance
-                            ElseIf (sAcct >= strEquityLow) And (sAcct < strEquityHigh) Then
+                            ElseIf (sAcct >= strEquityLow) And (sAcct <= strEquityHigh) Then
                                 ' Retained earnings is skipped here because it is posted once per
                                 ' property after the loop. Other equity balances are added to
                                 ' decLiab unreversed.
@@ -232,8 +235,8 @@ Public Class frmAnnualClose
 
                         rsAccts.MoveNext()
                     Loop
-                    rsAccts.Close()
                 End If
+                rsAccts.Close()
 
                 Dim decRetEarnings As Decimal = 0
                 ' Retained earnings open at assets minus the summed liabilities and equity. For
@@ -279,6 +282,16 @@ Public Class frmAnnualClose
             TextBox1.Text = "Error during Close. Please contact Technical Support'"
             Me.Refresh()
         End Try
+        Try
+            If Not dbs Is dbsMain Then dbs.Close()
+        Catch ex As Exception
+
+        End Try
+        Try
+            dbsMain.Close()
+        Catch ex As Exception
+
+        End Try
 
         rsTempAccts = Nothing
         rsAccts = Nothing
@@ -286,8 +299,8 @@ Public Class frmAnnualClose
         dbs = Nothing
         dbEngine = Nothing
 
-        ' In collapsed mode only the JEs are posted. The fiscal dates are never advanced, yet the
-        ' success message is still shown.
+        ' In collapsed mode only the JEs are posted. The fiscal dates are never advanced, and the
+        ' success message is shown when no error occurred.
         If Not Me.SplitContainer1.Panel1Collapsed Then
             If Not bError Then
                 'the actual date change part of this
@@ -321,8 +334,10 @@ Public Class frmAnnualClose
             Else
                 TextBox1.AppendText(vbNewLine & "Close Failed.")
             End If
-        Else
+        ElseIf Not bError Then
             TextBox1.AppendText(vbNewLine & "Previous year closed. Happy Fiscal New Year!")
+        Else
+            TextBox1.AppendText(vbNewLine & "Close Failed.")
         End If
 
         ToolStripStatusLabel1.Text = "Done."
