@@ -30,12 +30,15 @@ Public Class frmBackup
             Me.ToolStripStatusLabel1.Text = ""
 
             Dim sDefaultBackupPath As String = Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "Backups")
+            If Not String.IsNullOrEmpty(My.Settings.BackupPath) Then
+                sDefaultBackupPath = My.Settings.BackupPath
+            End If
             If Me.DefaultsBindingSource.Current IsNot Nothing Then
 
             End If
 
             ' BackupPathTextBox is bound to the BackupPath setting with OnPropertyChanged, so this
-            ' also overwrites the saved setting with the default folder.
+            ' also writes the saved folder, or the default folder when none is saved, to the setting.
             Me.BackupPathTextBox.Text = sDefaultBackupPath
             Me.TextBox1.Visible = True
             Me.Label2.Visible = True
@@ -78,8 +81,8 @@ Public Class frmBackup
                 ToolStripProgressBar1, False) Then
             Me.ToolStripProgressBar1.ProgressBar.Value = 100
             Me.ToolStripStatusLabel1.Text = "Backup '" + sFileName.ToString + "' Complete."
-            For i = 0 To 10000
-            Next
+            Me.Refresh()
+            System.Threading.Thread.Sleep(1000)
             Me.Dispose()
 
         Else
