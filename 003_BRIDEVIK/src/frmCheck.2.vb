@@ -70,7 +70,7 @@ Partial Public Class frmCheck
         ProgressBar2.Value = 0
         ' Rowcount is the last row index, not the number of rows. The loop below includes it.
         Rowcount = dgvManagement.Rows.Count - 1
-        Dim StepAmount As Double = Rowcount / 100
+        Dim StepAmount As Double = 100 / (Rowcount + 1)
         lstNoPay.Items.Clear()
         ' Errors is set empty once, not per row. The no-pay list shows whatever it holds after
         ' each row's total is read.
@@ -110,7 +110,7 @@ Partial Public Class frmCheck
 
                 'update the progress bar
                 ProgressBar2.Value = _
-                    ProgressBar2.Value + StepAmount
+                    Math.Min(100, CInt((i + 1) * StepAmount))
                 ProgressBar2.Update()
 
             End If
@@ -202,13 +202,14 @@ Partial Public Class frmCheck
                             UsrAcct1.Account.ToString & "'"
 
 
-                            'get the property name for the description
-                            PropName = _
-                                PropertyBindingSource.Current("Property_name")
                             'make sure propery count is one and account count is one
 
                             If PropertyBindingSource.Count = 1 _
                                 And GLAcctsBindingSource.Count = 1 Then
+
+                                'get the property name for the description
+                                PropName = _
+                                    PropertyBindingSource.Current("Property_name")
 
                                 OIncome = _
                                     modGLFunctions.GetIncomeTotal _
