@@ -18,7 +18,7 @@ Partial Public Class frmCheck
             Case "Expense"
                 iLow = frmMain.CheckBookBindingSource.Current("Expense_Low")
                 iHigh = frmMain.CheckBookBindingSource.Current("Expense_High")
-                Me.GLAcctsBindingSource.Filter = "Property_ID = '" & frmMain.PropertyBindingSource.Current("ID").ToString & "'and (Account > EL and Account < EH)"
+                Me.GLAcctsBindingSource.Filter = "Property_ID = '" & frmMain.PropertyBindingSource.Current("ID").ToString & "'and (Account > " & iLow.ToString & " and Account < " & iHigh.ToString & ")"
             ' "All" sets no filter, so the list uses whatever filter the binding source already
             ' carries from an earlier call.
             Case "All"
@@ -240,7 +240,7 @@ Partial Public Class frmCheck
                 End If
 
                 ' A null Print value is treated as printed.
-                If IsDBNull(ChecksBindingSource.Current("Print")) Or ChecksBindingSource.Current("Print") = True Then 'Printed
+                If IsDBNull(ChecksBindingSource.Current("Print")) OrElse ChecksBindingSource.Current("Print") = True Then 'Printed
                     bIsPrinted = True
                 End If
             End If
@@ -352,9 +352,9 @@ Partial Public Class frmCheck
 
             ' The date picker is shown only when the check number is, which ties both to the
             ' non-template case.
-            Due_DateDateTimePicker.Visible = Check_NbrTextBox.Visible
-            Due_DateDateTimePicker.Enabled = Not bEDIT
-            Due_DateLabel.Visible = Due_DateDateTimePicker.Visible Or cmbPeriod.Visible
+            Due_DateDateTimePicker.Visible = Check_NbrTextBox.Visible And Not Due_DateTextBox.Visible
+            Due_DateDateTimePicker.Enabled = Not bEDIT And Due_DateDateTimePicker.Visible
+            Due_DateLabel.Visible = Check_NbrTextBox.Visible Or cmbPeriod.Visible
 
             ' The cash account text is shown only when bEDIT is set. Otherwise the consolidated
             ' combo takes its place.
