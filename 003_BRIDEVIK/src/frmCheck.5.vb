@@ -199,7 +199,7 @@ Partial Public Class frmCheck
     Private Sub Check_AmtTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check_AmtTextBox.TextChanged
         EnableSave()
         ' A zero amount clears the words instead of spelling them out.
-        If CDbl(Check_AmtTextBox.Text) <> 0 Then
+        If IsNumeric(Check_AmtTextBox.Text) AndAlso CDbl(Check_AmtTextBox.Text) <> 0 Then
             lblwords.Text = ConvertNumberToWords(CDbl(Check_AmtTextBox.Text))
         Else
             lblwords.Text = ""
@@ -220,7 +220,7 @@ Partial Public Class frmCheck
         If IsNew Then
             ' Saving needs a nonzero amount and a payee, while adding an item needs only the
             ' payee.
-            If CDbl(Check_AmtTextBox.Text) <> 0 And Vendor_NameTextBox1.Text.Trim.Length > 0 Then bStatus = True
+            If (IsNumeric(Check_AmtTextBox.Text) AndAlso CDbl(Check_AmtTextBox.Text) <> 0) And Vendor_NameTextBox1.Text.Trim.Length > 0 Then bStatus = True
             btnSave.Enabled = bStatus
             btnSaveAndNew.Enabled = bStatus
             btnAddItem.Enabled = Vendor_NameTextBox1.Text.Trim.Length > 0
