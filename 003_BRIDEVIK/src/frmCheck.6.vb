@@ -395,35 +395,37 @@ Partial Public Class frmCheck
         Dim linesPerPage As Single
         Dim count As Integer
         Dim leftMargin As Integer = e.PageBounds.Top
+        Dim prnFont As New Font("Arial", 10, FontStyle.Regular)
 
 
         ' Print each line of the file. 
         yPos = 48 'PrintAmount.Height / 1.5
 
 
-        ' MarginBounds is in hundredths of an inch. For example, a 900-unit margin height gives 90
-        ' lines per page.
-        linesPerPage = e.MarginBounds.Height / 10
+        ' MarginBounds is in hundredths of an inch. Lines are 12 units apart and start below the
+        ' 60-unit heading, so only the lines that fit above the bottom margin are counted.
+        linesPerPage = Math.Floor((e.MarginBounds.Bottom - (yPos + 60)) / 12)
         count = 0
 
         ' Print each line of the file. 
 
-        e.Graphics.DrawString(Space(10) & "BRIDEVIK 10 Management Checks: Properties without a calculated payment", New Font("Arial", 10, FontStyle.Regular), Brushes.Black, _
+        e.Graphics.DrawString(Space(10) & "BRIDEVIK 10 Management Checks: Properties without a calculated payment", prnFont, Brushes.Black, _
                                     e.PageBounds.Left, yPos)
         yPos = yPos + 12
-        e.Graphics.DrawString(Space(10) & "Printed " & Now().ToShortDateString, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, _
+        e.Graphics.DrawString(Space(10) & "Printed " & Now().ToShortDateString, prnFont, Brushes.Black, _
                               e.PageBounds.Left, yPos)
         yPos = yPos + 48
         ' The loop stops at the page's line limit or at the end of lstNoPay, whichever comes
         ' first.
         While count < linesPerPage And currentitem < lstNoPay.Items.Count
-            e.Graphics.DrawString(Space(10) & lstNoPay.Items(currentitem).ToString, New Font("Arial", 10, FontStyle.Regular), _
+            e.Graphics.DrawString(Space(10) & lstNoPay.Items(currentitem).ToString, prnFont, _
                                     Brushes.Black, e.PageBounds.Left, yPos)
             yPos = yPos + 12
             count += 1
             currentitem += 1
 
         End While
+        prnFont.Dispose()
 
         ' If more lines exist, print another page. 
         If currentitem < lstNoPay.Items.Count Then
