@@ -9,7 +9,7 @@ Public Class frmCheckMaintenance
             Case 2
                 Me.Label2.Text = "This option will permanently delete all One-Time Checks, reconciled or unreconciled. Check Templates (Permanent Checks) will remain intact."
         End Select
-        Me.btnRepair.Enabled = True
+        Me.btnRepair.Enabled = (gUser.Level = gLevel.Administrator)
     End Sub
 
     Private Sub frmCheckMaintenance_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -33,7 +33,7 @@ Public Class frmCheckMaintenance
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnRepair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepair.Click
@@ -77,30 +77,32 @@ Public Class frmCheckMaintenance
                     increment = 100 / DBRS.RecordCount
                     'Loop thru checks
                     For i = DBRS.RecordCount - 1 To 0 Step -1
-                        Me.ToolStripProgressBar1.Value = Math.Min(100, Me.ToolStripProgressBar1.Value + increment)
+                        Me.ToolStripProgressBar1.Value = Math.Min(100, CInt(100 - i * increment))
                         Me.ToolStripStatusLabel1.Text = "Deleting Check # " & DBRS.Fields("Check_Nbr").Value.ToString
                         'Remove check spreads
                         StrCIQuery = "Select * from CheckItems where Check_ID ='" & DBRS.Fields("ID").Value.ToString.Substring(7, 36) & "'"
                         CIRS = IPMDB.OpenRecordset(StrCIQuery)
+                        If Not CIRS.EOF Then CIRS.MoveLast()
                         'Loop thru check spreads and delete
                         For j = CIRS.RecordCount - 1 To 0 Step -1
                             CIRS.Delete()
-                            CIRS.MoveLast()
+                            If j > 0 Then CIRS.MoveLast()
                         Next j
+                        CIRS.Close()
                         DBRS.Delete()
-                        DBRS.MoveLast()
+                        If i > 0 Then DBRS.MoveLast()
                     Next i
                     'Done
                     Me.ToolStripProgressBar1.Value = 100
                     Me.ToolStripStatusLabel1.Text = "Done."
-                    DBRS.Close()
-                    CIRS.Close()
-                    IPMDB.Close()
                 Else
                     MsgBox("There are no checks to delete.", MsgBoxStyle.OkOnly, "Delete Checks")
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Delete Checks")
+            Finally
+                If DBRS IsNot Nothing Then DBRS.Close()
+                If IPMDB IsNot Nothing Then IPMDB.Close()
             End Try
             DBRS = Nothing
             CIRS = Nothing
@@ -112,6 +114,6 @@ Public Class frmCheckMaintenance
     End Sub
 
     Private Sub UsrAcct1_ValueChanged(ByVal Acct As String, ByVal Desc As String) Handles UsrAcct1.ValueChanged
-        Me.btnRepair.Enabled = True
+        Me.btnRepair.Enabled = (gUser.Level = gLevel.Administrator)
     End Sub
 End Class
