@@ -124,6 +124,7 @@ Public Class frmCheckTemplates
                     Dim oldfilter As String = ChecksBindingSource.Filter
                     ' -- PostPayable takes a datarowview as its arg, this seems to be the way to get one
 
+                    Me.ChecksTableAdapter.Fill(Me._2008dataDataSet.Checks)
                     ChecksBindingSource.Filter = "id = '" + checkGuid.ToString + "'"
                     Dim oChk As DataRowView
                     oChk = ChecksBindingSource.Current
@@ -293,8 +294,9 @@ Public Class frmCheckTemplates
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        ' Dispose closes the form, and that still raises FormClosing, which re-enables the main
-        ' menus.
+        ' Close raises FormClosing, which re-enables the main menus, and Dispose then releases
+        ' the form.
+        Me.Close()
         Me.Dispose()
     End Sub
 
