@@ -202,7 +202,7 @@ Partial Public Class frmCheckbook
             ComboBox3.SelectedIndex = 0
             row = CType(CType(CheckBookBindingSource.Current, DataRowView).Row, _2008dataDataSet.CheckBookRow)
 
-            If Not IsDBNull(row.PrintChecks) Then
+            If Not IsDBNull(row("PrintChecks")) Then
                 If Not row.PrintChecks Then
                     cmbPrinting.Text = "Manual"
                 Else
@@ -216,7 +216,7 @@ Partial Public Class frmCheckbook
             End If
             ChangePrintStatus()
 
-            If IsDBNull(row.Business) Then
+            If IsDBNull(row("Business")) Then
                 ComboBox1.SelectedIndex = 3
             Else
                 ' This is the reverse of the mapping in ComboBox1_SelectedIndexChanged, so keep
@@ -240,7 +240,7 @@ Partial Public Class frmCheckbook
                 ComboBox1.Refresh()
             End If
 
-            If IsDBNull(row.Accounting_Method) Then
+            If IsDBNull(row("Accounting_Method")) Then
                 ComboBox9.SelectedIndex = 0
             Else
                 ComboBox9.SelectedIndex = row.Accounting_Method
