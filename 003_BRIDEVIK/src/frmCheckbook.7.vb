@@ -23,6 +23,10 @@ Partial Public Class frmCheckbook
             Case Is = "Balance Sheet Accounts"
                 AcctType = "Balance"
         End Select
+        If AcctType Is Nothing Then
+            OtherAcctsBindingSource.CancelEdit()
+            Exit Sub
+        End If
         OtherAcctsBindingSource.Current(AcctType) = True
 
         ' EndEdit pushes the pending edit from the binding source into the DataRow. Without it,
@@ -470,7 +474,7 @@ Partial Public Class frmCheckbook
         If CheckBookDataGridView.SelectedRows.Count > 0 Then CheckBookDataGridView.SelectedRows(0).Selected = False
 
         For Each row In CheckBookDataGridView.Rows
-            Desc = row.Cells(0).Value
+            Desc = Convert.ToString(row.Cells(0).Value)
 
             If Desc.ToUpper.Contains(ToolStripTextBox3.Text.ToUpper) Then
 
@@ -543,6 +547,7 @@ Partial Public Class frmCheckbook
                 dbe.SystemDB = "system.mdw"
                 db = dbe.OpenDatabase(.FileName)
                 Dim rset As DAO.Recordset
+                Try
 
                 If Not db Is Nothing Then
                     rset = db.OpenRecordset("Checkbook")
@@ -566,8 +571,10 @@ Partial Public Class frmCheckbook
                     End If
                     rset.Close()
                     rset = Nothing
-                    db.Close()
                 End If
+                Finally
+                    If Not db Is Nothing Then db.Close()
+                End Try
                 db = Nothing
                 dbe = Nothing
 
