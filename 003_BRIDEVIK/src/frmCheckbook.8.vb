@@ -157,7 +157,8 @@ Private Sub cmbPrinting_Click(ByVal sender As Object, ByVal e As System.EventArg
         Dim sAcct As String
 
         ' This uses the first cell of the first selected row, so a row must be selected.
-        ' SelectedRows(0) throws when none is.
+        ' Nothing is done when none is.
+        If GLAcctsDataGridView.SelectedRows.Count = 0 Then Exit Sub
         sAcct = GLAcctsDataGridView.SelectedRows(0).Cells(0).Value.ToString
 
         ' The default-cash flag is cleared before the MICR row is removed. GLAccts is refilled
