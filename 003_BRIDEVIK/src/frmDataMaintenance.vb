@@ -27,8 +27,9 @@ Public Class frmDataMaintenance
         Dim sql1 As String
         TextBox1.Text = ""
         db = daoEngine.OpenDatabase(modGeneral.gBRIDEVIKDatabase)
+        Try
 
-        rstq = db.OpenRecordset("select * from Checks where Post_date >= #" & Me.DateTimePicker1.Value.ToString & "# and group_ID = '" & Replace(My.Forms.frmMain.CheckBookBindingSource.Current("ID").ToString, "'", "''") & "' order by Post_Date ASC")
+        rstq = db.OpenRecordset("select * from Checks where Post_date >= #" & Me.DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and group_ID = '" & Replace(My.Forms.frmMain.CheckBookBindingSource.Current("ID").ToString, "'", "''") & "' order by Post_Date ASC")
         Do While Not rstq.EOF
 
             If rstq.Fields("Check_nbr").Value.ToString = "4722" Then
@@ -77,6 +78,7 @@ Public Class frmDataMaintenance
                         .Fields("Account").Value = rstq1.Fields("Account").Value
                         .Fields("Trans_Date").Value = rstq.Fields("Post_date").Value
                         .Fields("Debit").Value = rstq1.Fields("Amt").Value
+                        .Fields("Description").Value = rstq1.Fields("Description").Value
                         ' Total_Amt holds the full check amount, not the line amount in Debit.
                         .Fields("Total_Amt").Value = rstq.Fields("Check_Amt").Value
                         .Fields("Source_CD").Value = "CD"
@@ -137,6 +139,7 @@ Public Class frmDataMaintenance
 
         Loop
         TextBox1.AppendText("Done")
+        Finally
         Try
             rstq.Close()
         Catch ex As Exception
@@ -158,7 +161,9 @@ Public Class frmDataMaintenance
         rstq = Nothing
         rstq1 = Nothing
 
+        db.Close()
         db = Nothing
+        End Try
     End Sub
 
 
@@ -196,7 +201,7 @@ Public Class frmDataMaintenance
             db1 = daoEngine.OpenDatabase(Me.txtdb.Text)
             rstq = db.OpenRecordset("Select * from GLAccts order by property_ID ASC")
             Me.TextBox1.Text = ""
-            ' Any error ends the whole pass with no message. Rows already updated stay updated.
+            ' Any error ends the whole pass and is shown to the user. Rows already updated stay updated.
             Try
 
 
@@ -220,13 +225,13 @@ Public Class frmDataMaintenance
                                 ' Proj_Budg_ is reset to 0. Accounts with no match in the source
                                 ' database are left unchanged.
                                 rstq.Edit()
-                                If rstq1.Fields(sb).Value Is Nothing = False Then
+                                If rstq1.Fields(sb).Value Is Nothing = False AndAlso Not IsDBNull(rstq1.Fields(sb).Value) Then
                                     rstq.Fields(sr).Value = rstq1.Fields(sb).Value
                                 Else
                                     rstq.Fields(sr).Value = 0
                                 End If
 
-                                If rstq1.Fields(sp).Value Is Nothing = False Then
+                                If rstq1.Fields(sp).Value Is Nothing = False AndAlso Not IsDBNull(rstq1.Fields(sp).Value) Then
                                     rstq.Fields(sb).Value = rstq1.Fields(sp).Value
                                 Else
                                     rstq.Fields(sb).Value = 0
@@ -242,7 +247,7 @@ Public Class frmDataMaintenance
                     rstq.MoveNext()
                 Loop
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
             Try
@@ -321,7 +326,7 @@ Public Class frmDataMaintenance
                 Loop
                 Me.TextBox1.AppendText("Done" & vbCrLf)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
             Try
