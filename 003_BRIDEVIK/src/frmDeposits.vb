@@ -58,8 +58,10 @@ Public Class frmDeposits
         If gDepNum > -1 Then
             StartDepNum = gDepNum
             EndDepNum = gDepNum
+            bLoading = True
             ToolStripComboBox1.Text = "Deposited"
             ToolStripComboBox2.Text = "All #"
+            bLoading = False
         End If
         db = ws.OpenDatabase(gBRIDEVIKDatabase)
         ' Counts down, so the first row added is the highest deposit number, and a start below the
@@ -216,6 +218,7 @@ Public Class frmDeposits
         dgDeposits.Visible = ToolStripComboBox1.Text = "Deposited"
         SplitContainer1.Panel1Collapsed = ToolStripComboBox1.Text <> "Deposited"
         Label1.Visible = dgDeposits.Visible
+        ReceiptsDataGridView.Columns(0).Visible = ToolStripComboBox1.Text <> "Deposited"
         Select Case ToolStripComboBox1.Text
             Case "All"
                 ReceiptsBindingSource.Filter = "Group_Id = '" & _
@@ -279,6 +282,7 @@ Public Class frmDeposits
     End Sub
 
     Private Sub btnDrill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDrill.Click
+        If ReceiptsBindingSource.Current Is Nothing Then Exit Sub
         frmMain.DisplayReceipt("Tenant", False, ReceiptsBindingSource.Current("ID"))
     End Sub
 
