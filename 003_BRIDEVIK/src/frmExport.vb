@@ -10,6 +10,7 @@ Public Class frmExport
         Dim thisTable As TableDef
         Dim errors As String
         Dim incProgressStep As Double
+        Dim progress As Double
 
         ExportFile = System.IO.Path.Combine(txtFilePath.Text, txtExportFile.Text)
         If System.IO.File.Exists(ExportFile) = True Then
@@ -30,8 +31,8 @@ Public Class frmExport
         engine.SystemDB = "System.mdw"
         xdb = engine.OpenDatabase(gBRIDEVIKDatabase)
         ' The step is spread over every table, skipped ones included. For example, 40 tables gives
-        ' 2.5 per table. The running value is rounded to an integer each time and capped at
-        ' Maximum.
+        ' 2.5 per table. The running total is kept unrounded and rounded to an integer only
+        ' when shown, capped at Maximum.
         incProgressStep = 100 / xdb.TableDefs.Count
         ProgressBar1.Value = 0
         For Each thisTable In xdb.TableDefs
@@ -42,8 +43,8 @@ Public Class frmExport
                     ' Each table is copied into the export file with an IN clause, with single
                     ' quotes in the path doubled so the quoted literal stays valid. Only rows with
                     ' Date_Update strictly after the picked date are copied, and the date goes in
-                    ' as a #...# literal in short date form.
-                    Dim sSQL As String = "insert into " & thisTable.Name & " in '" & ExportFile.Replace("'", "''") & "' select * from " & thisTable.Name & " where Date_Update > #" & DateTimePicker1.Value.ToShortDateString & "#"
+                    ' as a #...# literal in month/day/year form.
+                    Dim sSQL As String = "insert into " & thisTable.Name & " in '" & ExportFile.Replace("'", "''") & "' select * from " & thisTable.Name & " where Date_Update > #" & DateTimePicker1.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                     xdb.Execute(sSQL)
                 End If
             Catch ex As System.Exception
@@ -53,7 +54,8 @@ Public Class frmExport
                 End If
                 errors = errors & thisTable.Name
             End Try
-            ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, CInt(ProgressBar1.Value + incProgressStep))
+            progress = progress + incProgressStep
+            ProgressBar1.Value = Math.Min(ProgressBar1.Maximum, CInt(progress))
         Next thisTable
 
         xdb.Close()
@@ -199,22 +201,24 @@ Public Class frmExport
 
         'Open import database
         Dim idb As Database
-        idb = engine.OpenDatabase(txtFilePath.Text)
         Dim dsck As Recordset
         Dim newcheckbook As System.Guid
         'Open your database
         Dim db As Database
         Dim ds As Recordset
-        Dim rsPayee As Recordset = idb.OpenRecordset("Vendor")
-        dsck = idb.OpenRecordset("Checkbook")
-        db = engine.OpenDatabase(gBRIDEVIKDatabase)
-        ds = db.OpenRecordset("Vendor")
-
-        ProgressBar1.Maximum = ds.RecordCount
+        Dim rsPayee As Recordset
 
 
         Dim i As Integer = 0
         Try
+            idb = engine.OpenDatabase(txtFilePath.Text)
+            rsPayee = idb.OpenRecordset("Vendor")
+            dsck = idb.OpenRecordset("Checkbook")
+            db = engine.OpenDatabase(gBRIDEVIKDatabase)
+            ds = db.OpenRecordset("Vendor")
+
+            ProgressBar1.Maximum = ds.RecordCount
+
             Do While Not ds.EOF
                 Dim newID As System.Guid
 
@@ -244,6 +248,7 @@ Public Class frmExport
                     Try
                         modGeneral.AddVendorYTD(newcheckbook, newID, txtFilePath.Text)
                     Catch
+                        Throw
                     End Try
                     dsck.MoveNext()
                 Loop
