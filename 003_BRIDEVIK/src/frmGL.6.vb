@@ -50,28 +50,28 @@ Partial Public Class frmGL
                 ' is 'BF'.
                 strFilter = "Group_ID= '" & selProp.ToString & _
                                       "' And Account = '" & AccountText.ToString & _
-                                      "' and (Trans_date >= #" & CurrentFYStart.Date.ToString("d") & "# and Trans_date <= #" & _
-                                      CurrentFYEnd.Date.ToString("d") & "#) and Source_cd <> 'BF'"
+                                      "' and (Trans_date >= #" & CurrentFYStart.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Trans_date <= #" & _
+                                      CurrentFYEnd.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#) and Source_cd <> 'BF'"
             Case "Previous Fiscal Year"
                 strFilter = "Group_ID= '" & selProp.ToString & _
                                       "' and Account = '" & AccountText.ToString & _
-                                      "' and (Trans_date >= #" & PreviousFYStart.Date.ToString("d") & "# and Trans_date <= #" & _
-                                      PreviousFYEnd.Date.ToString("d") & "#) and Source_cd <> 'BF'"
+                                      "' and (Trans_date >= #" & PreviousFYStart.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Trans_date <= #" & _
+                                      PreviousFYEnd.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#) and Source_cd <> 'BF'"
             Case "Previous Calendar Year"
                 strFilter = "Group_ID= '" & selProp.ToString & _
                                       "' and Account = '" & AccountText.ToString & _
-                                      "' and (Trans_date >= #" & StartDate.Date.ToString("d") & "# and Trans_date <= #" & _
-                                      EndDate.Date.ToString("d") & "#) and Source_cd <> 'BF'"
+                                      "' and (Trans_date >= #" & StartDate.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Trans_date <= #" & _
+                                      EndDate.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#) and Source_cd <> 'BF'"
             Case "Current Month"
                 strFilter = "Group_ID= '" & selProp.ToString & _
                                       "' and Account = '" & AccountText.ToString & _
-                                      "' and (Trans_date >= #" & StartOfMonth(gPostingDate).ToShortDateString & "# and Trans_date <= #" & _
-                                      EndOfMonth(gPostingDate).ToShortDateString & "#) and Source_cd <> 'BF'"
+                                      "' and (Trans_date >= #" & StartOfMonth(gPostingDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Trans_date <= #" & _
+                                      EndOfMonth(gPostingDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#) and Source_cd <> 'BF'"
             Case "Custom Dates..."
                 strFilter = "Group_ID= '" & selProp.ToString & _
                                       "' and Account = '" & AccountText.ToString & _
-                                      "' and (Trans_date >= #" & date1.DateTimePicker.Value.ToShortDateString & "# and Trans_date <= #" & _
-                                      date2.DateTimePicker.Value.ToShortDateString & "#) and Source_cd <> 'BF'"
+                                      "' and (Trans_date >= #" & date1.DateTimePicker.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Trans_date <= #" & _
+                                      date2.DateTimePicker.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#) and Source_cd <> 'BF'"
             Case Else
 
         End Select
@@ -125,21 +125,21 @@ Partial Public Class frmGL
         'set the sign according to the change in wealth
         lvl = 1
         Acct = GLAcctsBindingSource.Current("Account")
-        ' Range bounds are exclusive, so an account equal to a Low or High value gets no match and
-        ' keeps the sign of 1.
-        If Acct > CheckBookBindingSource.Current("Assets_Low") And _
-        Acct < CheckBookBindingSource.Current("Assets_High") Then
+        ' Range bounds are inclusive, so an account equal to a Low or High value falls in that
+        ' range.
+        If Acct >= CheckBookBindingSource.Current("Assets_Low") And _
+        Acct <= CheckBookBindingSource.Current("Assets_High") Then
             ' Assets and expenses are flipped so a net debit shows as positive: credits 100 and
             ' debits 250 give -150, shown as $150.00.
             lvl = -1
-        ElseIf Acct > CheckBookBindingSource.Current("Liab_Low") And _
-        Acct < CheckBookBindingSource.Current("Liab_High") Then
-        ElseIf Acct > CheckBookBindingSource.Current("Equity_Low") And _
-        Acct < CheckBookBindingSource.Current("Equity_High") Then
-        ElseIf Acct > CheckBookBindingSource.Current("Income_Low") And _
-        Acct < CheckBookBindingSource.Current("Income_High") Then
-        ElseIf Acct > CheckBookBindingSource.Current("Expense_Low") And _
-        Acct < CheckBookBindingSource.Current("Expense_High") Then
+        ElseIf Acct >= CheckBookBindingSource.Current("Liab_Low") And _
+        Acct <= CheckBookBindingSource.Current("Liab_High") Then
+        ElseIf Acct >= CheckBookBindingSource.Current("Equity_Low") And _
+        Acct <= CheckBookBindingSource.Current("Equity_High") Then
+        ElseIf Acct >= CheckBookBindingSource.Current("Income_Low") And _
+        Acct <= CheckBookBindingSource.Current("Income_High") Then
+        ElseIf Acct >= CheckBookBindingSource.Current("Expense_Low") And _
+        Acct <= CheckBookBindingSource.Current("Expense_High") Then
             lvl = -1
         End If
         txtTotal.Text = CDec(totalCred * lvl).ToString("c2")
@@ -226,9 +226,12 @@ Partial Public Class frmGL
                 Dim q() As TreeNode
                 q = TreeView1.Nodes.Find(ChildAcct, True)
 
-                ' When exactly one node already has this key, the rest of the rows at this level
-                ' are skipped.
-                If UBound(q) = 0 Then Exit For
+                ' When exactly one node already has this key, this row is skipped.
+                If UBound(q) = 0 Then
+                    i += 1
+                    TreeBindingsource.MoveNext()
+                    Continue For
+                End If
 
                 'add the new account (level 0)
                 If lvl = 0 Then
