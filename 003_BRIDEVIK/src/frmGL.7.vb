@@ -847,8 +847,8 @@ Partial Public Class frmGL
 
         While rsprop.EOF() = False
 
-            ' The bar moves by 1 per property and is capped at 100. It starts from 20.
-            ProgressBar1.Value = Min(100, ProgressBar1.Value + 1)
+            ' The bar moves by x per property and is capped at 100. It starts from 20.
+            ProgressBar1.Value = Min(100, ProgressBar1.Value + x)
             lngAcctID = 0
             ' This takes 36 characters from offset 7, the length of a Guid in hyphenated form. A
             ' shorter value throws here.
