@@ -15,9 +15,9 @@ Partial Public Class frmGL
         acct = Me.GLAcctsBindingSource.Current("Account")
         descr = Me.GLAcctsBindingSource.Current("Description")
 
-        ' Find searches the current, filtered GLAccts list for a row whose ParentAccount equals
-        ' this account. The delete is refused when it returns a position above zero.
-        Pos = GLAcctsBindingSource.Find("ParentAccount", acct)
+        ' The bound list holds only this account's rows, so the checkbook's GLAccts rows are
+        ' searched for one whose ParentAccount is this account. The delete is refused when any is.
+        Pos = Me._2008dataDataSet.GLAccts.Select("Group_ID = '" & groupid.ToString & "' and ParentAccount = '" & acct.ToString & "'").Length
         If Pos > 0 Then
             msg = "This account, '" & acct.ToString & "-" & descr & "', has child accounts totaled under it." & vbCrLf & "Please delete those accounts and try again."
             MsgBox(msg, , "Delete Account")
@@ -393,9 +393,10 @@ Partial Public Class frmGL
     Private Sub txtAmount_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmount.Validated
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecChange.Click
+        Dim oldText As String = Me.Fiscal_Start_BalanceTextBox.Text
         Try
-            ' The typed text is shown before it is parsed. If anything below throws, the empty
-            ' Catch leaves this text in place and the panel still closes.
+            ' The typed text is shown before it is parsed. If anything below throws, the Catch
+            ' puts the previous text back, reports the error and leaves the panel open.
             Me.Fiscal_Start_BalanceTextBox.Text = Me.txtAmount.Text
 
             Dim groupid, propid As System.Guid
@@ -422,7 +423,9 @@ Partial Public Class frmGL
                 Me.Fiscal_Start_BalanceTextBox.Text = amt.ToString("c2")
             End If
         Catch Ex As Exception
-
+            Me.Fiscal_Start_BalanceTextBox.Text = oldText
+            MsgBox("The starting balance could not be set." & vbCrLf & Ex.Message, , "Starting Balance")
+            Return
         End Try
         pnlChangeStart.Visible = False
     End Sub
