@@ -91,6 +91,7 @@ Partial Public Class frmImport
     ' From here on, any runtime error jumps to debugger, which names the step in Val. Set Val
     ' before each call so the message points at the right step.
     On Error GoTo debugger
+    Val = "Checkbooks"
     ' Steps run in this fixed order. A False from any step skips all later steps, and the cleanup
     ' below runs either way.
     If AppendCheckbook(dbOld, dbNew) Then
