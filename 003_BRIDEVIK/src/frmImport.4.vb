@@ -35,6 +35,10 @@ Partial Public Class frmImport
             Do While Not delimitedReader.EndOfData
                 Try
                     CurrentRecord = delimitedReader.ReadFields()
+                    If CurrentRecord.Length < nbrFields Then
+                        MsgBox("Line " & String.Join(",", CurrentRecord) & " has too few fields and will be skipped.")
+                        Continue Do
+                    End If
                     DataGridView1.Rows.Add()
                     For i As Integer = 0 To nbrFields - 1
                         DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(i).Value = CurrentRecord(i)
@@ -82,6 +86,8 @@ Partial Public Class frmImport
                     CurrentRecord = delimitedReader.ReadFields()
                     If lngNbrRecords = 0 Then
                         STR = CurrentRecord(0)
+                    ElseIf CurrentRecord.Length < nbrFields Then
+                        MsgBox("Line " & String.Join(",", CurrentRecord) & " has too few fields and will be skipped.")
                     ElseIf lngNbrRecords > 0 Then
                         DataGridView1.Rows.Add()
                         For i As Integer = 0 To nbrFields - 1
@@ -501,26 +507,29 @@ Microsoft.VisualBasic.FileIO.TextFieldParser(ImportTemplate)
         Dim linesPerPage As Single
         Dim linecount As Integer
         Dim i As Integer
+        Dim fnt As New Font("Arial", 10, FontStyle.Regular)
 
         linecount = e.PageBounds.Top
-        ' Lines per page is the margin height divided by 10. For example, a 900-unit margin allows
-        ' 90 error lines. Lines are drawn 12 units apart, starting below a three-line header at
+        ' Lines per page is set again once the header is drawn, from the room left above the
+        ' bottom margin. Lines are drawn 12 units apart, starting below a three-line header at
         ' 48.
         linesPerPage = e.MarginBounds.Height / 10
         linecount = 48
-        e.Graphics.DrawString(Space(10) & "BRIDEVIK 10 Lockbox Import Errors", New Font("Arial", 10, FontStyle.Regular), Brushes.Black, e.PageBounds.Left, linecount)
+        e.Graphics.DrawString(Space(10) & "BRIDEVIK 10 Lockbox Import Errors", fnt, Brushes.Black, e.PageBounds.Left, linecount)
         linecount = linecount + 12
-        e.Graphics.DrawString(Space(10) & "Printed " & Now.ToShortDateString, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, e.PageBounds.Left, linecount)
+        e.Graphics.DrawString(Space(10) & "Printed " & Now.ToShortDateString, fnt, Brushes.Black, e.PageBounds.Left, linecount)
         linecount = linecount + 12
-        e.Graphics.DrawString(Space(10) & "File: " + Me.txtImportFile.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, e.PageBounds.Left, linecount)
+        e.Graphics.DrawString(Space(10) & "File: " + Me.txtImportFile.Text, fnt, Brushes.Black, e.PageBounds.Left, linecount)
         ' Leaves a gap after the header. The first error line is drawn at 120.
         linecount = linecount + 48
+        linesPerPage = Math.Floor((e.MarginBounds.Bottom - linecount) / 12)
         Do While i < linesPerPage And currentitem < lstError.Items.Count
-            e.Graphics.DrawString(Space(10) & lstError.Items.Item(currentitem).ToString, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, e.PageBounds.Left, linecount)
+            e.Graphics.DrawString(Space(10) & lstError.Items.Item(currentitem).ToString, fnt, Brushes.Black, e.PageBounds.Left, linecount)
             linecount = linecount + 12
             i = i + 1
             currentitem = currentitem + 1
         Loop
+        fnt.Dispose()
         ' Another page is requested while error entries remain. The document is disposed after the
         ' last page.
         If currentitem < lstError.Items.Count Then
