@@ -6,7 +6,7 @@ Public Class frmLateCharges
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
     Dim bLoading As Boolean = False
     Private Sub SetFilter()
@@ -34,7 +34,7 @@ Public Class frmLateCharges
                 Next
                 ' The parentheses keep the OR list together before the "and" conditions are
                 ' appended. Without them, "and" would bind only to the last Property_ID term.
-                If cnt > 0 Then strtemp = "(" & strtemp & ")"
+                If cnt > 0 Then strtemp = "(" & strtemp & ")" Else strtemp = "false"
                 strfilter = strtemp
 
         End Select
@@ -46,7 +46,7 @@ Public Class frmLateCharges
         TenantBindingSource.Filter = strfilter & _
          " and status =0 and Current_Balance >= " & _
          Me.NumericUpDown3.Value.ToString & _
-         "  and late_date < = #" & gPostingDate.ToShortDateString & "# and NoLateFee = false"
+         "  and late_date < = #" & gPostingDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and NoLateFee = false"
 
         ' The button's state follows the filtered row count, so an empty list cannot be processed.
         btnProcess.Enabled = TenantDataGridView.Rows.Count > 0
@@ -204,16 +204,18 @@ Public Class frmLateCharges
         If txtFlat.Text > "" Then
             ' A zero value converts to False, so zero is left as typed. A nonzero value is
             ' reformatted as currency, for example 25 becomes $25.00.
-            If Convert.ToBoolean(CDec(txtFlat.Text)) Then
-                txtFlat.Text = CDec(txtFlat.Text).ToString("c2")
+            Dim dFlat As Decimal
+            If Decimal.TryParse(txtFlat.Text, System.Globalization.NumberStyles.Currency, Nothing, dFlat) AndAlso Convert.ToBoolean(dFlat) Then
+                txtFlat.Text = dFlat.ToString("c2")
             End If
         End If
     End Sub
 
     Private Sub txtDaily_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDaily.Validating
         If txtDaily.Text > "" Then
-            If Convert.ToBoolean(CDec(txtDaily.Text)) Then
-                txtDaily.Text = CDec(txtDaily.Text).ToString("c2")
+            Dim dDaily As Decimal
+            If Decimal.TryParse(txtDaily.Text, System.Globalization.NumberStyles.Currency, Nothing, dDaily) AndAlso Convert.ToBoolean(dDaily) Then
+                txtDaily.Text = dDaily.ToString("c2")
             End If
         End If
 
@@ -243,6 +245,7 @@ Public Class frmLateCharges
         Me.NumericUpDown1.Enabled = False
         Me.Button2.Enabled = False
         Me.Button3.Enabled = False
+        Me.DateTimePicker1.Enabled = False
         Me.TenantDataGridView.Visible = False
         ' TextBox1 was sized and placed over the grid in Load, so the log replaces the list.
         Me.TextBox1.Visible = True
