@@ -32,6 +32,7 @@ Public Class frmListAccounts
             Me.Cursor = Cursors.WaitCursor
 
             initing = True
+            Try
 
             ' Sorting by account keeps child accounts right under their parent so the level indent
             ' reads as a tree.
@@ -77,15 +78,16 @@ Public Class frmListAccounts
                     If strTempAcct > "" Or CBool(dvRow("DefaultCash")) Then strTempAcct = "*"
                     stract = strpre & dvRow("Account").ToString & " " & dvRow("Description").ToString & strTempAcct
                     If prev > 0 Then
-                        strcol2 = CType(dvRow("Mtd_total"), Decimal).ToString("C2")
-                        If Not IsDBNull(dvRow("ytd_total")) Then strcol3 = CType(dvRow("ytd_total"), Decimal).ToString("C2")
+                        If IsDBNull(dvRow("Mtd_total")) Then strcol2 = "" Else strcol2 = CType(dvRow("Mtd_total"), Decimal).ToString("C2")
+                        If Not IsDBNull(dvRow("ytd_total")) Then strcol3 = CType(dvRow("ytd_total"), Decimal).ToString("C2") Else strcol3 = ""
                         ' Current balance is the fiscal start balance plus year-to-date, e.g. 1000
                         ' + 250 shows $1,250.00.
-                        If Not IsDBNull(dvRow("ytd_total")) Then strcurbal = CType((dvRow("Fiscal_Start_Balance") + dvRow("ytd_total")), Decimal).ToString("C2")
+                        If Not IsDBNull(dvRow("ytd_total")) Then strcurbal = CType((dvRow("Fiscal_Start_Balance") + dvRow("ytd_total")), Decimal).ToString("C2") Else strcurbal = ""
                         strcol1 = stract
                     Else
                         strcol2 = ""
                         strcol3 = ""
+                        strcurbal = ""
                         strcol1 = stract
                     End If
                     strPropName = FindPropertyname(dvRow("Property_ID").ToString)
@@ -102,8 +104,10 @@ Public Class frmListAccounts
             Next
             prev = prev + 1
             Me.GLAcctsBindingSource.Filter = "GROUP_id = '" & Me.CheckBookBindingSource.Current("ID").ToString & "' and Property_ID ='" & defaultProp.ToString & "' and Level = '" & prev & "'"
-            Me.Cursor = Cursors.Default
-            initing = False
+            Finally
+                Me.Cursor = Cursors.Default
+                initing = False
+            End Try
         End If
     End Sub
 
