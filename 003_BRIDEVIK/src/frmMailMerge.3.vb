@@ -58,7 +58,7 @@ Partial Public Class frmMailMerge
                         i = i + 1
                     Next
                     Filter = strProp
-                    PropertyFilter = strProp & " or (Group_ID = '" & Group.ToString & "' and status=0) or (status = -1)"
+                    PropertyFilter = If(strProp.Length > 0, strProp & " or ", "") & "(Group_ID = '" & Group.ToString & "' and status=0) or (status = -1)"
 
             End Select
             ' Only the first visible grid in this order gets a filter, so the ElseIf order decides
@@ -137,7 +137,7 @@ Partial Public Class frmMailMerge
             lblStatus.Refresh()
             ProgressBar1.Value = Max(0, Min(100, percent))
         End If
-        If lblStatus.Visible Then Me.Cursor = Cursors.WaitCursor Else Me.Cursor = Cursors.Default
+        If If(Me.WizardPage6.Visible, lblStatus2.Visible, lblStatus.Visible) Then Me.Cursor = Cursors.WaitCursor Else Me.Cursor = Cursors.Default
         frmMain.lblstatus.Text = Status
     End Sub
     Private Sub WizardTemplate1_CancelClick() Handles WizardTemplate1.CancelClick
@@ -213,6 +213,7 @@ Partial Public Class frmMailMerge
                 wordDoc.SaveAs(docFilename)
             End If
             wordapp.Visible = True
+            If Not openfile Then
 
             ' activate the window that hosts the doc
             wordDoc.Activate()
@@ -250,6 +251,7 @@ Partial Public Class frmMailMerge
                             MsgBox(ex1.Message, MsgBoxStyle.OkOnly, "BRIDEVIK Mail Merge")
                     End Select
                 End Try
+            End If
             End If
             If openfile Then
                 updateStatus("Merge Failed.", 1)
