@@ -96,7 +96,7 @@ Partial Public Class frmMain
 					' are left out.
 					Filter = "date_event > '" & Now.ToString("d") & "' and date_event <  '" & DateAdd(DateInterval.Day, 7, Now).ToString("d") & "'"
 				Case "This Month"
-					Filter = "date_event > '" & Now.ToString & "' and date_event <  '" & DateAdd(DateInterval.Month, 1, Now).ToString("d") & "'"
+					Filter = "date_event > '" & Now.ToString("d") & "' and date_event <  '" & DateAdd(DateInterval.Month, 1, Now).ToString("d") & "'"
 				Case "Last Week"
 					Filter = "date_event > '" & DateAdd(DateInterval.Day, -7, Now).ToString("d") & "' and date_event <  '" & Now.ToString("d") & "'"
 				Case "Last Month"
