@@ -457,8 +457,8 @@ Partial Public Class frmMain
         ' Readme.rtf is read from the application's own folder. When the file is missing,
         ' placeholder text is shown instead.
         lFileName = Path.Combine(My.Application.Info.DirectoryPath, "Readme.rtf")
-        ' A load failure is caught here, so Show is never reached. No window appears and no
-        ' message is shown.
+        ' A load failure is caught here, so Show is never reached. A message reports the
+        ' error instead.
         Try
             With frmText
                 .MdiParent = Me
@@ -472,6 +472,7 @@ Partial Public Class frmMain
             End With
         Catch ex As Exception
             lErr = ex
+            MsgBox(lErr.Message, MsgBoxStyle.Exclamation, "Update History")
         End Try
     End Sub
     Private Sub UsersGuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
@@ -626,6 +627,7 @@ Partial Public Class frmMain
             ' against the process's current directory, not the program folder.
             DBEng.SystemDB = "System.mdw"
             db = DBEng.OpenDatabase(gBRIDEVIKDatabase)
+            Try
             ' An empty name makes this a temporary QueryDef that is never saved in the database.
             ' The group ID goes in as a parameter rather than being spliced into the SQL, so
             ' quotes in the ID cannot change the statement.
@@ -638,9 +640,11 @@ Partial Public Class frmMain
             ' even before it is fully populated. So the "> 0" test is reliable, but the count
             ' itself may not be the full total.
             CountInvoices = rs.RecordCount > 0
-            rs.Close()
-            qd.Close()
-            db.Close()
+            Finally
+                If rs IsNot Nothing Then rs.Close()
+                If qd IsNot Nothing Then qd.Close()
+                db.Close()
+            End Try
             rs = Nothing
             qd = Nothing
             db = Nothing
