@@ -185,35 +185,35 @@ Partial Public Class frmMain
                         ' If date = today and complete = false then 
                         ' task pending
                         sFilter = "(completed=false) and  date_event = #" & _
-                                  Now.ToShortDateString & "#"
+                                  Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
                     Case "This Week"
                         ' if current day + 7 >= date_event
                         sFilter = "(completed=false) and date_event <  #" & _
-                                   DateAdd(DateInterval.Day, 7, Now).ToShortDateString + "#"
+                                   DateAdd(DateInterval.Day, 7, Now).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "#"
                     Case "This Month"
                         ' if current day + 30 >= date_event
                         sFilter = "(completed=false) and  date_event <  #" & _
-                                  DateAdd(DateInterval.Month, 1, Now).ToShortDateString + "#"
+                                  DateAdd(DateInterval.Month, 1, Now).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "#"
                     Case "Last Week"
                         ' if current day - 7 <= date_event and current > date_event
                         sFilter = " date_event >= #" & _
-                                 DateAdd(DateInterval.Day, (-7), Now).ToShortDateString _
+                                 DateAdd(DateInterval.Day, (-7), Now).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) _
                                  + "# and date_event <  #" & _
-                                   Now.ToShortDateString + "#"
+                                   Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "#"
                     Case "Last Month"
                         ' if current day - 30 >= date_event and current date >
                         ' date_event
                         sFilter = "date_event >= #" & _
-                                  DateAdd(DateInterval.Month, (-1), Now).ToShortDateString _
+                                  DateAdd(DateInterval.Month, (-1), Now).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) _
                                   + "# and date_event <  #" & _
-                                     Now.ToShortDateString + "#"
+                                     Now.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) + "#"
                     Case "Dates..."
                         ToolStrip2.Visible = True
                         ' Both ends are exclusive, so tasks on either picked date are left out.
                         sFilter = "(completed=false) and (date_event > #" & _
-                                  date1.DateTimePicker.Value.ToShortDateString & _
+                                  date1.DateTimePicker.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & _
                                       "# and date_event <  #" & _
-                                      date2.DateTimePicker.Value.ToShortDateString & "#)"
+                                      date2.DateTimePicker.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#)"
 
                 End Select
 
