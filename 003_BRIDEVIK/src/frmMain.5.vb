@@ -128,6 +128,7 @@ Partial Public Class frmMain
 			UnitsToolStripMenuItem1.Enabled = IsDB And hasProp And gUser.Access_Unit
 			TenantsToolStripMenuItem2.Enabled = IsDB And hasUnit And gUser.Access_Tenant
 			btnReceipt.Enabled = IsDB And hasTenant And gUser.Access_Receivable
+			ReceiveTenantPaymentToolStripMenuItem.Enabled = btnReceipt.Enabled
 			btnTenant.Enabled = IsDB And hasUnit And gUser.Access_Tenant
 			btnUnit.Enabled = IsDB And hasProp And gUser.Access_Unit
 			MoveIn.Enabled = IsDB And gUser.Access_Tenant And hasUnit And gUser.Edit_Tenant
@@ -157,10 +158,14 @@ Partial Public Class frmMain
 					MoveOut.Visible = False
 					ShortTermReceiptsToolStripMenuItem.Visible = False
 				ElseIf CheckBookBindingSource.Current("Business") = uBusType.MobileHome Then
+					btnTenant.Text = "Tenants"
 					btnProperty.Text = "Parks"
 					ddProperties.ToolTipText = "Select a Park"
 					lblProp.Text = " Park:"
 					GenerateMonthlyChargesToolStripMenuItem.Text = "Create Recurring &Charges (Rent)"
+					MoveIn.Visible = True
+					MoveOut.Visible = True
+					ShortTermReceiptsToolStripMenuItem.Visible = True
 				Else
 					btnTenant.Text = "Tenants"
 					btnProperty.Text = "Properties"
@@ -191,18 +196,21 @@ Partial Public Class frmMain
 				PostMiscD.Enabled = (CountPostableMD(CheckBookBindingSource.Current("ID"), _2008dataDataSet) > 0) And gUser.Access_Posting
 				EditOrDeleteJournalEntriesToolStripMenuItem.Enabled = PostJournalEntriesToolStripMenuItem.Enabled
 				EditOrDeleteRecurringJournalEntriesToolStripMenuItem.Enabled = PostRecurringJournalEntriesToolStripMenuItem.Enabled
-				' With no current property, the Direct Deposits item keeps its previous enabled
-				' state.
+				' With no current property, the Direct Deposits item is disabled.
 				If Not IsNothing(PropertyBindingSource.Current) Then
 					PostDirectDepositsToolStripMenuItem.Enabled = (CountPostableDirectDeposits(CheckBookBindingSource.Current("ID"), PropertyBindingSource.Current("ID"), _2008dataDataSet) > 0) And gUser.Access_Posting
+				Else
+					PostDirectDepositsToolStripMenuItem.Enabled = False
 				End If
 				' Only an Administrator can close the year, and only while PostAfterDate is before
 				' Fiscal_Begin.
 				ClosePreviousFiscalYearToolStripMenuItem.Enabled = (gUser.Level = gLevel.Administrator) And
 					(CheckBookBindingSource.Current("PostAfterDate") < CheckBookBindingSource.Current("Fiscal_Begin"))
 			Else
-				' PostMiscD and the recurring journal edit item are not reset here and keep their
-				' last state.
+				' Every posting item, including PostMiscD and the recurring journal edit item, is
+				' reset here.
+				PostMiscD.Enabled = False
+				EditOrDeleteRecurringJournalEntriesToolStripMenuItem.Enabled = False
 				PostPayablesToolStripMenuItem.Visible = False
 				PostReceivablesToolStripMenuItem.Visible = False
 				PostReceivablesToolStripMenuItem.Enabled = False
