@@ -202,12 +202,13 @@ Partial Public Class frmMain
     Sub UpdateData()
         ' stop the Timer 
         Timer1.Enabled = False
-
-        Me.TicklerTableAdapter.Connection.ConnectionString = TicklerConnection
-        Me.TicklerTableAdapter.Fill(Me.TicklersDataSet1.Tickler)
-
-        ' start it up again
-        Timer1.Enabled = True
+        Try
+            Me.TicklerTableAdapter.Connection.ConnectionString = TicklerConnection
+            Me.TicklerTableAdapter.Fill(Me.TicklersDataSet1.Tickler)
+        Finally
+            ' start it up again
+            Timer1.Enabled = True
+        End Try
     End Sub
 
     Private Sub CheckEvents()
@@ -223,8 +224,9 @@ Partial Public Class frmMain
         End If
         Try
             For Each drv In TicklerBindingSource1
-                ' "And" evaluates both fields every time. An error from any row ends the pass in
-                ' the empty Catch.
+                ' "And" evaluates both fields every time. An error from a row is reported and
+                ' the pass goes on with the next row.
+                Try
                 If drv.Item("Completed") = False And _
                  drv.Item("Use_Banner") Then
                     If Not IsDBNull(drv.Item("Date_Event")) Then
@@ -248,11 +250,15 @@ Partial Public Class frmMain
                         End If
                     End If
                 End If
+                Catch rowEx As Exception
+                    HandleError(rowEx)
+                End Try
             Next
             ' 300000 ms is five minutes. The interval is set only after a pass finishes without
             ' error, and each pass opens a new alarm window for every matching reminder again.
             Timer1.Interval = 300000
         Catch ex As Exception
+            HandleError(ex)
         End Try
     End Sub
 
