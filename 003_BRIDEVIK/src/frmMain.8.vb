@@ -69,6 +69,7 @@ Partial Public Class frmMain
 
                     Dim DBConnection As New OleDb.OleDbConnection(DataConnection)
                     DBConnection.Open()
+                    Try
                     'GetOleDbSchemaTables in OLE DB uses two parameters:
                     Dim schemaGuid As New Guid("947bb102-5d43-11d1-bdbf-00c04fb92675")
                     Dim sLocalName As String = My.Computer.Name
@@ -94,7 +95,9 @@ Partial Public Class frmMain
                         lblstatus.Text = "Open Database Failed"
                         Exit Function
                     End If
-                    DBConnection.Close()
+                    Finally
+                        DBConnection.Close()
+                    End Try
                 End If
                 'Check if it is the wrong data
                 If Is2007(NewDB) Then
