@@ -39,7 +39,7 @@ Partial Public Class frmMain
             If Not dbDefaultBindingSource.Current Is Nothing Then
                 ' Going through ToShortDateString drops the time part, so only the date is stored.
                 dbDefaultBindingSource.Current("PostingDate") = CDate(gPostingDate.ToShortDateString)
-                dbDefaultBindingSource.Current("version") = My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.MajorRevision.ToString & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
+                dbDefaultBindingSource.Current("version") = My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
                 dbDefaultBindingSource.Current("Last_Ckbook") = ddCheckbooks.Text
                 dbDefaultBindingSource.Current("Last_Property") = ddProperties.Text
 
@@ -543,6 +543,7 @@ Partial Public Class frmMain
             End With
             AddHandler date2.DateTimePicker.ValueChanged, AddressOf ticklerDateChanged
 
+            ToolStrip2.Items.Add(dStartDate)
             ToolStrip2.Items.Add(date1)
             ToolStrip2.Items.Add(dEndDate)
             ToolStrip2.Items.Add(date2)
@@ -586,6 +587,7 @@ Partial Public Class frmMain
             EnableInterface()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
             Exit Sub
         End Try
 
