@@ -1033,7 +1033,8 @@ Partial Class frmMain
         'RestoreDatabaseToolStripMenuItem
         '
         Me.RestoreDatabaseToolStripMenuItem.Name = "RestoreDatabaseToolStripMenuItem"
-        Me.RestoreDatabaseToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
+        Me.RestoreDatabaseToolStripMenuItem.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+            Or System.Windows.Forms.Keys.R), System.Windows.Forms.Keys)
         Me.RestoreDatabaseToolStripMenuItem.Size = New System.Drawing.Size(239, 22)
         Me.RestoreDatabaseToolStripMenuItem.Text = "&Restore BRIDEVIK Backup..."
         '
