@@ -63,12 +63,18 @@ Public Class frmMassCharges
 
                     cnt += 1
                 Next
-                strSQL = strSQL & "(" & descript & ")"
+                strSQL = strSQL & If(cnt > 0, "(" & descript & ")", "False")
             End If
+            Try
             Tenants = db.OpenRecordset(strSQL)
             tcharge = db.OpenRecordset("Tcharge")
             lblStatus.Text = ""
             lblStatus.Visible = True
+            ' A dynaset counts only the records visited so far, so visit them all first.
+            If Not Tenants.EOF Then
+                Tenants.MoveLast()
+                Tenants.MoveFirst()
+            End If
             Me.ProgressBar1.Maximum = Tenants.RecordCount
             Me.ProgressBar1.Visible = True
             Me.ProgressBar1.Value = 0
@@ -81,9 +87,11 @@ Public Class frmMassCharges
                 Me.BuildCharge(Tenants, tcharge)
                 Tenants.MoveNext()
             Loop
-            Tenants.Close()
-            tcharge.Close()
+            Finally
+            If Not Tenants Is Nothing Then Tenants.Close()
+            If Not tcharge Is Nothing Then tcharge.Close()
             db.Close()
+            End Try
         End If
 
         ' Releases the COM references after the recordsets and database are closed.
@@ -109,8 +117,8 @@ Public Class frmMassCharges
 
         ' Nested calls return at once while bUpdating is set.
         If bUpdating Then Exit Sub
-        bUpdating = True
         If TChargeBindingSource.Current Is Nothing Then Exit Sub
+        bUpdating = True
         Dim bIsPending As Boolean = False
 
         Chg_DateDateTimePicker.Enabled = IsNew
@@ -691,7 +699,7 @@ Public Class frmMassCharges
             End If
             ' The round trip through ToShortDateString drops the time of day.
             .Fields("Chg_Date").Value = CDate(Me.Chg_DateDateTimePicker.Value.ToShortDateString)
-            .Fields("account").Value = acctnum.Trim
+            If Not acctnum Is Nothing Then .Fields("account").Value = acctnum.Trim
             .Fields("Type").Value = type
             ' Unposted, as the posting list finds it (PostStatus = 0), unless posted below.
             .Fields("poststatus").Value = 0
