@@ -167,7 +167,8 @@ Public Class frmMiscDisbursement
             ' Stays True if anything above threw, so Undo remains available.
             bCancelable = False
         Catch ex As Exception
-
+            If strfilter IsNot Nothing Then ONjournalBindingSource.Filter = strfilter
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -182,6 +183,7 @@ Public Class frmMiscDisbursement
     End Sub
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         writeMD()
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub ONjournalBindingNavigator_RefreshItems(ByVal sender As Object, ByVal e As System.EventArgs) Handles ONjournalBindingNavigator.RefreshItems
@@ -247,14 +249,14 @@ Public Class frmMiscDisbursement
     End Sub
 
     Private Sub DebitTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DebitTextBox.TextChanged
-        ' Button states refresh on typing only for forms opened with SetNew.
-        If bSetNew Then
+        ' Button states refresh on typing for forms opened with SetNew or while a new entry is pending.
+        If bSetNew Or bCancelable Then
             enableinterface()
         End If
     End Sub
 
     Private Sub DescriptionTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DescriptionTextBox.TextChanged
-        If bSetNew Then
+        If bSetNew Or bCancelable Then
             enableinterface()
         End If
     End Sub
