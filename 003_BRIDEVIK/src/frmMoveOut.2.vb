@@ -16,6 +16,7 @@ Partial Public Class frmMoveOut
 
     ''' <summary>
     ''' Returns True whenever it finishes, even when the amount box is empty and nothing is created.
+    ''' Returns False without creating anything when the amount box does not hold a number.
     ''' </summary>
     Function CreateReceipt() As Boolean
         CreateReceipt = False
@@ -23,8 +24,9 @@ Partial Public Class frmMoveOut
         Dim ires As Decimal
         ' A text comparison with the empty string, so any non-empty amount starts a receipt.
         If Check_AmtTextBox.Text > "" Then
+            If Not IsNumeric(Check_AmtTextBox.Text) Then Exit Function
             ' Only sets the flag when the amount covers the total due; it is not cleared here.
-            If CDec(Check_AmtTextBox.Text) >= CDec(txtTtlDue2.Text) Then
+            If IsNumeric(txtTtlDue2.Text) AndAlso CDec(Check_AmtTextBox.Text) >= CDec(txtTtlDue2.Text) Then
                 bTotalReceived = True
             End If
 
@@ -64,14 +66,12 @@ Partial Public Class frmMoveOut
                     ' Charges with a null Charge or AmtApplied are skipped and get no item.
                     If Not IsDBNull(drv("Charge")) And Not IsDBNull(drv("AmtApplied")) Then
                         If drv("Charge") > drv("AmtApplied") Then
-                            ' Counts every open charge, including ones that get nothing once the
-                            ' payment runs out. For example, open balances 100, 50 and 30 with a
-                            ' check of 120 produce items of 100 and 20, but camItems is 3.
-                            camItems = camItems + 1
                             ' Caps each item at the smaller of the open balance and what is left
                             ' of the check.
                             iamt = Min(drv("charge") - drv("AmtApplied"), ires)
                             If iamt > 0 Then
+                                ' Counts only the charges that receive an item.
+                                camItems = camItems + 1
                                 ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                                 ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
                                 ' The item names the charge it pays (its ID), as the receipt form's items do.
