@@ -560,7 +560,7 @@ Partial Class frmNameLookup
         '
         'frmNameLookup
         '
-        Me.AcceptButton = Me.Cancel
+        Me.AcceptButton = Me.BtnSearch
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackgroundImage = My.Resources.Resources.backgrounda
