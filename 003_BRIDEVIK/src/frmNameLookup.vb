@@ -97,6 +97,7 @@ Public Class frmNameLookup
                 strFilter &= " Surname like  '" & searchText & "' or Surname2 like '" & searchText & "'"
             End If
         End If
+        If strFilter = "" Then Exit Sub
 
         ' This replaces the load filter, so the non-empty display name condition no longer applies
         ' after a search.
