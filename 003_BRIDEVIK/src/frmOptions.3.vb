@@ -16,7 +16,7 @@ Partial Public Class frmOptions
 
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             ' The window is hidden before the database work so it vanishes at once while the wait
-            ' cursor covers the save. Any exception here is swallowed by the empty Catch blocks.
+            ' cursor covers the save. A failed save is reported; other exceptions here are swallowed.
             Me.Hide()
             Try
                 ' An empty gBRIDEVIKDatabase means no connection. Nothing is stamped or saved, and the
@@ -55,7 +55,7 @@ Partial Public Class frmOptions
                         Me.ViolationRulesBindingSource.EndEdit()
                         Me.dbDefaultBindingSource.EndEdit()
                         ' The updates run in this order. If one fails, the rest are skipped
-                        ' without notice.
+                        ' and the error is shown to the user.
                         Me.UserTableAdapter.Update(Me._2008dataDataSet.Users)
                         Me.ViolationRulesTableAdapter.Update(Me._2008dataDataSet.ViolationRules)
                         Me.ViolationMasterTableAdapter.Update(Me._2008dataDataSet.ViolationMaster)
@@ -67,7 +67,7 @@ Partial Public Class frmOptions
 
 
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 End If
                 ' Any non-empty string compares greater than "". The main window keeps its own
@@ -93,9 +93,9 @@ Partial Public Class frmOptions
 
     Private Sub Options_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Static keeps the last label setting applied by this form instance. Toolbars and height
-        ' are recomputed only when the main menu's Show Labels check differs from it. It starts
-        ' False, so with labels off the first Load skips the resize.
+        ' are recomputed on the first Load and when the main menu's Show Labels check differs from it.
         Static bShowLabels As Boolean
+        Static bFirstLoad As Boolean = True
 
         CenterPanel(SplitContainer5, Me.pnlEvent, 0.5)
 
@@ -111,7 +111,8 @@ Partial Public Class frmOptions
         Me.BindingNavigator3.Visible = True
         Me.BindingNavigator4.Visible = True
 
-        If bShowLabels <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+        If bFirstLoad OrElse bShowLabels <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+            bFirstLoad = False
             'MATS - make options window shorter if we are showing both tabs and labels
             ' accounts for menu changes
             bShowLabels = frmMain.ShowLabelsToolStripMenuItem.Checked
