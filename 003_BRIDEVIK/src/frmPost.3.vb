@@ -49,6 +49,7 @@ Partial Public Class frmPost
         OldFilter = TChargeBindingSource.Filter
 
         db = dbe.OpenDatabase(gBRIDEVIKDatabase)
+        Try
         For i = 0 To k
             ' The ID is parsed as a Guid before it goes into the Jet GUID literal, so a cell that
             ' is not a GUID throws here rather than producing a bad query. This loop has no
@@ -65,12 +66,12 @@ Partial Public Class frmPost
                 tennant_id = New System.Guid(rs("Tenant_ID").Value.ToString.Substring(7, 36))
 
                 ' With RadioButton2 the picker date is used for every item. Otherwise the chg_date
-                ' of the binding source's current row is used. Going through ToShortDateString
+                ' of the item's own record is used. Going through ToShortDateString
                 ' drops the time part.
                 If RadioButton2.Checked Then
                     PostingDate = CDate(DateTimePicker1.Value.ToShortDateString)
                 Else
-                    PostingDate = CDate(TChargeBindingSource.Current("chg_date").ToShortDateString)
+                    PostingDate = CDate(CDate(rs("chg_date").Value).ToShortDateString)
                 End If
                 If PostAccrualCharges(rs, PostingDate) Then
                     If rs("Type").Value = 2 Then
@@ -80,7 +81,7 @@ Partial Public Class frmPost
                         ' applied amount.
                         If rs("Account").Value = GetDefaultAccount(GL_ID, AcctType.PrePaid) Then
                         Else
-                            Charges.Filter = "RecNum = " & TChargeBindingSource.Current("CAMID")
+                            Charges.Filter = "RecNum = " & rs("CAMID").Value
                             AmountToApply = Charges.Current("AmtApplied") + rs("Payment").Value
                             ' The applied amount is capped at the charge. For example, 80 already
                             ' applied plus a 50 payment on a 100 charge gives Min(100, 130) = 100.
@@ -117,6 +118,7 @@ Partial Public Class frmPost
                     ToolStripStatusLabel1.Text = "Posted."
                 Else
                     j = j + 1
+                    rs.Close()
                 End If
 
                 ' This runs for every record that was found, whether or not PostAccrualCharges
@@ -125,6 +127,7 @@ Partial Public Class frmPost
 
             Else
                 j = j + 1
+                rs.Close()
             End If
             ' Only ticked rows are processed, so i + 1 never exceeds the row count. The bar is set
             ' to its maximum after the loop.
@@ -137,6 +140,7 @@ Partial Public Class frmPost
         If k + 1 - j > 1 Then msg = "items"
 
         ProgressBar1.Value = ProgressBar1.Maximum
+        Finally
         Try
             ' rs is Nothing when nothing was selected, and is usually already closed. The empty
             ' Catch absorbs either case so cleanup continues.
@@ -149,6 +153,7 @@ Partial Public Class frmPost
         dbe = Nothing
 
         TChargeBindingSource.RaiseListChangedEvents = True
+        End Try
         ' One reload after the batch, while list-changed events are back on, refreshes the grid
         ' once.
         TChargeTableAdapter.Fill(Me._2008dataDataSet.TCharge)
@@ -206,8 +211,7 @@ Partial Public Class frmPost
 
         TChargeBindingSource.RaiseListChangedEvents = False
         OldFilter = TChargeBindingSource.Filter
-        ' The filter is removed for the whole batch. TChargeBindingSource.Current supplies
-        ' chg_date and CAMID, and OldFilter is restored at the end.
+        ' The filter is removed for the whole batch, and OldFilter is restored at the end.
         TChargeBindingSource.RemoveFilter()
 
         db = dbe.OpenDatabase(gBRIDEVIKDatabase)
@@ -222,15 +226,14 @@ Partial Public Class frmPost
                 If RadioButton2.Checked Then
                     PostingDate = CDate(DateTimePicker1.Value)
                 Else
-                    PostingDate = CDate(TChargeBindingSource.Current("chg_date"))
+                    PostingDate = CDate(rs("chg_date").Value)
                 End If
                 If PostAccrualCharges(rs, PostingDate) Then
                     If rs("Type").Value = 2 Then
                         If rs("Account").Value = GetDefaultAccount(rs("Group_ID").Value, AcctType.PrePaid) Then
                         Else
-                            ' The linked charge is found by RecNum taken from the current TCharge
-                            ' row's CAMID.
-                            Charges.Filter = "RecNum = " & TChargeBindingSource.Current("CAMID")
+                            ' The linked charge is found by RecNum taken from the record's CAMID.
+                            Charges.Filter = "RecNum = " & rs("CAMID").Value
                             AmountToApply = Charges.Current("AmtApplied") + rs("Payment").Value
                             AmountToApply = Min(Charges.Current("Charge"), AmountToApply)
                             Charges.Current("AmtApplied") = AmountToApply
@@ -241,13 +244,12 @@ Partial Public Class frmPost
                     'Tenant ID
                     TenantBindingSource.RemoveFilter()
                     TenantBindingSource.Filter = "ID = '" & tenant_id.ToString & "'"
+                    rs.Edit()
                     If TenantBindingSource.Count > 0 Then
                         If Not IsNothing(TenantBindingSource.Current) Then
-                            Dim rs1 As DAO.Recordset = TChargeBindingSource.Current
-                            UseTenantCredit(rs1)
+                            UseTenantCredit(rs)
                         End If
                     End If
-                    rs.Edit()
                     rs("Post_date").Value = CDate(PostingDate.ToShortDateString)
                     rs("PostStatus").Value = 1
                     rs.Update()
@@ -260,10 +262,12 @@ Partial Public Class frmPost
                     ToolStripStatusLabel1.Text = "Posted."
                 Else
                     j = j + 1
+                    rs.Close()
                 End If
 
             Else
                 j = j + 1
+                rs.Close()
             End If
             ProgressBar1.Value = Min(iCount, i + 1)
         Next
@@ -349,14 +353,14 @@ Partial Public Class frmPost
                     If RadioButton2.Checked Then
                         PostingDate = CDate(DateTimePicker1.Value)
                     Else
-                        PostingDate = CDate(ReceiptsBindingSource.Current("Entry_date"))
+                        PostingDate = CDate(rs("Entry_date").Value)
                     End If
-                    If PostReceipts(rs, PostingDate) Then
+                    ' Types 1 and 2 belong to a tenant. Without a Tenant_ID they count as
+                    ' failed, and nothing is posted.
+                    If (rs("Type").Value <> 1 And rs("Type").Value <> 2 Or Not IsDBNull(rs("Tenant_ID").Value)) AndAlso PostReceipts(rs, PostingDate) Then
                         rs.Edit()
                         rs("Postdate").Value = CDate(PostingDate.ToShortDateString)
                         rs("PostStatus").Value = 1
-                        ' Types 1 and 2 belong to a tenant. Without a Tenant_ID they count as
-                        ' failed, and no ledger balance is updated.
                         If rs("Type").Value = 1 Or rs("Type").Value = 2 Then
                             If Not IsDBNull(rs("Tenant_ID").Value) Then
                                 Tenant_ID = New System.Guid(rs("Tenant_ID").Value.ToString.Substring(7, 36))
@@ -373,16 +377,19 @@ Partial Public Class frmPost
                         rs.Close()
                     Else
                         j = j + 1
+                        rs.Close()
                         ToolStripStatusLabel1.Text = "Failed to post."
                     End If
                 Else
                     j = j + 1
+                    rs.Close()
                 End If
                 ProgressBar1.Value = Min(iCount, i + 1)
                 ' Receipts is reloaded after each item, so the grid reflects every posting as it
                 ' happens.
                 ReceiptsTableAdapter.Fill(Me._2008dataDataSet.Receipts)
             Catch err1
+                j = j + 1
             End Try
 
         Next
@@ -416,7 +423,7 @@ Partial Public Class frmPost
 
         End If
         btnCancel.Text = "&Close"
-        btnPost.Enabled = (ReceiptsDataGridView.RowCount = 0)
+        btnPost.Enabled = (ReceiptsDataGridView.RowCount <> 0)
         btnDelete.Enabled = btnPost.Enabled
         btnView.Enabled = btnPost.Enabled
     End Sub
