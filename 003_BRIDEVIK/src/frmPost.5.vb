@@ -79,7 +79,8 @@ Partial Public Class frmPost
                     ReceiptsBindingSource.RemoveFilter()
 
                     For J = 0 To RowCount
-                        intRecord = ReceiptsBindingSource.Find("ID", selectedRow(J))
+                        RefNum = selectedRow(J)
+                        intRecord = ReceiptsBindingSource.Find("ID", RefNum)
                         If intRecord > -1 Then
                             ReceiptsBindingSource.Position = intRecord
                             ReceiptsBindingSource.RemoveCurrent()
@@ -87,7 +88,7 @@ Partial Public Class frmPost
                             ' Remove all items from the receipt
                             For Each selectedAccount As DataRowView In ReceiptItemsBindingSource
                                 Try
-                                    ReceiptsBindingSource.Remove(selectedAccount)
+                                    ReceiptItemsBindingSource.Remove(selectedAccount)
                                 Catch ex As Exception
                                     ' probably hit on the sub-form's catch. Ignore that here
                                 End Try
@@ -335,7 +336,7 @@ Partial Public Class frmPost
 
         ' Maximum is the last grid row index, so 5 rows gives 4.
         ArraySize = dgMiscd.Rows.Count - 1
-        ProgressBar1.Maximum = ArraySize
+        ProgressBar1.Maximum = Math.Max(0, ArraySize)
 
         ' Write the Misc. ID's to consider to an array.
         ArrayCount = -1
