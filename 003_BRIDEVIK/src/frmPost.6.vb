@@ -12,7 +12,7 @@ Partial Public Class frmPost
         Dim intMaxValue As Integer
 
         intMaxValue = ChecksDataGridView.Rows.Count - 1
-        ProgressBar1.Maximum = intMaxValue
+        ProgressBar1.Maximum = Math.Max(0, intMaxValue)
 
         Dim Counter As Integer = -1
         ' IDs are gathered before posting starts because removing the filter and moving Position
@@ -66,7 +66,7 @@ Partial Public Class frmPost
         Next i
 
         num = "Item"
-        If Counter - sum > 1 Then
+        If Counter + 1 - sum > 1 Then
             num = "Items"
         End If
 
