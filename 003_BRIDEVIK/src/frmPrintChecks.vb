@@ -63,7 +63,7 @@ Public Class frmPrintChecks
                 Dim fixed As Boolean = False
                 ' Each line item is given its check's number, and the items are saved only when at
                 ' least one of them changed.
-                If CheckItemsBindingSource.Count > 0 Then
+                If CheckItemsBindingSource.Count > 0 AndAlso Not IsDBNull(drv.Item("Check_nbr")) Then
                     For Each drvItem As DataRowView In CheckItemsBindingSource
                         If drvItem.Item("Check_nbr") <> ChkNbr.ToString.Trim Then
                             drvItem.Item("Check_nbr") = ChkNbr.ToString.Trim
@@ -301,7 +301,7 @@ Public Class frmPrintChecks
             ckPost.Visible = False
             checksFilter = "Cash_account = '" & accountFilter & "' and  Group_ID = '" & guGroupID.ToString & "' and  Print = true and type<> 3"
             If ComboBox2.Text = "Print Date" Then
-                checksFilter = checksFilter & " and Print_Date >= #" & DateTimePicker1.Value.ToShortDateString & "# and Print_Date <= #" & DateTimePicker2.Value.ToShortDateString & "# "
+                checksFilter = checksFilter & " and Print_Date >= #" & DateTimePicker1.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Print_Date <= #" & DateTimePicker2.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
                 orderBY = "Print_Date DESC"
             Else
                 checksFilter = checksFilter & " and Check_nbr >= " & NumericUpDown1.Value.ToString & " and Check_nbr <= " & NumericUpDown2.Value.ToString & " "
