@@ -59,6 +59,9 @@ Public Class frmPrintSetup
                 .PageSettings = New Printing.PageSettings
                 .PrinterSettings = New Printing.PrinterSettings
             End If
+            If cmbCheckPrinter.SelectedIndex >= 0 Then
+                .PrinterSettings.PrinterName = cmbCheckPrinter.Text
+            End If
             .ShowNetwork = True
             .AllowMargins = True
             .AllowOrientation = True
@@ -84,6 +87,9 @@ Public Class frmPrintSetup
             Else
                 .PageSettings = New Printing.PageSettings
                 .PrinterSettings = New Printing.PrinterSettings
+            End If
+            If cmbReportPrinter.SelectedIndex >= 0 Then
+                .PrinterSettings.PrinterName = cmbReportPrinter.Text
             End If
             .ShowNetwork = True
             .AllowMargins = True
