@@ -11,7 +11,7 @@ Partial Public Class frmProperties
             Me.BindingNavigatorDeleteItem.Enabled = (Me.PropertyBindingSource.Count > 0) And gUser.Edit_Property
             Me.btnCancel.Enabled = (Not bNew) And gUser.Edit_Property
             Me.btnSave.Enabled = gUser.Edit_Property
-            Me.BindingNavigatorDeleteItem.Enabled = (Not bNew) And gUser.Edit_Property
+            Me.BindingNavigatorDeleteItem.Enabled = (Me.PropertyBindingSource.Count > 0) And (Not bNew) And gUser.Edit_Property
             ' The detail panel is enabled only while at least one property exists.
             Me.SplitContainer3.Panel2.Enabled = Me.PropertyBindingSource.Count > 0
         Catch ex As Exception
@@ -77,6 +77,7 @@ Partial Public Class frmProperties
         Me.OtherAcctsBindingSource.RaiseListChangedEvents = False
         Me.UUSerFieldsBindingSource.RaiseListChangedEvents = False
         Me.InsuranceBindingSource.RaiseListChangedEvents = False
+        Dim saved As Boolean = False
         Try
             ' Writes what the link's bound boxes hold (the default % a new owner gets) as .NET's EndEdit does.
             WriteBindings(Me.Owner_PropertyBindingSource, True)
@@ -97,11 +98,13 @@ Partial Public Class frmProperties
             Me.AttachmentsTableAdapter.Update(Me._2008dataDataSet.Attachments)
             Me.LeasesTableAdapter.Update(Me._2008dataDataSet.Leases)
             Me.InsuranceTableAdapter.Update(Me._2008dataDataSet.Insurance)
+            saved = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
-        ' The refills sit outside the Try, so they run whether or not an Update threw. Afterward
+        ' The refills sit outside the Try and run only when every Update succeeded. Afterward
         ' the tables hold only what the database returns.
+        If saved Then
         Me.PropertyTableAdapter.Fill(Me._2008dataDataSet._Property)
         Me.OtherAcctsTableAdapter.Fill(Me._2008dataDataSet.OtherAccts)
         Me.Owner_PropertyTableAdapter.Fill(Me._2008dataDataSet.Owner_Property)
@@ -110,6 +113,7 @@ Partial Public Class frmProperties
         Me.UserFieldsTableAdapter2.Fill(Me._2008dataDataSet.UserFields)
         Me.AttachmentsTableAdapter.Fill(Me._2008dataDataSet.Attachments)
         Me.InsuranceTableAdapter.Fill(Me._2008dataDataSet.Insurance)
+        End If
         Me.PropertyBindingSource.RaiseListChangedEvents = True
         Me.AttachmentsBindingSource.RaiseListChangedEvents = True
         Me.OwnerBindingSource.RaiseListChangedEvents = True
@@ -271,11 +275,13 @@ Partial Public Class frmProperties
     End Sub
 
     ''' <summary>
-    ''' ae holds the label setting last applied. The toolbars are rebuilt only when the main form's
-    ''' Show Labels check differs from it.
+    ''' ae holds the label setting last applied. The toolbars are rebuilt on the first activation
+    ''' and when the main form's Show Labels check differs from it.
     ''' </summary>
     Private Sub Properties_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        If ae <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+        Static bFirst As Boolean = True
+        If bFirst OrElse ae <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+            bFirst = False
             ae = frmMain.ShowLabelsToolStripMenuItem.Checked
             UpdateToolbar(PropertyBindingNavigator, ae)
             UpdateToolbar(BindingNavigator3, ae)
@@ -301,7 +307,7 @@ Partial Public Class frmProperties
 
     ''' <summary>
     ''' The form is hidden before saving, so its reloads are not visible. Every close saves, and
-    ''' EnableMenus runs even when the save throws.
+    ''' EnableMenus runs even when the save throws; the error is shown.
     ''' </summary>
     Private Sub Properties_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -309,7 +315,7 @@ Partial Public Class frmProperties
             SaveProperties()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
         frmMain.EnableMenus()
@@ -534,12 +540,14 @@ Partial Public Class frmProperties
             Me.Insured_ValueTextBox.DataBindings.Clear()
             bind = New Binding("Text", Me.PropertyBindingSource, fldCo)
             bind.NullValue = ""
+            Me.Insurance_CoTextBox.DataBindings.Add(bind)
             bind = New Binding("Text", Me.PropertyBindingSource, fldPh)
             bind.NullValue = ""
             Me.Insurance_Co_PhoneTextBox.DataBindings.Add(bind)
             bind = New Binding("Text", Me.PropertyBindingSource, fldPol)
             Me.Policy_NbrTextBox.DataBindings.Add(bind)
             bind = New Binding("Value", Me.PropertyBindingSource, fldEx)
+            Me.Policy_Expiration_DateDateTimePicker.DataBindings.Add(bind)
             bind = New Binding("Text", Me.PropertyBindingSource, fldVal)
             bind.NullValue = 0
             ' The handlers are attached before the binding is added to the control, so the first
