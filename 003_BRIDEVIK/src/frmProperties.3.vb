@@ -140,7 +140,7 @@ Partial Public Class frmProperties
                     End If
                     percentrentals = CountRentals(PropertyBindingSource.Current("ID"))
                     ' Rental share is per unit. For example, 12 rentals of 48 units gives 25.
-                    If percentrentals > 0 Then percentrentals = (percentrentals / PropertyBindingSource.Current("Number_Units")) * 100
+                    If percentrentals > 0 Then percentrentals = (percentrentals / Max(1, PropertyBindingSource.Current("Number_Units"))) * 100
 
                     PercentDelinquent = CountDelinquent(PropertyBindingSource.Current("ID"))
                     ' Max(1, ...) keeps the divisor at least 1, so zero units cannot divide by
@@ -283,7 +283,7 @@ Partial Public Class frmProperties
             EnableOwner()
 
             ' True selects index 1, the EIN mask. False selects SSN.
-            If OwnerBindingSource.Current("TINCD") = True Then
+            If Not IsDBNull(OwnerBindingSource.Current("TINCD")) AndAlso OwnerBindingSource.Current("TINCD") = True Then
                 cmbTin.SelectedIndex = 1
             Else
                 cmbTin.SelectedIndex = 0
