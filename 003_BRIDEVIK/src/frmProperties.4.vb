@@ -323,8 +323,8 @@ Partial Public Class frmProperties
                             ' "$12.50" under a US culture.
                             e.Value = CDec(e.Value).ToString("c2")
                         Case "Time"
-                            ' A non-numeric time value is shown blank instead of raising an error.
-                            If IsNumeric(e.Value) Then e.Value = CDate(e.Value).ToString("t") Else e.Value = ""
+                            ' A value that is not a valid time is shown blank instead of raising an error.
+                            If IsDate(e.Value) Then e.Value = CDate(e.Value).ToString("t") Else e.Value = ""
                         Case "Yes/No"
                             If IsNumeric(e.Value) Then
                                 ' Zero shows as False and any other number as True. Non-numeric
