@@ -232,6 +232,7 @@ Partial Public Class frmProperties
 
     Private Sub OwnerDataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OwnerDataGridView1.CellClick
         'find row in property.
+        If e.RowIndex < 0 Then Exit Sub
         Dim idx As Integer = PropertyBindingSource.Find("ID", OwnerDataGridView1.Rows(e.RowIndex).Cells("PropID").Value.ToString)
         If idx > -1 Then
             Me.Cursor = Cursors.WaitCursor
