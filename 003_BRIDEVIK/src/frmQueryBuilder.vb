@@ -187,7 +187,7 @@ Public Class frmQueryBuilder
                 Dim Ftype As String = aryFields(1, i)
                 If Ftype = "1" Then
                     getquote = UCase(inVal)
-                ElseIf Ftype = "5" OrElse Ftype = "7" Then
+                ElseIf Ftype = "3" OrElse Ftype = "4" OrElse Ftype = "5" OrElse Ftype = "7" Then
                     getquote = inVal
                 ElseIf Ftype = "8" Then
                     getquote = "#" & inVal & "#"
@@ -294,11 +294,11 @@ Public Class frmQueryBuilder
                 Case "is before date"
                     strCriteria = strField
                     strOper = "<"
-                    strValue = "{" & strInValue & "}"
+                    strValue = strInValue
                 Case "is after date"
                     strCriteria = strField
                     strOper = ">"
-                    strValue = "{" & strInValue & "}"
+                    strValue = strInValue
                 Case "is equal to month"
                     strCriteria = "Month({" & strField & "})"
                     strOper = "= "
@@ -314,15 +314,15 @@ Public Class frmQueryBuilder
                 Case "is on day of week"
                     strCriteria = "DayofWeek({" & strField & "})"
                     strOper = "= "
-                    strValue = "DayofWeek({" & getdate(strInValue) & "})"
+                    strValue = getdate(strInValue.Trim("#"c))
                 Case "is before day of week"
                     strCriteria = "DayofWeek({" & strField & "})"
                     strOper = "< "
-                    strValue = "DayofWeek({" & getdate(strInValue) & "})"
+                    strValue = getdate(strInValue.Trim("#"c))
                 Case "is after day of week"
                     strCriteria = "DayofWeek({" & strField & "})"
                     strOper = "> "
-                    strValue = "DayofWeek({" & getdate(strInValue) & "})"
+                    strValue = getdate(strInValue.Trim("#"c))
                 Case "starts with"
                     strCriteria = "instr(" & strField & "," & strInValue & ")"
                     strOper = "="
@@ -372,7 +372,7 @@ Public Class frmQueryBuilder
 
                 cmbOperator.Items.Add("is true")
                 cmbOperator.Items.Add("is false")
-            Case 5, 7
+            Case 3, 4, 5, 7
 
                 cmbOperator.Items.Add("is equal to ")
                 cmbOperator.Items.Add("is less than ")
@@ -445,6 +445,9 @@ Public Class frmQueryBuilder
                 cmbValue.Items.Add("Thursday")
                 cmbValue.Items.Add("Friday")
                 cmbValue.Items.Add("Saturday")
+            Case "is blank", "is not blank"
+                cmbValue.Visible = False
+                txtValue.Visible = False
             Case Else
                 cmbValue.Visible = False
                 txtValue.Visible = True
@@ -534,6 +537,7 @@ Public Class frmQueryBuilder
             iFields = iFields + 1
         Next fldAccess
         dctblAccess = Nothing
+        dbAccess.Close()
         dbAccess = Nothing
         tdAccess = Nothing
         If Me.cmbField.Items.Count > 0 Then
@@ -603,8 +607,8 @@ Public Class frmQueryBuilder
     End Sub
 
     Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
-        dgQuery.Rows.InsertCopy(dgQuery.SelectedRows.Item(0).Index, dgQuery.SelectedRows.Item(0).Index - 1)
-        dgQuery.Rows.Remove(dgQuery.SelectedRows.Item(0))
+        Dim iRow As Integer = dgQuery.SelectedRows.Item(0).Index
+        If iRow > 0 Then SwapQueryRows(iRow, iRow - 1)
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
@@ -801,7 +805,17 @@ Public Class frmQueryBuilder
     End Sub
 
     Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
-        dgQuery.Rows.InsertCopy(dgQuery.SelectedRows.Item(0).Index, dgQuery.SelectedRows.Item(0).Index + 2)
-        dgQuery.Rows.Remove(dgQuery.SelectedRows.Item(0))
+        Dim iRow As Integer = dgQuery.SelectedRows.Item(0).Index
+        If iRow < dgQuery.Rows.Count - 1 Then SwapQueryRows(iRow, iRow + 1)
+    End Sub
+
+    Private Sub SwapQueryRows(ByVal iFrom As Integer, ByVal iTo As Integer)
+        For c As Integer = 0 To dgQuery.Columns.Count - 1
+            Dim tmp As Object = dgQuery.Rows(iFrom).Cells(c).Value
+            dgQuery.Rows(iFrom).Cells(c).Value = dgQuery.Rows(iTo).Cells(c).Value
+            dgQuery.Rows(iTo).Cells(c).Value = tmp
+        Next
+        dgQuery.ClearSelection()
+        dgQuery.Rows(iTo).Selected = True
     End Sub
 End Class
