@@ -67,7 +67,7 @@ Partial Public Class frmReceipts
         ReceiptsBindingSource.Current.Item("Date_Update") = CDate(Now.ToShortDateString)
         ReceiptsBindingSource.Current.Item("Updated_by") = gUser.Name
         If NSF Then
-            If Not IsDBNull(NSF_ChargeTextBox.Text) Then
+            If IsNumeric(NSF_ChargeTextBox.Text) Then
                 ' No fee is charged unless the amount is above zero.
                 If CDec(NSF_ChargeTextBox.Text) > 0 Then
                     TenantBindingSource.Filter = "ID = '" & ReceiptsBindingSource.Current.Item("Tenant_ID").ToString & "'"
