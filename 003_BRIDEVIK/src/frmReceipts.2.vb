@@ -65,8 +65,10 @@ End Function
             Me.ReceiptItemsBindingSource.EndEdit()
             Me.ReceiptItemsTableAdapter.Update(Me._2008dataDataSet.ReceiptItems)
             Me.ReceiptItemsTableAdapter.Fill(Me._2008dataDataSet.ReceiptItems)
-            Me.ResumeLayout()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Receipt")
+        Finally
+            Me.ResumeLayout()
         End Try
     End Sub
 
