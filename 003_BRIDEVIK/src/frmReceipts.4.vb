@@ -23,7 +23,7 @@ Partial Public Class frmReceipts
                 Dim pay As Decimal
                 enableCancel = True
                 ' The amount due is taken net of unposted. A zero payment shows no warning panel.
-                If ((Val(Me.ttlDuetxt.Text) - unposted) <> CDec(Me.Check_AmtTextBox.Text) And CDec(Me.Check_AmtTextBox.Text) <> 0) Then
+                If ((CDec(Me.ttlDuetxt.Text) - unposted) <> CDec(Me.Check_AmtTextBox.Text) And CDec(Me.Check_AmtTextBox.Text) <> 0) Then
                     If CDec(Me.ttlDuetxt.Text) - unposted <> CDec(Me.Check_AmtTextBox.Text) Then
                         If CDec(Me.ttlDuetxt.Text) - unposted = 0 And CDec(Me.Check_AmtTextBox.Text) > 0 Then
                             Me.Label21.Text = "Overpayment"
@@ -41,10 +41,10 @@ Partial Public Class frmReceipts
                         bl_Display = False
                         Me.Label16.Visible = True
                         Me.pnlSpread.Visible = True
-                    Else
-                        Me.Label16.Visible = False
-                        Me.pnlSpread.Visible = False
                     End If
+                Else
+                    Me.Label16.Visible = False
+                    Me.pnlSpread.Visible = False
                 End If
 
                 If IsNumeric(Me.Check_AmtTextBox.Text) Then
@@ -222,6 +222,11 @@ Partial Public Class frmReceipts
                 Me.PropertyBindingSource.ResetBindings(False)
                 Me.PropertyBindingSource.MoveFirst()
                 Me.PropertyBindingSource.RaiseListChangedEvents = True
+                If Me.PropertyBindingSource.Current Is Nothing Then
+                    Me.PropertyBindingSource.RemoveFilter()
+                    af = False
+                    Exit Sub
+                End If
             End If
 
             Me.UnitBindingSource.Filter = "Property_ID ='" & Me.PropertyBindingSource.Current("ID").ToString & "'"
