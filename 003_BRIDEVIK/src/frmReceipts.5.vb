@@ -409,7 +409,7 @@ Partial Public Class frmReceipts
                         ' the check amount.
                         TextBox6.Text = Check_AmtTextBox.Text
                         TextBox4.Text = Check_AmtTextBox.Text
-                    Case "Short Term Tenant Receipt"
+                    Case "Short Term Tenant Receipt", "Short Term Member Receipt"
                         SplitContainer2.SplitterDistance = 250
                         gbDeposits.Visible = False
                         pnlShortTerm.Visible = True
@@ -501,7 +501,9 @@ Partial Public Class frmReceipts
             End If
 
         Catch ex As Exception
-
+            If Not gUser.Edit_Receivables Then
+                SplitContainer2.Enabled = False
+            End If
         End Try
 
     End Sub
