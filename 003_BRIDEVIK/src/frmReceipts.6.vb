@@ -201,9 +201,9 @@ Partial Public Class frmReceipts
         ReceiptsBindingSource.Current("Poststatus") = 0
         Entry_DateTextBox.Text = gPostingDate
         TChargeDataGridView.Rows.Clear()
-        ' This is an exact match, so "Tenant Receipt" does not take this branch. Cancel is enabled
+        ' This is an exact match on "Tenant Receipt". Cancel is enabled
         ' only for types containing "Miscellaneous".
-        If StrType = "Tenant" Then
+        If StrType = "Tenant Receipt" Then
             UpdateFormat()
             TotalDistributed()
 
@@ -213,7 +213,7 @@ Partial Public Class frmReceipts
         End If
         PropertyBindingSource.RemoveFilter()
         cmbProperty.Text = frmMain.PropertyBindingSource.Current("Property_Name")
-        If StrType = "Short Term Tenant" Then
+        If StrType = "Short Term Tenant Receipt" Then
             AddressTextBox.Text = ""
             CityTextBox.Text = ""
         ElseIf StrType = "Miscellaneous Receipt" Then
@@ -229,8 +229,8 @@ Partial Public Class frmReceipts
     ''' </summary>
     Private Sub TotalDistributed()
         Static bInTotal As Boolean
-        Dim Dist As Double
-        Dim Diff As Double
+        Dim Dist As Decimal
+        Dim Diff As Decimal
         If bLoad Then Exit Sub
         If bInTotal Then Exit Sub
         bInTotal = True
@@ -251,15 +251,14 @@ Partial Public Class frmReceipts
                     End If
                 End If
                 If .gbDeposits.Visible Then
-                    ' CDbl throws on blank or non-numeric deposit text. The Catch below then skips
-                    ' the rest, leaving the balance labels and Save buttons as they were.
-                    Dist += CDbl(.Last_Mo_DepositTextBox.Text)
-                    Dist += CDbl(Cleaning_DepositTextBox.Text)
-                    Dist += CDbl(Security_DepositTextBox.Text)
+                    ' Blank or non-numeric deposit text counts as zero.
+                    Dist += AmountOf(.Last_Mo_DepositTextBox.Text)
+                    Dist += AmountOf(Cleaning_DepositTextBox.Text)
+                    Dist += AmountOf(Security_DepositTextBox.Text)
                 End If
-                Dist += CDbl(.Other_AmtTextBox.Text)
+                Dist += AmountOf(.Other_AmtTextBox.Text)
                 If IsNumeric(.txtTaxes.Text) Then
-                    Dist += CDbl(.txtTaxes.Text)
+                    Dist += CDec(.txtTaxes.Text)
                 End If
                 .TextBox1.Text = .Check_AmtTextBox.Text
                 .TextBox2.Text = Dist.ToString("c2")
@@ -269,7 +268,7 @@ Partial Public Class frmReceipts
                     ' Diff is received minus spread: Check 500.00, received 450.00, Other 0, taxes
                     ' 50.00 gives 0 and a balanced receipt. A negative Diff means more was spread
                     ' than received.
-                    Diff = CDbl(.TextBox1.Text) - Dist
+                    Diff = CDec(.TextBox1.Text) - Dist
                 End If
                 .TextBox3.Text = Diff.ToString("c2")
                 ' The balance display and Save/Save-and-New state are only updated for Member and
@@ -297,7 +296,7 @@ Partial Public Class frmReceipts
                         .lblNot.Visible = True
                     End If
                     ' Save is gated on the cents-rounded text in TextBox3, not on Diff. So a
-                    ' Double residue under half a cent still shows "Out of Balance" but allows
+                    ' difference under half a cent still shows "Out of Balance" but allows
                     ' saving. Example: Check 100.00, spread 99.999 gives "$0.00" and Save on.
                     Me.ReceiptsBindingNavigatorSaveItem.Enabled = (CDec(Me.TextBox3.Text) = 0)
                     Me.btnSaveAndNew.Enabled = Me.ReceiptsBindingNavigatorSaveItem.Enabled
@@ -313,6 +312,11 @@ Partial Public Class frmReceipts
 
         bInTotal = False
     End Sub
+
+    Private Function AmountOf(ByVal s As String) As Decimal
+        If IsNumeric(s) Then Return CDec(s)
+        Return 0
+    End Function
 
     Private Sub ReceiptsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptsBindingNavigatorSaveItem.Click
         If IsNew = True Then
