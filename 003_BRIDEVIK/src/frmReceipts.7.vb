@@ -347,6 +347,7 @@ Partial Public Class frmReceipts
         Dim msg As String
         Dim x As Boolean
         db = guDBE.OpenDatabase(gBRIDEVIKDatabase)
+        Try
         CheckForDuplicates = True
 
         If cmbPmtType.Text <> "Cash" And cmbPmtType.Text <> "Other" Then
@@ -379,6 +380,7 @@ Partial Public Class frmReceipts
 
             End If
         End If
+        Finally
         ' When no query ran, rcd is Nothing; the empty Catch absorbs the failed Close so the
         ' database is still closed.
         Try
@@ -389,6 +391,7 @@ Partial Public Class frmReceipts
         db.Close()
         rcd = Nothing
         db = Nothing
+        End Try
     End Function
 
 End Class
