@@ -466,13 +466,15 @@ Partial Public Class frmReceipts
         ' A vendor can be attached only while entering a new receipt.
         If IsNew Then
             Try
-                ' Vendor data goes into the Tenant_Name and Tenant_ID fields of the receipt. If
-                ' any step throws, the earlier assignments stay and no message is shown.
-                Tenant_NameTextBox.Text = VendorBindingSource.Current("Vendor_Name")
-                ReceiptsBindingSource.Current("Tenant_Name") = VendorBindingSource.Current("Vendor_Name")
+                ' Vendor data goes into the Tenant_Name and Tenant_ID fields of the receipt. The
+                ' name is read and the receipt row is reached before anything is written, and any
+                ' failure is shown to the user.
+                Dim vendorName As String = VendorBindingSource.Current("Vendor_Name")
                 ReceiptsBindingSource.Current("Tenant_ID") = VendorBindingSource.Current("ID")
+                ReceiptsBindingSource.Current("Tenant_Name") = vendorName
+                Tenant_NameTextBox.Text = vendorName
             Catch ex As Exception
-
+                MsgBox("Unable to use the selected vendor: " & ex.Message)
             End Try
         End If
     End Sub
