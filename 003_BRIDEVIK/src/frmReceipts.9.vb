@@ -53,8 +53,8 @@ Partial Public Class frmReceipts
             If TenantBindingSource.Current Is Nothing Then Return
             PrID = New System.Guid(TenantBindingSource.Current("Property_ID").ToString)
 
-            ' When DisplayName is Nothing, the business name is shown instead.
-            If TenantBindingSource.Current("DisplayName") Is Nothing Then
+            ' When DisplayName is Nothing or NULL, the business name is shown instead.
+            If TenantBindingSource.Current("DisplayName") Is Nothing OrElse IsDBNull(TenantBindingSource.Current("DisplayName")) Then
                 Tenant_NameTextBox.Text = TenantBindingSource.Current("Business_name").ToString
             Else
                 Tenant_NameTextBox.Text = TenantBindingSource.Current("DisplayName").ToString
