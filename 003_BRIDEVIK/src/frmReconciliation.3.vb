@@ -357,7 +357,7 @@ Partial Public Class frmReconciliation
             lblTip.Visible = True
             If CDec(DIFF.Text) = 0 Then
                 lblTip.Text = "Congratulations! You're reconciled."
-            ElseIf CDec(DIFF.Text) Mod 9 = 0 Then
+            ElseIf (CDec(DIFF.Text) * 100) Mod 9 = 0 Then
                 lblTip.Text = "Tip: The difference is divisible by 9, so it can indicate a transpostion error. Look for an error like $134.23 instead of $143.23"
             Else
                 lblTip.Text = "Tip: Verify your previous reconciliation, and check each Deposit and Disbursement."
