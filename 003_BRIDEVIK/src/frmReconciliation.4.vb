@@ -29,7 +29,7 @@ Partial Public Class frmReconciliation
         Next
 
         ' Both property combos are filled from the same list, so index 0 is valid for either one.
-        If Prop1.Items.Count > -1 Then
+        If Prop1.Items.Count > 0 Then
             Prop1.SelectedIndex = 0
             prop2.SelectedIndex = 0
         End If
@@ -207,7 +207,7 @@ Partial Public Class frmReconciliation
     ''' </summary>
     Private Sub ChecksDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgChecks.CellClick
 
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             dgChecks.Rows(e.RowIndex).Cells(0).Value = Not CBool(dgChecks.Rows(e.RowIndex).Cells(0).Value)
             CalculateTotals()
         End If
@@ -571,7 +571,7 @@ Partial Public Class frmReconciliation
     Private Sub dgdeposits_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdeposits.CellClick
 
 
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             dgdeposits.Rows(e.RowIndex).Cells(0).Value = Not CBool(dgdeposits.Rows(e.RowIndex).Cells(0).Value)
             CalculateTotals()
         End If
@@ -626,7 +626,7 @@ Partial Public Class frmReconciliation
     Private Sub dgdeposits_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdeposits.CellDoubleClick
 
         ' A double-click on the tick column only toggles the tick and does not open the deposit.
-        If e.ColumnIndex = 0 Then Exit Sub
+        If e.ColumnIndex = 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         frmMain.DisplayDeposits(dgdeposits.Rows(e.RowIndex).Cells(1).Value)
 
