@@ -254,6 +254,7 @@ Public Class frmRecurringCharges
 
 
         Catch ex As Exception
+            MsgBox("Unable to load recurring charges: " & ex.Message, MsgBoxStyle.Exclamation, "Recurring Charges")
 
 
         End Try
@@ -281,7 +282,7 @@ Public Class frmRecurringCharges
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 
