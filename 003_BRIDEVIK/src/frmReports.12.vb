@@ -384,9 +384,9 @@ Partial Public Class frmReports
                 lblEnd.Text = "End Number:"
                 ' The default range covers the two deposits before the next number, e.g. next 120
                 ' gives 118 to 119. Both pickers have a Minimum of 1, and a value below it raises
-                ' ArgumentOutOfRangeException, so nd must be at least 3 here.
-                NumericUpDown1.Value = nd - 2
-                NumericUpDown2.Value = nd - 1
+                ' ArgumentOutOfRangeException, so each value is held at 1 or more.
+                NumericUpDown1.Value = Math.Max(1L, nd - 2)
+                NumericUpDown2.Value = Math.Max(1L, nd - 1)
             ElseIf cmbOpt2.Text = "Undeposited" Then
                 lblStart.Text = "Next Number:"
                 ' In Undeposited mode only the first picker shows, and it holds the next number to
