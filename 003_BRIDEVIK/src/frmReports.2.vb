@@ -28,7 +28,7 @@ Partial Public Class frmReports
                 If Not IsDBNull(tblProperty.Fields("Address_1").Value) Then .Fields("Mgmt_Address").Value = tblProperty.Fields("Address_1").Value
                 ' Builds one city line, for example "Springfield, IL 62704", with the state
                 ' upper-cased.
-                If Not IsDBNull(tblProperty.Fields("City").Value) Then .Fields("Mgmt_City").Value = tblProperty.Fields("City").Value.ToString.Trim + ", " + tblProperty.Fields("Mgmt_State").Value.ToString.ToUpper + " " & tblProperty.Fields("Mgmt_Zip").Value
+                If Not IsDBNull(tblProperty.Fields("City").Value) Then .Fields("Mgmt_City").Value = tblProperty.Fields("City").Value.ToString.Trim + ", " + tblProperty.Fields("State").Value.ToString.ToUpper + " " & tblProperty.Fields("Zip_Code").Value
                 If Not IsDBNull(tblProperty.Fields("State").Value) Then .Fields("Mgmt_State").Value = tblProperty.Fields("State").Value
                 If Not IsDBNull(tblProperty.Fields("Zip_Code").Value) Then .Fields("Mgmt_Zip").Value = tblProperty.Fields("Zip_Code").Value
             Else
