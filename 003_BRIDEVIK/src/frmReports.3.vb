@@ -111,9 +111,6 @@ Partial Public Class frmReports
             dtEnd = enddate1
         End If
 
-        dtStart = startdate1
-        dtEnd = enddate1
-
         tblGL.MoveFirst()
 
         intLevel = 0
@@ -253,7 +250,7 @@ Partial Public Class frmReports
                             If cmbOpt1.Text.Contains("No Account") = False Then .Fields("Account").Value = tblGL.Fields("Account").Value
                             .Fields("Total_1").Value = curHeaderGL
                             .Fields("Budget_1").Value = previousTTl
-                            .Fields("Total_2").Value = curHeaderGL
+                            .Fields("Total_2").Value = curTTlGL
                             .Fields("Budget_2").Value = curTTlBudg
                             .Fields("percent_1").Value = curPCNT
                             .Fields("Variance_1").Value = currentVar
@@ -273,15 +270,17 @@ Partial Public Class frmReports
 
                             Dim maxfun As Integer
 
-                            ' Rolls this subtotal into its parent level, one lower, with level 0
-                            ' as the floor. Outer subtotals and the section total therefore
-                            ' include the inner groups.
+                            ' Rolls this subtotal into its parent level, one lower. A level 0
+                            ' subtotal already sits in the level 0 bucket. Outer subtotals and
+                            ' the section total therefore include the inner groups.
                             maxfun = modGeneral.Max(0, intLevel - 1)
 
-                            curTTS(1, maxfun) = curTTS(1, maxfun) + curTTS(1, intLevel)
-                            curTTS(2, maxfun) = curTTS(2, maxfun) + curTTS(2, intLevel)
-                            curTTS(3, maxfun) = curTTS(3, maxfun) + curTTS(3, intLevel)
-                            curTTS(4, maxfun) = curTTS(4, maxfun) + curTTS(4, intLevel)
+                            If intLevel > 0 Then
+                                curTTS(1, maxfun) = curTTS(1, maxfun) + curTTS(1, intLevel)
+                                curTTS(2, maxfun) = curTTS(2, maxfun) + curTTS(2, intLevel)
+                                curTTS(3, maxfun) = curTTS(3, maxfun) + curTTS(3, intLevel)
+                                curTTS(4, maxfun) = curTTS(4, maxfun) + curTTS(4, intLevel)
+                            End If
 
                             ' Clears this level so the next group at the same level starts from
                             ' zero.
