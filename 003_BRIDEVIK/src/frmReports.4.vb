@@ -60,10 +60,10 @@ Partial Public Class frmReports
             Datecap = DateAdd(DateInterval.Year, -1, dtEnd.Value)
             ' Single quotes are doubled so the group or account text cannot end the SQL string
             ' literal early.
-            strSQL = "Select * from Checks where Group_ID = '" & Replace(guGroupID.ToString, "'", "''") & "' and Post_Date <= #" & dtEnd.Value.ToShortDateString & "# And Cash_account = '" & Replace(UsrAcct1.Account.ToString, "'", "''") & "' "
+            strSQL = "Select * from Checks where Group_ID = '" & Replace(guGroupID.ToString, "'", "''") & "' and Post_Date <= #" & dtEnd.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# And Cash_account = '" & Replace(UsrAcct1.Account.ToString, "'", "''") & "' "
             ' Only posted receipts that already carry a deposit number are listed, whatever option
             ' is chosen.
-            rcptSQL = "Select * from Receipts where Group_ID ='" & Replace(guGroupID.ToString, "'", "''") & "' and PostDate <= #" & dtEnd.Value.ToShortDateString & "# and Cash_account ='" & Replace(UsrAcct1.Account.ToString, "'", "''") & "' and poststatus = 1 and DepositNumber >0 "
+            rcptSQL = "Select * from Receipts where Group_ID ='" & Replace(guGroupID.ToString, "'", "''") & "' and PostDate <= #" & dtEnd.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Cash_account ='" & Replace(UsrAcct1.Account.ToString, "'", "''") & "' and poststatus = 1 and DepositNumber >0 "
             WorkRecordset = WorkDb.OpenRecordset("Working")
             intCounter = 0
             With cmbOpt1
@@ -132,9 +132,9 @@ Partial Public Class frmReports
             End If
 
             RCPTRecordset.Close()
+            WorkDb.Close()
+            MainDb.Close()
         End If
-        WorkDb.Close()
-        MainDb.Close()
         MainDb = Nothing
         RCPTRecordset = Nothing
         BRIDEVIKRecordset = Nothing
