@@ -77,7 +77,9 @@ Partial Public Class frmReports
                 ' prid is a Guid, so the text added to the query is only hex digits and hyphens.
                 Dim osql As String = "SELECT * FROM oWNER INNER JOIN oWNER_PROPERTY ON OWNER.ID = OWNER_PROPERTY.owner_Id WHERE OWNER_PROPERTY.PROPERty_ID = '" & prid.ToString & "'"
                 tblOwner = srcdb.OpenRecordset(osql)
-                tblOwner.MoveFirst()
+                If Not tblOwner.EOF Then
+                    tblOwner.MoveFirst()
+                End If
                 Do Until tblOwner.EOF
                     With tbloutprop
                         .AddNew()
@@ -121,6 +123,8 @@ Partial Public Class frmReports
                     tblOwner.MoveNext()
 
                 Loop
+                tblOwner.Close()
+                tblloc.Close()
             Else
                 With tbloutprop
                     .AddNew()
@@ -396,8 +400,8 @@ Partial Public Class frmReports
                             .Fields("Total_1").Value = topIncometotal1 - topExpenses
                             .Fields("Total_2").Value = topIncometotal2 - debugTotal
                             If lsqFt <> 0 And bsqf = True Then
-                                .Fields("percent_1").Value = arytempIncome(1, lLevel) / lsqFt
-                                .Fields("percent_2").Value = arytempIncome(2, lLevel) / lsqFt
+                                .Fields("percent_1").Value = (topIncometotal1 - topExpenses) / lsqFt
+                                .Fields("percent_2").Value = (topIncometotal2 - debugTotal) / lsqFt
                             Else
                                 If bpercentages = True Then
 
@@ -500,6 +504,7 @@ Partial Public Class frmReports
             Loop
 
         End If
+        tblOtherRent.Close()
 
         ' currbal1 runs from startdate2 to the day before startdate1. For example, if the first
         ' period starts on the first of a month, it ends on the last day of the month before.
