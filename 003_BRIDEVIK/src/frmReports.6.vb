@@ -98,7 +98,7 @@ Partial Public Class frmReports
     End If
     Do While Not owner.EOF
 
-      ReDim Preserve balancearray(2, 0)
+      ReDim balancearray(2, 0)
       Dim maxlevel As Integer
       maxlevel = 0
 
@@ -110,8 +110,11 @@ Partial Public Class frmReports
       accumcapex2 = 0
       subtotal1 = 0
       subtotal2 = 0
+      balancecalced = False
 
       If UsrPropSelect1.ComboBox1.Text = "Selected Properties" And ckConsolidate.Checked Then
+        incometotal1 = 0
+        incometotal2 = 0
         For Each s As String In UsrPropSelect1.Props
           incometotal1 += GetIncomeTotal(startdate1, enddate1, groupID, New Guid(s))
           incometotal2 += GetIncomeTotal(startdate2, enddate2, groupID, New Guid(s))
@@ -365,8 +368,8 @@ Partial Public Class frmReports
                 .Fields("Total_2").Value = incometotal2 - IncLessCapExp
 
                 If l <> 0 And bsqf Then
-                  .Fields("percent_1").Value = balancearray(1, maxlevel) / l
-                  .Fields("percent_2").Value = balancearray(2, maxlevel) / l
+                  .Fields("percent_1").Value = (incometotal1 - ExpLessCapExp) / l
+                  .Fields("percent_2").Value = (incometotal2 - IncLessCapExp) / l
                 ElseIf bpercentages Then
                   Dim pct1, pct2 As Double
                   If incometotal1 > 0 Then
@@ -472,6 +475,7 @@ Partial Public Class frmReports
         End While
 
       End If
+      rstheader.Close()
 
       If CheckBox1.Checked Then
         accountnumber = GetDefaultAccount(groupID, AcctType.Cash)
@@ -513,6 +517,7 @@ Partial Public Class frmReports
 
       owner.MoveNext()
     Loop
+    owner.Close()
   End Sub
 
 
