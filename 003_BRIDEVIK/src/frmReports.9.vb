@@ -174,12 +174,12 @@ Partial Public Class frmReports
                 ' Vendors with status 1 follow the property filter, vendors with status 0 follow
                 ' the group, and vendors with status -1 are always shown. The earlier expression
                 ' is wrapped in brackets so its OR terms stay inside the status=1 test.
-                strWhere = "((" & strWhere & ") and status=1) or (" & GroupField & " = '" & G.ToString & "' and status=0) or (status = -1)"
+                strWhere = "(" & If(strWhere = "", "status=1", "(" & strWhere & ") and status=1") & ") or (" & GroupField & " = '" & G.ToString & "' and status=0) or (status = -1)"
 
                 VendorBindingSource.Sort = "Vendor_Name DESC"
-                VendorBindingSource.Sort = "Vendor_Name ASC"
+                VendorBindingSource2.Sort = "Vendor_Name ASC"
                 VendorBindingSource.Filter = strWhere
-                VendorBindingSource.Filter = strWhere
+                VendorBindingSource2.Filter = strWhere
 
             Case "Tenant List", "Tenant Labels", "Directory", "Member List", "Member Labels", "Rent Roll", _
                  "Rent Recap", "Rent Increases", "Rent Detail", "Rent Summary", "Security Deposits", _
