@@ -36,6 +36,7 @@ Public Class frmRetrieve
 
          If ComboBox1.Text.Contains ("Tenant") = True Then
             For Each r In DataGridView1.Rows
+                If Not CBool(r.Cells("colSelected1").Value) Then Continue For
                 selectName = r.Cells("ID2").Value.ToString
             ' The archive is the open database, and IN '...' sends the rows into the live database
             ' file. The ID goes inside braces as a Jet GUID literal.
@@ -58,15 +59,15 @@ Public Class frmRetrieve
             ' Archive rows are deleted only after all five inserts for this tenant have run. A
             ' failing insert throws before any delete runs.
             If CheckBox1.Checked = True Then
-               strSQL = "delete from Tenant where ID = " & selectName
+               strSQL = "delete from Tenant where ID = {" & selectName & "}"
                db.Execute(strSQL)
-               strSQL = "delete from Tcharge where Tenant_ID = " & selectName
+               strSQL = "delete from Tcharge where Tenant_ID = {" & selectName & "}"
                db.Execute(strSQL)
-               strSQL = "delete from Attachments  where Tenant_ID = " & selectName
+               strSQL = "delete from Attachments  where Tenant_ID = {" & selectName & "}"
                db.Execute(strSQL)
-               strSQL = "delete from UserFields  where Tenant_ID =" & selectName
+               strSQL = "delete from UserFields  where Tenant_ID = {" & selectName & "}"
                db.Execute(strSQL)
-               strSQL = "delete from TenantAlternates where Tenant_ID = " & selectName
+               strSQL = "delete from TenantAlternates where Tenant_ID = {" & selectName & "}"
                db.Execute(strSQL)
 
             End If
@@ -77,16 +78,17 @@ Public Class frmRetrieve
 
          Else
             For Each rr In TransDataGridView.Rows
+                If Not CBool(rr.Cells("colSel2").Value) Then Continue For
                 selectName = rr.Cells("ID1").Value.ToString
                 strSQL = "insert into Trans in '" & gBRIDEVIKDatabase & "' select * from Trans where ID = {" & selectName & "}"
                 db.Execute(strSQL)
 
                 If CheckBox1.Checked = True Then
-                    strSQL = "delete from Trans where ID = " & selectName
+                    strSQL = "delete from Trans where ID = {" & selectName & "}"
                     db.Execute(strSQL)
                 End If
 
-                ProgressBar1.Value = Max(80, ProgressBar1.Value + 10)
+                ProgressBar1.Value = Min(80, ProgressBar1.Value + 10)
 
             Next
          End If
@@ -202,7 +204,7 @@ Public Class frmRetrieve
 
     Public Sub SetFilter()
       ' Both bounds are exclusive, so transactions dated on either boundary date are hidden.
-      TransBindingSource.Filter = "Trans_Date < #" & DateTimePicker1.Value.ToShortDateString & "# and Trans_Date >#" & DateTimePicker2.Value.ToShortDateString & "# and Group_ID = '" & strGUID & "'"
+      TransBindingSource.Filter = "Trans_Date < #" & DateTimePicker1.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Trans_Date >#" & DateTimePicker2.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Group_ID = '" & strGUID & "'"
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cancel.Click
