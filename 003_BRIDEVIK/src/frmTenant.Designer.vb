@@ -805,7 +805,7 @@ Partial Class frmTenant
         '
         'frmTenant
         '
-        Me.AcceptButton = Me.btnMoveCancel
+        Me.AcceptButton = Me.btnMoveOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
