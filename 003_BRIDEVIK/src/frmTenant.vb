@@ -143,7 +143,7 @@ Public Class frmTenant
         End If
         ' The unit list used by the new-tenant and move panels is limited to the first property in
         ' name order.
-        srcUnitBindingSource.Filter = "Property_ID = '" & PropertyBindingSource.Current("ID").ToString & "'"
+        If PropertyBindingSource.Current IsNot Nothing Then srcUnitBindingSource.Filter = "Property_ID = '" & PropertyBindingSource.Current("ID").ToString & "'"
 
         Dim sProperty, sUnit, sTenant, sText As String
         For Each drv As DataRowView In PropertyBindingSource
@@ -565,7 +565,7 @@ Public Class frmTenant
         bLoading = False
         If TenantBindingSource.Count > 0 Then
             UsrTenant11.Enabled = False
-            If TreeView1.Nodes(0).Nodes(0) IsNot Nothing Then
+            If TreeView1.Nodes.Count > 0 AndAlso TreeView1.Nodes(0).Nodes.Count > 0 Then
                 Try
                     TreeView1.SelectedNode = TreeView1.Nodes(0).Nodes(0)
                     TreeView1.Select()
@@ -931,7 +931,7 @@ Public Class frmTenant
         ' select this tenant in the tree view
         If TenantBindingSource.Current Is Nothing Then Exit Sub
         ' A case-insensitive match on display name, searched only among the second-level nodes.
-        Dim sSearch As String = TenantBindingSource.Current("DisplayName")
+        Dim sSearch As String = If(IsDBNull(TenantBindingSource.Current("DisplayName")), "Unknown", TenantBindingSource.Current("DisplayName").ToString)
 
         For Each n As TreeNode In TreeView1.Nodes 'search each property in the tree
             For Each c As TreeNode In n.Nodes ' search each tenant in the property
@@ -952,6 +952,7 @@ Public Class frmTenant
     End Sub
 
     Private Sub ToolStripButton2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintLabel.Click
+        If TenantBindingSource.Current Is Nothing Then Exit Sub
         frmMain.DisplayReports("Tenants", "Tenant Labels", "Select * from Tenant where Tenant.ID = '" & _
             TenantBindingSource.Current("ID").ToString & "'", False, -1, -1, -1, False)
     End Sub
