@@ -47,7 +47,7 @@ Partial Public Class frmTicklers
 
         ' Subtracting Day and adding 1 gives the first of that month.
         sKeep2 = DateAdd(DateInterval.Day, (0 - sKeep.Day) + 1, sKeep)
-        nOff = xDOW - sKeep2.DayOfWeek
+        nOff = (xDOW - sKeep2.DayOfWeek) Mod 7
         TDay = WeekofMonth
         ' The wrap keeps the offset non-negative. Example: the month starts Thursday (4) and
         ' Monday (1) is wanted, so 1-4+7 = 4 and the first Monday is day 5. WeekofMonth 1 adds 7
@@ -146,9 +146,9 @@ Partial Public Class frmTicklers
                 ndate = "#" & cmbMonths.SelectedIndex + 1 & "/" & cmbDayYear.SelectedIndex + 1 & "/" & DateTimePicker1.Value.Year & "#"
                 ndate = DateAdd(ntype, nint, ndate)
             ElseIf day = -3 Then
-                ' cmbYearMonth is zero-based. Passing Interval 1 moves that index forward one
-                ' month, so index 0 lands in month 1.
-                ndate = XDay("# " & cmbYearMonth.SelectedIndex & "/01/" & DateAdd(DateInterval.Year, NumericUpDown4.Value, DateTimePicker1.Value).Year & "#", cmbYearDay2.SelectedIndex, cmbInterval.SelectedIndex, 1)
+                ' cmbYearMonth is zero-based, so one is added to its index to give the month, and
+                ' Interval 0 keeps that month.
+                ndate = XDay("# " & cmbYearMonth.SelectedIndex + 1 & "/01/" & DateAdd(DateInterval.Year, NumericUpDown4.Value, DateTimePicker1.Value).Year & "#", cmbYearDay2.SelectedIndex, cmbInterval.SelectedIndex, 0)
             Else
                 ndate = DateAdd(ntype, nint, DateTimePicker1.Value)
             End If
@@ -187,12 +187,15 @@ Partial Public Class frmTicklers
         Else
             endoccur = CInt(nudOccurs.Value)
             x = 0
-            ' In count mode, -2 has no case of its own and starts one interval after
-            ' DateTimePicker1.
+            ' In count mode, -2 starts one interval after the chosen month and day in
+            ' DateTimePicker1's year.
             If day = -1 Then
                 ndate = XDay(DateTimePicker1.Value, cmbMonDay.SelectedIndex, cmbDayMon.SelectedIndex, CInt(NumericUpDown3.Value))
+            ElseIf day = -2 Then
+                ndate = "#" & cmbMonths.SelectedIndex + 1 & "/" & cmbDayYear.SelectedIndex + 1 & "/" & DateTimePicker1.Value.Year & "#"
+                ndate = DateAdd(ntype, nint, ndate)
             ElseIf day = -3 Then
-                ndate = XDay("# " & cmbYearMonth.SelectedIndex & "/01/" & DateAdd(DateInterval.Year, NumericUpDown4.Value, DateTimePicker1.Value).Year & "#", cmbYearDay2.SelectedIndex, cmbInterval.SelectedIndex, 1)
+                ndate = XDay("# " & cmbYearMonth.SelectedIndex + 1 & "/01/" & DateAdd(DateInterval.Year, NumericUpDown4.Value, DateTimePicker1.Value).Year & "#", cmbYearDay2.SelectedIndex, cmbInterval.SelectedIndex, 0)
             Else
                 ndate = DateAdd(ntype, x + nint, DateTimePicker1.Value)
             End If
