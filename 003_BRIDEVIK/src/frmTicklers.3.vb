@@ -418,7 +418,7 @@ Partial Public Class frmTicklers
 
         ' The date is written without its time before CreateTicklers saves and reloads the
         ' table, so it lands on the tickler being saved and not on the first row after the reload.
-        Me.TicklerBindingSource.Current("date_event") = "#" & Me.DateTimePicker1.Value.ToShortDateString & "#"
+        Me.TicklerBindingSource.Current("date_event") = Me.DateTimePicker1.Value.Date
 
         ' bNew is cleared before the series is created, so EnableInterface below sees a normal
         ' record.
