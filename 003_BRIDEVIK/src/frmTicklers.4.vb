@@ -101,7 +101,11 @@ Partial Public Class frmTicklers
                 If sFilter > "" Then
                     ' Wraps the first part in parentheses so the assignee test applies to the
                     ' whole status/date condition.
-                    strFilter = "(" & strFilter & ")" & sFilter
+                    If strFilter = "" Then
+                        strFilter = sFilter.Substring(" and ".Length)
+                    Else
+                        strFilter = "(" & strFilter & ")" & sFilter
+                    End If
                 End If
             End If
 
