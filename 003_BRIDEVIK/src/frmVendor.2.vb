@@ -30,14 +30,16 @@ Partial Public Class frmVendor
             VendorYTDBindingSource.EndEdit()
 
 
-            VendorBindingSource.EndEdit()
-            AttachmentsTableAdapter.Update(Me._2008dataDataSet.Attachments)
-            InsuranceTableAdapter.Update(Me._2008dataDataSet.Insurance)
-            UserFieldsTableAdapter.Update(Me._2008dataDataSet.UserFields)
-            VendorYTDTableAdapter.Update(Me._2008dataDataSet.VendorYTD)
-            VendorTableAdapter.Update(Me._2008dataDataSet.Vendor)
-
-            Me.VendorBindingSource.RaiseListChangedEvents = True
+            Try
+                VendorBindingSource.EndEdit()
+                AttachmentsTableAdapter.Update(Me._2008dataDataSet.Attachments)
+                InsuranceTableAdapter.Update(Me._2008dataDataSet.Insurance)
+                UserFieldsTableAdapter.Update(Me._2008dataDataSet.UserFields)
+                VendorYTDTableAdapter.Update(Me._2008dataDataSet.VendorYTD)
+                VendorTableAdapter.Update(Me._2008dataDataSet.Vendor)
+            Finally
+                Me.VendorBindingSource.RaiseListChangedEvents = True
+            End Try
 
             ' The reload brings back values the database set on save and resets the position,
             ' which is why the saved ID is looked up again.
@@ -241,6 +243,7 @@ Partial Public Class frmVendor
         ' DAO opens the database through the System.mdw workgroup file.
         thisdb.SystemDB = "System.mdw"
         db = thisdb.OpenDatabase(gBRIDEVIKDatabase)
+        Try
         fystartdate = frmMain.CheckBookBindingSource.Current("Fiscal_Begin")
         fyenddate = frmMain.CheckBookBindingSource.Current("Fiscal_End")
         CYStartDate = "#01/01/" & Year(Now).ToString & "#"
@@ -283,9 +286,11 @@ Partial Public Class frmVendor
         VendorYTDBindingSource.Current("Calendar_YTD_Pmts") = CYTotal
         Year_to_Date_PmtsTextBox.Text = CYTotal.ToString("c2")
         txtPending.Text = PFYTotal.ToString("c2")
-        ' The recordset is closed before its database.
-        VendorRS.Close()
-        db.Close()
+        Finally
+            ' The recordset is closed before its database.
+            If Not VendorRS Is Nothing Then VendorRS.Close()
+            db.Close()
+        End Try
         VendorRS = Nothing
         db = Nothing
         thisdb = Nothing
