@@ -1470,7 +1470,7 @@ Partial Class frmVendor
         Me.InsuranceDataGridView.AutoGenerateColumns = False
         Me.InsuranceDataGridView.BackgroundColor = System.Drawing.SystemColors.ButtonHighlight
         Me.InsuranceDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Company, Me.Type, Me.IdDataGridViewTextBoxColumn, Me.GroupIDDataGridViewTextBoxColumn, Me.PropertyIDDataGridViewTextBoxColumn, Me.VendorIDDataGridViewTextBoxColumn, Me.PolicyNumberDataGridViewTextBoxColumn, Me.CompanyDataGridViewTextBoxColumn, Me.ContactDataGridViewTextBoxColumn, Me.PhoneDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.Address1DataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.StateDataGridViewTextBoxColumn, Me.ZipDataGridViewTextBoxColumn, Me.FaxDataGridViewTextBoxColumn, Me.EmailDataGridViewTextBoxColumn, Me.EmergencyDataGridViewTextBoxColumn, Me.AgentDataGridViewTextBoxColumn, Me.ValueDataGridViewTextBoxColumn, Me.ExpirationDataGridViewTextBoxColumn, Me.AnnualCostDataGridViewTextBoxColumn, Me.NotesDataGridViewTextBoxColumn, Me.TypeCol})
-        Me.InsuranceDataGridView.DataSource = Me.VendorInsuranceBindingSource
+        Me.InsuranceDataGridView.DataSource = Me.InsuranceBindingSource
         Me.InsuranceDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CNetHelpProvider.SetHelpKeyword(Me.InsuranceDataGridView, "2008Prototype_Form_frmVendor.htm#frmVendor_InsuranceDataGridView")
         Me.CNetHelpProvider.SetHelpNavigator(Me.InsuranceDataGridView, System.Windows.Forms.HelpNavigator.Topic)
@@ -1673,7 +1673,7 @@ Partial Class frmVendor
         '
         'Annual_CostTextBox
         '
-        Me.Annual_CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VendorInsuranceBindingSource, "Annual Cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
+        Me.Annual_CostTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.InsuranceBindingSource, "Annual Cost", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "$0.00", "C2"))
         Me.CNetHelpProvider.SetHelpKeyword(Me.Annual_CostTextBox, "2008Prototype_Form_frmVendor.htm#frmVendor_Annual_CostTextBox")
         Me.CNetHelpProvider.SetHelpNavigator(Me.Annual_CostTextBox, System.Windows.Forms.HelpNavigator.Topic)
         Me.Annual_CostTextBox.Location = New System.Drawing.Point(484, 154)
@@ -1865,7 +1865,7 @@ Partial Class frmVendor
         'BindingNavigator1
         '
         Me.BindingNavigator1.AddNewItem = Nothing
-        Me.BindingNavigator1.BindingSource = Me.VendorInsuranceBindingSource
+        Me.BindingNavigator1.BindingSource = Me.InsuranceBindingSource
         Me.BindingNavigator1.CountItem = Me.ToolStripLabel6
         Me.BindingNavigator1.DeleteItem = Nothing
         Me.BindingNavigator1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
