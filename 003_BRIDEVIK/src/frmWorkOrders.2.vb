@@ -93,7 +93,7 @@ Partial Public Class frmWorkOrders
                     CheckBookBindingSource.Filter = "ID = '" & BRIDEVIK.frmMain.CheckBookBindingSource.Current("ID").ToString & "'"
                 End If
 
-                If IsDBNull(WorkOrderBindingSource.Current("Property_ID").ToString) = False Then
+                If IsDBNull(WorkOrderBindingSource.Current("Property_ID")) = False Then
                     PropertyBindingSource.Filter = "ID = '" & WorkOrderBindingSource.Current("Property_ID").ToString & "'"
                 Else
                     PropertyBindingSource.Filter = "ID = '" & Guid.Empty.ToString & "'"
