@@ -104,7 +104,7 @@ Module modBackup
 		
 		' Paths from Mono's file dialogs use "/".
 		InName = InName.Replace("/", Slash)
-		DotLoc = InStr(InName, ".")
+		DotLoc = InStrRev(InName, ".")
 		
 		' With no dot, the warning is shown and the function returns Nothing.
 		If DotLoc = 0 Then
@@ -116,7 +116,7 @@ Module modBackup
 				Maxloc = InStr(Maxloc + 1, InName, Slash)
 			Loop 
 			
-			' Uses the first dot and the last backslash, e.g. "C:\Data\BRIDEVIK.mdb" gives dot 12,
+			' Uses the last dot and the last backslash, e.g. "C:\Data\BRIDEVIK.mdb" gives dot 12,
 			' slash 8, length 3, so "BRIDEVIK".
 			fileName = Mid(InName, Maxloc + 1, Max(0, DotLoc - Maxloc - 1))
 			
@@ -135,7 +135,7 @@ Module modBackup
 		
 		tmpFile = ""
 		Databasepath = Databasepath.Replace("/", Slash)
-		DotLoc = InStr(Databasepath, ".")
+		DotLoc = InStrRev(Databasepath, ".")
 		Maxloc = 0
 		
 		'Find last \ character
@@ -147,12 +147,14 @@ Module modBackup
             MsgBox("Warning: database name/path is not valid." & vbCrLf & "Please enter a backup name and path.")
 		Else
 			
-			' Without a backslash, fileName stays unset and the result becomes "yyMMdd-.BKU".
+			' Without a backslash, the whole name before the dot is used.
 			If Maxloc > 0 Then
 				'come inside if db file has at least one subfolder... BRIDEVIKBackup\BRIDEVIK.mdb
 				
 				'only Filename portion without extension BRIDEVIK.mdb
 				fileName = Mid(Databasepath, Maxloc + 1, Max(0, DotLoc - Maxloc - 1))
+			Else
+				fileName = Mid(Databasepath, 1, Max(0, DotLoc - 1))
 			End If
 			
 			tmpFile = Format(Now.Date, "yyMMdd") & "-" & fileName & ".BKU"
@@ -177,6 +179,8 @@ Module modBackup
         Dim buffer() As Byte
 		Dim Dest_Clk As String
         Dim Done As Boolean = False
+        Dim objOutStream As FileStream
+        Dim TempFile As String = ""
         Dest_Clk = Path.Combine(szDestPath, FileName)
         If File.Exists(Dest_Clk) Then
             ' Answering No returns False before anything is opened or overwritten.
@@ -197,7 +201,8 @@ Module modBackup
             Do While objEntry.IsDirectory
                 objEntry = objInStream.GetNextEntry
             Loop
-            Dim objOutStream As New FileStream(Dest_Clk, FileMode.Create, FileAccess.Write)
+            TempFile = Path.GetTempFileName()
+            objOutStream = New FileStream(TempFile, FileMode.Create, FileAccess.Write)
             If Not pb Is Nothing Then
                 pb.ProgressBar.Value = 10
                 pb.ProgressBar.Refresh()
@@ -213,9 +218,15 @@ Module modBackup
             objInStream.Close()
             objOutStream.Close()
             objStream.Close()
+            File.Copy(TempFile, Dest_Clk, True)
+            File.Delete(TempFile)
 
             Done = True
         Catch ex As Exception
+            If Not objInStream Is Nothing Then objInStream.Close()
+            If Not objStream Is Nothing Then objStream.Close()
+            If Not objOutStream Is Nothing Then objOutStream.Close()
+            If TempFile <> "" Then File.Delete(TempFile)
         End Try
 
         Return Done
