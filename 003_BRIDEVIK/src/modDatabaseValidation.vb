@@ -59,7 +59,7 @@ Module modDatabaseValidation
             ' ' build insert into ([fields list from old table]) in temp_file select [fields list from old table] from old_table
 
             Dim NumTable As Integer = olddatabase.TableDefs.Count
-            Dim divPercent2 As Double = NumTable / 100
+            Dim divPercent2 As Double = 100 / NumTable
             Dim Percent As Integer = CInt(divPercent2)
             My.Application.DoEvents()
             Try
@@ -356,6 +356,8 @@ Module modDatabaseValidation
         Else
             FindProperty = Guid.Empty
         End If
+        MyRecordSet.Close()
+        MyRecordSet = Nothing
     End Function
     ''' <summary>
     ''' Looks up a property name by ID in an existing BindingSource. The caller's Position is
@@ -579,9 +581,9 @@ Module modDatabaseValidation
     ''' </summary>
     Public Function ConvertType(ByVal InType2 As System.Type) As DAO.DataTypeEnum
         Select Case InType2.Name
-            Case "Int16", "Int32", "BigInt", "Numeric"
+            Case "Int16", "BigInt", "Numeric"
                 ConvertType = DAO.DataTypeEnum.dbInteger
-            Case "Int64", "Long"
+            Case "Int32", "Int64", "Long"
                 ConvertType = DAO.DataTypeEnum.dbLong
             Case "Double", "Float"
                 ConvertType = DAO.DataTypeEnum.dbDouble
@@ -652,9 +654,7 @@ Module modDatabaseValidation
             rs = newdatabase.OpenRecordset("dbDefault")
             rs.MoveFirst()
             If rs.Fields("Version").Value < "10" Then
-                If MsgBox("This database appears to have been created in earler version of BRIDEVIK 10. Please use 'File/Import' to copy its data into an BRIDEVIK 10 database.", MsgBoxStyle.OkOnly, "Open Database") = MsgBoxResult.No Then
-                    GoTo TryOlder
-                End If
+                GoTo TryOlder
             ElseIf rs.Fields("Version").Value >= "10" Then
                 ' OK
             End If
@@ -838,6 +838,7 @@ MissingTable:
                         td.Indexes.Append(idx)
                     End If
                     idx = td.CreateIndex(i(0))
+                    prevName = i(0)
                     idx.Primary = i(1)
                     idx.Unique = i(2)
                     idx.Required = i(3)
@@ -868,6 +869,7 @@ MissingTable:
                     ' The arguments are the name, primary table, foreign table and attributes,
                     ' taken from rows R_NAME, R_TABLE, R_FOREIGNTABLE and R_ATTRIBUTES.
                     rel = db.CreateRelation(r(0), r(2), r(3), r(1))
+                    prevName = r(0)
                 End If
                 fld = rel.CreateField(r(4))
                 fld.ForeignName = r(5)
@@ -895,12 +897,14 @@ MissingTable:
         Dim rel As DAO.Relation
         Dim i As DAO.Index
         Dim td As DAO.TableDef
+        Dim n As Integer
         On Error GoTo ErrHandler
         f = Nothing
         td = DB.TableDefs(TableName)
         ' Relations are removed before indexes because an index that backs a relation cannot be
         ' deleted while the relation exists.
-        For Each rel In DB.Relations
+        For n = DB.Relations.Count - 1 To 0 Step -1
+            rel = DB.Relations(n)
             If rel.Table = TableName Then
                 RecordRelationInfo(rel, colR)
                 DB.Relations.Delete(rel.Name)
@@ -909,7 +913,8 @@ MissingTable:
                 DB.Relations.Delete(rel.Name)
             End If
         Next
-        For Each i In td.Indexes
+        For n = td.Indexes.Count - 1 To 0 Step -1
+            i = td.Indexes(n)
             ' Foreign indexes belong to relations and go away with them, so they are not saved.
             If Not i.Foreign Then
                 For Each f In i.Fields
