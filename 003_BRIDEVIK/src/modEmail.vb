@@ -54,6 +54,11 @@ Module modEmail
                     .Bcc.Add(My.Settings.EmailAccount)
                     .Subject = strSubject
                     .Body = strContent
+                    If Attachments IsNot Nothing Then
+                        For Each sFile As String In Attachments
+                            .Attachments.Add(New Attachment(sFile))
+                        Next
+                    End If
                     ' The urgent flag is applied only on the SMTP branch.
                     If bUrgent Then
                         .Priority = MailPriority.High
@@ -68,6 +73,9 @@ Module modEmail
                     ' Exit Function skips Return hurr, so the caller gets the function's default
                     ' value, False.
                     Exit Function
+                Finally
+                    email.Dispose()
+                    mailClient.Dispose()
                 End Try
             End If
             ' Reached after either branch. Outlook failures are not caught here, so they reach the
