@@ -40,9 +40,9 @@ Partial Module modImport2007
             Else
                 incr = 100
             End If
-            ' The bar starts one step in, and each row adds another step. With 4 records it reads
-            ' 25 before the loop and 125 after it.
-            total = incr
+            ' The bar starts at zero, and each row adds another step. With 4 records it reads
+            ' 0 before the loop and 100 after it.
+            total = 0
             .UpdateStep(total)
         End With
 
@@ -176,10 +176,12 @@ Partial Module modImport2007
             rs.Close()
         End If
         newrstprp.Close()
+        newrstins.Close()
         srcrst.Close()
 
         rs = Nothing
         newrstprp = Nothing
+        newrstins = Nothing
         srcrst = Nothing
 
         AppendProperties = True
