@@ -32,6 +32,7 @@ Partial Module modImport2007
                     ' Group_cash shorter than two characters, where Substring throws.
                     Try
                         'this will be the checking account
+                        If Not rs Is Nothing Then rs.Close() : rs = Nothing
                         rs = srcdb.OpenRecordset("Select * from Defaults where grp_ID = '" & Replace(rsSrc.Fields("Group_cash").Value.ToString().Substring(0, 2), "'", "''") & "'")
                         If rs.RecordCount > -1 Then
                             If Not IsDBNull(rs.Fields("Next_Check").Value) Then
