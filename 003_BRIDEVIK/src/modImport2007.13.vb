@@ -34,6 +34,7 @@ Partial Module modImport2007
         frmImport.UpdateStep(0)
 
 
+        Try
         rsOpen = srcdb.OpenRecordset("Checkbook")
         rstmp = srcdb.OpenRecordset("System")
 
@@ -163,15 +164,18 @@ Partial Module modImport2007
                 ' absorbs it. Later passes close the previous Defaults recordset before reopening.
                 Try
                     rs.Close()
+                    rs = Nothing
                 Catch ex As Exception
                 End Try
 
 
-                ' Expects a Defaults row for this checkbook. With none, rs is at EOF and the field
-                ' reads below raise an error that ends the import.
+                ' Expects a Defaults row for this checkbook. With none, rs is at EOF and the
+                ' defaults are treated as empty.
                 rs = srcdb.OpenRecordset(fstring)
+                sBank = Nothing
 
                 '' save defaults section
+                If Not rs.EOF Then
                 If Not IsDBNull(rs.Fields("Next_WO_nbr").Value) Then
                     rsn.Fields("Next_WO_nbr").Value = rs.Fields("Next_WO_nbr").Value
                 Else
@@ -310,6 +314,11 @@ Partial Module modImport2007
                         rsn.Fields("Accounting_Method").Value = 0
                     End If
                 End If
+                Else
+                    rsn.Fields("Next_WO_nbr").Value = 1000
+                    rsn.Fields("Acct_SalesTax").Value = ""
+                    rsn.Fields("Accounting_Method").Value = 0
+                End If
 
                 'determine Date Format
                 If Not IsDBNull(rstmp.Fields("DateDefault").Value) Then
@@ -365,6 +374,7 @@ Partial Module modImport2007
 
         Loop
 
+        Finally
         ' rs stays Nothing when no checkbook was copied, hence the guard.
         If Not IsNothing(rs) Then rs.Close()
         If Not IsNothing(rsOpen) Then rsOpen.Close()
@@ -375,6 +385,7 @@ Partial Module modImport2007
         rstmp = Nothing
         rsn = Nothing
         rsmicr = Nothing
+        End Try
 
         fReturn = True
         Return fReturn
