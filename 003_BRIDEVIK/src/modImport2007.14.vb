@@ -47,6 +47,7 @@ Partial Module modImport2007
         Dim rslt As Boolean = False
         Dim newrs As DAO.Recordset = newdb.OpenRecordset("ONJournal")
         Dim srcrs As DAO.Recordset = srcdb.OpenRecordset("ONJournal")
+        Try
         If srcrs.RecordCount > 0 Then
             srcrs.MoveFirst()
             Dim pct As Double
@@ -104,8 +105,10 @@ Partial Module modImport2007
                 srcrs.MoveNext()
             End While
         End If
+        Finally
         newrs.Close()
         srcrs.Close()
+        End Try
         newrs = Nothing
         srcrs = Nothing
         ' Always returns True. A failure raises an exception instead of returning False.
@@ -286,6 +289,11 @@ Partial Module modImport2007
                     ' and GLAccts queries compare against.
                     Group = prprs.Fields("Group_ID").Value.ToString.Substring(7, 36)
                     Prop = prprs.Fields("ID").Value.ToString.Substring(7, 36)
+                    Try
+                        acctrs.Close()
+                    Catch ex As Exception
+
+                    End Try
                     acctrs = NewDb.OpenRecordset("Select * from Checkbook where ID = '" & Group & "'")
                     ' Header accounts are only checked when exactly one Checkbook row matches the
                     ' group. With none or several, this property is skipped.
