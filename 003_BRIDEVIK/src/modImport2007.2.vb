@@ -36,7 +36,7 @@ Partial Module modImport2007
 
             ' Only the first System record is read. A blank password leaves the new database's
             ' Admin user and password setting untouched.
-            If (rs.Fields("Password").Value).trim > "" Then
+            If Not IsDBNull(rs.Fields("Password").Value) AndAlso rs.Fields("Password").Value.ToString.Trim > "" Then
 
                 rs_s = newdb.OpenRecordset("Select * from Users where UserName = 'Admin'")
 
@@ -45,6 +45,8 @@ Partial Module modImport2007
                     .Fields("USER_Password").Value = rs.Fields("Password").Value
                     .Update(DAO.UpdateTypeEnum.dbUpdateRegular)
                 End With
+
+                rs_s.Close()
 
                 ' This sets PasswordsEnabled on the first dbDefault record only.
                 rs_s = newdb.OpenRecordset("dbDefault")
@@ -397,7 +399,7 @@ Partial Module modImport2007
                                 'post date
                                 If Not IsDBNull(rs.Fields("Post_Date").Value) And Trim(rs.Fields("Post_Date").Value.ToString) > "" Then
                                     If IsDate(rs.Fields("Post_Date").Value) Then
-                                        rs_res.Fields("Post_Date").Value = CDate(rs.Fields("chg_Date").Value)
+                                        rs_res.Fields("Post_Date").Value = CDate(rs.Fields("Post_Date").Value)
                                         rs_res.Fields("PostStatus").Value = 1 'if there is a post date, set status to posted
                                     End If
                                     'There is no post date, post deposits,  charges
