@@ -189,7 +189,7 @@ Partial Module modImport2007
 
                         ' The last character of Check_Nbr is checked after Status, so "N" (4) or
                         ' "R" (2) overrides the status set above. For example, "1234R" gives 2.
-                        tmpVal = orec.Fields("Check_Nbr").Value.ToString.Substring(l - 1, 1)
+                        tmpVal = If(l > 0, orec.Fields("Check_Nbr").Value.ToString.Substring(l - 1, 1), "")
                         Select Case tmpVal
                             Case "N"
                                 .Fields("PostStatus").Value = 4
@@ -337,10 +337,12 @@ Partial Module modImport2007
         Catch ex As Exception
             ' After an error, rows already written stay in the new database. The function still
             ' returns True.
-            MsgBox(ex)
+            MsgBox(ex.ToString)
         End Try
 
         nrec.Close()
+        inrec.Close()
+        inrec = Nothing
         orec.Close()
         nrec = Nothing
         orec = Nothing
