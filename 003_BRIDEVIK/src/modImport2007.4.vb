@@ -42,6 +42,7 @@ Partial Module modImport2007
                 ' record is passed over but still counts towards progress.
                 If (Not IsDBNull(ors.Fields("Grp_Id").Value) And ors.Fields("Check_Amt").Value <> 0) Then
                     Dim int_n As Integer
+                    Dim int_count As Integer = 0
                     'With new window arrangement
                     With nrs
                         .AddNew()
@@ -252,13 +253,14 @@ Partial Module modImport2007
                                         .Fields("Date_Update").Value = Now
                                         .Fields("Updated_by").Value = gUser.Name
                                         .Update()
+                                        int_count = int_count + 1
                                     End With
                                 End If
                             End If
 
                         Next int_n
 
-                        .Fields("Item_count").Value = int_n
+                        .Fields("Item_count").Value = int_count
                         .Fields("Date_Update").Value = CDate(Now.ToShortDateString())
                         .Fields("Updated_by").Value = gUser.Name
                         .Update()
