@@ -106,6 +106,7 @@ Partial Module modImport2007
         'Start Violations Data
         rst = newdb.OpenRecordset("Violations")
         rstUf = srcdb.OpenRecordset("Violations")
+        iStep = 0
         frmImport.UpdateStep(0)
         If rstUf.RecordCount > 0 Then percent = CDbl(100 / rstUf.RecordCount) Else percent = 100
         ' VIOLATION_ID is renumbered from 1 in the order rows are read, not taken from the source.
@@ -270,7 +271,11 @@ Partial Module modImport2007
         rstUf = srcdb.OpenRecordset("Tenant")
         ' An empty tenant table writes only the group-level definitions.
         If rstUf.RecordCount > 0 Then
+            rstUf.MoveLast()
             rstUf.MoveFirst()
+            percent = CDbl(100 / rstUf.RecordCount)
+            iStep = 0
+            frmImport.UpdateStep(0)
 
             Do While Not rstUf.EOF
                 'find which group group matches 
@@ -291,7 +296,7 @@ Partial Module modImport2007
                         UsrTenantID = GetID(rstUf.Fields("Grp_Prop_Unit_Name").Value, "Tenant")
                         For X = 1 To 4
                             .AddNew()
-                            If Not IsDBNull(usr_fld(i, X).Description) Then
+                            If Not IsNothing(usr_fld(i, X).Format) Then
                                 .Fields("FieldNum").Value = X
                                 .Fields("Group_ID").Value = "{guid {" & UsrGrpID.ToString & "}}"
                                 .Fields("Property_Id").Value = "{guid {" & UsrPropID.ToString & "}}"
