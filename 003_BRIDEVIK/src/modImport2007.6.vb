@@ -57,7 +57,11 @@ Module modImport2007
                             ' A single line over 50 characters is cut at the first space found
                             ' from position 40 on, but never past 50. For example, a space at 45
                             ' gives a 44-character title.
-                            If l > 50 Then l = Min(50, InStr(40, des, " "))
+                            If l > 50 Then
+                                l = InStr(40, des, " ")
+                                If l = 0 Then l = 50
+                                l = Min(50, l)
+                            End If
                         Else
                             l = Min(l, 50)
                         End If
@@ -79,6 +83,7 @@ Module modImport2007
                             Case "Open" : status = 2
                             Case "Invoiced" : status = 1
                             Case "Closed" : status = 0
+                            Case Else : status = 2
                         End Select
                     Else
                         ' A missing status is imported as Open (2).
