@@ -199,13 +199,13 @@ Partial Module modImport2007
         Do While rsSrc.EOF = False
 
             intRowNum = -1
-            For intRowNum = 0 To t - 1
+            For intRowNum = 0 To t
                 If aryFn(intRowNum, 1).Group = rsSrc.Fields("Grp_ID").Value Then Exit For
             Next
             Dim re2 As DAO.Recordset
             re2 = rsTrg
 
-            For i = 1 To 10
+            For i = 1 To If(intRowNum <= t, 10, 0)
                 If Not (aryFn(intRowNum, i).Desc Is Nothing) Then
                     If aryFn(intRowNum, i).Desc.Trim() > "" Then
                         re2.AddNew()
@@ -250,13 +250,13 @@ Partial Module modImport2007
 
 
             intRowNum = -1
-            For intRowNum = 0 To t - 1
+            For intRowNum = 0 To t
                 If aryFn(intRowNum, 1).Group = rsSrc.Fields("Check_Book_Id").Value Then Exit For
             Next
             Dim re3 As DAO.Recordset
             re3 = rsTrg
 
-            For i = 1 To 10
+            For i = 1 To If(intRowNum <= t, 10, 0)
                 If Not (aryFn(intRowNum, i).Desc Is Nothing) Then
                     If aryFn(intRowNum, i).Desc.Trim() > "" Then
                         re3.AddNew()
@@ -288,7 +288,6 @@ Partial Module modImport2007
         'END CODE TO INSERT OTHER ACCTS
 
         rsTrg.Close()
-        rsSrc.Close()
 
         rsTrg = Nothing
         rsSrc = Nothing
