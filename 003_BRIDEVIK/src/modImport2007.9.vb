@@ -25,8 +25,10 @@ Partial Module modImport2007
 
         recAccts = srcdb.OpenRecordset("GLACCTS")
         ' MoveLast forces DAO to populate RecordCount before the progress step is worked out.
-        recAccts.MoveLast()
-        recAccts.MoveFirst()
+        If Not recAccts.EOF Then
+            recAccts.MoveLast()
+            recAccts.MoveFirst()
+        End If
         dInterval = 0
 
         If recAccts.RecordCount > 0 Then
@@ -43,7 +45,7 @@ Partial Module modImport2007
         ' This sort order is what lets lastAcct carry the most recent header forward to the
         ' accounts read after it.
         recAccts = srcdb.OpenRecordset("Select * From GLAccts order by Grp_Prop_Acct ASC")
-        recAccts.MoveFirst()
+        If Not recAccts.EOF Then recAccts.MoveFirst()
         lastAcct = ""
         Dim parentAcct As String
         Dim iLevel As Integer
@@ -54,6 +56,10 @@ Partial Module modImport2007
                 ' The Checkbook row supplies the asset, liability, equity, income and expense
                 ' ranges used to pick the parent. If no row matches, reading those fields throws
                 ' and the account is skipped by the outer Catch.
+                Try
+                    rchkbk.Close()
+                Catch ex As Exception
+                End Try
                 rchkbk = _
                  newdb.OpenRecordset("Select * from Checkbook where id = '" & gID.ToString & "'")
 
@@ -70,6 +76,7 @@ Partial Module modImport2007
                     .Fields("Group_Id").Value = "{guid {" & gID.ToString & "}}"
                     .Fields("Property_Id").Value = "{guid {" & pID.ToString & "}}"
 
+                    strAccount = ""
                     If Not IsDBNull(recAccts.Fields("Account_Nbr").Value) Then
                         strAccount = CStr(recAccts.Fields("Account_Nbr").Value)
 
@@ -248,6 +255,7 @@ Partial Module modImport2007
                     Next
 
                     If Not IsDBNull(recAccts.Fields("Last_Hist_Update").Value) Then
+                        .Fields("Last_Hist_Update").Value = recAccts.Fields("Last_Hist_Update").Value
                     End If
 
                     If Not IsDBNull(recAccts.Fields("Last_Update_Genl").Value) Then
@@ -328,7 +336,7 @@ Skip:
 
                         If Not IsDBNull(.Fields("Alt_Cash_1").Value) Then
                             strAcct = CStr(dbs.Fields("Alt_Cash_1").Value)
-                            strWork = "Select * from GLACCTs where Group_ID ={guid {" & gID.ToString & "}} AND Account = '" & strAcct.Replace("'", "''") & " '"
+                            strWork = "Select * from GLACCTs where Group_ID ={guid {" & gID.ToString & "}} AND Account = '" & strAcct.Replace("'", "''") & "'"
 
                             Try
                                 Try
@@ -351,7 +359,7 @@ Skip:
                         If Not IsDBNull(.Fields("Alt_Cash_2").Value) Then
                             strAcct = CStr(dbs.Fields("Alt_Cash_2").Value)
                             strWork _
-                             = "Select * from GLACCTs where Group_ID ={guid {" & gID.ToString & "}} AND Account ='" & strAcct.Replace("'", "''") & " '"
+                             = "Select * from GLACCTs where Group_ID ={guid {" & gID.ToString & "}} AND Account ='" & strAcct.Replace("'", "''") & "'"
                             Try
                                 rGL.Close()
                             Catch ex As Exception
@@ -373,7 +381,7 @@ Skip:
                         If Not IsDBNull(.Fields("Alt_Cash_3").Value) Then
                             strAcct = CStr(dbs.Fields("Alt_Cash_3").Value)
                             strWork _
-                             = "Select * from GLACCTs where Group_ID ={guid {" & gID.ToString & "}} AND Account ='" & strAcct.Replace("'", "''") & " '"
+                             = "Select * from GLACCTs where Group_ID ={guid {" & gID.ToString & "}} AND Account ='" & strAcct.Replace("'", "''") & "'"
                             Try
                                 rGL.Close()
                             Catch ex As Exception
