@@ -159,6 +159,8 @@ Partial Module modImport2007
                     'initialize variables
                     WriteAmt = Nothing
                     badcharge = Nothing
+                    lastchargedate = Nothing
+                    chargedate = Nothing
                     'set the security deposit fields
                     secdep = Nothing
                     If Not IsDBNull(rsTenant.Fields("Security_Deposit").Value) Then
@@ -248,7 +250,7 @@ Partial Module modImport2007
                                             currbal -= .Fields("payment").Value
                                         Case modTenLedger.ChargeType.SecurityDeposit
                                             'security dep
-                                            currbal = .Fields("Charge").Value
+                                            currbal += .Fields("Charge").Value
                                             secamt = currbal - rsTenant.Fields("Current_Balance").Value
                                         Case modTenLedger.ChargeType.Tax, modTenLedger.ChargeType.Charge, modTenLedger.ChargeType.Maint, modTenLedger.ChargeType.LatFeeCharge, modTenLedger.ChargeType.Utils, modTenLedger.ChargeType.NSFCharge, modTenLedger.ChargeType.OtherCharge, modTenLedger.ChargeType.WriteOff
                                             'Apply charges to rent
@@ -303,10 +305,10 @@ Partial Module modImport2007
                         End If
                         ' The next due date keeps the tenant's due day and moves to the month
                         ' after the last charge. Example: a last charge in month 3 with due day 10
-                        ' gives day 10 of month 4. The date is built as text and then converted.
-                        nextduedate = "#" & Month(lastchargedate) & "/" & DueDay.ToString & "/" & Year(lastchargedate) & "#"
+                        ' gives day 10 of month 4. A due day past the month's end uses its last day.
+                        nextduedate = DateAdd(DateInterval.Month, 1, New Date(Year(lastchargedate), Month(lastchargedate), 1))
 
-                        nextduedate = DateAdd(DateInterval.Month, 1, nextduedate)
+                        nextduedate = nextduedate.AddDays(Math.Min(DueDay, Date.DaysInMonth(nextduedate.Year, nextduedate.Month)) - 1)
                         'save the record
 
                         'write the due date to the next due date member
@@ -387,7 +389,7 @@ Partial Module modImport2007
         'if camid is 0, then its free rent
         'otherwise its cam
         Dim GroupID As Guid
-        Dim tChgs As DAO.Recordset
+        Dim tChgs As DAO.Recordset = Nothing
         Dim PropID As Guid
         Dim unitid As Guid
         Dim tenantid As Guid
@@ -432,6 +434,8 @@ Partial Module modImport2007
         Catch ex As Exception
             ' Errors go to HandleError and are not passed to the caller.
             Call HandleError(ex)
+        Finally
+            If tChgs IsNot Nothing Then tChgs.Close()
         End Try
     End Sub
     ''' <summary>
@@ -443,7 +447,7 @@ Partial Module modImport2007
         'or last month to rent
         'o clean/pet to rent
 
-        Dim tChgs As DAO.Recordset
+        Dim tChgs As DAO.Recordset = Nothing
 
         Try
             tChgs = newdb.OpenRecordset("Tcharge")
@@ -482,6 +486,8 @@ Partial Module modImport2007
             End With
         Catch ex As Exception
             Call HandleError(ex)
+        Finally
+            If tChgs IsNot Nothing Then tChgs.Close()
         End Try
     End Sub
 
