@@ -163,9 +163,10 @@ Partial Module modTenLedger
             InsuranceRS.Close()
 
             db.Close()
+            DeleteTenant = True
 
         Catch ex As Exception
-
+            If db IsNot Nothing Then db.Close()
 
         End Try
 
@@ -180,7 +181,6 @@ Partial Module modTenLedger
         db = Nothing
         Dbengine = Nothing
 
-        DeleteTenant = True
     End Function
 
 
@@ -244,10 +244,10 @@ Partial Module modTenLedger
                     sDesc = "Late Fee Charge"
 
                     If bAdd And (LCharge <> 0) Then 'increment charge in ledger
-                        ' The date comparison is strictly after the 1st. For a Pdate in March the
-                        ' literal is #3/01/yyyy#, so a charge dated on the 1st is not matched.
+                        ' The date comparison includes the 1st. For a Pdate in March the
+                        ' literal is #3/01/yyyy#, so a charge dated on the 1st is matched.
                         ' Newest first, so the latest late charge is the one increased.
-                        tcRS = db.OpenRecordset("Select * from Tcharge where tenant_ID  ='" & TenantID.ToString & "' and Type = 10 and chg_date > #" & Month(Pdate).ToString & "/01/" & Year(Pdate).ToString & "# order by Chg_Date Desc")
+                        tcRS = db.OpenRecordset("Select * from Tcharge where tenant_ID  ='" & TenantID.ToString & "' and Type = 10 and chg_date >= #" & Month(Pdate).ToString & "/01/" & Year(Pdate).ToString & "# order by Chg_Date Desc")
                         If tcRS.RecordCount > 0 Then 'increment charge in ledger
 
                             tcRS.MoveFirst()
@@ -314,7 +314,7 @@ Partial Module modTenLedger
 
         rstemp = Nothing
         Chargers = Nothing
-        db.Close()
+        If db IsNot Nothing Then db.Close()
         db = Nothing
         Dbengine = Nothing
 
