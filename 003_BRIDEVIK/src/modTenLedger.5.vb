@@ -117,6 +117,8 @@ Partial Module modTenLedger
 
         Catch exError As Exception
             HandleError(exError)
+        Finally
+            DBTenants.Close()
         End Try
 
     End Function
@@ -227,9 +229,10 @@ Partial Module modTenLedger
                                 itemstatus = True
                             Else
                                 oRecordSetTCharge.Fields("CAMID").Value = 0
+                                itemstatus = True
                             End If
                         Else
-                            itemstatus = True
+                            itemstatus = False
                         End If
 
                         If itemstatus = True Then
@@ -277,6 +280,10 @@ Partial Module modTenLedger
 
         Catch exError As Exception
             HandleError(exError)
+        Finally
+            If Not DBTenants Is Nothing Then
+                DBTenants.Close()
+            End If
         End Try
 
     End Function
