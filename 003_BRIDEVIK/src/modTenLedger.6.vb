@@ -290,11 +290,11 @@ Partial Module modTenLedger
             Next
 
             ' TapplyRowView here is the last row in sort order. If it has the matching type, its
-            ' Charge is overwritten. Otherwise the difference is posted as a new entry, so a
-            ' target of 150 against 100 found posts 50.
+            ' Charge is adjusted by the difference. Otherwise the difference is posted as a new
+            ' entry, so a target of 150 against 100 found posts 50.
             If Not One = oneP Then
-                If TapplyRowView.Item("Type") = 3 Then
-                    TapplyRowView.Item("Charge") = One
+                If TapplyRowView IsNot Nothing AndAlso TapplyRowView.Item("Type") = 3 Then
+                    TapplyRowView.Item("Charge") = TapplyRowView.Item("Charge") + (One - oneP)
                 Else
 
                     PostTenantJournalEntry(tenID, 0, One - oneP, ChargeType.OneTimeCharges, gPostingDate, ds)
@@ -305,8 +305,8 @@ Partial Module modTenLedger
             End If
 
             If Not taxes = taxesP Then
-                If TapplyRowView.Item("Type") = 6 Then
-                    TapplyRowView.Item("Payment") = taxes
+                If TapplyRowView IsNot Nothing AndAlso TapplyRowView.Item("Type") = 6 Then
+                    TapplyRowView.Item("Charge") = TapplyRowView.Item("Charge") + (taxes - taxesP)
                 Else
                     PostTenantJournalEntry(tenID, 0, taxes - taxesP, ChargeType.PropertyTaxes, gPostingDate, ds)
                 End If
@@ -315,8 +315,8 @@ Partial Module modTenLedger
             End If
 
             If Not other = otherP Then
-                If TapplyRowView.Item("Type") = 7 Then
-                    TapplyRowView.Item("Charge") = other
+                If TapplyRowView IsNot Nothing AndAlso TapplyRowView.Item("Type") = 7 Then
+                    TapplyRowView.Item("Charge") = TapplyRowView.Item("Charge") + (other - otherP)
                 Else
                     PostTenantJournalEntry(tenID, 0, other - otherP, ChargeType.OtherCharges, gPostingDate, ds)
                 End If
@@ -329,8 +329,8 @@ Partial Module modTenLedger
             End If
 
             If Not Rent = rentP Then
-                If TapplyRowView.Item("Type") = 9 Then
-                    TapplyRowView.Item("Charge") = Rent
+                If TapplyRowView IsNot Nothing AndAlso TapplyRowView.Item("Type") = 9 Then
+                    TapplyRowView.Item("Charge") = TapplyRowView.Item("Charge") + (Rent - rentP)
                 Else
                     ' Rent and late charges post to account 4100. The other types post with 0.
                     PostTenantJournalEntry(tenID, 4100, Rent - rentP, ChargeType.Rent, gPostingDate, ds)
@@ -339,8 +339,8 @@ Partial Module modTenLedger
             End If
 
             If Not Late = lateP Then
-                If TapplyRowView.Item("Type") = 10 Then
-                    TapplyRowView.Item("Charge") = Late
+                If TapplyRowView IsNot Nothing AndAlso TapplyRowView.Item("Type") = 10 Then
+                    TapplyRowView.Item("Charge") = TapplyRowView.Item("Charge") + (Late - lateP)
                 Else
                     PostTenantJournalEntry(tenID, 4100, Late - lateP, ChargeType.LateCharges, gPostingDate, ds)
                 End If
@@ -409,11 +409,16 @@ Partial Module modTenLedger
 
         End Try
 
-        db.Close()
+        Try
+            db.Close()
+        Catch ex As Exception
+
+        End Try
         'Cleanup
         TenantR = Nothing
         db = Nothing
         env = Nothing
+        Return temp
     End Function
 
     Public Function UpdateAllTenantLedgers(ByRef newdb As DAO.Database, Optional bUpdateInterface As Boolean = False, Optional DBPATH As String = "") As Decimal
