@@ -48,10 +48,11 @@ Partial Module modTenLedger
                     "' and Type =-1 and CAMID =-1 and Amtapplied <0"
                 mtrecordset = dbLocal1.OpenRecordset(mysql)
                 While mtrecordset.EOF = False
-                    ' Each row gives the smaller of its open credit and the charge. With
+                    ' Each row gives the smaller of its open credit and the part of the charge not
+                    ' yet covered. With
                     ' AmtApplied -150 and a charge of 100, remain is 100 and AmtApplied becomes
                     ' -50.
-                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value)
+                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value - amountApplied)
                     amountApplied += remain
                     mtrecordset.Edit()
                     mtrecordset.Fields("AmtApplied").Value += +remain
@@ -64,7 +65,7 @@ Partial Module modTenLedger
                     "' and Type =2 and CAMID =-1 and Amtapplied <0"
                 mtrecordset = dbLocal1.OpenRecordset(mysql)
                 While mtrecordset.EOF = False
-                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value)
+                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value - amountApplied)
                     amountApplied += remain
                     mtrecordset.Edit()
                     mtrecordset.Fields("AmtApplied").Value += +remain
@@ -77,7 +78,7 @@ Partial Module modTenLedger
                     "' and Type =-1 and CAMID =" & TchargeRec.Fields("CAmID").Value.ToString & " and Amtapplied <0"
                 mtrecordset = dbLocal1.OpenRecordset(mysql)
                 While mtrecordset.EOF = False
-                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value)
+                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value - amountApplied)
                     amountApplied += remain
                     mtrecordset.Edit()
                     mtrecordset.Fields("AmtApplied").Value += +remain
@@ -88,7 +89,7 @@ Partial Module modTenLedger
                     "' and Type =2 and CAMID =" & TchargeRec.Fields("CAmID").Value.ToString & " and Amtapplied <0"
                 mtrecordset = dbLocal1.OpenRecordset(mysql)
                 While mtrecordset.EOF = False
-                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value)
+                    remain = Min(-mtrecordset.Fields("AmtApplied").Value, TchargeRec.Fields("Charge").Value - amountApplied)
                     amountApplied += remain
                     mtrecordset.Edit()
                     mtrecordset.Fields("AmtApplied").Value += +remain
@@ -130,6 +131,10 @@ Partial Module modTenLedger
             UseTenantCredit = True
 
         Catch ex As Exception
+            Try
+                dbLocal1.Close()
+            Catch
+            End Try
         End Try
     End Function
     ''' <summary>
@@ -264,7 +269,8 @@ Partial Module modTenLedger
 
         Try
 
-            CAMRECORDSET = dblocal1.OpenRecordset("Select * from OtherAccts where Tenant_ID = '" & TenantRec("Group_ID").ToString & "' and CAM")
+            CAMRECORDSET = dblocal1.OpenRecordset("Select * from OtherAccts where Tenant_ID = '" & TenantRec("ID").ToString & "' and CAM")
+            Propertyrecordset = dblocal1.OpenRecordset("Select * from Property where ID ='" & TenantRec("Property_ID").ToString & "'")
 
             If CAMRECORDSET.RecordCount > 0 Then
                 While CAMRECORDSET.EOF = False
@@ -272,13 +278,15 @@ Partial Module modTenLedger
                         If CAMRECORDSET.Fields("Cam_format").Value = "Percentage" Then
                             oTHeraccts = dblocal1.OpenRecordset("Select * from OtherAccts where Group_ID ='" & TenantRec("Group_ID").ToString & "' and Property_ID ='" & TenantRec("Property_ID").ToString & "' and Unit_ID ='" & System.Guid.Empty.ToString & "' and MasterID = " & CAMRECORDSET.Fields("MasterID").Value.ToString & " and CAM")
 
-                            combinedcam = combinedcam + (CDec(oTHeraccts.Fields("Cam_Charge").Value) * (CAMRECORDSET.Fields("Cam_Charge").Value / 100))
+                            If oTHeraccts.RecordCount > 0 Then
+                                combinedcam = combinedcam + (CDec(oTHeraccts.Fields("Cam_Charge").Value) * (CAMRECORDSET.Fields("Cam_Charge").Value / 100))
+                            End If
 
                             oTHeraccts.Close()
                         ElseIf CAMRECORDSET.Fields("Cam_format").Value = "Per Square Foot" Then
                             If Propertyrecordset.RecordCount > 0 Then
                                 If Not IsDBNull(Propertyrecordset.Fields("Rent_Sq_ft").Value) Then
-                                    If Not IsDBNull(CAMRECORDSET.Fields("Unit_sqft")) Then
+                                    If Not IsDBNull(CAMRECORDSET.Fields("Unit_sqft").Value) Then
                                         oTHeraccts = dblocal1.OpenRecordset("Select * from OTheraccts where Group_ID ='" & CAMRECORDSET.Fields("Group_ID").Value.ToString.Substring(7, 36) & "' and Property_ID ='" & CAMRECORDSET.Fields("Property_ID").Value.ToString.Substring(7, 36) & "' and Unit_ID ='" & System.Guid.Empty.ToString & "' and MasterID = " & CAMRECORDSET.Fields("MasterID").Value.ToString & " and CAM")
                                         If oTHeraccts.RecordCount > 0 Then
                                             tfactor = CAMRECORDSET.Fields("Unit_sqft").Value / Propertyrecordset.Fields("Rent_Sq_ft").Value
