@@ -85,18 +85,23 @@ Partial Module modTenLedger
             rs = db.OpenRecordset(sql)
             If rs.RecordCount > 0 Then
                 Do While Not rs.EOF
-                    If Not DeleteTenant(CType(rs.Fields("ID").Value, Guid)) Then MsgBox("Delete tenant failed", MsgBoxStyle.OkOnly)
+                    If Not DeleteTenant(New Guid(rs.Fields("ID").Value.ToString.Substring(7, 36))) Then MsgBox("Delete tenant failed", MsgBoxStyle.OkOnly)
                     rs.MoveNext()
                 Loop
             End If
             rs.Close()
+            rs = Nothing
 
             sql = "Delete * from Attachments where cstr(Unit_ID) ={guid {" & UnitID.ToString & "}}"
             db.Execute(sql)
             sql = "Delete * from UserFields where cstr(Unit_ID) ={guid {" & UnitID.ToString & "}}"
             db.Execute(sql)
             db.Close()
+            db = Nothing
         Catch ex
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            If db IsNot Nothing Then db.Close()
         End Try
 
         rs = Nothing
