@@ -73,12 +73,13 @@ Public Class usrAcct
         Try
             db = DBENGINEX.OpenDatabase(modGeneral.gBRIDEVIKDatabase)
             Me.ComboBox1.Items.Clear()
+            ReDim ary(-1)
             i = 0
             rs = db.OpenRecordset(FilterStr)
-            rs.MoveFirst()
+            If Not rs.EOF Then rs.MoveFirst()
             ' The account length is taken from the first row only. AccountName and Description cut
             ' the text at this offset, so they assume every code has this length.
-            iAccountLen = rs.Fields("ACCOUNT").Value.ToString.Length
+            If Not rs.EOF Then iAccountLen = rs.Fields("ACCOUNT").Value.ToString.Length
             If rs.RecordCount > 0 Then
                 Do Until rs.EOF
                     If rs.Fields("ACCOUNT").Value.ToString = "848" Then
@@ -117,7 +118,7 @@ Public Class usrAcct
 
     Public ReadOnly Property AccountName() As String
         Get
-            AccountName = Trim(Mid(Trim(ComboBox1.Text), iAccountLen + 2))
+            AccountName = Trim(Mid(Trim(ComboBox1.Text), iAccountLen + 3))
         End Get
     End Property
 #Region "Declarations"
