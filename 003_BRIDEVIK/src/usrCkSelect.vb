@@ -44,6 +44,7 @@ Public Class usrCkSelect
             Index = CheckBookBindingSource.Find("Checkbook_name", sender.text)
             If Index > -1 Then
                 CheckBookBindingSource.Position = Index
+                Group_Id = CheckBookBindingSource.Current("ID")
                 RaiseEvent SelectionChanged(CheckBookBindingSource.Current("ID"))
             End If
         End If
