@@ -24,10 +24,12 @@ Public Class usrPropSelect
     Public WriteOnly Property SetProperties() As Collection
         Set(ByVal Value As Collection)
             colProps = Value
-            ' Clearing this flag makes the SelectedIndexChanged raised by the next line skip the
+            ' Clearing this flag makes the SelectedIndexChanged raised by the index change below skip the
             ' dialog and SelectionChanged, so a list set in code is not picked again.
-            bInterface = False
-            ComboBox1.SelectedIndex = 2
+            If ComboBox1.SelectedIndex <> 2 AndAlso ComboBox1.Items.Count > 2 Then
+                bInterface = False
+                ComboBox1.SelectedIndex = 2
+            End If
         End Set
     End Property
 
@@ -66,7 +68,7 @@ Public Class usrPropSelect
                     ComboBox1.Enabled = True
 
                     .Add("All Properties")
-                    If Not IsDBNull(frmMain.PropertyBindingSource.Current) Then
+                    If frmMain.PropertyBindingSource.Current IsNot Nothing AndAlso Not IsDBNull(frmMain.PropertyBindingSource.Current) Then
                         If Not bHideSelect Then
                             ' The current property is preselected only when it belongs to this
                             ' group; otherwise All stays selected.
