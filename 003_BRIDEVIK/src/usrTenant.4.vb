@@ -2,10 +2,10 @@ Partial Public Class usrTenant
     Inherits System.Windows.Forms.UserControl
 
     Function MoveTenantUnit(ByVal GroupID As System.Guid, ByVal PropertyID As System.Guid, ByVal unitid As Guid, ByVal Unitnbr As String) As Boolean
+        Dim db As DAO.Database = Nothing 'Changing a tenant from one property to another
+        Dim rs As DAO.Recordset = Nothing
         Try
             MoveTenantUnit = False
-            Dim db As DAO.Database 'Changing a tenant from one property to another
-            Dim rs As DAO.Recordset
             db = guDBE.OpenDatabase(gBRIDEVIKDatabase)
             ' Every charge row of the current tenant is rewritten to the new unit and property.
             rs = db.OpenRecordset("Select * from tcharge where Tenant_ID = '" & TenantBindingSource.Current("ID").ToString & "'")
@@ -43,6 +43,9 @@ Partial Public Class usrTenant
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            If db IsNot Nothing Then db.Close()
         End Try
     End Function
 
@@ -261,7 +264,7 @@ Partial Public Class usrTenant
             ' A business keeps its own display name when Tenant_Occupied is set, unless forced or
             ' new.
             If TenantBindingSource.Current("OccType") = 2 And Tenant_OccupiedCheckBox.Visible = True Then
-                If IsDBNull(TenantBindingSource.Current("Tenant_Occupied")) Or Not TenantBindingSource.Current("Tenant_Occupied") Or Force = True Or bNew = True Then s = Business_NameTextBox.Text.Trim
+                If IsDBNull(TenantBindingSource.Current("Tenant_Occupied")) OrElse Not TenantBindingSource.Current("Tenant_Occupied") OrElse Force = True OrElse bNew = True Then s = Business_NameTextBox.Text.Trim
             Else
                 If TenantBindingSource.Current("OccType") = 1 Then
                     ' Format is "Last Comp, First MI", with the comp part dropped when blank.
@@ -329,7 +332,7 @@ Partial Public Class usrTenant
         On Error GoTo exittop
         Me.SuspendLayout()
         ' Needs a loan amount, a term and a rate before anything is cleared or computed.
-        If Loan_1TextBox.Text = Nothing Or NumericUpDown1.Value = Nothing Or txtRate.Text = Nothing Then Exit Sub
+        If Loan_1TextBox.Text = Nothing Or NumericUpDown1.Value = Nothing Or txtRate.Text = Nothing Then Me.ResumeLayout() : Exit Sub
 
         DataGridView1.Rows.Clear()
 
@@ -388,9 +391,9 @@ Partial Public Class usrTenant
         YearPrincipal = 0
 
 
-        ' YearPayment holds one payment before the loop adds one for each payment dated this
+        ' YearPayment starts at zero; the loop adds one for each payment dated this
         ' calendar year.
-        YearPayment = YearPayment + MonthlyPayment
+        YearPayment = 0
         ThisMonth = 0
 
 
@@ -427,7 +430,7 @@ Partial Public Class usrTenant
             ' Balance plus interest for the row dated this month; stays 0 when no payment falls in
             ' it.
             If Year(MM) = Year(Now) And Month(MM) = Month(Now) Then
-                ThisMonth = PriorBalance + MonthInterest
+                ThisMonth = Amount + Principal + MonthInterest
             End If
 
             Dim dgr As New DataGridViewRow
