@@ -28,8 +28,8 @@ Partial Public Class usrTenant
                 TenantBindingSource.RaiseListChangedEvents = True
                 TenantBindingSource.Filter = "ID='" + value.ToString + "'"
                 ' The full refill runs only when the filter matches no loaded row. If the tenant
-                ' is already in the loaded table, only the filter changes and nothing is read
-                ' again.
+                ' is already in the loaded table, only the filters and the property name change
+                ' and nothing is read again.
                 If TenantBindingSource.Current Is Nothing Then
                     Me.UnitTableAdapter.Fill(Me._2008dataDataSet.Unit)
                     Me.TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
@@ -56,10 +56,12 @@ Partial Public Class usrTenant
                     OtherAcctsBindingSource.Filter = "Tenant_ID='" + TenantBindingSource.Current("ID").ToString + "' and CAM = TRUE"
                     txtProperty.Text = FindPropertyname(TenantBindingSource.Current("Property_ID").ToString)
                 Else
-
+                    LeasesBindingSource.Filter = "ID = '" + TenantBindingSource.Current("Lease_ID").ToString + "'"
+                    OtherAcctsBindingSource.Filter = "Tenant_ID='" + TenantBindingSource.Current("ID").ToString + "' and CAM = TRUE"
+                    txtProperty.Text = FindPropertyname(TenantBindingSource.Current("Property_ID").ToString)
                 End If
             Catch ex As Exception
-
+                HandleError(ex)
             End Try
             ' Any exception in the Try is caught, so this reset always runs. The wait cursor and
             ' the bGUIDChanging flag are cleared even when the refill fails.
@@ -102,9 +104,9 @@ Partial Public Class usrTenant
     End Sub
 
     Private Sub usrTenant_DisposeTenant() Handles Me.DisposeTenant
-        ' Only rows in the Modified state trigger a save. A dataset holding only added or deleted
-        ' rows is not saved here.
-        If _2008dataDataSet.HasChanges(DataRowState.Modified) Then SaveTenant()
+        ' Modified or deleted rows trigger a save. A dataset holding only added rows, such as a
+        ' new tenant never saved, is not saved here.
+        If _2008dataDataSet.HasChanges(DataRowState.Modified Or DataRowState.Deleted) Then SaveTenant()
     End Sub
 
    
