@@ -6,6 +6,7 @@ Partial Public Class usrTenant
         ' List-change events stay off while many fields are set one at a time, so the grid does
         ' not refresh after each assignment. They are turned back on at the end.
         TChargeBindingSource.RaiseListChangedEvents = False
+        Try
 
         With TChargeBindingSource.Current
             ' The round trip through ToShortDateString drops the time of day. For example, 3:45 PM
@@ -17,10 +18,11 @@ Partial Public Class usrTenant
         Dim iType As Integer = ReturnType(s)
         Dim CAMID As Integer
         If cmbItemType.Text.Contains("CAM ") Then
-            ' The CAM number is the text between index 4 and the first "-" after it. For example,
+            ' The CAM number is the text between "CAM " and the first "-" after it. For example,
             ' "CAM 12-Roof" gives Substring(4, 2) = "12", which becomes 12. Val ignores
             ' surrounding spaces, so "CAM 12 - Roof" also gives 12.
-            CAMID = Val(cmbItemType.Text.Substring(4, cmbItemType.Text.IndexOf("-", 4) - 4))
+            Dim iCamAt As Integer = cmbItemType.Text.IndexOf("CAM ") + 4
+            CAMID = Val(cmbItemType.Text.Substring(iCamAt, cmbItemType.Text.IndexOf("-", iCamAt) - iCamAt))
             If cmbItemType.Text.Contains("Prepaid") Then
                 iType = PostType.PrepaidCAM
             Else
@@ -31,8 +33,8 @@ Partial Public Class usrTenant
         End If
 
         TChargeBindingSource.Current.Item("Type") = iType
-        ' Types above 2 are debits. The amount goes to Charge and Payment is cleared. Types 1 and
-        ' 2 keep their existing Charge and Payment.
+        ' Types above 2 are debits. The amount goes to Charge and Payment is cleared. Type 1
+        ' keeps its existing Charge and Payment.
         If iType > 2 Then
             'debits
             TChargeBindingSource.Current.Item("Charge") = CDec(ChargeTextBox.Text)
@@ -43,7 +45,7 @@ Partial Public Class usrTenant
             'ok
 
 
-        ElseIf iType = PostType.PrepaidCAM Then
+        ElseIf iType = PostType.PrepaidCAM Or iType = 2 Then
 
             'credits
             TChargeBindingSource.Current.Item("Payment") = CDec(ChargeTextBox.Text)
@@ -89,12 +91,14 @@ Partial Public Class usrTenant
         Try
             Me.TChargeTableAdapter.Update(Me._2008dataDataSet.TCharge)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
         My.Application.DoEvents()
+        Finally
         TChargeBindingSource.RaiseListChangedEvents = True
+        End Try
     End Sub
 
     Sub AddCharge()
@@ -121,9 +125,10 @@ Partial Public Class usrTenant
         If cmbItemType.Text.Contains("CAM ") Then
             ' The CAM number is read the same way as in EditCharge: the text between "CAM " and
             ' the next "-".
-            CAMID = Val(cmbItemType.Text.Substring(4, cmbItemType.Text.IndexOf("-", 4) - 4))
+            Dim iCamAt As Integer = cmbItemType.Text.IndexOf("CAM ") + 4
+            CAMID = Val(cmbItemType.Text.Substring(iCamAt, cmbItemType.Text.IndexOf("-", iCamAt) - iCamAt))
 
-            If cmbItemType.Text.Contains("PREPAID") Then
+            If cmbItemType.Text.Contains("Prepaid") Then
                 iType = PostType.PrepaidCAM
 
             Else
