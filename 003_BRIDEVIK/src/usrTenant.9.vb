@@ -15,6 +15,7 @@ Partial Public Class usrTenant
         ' every entry that is kept.
         mDate = DateAdd(DateInterval.Day, -1, DateTimePicker2.Value)
         dbs = dbEngine.OpenDatabase(gBRIDEVIKDatabase)
+        Try
         dbEngine.SystemDB = "System.mdw"
         ' Selects only posted entries dated strictly before the picker date, oldest first. The
         ' picker date itself is kept.
@@ -46,10 +47,10 @@ Partial Public Class usrTenant
             Else
                 rst.MoveFirst()
                 While Not rst.EOF
-                    ' The deleted row stays current, so the loop moves back to the first remaining
-                    ' row until the recordset is empty.
+                    ' The deleted row stays current, so the loop moves on to the next row until
+                    ' the end of the recordset is reached.
                     rst.Delete()
-                    rst.MoveFirst()
+                    rst.MoveNext()
                 End While
                 ' Reloads the local TCharge table so the rows deleted through DAO leave the
                 ' dataset before the new row is added and saved.
@@ -88,6 +89,7 @@ Partial Public Class usrTenant
                 TChargeTableAdapter.Fill(_2008dataDataSet.TCharge)
             End If
         End If
+        Finally
         If Not rst Is Nothing Then
             rst.Close()
         End If
@@ -95,6 +97,7 @@ Partial Public Class usrTenant
         dbs.Close()
         dbs = Nothing
         dbEngine = Nothing
+        End Try
         TChargeBindingSource.ResetBindings(False)
         ' Recalculates the tenant balance and reloads the grids, now that the ledger has changed.
         updatefromUSR()
@@ -203,6 +206,7 @@ Partial Public Class usrTenant
             Me.Lease_AdjustmentsTableAdapter.Update(Me._2008dataDataSet.Lease_Adjustments)
             Me.Lease_AdjustmentsTableAdapter.Fill(Me._2008dataDataSet.Lease_Adjustments)
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -349,6 +353,8 @@ Partial Public Class usrTenant
         ' moved.
         If bUpdateTenant Then
             TenantTableAdapter.Fill(_2008dataDataSet.Tenant)
+            TenantBindingSource.Filter = sfilter
+            TenantBindingSource.Position = spos
 
         End If
         TenantBindingSource.ResetCurrentItem()
