@@ -548,7 +548,8 @@ Public Class ReceivablesJobsTests
     ' Late-charge amounts and dates: a flat fee of 0 takes the tenant's own late fee; a daily fee
     ' counts the days since the late date plus the grace days (9 + 5 days at 2); the next late date
     ' is the next bill date, or the next day when multiple late fees are allowed; adding to this
-    ' month's fee grows that charge (0 + 5 days at 2) instead of writing another.
+    ' month's fee grows that charge (0 + 5 days at 2) instead of writing another, also when that
+    ' charge is dated the 1st.
     <Fact>
     Public Sub LateChargeAmountsAndDates()
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
@@ -565,6 +566,22 @@ Public Class ReceivablesJobsTests
         Assert.True(CreateLateCharges(Tenant, #3/16/2026#, 2D, 2, False, 0D, True, True))
         Assert.Equal(1, Rows("SELECT * FROM TCharge WHERE Type = 10").RecordCount)
         Assert.Equal(38D, Sum("SELECT Charge FROM TCharge WHERE Type = 10"))
+        Db.Execute("UPDATE TCharge SET Chg_Date = #3/1/2026# WHERE Type = 10")
+        Assert.True(CreateLateCharges(Tenant, #3/17/2026#, 2D, 2, False, 0D, True, True))
+        Assert.Equal(1, Rows("SELECT * FROM TCharge WHERE Type = 10").RecordCount)
+        Assert.Equal(48D, Sum("SELECT Charge FROM TCharge WHERE Type = 10"))
+    End Sub
+
+    ' Two prepayments of 500 meet the posted rent of 800: only 800 of them is used, and 200 stays
+    ' as the tenant's credit.
+    <Fact>
+    Public Sub PrepaidCreditsPayNoMoreThanTheRent()
+        For i = 1 To 2
+            Db.Execute("INSERT INTO TCharge (ID, Group_Id, Property_Id, Unit_ID, Tenant_ID, Type, CAMID, Chg_Date, Post_Date, Charge, Payment, AmtApplied, PostStatus) VALUES ('" &
+                       Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', -1, -1, #2/20/2026#, #2/20/2026#, 0, 500, -500, 1)")
+        Next
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        Assert.Equal(-200D, Sum("SELECT SUM(AmtApplied) FROM TCharge WHERE Type = -1"))
     End Sub
 
     ' Recurring-charge amounts and dates: a weekly tenant is next billed a week on and late five
