@@ -290,11 +290,11 @@ Partial Public Class frmReceipts
             Case "Current Year"
                 ' The range runs from 1 January of the posting year through gPostingDate
                 ' inclusive. A posting date of 5/15 gives 1/1 to 5/15.
-                str &= " and " & bDateField & " >= #1/1/" & Year(gPostingDate).ToString & "# and " & bDateField & " < = #" & gPostingDate.ToShortDateString & "#"
+                str &= " and " & bDateField & " >= #1/1/" & Year(gPostingDate).ToString & "# and " & bDateField & " < = #" & gPostingDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Case "Current Month"
-                str &= " and " & bDateField & " >= #" & StartOfMonth(gPostingDate).ToShortDateString & "# and " & bDateField & " < = #" & gPostingDate.ToShortDateString & "#"
+                str &= " and " & bDateField & " >= #" & StartOfMonth(gPostingDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " & bDateField & " < = #" & gPostingDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Case "Current Quarter"
-                str &= " and " & bDateField & " >= #" & StartOfQuarter(gPostingDate).ToShortDateString & "# and " & bDateField & " < = #" & gPostingDate.ToShortDateString & "#"
+                str &= " and " & bDateField & " >= #" & StartOfQuarter(gPostingDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " & bDateField & " < = #" & gPostingDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         End Select
         ReceiptsBindingSource.Filter = str & " and Type = " & iType & sClause
         TChargeDataGridView.ResumeLayout()
