@@ -79,7 +79,7 @@ Public Class frmRecurringCharges
 
                     ' Existing type 8 or 9 charges for this tenant on this date count as
                     ' duplicates.
-                    tRS = CompDB.OpenRecordset("Select * from tcharge where tenant_ID = '" & dr.Cells("ColID").Value.ToString & "' and Post_date = #" & ChargeDate.ToShortDateString & "# and (Type =8 or Type = 9)")
+                    tRS = CompDB.OpenRecordset("Select * from tcharge where tenant_ID = '" & dr.Cells("ColID").Value.ToString & "' and Post_date = #" & ChargeDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and (Type =8 or Type = 9)")
 
 
                     IsOkay = True
