@@ -873,12 +873,12 @@ Public Class frmCharges
         Select Case ToolStripComboBox2.Text
             Case "All"
             Case "Current Month"
-                x = x & " and " & x1 & " < = #" & gPostingDate.ToShortDateString & "# and " & x1 & " >= #" & FirstOfMonth(gPostingDate).ToShortDateString & "#"
+                x = x & " and " & x1 & " < = #" & gPostingDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " & x1 & " >= #" & FirstOfMonth(gPostingDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Case "Current Quarter"
             Case "Current Year"
                 ' Example: "Current Year" adds x1 <= the posting date and x1 >= 1/1 of the posting
                 ' date's year, as # date literals.
-                x = x & " and " & x1 & " < = #" & gPostingDate.ToShortDateString & "# and " & x1 & " >= #1/1/" & gPostingDate.Year.ToString & "#"
+                x = x & " and " & x1 & " < = #" & gPostingDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and " & x1 & " >= #1/1/" & gPostingDate.Year.ToString & "#"
         End Select
         TChargeBindingSource.Filter = x
     End Sub
