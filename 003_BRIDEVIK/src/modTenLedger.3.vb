@@ -172,7 +172,7 @@ Partial Module modTenLedger
 
                         remrec = Db.OpenRecordset("Select * from Lease_Adjustments where Lease_ID = '" & _
                             trec.Fields("Lease_Id").Value.ToString.Substring(7, 36) & "' and Lease_ADj_Date <= #" & _
-                         Pdate.ToShortDateString & "# and not adj_Completed")
+                         Pdate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and not adj_Completed")
 
                         If remrec.RecordCount > 0 Then
 
