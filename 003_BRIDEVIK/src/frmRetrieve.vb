@@ -105,7 +105,7 @@ Public Class frmRetrieve
         db = Nothing
       wrkDefault = Nothing
 
-        ' On failure the form stays open to show the status. On success it is disposed.
+        ' On failure the form stays open to show the status. On success it is closed.
         If bErrorOcurred = True Then
             lblStatus.Text = "Retrieval function failed."
         Else
@@ -113,7 +113,7 @@ Public Class frmRetrieve
             Dim i As Integer
             For i = 1 To 50000 Step 1
             Next
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub
@@ -208,7 +208,7 @@ Public Class frmRetrieve
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
