@@ -246,7 +246,7 @@ Public Class frmRetrieve
     Private Sub TransDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TransDataGridView.CellContentClick
         Dim bChecked As Boolean
 
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
 
             ' The value is set directly so the count below sees the new state of the clicked cell.
             TransDataGridView.Rows(e.RowIndex).Cells(0).Value = Not CBool(TransDataGridView.Rows(e.RowIndex).Cells(0).Value)
@@ -271,7 +271,7 @@ Public Class frmRetrieve
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         Dim bChecked As Boolean
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             DataGridView1.Rows(e.RowIndex).Cells(0).Value = Not CBool(DataGridView1.Rows(e.RowIndex).Cells(0).Value)
         End If
 
