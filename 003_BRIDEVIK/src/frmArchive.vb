@@ -126,7 +126,7 @@ Public Class frmArchive
             Dim i As Integer
             For i = 1 To 50000
             Next i
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub
@@ -163,7 +163,7 @@ Public Class frmArchive
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
-        Me.Dispose()
+        Me.Close()
         Exit Sub
 
     End Sub
