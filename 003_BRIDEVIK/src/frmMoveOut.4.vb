@@ -3,7 +3,7 @@ Partial Public Class frmMoveOut
 
     ''' <summary>
     ''' Menus on frmMain are re-enabled on every close, including Cancel and Finish, since both call
-    ''' Dispose.
+    ''' Close.
     ''' </summary>
     Private Sub frmMoveOut_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Make sure the menu items are all enabled when the user closes this form  
@@ -146,11 +146,11 @@ Partial Public Class frmMoveOut
         Me.TenantBindingSource.CancelEdit()
         Me.TChargeBindingSource.CancelEdit()
         Me.ReceiptsBindingSource.CancelEdit()
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub WizardTemplate1_FinishClick() Handles WizardTemplate1.FinishClick
-        ' When the tenant has been deleted there is no row to update, so only Dispose runs.
+        ' When the tenant has been deleted there is no row to update, so only Close runs.
         If Not bDeleted Then
             ValidateActive(Me)
             ' The ledger routines rewrote the tenant's balance in the database behind this form: the
@@ -174,7 +174,7 @@ Partial Public Class frmMoveOut
             ' Refilling reloads the Tenant table from the database after the update.
             Me.TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub WizardTemplate1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WizardTemplate1.Load
