@@ -321,4 +321,16 @@ Public Class ReportJobsTests
         labels.MoveNext()
         Assert.True(labels.EOF)
     End Sub
+
+    ' Reports > Deposit Slips selected by Deposit Number before the data file's first deposit:
+    ' the range starts at number 1.
+    <Fact>
+    Public Sub DepositSlipsByNumberBeforeTheFirstDeposit()
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Deposit Slips")
+        f.cmbOpt2.Text = "Deposit Number"
+        Assert.Equal(1D, f.NumericUpDown1.Value)
+        Assert.Equal(1D, f.NumericUpDown2.Value)
+    End Sub
 End Class
