@@ -321,10 +321,10 @@ Partial Public Class frmReceipts
     Private Sub ReceiptsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptsBindingNavigatorSaveItem.Click
         If IsNew = True Then
             ' A new receipt is written only when the duplicate check returns True, and the form is
-            ' then disposed. On False nothing is written and the form stays open.
+            ' then closed. On False nothing is written and the form stays open.
             If CheckForDuplicates() = True Then
                 WriteNewReceipts()
-                Me.Dispose()
+                Me.Close()
             End If
         Else
             ' Edits to an existing receipt are written and the form stays open.
