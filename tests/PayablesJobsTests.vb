@@ -331,6 +331,12 @@ Public Class PayablesJobsTests
         Assert.Equal(500D, Sum("SELECT SUM(Amt) FROM CheckItems WHERE Check_Nbr = '1000' AND Account = '5300'"))
         Assert.Equal(1001L, GetNextCheckNumber(Group, "1010"))
         Assert.Equal(gPostingDate, CDate(Rows("SELECT Due_Date FROM Checks WHERE Type = 3").Fields(0).Value))
+        ' A template with Post set gives a check that is posted at once.
+        Db.Execute("UPDATE Checks SET Post = True WHERE Type = 3")
+        t.Button2.PerformClick()
+        t.btnCreate.PerformClick()
+        Assert.Equal("Done.", t.lblinfo.Text)
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr = '1001'").Fields(0).Value))
     End Sub
 
     ' J027, Payables > Miscellaneous Disbursements: a new disbursement is saved as an 'MD' journal
