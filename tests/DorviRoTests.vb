@@ -50,6 +50,8 @@ Public Class DorviRoTests
             form.txtDatabase.Text = source
             form.txtTarget.Text = Path.Combine(dir, "out")
             form.btnProcess.PerformClick()
+            ' Whatever the outcome, another database can be picked afterwards.
+            Assert.True(form.txtDatabase.Enabled And form.Button1.Enabled)
             Return form.Label6.Text
         End Using
     End Function
