@@ -130,18 +130,27 @@ Public Class ToolJobsTests
         Next
     End Sub
 
-    ' J110: a reminder due today with its alarm on pops up; Mark as Done and closing save it done.
+    ' J110: a reminder due today with its alarm on pops up, also under a day-first regional setting;
+    ' Mark as Done and closing save it done, and the main window's reminders show it done.
     <Fact>
     Public Sub AlarmMarkAsDoneCompletesTheReminder()
         Dim db = New DAO.DBEngine().OpenDatabase(guTicklerPath)
         db.Execute("INSERT INTO Tickler (Date_Event, Title, Use_Banner, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Call Ann', True, False)")
         db.Close()
-        Dim alarm = Shown(New frmAlarm)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Dim alarm As frmAlarm
+        Try
+            alarm = Shown(New frmAlarm)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Assert.Equal(1, alarm.TicklerDataGridView.Rows.Count)
         alarm.Button1.PerformClick()
         alarm.Button4.PerformClick()
         alarm.Close()
         Assert.Equal(1, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Call Ann' AND Completed = True"))
+        Assert.Single(Main.TicklersDataSet1.Tickler.Select("Title = 'Call Ann' AND Completed = True"))
     End Sub
 
     ' J111: Tenant, an existing letter, all statuses, Finish: Word merges one page per tenant, with the
