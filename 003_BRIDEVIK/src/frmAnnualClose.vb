@@ -372,6 +372,7 @@ Public Class frmAnnualClose
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
