@@ -123,9 +123,8 @@ Public Class frmArchive
             lblStatus.Text = "Archiving function failed."
         Else
             lblStatus.Text = "Archive function complete."
-            Dim i As Integer
-            For i = 1 To 50000
-            Next i
+            Me.Refresh()
+            System.Threading.Thread.Sleep(1000)
             Me.Close()
         End If
 
