@@ -87,6 +87,7 @@ Public Class DorviRoTests
     Public Sub RefusesOneCheckbookAndOtherDatabases()
         Assert.Equal("Only one Checkbook found.", Split(MakeDatabase("One", {"A1"})))
         Assert.Equal("This does not appear to be an BRIDEVIK 2007 database.", Split(MakeDatabase("Other", {"A1", "B2"}, False)))
+        Assert.Equal("This does not appear to be an BRIDEVIK 2007 database.", Split(Path.Combine(dir, "Typo.mdb")))
         Assert.Empty(Directory.GetFiles(Path.Combine(dir, "out")))
     End Sub
 End Class
