@@ -23,7 +23,7 @@ Partial Public Class frmPost
         z = 0
         count = ChecksDataGridView.Rows.Count - 1
         ' The progress bar's maximum is capped at 100.
-        ProgressBar1.Maximum = Min(100, count)
+        ProgressBar1.Maximum = Max(0, Min(100, count))
         J = -1
         ' Ticked IDs are collected first, because removing the filter and moving the position
         ' below changes which rows the grid shows.
@@ -246,7 +246,7 @@ Partial Public Class frmPost
         Dim I As Integer
         Dim st As String
         count = dgTenant.Rows.Count - 1
-        ProgressBar1.Maximum = count
+        ProgressBar1.Maximum = Max(0, count)
 
 
         J = -1
@@ -332,7 +332,7 @@ Partial Public Class frmPost
         Dim iPosting As Integer = 0
         Dim st As String
         count = ONjournalDataGridView.Rows.Count - 1
-        ProgressBar1.Maximum = count
+        ProgressBar1.Maximum = Max(0, count)
 
 
         J = -1
