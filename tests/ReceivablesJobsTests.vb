@@ -347,6 +347,31 @@ Public Class ReceivablesJobsTests
         Assert.Equal(800D, Ledger("1010"))
         Assert.Equal(0D, Ledger("1200"))
         Assert.Equal(0D, Balance())
+        Assert.False(f.btnPost.Enabled)
+
+        ' Delete takes a ticked receipt's items with it; each receipt posted on its own date takes
+        ' its own entry date, whichever row is current.
+        Dim charge = Rows("SELECT ID FROM TCharge").Fields(0).Value
+        Dim gone = AddReceipt(30D, charge), early = AddReceipt(10D, charge), late = AddReceipt(20D, charge)
+        Db.Execute("UPDATE Receipts SET Entry_Date = #3/9/2026# WHERE ID = '" & late.ToString & "'")
+        f = New frmPost
+        f.SetType = "Receivables"
+        Shown(f)
+        For Each r As DataGridViewRow In f.ReceiptsDataGridView.Rows
+            r.Cells("post1").Value = r.Cells("IDDataGridViewTextBoxColumn").Value.ToString = gone.ToString
+        Next
+        Answer(Function(m) IsMessage(m, "Delete Receivables"), Sub(m) m.DialogResult = DialogResult.Yes)
+        f.btnDelete.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM ReceiptItems WHERE Receipt_ID = '" & gone.ToString & "'").RecordCount)
+        Assert.Equal(2, Rows("SELECT * FROM Receipts WHERE PostStatus = 0").RecordCount)
+        For Each r As DataGridViewRow In f.ReceiptsDataGridView.Rows
+            r.Cells("post1").Value = True
+            If r.Cells("IDDataGridViewTextBoxColumn").Value.ToString = late.ToString Then f.ReceiptsBindingSource.Position = r.Index
+        Next
+        f.RadioButton1.Checked = True
+        f.btnPost.PerformClick()
+        Assert.Equal(#3/5/2026#, CDate(Rows("SELECT Postdate FROM Receipts WHERE ID = '" & early.ToString & "'").Fields(0).Value))
+        Assert.Equal(#3/9/2026#, CDate(Rows("SELECT Postdate FROM Receipts WHERE ID = '" & late.ToString & "'").Fields(0).Value))
     End Sub
 
     ' Receivables > New Tenant Receipts (DisplayReceipt): the tenant picked in the tree, the amount
