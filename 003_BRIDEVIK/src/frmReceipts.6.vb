@@ -333,11 +333,12 @@ Partial Public Class frmReceipts
     End Sub
 
     Private Sub Receipts_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' The Static value starts False, so the first activation with labels unchecked changes
-        ' nothing. After that, the toolbar is restyled only when the menu check differs from the
-        ' last applied state.
+        ' The toolbar is restyled on the first activation and when the menu check differs from
+        ' the last applied state.
         Static bShowLabels As Boolean
-        If Not bShowLabels = frmMain.ShowLabelsToolStripMenuItem.Checked Then
+        Static bFirst As Boolean = True
+        If bFirst OrElse Not bShowLabels = frmMain.ShowLabelsToolStripMenuItem.Checked Then
+            bFirst = False
             bShowLabels = frmMain.ShowLabelsToolStripMenuItem.Checked
             For Each Item In Me.ReceiptsBindingNavigator.Items
                 If Item.GetType().Name = "ToolStripButton" Then

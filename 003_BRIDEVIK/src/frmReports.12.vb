@@ -76,6 +76,7 @@ Partial Public Class frmReports
 
     Private Sub Reports_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Static bShowLabels As Boolean
+        Static bFirstLoad As Boolean = True
 
         pnlbilling.Visible = False
         pnlbilling.Visible = False
@@ -84,9 +85,10 @@ Partial Public Class frmReports
         pnlFavorites.Top = SplitContainer5.Panel1.Top
         pnlFavorites.Height = SplitContainer5.Height
         pnlFavorites.Width = SplitContainer5.Panel1.Width - 108
-        ' The window is resized only when the main menu's label setting differs from the value
-        ' last seen in this static.
-        If bShowLabels <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+        ' The window is sized on the first Load and when the main menu's label setting differs
+        ' from the value last seen in this static.
+        If bFirstLoad OrElse bShowLabels <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+            bFirstLoad = False
             bShowLabels = frmMain.ShowLabelsToolStripMenuItem.Checked
             ' When the main window is under 1100 px wide and small fonts are off, the form is
             ' maximized instead of sized.
