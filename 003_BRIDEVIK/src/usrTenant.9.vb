@@ -19,7 +19,7 @@ Partial Public Class usrTenant
         dbEngine.SystemDB = "System.mdw"
         ' Selects only posted entries dated strictly before the picker date, oldest first. The
         ' picker date itself is kept.
-        SQL = "Select * from tcharge where Tenant_ID = '" & TenantBindingSource.Current("ID").ToString & "' and Post_Date < #" & DateTimePicker2.Value.ToShortDateString & "# and Poststatus =1 order by Post_date ASC, Type Desc, Recnum asc"
+        SQL = "Select * from tcharge where Tenant_ID = '" & TenantBindingSource.Current("ID").ToString & "' and Post_Date < #" & DateTimePicker2.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Poststatus =1 order by Post_date ASC, Type Desc, Recnum asc"
         rst = dbs.OpenRecordset(SQL)
         ' With no entries before the cutoff, nothing is deleted or added, but the connection is
         ' still closed and the balances are still refreshed below.
