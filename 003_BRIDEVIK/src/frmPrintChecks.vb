@@ -407,7 +407,7 @@ Public Class frmPrintChecks
     End Sub
 
     Private Sub ChecksDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ChecksDataGridView.CellContentClick
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             ' Column 0 is the Queued check box. Its value is flipped here so EnablePrint sees the
             ' new state right away.
             ChecksDataGridView.Rows(e.RowIndex).Cells(0).Value = Not CBool(ChecksDataGridView.Rows(e.RowIndex).Cells(0).Value)
