@@ -329,6 +329,13 @@ Public Class AccountingJobsTests
         BRIDEVIK.My.MyProject.Forms.frmReceipts = Nothing
         f.ToolStripComboBox1.Text = "All"
         Assert.Equal(3, f.ReceiptsDataGridView.Rows.Count)
+        Assert.True(f.ReceiptsDataGridView.Columns("Include").Visible)
+        ' Opened on one deposit (Deposit, as DisplayDeposits sets it), that deposit is listed once.
+        Dim one As New frmDeposits
+        one.Deposit = 12
+        Shown(one)
+        Assert.Equal(1, one.dgDeposits.Rows.Count)
+        Assert.False(one.ReceiptsDataGridView.Columns("Include").Visible)
     End Sub
 
     Private Function Journal(ByVal bNew As Boolean, Optional ByVal recurring As Boolean = False) As frmJournal
@@ -475,11 +482,16 @@ Public Class AccountingJobsTests
         ' currency columns 0).
         Db.Execute("UPDATE GLAccts SET MTD_Total = 0, YTD_Total = 0, Fiscal_Start_Balance = 0")
         Db.Execute("UPDATE GLAccts SET YTD_Total = 250, Fiscal_Start_Balance = 1000 WHERE Account = '1010' AND Property_ID = '" & Prop.ToString & "'")
+        ' An account with no totals yet, listed right after 1010, shows blanks.
+        Db.Execute("UPDATE GLAccts SET MTD_Total = NULL, YTD_Total = NULL WHERE Account = '1020'")
         Main.PropertyBindingSource.Position = 0
         Dim f = Shown(New frmListAccounts)
         Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString.Contains("1010 Cash"))
         Assert.Equal("Elm Court", row.Cells(0).Value)
         Assert.Equal(1250D, CDec(row.Cells(3).Value))
+        row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString.Contains("1020 Cash"))
+        Assert.Equal("", row.Cells(2).Value)
+        Assert.Equal("", row.Cells(3).Value)
         Assert.True(f.DataGridView1.Rows.Count > 40)
     End Sub
 

@@ -216,6 +216,18 @@ Public Class ReceivablesJobsTests
                            End Sub)
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 2
         Assert.Equal("Ann Lee", f.TenantDataGridView.Rows.Cast(Of DataGridViewRow).Single.DataBoundItem("DisplayName"))
+        ' With every box clicked off no tenant is listed, and there is nothing to process.
+        f.UsrPropSelect1.ComboBox1.SelectedIndex = 0
+        ModalAnswer.Answer(Function(d) TypeOf d Is frmListProperties,
+                           Sub(d)
+                               For Each r In CType(d, frmListProperties).PropertyDataGridView.Rows.Cast(Of DataGridViewRow).Where(Function(x) CBool(x.Cells(0).FormattedValue)).ToList
+                                   ClickCell(r.Cells(0))
+                               Next
+                               CType(d, frmListProperties).btnOk.PerformClick()
+                           End Sub)
+        f.UsrPropSelect1.ComboBox1.SelectedIndex = 2
+        Assert.Equal(0, f.TenantDataGridView.Rows.Count)
+        Assert.False(f.btnProcess.Enabled)
         ' The whole checkbook lists both, drawn checked; Ben Ortiz's box clicked off, he is not charged.
         f.UsrPropSelect1.ComboBox1.SelectedIndex = 0
         Assert.All(f.TenantDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.True(r.Cells(0).FormattedValue))
