@@ -100,6 +100,11 @@ Public Class AccountingJobsTests
         Answer("Yes")
         f.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal(0, Rows("SELECT * FROM GLAccts WHERE Account = '1015'").RecordCount)
+        ' An account with accounts under it is not deleted.
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes.Find("1000", True)(0)
+        ModalAnswer.Answer(Function(d) IsMessage(d, "Delete Account"), Sub(d) d.Controls.OfType(Of Button).First(Function(b) "OKYes".Contains(b.Text.Replace("&", ""))).PerformClick())
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal(2, Rows("SELECT * FROM GLAccts WHERE Account = '1000'").RecordCount)
     End Sub
 
     ' J052, the account's transactions: the grid lists the fiscal year's journal rows of the account,
