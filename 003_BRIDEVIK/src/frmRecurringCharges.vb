@@ -407,7 +407,7 @@ Public Class frmRecurringCharges
                 Next
                 ' The parentheses make the "and" clauses that follow apply to every property in
                 ' the list, not only to the last one.
-                SelectString = "(" & TmpStr & ")"
+                If I > 0 Then SelectString = "(" & TmpStr & ")" Else SelectString = "false"
         End Select
 
 
