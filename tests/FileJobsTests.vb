@@ -125,6 +125,13 @@ Public Class FileJobsTests
         Dim rs = Rows(Path.Combine(target, "Rentals.mdb"), "SELECT DisplayName FROM Tenant")
         Assert.Equal(1, rs.RecordCount)
         Assert.Equal("Ann Smith", rs.Fields("DisplayName").Value)
+        ' A backup cut short fails to restore over that copy, and the copy stays whole.
+        Dim whole = IO.File.ReadAllBytes(Path.Combine(backups, "round.bku"))
+        IO.File.WriteAllBytes(Path.Combine(backups, "short.bku"), whole.Take(whole.Length \ 2).ToArray)
+        Dim copy = IO.File.ReadAllBytes(Path.Combine(target, "Rentals.mdb"))
+        Answer(Function(f) IsMessage(f, "Restore BRIDEVIK Backup"), Sub(f) f.DialogResult = DialogResult.Yes)
+        Assert.False(modBackup.RestoreBackup(Path.Combine(backups, "short.bku"), target, "Rentals.mdb"))
+        Assert.Equal(copy, IO.File.ReadAllBytes(Path.Combine(target, "Rentals.mdb")))
     End Sub
 
     ' J009: logging in as another user with the right password makes that user current.

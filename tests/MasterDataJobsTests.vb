@@ -395,6 +395,9 @@ Public Class MasterDataJobsTests
         Next
         Dim r = Rows("SELECT * FROM Insurance WHERE Company = 'Acme Assurance'")
         Assert.Equal(vf.VendorBindingSource.Current("ID"), ToGuid(r.Fields("Vendor_ID").Value))
+        ' The policy picked in the grid is the one its boxes show.
+        vf.InsuranceDataGridView.CurrentCell = vf.InsuranceDataGridView.Rows(0).Cells("Company")
+        Assert.Equal("Acme Assurance", vf.Insurance_CoTextBox.Text)
         ' The other vendor and back, as the list is clicked: the policy shown can be deleted.
         Dim acme = vf.VendorBindingSource.Position
         vf.VendorBindingSource.Position = 1 - acme

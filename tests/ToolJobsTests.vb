@@ -128,6 +128,21 @@ Public Class ToolJobsTests
         For Each d In {#12/15/2026#, #12/17/2026#, #12/22/2026#, #12/24/2026#, #12/29/2026#, #12/31/2026#, #1/5/2027#, #1/7/2027#, #1/12/2027#, #1/14/2027#}
             Assert.Equal(1, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Date_Event = #" & d.ToString("M/d/yyyy") & "#"))
         Next
+        ' The Time box (CheckBox1) goes with every row of the series, the alarm box (off) with none.
+        Assert.Equal(10, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Weekly rounds' AND SpecificTime = True AND Use_Banner = False"))
+        ' Monthly on the first Sunday from Sunday 1/4/2026 until 3/31/2026: February and March 2026
+        ' begin on a Sunday, so the first Sunday is the 1st.
+        t.BindingNavigatorAddNewItem.PerformClick()
+        t.TitleTextBox.Text = "Rent check"
+        t.DateTimePicker1.Value = #1/4/2026#
+        t.cmbOccur.SelectedIndex = 3
+        t.RadioButton2.Checked = True
+        t.DateTimePicker3.Value = #3/31/2026#
+        t.BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(3, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Rent check'"))
+        For Each d In {#1/4/2026#, #2/1/2026#, #3/1/2026#}
+            Assert.Equal(1, Count(guTicklerPath, "SELECT * FROM Tickler WHERE Title = 'Rent check' AND Date_Event = #" & d.ToString("M/d/yyyy") & "#"))
+        Next
     End Sub
 
     ' J110: a reminder due today with its alarm on pops up, also under a day-first regional setting;
