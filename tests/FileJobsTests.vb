@@ -496,6 +496,29 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         Assert.Equal(9, CInt(tc.Fields("Type").Value))
         Assert.Equal(850D, CDec(Rows(file, "SELECT Current_Balance FROM Tenant").Fields(0).Value))
         Assert.Equal(2, Rows(file, "SELECT * FROM GLAccts WHERE Group_ID = '" & group.Substring(7, 36) & "' AND Account IN ('1010', '4100')").RecordCount)
+        ' An old file with no password (null) and a second checkbook without a Defaults row is
+        ' imported whole as well.
+        Dim odb = New DAO.DBEngine().OpenDatabase(old)
+        Dim sys = odb.OpenRecordset("System")
+        sys.Edit()
+        sys.Fields("Password").Value = DBNull.Value
+        sys.Update()
+        sys.Close()
+        odb.Execute("INSERT INTO Checkbook (Check_Book_ID, Description) VALUES ('02', 'Elm Street')")
+        odb.Close()
+        f = BRIDEVIK.My.MyProject.Forms.frmImport
+        Try
+            f.Show()
+            f.RadioButton5.Checked = True
+            f.txtSourceDatabase.Text = old
+            f.txtDatabaseName.Text = "Second.mdb"
+            f.txtOutputfolder.Text = Dir
+            f.WizardTemplate1_OnMoveNext(f.WizardPage6)
+            Assert.Equal("Import completed.", f.lblUpdate.Text)
+        Finally
+            f.Dispose()
+        End Try
+        Assert.Equal(2, Rows(Path.Combine(Dir, "Second.mdb"), "SELECT * FROM CheckBook").RecordCount)
     End Sub
 
     ' J018: Printer Setup lists the installed printers; OK keeps the printers of the main window's
