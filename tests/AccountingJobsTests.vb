@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' The Accounting jobs (J052-J069) through BRIDEVIK's own forms and routines, on a database
+''' The Accounting jobs through BRIDEVIK's own forms and routines, on a database
 ''' made from Model.sql with a checkbook whose chart of accounts comes from the default template
 ''' and one property. Needs a display (xvfb-run), as the forms build their controls.
 ''' </summary>
@@ -80,7 +80,7 @@ Public Class AccountingJobsTests
         Return f
     End Function
 
-    ' J052, Accounting > Chart of Accounts: the tree lists the checkbook's accounts; a new category
+    ' Accounting > Chart of Accounts: the tree lists the checkbook's accounts; a new category
     ' chosen on the Add panel goes to the checkbook and to every property, and Delete takes it from all of them.
     <Fact>
     Public Sub ChartOfAccountsAddsAnAccountToEveryProperty()
@@ -107,7 +107,7 @@ Public Class AccountingJobsTests
         Assert.Equal(2, Rows("SELECT * FROM GLAccts WHERE Account = '1000'").RecordCount)
     End Sub
 
-    ' J052, the account's transactions: the grid lists the fiscal year's journal rows of the account,
+    ' The account's transactions: the grid lists the fiscal year's journal rows of the account,
     ' and the previous fiscal year's when that period is picked in the Transactions tab's list.
     <Fact>
     Public Sub ChartOfAccountsListsTheAccountsTransactions()
@@ -123,7 +123,7 @@ Public Class AccountingJobsTests
         Assert.Equal(1, f.TransBindingSource.Count)
     End Sub
 
-    ' J053, budgets: the annual budget spread over 12 months, the projected budget raised by a
+    ' Budgets: the annual budget spread over 12 months, the projected budget raised by a
     ' percentage, and Recalc filling the months' actuals from the ledger.
     <Fact>
     Public Sub BudgetsSpreadProjectAndRecalculate()
@@ -146,7 +146,7 @@ Public Class AccountingJobsTests
         Assert.Equal(105D, Sum("SELECT Proj_Budg_Dec FROM GLAccts WHERE Account = '5300' AND Property_ID = '" & Prop.ToString & "'"))
     End Sub
 
-    ' J054, Set starting balance: the amount becomes the account's balance-forward entry at the
+    ' Set starting balance: the amount becomes the account's balance-forward entry at the
     ' fiscal year's start, on its natural side, and its Fiscal_Start_Balance.
     <Fact>
     Public Sub StartingBalanceIsPostedAtTheFiscalStart()
@@ -165,7 +165,7 @@ Public Class AccountingJobsTests
         Assert.Equal(25000D, Sum("SELECT Fiscal_Start_Balance FROM GLAccts WHERE Account = '2500' AND Property_ID = '" & Prop.ToString & "'"))
     End Sub
 
-    ' J055, Validate Properties: a property that lost an account gets it back.
+    ' Validate Properties: a property that lost an account gets it back.
     <Fact>
     Public Sub ValidatePropertiesRestoresMissingAccounts()
         Db.Execute("DELETE FROM GLAccts WHERE Account = '5400' AND Property_ID = '" & Prop.ToString & "'")
@@ -188,7 +188,7 @@ Public Class AccountingJobsTests
         AddTrans("5300", #6/1/2025#, 1000, 0)
     End Sub
 
-    ' J056, Close Previous Fiscal Year: balance-sheet accounts open 2026 at their balances, income
+    ' Close Previous Fiscal Year: balance-sheet accounts open 2026 at their balances, income
     ' and expenses at zero, the year's profit goes to retained earnings, and the dates roll on.
     <Fact>
     Public Sub ClosingTheYearOpensTheNextOne()
@@ -208,7 +208,7 @@ Public Class AccountingJobsTests
         Assert.Contains("Happy Fiscal New Year", f.TextBox1.Text)
     End Sub
 
-    ' J057, Re-Open: the fiscal dates go back one year.
+    ' Re-Open: the fiscal dates go back one year.
     <Fact>
     Public Sub ReopeningThePreviousYearMovesTheDatesBack()
         Dim f = Shown(New frmAnnualClose)
@@ -232,7 +232,7 @@ Public Class AccountingJobsTests
                    amt & ", '1010', " & If(deposit Is Nothing, "Null", deposit.ToString) & ", 'Ann Lee')")
     End Sub
 
-    ' J058, Bank Reconciliation: February's statement. The deposit and one check cleared and are
+    ' Bank Reconciliation: February's statement. The deposit and one check cleared and are
     ' saved as reconciled; the other check is outstanding; interest and bank charges become
     ' journal entries when the reconciliation is finished.
     <Fact>
@@ -272,7 +272,7 @@ Public Class AccountingJobsTests
         Assert.Equal(10D, Sum("SELECT SUM(Debit) FROM Trans WHERE Account = '5400' AND Source_Cd = 'JE'"))
     End Sub
 
-    ' J059, Check Journal Maintenance: erasing the reconciled checks of the cash account takes
+    ' Check Journal Maintenance: erasing the reconciled checks of the cash account takes
     ' their items with them and leaves the others.
     <Fact>
     Public Sub CheckMaintenanceErasesReconciledChecks()
@@ -288,7 +288,7 @@ Public Class AccountingJobsTests
         Assert.Equal(1, Rows("SELECT * FROM CheckItems").RecordCount)
     End Sub
 
-    ' J060, Deposits: two undeposited receipts given deposit number 12 in the grid, the last one
+    ' Deposits: two undeposited receipts given deposit number 12 in the grid, the last one
     ' still in its cell when Save is clicked; the Deposited view then lists deposit 12 with both,
     ' picking deposit 7 shows its receipt and Show opens it with its deposit and check numbers, and
     ' the All view lists all three.
@@ -351,7 +351,7 @@ Public Class AccountingJobsTests
         Return Shown(f)
     End Function
 
-    ' J061, New Journal Entries: a debit with its offsetting credit saved as two unposted entries
+    ' New Journal Entries: a debit with its offsetting credit saved as two unposted entries
     ' numbered from the checkbook's next journal number; the toolbar keeps showing the checkbook.
     <Fact>
     Public Sub NewJournalEntryWithOffset()
@@ -391,7 +391,7 @@ Public Class AccountingJobsTests
                    If(credit <> 0, 1, 0) & ", 'Accrual', #3/1/2026#, " & recur & ")")
     End Sub
 
-    ' J062, Edit Journal Entries: the entry's amount changed and saved.
+    ' Edit Journal Entries: the entry's amount changed and saved.
     <Fact>
     Public Sub EditJournalEntryChangesItsAmount()
         AddJournal(1000, "5300", 75, 0)
@@ -402,7 +402,7 @@ Public Class AccountingJobsTests
         Assert.Equal(80D, Sum("SELECT Debit FROM ONjournal"))
     End Sub
 
-    ' J063, New Recurring Journal Entry: saved with Recur set and no entry number.
+    ' New Recurring Journal Entry: saved with Recur set and no entry number.
     <Fact>
     Public Sub RecurringJournalEntryIsSavedAsRecurring()
         Dim f = Journal(True, True)
@@ -419,7 +419,7 @@ Public Class AccountingJobsTests
         Assert.Equal(150D, CDec(je.Fields("Debit").Value))
     End Sub
 
-    ' J064, Batch Journal Entries: two balanced lines saved together, the journal number moved on;
+    ' Batch Journal Entries: two balanced lines saved together, the journal number moved on;
     ' once the window closes, Post Journal Entries is offered.
     <Fact>
     Public Sub BatchJournalEntriesAreSavedTogether()
@@ -460,7 +460,7 @@ Public Class AccountingJobsTests
         Return f
     End Function
 
-    ' J065, Post Journal Entries: each entry becomes a Trans row at the posting date and leaves the list.
+    ' Post Journal Entries: each entry becomes a Trans row at the posting date and leaves the list.
     <Fact>
     Public Sub PostingJournalEntriesWritesTheLedger()
         AddJournal(1000, "5300", 75, 0)
@@ -471,7 +471,7 @@ Public Class AccountingJobsTests
         Assert.Equal(-75D, GetBalance(#3/1/2026#, #3/31/2026#, False, "1010", Group, Prop, False))
     End Sub
 
-    ' J066, Post Recurring Journal Entries: posted and kept for the next period.
+    ' Post Recurring Journal Entries: posted and kept for the next period.
     <Fact>
     Public Sub PostingRecurringEntriesKeepsThem()
         AddJournal(0, "5200", 150, 0, True)
@@ -480,7 +480,7 @@ Public Class AccountingJobsTests
         Assert.Equal(150D, Sum("SELECT Debit FROM Trans WHERE Account = '5200' AND Trans_Date = #3/20/2026#"))
     End Sub
 
-    ' J068, C/A Balances: the property's accounts with their year-to-date and current balances.
+    ' C/A Balances: the property's accounts with their year-to-date and current balances.
     <Fact>
     Public Sub AccountBalancesListThePropertysAccounts()
         ' The totals an account's first visit in the chart of accounts writes (Access gives these
@@ -500,7 +500,7 @@ Public Class AccountingJobsTests
         Assert.True(f.DataGridView1.Rows.Count > 40)
     End Sub
 
-    ' J069, Cash Account view: only the default cash accounts.
+    ' Cash Account view: only the default cash accounts.
     <Fact>
     Public Sub CashAccountViewListsTheCashAccounts()
         Db.Execute("UPDATE GLAccts SET MTD_Total = 0, YTD_Total = 0, Fiscal_Start_Balance = 0")

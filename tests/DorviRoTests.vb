@@ -1,4 +1,4 @@
-' DorviRo's split (J139), through its own frmMain, on small BRIDEVIK 2007-style databases. Needs a display
+' DorviRo's split, through its own frmMain, on small BRIDEVIK 2007-style databases. Needs a display
 ' (xvfb-run) for the form.
 
 ' Mono's WinForms and the SQLite functions that each program's copy of the Jet stand-in registers are

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' Handlers joined for issue 9 that a job rests on: Tools > Preferences (J118) adds an event's
+''' Handlers that a job rests on: Tools > Preferences adds an event's
 ''' step from the step panel and sets a custom user's rights, saved when the window closes. On a
 ''' database made from Model.sql and opened as File > Open does. Needs a display.
 ''' </summary>
@@ -38,7 +38,7 @@ Public Class EventsTests
         Directory.Delete(Dir, True)
     End Sub
 
-    ' J118: Add Step takes the event's first free step; OK fills it from the panel and the rule's
+    ' Add Step takes the event's first free step; OK fills it from the panel and the rule's
     ' account. An access box and the change right beside it go to the user's row. Closing saves.
     <Fact>
     Public Sub PreferencesSavesAnEventStepAndAUsersRights()
@@ -78,7 +78,7 @@ Public Class EventsTests
         db.Close()
     End Sub
 
-    ' J118: Preferences, Steps: Add new beside the step there is, its days typed and then set right
+    ' Preferences, Steps: Add new beside the step there is, its days typed and then set right
     ' with one key, its Fine box left empty, Save: the step is kept as the screen shows it (those
     ' days, no fine, the account its box shows), the window closes, and Tools > Change Selections
     ' then opens a new one on the General panel.
@@ -105,7 +105,7 @@ Public Class EventsTests
         db.Close()
     End Sub
 
-    ' J118: a user added in Preferences without the checkbook right logs in (Log In) and loses the
+    ' A user added in Preferences without the checkbook right logs in (Log In) and loses the
     ' Checkbooks menu the administrator had.
     <Fact>
     Public Sub UserWithoutARightDoesNotGetItsMenu()

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' The File and database jobs (J002-J021) through BRIDEVIK's own main window, forms and routines,
+''' The File and database jobs through BRIDEVIK's own main window, forms and routines,
 ''' on a database made from Model.sql with one checkbook, property, unit, tenant and vendor, opened
 ''' as File > Open does (frmMain.ValidateDatabase). Needs a display (xvfb-run).
 ''' </summary>
@@ -67,7 +67,7 @@ Public Class FileJobsTests
         Return New DAO.DBEngine().OpenDatabase(file).OpenRecordset(sql)
     End Function
 
-    ' J002: a database opened goes to the top of the File menu's list; clicking its entry opens it.
+    ' A database opened goes to the top of the File menu's list; clicking its entry opens it.
     <Fact>
     Public Sub RecentDatabaseReopensFromTheFileMenu()
         Dim other = NewDatabase("Other.mdb", Seed)
@@ -83,7 +83,7 @@ Public Class FileJobsTests
         Assert.DoesNotContain(Main.FileToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem), Function(i) i.Text = other)
     End Sub
 
-    ' J003: the "Database:" item on the menu bar lists the databases opened, with their dates;
+    ' The "Database:" item on the menu bar lists the databases opened, with their dates;
     ' Open opens the one chosen.
     <Fact>
     Public Sub HistoryWindowListsAndOpensADatabase()
@@ -101,7 +101,7 @@ Public Class FileJobsTests
         Assert.Equal(DbFile, gBRIDEVIKDatabase)
     End Sub
 
-    ' J007: File > Backup packs the open database into the .bku named in the window.
+    ' File > Backup packs the open database into the .bku named in the window.
     <Fact>
     Public Sub BackupWritesTheBkuFile()
         Directory.CreateDirectory(Path.Combine(Dir, "Backups"))
@@ -134,7 +134,7 @@ Public Class FileJobsTests
         Assert.Equal(copy, IO.File.ReadAllBytes(Path.Combine(target, "Rentals.mdb")))
     End Sub
 
-    ' J009: logging in as another user with the right password makes that user current.
+    ' Logging in as another user with the right password makes that user current.
     <Fact>
     Public Sub LogInAsAnotherUser()
         Using f As New frmLogin
@@ -151,7 +151,7 @@ Public Class FileJobsTests
         Assert.False(gUser.Edit_Tenant)
     End Sub
 
-    ' J015: Export Changes writes the rows changed after the date into the .exp file, no others.
+    ' Export Changes writes the rows changed after the date into the .exp file, no others.
     <Fact>
     Public Sub ExportChangesWritesChangedRows()
         Dim exp = ExportChanges("changes.exp")
@@ -202,7 +202,7 @@ Public Class FileJobsTests
         Return dialog.lblStatus.Text
     End Function
 
-    ' J013: Import updates from another workstation counts, then applies, the changed and new rows
+    ' Import updates from another workstation counts, then applies, the changed and new rows
     ' of the .exp file.
     <Fact>
     Public Sub ImportUpdatesAppliesChangedAndNewRows()
@@ -246,7 +246,7 @@ Public Class FileJobsTests
         Assert.Equal(2, Rows(other, "SELECT * FROM CheckBook").RecordCount)
     End Sub
 
-    ' J016: Vendor Export copies every vendor into the other database, with a year-to-date row in
+    ' Vendor Export copies every vendor into the other database, with a year-to-date row in
     ' each of its checkbooks.
     <Fact>
     Public Sub VendorExportCopiesVendorsIntoAnotherDatabase()
@@ -263,7 +263,7 @@ Public Class FileJobsTests
         Assert.Equal(1, ytd.RecordCount)
     End Sub
 
-    ' J020: a posting date past the fiscal year end, answered "Change Fiscal Year", rolls the
+    ' A posting date past the fiscal year end, answered "Change Fiscal Year", rolls the
     ' checkbook's fiscal year forward one year; a date before it, answered Yes, re-opens the
     ' previous year. The toolbar's list keeps showing the checkbook after each.
     <Fact>
@@ -293,8 +293,8 @@ Public Class FileJobsTests
         Assert.Equal("Oak Street", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
     End Sub
 
-    ' J021: choosing another checkbook on the toolbar makes it current; its ID becomes guGroupID.
-    ' J082: the Checkbooks window opens on it (handed the toolbar's position, as DisplayCheckbook
+    ' Choosing another checkbook on the toolbar makes it current; its ID becomes guGroupID.
+    ' The Checkbooks window opens on it (handed the toolbar's position, as DisplayCheckbook
     ' does), and saving there leaves the toolbar on it, as do Add new and Delete there, which also
     ' leaves the toolbar's property list on a property. Back on the first, the list shows its property again.
     <Fact>
@@ -342,7 +342,7 @@ Public Class FileJobsTests
         Return file
     End Function
 
-    ' J012: Import Charges reads the file through its template and makes a one-time charge for each
+    ' Import Charges reads the file through its template and makes a one-time charge for each
     ' tenant found, to the account chosen.
     <Fact>
     Public Sub ImportChargesCreatesTenantCharges()
@@ -365,8 +365,8 @@ Public Class FileJobsTests
         Assert.Equal("4300", tc.Fields("Account").Value)
     End Sub
 
-    ' J011: Import Receipts (lockbox) matches each line to a tenant by its legacy ID and makes a
-    ' receipt for it; the lines that match no tenant are listed (the list J014 prints).
+    ' Import Receipts (lockbox) matches each line to a tenant by its legacy ID and makes a
+    ' receipt for it; the lines that match no tenant are listed (the list that Print Errors prints).
     <Fact>
     Public Sub ImportLockboxCreatesReceiptsAndListsErrors()
         modActivation.Readlicense()
@@ -459,7 +459,7 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         Return file
     End Function
 
-    ' J010: File > Import > "An BRIDEVIK 2007 or BRIDEVIK Classic Database" makes a new database
+    ' File > Import > "An BRIDEVIK 2007 or BRIDEVIK Classic Database" makes a new database
     ' from the old one: its checkbook, property, unit, tenant, charges and accounts under new IDs.
     <Fact>
     Public Sub Import2007MakesANewDatabase()
@@ -521,7 +521,7 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         Assert.Equal(2, Rows(Path.Combine(Dir, "Second.mdb"), "SELECT * FROM CheckBook").RecordCount)
     End Sub
 
-    ' J018: Printer Setup lists the installed printers; OK keeps the printers of the main window's
+    ' Printer Setup lists the installed printers; OK keeps the printers of the main window's
     ' page setups (which the lists set) in the saved settings.
     <Fact>
     Public Sub PrinterSetupSavesThePrinters()

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class FormsJobTests
 
-    ' J116, Tools > Repair & Compact Database: frmUtilities compacts the file in place; the rows
+    ' Tools > Repair & Compact Database: frmUtilities compacts the file in place; the rows
     ' stay, the space of deleted ones is given back and no work file is left behind.
     <Fact>
     Public Sub RepairAndCompactKeepsTheData()

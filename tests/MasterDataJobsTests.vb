@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' The checkbook, property, unit, tenant, vendor and work-order jobs (J082-J107) through
+''' The checkbook, property, unit, tenant, vendor and work-order jobs through
 ''' BRIDEVIK's own forms and routines, on a database made from Model.sql with a checkbook whose
 ''' chart of accounts comes from the default template, one property, one unit and one tenant.
 ''' Needs a display (xvfb-run), as the forms build their controls.
@@ -58,7 +58,7 @@ Public Class MasterDataJobsTests
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' J082, Toolbar Checkbooks: the checkbook's settings are edited on the form and Save writes them.
+    ' Toolbar Checkbooks: the checkbook's settings are edited on the form and Save writes them.
     <Fact>
     Public Sub CheckbookSettingsAreSaved()
         Dim ck = Shown(New frmCheckbook)
@@ -71,7 +71,7 @@ Public Class MasterDataJobsTests
         Assert.Contains("PostDate >= #01/01/2026#", ck.ReceiptsBindingSource.Filter)
     End Sub
 
-    ' J083, Add new > Default chart of accounts > Create, then renamed and saved: the template gives
+    ' Add new > Default chart of accounts > Create, then renamed and saved: the template gives
     ' the new checkbook its chart of accounts and default accounts, and Save keeps them.
     <Fact>
     Public Sub NewCheckbookGetsTheDefaultChart()
@@ -106,7 +106,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(1, Rows("SELECT * FROM CheckBook WHERE CheckBook_Name = 'Second Bank'").RecordCount)
     End Sub
 
-    ' J087, Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved
+    ' Toolbar Properties > Add new: a new property with the checkbook's accounts copied, saved
     ' under the name typed, which moves it in the name-ordered list; the window stays on it, so the
     ' address and ZIP typed next are its own and the others keep their names. The management ZIP
     ' of the property shown first is shown when its tab is (Mono's mask blanked it).
@@ -154,7 +154,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("Elm Management|1|150|5|3", r.Fields("Mgmt_Name").Value & "|" & r.Fields("mgmt_Format").Value & "|" & r.Fields("Mgmt_Fixed").Value & "|" & r.Fields("Mgmt_Percent").Value & "|" & r.Fields("DefaultGraceDays").Value)
     End Sub
 
-    ' J090, Properties > Building > Find Image: the picture found is saved with the property, also
+    ' Properties > Building > Find Image: the picture found is saved with the property, also
     ' when the navigator goes to the next property (whose bar is empty) and back before Save, and
     ' so is one copied and pasted into another bar (Paste gives it no file), also when the keys
     ' Down and Up in the list go there and back before Save, and one found before the toolbar's
@@ -210,7 +210,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(Drawing.Color.Red.ToArgb, page.GetPixel(page.Width \ 2, page.Height \ 2).ToArgb)
     End Sub
 
-    ' J090, Properties > Attachments > Add new, twice: a file picked and described each time is
+    ' Properties > Attachments > Add new, twice: a file picked and described each time is
     ' kept under the property (the second, never made current under Mono, was not stored).
     <Fact>
     Public Sub PropertyAttachmentsAreKept()
@@ -223,7 +223,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Property_ID = '" & Prop.ToString & "'").RecordCount)
     End Sub
 
-    ' J092, Toolbar Units: a unit added to the toolbar's property, after Birch Row in name order,
+    ' Toolbar Units: a unit added to the toolbar's property, after Birch Row in name order,
     ' and saved (the fills' first property took its place); the box shows the toolbar's property,
     ' also when it is the first (under Mono it was left blank); the new unit is Vacant.
     <Fact>
@@ -240,7 +240,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(3, Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '102'").Fields(0).Value)
     End Sub
 
-    ' J093/J094/J096, Toolbar Tenants > New: a tenant named in the boxes and saved in unit 102
+    ' Toolbar Tenants > New: a tenant named in the boxes and saved in unit 102
     ' takes his property's address, city, state, grace days and late fee, the posting date as move-in and
     ' the first of next month as next due (Mono's EndEdit left them in the boxes) and then his own
     ' state, ZIP, employer's state, SSN, late fee and grace days and his policy's state (boxes that were not bound),
@@ -314,7 +314,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("101", Rows("SELECT Unit_Nbr FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
     End Sub
 
-    ' J095: deleting a tenant removes it and its ledger.
+    ' Deleting a tenant removes it and its ledger.
     <Fact>
     Public Sub TenantDeleteRemovesItsLedger()
         Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Charge, Chg_Date) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', 900, #3/1/2026#)")
@@ -323,7 +323,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
     End Sub
 
-    ' J103, Tools > View Screens > Name Lookup: a search by surname finds the tenant.
+    ' Tools > View Screens > Name Lookup: a search by surname finds the tenant.
     <Fact>
     Public Sub NameLookupFindsTheTenant()
         Dim nl = Shown(New frmNameLookup)
@@ -334,7 +334,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("Ann Lee", nl.TenantBindingSource.Current("DisplayName"))
     End Sub
 
-    ' J104, Toolbar Vendors > Add new with a second checkbook the current one: a vendor saved with a
+    ' Toolbar Vendors > Add new with a second checkbook the current one: a vendor saved with a
     ' year-to-date row for each checkbook; the account number typed then goes into the current one's.
     <Fact>
     Public Sub VendorIsAdded()
@@ -376,7 +376,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(0, Rows("SELECT * FROM Vendor").RecordCount + Rows("SELECT * FROM VendorYTD").RecordCount)
     End Sub
 
-    ' J105, Vendors > Insurance > New, twice: two policies saved under the vendor; the property's
+    ' Vendors > Insurance > New, twice: two policies saved under the vendor; the property's
     ' policy stays out of the vendor's list. The policy picked again is deleted alone, and the
     ' vendor's Save keeps the other.
     <Fact>
@@ -408,7 +408,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(1, Rows("SELECT * FROM Insurance WHERE Vendor_ID IS NOT NULL").RecordCount)
     End Sub
 
-    ' J105 on an empty vendor list: two vendors added and saved show no policy in the Insurance
+    ' Vendors on an empty vendor list: two vendors added and saved show no policy in the Insurance
     ' boxes, not the tenant's (the policies of no vendor).
     <Fact>
     Public Sub NewVendorsShowNoTenantPolicy()
@@ -423,7 +423,7 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
-    ' J105, Vendors > Insurance, from a vendor with a policy to one with none: its boxes are
+    ' Vendors > Insurance, from a vendor with a policy to one with none: its boxes are
     ' emptied and locked and New is offered; back on the first vendor its policy shows again.
     <Fact>
     Public Sub VendorWithoutPolicyOffersNew()
@@ -443,7 +443,7 @@ Public Class MasterDataJobsTests
         Assert.True(vf.Insurance_CoTextBox.Enabled)
     End Sub
 
-    ' J106, Tools > Work Orders > New beside an order made before: a new work order for a unit picked
+    ' Tools > Work Orders > New beside an order made before: a new work order for a unit picked
     ' in the tree, numbered from the checkbook, its cost saved; Bill is then offered for the unit's
     ' tenant.
     <Fact>
@@ -469,7 +469,7 @@ Public Class MasterDataJobsTests
         Assert.True(wf.btnBill.Enabled)
     End Sub
 
-    ' J107, Tools > Mass Maintenance: one field set on every tenant of the checkbook, then on the
+    ' Tools > Mass Maintenance: one field set on every tenant of the checkbook, then on the
     ' vendors the Vendors screen lists: this checkbook's and those available globally.
     <Fact>
     Public Sub MassMaintenanceSetsAField()
@@ -486,7 +486,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(2, Rows("SELECT * FROM Vendor WHERE City = 'Dayton'").RecordCount)
     End Sub
 
-    ' J101, Toolbar Move In: the wizard starts a tenant in the first unit; Finish saves it, with
+    ' Toolbar Move In: the wizard starts a tenant in the first unit; Finish saves it, with
     ' the state, ZIP and SSN typed.
     <Fact>
     Public Sub MoveInSavesTheTenant()
@@ -508,7 +508,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(mi.cmbStatus.SelectedIndex, CInt(t.Fields("Status").Value))
         Assert.Equal("CO|80203-|123456789", t.Fields("State").Value & "|" & t.Fields("Zip_Code").Value & "|" & t.Fields("Soc_Sec_Nbr").Value)
     End Sub
-    ' J096, Tenants > Move: the tenant and its ledger go to another unit.
+    ' Tenants > Move: the tenant and its ledger go to another unit.
     <Fact>
     Public Sub TenantIsTransferredToAnotherUnit()
         Dim other = Guid.NewGuid
@@ -525,7 +525,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("102", Rows("SELECT Unit_Nbr FROM TCharge").Fields(0).Value)
     End Sub
 
-    ' J106, Work Orders > Create Charge: the cost is billed to the tenant of the order's unit.
+    ' Work Orders > Create Charge: the cost is billed to the tenant of the order's unit.
     <Fact>
     Public Sub WorkOrderCostIsBilledToTheUnitsTenant()
         Db.Execute("INSERT INTO WorkOrder (ID, Group_Id, Property_ID, Unit_id, WO_NBR, Title, Status, Act_Cost) VALUES ('" & Guid.NewGuid.ToString & "', '" &
@@ -542,7 +542,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("WO:7-Broken window", charge.Description)
     End Sub
 
-    ' J098, tenant violations > Create Charge: the fine is billed to the tenant shown.
+    ' Tenant violations > Create Charge: the fine is billed to the tenant shown.
     <Fact>
     Public Sub ViolationFineIsChargedToTheTenant()
         Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
@@ -557,7 +557,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("Noise, first notice", charge.Description)
     End Sub
 
-    ' J089, Properties > Insurance: a policy added and saved under the property.
+    ' Properties > Insurance: a policy added and saved under the property.
     <Fact>
     Public Sub PropertyInsurancePolicyIsSaved()
         Dim pf = ShownProperties(Group)
@@ -567,7 +567,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(Prop.ToString.ToUpper, Rows("SELECT Property_ID FROM Insurance WHERE Company = 'Elm Mutual'").Fields(0).Value.ToString.Substring(7, 36))
     End Sub
 
-    ' J093, Tenants > Insurance > Add, company and policy number typed, Save, twice: both policies
+    ' Tenants > Insurance > Add, company and policy number typed, Save, twice: both policies
     ' are kept under the tenant, each with its own (the boxes were bound to nothing, and the second
     ' Add moved the lists past their rows); Delete removes the one shown. The insured value left as
     ' it shows, "$0.00", and the annual cost typed as currency let the focus go on (Mono's bindings
@@ -601,7 +601,7 @@ Public Class MasterDataJobsTests
         Assert.NotEqual(shownCo, r.Fields(0).Value)
     End Sub
 
-    ' J086, Checkbooks > User Fields: a tenant user field defined for the checkbook is given to
+    ' Checkbooks > User Fields: a tenant user field defined for the checkbook is given to
     ' every tenant of it; so is a C.A.M. field added after a management account.
     <Fact>
     Public Sub TenantUserFieldAndCamFieldReachEveryTenant()
@@ -629,7 +629,7 @@ Public Class MasterDataJobsTests
         Assert.Equal("CAM Fee 4400 1", rs.Fields("CAM_TITLE").Value & " " & rs.Fields("Account").Value & " " & rs.Fields("MasterID").Value)
     End Sub
 
-    ' J085, Checkbooks > Cash accounts: an account added becomes a default cash account; the
+    ' Checkbooks > Cash accounts: an account added becomes a default cash account; the
     ' checkbook keeps its one row of check settings (MICR).
     <Fact>
     Public Sub CashAccountIsAdded()
@@ -657,7 +657,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(ck.cmbCheckStyle.Text, GetCheckStyle(0))
     End Sub
 
-    ' J088, Properties > Owner: a new owner linked to the property and saved with it; the owner's
+    ' Properties > Owner: a new owner linked to the property and saved with it; the owner's
     ' tabs (Name, Address...) open on that owner, not on another in the database; the ZIP typed there is saved.
     ' The owner is then linked to a second property as an existing owner, picked by a click on the name; the % typed
     ' for each link is saved in that link.
@@ -719,7 +719,7 @@ Public Class MasterDataJobsTests
                    CInt(type) & ", 0, 'Item', #" & day & "#, #" & day & "#, 1, " & charge & ", " & payment & ", 0, 0)")
     End Sub
 
-    ' J097 rule, Tenants > Recalc All: each tenant's balance is rebuilt from its posted items,
+    ' Tenants > Recalc All: each tenant's balance is rebuilt from its posted items,
     ' charges less payments, whatever the stored balance said.
     <Fact>
     Public Sub RecalculatedLedgerIsChargesLessPayments()
@@ -731,7 +731,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(350D, CDec(Rows("SELECT Current_Balance FROM Tenant").Fields(0).Value))
     End Sub
 
-    ' J101 rules: the first month's rent is prorated from the move-in day (900 from the 21st of a
+    ' The first month's rent is prorated from the move-in day (900 from the 21st of a
     ' 30-day month is 300), and the amounts received add up to the total received.
     <Fact>
     Public Sub MoveInProratesRentAndTotalsDeposits()
@@ -746,7 +746,7 @@ Public Class MasterDataJobsTests
         Assert.Contains("1,350.00", mi.ttlrcvd.Text)
     End Sub
 
-    ' J102 rules: at move-out the security deposit first pays what is still owed (a retained
+    ' At move-out the security deposit first pays what is still owed (a retained
     ' deposit charge), and the rest is refunded on a check with a refund item.
     <Fact>
     Public Sub MoveOutAppliesDepositThenRefundsTheRest()
@@ -766,7 +766,7 @@ Public Class MasterDataJobsTests
         Assert.Equal(300D, CDec(item.Fields("Amt").Value))
     End Sub
 
-    ' J084/J087 rules: deleting a checkbook removes everything filed under it; deleting a
+    ' Deleting a checkbook removes everything filed under it; deleting a
     ' property removes only what is filed under that property.
     <Fact>
     Public Sub DeletesCascadeToWhatTheyHold()
@@ -788,7 +788,7 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
-    ' J099, Tenants > Lease: choosing Lease lists the unit's leases (it listed the tenant's own,
+    ' Tenants > Lease: choosing Lease lists the unit's leases (it listed the tenant's own,
     ' none) and OK makes the one picked the tenant's; a pending adjustment of it changes the rent
     ' charged once it falls due, and the new rent stays the tenant's rent; it is then marked done.
     <Fact>
@@ -808,7 +808,7 @@ Public Class MasterDataJobsTests
         Assert.True(CBool(Rows("SELECT adj_Completed FROM Lease_Adjustments").Fields(0).Value))
     End Sub
 
-    ' J099/J093: Ann Lee and Bo Park of unit 101 each take its lease (Lease tab > Lease > OK > Save);
+    ' Ann Lee and Bo Park of unit 101 each take its lease (Lease tab > Lease > OK > Save);
     ' a Tenants screen opened afterwards shows each of them as they are picked in the tree (the
     ' row read again on each pick broke the table's indexes when the second key sorted first).
     <Fact>
@@ -836,7 +836,7 @@ Public Class MasterDataJobsTests
         Next
     End Sub
 
-    ' J093: the second tenant picked in the tree, a name typed and the window closed with the focus
+    ' The second tenant picked in the tree, a name typed and the window closed with the focus
     ' still in its box: the name is saved (the row re-read on each pick and rewritten unchanged left
     ' the table's indexes broken, and the save at closing failed).
     <Fact>

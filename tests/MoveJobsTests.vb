@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' Moving tenants in, out and between units (J096, J101, J102) through BRIDEVIK's own forms, on a
+''' Moving tenants in, out and between units through BRIDEVIK's own forms, on a
 ''' database made from Model.sql with a checkbook whose chart comes from the default template and
 ''' whose default accounts are set, one property, units 101 and 102 and a tenant in 101. Needs a
 ''' display (xvfb-run), as the forms build their controls.
@@ -62,7 +62,7 @@ Public Class MoveJobsTests
         Application.DoEvents()
     End Sub
 
-    ' J101, Toolbar Move In: a tenant moved into 101 on the 21st of a 30-day month with rent 900,
+    ' Toolbar Move In: a tenant moved into 101 on the 21st of a 30-day month with rent 900,
     ' a 50 application fee and deposits of 900 (security) and 150 (cleaning); Receive and Finish
     ' write the prorated rent and the fee on the ledger, the deposits on the tenant (monthly), one
     ' posted receipt of 1,400 that pays both charges and carries the deposits, and unit 101 Occupied.
@@ -116,7 +116,7 @@ Public Class MoveJobsTests
         Assert.Equal(-50D, sums("4300"))
     End Sub
 
-    ' J101: Finish without Receive writes the tenant and the application fee still owed, and no
+    ' Finish without Receive writes the tenant and the application fee still owed, and no
     ' receipt (none was taken; the receipt page's amounts are only filled in).
     <Fact>
     Public Sub MoveInFinishedWithoutReceiveLeavesTheFeeOwed()
@@ -134,7 +134,7 @@ Public Class MoveJobsTests
         Assert.Equal(0D, CDec(fee.Fields("AmtApplied").Value))
     End Sub
 
-    ' J096, Tenants > Move... beside the unit: the button opens the tenant screen's Move panel,
+    ' Tenants > Move... beside the unit: the button opens the tenant screen's Move panel,
     ' whose OK takes the tenant to unit 102. A second, inactive tenant in 102 is left out of the
     ' Active tree and makes the panel depend on the list being narrowed to the tenant shown (under
     ' Mono both filters were lost).
@@ -155,7 +155,7 @@ Public Class MoveJobsTests
         Assert.Equal("102", Rows("SELECT Unit_Nbr FROM Tenant WHERE DisplayName = 'Lee, Ann'").Fields(0).Value)
     End Sub
 
-    ' J102, Toolbar Move Out, tenant owes: 800 owed less deposits of 500 and 100 leaves 200; the
+    ' Toolbar Move Out, tenant owes: 800 owed less deposits of 500 and 100 leaves 200; the
     ' wizard passes over the refund check to the receipt, which is posted against the charge, and
     ' Finish stores the tenant as Inactive though posting rewrote its balance meanwhile, and the
     ' unit as Vacant.
@@ -197,7 +197,7 @@ Public Class MoveJobsTests
         Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
-    ' J098, Tenants > Tracking > Add new, title, status, fine and wording typed, then Save, twice:
+    ' Tenants > Tracking > Add new, title, status, fine and wording typed, then Save, twice:
     ' both violations are kept under the tenant shown (the second replaced the first while Mono kept
     ' the first current), the title and status are the violation's, not the tenant's, and so is
     ' the wording (its panel was hidden).
@@ -227,7 +227,7 @@ Public Class MoveJobsTests
         Assert.Equal(0, CInt(t.Fields("Status").Value))
     End Sub
 
-    ' J100, Tenants > Attachments > Add new, twice: a file picked and described each time is kept
+    ' Tenants > Attachments > Add new, twice: a file picked and described each time is kept
     ' under the tenant (the second, never made current under Mono, was not stored).
     <Fact>
     Public Sub AttachmentsAreKeptUnderTheTenant()
@@ -236,7 +236,7 @@ Public Class MoveJobsTests
         Assert.Equal(2, Rows("SELECT * FROM Attachments WHERE Tenant_ID = '" & Tenant.ToString & "'").RecordCount)
     End Sub
 
-    ' J101 rules: rounding takes the prorated rent to whole dollars (900 for the 17 days left of
+    ' Rounding takes the prorated rent to whole dollars (900 for the 17 days left of
     ' December is 493.55, rounded 494); the rent due day sets the next due date and the days to
     ' it; the tax rate is taken of the prorated rent; the total due adds rent, tax and deposits.
     <Fact>

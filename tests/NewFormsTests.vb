@@ -46,7 +46,7 @@ Public Class NewFormsTests
         Return file
     End Function
 
-    ' J009 and ShowLogin: opening a database with passwords on asks for the user; the right
+    ' Log In and ShowLogin: opening a database with passwords on asks for the user; the right
     ' password (the name in any case) logs that user in.
     <Fact>
     Public Sub LoginAccepted()
@@ -170,7 +170,7 @@ Public Class NewFormsTests
         End Using
     End Sub
 
-    ' J138 with PromptBackup: Cancel on frmBackupPrompt keeps the program open, with no backup.
+    ' Exit with PromptBackup: Cancel on frmBackupPrompt keeps the program open, with no backup.
     <Fact>
     Public Sub BackupPromptCancelKeepsTheProgramOpen()
         Dim file = Path.Combine(Dir, "Rentals.mdb")

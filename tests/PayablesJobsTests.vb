@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' The Payables jobs (J022-J035) through BRIDEVIK's own forms and posting routines, on a database
+''' The Payables jobs through BRIDEVIK's own forms and posting routines, on a database
 ''' made from Model.sql with a checkbook whose chart of accounts comes from the default template,
 ''' one property and one vendor. Needs a display (xvfb-run), as the forms build their controls.
 ''' </summary>
@@ -65,7 +65,7 @@ Public Class PayablesJobsTests
         Return f
     End Function
 
-    ' J022, a new vendor invoice.
+    ' A new vendor invoice.
     <Fact>
     Public Sub NewInvoiceIsSavedWithItsItems()
         Dim f = NewInvoice("A-17", "120.00", "30.50")
@@ -83,7 +83,7 @@ Public Class PayablesJobsTests
         Assert.True(f.UsrCheckItems1.Item(2).txtAmount.Enabled)
     End Sub
 
-    ' J023, Payables > Edit or Delete Invoices on two vendors' invoices, each window closed after
+    ' Payables > Edit or Delete Invoices on two vendors' invoices, each window closed after
     ' use: the saved invoice's lines are shown, an edited line replaces the old ones on Save and
     ' the invoice keeps its vendor; Delete removes the invoice with its lines.
     <Fact>
@@ -143,7 +143,7 @@ Public Class PayablesJobsTests
         Return Sum("SELECT SUM(Debit) - SUM(Credit) FROM Trans WHERE Account = '" & account & "'")
     End Function
 
-    ' J031, Payables > Post Checks: each unposted check of the checkbook credits cash and debits each
+    ' Payables > Post Checks: each unposted check of the checkbook credits cash and debits each
     ' item's account; the check becomes posted; another checkbook's check is not listed.
     <Fact>
     Public Sub PostChecksWritesBalancedLedgerEntries()
@@ -161,7 +161,7 @@ Public Class PayablesJobsTests
         Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks WHERE ID = '" & other.ToString & "'").Fields(0).Value))
     End Sub
 
-    ' J033, Payables > Post Voided Checks: a posted check that was voided (status 4) is reversed,
+    ' Payables > Post Voided Checks: a posted check that was voided (status 4) is reversed,
     ' so its accounts come back to what they were; a Semi-Annually template (its period 4 kept in
     ' PostStatus) is no voided check.
     <Fact>
@@ -180,7 +180,7 @@ Public Class PayablesJobsTests
         Assert.Equal(4, CInt(Rows("SELECT PostStatus FROM Checks WHERE Type = 3").Fields(0).Value))
     End Sub
 
-    ' J030, Payables > Post Accounts Payable on a cash-method checkbook: the payable (status 3)
+    ' Payables > Post Accounts Payable on a cash-method checkbook: the payable (status 3)
     ' credits the checkbook's payable account, not cash, and debits the expense; a Quarterly
     ' template (its period 3 kept in PostStatus) is no payable.
     <Fact>
@@ -199,7 +199,7 @@ Public Class PayablesJobsTests
         Assert.Equal(3, CInt(Rows("SELECT PostStatus FROM Checks WHERE Type = 3").Fields(0).Value))
     End Sub
 
-    ' J032, Payables > Post Miscellaneous Disbursements: the disbursement debits its account and
+    ' Payables > Post Miscellaneous Disbursements: the disbursement debits its account and
     ' credits its cash account.
     <Fact>
     Public Sub PostMiscellaneousDisbursementsDebitsTheAccount()
@@ -241,7 +241,7 @@ Public Class PayablesJobsTests
         Return f
     End Function
 
-    ' J024, a regular check: Save writes the check with the next number and its lines, and
+    ' A regular check: Save writes the check with the next number and its lines, and
     ' advances the numbering.
     <Fact>
     Public Sub NewCheckIsSavedWithTheNextNumber()
@@ -268,7 +268,7 @@ Public Class PayablesJobsTests
         Assert.Equal(0, Rows("SELECT * FROM Trans").RecordCount)
     End Sub
 
-    ' J024 with Post ticked: the check is posted as it is saved (accrual checkbook: status 1).
+    ' A new check with Post ticked: the check is posted as it is saved (accrual checkbook: status 1).
     <Fact>
     Public Sub NewCheckWithPostTickedIsPostedAtOnce()
         Dim f = NewCheck("Regular", "80.00")
@@ -280,7 +280,7 @@ Public Class PayablesJobsTests
         Assert.Equal(80D, Balance("5300"))
     End Sub
 
-    ' J024 with Post ticked on a cash-method checkbook with another check on file: only the new
+    ' A new check with Post ticked on a cash-method checkbook with another check on file: only the new
     ' check is posted, to the payable and then to cash, and it ends posted.
     <Fact>
     Public Sub PostTickedOnACashCheckbookPostsOnlyTheNewCheck()
@@ -297,7 +297,7 @@ Public Class PayablesJobsTests
         Assert.Equal(0D, Balance("2100"))
     End Sub
 
-    ' J024, a template check: its period is picked instead of a number.
+    ' A template check: its period is picked instead of a number.
     Private Sub NewTemplate(ByVal period As String, ByVal amount As String)
         Dim f = NewCheck("Permanent (Template)", amount)
         Assert.True(f.cmbPeriod.Visible)
@@ -305,7 +305,7 @@ Public Class PayablesJobsTests
         f.btnSave.PerformClick()
     End Sub
 
-    ' J024 template check, then J028, Payables > Set Up Template (Permanent) Checks > Create: the
+    ' A template check, then Payables > Set Up Template (Permanent) Checks > Create: the
     ' template (type 3, a period instead of a number) gives a regular check with the next number.
     <Fact>
     Public Sub ChecksAreCreatedFromTemplates()
@@ -339,7 +339,7 @@ Public Class PayablesJobsTests
         Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks WHERE Check_Nbr = '1001'").Fields(0).Value))
     End Sub
 
-    ' J027, Payables > Miscellaneous Disbursements: a new disbursement is saved as an 'MD' journal
+    ' Payables > Miscellaneous Disbursements: a new disbursement is saved as an 'MD' journal
     ' line with its account, cash account and property; it can be edited and deleted.
     <Fact>
     Public Sub MiscellaneousDisbursementIsSavedEditedAndDeleted()
@@ -382,7 +382,7 @@ Public Class PayablesJobsTests
         Assert.Equal(0, Rows("SELECT * FROM ONjournal").RecordCount)
     End Sub
 
-    ' J035, reviewing before posting: Clear unticks every item, and only the items ticked again are
+    ' Reviewing before posting: Clear unticks every item, and only the items ticked again are
     ' posted; Select All ticks them all.
     <Fact>
     Public Sub OnlyTheTickedItemsArePosted()
@@ -406,7 +406,7 @@ Public Class PayablesJobsTests
         Assert.True(f.ChecksDataGridView.Rows.Cast(Of DataGridViewRow).All(Function(r) r.Cells("Post2").Value = True))
     End Sub
 
-    ' J026, Payables > Edit, Delete or Void Checks: the check picked shows its lines; an edited line
+    ' Payables > Edit, Delete or Void Checks: the check picked shows its lines; an edited line
     ' is saved with the check's new amount; a system-printed check is marked for reprint.
     <Fact>
     Public Sub CheckIsEditedAndMarkedForReprint()
@@ -432,7 +432,7 @@ Public Class PayablesJobsTests
         Assert.Equal(75D, Sum("SELECT Amt FROM CheckItems WHERE Account = '5400'"))
     End Sub
 
-    ' J026: a manual check edited and saved stays manual; a printed check may be voided or marked
+    ' A manual check edited and saved stays manual; a printed check may be voided or marked
     ' for reprint; a Show choice that lists nothing leaves nothing to void or save; a Monthly
     ' template (its period 2 kept in PostStatus) is no voided check.
     <Fact>
@@ -497,9 +497,9 @@ Public Class PayablesJobsTests
         Assert.Equal("Acme Plumbing 290 290 AC-100|City Water Co. 35 35 CW-9|", seen)
     End Sub
 
-    ' J024, a check paying an invoice: the invoice picked gives the vendor and one line for each of
+    ' A check paying an invoice: the invoice picked gives the vendor and one line for each of
     ' its items; the check keeps the invoice's number and ID, which the invoice's payment history
-    ' reads once the check is posted. Posting (J031) marks the invoice paid and its items' paid
+    ' reads once the check is posted. Posting marks the invoice paid and its items' paid
     ' amounts; a later check for the invoice carries only what is still unpaid, and its payment adds
     ' to the first, so a third check carries nothing.
     <Fact>
@@ -572,7 +572,7 @@ Public Class PayablesJobsTests
         Assert.True(md.btnSave.Enabled)
     End Sub
 
-    ' J024, a management fee check: picking the type shows the properties with their fee terms; OK
+    ' A management fee check: picking the type shows the properties with their fee terms; OK
     ' adds one line a property with a fee, the fee (10% of this month's income) to the checkbook's
     ' management fee account. Saved while the list is on the other property, which has no fee.
     <Fact>
@@ -603,10 +603,10 @@ Public Class PayablesJobsTests
         Assert.Equal(125D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE Vendor_Name = 'Oak Realty'").Fields(0).Value))
     End Sub
 
-    ' J024, an owner-draw check: the owner picked shows the owner's properties, all ticked; a click
+    ' An owner-draw check: the owner picked shows the owner's properties, all ticked; a click
     ' unticks Elm Court, and OK adds one line, to the owner withdrawal account, for Pine Court only:
     ' its income since the fiscal year began times the owner's 60% interest, as typed for that property
-    ' on the Properties screen (J088).
+    ' on the Properties screen.
     <Fact>
     Public Sub OwnerDrawTakesOnlyTheTickedProperties()
         Dim pine = Guid.NewGuid, owner = Guid.NewGuid
@@ -643,7 +643,7 @@ Public Class PayablesJobsTests
         Assert.Equal("Pine Court", f.UsrCheckItems2.Item(1).cmbProperty.Text)
     End Sub
 
-    ' J024 Cancel: the check not saved is dropped and its window goes for good, so the menu's
+    ' New check, Cancel: the check not saved is dropped and its window goes for good, so the menu's
     ' next New Checks starts a new check instead of bringing back this one over a check on file,
     ' here another checkbook's.
     <Fact>
@@ -657,7 +657,7 @@ Public Class PayablesJobsTests
         Assert.Equal(100D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE ID = '" & other.ToString & "'").Fields(0).Value))
     End Sub
 
-    ' J031 and J033 with the blank line that tabbing out of the last amount adds: the line posts
+    ' Posting and voiding a check with the blank line that tabbing out of the last amount adds: the line posts
     ' nothing, the others post, debits equal credits, and the void reverses exactly them.
     <Fact>
     Public Sub BlankCheckLinePostsNothing()
@@ -674,7 +674,7 @@ Public Class PayablesJobsTests
         Assert.Equal(0D, Balance("5300"))
     End Sub
 
-    ' J024: the 0.00 line that tabbing out of the last amount adds (Additem) is not saved.
+    ' The 0.00 line that tabbing out of the last amount adds (Additem) is not saved.
     <Fact>
     Public Sub LineAddedByTheTabKeyIsNotSaved()
         Dim f = NewCheck("Regular", "120.00")
@@ -685,7 +685,7 @@ Public Class PayablesJobsTests
         Assert.Equal(1, Rows("SELECT * FROM CheckItems").RecordCount)
     End Sub
 
-    ' J024 work-order check, then J031: the completed work order picked gives the line (its
+    ' A work-order check, then posting it: the completed work order picked gives the line (its
     ' account and cost) and the check its number; posting marks the work order paid.
     <Fact>
     Public Sub WorkOrderCheckPaysTheWorkOrder()

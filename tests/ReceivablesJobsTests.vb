@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' The Receivables jobs (J037-J050) through BRIDEVIK's own menus, forms and posting routines, on a
+''' The Receivables jobs through BRIDEVIK's own menus, forms and posting routines, on a
 ''' database made from Model.sql with an accrual checkbook, its chart of accounts, one property,
 ''' one unit and a tenant on a lease paying 800 a month. Needs a display (xvfb-run).
 ''' </summary>
@@ -90,7 +90,7 @@ Public Class ReceivablesJobsTests
         Return f
     End Function
 
-    ' J046, Receivables > Manage Recurring (Rent) Charges: the month's rent is charged, posted to
+    ' Receivables > Manage Recurring (Rent) Charges: the month's rent is charged, posted to
     ' A/R against rent income, and the tenant's next bill moves a month on.
     <Fact>
     Public Sub RecurringRentIsChargedAndPosted()
@@ -115,7 +115,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(#4/1/2026#, CDate(Rows("SELECT Date_Next_Due FROM Tenant").Fields(0).Value))
     End Sub
 
-    ' J043, Receivables > New One-Time Charge or Credits: the charge is saved for the tenant and,
+    ' Receivables > New One-Time Charge or Credits: the charge is saved for the tenant and,
     ' on an accrual checkbook, posted from the saved row (A/R debit, the charge's account credit).
     <Fact>
     Public Sub OneTimeChargeIsSavedAndPosted()
@@ -130,7 +130,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(-75D, Ledger("4200"))
     End Sub
 
-    ' J043, Receivables > New One-Time Charge or Credits > Credit: the tenant clicked in the tree, the
+    ' Receivables > New One-Time Charge or Credits > Credit: the tenant clicked in the tree, the
     ' open charge picked in the list and 35 typed against its 20 is held to the charge; posted, the
     ' credit takes A/R off the account to charge and settles the charge.
     <Fact>
@@ -157,7 +157,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
     End Sub
 
-    ' J044, Receivables > Edit or Reverse Charges or Credits: reversing a posted charge adds the
+    ' Receivables > Edit or Reverse Charges or Credits: reversing a posted charge adds the
     ' opposite charge, posted, and the tenant owes nothing again.
     <Fact>
     Public Sub ReversingAChargeCancelsIt()
@@ -172,7 +172,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Ledger("1200"))
         Assert.Equal(0D, Ledger("4200"))
         Assert.Equal(0D, Balance())
-        ' J037: a receipt's spread no longer offers the reversed charge.
+        ' A receipt's spread no longer offers the reversed charge.
         Assert.Equal("Prepaid Rent", NewReceipt("75").TChargeDataGridView.Rows(0).Cells("Title").Value)
         ' Nor one reversed with Automatically Post off (a posted row's box holds the database's default).
         NewCharge(40D, "4300").Dispose()
@@ -184,7 +184,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal("Prepaid Rent", NewReceipt("40").TChargeDataGridView.Rows(0).Cells("Title").Value)
     End Sub
 
-    ' J044, Receivables > Edit or Reverse Charges or Credits > Delete: an unposted charge is
+    ' Receivables > Edit or Reverse Charges or Credits > Delete: an unposted charge is
     ' removed and the tenant owes nothing.
     <Fact>
     Public Sub DeletingAnUnpostedChargeRemovesIt()
@@ -197,7 +197,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
     End Sub
 
-    ' J045, Receivables > Create Late Charges: the tenant's late fee is charged and posted to the
+    ' Receivables > Create Late Charges: the tenant's late fee is charged and posted to the
     ' late-fee account.
     <Fact>
     Public Sub LateChargeIsCreated()
@@ -246,7 +246,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0, Rows("SELECT * FROM TCharge WHERE Tenant_ID <> '" & Tenant.ToString & "'").RecordCount)
     End Sub
 
-    ' J049, Receivables > Post Charges and Credits: a mass charge saved unposted (J047) is listed
+    ' Receivables > Post Charges and Credits: a mass charge saved unposted is listed
     ' on the post screen and posted from there; the row is marked posted.
     <Fact>
     Public Sub PostChargesWritesTheLedger()
@@ -268,9 +268,9 @@ Public Class ReceivablesJobsTests
         Assert.Equal(40D, Balance())
     End Sub
 
-    ' J050, Receivables > Post Direct Deposits: each direct-deposit tenant gets a receipt of the
+    ' Receivables > Post Direct Deposits: each direct-deposit tenant gets a receipt of the
     ' deposit amount, spread over the open rent, the rest kept as prepaid rent, and posted (cash
-    ' debit, A/R credit); the rent is paid. The deposit and the lockbox ID (J011) are typed on the
+    ' debit, A/R credit); the rent is paid. The deposit and the lockbox ID are typed on the
     ' tenant's Lockbox / DD tab and saved (its boxes were bound to nothing).
     <Fact>
     Public Sub DirectDepositBecomesAPostedReceipt()
@@ -300,7 +300,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(-50D, Ledger("1200"))
         Assert.Equal(-50D, Balance())
         Assert.Equal(f.DateTimePicker1.Value.Date, CDate(Rows("SELECT DD_DateProcessed FROM Tenant WHERE ID = '" & Tenant.ToString & "'").Fields(0).Value).Date)
-        ' J051: Aged Receivables shows the tenant's balance, the prepaid counted once.
+        ' Aged Receivables shows the tenant's balance, the prepaid counted once.
         Using reports As New frmReports
             reports.cmbOpt1.Text = "All"
             Dim aged = New DAO.DBEngine().OpenDatabase(reports.BuildAged(Path.Combine(Dir, "Reports") & Path.DirectorySeparatorChar)).OpenRecordset("Aged")
@@ -309,7 +309,7 @@ Public Class ReceivablesJobsTests
         End Using
     End Sub
 
-    ' J047, Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the
+    ' Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the
     ' checkbook, each posted once, and open for a receipt.
     <Fact>
     Public Sub MassChargeReachesEveryTenant()
@@ -345,7 +345,7 @@ Public Class ReceivablesJobsTests
         Return id
     End Function
 
-    ' J048, Receivables > Post Receipts: the receipt is posted (cash debit, A/R credit on an
+    ' Receivables > Post Receipts: the receipt is posted (cash debit, A/R credit on an
     ' accrual checkbook), marked posted, and the tenant's balance falls by it.
     <Fact>
     Public Sub PostReceiptsWritesTheLedger()
@@ -401,7 +401,7 @@ Public Class ReceivablesJobsTests
         Return f
     End Function
 
-    ' J037, Receivables > New Tenant Receipts: 800 received against the March rent is spread onto
+    ' Receivables > New Tenant Receipts: 800 received against the March rent is spread onto
     ' it and saved unposted with one item paying that charge.
     <Fact>
     Public Sub TenantReceiptIsSpreadAndSaved()
@@ -423,7 +423,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(800D, Sum("SELECT SUM(CAM_Amount) FROM ReceiptItems WHERE CAM_ID = '" & Rows("SELECT ID FROM TCharge").Fields(0).Value.ToString.Substring(7, 36) & "'"))
     End Sub
 
-    ' J037: while a receipt is still unposted, the amount offered is the balance less that receipt.
+    ' While a receipt is still unposted, the amount offered is the balance less that receipt.
     <Fact>
     Public Sub UnpostedReceiptsLowerTheAmountOffered()
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
@@ -433,7 +433,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal("$500.00", f.Check_AmtTextBox.Text)
     End Sub
 
-    ' J037: an amount below zero is refused and its box set back to "$0.00"; the box, left as it
+    ' An amount below zero is refused and its box set back to "$0.00"; the box, left as it
     ' shows, lets the focus go on to the check number (Mono's binding couldn't read "$0.00" back, so
     ' the focus stayed in the amount box and the number typed was lost), and the receipt keeps it.
     <Fact>
@@ -467,7 +467,7 @@ Public Class ReceivablesJobsTests
         Return f
     End Function
 
-    ' A posted receipt paying the March rent in full, as J037 and J048 leave it.
+    ' A posted receipt paying the March rent in full, as a new receipt and its posting leave it.
     Private Function PostedReceipt() As Guid
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         Dim id = AddReceipt(800D, Rows("SELECT ID FROM TCharge").Fields(0).Value)
@@ -479,7 +479,7 @@ Public Class ReceivablesJobsTests
         Return id
     End Function
 
-    ' J041, Receivables > Edit, NSF or Reverse Receipts: a bounced check is marked NSF; an opposite
+    ' Receivables > Edit, NSF or Reverse Receipts: a bounced check is marked NSF; an opposite
     ' receipt is posted, the tenant owes the rent again and the NSF fee is charged.
     <Fact>
     Public Sub NsfReceiptIsReversedWithAFee()
@@ -509,7 +509,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(825D, Balance())
     End Sub
 
-    ' J041, Receivables > Edit, NSF or Reverse Receipts: the check number of an unposted receipt
+    ' Receivables > Edit, NSF or Reverse Receipts: the check number of an unposted receipt
     ' is retyped so that it moves in the list, and saved; Ann's posted move-out receipt (PmtType 2),
     ' listed first, Bo's Cash receipt, looked at on the way, and Cy's other receipt are left as they were.
     <Fact>
@@ -657,7 +657,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(1, Rows("SELECT * FROM Trans").RecordCount)
     End Sub
 
-    ' J039, Receivables > New Miscellaneous Receipts: a receipt from someone who is not a tenant,
+    ' Receivables > New Miscellaneous Receipts: a receipt from someone who is not a tenant,
     ' saved for posting.
     <Fact>
     Public Sub MiscellaneousReceiptIsSaved()
@@ -700,7 +700,7 @@ Public Class ReceivablesJobsTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' J037 as the window is bound: the tenant's name reaches its box (and EnableRecieving runs)
+    ' A new tenant receipt as the window is bound: the tenant's name reaches its box (and EnableRecieving runs)
     ' while the amount due is still empty; the receipt then takes its amount.
     <Fact>
     Public Sub TenantNameBeforeTheAmountDueIsTaken()
@@ -735,7 +735,7 @@ Public Class ReceivablesJobsTests
         Return f
     End Function
 
-    ' J038, Receivables > New Short-Term Receipts: the guest is added as a tenant of the unit
+    ' Receivables > New Short-Term Receipts: the guest is added as a tenant of the unit
     ' picked and the receipt is saved under that tenant.
     <Fact>
     Public Sub ShortTermReceiptAddsTheGuest()
@@ -751,7 +751,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(guest.Fields("ID").Value.ToString, r.Fields("Tenant_ID").Value.ToString)
     End Sub
 
-    ' J040, Receivables > New Vendor Refund or Credit: the vendor picked from the list is the payer.
+    ' Receivables > New Vendor Refund or Credit: the vendor picked from the list is the payer.
     <Fact>
     Public Sub VendorRefundIsSaved()
         Dim vendor = Guid.NewGuid

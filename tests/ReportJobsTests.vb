@@ -3,8 +3,8 @@ Imports BRIDEVIK
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
-''' The report jobs beside the builders' figures (ReportsTests): check printing (J029), the tenant
-''' receipt (J042), journal, tenant, ad hoc, custom and favorite reports (J067, J076, J079-J081), through BRIDEVIK's own forms
+''' The report jobs beside the builders' figures (ReportsTests): check printing, the tenant
+''' receipt, journal, tenant, ad hoc, custom and favorite reports, through BRIDEVIK's own forms
 ''' on a database made from Model.sql with the default chart of accounts, one property, one
 ''' tenant's receipt and two checks. The layouts are the placeholders of data/Reports, beside the
 ''' program's folder as the build lays them out. Needs a display (xvfb-run).
@@ -75,7 +75,7 @@ Public Class ReportJobsTests
         Return viewer.Controls(0).Text
     End Function
 
-    ' J029, Payables > Print Checks: the unprinted check, and not the printed one, is queued, and
+    ' Payables > Print Checks: the unprinted check, and not the printed one, is queued, and
     ' Preview shows it on the layout of the account's check style, with its print date saved. The
     ' checkbook's missing date format is saved, and the toolbar keeps showing the checkbook.
     <Fact>
@@ -100,7 +100,7 @@ Public Class ReportJobsTests
         Assert.Equal(Group, Main.ddCheckbooks.ComboBox.SelectedItem("ID"))
     End Sub
 
-    ' J042, frmReceipts > Print Receipts: the one receipt goes to the printer on the tenant receipt
+    ' FrmReceipts > Print Receipts: the one receipt goes to the printer on the tenant receipt
     ' layout. Tests run without a printer: the job runs to the PrintDocument, which says so.
     <Fact>
     Public Sub PrintTenantReceiptPrintsTheOneReceipt()
@@ -117,7 +117,7 @@ Public Class ReportJobsTests
         Assert.Equal("", gSQL)
     End Sub
 
-    ' J078, Reports > Work Orders > Work Order Status: the current property's work orders in the
+    ' Reports > Work Orders > Work Order Status: the current property's work orders in the
     ' number range, from the WorkOrder table its layout names, though the formula names none alone.
     <Fact>
     Public Sub WorkOrderStatusListsThePropertysWorkOrders()
@@ -139,7 +139,7 @@ Public Class ReportJobsTests
         Assert.DoesNotContain("Checks:", listing)
     End Sub
 
-    ' J077, Reports > Vendors > Vendor List: its selection names no table, so it lists the table
+    ' Reports > Vendors > Vendor List: its selection names no table, so it lists the table
     ' its layout names, the vendors, and none of the database's other tables.
     <Fact>
     Public Sub VendorListListsTheVendorsAlone()
@@ -156,7 +156,7 @@ Public Class ReportJobsTests
         Assert.DoesNotContain("Checks:", listing)
     End Sub
 
-    ' J079, Reports > Ad Hoc: the definition file picked gives the report database its rows, cut
+    ' Reports > Ad Hoc: the definition file picked gives the report database its rows, cut
     ' to the fields' widths, and the landscape template.
     <Fact>
     Public Sub AdHocReportWritesTheRowsOfItsQuery()
@@ -183,7 +183,7 @@ Public Class ReportJobsTests
         Assert.Equal("John R450     ", lines.Fields(0).Value)
     End Sub
 
-    ' J076, Reports > Tenants after a work order report: Delinquent Tenants starts at 5 days late
+    ' Reports > Tenants after a work order report: Delinquent Tenants starts at 5 days late
     ' (fewer work orders had lowered the box's maximum), and Lease Expiration lists the leases that
     ' end within the coming year.
     <Fact>
@@ -205,7 +205,7 @@ Public Class ReportJobsTests
         Assert.Contains("Elm lease", listing)
     End Sub
 
-    ' J067, Accounting > Journal Reports, and J060, the Deposits window's report button: the report each
+    ' Accounting > Journal Reports, and the Deposits window's report button: the report each
     ' names is a node of the tree (List Journals, Deposit Slips), which the window opens on with its options.
     <Fact>
     Public Sub JournalReportsOpenOnListJournals()
@@ -218,7 +218,7 @@ Public Class ReportJobsTests
         Assert.Equal("Deposit Slips", f.TreeView1.Nodes(f.SetType).Nodes(f.SetSubType).Text)
     End Sub
 
-    ' J080, Reports > Custom Reports, in reach on the trial: Preview with no definition picked gives
+    ' Reports > Custom Reports, in reach on the trial: Preview with no definition picked gives
     ' Preview back; the ad hoc file picked before is not read as one; the definition picked (the
     ' current, selected and all-properties fields, then its layout beside it) previews the layout on
     ' the current property's rows.
@@ -250,7 +250,7 @@ Public Class ReportJobsTests
         Assert.Contains("Jane Doe", listing)
     End Sub
 
-    ' J081, favorites: a report added to a group keeps its options, the group's reports move up
+    ' Favorites: a report added to a group keeps its options, the group's reports move up
     ' and down, and printing the group to PDF writes each report's PDF in the reports folder ("/"
     ' in a report's name made no file).
     <Fact>
@@ -280,7 +280,7 @@ Public Class ReportJobsTests
         Assert.Contains("GLAccts", File.ReadAllText(Path.Combine(guReportsPath, "Trial Balance.pdf")))
     End Sub
 
-    ' J073, Reports > Payables > All Disbursements: the cash account's checks entered in the
+    ' Reports > Payables > All Disbursements: the cash account's checks entered in the
     ' period, whatever their status, and no check template; Send to PDF writes that listing.
     <Fact>
     Public Sub AllDisbursementsListsThePeriodsChecks()
@@ -303,7 +303,7 @@ Public Class ReportJobsTests
         Assert.Contains("1002", File.ReadAllText(Directory.GetFiles(guReportsPath, "All Disbursements*.pdf").Single))
     End Sub
 
-    ' J077, Reports > Vendors > Vendor Labels after a check report: the first label is row 1,
+    ' Reports > Vendors > Vendor Labels after a check report: the first label is row 1,
     ' column 1 again (the boxes held check numbers), so the sheet holds the vendors and no blanks.
     <Fact>
     Public Sub VendorLabelsStartOnTheSheetsFirstLabel()

@@ -40,7 +40,7 @@ Friend Module ModalAnswer
 End Module
 
 ''' <summary>
-''' The start-up jobs (J129-J138, J001, J004, J019) through BRIDEVIK's own main window, forms and
+''' The start-up jobs through BRIDEVIK's own main window, forms and
 ''' routines as the start joins them: a database made through File > New from System/Model.mdb,
 ''' reopened, logged in to and closed with its backups; the trial licence, its banner and the
 ''' refused activations. Needs a display (xvfb-run).
@@ -107,10 +107,10 @@ Public Class StartJobsTests
         Return Path.Combine(Dir, "Data", name & ".mdb")
     End Function
 
-    ' J004: File > New copies System/Model.mdb to the folder and name given and opens it, logged
+    ' File > New copies System/Model.mdb to the folder and name given and opens it, logged
     ' in as the first user (passwords are off in a new database).
     <Fact>
-    Public Sub J004_NewDatabaseFromTheFileMenu()
+    Public Sub NewDatabaseFromTheFileMenu()
         Dim file = NewDatabaseFromMenu("Rentals")
         Assert.True(IO.File.Exists(file))
         Assert.Equal(file, gBRIDEVIKDatabase)
@@ -128,11 +128,11 @@ Public Class StartJobsTests
         Assert.Null(thrown)
     End Sub
 
-    ' J001 and J129: the database opened last is reopened at the next start (the history read back
+    ' The database opened last is reopened at the next start (the history read back
     ' from the settings, ValidateDatabase("")), with the checkbook, property and posting date it was
     ' left on.
     <Fact>
-    Public Sub J001_J129_NextStartReopensTheLastDatabase()
+    Public Sub NextStartReopensTheLastDatabase()
         Dim file = NewDatabaseFromMenu("Rentals")
         Dim group = Guid.NewGuid.ToString
         Dim db = New DAO.DBEngine().OpenDatabase(file)
@@ -157,9 +157,9 @@ Public Class StartJobsTests
         Assert.Equal(#3/16/2026#, gPostingDate.Date)
     End Sub
 
-    ' J001: a file that is not there is not opened, and no database stays current.
+    ' A file that is not there is not opened, and no database stays current.
     <Fact>
-    Public Sub J001_MissingFileIsNotOpened()
+    Public Sub MissingFileIsNotOpened()
         Dim file = NewDatabaseFromMenu("Rentals")
         Dim shown As String = ""
         Answer(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f)
@@ -171,7 +171,7 @@ Public Class StartJobsTests
         Assert.Equal(file, Main.History(0).FullPath)
     End Sub
 
-    ' J019 and J138: File > Exit saves the posting date to dbDefault, backs the database up to the
+    ' File > Exit saves the posting date to dbDefault, backs the database up to the
     ' backup folder (AutoBackup without the prompt, then the backup screen) and makes the emergency
     ' backup when the last one is 7 days old; the main window closes also when Properties, opened
     ' from the toolbar on a new property whose number boxes (square feet, units) are empty, is open
@@ -179,7 +179,7 @@ Public Class StartJobsTests
     ' typed into Tenants, the focus left in its box, is saved (Tenants is the one window shown: Mono
     ' writes the box anyway when another window is activated as Tenants closes).
     <Fact>
-    Public Sub J019_J138_ExitSavesAndBacksUp()
+    Public Sub ExitSavesAndBacksUp()
         Dim file = NewDatabaseFromMenu("Rentals")
         Dim db = New DAO.DBEngine().OpenDatabase(file)
         NewDefaultCheckbook(db)
@@ -231,31 +231,31 @@ Public Class StartJobsTests
         Assert.Equal("ann@ivy.example", db.OpenRecordset("SELECT Email FROM Tenant").Fields("Email").Value)
     End Sub
 
-    ' J130: the screen check reads the real screen (the user32/gdi32 stand-in): 1280x1024 is
+    ' The screen check reads the real screen (the user32/gdi32 stand-in): 1280x1024 is
     ' above the 800x600 the start refuses.
     <Fact>
-    Public Sub J130_ScreenSizeIsRead()
+    Public Sub ScreenSizeIsRead()
         Main.GetScreenResolution()
         Assert.Equal(Screen.PrimaryScreen.Bounds.Width, gSize.Width)
         Assert.Equal(Screen.PrimaryScreen.Bounds.Height, gSize.Height)
         Assert.Equal(gSize.Width / 1280, gSize.Xfactor)
     End Sub
 
-    ' J130: the start installs a pending updater.exe.new over updater.exe, and Check for Updates starts
+    ' The start installs a pending updater.exe.new over updater.exe, and Check for Updates starts
     ' Updater.exe: the build writes the updater beside BRIDEVIK.exe as updater.exe, and Updater.exe links to
     ' it, so that the update installed is the one started.
     <Fact>
-    Public Sub J130_UpdaterAnswersToTheNamesTheStartUses()
+    Public Sub UpdaterAnswersToTheNamesTheStartUses()
         Dim bin = DataFile(Path.Combine("..", "app", "bin"))
         Assert.True(IO.File.Exists(Path.Combine(bin, "updater.exe")))
         Dim link = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("readlink", Path.Combine(bin, "Updater.exe")) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Assert.Equal("updater.exe", link.StandardOutput.ReadToEnd.Trim)
     End Sub
 
-    ' J136: the ticklers database is loaded into the tickler panel, and its assignees into the
+    ' The ticklers database is loaded into the tickler panel, and its assignees into the
     ' "For" list after "All".
     <Fact>
-    Public Sub J136_TicklersFillThePanel()
+    Public Sub TicklersFillThePanel()
         Dim db = New DAO.DBEngine().OpenDatabase(guTicklerPath)
         db.Execute("INSERT INTO Tickler (Date_Event, Assigned_to, Title, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Ann', 'Inspect unit 101', False)")
         db.Execute("INSERT INTO Tickler (Date_Event, Assigned_to, Title, Completed) VALUES (#" & Now.ToString("M/d/yyyy") & "#, 'Bob', 'Call the plumber', False)")
@@ -265,10 +265,10 @@ Public Class StartJobsTests
         Assert.Equal({"All", "Ann", "Bob"}, Main.tsddAssigned.Items.Cast(Of String).ToArray)
     End Sub
 
-    ' J132: the trial splash waits for the user (nothing preloaded); Activate, then Cancel on the
+    ' The trial splash waits for the user (nothing preloaded); Activate, then Cancel on the
     ' activation window, brings the user back to it, still on the trial, and Continue Trial closes it.
     <Fact>
-    Public Sub J132_TrialSplashContinues()
+    Public Sub TrialSplashContinues()
         FreshTrial()
         Dim splash As New frmSplashScreen
         splash.Trial = True
@@ -282,10 +282,10 @@ Public Class StartJobsTests
         Assert.Equal(modActivation.Edition.DEMONSTRATION, gSerialrecord.Edition)
     End Sub
 
-    ' J131: a first start writes a fresh 60-day trial licence, and the main window's banner counts
+    ' A first start writes a fresh 60-day trial licence, and the main window's banner counts
     ' its days; a trial started 61 days ago reads back as invalid, with the red banner.
     <Fact>
-    Public Sub J131_FreshTrialAndItsBanner()
+    Public Sub FreshTrialAndItsBanner()
         FreshTrial()
         Assert.True(IO.File.Exists(LicenseFile))
         Assert.Equal(modActivation.Edition.DEMONSTRATION, gSerialrecord.Edition)
@@ -302,10 +302,10 @@ Public Class StartJobsTests
         Assert.StartsWith("Invalid Edition", Main.lblNAG.Text)
     End Sub
 
-    ' J134: Activate by phone with a code that is not today's for this serial number: refused with
+    ' Activate by phone with a code that is not today's for this serial number: refused with
     ' the code's message, and the licence is no longer a trial.
     <Fact>
-    Public Sub J134_WrongPhoneCodeIsRefused()
+    Public Sub WrongPhoneCodeIsRefused()
         FreshTrial()
         Using dlg As New frmActivation
             dlg.Show()
@@ -324,10 +324,10 @@ Public Class StartJobsTests
         Assert.StartsWith("Invalid Edition", Main.lblNAG.Text)
     End Sub
 
-    ' J133: Activate over the Internet asks the licence server (the stand-in of stubs/WebService,
+    ' Activate over the Internet asks the licence server (the stand-in of stubs/WebService,
     ' at the address BRIDEVIK's settings name), which refuses; the trial stays as it was.
     <Fact>
-    Public Sub J133_OnlineActivationIsRefused()
+    Public Sub OnlineActivationIsRefused()
         FreshTrial()
         Dim server As New VendorService.Server(VendorServiceFixture.FreePort(), "10.0.0.0", "", "")
         server.Start()

@@ -3,7 +3,7 @@ Imports System.Linq
 ' Jobs that run through the stand-ins of the outside libraries (stubs/): each test goes through the program's own code.
 Public Class StubsJobTests
 
-    ' J112: an e-mail sent through Outlook (the UseOutlook setting is on by default) lands in the outbox as one message,
+    ' An e-mail sent through Outlook (the UseOutlook setting is on by default) lands in the outbox as one message,
     ' addressed and titled as given, with its attachment.
     <Fact>
     Public Sub EmailThroughOutlookWritesTheMessageWithItsAttachment()
@@ -38,7 +38,7 @@ Public Class StubsJobTests
         Assert.True(BRIDEVIK.gSize.DPI > 0)
     End Sub
 
-    ' J008: in the restore window, opening a folder lists its backups, choosing one names the database it holds, and OK
+    ' In the restore window, opening a folder lists its backups, choosing one names the database it holds, and OK
     ' restores that database into the chosen folder.
     <Fact>
     Public Sub RestoreChoosesABackupFromTheFolderListsAndRestoresIt()

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports BRIDEVIK
 
 ''' <summary>
-''' The Tools and Help jobs (J108-J128, J135) through BRIDEVIK's own main window, forms and routines,
+''' The Tools and Help jobs through BRIDEVIK's own main window, forms and routines,
 ''' on a database made from Model.sql with one checkbook and two tenants, opened as File > Open
 ''' does (frmMain.ValidateDatabase), and a ticklers database made from ticklers.sql. Needs a display.
 ''' </summary>
@@ -52,7 +52,7 @@ Public Class ToolJobsTests
         db.Close()
     End Function
 
-    ' J113 then J114: Tools > Archive > Inactive Tenants moves Bob Gone and his charge into the
+    ' Tools > Archive > Inactive Tenants moves Bob Gone and his charge into the
     ' archive; Tools > Retrieve > Inactive Tenants brings the same rows back.
     <Fact>
     Public Sub ArchiveThenRetrieveGivesBackTheSameTenant()
@@ -93,7 +93,7 @@ Public Class ToolJobsTests
         Assert.Equal(2, Count(DbFile, "SELECT * FROM Tenant"))
     End Sub
 
-    ' J125: an error written by the handler shows in Help > Error Log.
+    ' An error written by the handler shows in Help > Error Log.
     <Fact>
     Public Sub ErrorLogShowsTheLastError()
         Dim log = Path.Combine(GetParentPath(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath), "system", "errors.log")
@@ -110,7 +110,7 @@ Public Class ToolJobsTests
         End Try
     End Sub
 
-    ' J108: Tools > Ticklers, New, weekly on Tuesday and Thursday from Tuesday 12/15/2026 until
+    ' Tools > Ticklers, New, weekly on Tuesday and Thursday from Tuesday 12/15/2026 until
     ' 1/15/2027: the tickler itself and one row per later Tuesday (4) and Thursday (5), each
     ' with the typed title and the assignee.
     <Fact>
@@ -145,7 +145,7 @@ Public Class ToolJobsTests
         Next
     End Sub
 
-    ' J110: a reminder due today with its alarm on pops up, also under a day-first regional setting;
+    ' A reminder due today with its alarm on pops up, also under a day-first regional setting;
     ' Mark as Done and closing save it done, and the main window's reminders show it done.
     <Fact>
     Public Sub AlarmMarkAsDoneCompletesTheReminder()
@@ -168,7 +168,7 @@ Public Class ToolJobsTests
         Assert.Single(Main.TicklersDataSet1.Tickler.Select("Title = 'Call Ann' AND Completed = True"))
     End Sub
 
-    ' J111: Tenant, an existing letter, all statuses, Finish: Word merges one page per tenant, with the
+    ' Tenant, an existing letter, all statuses, Finish: Word merges one page per tenant, with the
     ' fields named Table_Field, also for tenants without an alternate contact, and the numbers, dates
     ' and yes/no values as the tenant holds them; an owner's merge database holds the owner-property
     ' fields under their own table's name.
@@ -202,7 +202,7 @@ Public Class ToolJobsTests
         Assert.Equal(1, Count(merge, "SELECT Owner_Property_Interest_in_Property FROM Merge WHERE Owner_Name = 'Pat Owner'"))
     End Sub
 
-    ' J112 through J125: Help > Error Log > Email sends the log as an attachment (Outlook stand-in).
+    ' Help > Error Log > Email sends the log as an attachment (Outlook stand-in).
     <Fact>
     Public Sub ErrorLogEmailAttachesTheLog()
         Dim outbox = Path.Combine(Dir, "outbox")
@@ -229,7 +229,7 @@ Public Class ToolJobsTests
         End Try
     End Sub
 
-    ' J119 then J111: a query on the inactive tenants is saved, opened again and handed to the
+    ' A query on the inactive tenants is saved, opened again and handed to the
     ' mail merge (OK), whose database then holds that tenant alone.
     <Fact>
     Public Sub QueryBuilderSavesAQueryThatTheMergeUses()
@@ -256,7 +256,7 @@ Public Class ToolJobsTests
         End Try
     End Sub
 
-    ' J118: Tools > Preferences shows on its Paths panel the data folder the program uses (and the
+    ' Tools > Preferences shows on its Paths panel the data folder the program uses (and the
     ' backup folder on its Backups panel), and Tools > Change Selections turns the open window to
     ' its General panel.
     <Fact>
@@ -272,7 +272,7 @@ Public Class ToolJobsTests
                       End Sub)
     End Sub
 
-    ' J128: Help > About shows the version and the trial licence read at start-up.
+    ' Help > About shows the version and the trial licence read at start-up.
     <Fact>
     Public Sub AboutShowsVersionAndLicence()
         Dim about = Shown(BRIDEVIK.My.MyProject.Forms.frmAbout)
@@ -280,7 +280,7 @@ Public Class ToolJobsTests
         Assert.Contains("Edition:", about.lblLicense.Text)
     End Sub
 
-    ' J117: Tools > Show Database Users lists this computer as holding the database.
+    ' Tools > Show Database Users lists this computer as holding the database.
     <Fact>
     Public Sub ShowDatabaseUsersListsThisComputer()
         Dim users = Shown(BRIDEVIK.My.MyProject.Forms.frmUsers)

@@ -48,7 +48,7 @@ Public Class UpdaterTests
     End Function
 
     <Fact>
-    Public Sub J142_GetUpdateVersion()
+    Public Sub GetUpdateVersion()
         Dim ws As New mupdater.FHWebservice.WebService
         Assert.Equal("10.2.0.0", ws.GetUpdateVersion())
         Dim e = Completion(Of mupdater.FHWebservice.GetUpdateVersionCompletedEventArgs)(
@@ -61,7 +61,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub J143_GetClassicUpdateVersion()
+    Public Sub GetClassicUpdateVersion()
         Dim ws As New mupdater.FHWebservice.WebService
         Assert.Equal("2007.9.1", ws.GetClassicUpdateVersion())
         Dim e = Completion(Of mupdater.FHWebservice.GetClassicUpdateVersionCompletedEventArgs)(
@@ -73,7 +73,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub J144_UpdateVersion()
+    Public Sub UpdateVersion()
         Dim ws As New mupdater.FHWebservice.WebService
         Assert.Equal("1.1.0.0", ws.UpdateVersion())
         Dim e = Completion(Of mupdater.FHWebservice.UpdateVersionCompletedEventArgs)(
@@ -85,7 +85,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub J145_UnlockIsRefused()
+    Public Sub UnlockIsRefused()
         Dim ws As New mupdater.FHWebservice.WebService
         Dim message As String = ""
         Dim info As mupdater.FHWebservice.Info = ws.Unlock(123456, "Test User", "", message)
@@ -101,7 +101,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub J146_CancelPendingCall()
+    Public Sub CancelPendingCall()
         ' A listener that takes the connection and never answers keeps the call pending.
         Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         silent.Start()
@@ -124,7 +124,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub J147_ServiceUrlAndCredentials()
+    Public Sub ServiceUrlAndCredentials()
         Dim ws As New mupdater.FHWebservice.WebService
         Assert.Equal(Service.Server.Url, ws.Url)
         Assert.True(ws.UseDefaultCredentials)

@@ -1,5 +1,5 @@
 Partial Class frmCheck
-    ' The toolbar and option handlers of the check window (J024, J026).
+    ' The toolbar and option handlers of the check window.
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         ' Cancel: the new check not saved yet is dropped and the window goes, as Save does it: the

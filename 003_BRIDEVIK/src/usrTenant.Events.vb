@@ -1,5 +1,5 @@
 Partial Public Class usrTenant
-    ' The ledger's Truncate panel (J097) and the lease adjustments panel (J099).
+    ' The ledger's Truncate panel and the lease adjustments panel.
 
     Private Sub btnTrucate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTrucate.Click
         If TenantBindingSource.Current Is Nothing Then Exit Sub
