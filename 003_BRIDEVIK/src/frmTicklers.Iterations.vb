@@ -115,14 +115,14 @@ Partial Public Class frmTicklers
         Dim activity As Boolean = CompletedCheckBox.Checked
         Dim typeact As String = cmbActivity.Text
         Dim titletext As String = TitleTextBox.Text
-        Dim spctime As Boolean
-        Dim priority As String
         Dim banner As Boolean
+        Dim priority As String
+        Dim spctime As Boolean
         Dim spctime2 As Date
         Dim alm As Integer
         priority = ComboBox4.Text
-        spctime = CheckBox2.Checked
-        banner = CheckBox1.Checked
+        banner = CheckBox2.Checked
+        spctime = CheckBox1.Checked
         spctime2 = DateTimePicker2.Value
         alm = 0
         ' A blank alarm leaves alm at 0.
@@ -165,12 +165,12 @@ Partial Public Class frmTicklers
                 ' days. Non-matching days still advance the loop.
                 If day = 9 Then
                     If ndate.DayOfWeek <> DayOfWeek.Saturday And ndate.DayOfWeek <> DayOfWeek.Sunday Then _
-                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, spctime, spctime2, banner, alm)
+                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, banner, spctime2, spctime, alm)
                 ElseIf day > 0 And day < 8 Then
                     If ndate.DayOfWeek = day Mod 7 Then _
-                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, spctime, spctime2, banner, alm)
+                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, banner, spctime2, spctime, alm)
                 Else
-                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, spctime, spctime2, banner, alm)
+                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, banner, spctime2, spctime, alm)
                 End If
 
                 If day = -1 Then
@@ -206,17 +206,17 @@ Partial Public Class frmTicklers
             While intervalcount <= endoccur
                 If day = 9 Then
                     If ndate.DayOfWeek <> DayOfWeek.Saturday And ndate.DayOfWeek <> DayOfWeek.Sunday Then
-                        clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, spctime, spctime2, banner, alm)
+                        clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, banner, spctime2, spctime, alm)
                         intervalcount = intervalcount + 1
                     End If
                 ElseIf day > 0 And day < 8 Then
                     If ndate.DayOfWeek = day Mod 7 Then
-                        clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, spctime, spctime2, banner, alm)
+                        clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, banner, spctime2, spctime, alm)
                         intervalcount = intervalcount + 1
                     End If
 
                 Else
-                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, spctime, spctime2, banner, alm)
+                    clonetickler(ndate, assigned, details, activity, typeact, titletext, priority, banner, spctime2, spctime, alm)
                     intervalcount = intervalcount + 1
                 End If
                 If day = -1 Then
