@@ -3,7 +3,7 @@ Partial Public Class frmProperties
     Inherits System.Windows.Forms.Form
 
     Private i As Integer
-    Private ae As Boolean
+    Private bShowLabels As Boolean
     Private bp As Boolean
 
     Public Sub EnableToolbar()
@@ -275,26 +275,26 @@ Partial Public Class frmProperties
     End Sub
 
     ''' <summary>
-    ''' ae holds the label setting last applied. The toolbars are rebuilt on the first activation
+    ''' bShowLabels holds the label setting last applied. The toolbars are rebuilt on the first activation
     ''' and when the main form's Show Labels check differs from it.
     ''' </summary>
     Private Sub Properties_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Static bFirst As Boolean = True
-        If bFirst OrElse ae <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
+        If bFirst OrElse bShowLabels <> frmMain.ShowLabelsToolStripMenuItem.Checked Then
             bFirst = False
-            ae = frmMain.ShowLabelsToolStripMenuItem.Checked
-            UpdateToolbar(PropertyBindingNavigator, ae)
-            UpdateToolbar(BindingNavigator3, ae)
-            UpdateToolbar(BindingNavigator5, ae)
-            UpdateToolbar(BindingNavigator1, ae)
-            UpdateToolbar(BindingNavigator2, ae)
-            UpdateToolbar(BindingNavigator7, ae)
+            bShowLabels = frmMain.ShowLabelsToolStripMenuItem.Checked
+            UpdateToolbar(PropertyBindingNavigator, bShowLabels)
+            UpdateToolbar(BindingNavigator3, bShowLabels)
+            UpdateToolbar(BindingNavigator5, bShowLabels)
+            UpdateToolbar(BindingNavigator1, bShowLabels)
+            UpdateToolbar(BindingNavigator2, bShowLabels)
+            UpdateToolbar(BindingNavigator7, bShowLabels)
             ' A main form narrower than 1100 pixels maximizes this form unless the small-font
             ' setting is on. Otherwise the height grows by 30 pixels when labels are shown.
             If frmMain.Width < 1100 And Not gSize.FontSmall Then
                 Me.WindowState = FormWindowState.Maximized
             Else
-                If ae Then
+                If bShowLabels Then
                     Me.Height = 530
                 Else
                     Me.Height = 500
