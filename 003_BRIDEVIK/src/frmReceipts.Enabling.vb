@@ -192,13 +192,13 @@ Partial Public Class frmReceipts
     ''' Guards UpdateUnits against re-entry from events raised while the list and binding sources
     ''' change.
     ''' </summary>
-    Private af As Boolean
+    Private bUpdatingUnits As Boolean
     Private Sub UpdateUnits()
-        If af Then
+        If bUpdatingUnits Then
             Exit Sub
         End If
-        ' Every exit path must reset af, or unit loading stops for good.
-        af = True
+        ' Every exit path must reset bUpdatingUnits, or unit loading stops for good.
+        bUpdatingUnits = True
 
         ' The unit list is cleared even when no property is chosen, so an empty property leaves no
         ' units.
@@ -206,7 +206,7 @@ Partial Public Class frmReceipts
         If Me.cmbProperty.Text > "" Then
 
             If Me.PropertyBindingSource.Current Is Nothing Then
-                af = False
+                bUpdatingUnits = False
                 Exit Sub
             End If
             ' Reloads the property row by name when the current row does not match the combo text.
@@ -224,7 +224,7 @@ Partial Public Class frmReceipts
                 Me.PropertyBindingSource.RaiseListChangedEvents = True
                 If Me.PropertyBindingSource.Current Is Nothing Then
                     Me.PropertyBindingSource.RemoveFilter()
-                    af = False
+                    bUpdatingUnits = False
                     Exit Sub
                 End If
             End If
@@ -239,7 +239,7 @@ Partial Public Class frmReceipts
             If Me.cmbUnit.Items.Count > 0 Then Me.cmbUnit.SelectedIndex = 0
         End If
 
-        af = False
+        bUpdatingUnits = False
     End Sub
 
 
