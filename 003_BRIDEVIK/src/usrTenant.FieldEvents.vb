@@ -136,7 +136,7 @@ Partial Public Class usrTenant
         Amortize()
     End Sub
 #End Region
-    Private az As Date ' store created date for error trapping
+    Private dCreatedLogged As Date ' store created date for error trapping
 
 
     Private Sub Date_CreatedDateTimePicker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Date_CreatedDateTimePicker.ValueChanged
@@ -144,12 +144,12 @@ Partial Public Class usrTenant
         ' The next step date is the created date plus numdays. For example, a created date of 1
         ' March and numdays of 30 gives 31 March.
         Date_Next_StepDateTimePicker.Value = DateAdd(DateInterval.Day, modGeneral.Max(0, numdays), Date_CreatedDateTimePicker.Value)
-        ' The picker value and az are both cut to the date part, so a change of time alone adds no
-        ' history entry. az starts at the default Date value, so the first date set here is logged
+        ' The picker value and dCreatedLogged are both cut to the date part, so a change of time alone adds no
+        ' history entry. dCreatedLogged starts at the default Date value, so the first date set here is logged
         ' as a change.
-        If az <> CDate(Date_CreatedDateTimePicker.Value.ToString("d")) Then
+        If dCreatedLogged <> CDate(Date_CreatedDateTimePicker.Value.ToString("d")) Then
             AddHistory("Date Created changed to '" & Date_CreatedDateTimePicker.Value.ToString("d") & "'.")
-            az = CDate(Date_CreatedDateTimePicker.Value.ToString("d"))
+            dCreatedLogged = CDate(Date_CreatedDateTimePicker.Value.ToString("d"))
         End If
     End Sub
     Private Sub FirstName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstName.GotFocus
