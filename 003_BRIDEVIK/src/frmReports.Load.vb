@@ -243,19 +243,19 @@ Partial Public Class frmReports
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         gSQL = ""
         lblReport.Text = e.Node.Text
-        Dim bbb As Boolean
+        Dim bShowOptions As Boolean
         ' Top-level nodes are categories, so the options panel stays hidden for them except Ad
         ' Hoc, Ticklers and Custom Reports.
         If e.Node.Parent Is Nothing And e.Node.Text <> "Ad Hoc" And e.Node.Text <> "Ticklers" And e.Node.Text <> "Custom Reports" Then
-            bbb = False
+            bShowOptions = False
         Else
 
-            bbb = True
+            bShowOptions = True
         End If
         If e.Node.Text = "Custom" And Not gSerialrecord.Reports Then
 
             lblinfo.Text = "Custom Reports are not enabled."
-            bbb = False
+            bShowOptions = False
         Else
 
             If e.Node.Text.Contains("Favorite Reports") Then
@@ -263,11 +263,11 @@ Partial Public Class frmReports
                 selectFavorites()
             ElseIf e.Node.Text = "Ad Hoc" And gSerialrecord.Edition = Edition.EXPRESS Then
                 lblinfo.Text = "Ad Hoc Reporting is not available in the Express Edition."
-                bbb = False
+                bShowOptions = False
             ElseIf e.Node.Text = "Print Checks" Then
                 lblinfo.Text = "Use the 'Print Checks' screen to print checks."
                 frmMain.DisplayCheckPrinting("")
-                bbb = False
+                bShowOptions = False
             Else
 
                 lblinfo.Text = "Select a report from the listing at left.  "
@@ -285,8 +285,8 @@ Partial Public Class frmReports
         ReportName = e.Node.Text
         Call FormatInterface()
 
-        Panel1.Visible = bbb
-        lblinfo.Visible = Not bbb
+        Panel1.Visible = bShowOptions
+        lblinfo.Visible = Not bShowOptions
     End Sub
 
     Private Sub frmReports_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
