@@ -7,12 +7,12 @@ Module modEmail
         ' PARAMETERS: strTo - Email address to send to
         '             strSubject - email subject
         '             strContent - Body of the email
-        Dim hurr As Boolean = False
+        Dim bSent As Boolean = False
         ' Blank or whitespace-only recipient, subject or body returns False without sending
         ' anything or showing a message.
         If strTo.Trim.Length < 1 OrElse strSubject.Trim.Length < 1 OrElse strContent.Trim.Length < 1 Then
             'incorrect info to send an email
-            hurr = False
+            bSent = False
         Else
             If My.Settings.UseOutlook Then
                 Dim objApp As Outlook.Application
@@ -69,8 +69,8 @@ Module modEmail
                     mailClient.Send(email)
                 Catch ex As Exception
                     MessageBox.Show("The following error occured while sending email:" & vbNewLine & ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    hurr = False
-                    ' Exit Function skips Return hurr, so the caller gets the function's default
+                    bSent = False
+                    ' Exit Function skips Return bSent, so the caller gets the function's default
                     ' value, False.
                     Exit Function
                 Finally
@@ -80,9 +80,9 @@ Module modEmail
             End If
             ' Reached after either branch. Outlook failures are not caught here, so they reach the
             ' caller instead of returning False.
-            hurr = True
+            bSent = True
         End If
-        Return hurr
+        Return bSent
     End Function
 
 End Module
