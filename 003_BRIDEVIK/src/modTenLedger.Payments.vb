@@ -9,20 +9,20 @@ Partial Module modTenLedger
     ''' Posts a check paid to a tenant as a TCharge row and, for deposit accounts, lowers the
     ''' tenant's deposit and recalculates the balance.
     ''' </summary>
-    Public Function PostTenantJournalCheck(ByRef Chectkr As DataRowView, ByRef Checkitr As Recordset, ByVal pdate As Date) As Boolean
+    Public Function PostTenantJournalCheck(ByRef drCheck As DataRowView, ByRef rsCheckItem As Recordset, ByVal pdate As Date) As Boolean
         Dim DBTenants As DAO.Database
         Dim DBEng As New DAO.DBEngine
         Dim oRecordSetTenant As DAO.Recordset
         Dim oRecordSetTCharge As DAO.Recordset
-        Dim PausrnVal As String
+        Dim sItemAccount As String
 
         ' The workgroup file is set before the database is opened, because DAO reads it when the
         ' session starts.
         DBEng.SystemDB = "System.mdw"
         DBTenants = DBEng.OpenDatabase(gBRIDEVIKDatabase)
-        Dim sBankAccount As String
+        Dim sSecurityAccount As String
         Dim sCleanAccount As String
-        Dim scheckAccount As String
+        Dim sLastMonthAccount As String
 
 
         ' Stays False if anything in the Try throws; HandleError receives the exception.
@@ -30,41 +30,41 @@ Partial Module modTenLedger
 
 
         Try
-            PausrnVal = CStr(Checkitr.Fields("Account").Value)
+            sItemAccount = CStr(rsCheckItem.Fields("Account").Value)
 
-            sBankAccount = GetDefaultAccount(Chectkr("Group_ID"), AcctType.Security)
-            scheckAccount = GetDefaultAccount(Chectkr("Group_ID"), AcctType.LastMonth)
-            sCleanAccount = GetDefaultAccount(Chectkr("Group_ID"), AcctType.Cleaning)
+            sSecurityAccount = GetDefaultAccount(drCheck("Group_ID"), AcctType.Security)
+            sLastMonthAccount = GetDefaultAccount(drCheck("Group_ID"), AcctType.LastMonth)
+            sCleanAccount = GetDefaultAccount(drCheck("Group_ID"), AcctType.Cleaning)
             ''Create Tcharge  entries here.
             oRecordSetTCharge = DBTenants.OpenRecordset("TCharge")
             oRecordSetTCharge.AddNew()
-            oRecordSetTCharge.Fields("Tenant_ID").Value = "{guid {" & Chectkr("Vendor_ID").ToString & "}}"
-            oRecordSetTCharge.Fields("Group_ID").Value = "{guid {" & Chectkr("Group_ID").ToString & "}}"
-            oRecordSetTCharge.Fields("Property_ID").Value = Checkitr.Fields("Property_ID").Value
-            oRecordSetTCharge.Fields("Property_Name").Value = Checkitr.Fields("Property_Name").Value
-            oRecordSetTCharge.Fields("Tenant_Name").Value = Chectkr("Vendor_Name")
+            oRecordSetTCharge.Fields("Tenant_ID").Value = "{guid {" & drCheck("Vendor_ID").ToString & "}}"
+            oRecordSetTCharge.Fields("Group_ID").Value = "{guid {" & drCheck("Group_ID").ToString & "}}"
+            oRecordSetTCharge.Fields("Property_ID").Value = rsCheckItem.Fields("Property_ID").Value
+            oRecordSetTCharge.Fields("Property_Name").Value = rsCheckItem.Fields("Property_Name").Value
+            oRecordSetTCharge.Fields("Tenant_Name").Value = drCheck("Vendor_Name")
             ' A check paid to the tenant is stored as a negative charge, so an Amt of 150 gives a
             ' Charge of -150.
-            oRecordSetTCharge.Fields("Charge").Value = -Checkitr.Fields("Amt").Value
+            oRecordSetTCharge.Fields("Charge").Value = -rsCheckItem.Fields("Amt").Value
             ' Converting through the short date string drops the time of day, so only the date is
             ' stored.
             oRecordSetTCharge.Fields("Chg_date").Value = CDate(pdate.ToShortDateString)
-            oRecordSetTCharge.Fields("Unit_ID").Value = Checkitr.Fields("UNit_ID").Value
-            oRecordSetTCharge.Fields("Unit_Nbr").Value = Checkitr.Fields("Unit_Nbr").Value
+            oRecordSetTCharge.Fields("Unit_ID").Value = rsCheckItem.Fields("UNit_ID").Value
+            oRecordSetTCharge.Fields("Unit_Nbr").Value = rsCheckItem.Fields("Unit_Nbr").Value
 
             ' Checks drawn on one of the group's deposit accounts also set AmtApplied and a
             ' deposit type, and reduce the tenant's matching deposit below; any other account
             ' becomes a plain credit.
-            If PausrnVal = sCleanAccount Or PausrnVal = sBankAccount Or PausrnVal = scheckAccount Then
-                oRecordSetTCharge.Fields("AmtApplied").Value = -Checkitr.Fields("Amt").Value
-                Select Case PausrnVal
+            If sItemAccount = sCleanAccount Or sItemAccount = sSecurityAccount Or sItemAccount = sLastMonthAccount Then
+                oRecordSetTCharge.Fields("AmtApplied").Value = -rsCheckItem.Fields("Amt").Value
+                Select Case sItemAccount
                     ' If two default accounts share a number, the first matching case wins:
                     ' cleaning, then last month, then security.
                     Case sCleanAccount
                         oRecordSetTCharge.Fields("type").Value = ChargeType.CleaningDeposit
-                    Case scheckAccount
+                    Case sLastMonthAccount
                         oRecordSetTCharge.Fields("type").Value = ChargeType.LastMonthDeposit
-                    Case sBankAccount
+                    Case sSecurityAccount
                         oRecordSetTCharge.Fields("type").Value = ChargeType.SecurityDeposit
                 End Select
             Else
@@ -72,32 +72,32 @@ Partial Module modTenLedger
             End If
             ' The description is cut to 30 characters, so a long check description loses its tail.
             oRecordSetTCharge.Fields("Description").Value = VB.Left("chk # " & _
-                                                Checkitr.Fields("Check_nbr").Value.ToString + ": " + Checkitr.Fields("Description").Value.ToString, 30)
+                                                rsCheckItem.Fields("Check_nbr").Value.ToString + ": " + rsCheckItem.Fields("Description").Value.ToString, 30)
             oRecordSetTCharge.Fields("PostStatus").Value = 1
             oRecordSetTCharge.Fields("Post_date").Value = CDate(pdate.ToShortDateString)
-            oRecordSetTCharge.Fields("Account").Value = Checkitr.Fields("Account")
+            oRecordSetTCharge.Fields("Account").Value = rsCheckItem.Fields("Account")
             oRecordSetTCharge.Fields("Date_Update").Value = CDate(Now.ToShortDateString)
             oRecordSetTCharge.Fields("Updated_by").Value = gUser.Name
             oRecordSetTCharge.Update(dbUpdateRegular, False)
 
 
             'Update TenantInfo BAlance
-            If PausrnVal = sCleanAccount Or PausrnVal = sBankAccount Or PausrnVal = scheckAccount Then
+            If sItemAccount = sCleanAccount Or sItemAccount = sSecurityAccount Or sItemAccount = sLastMonthAccount Then
                 ' Single quotes in the ID are doubled so the SQL literal stays intact.
-                oRecordSetTenant = DBTenants.OpenRecordset("Select * from Tenant where ID = '" & Replace(Chectkr("Vendor_ID").ToString, "'", "''") & "'")
+                oRecordSetTenant = DBTenants.OpenRecordset("Select * from Tenant where ID = '" & Replace(drCheck("Vendor_ID").ToString, "'", "''") & "'")
                 oRecordSetTenant.Edit()
-                Select Case PausrnVal
+                Select Case sItemAccount
                     Case sCleanAccount
                         ' Max(0, ...) floors the deposit at zero, so a deposit of 100 with a check
                         ' of 150 becomes 0, not -50.
                         oRecordSetTenant.Fields("Cleaning_Fee").Value = Max(0, _
-                                                    oRecordSetTenant.Fields("Cleaning_Fee").Value - Checkitr.Fields("Amt").Value)
-                    Case scheckAccount
+                                                    oRecordSetTenant.Fields("Cleaning_Fee").Value - rsCheckItem.Fields("Amt").Value)
+                    Case sLastMonthAccount
                         oRecordSetTenant.Fields("Last_Mo_Deposit").Value = Max(0, _
-                                                    oRecordSetTenant.Fields("Last_Mo_Deposit").Value - Checkitr.Fields("Amt").Value)
-                    Case sBankAccount
+                                                    oRecordSetTenant.Fields("Last_Mo_Deposit").Value - rsCheckItem.Fields("Amt").Value)
+                    Case sSecurityAccount
                         oRecordSetTenant.Fields("Security_Deposit").Value = Max(0, _
-                                                    oRecordSetTenant.Fields("Security_Deposit").Value - Checkitr.Fields("Amt").Value)
+                                                    oRecordSetTenant.Fields("Security_Deposit").Value - rsCheckItem.Fields("Amt").Value)
                 End Select
                 ' An Update or Close failure on the tenant row is swallowed, so the ledger balance
                 ' is still recalculated.
@@ -108,7 +108,7 @@ Partial Module modTenLedger
                 End Try
                 oRecordSetTenant = Nothing
                 ' The balance is recalculated here only for deposit-account checks.
-                UpdateTenantLedgerBalance(Chectkr("Vendor_ID"))
+                UpdateTenantLedgerBalance(drCheck("Vendor_ID"))
             End If
             oRecordSetTCharge.Close()
             oRecordSetTCharge = Nothing

@@ -21,7 +21,7 @@ Partial Module modTenLedger
         Dim oAcctRec As Recordset, prec As Recordset, remrec As Recordset
         Dim rr As Recordset, i As Integer, Leaserec As Recordset
         Dim Acct As String, acctrent As String, Descrip As String, Charge As Double
-        Dim Pdayate As Date, LastLateDate As Date, Factor As Double
+        Dim NextDueDate As Date, LastLateDate As Date, Factor As Double
         Dim TotalCharges As Decimal = -1, GroupID As Guid
         Dim RentDescr As String
 
@@ -249,25 +249,25 @@ Partial Module modTenLedger
             Select Case trec.Fields("Payment_Type").Value
                 Case 0
                     ' Weekly
-                    Pdayate = DateAdd(DateInterval.Day, 7, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Day, 7, Pdate)
                 Case 1
                     ' Every two weeks
-                    Pdayate = DateAdd(DateInterval.Day, 14, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Day, 14, Pdate)
                 Case 2
                     ' Monthly
-                    Pdayate = DateAdd(DateInterval.Month, 1, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Month, 1, Pdate)
                 Case 3
                     ' Bimonthly
-                    Pdayate = DateAdd(DateInterval.Month, 2, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Month, 2, Pdate)
                 Case 4
                     ' QUaterly
-                    Pdayate = DateAdd(DateInterval.Month, 3, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Month, 3, Pdate)
                 Case 5
                     ' Semianually
-                    Pdayate = DateAdd(DateInterval.Month, 6, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Month, 6, Pdate)
                 Case 6
                     ' Annually
-                    Pdayate = DateAdd(DateInterval.Month, 12, Pdate)
+                    NextDueDate = DateAdd(DateInterval.Month, 12, Pdate)
                 Case Is = 9
 
 
@@ -282,7 +282,7 @@ Partial Module modTenLedger
             If trec.Fields("Payment_Type").Value <> 9 Then
                 trec.Fields("late_date").Value = LastLateDate
 
-                trec.Fields("Date_Next_Due").Value = Pdayate
+                trec.Fields("Date_Next_Due").Value = NextDueDate
 
             End If
 
