@@ -350,26 +350,26 @@ Partial Public Class frmReconciliation
     ''' that the panel has to be left through Create, Skip or Button2.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim IPT As Boolean
-        Dim IPB As Boolean
+        Dim bHasBankChgs As Boolean
+        Dim bHasInterest As Boolean
         If CDec(Interest.Text) > 0 Or CDec(BankChgs.Text) > 0 Then
             Label29.Text = "Create Journal Entries"
-            IPB = Not (CDec(Interest.Text) = 0)
-            IPT = Not (CDec(BankChgs.Text) = 0)
-            Label31.Enabled = IPB
-            Label33.Enabled = IPB
-            Label36.Enabled = IPB
-            interest1.Enabled = IPB
-            Prop1.Enabled = IPB
-            UsrAcct3.Enabled = IPB
-            UsrAcct3.Enable = IPB
-            Label32.Enabled = IPT
-            Label34.Enabled = IPT
-            Label35.Enabled = IPT
-            bkchg2.Enabled = IPT
-            prop2.Enabled = IPT
-            UsrAcct2.Enabled = IPT
-            UsrAcct2.Enable = IPT
+            bHasInterest = Not (CDec(Interest.Text) = 0)
+            bHasBankChgs = Not (CDec(BankChgs.Text) = 0)
+            Label31.Enabled = bHasInterest
+            Label33.Enabled = bHasInterest
+            Label36.Enabled = bHasInterest
+            interest1.Enabled = bHasInterest
+            Prop1.Enabled = bHasInterest
+            UsrAcct3.Enabled = bHasInterest
+            UsrAcct3.Enable = bHasInterest
+            Label32.Enabled = bHasBankChgs
+            Label34.Enabled = bHasBankChgs
+            Label35.Enabled = bHasBankChgs
+            bkchg2.Enabled = bHasBankChgs
+            prop2.Enabled = bHasBankChgs
+            UsrAcct2.Enabled = bHasBankChgs
+            UsrAcct2.Enable = bHasBankChgs
             pnlJE.Visible = True
             btnOK.Enabled = False
             btnCancel.Enabled = False
@@ -458,35 +458,35 @@ Partial Public Class frmReconciliation
     ''' them. Interest and charges carry opposite flags on the cash side.
     ''' </summary>
     Private Sub btnCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreate.Click
-        Dim NAR As Boolean
-        Dim NAB As Boolean
+        Dim bInterestPosted As Boolean
+        Dim bBankChgsPosted As Boolean
         Dim Pr As Integer
-        Dim asset As Guid
-        Dim RevEx As Guid
+        Dim PropID As Guid
+        Dim CheckbookID As Guid
         Dim zGuid As Guid
 
         pnlJE.Visible = False
 
-        ' NAR and NAB become True only when their amount is zero or both of their entries succeed.
-        NAR = False
-        NAB = False
+        ' bInterestPosted and bBankChgsPosted become True only when their amount is zero or both of their entries succeed.
+        bInterestPosted = False
+        bBankChgsPosted = False
         If CDec(interest1.Text) <> 0 Then
             ' The property is looked up by display name. If no match is found, no entries are
             ' posted and Reconcile is not called.
             Pr = PropertyBindingSource.Find("Property_Name", Prop1.Text)
             If Pr > -1 Then
                 PropertyBindingSource.Position = Pr
-                asset = PropertyBindingSource.Current("ID")
-                RevEx = frmMain.CheckBookBindingSource.Current("ID")
-                If CreateJournalEntry(UsrAcct1.Account, CType(interest1.Text, Decimal), "Interest Earned", True, DateTimePicker3.Value, RevEx, asset, _2008dataDataSet) Then
+                PropID = PropertyBindingSource.Current("ID")
+                CheckbookID = frmMain.CheckBookBindingSource.Current("ID")
+                If CreateJournalEntry(UsrAcct1.Account, CType(interest1.Text, Decimal), "Interest Earned", True, DateTimePicker3.Value, CheckbookID, PropID, _2008dataDataSet) Then
                     ' The offset entry is attempted only after the cash entry succeeds.
-                    If CreateJournalEntry(UsrAcct3.Account, CType(interest1.Text, Decimal), "Interest Earned", False, DateTimePicker3.Value, RevEx, asset, _2008dataDataSet) Then
-                        NAR = True
+                    If CreateJournalEntry(UsrAcct3.Account, CType(interest1.Text, Decimal), "Interest Earned", False, DateTimePicker3.Value, CheckbookID, PropID, _2008dataDataSet) Then
+                        bInterestPosted = True
                     End If
                 End If
             End If
         Else
-            NAR = True
+            bInterestPosted = True
         End If
 
 
@@ -495,23 +495,23 @@ Partial Public Class frmReconciliation
             Pr = PropertyBindingSource.Find("Property_Name", prop2.Text)
             PropertyBindingSource.Position = Pr
 
-            asset = PropertyBindingSource.Current("ID")
-            RevEx = frmMain.CheckBookBindingSource.Current("ID")
+            PropID = PropertyBindingSource.Current("ID")
+            CheckbookID = frmMain.CheckBookBindingSource.Current("ID")
             If Pr > -1 Then
-                If CreateJournalEntry(UsrAcct1.Account, CType(bkchg2.Text, Decimal), "Bank Charges", False, DateTimePicker3.Value, RevEx, asset, _2008dataDataSet) Then
-                    If CreateJournalEntry(UsrAcct2.Account, CType(bkchg2.Text, Decimal), "Bank Charges", True, DateTimePicker3.Value, RevEx, asset, _2008dataDataSet) Then
-                        NAB = True
+                If CreateJournalEntry(UsrAcct1.Account, CType(bkchg2.Text, Decimal), "Bank Charges", False, DateTimePicker3.Value, CheckbookID, PropID, _2008dataDataSet) Then
+                    If CreateJournalEntry(UsrAcct2.Account, CType(bkchg2.Text, Decimal), "Bank Charges", True, DateTimePicker3.Value, CheckbookID, PropID, _2008dataDataSet) Then
+                        bBankChgsPosted = True
                     End If
                 End If
             End If
         Else
-            NAB = True
+            bBankChgsPosted = True
         End If
 
 
         ' Reconcile runs only when every required entry was created. The form is disposed either
         ' way, so a failed posting closes the screen without reconciling.
-        If NAB And NAR Then
+        If bBankChgsPosted And bInterestPosted Then
 
 
             Reconcile()
