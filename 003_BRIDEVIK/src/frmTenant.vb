@@ -112,13 +112,13 @@ Public Class frmTenant
     Public Function FillTree() As Integer
         '  Populate the tree control with all the Properties for this Checkbook and all the units, in two groups, for each property.
 
-        Static Initinn As Boolean = False
+        Static bFillingTree As Boolean = False
 
         ' Guards against re-entry while the tree is being rebuilt. A re-entrant call returns 0,
         ' the Integer default.
-        If Initinn Then Exit Function
+        If bFillingTree Then Exit Function
 
-        Initinn = True
+        bFillingTree = True
         TreeView1.SuspendLayout()
         ' Initing makes TenantBindingSource_CurrentChanged ignore the position changes caused by
         ' the filter and sort changes below.
@@ -225,7 +225,7 @@ Public Class frmTenant
             End If
         Next
         TreeView1.ResumeLayout()
-        Initinn = False
+        bFillingTree = False
         Initing = False
         ' This is the tenant count after the status and property filters, whether or not every
         ' tenant got a node.
