@@ -297,8 +297,8 @@ Partial Public Class frmMain
 
         Dim mydc As Long
 
-        Dim myppin As Long
-        Dim DIP As Decimal
+        Dim PixelsPerInch As Long
+        Dim MenuFontSize As Decimal
 
         Dim myDesk As Long
 
@@ -322,17 +322,17 @@ Partial Public Class frmMain
 
             ' The value read here is stored as gSize.DPI. The device context is released straight
             ' after the read.
-            myppin = GetDeviceCaps(mydc, 88)
+            PixelsPerInch = GetDeviceCaps(mydc, 88)
 
             ReleaseDC(myDesk, mydc)
-            DIP = SystemInformation.MenuFont.Size
+            MenuFontSize = SystemInformation.MenuFont.Size
 
-            gSize.DPI = myppin
+            gSize.DPI = PixelsPerInch
             ' At a DPI above 96 with a menu font under 16, none of the three font flags is set.
-            gSize.FontSmall = (DIP <= 12) And myppin <= 96
-            gSize.FontLarge = (DIP > 12) And (DIP < 16) And myppin <= 96
+            gSize.FontSmall = (MenuFontSize <= 12) And PixelsPerInch <= 96
+            gSize.FontLarge = (MenuFontSize > 12) And (MenuFontSize < 16) And PixelsPerInch <= 96
 
-            gSize.FontExtraLarge = (DIP >= 16) And (myppin >= 96)
+            gSize.FontExtraLarge = (MenuFontSize >= 16) And (PixelsPerInch >= 96)
 
         Catch ex As Exception
 
