@@ -37,7 +37,7 @@ Public Class frmAnnualClose
             iCurFiscalYear = frmMain.CheckBookBindingSource.Current("Fiscal_Year") - 1
             oBackupPath = System.IO.Path.Combine(GetParentPath(My.Application.Info.DirectoryPath), "Backups")
             strBackup = "EOY" & iCurFiscalYear.ToString & "-" & _
-                        CStr(Format(Now.Date, "yyMMdd")) & "-" & System.IO.Path.GetFileNameWithoutExtension(gBRIDEVIKDatabase) & ".bku"
+                        Format(Now.Date, "yyMMdd") & "-" & System.IO.Path.GetFileNameWithoutExtension(gBRIDEVIKDatabase) & ".bku"
             ' A failed backup is only reported. The close carries on regardless.
             If modBackup.BackupFile(gBRIDEVIKDatabase, oBackupPath, strBackup, ToolStripProgressBar1, False) Then
                 'success message
