@@ -369,7 +369,7 @@ Partial Module modTenLedger
                 ' Converting to the short date text and back drops the time of day, so Post_date
                 ' is stored as midnight of pdate.
                 drw("Post_date") = CDate(pdate.ToShortDateString)
-                drw("PostStatus") = 1
+                drw("PostStatus") = PostStatus.Posted
             End If
             drw("Date_Update") = Now
             drw("Updated_by") = gUser.Name

@@ -73,7 +73,7 @@ Partial Module modTenLedger
             ' The description is cut to 30 characters, so a long check description loses its tail.
             oRecordSetTCharge.Fields("Description").Value = VB.Left("chk # " & _
                                                 rsCheckItem.Fields("Check_nbr").Value.ToString + ": " + rsCheckItem.Fields("Description").Value.ToString, 30)
-            oRecordSetTCharge.Fields("PostStatus").Value = 1
+            oRecordSetTCharge.Fields("PostStatus").Value = PostStatus.Posted
             oRecordSetTCharge.Fields("Post_date").Value = CDate(pdate.ToShortDateString)
             oRecordSetTCharge.Fields("Account").Value = rsCheckItem.Fields("Account")
             oRecordSetTCharge.Fields("Date_Update").Value = CDate(Now.ToShortDateString)
@@ -172,7 +172,7 @@ Partial Module modTenLedger
                     oRecordSetTCharge.Fields("Post_date").Value = CDate(pDATE.ToShortDateString)
                     oRecordSetTCharge.Fields("chg_date").Value = CDate(pDATE.ToShortDateString)
                     oRecordSetTCharge.Fields("Account").Value = receiptr.Fields("Cash_Account").Value
-                    oRecordSetTCharge.Fields("Poststatus").Value = 1
+                    oRecordSetTCharge.Fields("Poststatus").Value = PostStatus.Posted
                     oRecordSetTCharge.Fields("CAMID").Value = 0
                     oRecordSetTCharge.Fields("Receipt_ID").Value = receiptr.Fields("ID").Value
                     oRecordSetTCharge.Fields("Date_Update").Value = Now.ToShortDateString
@@ -212,7 +212,7 @@ Partial Module modTenLedger
                             oRecordSetTCharge.Fields("Post_date").Value = CDate(pDATE.ToShortDateString)
                             oRecordSetTCharge.Fields("chg_date").Value = CDate(pDATE.ToShortDateString)
                             oRecordSetTCharge.Fields("Account").Value = ReceiptItemBS.Fields("CAM_Account").Value
-                            oRecordSetTCharge.Fields("Poststatus").Value = 1
+                            oRecordSetTCharge.Fields("Poststatus").Value = PostStatus.Posted
                             If Not IsDBNull(ReceiptItemBS.Fields("CAM_ID").Value) Then
                                 ' An empty GUID in the wrapped form marks the item with CAMID -1;
                                 ' otherwise CAMID takes MASTERID from Otheraccts only when exactly

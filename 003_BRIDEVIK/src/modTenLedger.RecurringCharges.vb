@@ -449,7 +449,7 @@ Partial Module modTenLedger
             Tchargebs.Fields("CAMID").Value = 0
             Tchargebs.Fields("Chg_date").Value = CType(pdate.ToShortDateString, Date)
             Tchargebs.Fields("Account").Value = Acct
-            Tchargebs.Fields("PostStatus").Value = 1
+            Tchargebs.Fields("PostStatus").Value = PostStatus.Posted
             Tchargebs.Fields("Balance").Value = 0
             Tchargebs.Fields("Post_Date").Value = CType(pdate.ToShortDateString, Date)
             Tchargebs.Fields("Date_Update").Value = Now()

@@ -120,7 +120,7 @@ Partial Module modTenLedger
         If rs.RecordCount = 1 AndAlso PostReceipts(rs, postDate) Then
             rs.Edit()
             rs.Fields("Postdate").Value = postDate.Date
-            rs.Fields("PostStatus").Value = 1
+            rs.Fields("PostStatus").Value = PostStatus.Posted
             rs.Update()
         End If
         rs.Close()
