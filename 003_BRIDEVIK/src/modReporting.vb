@@ -872,7 +872,7 @@ ContinueJLoop:
         Dim IncHigh As Long
         Dim db As Database
         Dim Gr As Recordset
-        Dim Guser As Recordset
+        Dim rsAccounts As Recordset
         Dim Crit As String
         Dim RS As Recordset
 
@@ -891,7 +891,7 @@ ContinueJLoop:
         Crit = "Select * from GLAccts where GLAccts.Group_ID = '" & GroupID.ToString & "' "
         Crit = Crit & " ORDER by GLAccts.GRoup_id, Glaccts.Property_ID, Glaccts.Account"
 
-        Guser = db.OpenRecordset(Crit)
+        rsAccounts = db.OpenRecordset(Crit)
         ctr = 0
 
         ' Both ranges are inclusive at each end. Only accounts inside one of them go on the
@@ -901,10 +901,10 @@ ContinueJLoop:
         ExpenseHigh = CType(Gr.Fields("Expense_High").Value, Long)
         ExpenseLow = CType(Gr.Fields("Expense_Low").Value, Long)
 
-        Guser.MoveFirst()
+        rsAccounts.MoveFirst()
 
-        Do Until Guser.EOF
-            Account = CLng(Guser.Fields("Account").Value)
+        Do Until rsAccounts.EOF
+            Account = CLng(rsAccounts.Fields("Account").Value)
             If (Account >= IncLow And Account <= IncHigh) Or (Account >= ExpenseLow And Account <= ExpenseHigh) Then
                 ctr = ctr + 1
                 ' The table holds at most UBound(OperatingTable) rows, and loading stops once that
@@ -912,35 +912,35 @@ ContinueJLoop:
                 If ctr > UBound(OperatingTable) Then
                     Return ctr
                 End If
-                Guser = db.OpenRecordset("Select * from GLACCts  where GLAccts.Group_ID = '" & GroupID.ToString & "' and GLAccts.Property_ID = '" & PropertyId.ToString & "' and  GLAccts.Account  =" & Account.ToString)
-                If Guser.RecordCount() = 0 Then
+                rsAccounts = db.OpenRecordset("Select * from GLACCts  where GLAccts.Group_ID = '" & GroupID.ToString & "' and GLAccts.Property_ID = '" & PropertyId.ToString & "' and  GLAccts.Account  =" & Account.ToString)
+                If rsAccounts.RecordCount() = 0 Then
                     Return ctr
                 End If
 
                 ' The first flag that is set decides the type, in this order: header, subtotal,
                 ' total, potential, operating, net, default cash, and otherwise a plain account.
                 ' The net flag is taken from Gr, not from the account row.
-                If Guser.Fields("Header").Value = True Then
+                If rsAccounts.Fields("Header").Value = True Then
                     OperatingTable(ctr).RecordType = "H"
-                ElseIf Guser.Fields("SubTotal").Value = True Then
+                ElseIf rsAccounts.Fields("SubTotal").Value = True Then
                     OperatingTable(ctr).RecordType = "S"
-                ElseIf Guser.Fields("Total").Value = True Then
+                ElseIf rsAccounts.Fields("Total").Value = True Then
                     OperatingTable(ctr).RecordType = "T"
-                ElseIf Guser.Fields("Potential").Value = True Then
+                ElseIf rsAccounts.Fields("Potential").Value = True Then
                     OperatingTable(ctr).RecordType = "R"
-                ElseIf Guser.Fields("Operating").Value = True Then
+                ElseIf rsAccounts.Fields("Operating").Value = True Then
                     OperatingTable(ctr).RecordType = "F"
                 ElseIf Gr.Fields("Net").Value = True Then
                     OperatingTable(ctr).RecordType = "Z"
-                ElseIf Guser.Fields("DefaultCash").Value = True Then
+                ElseIf rsAccounts.Fields("DefaultCash").Value = True Then
                     OperatingTable(ctr).RecordType = "D"
 
                 Else
                     OperatingTable(ctr).RecordType = "A"
                 End If
                 OperatingTable(ctr).Acct = Account
-                OperatingTable(ctr).Level = Guser.Fields("Level").Value
-                OperatingTable(ctr).AcctDesc = Guser.Fields("Description").Value
+                OperatingTable(ctr).Level = rsAccounts.Fields("Level").Value
+                OperatingTable(ctr).AcctDesc = rsAccounts.Fields("Description").Value
                 OperatingTable(ctr).Total_1 = 0
                 OperatingTable(ctr).Percent_1 = 0
                 OperatingTable(ctr).Total_2 = 0
@@ -953,11 +953,11 @@ ContinueJLoop:
                 End If
 
             End If
-            Guser.MoveNext()
+            rsAccounts.MoveNext()
 
         Loop
 
-        Guser.Close()
+        rsAccounts.Close()
         Dim NetIndex As Long = ctr
 
         ' Other accounts marked for statements are placed after the GL rows, so in TakeTotals they
@@ -991,7 +991,7 @@ ContinueJLoop:
 
         End If
 
-        Guser = Nothing
+        rsAccounts = Nothing
         dbengine = Nothing
 
         Return ctr
