@@ -188,7 +188,7 @@ Partial Module modTenLedger
         ByVal Opt As Integer, ByVal Post As Boolean, ByVal Threshold As Decimal, ByVal EnableMultiples As Boolean, _
         Optional ByVal bAdd As Boolean = False) As Boolean
 
-        Dim Chargers As DAO.Recordset
+        Dim rsTenant As DAO.Recordset
         Dim rstemp As DAO.Recordset
         Dim db As DAO.Database
         Dim Dbengine As DAO.DBEngine
@@ -208,12 +208,12 @@ Partial Module modTenLedger
 
             db = (Dbengine.OpenDatabase(gBRIDEVIKDatabase))
 
-            Chargers = db.OpenRecordset("Select  * from Tenant where ID= '" & TenantID.ToString & "'")
-            If Chargers.RecordCount = 1 Then
+            rsTenant = db.OpenRecordset("Select  * from Tenant where ID= '" & TenantID.ToString & "'")
+            If rsTenant.RecordCount = 1 Then
 
                 ' Skips a 7-character prefix in the stored value's text and takes the 36-character
                 ' GUID text that follows.
-                rstemp = db.OpenRecordset("Select * from Property where ID ='" & Chargers.Fields("Property_ID").Value.ToString.Substring(7, 36) & "'")
+                rstemp = db.OpenRecordset("Select * from Property where ID ='" & rsTenant.Fields("Property_ID").Value.ToString.Substring(7, 36) & "'")
                 If rstemp.RecordCount = 1 Then
 
                     'get charge amount
@@ -223,24 +223,24 @@ Partial Module modTenLedger
                         Case 1
                             ' An Amount of 0 falls back to the tenant's own Late_Fee_Charge.
                             If Amount = 0 Then
-                                LCharge = Chargers.Fields("Late_Fee_Charge").Value
+                                LCharge = rsTenant.Fields("Late_Fee_Charge").Value
                             Else
                                 LCharge = CDec(Amount)
                             End If
                         Case 2
                             ' (days from late_date to Pdate + GraceDays) * Amount. For example, 5
                             ' days late, 3 grace days and Amount 2 give (5 + 3) * 2 = 16.
-                            LCharge = (((DateDiff(DateInterval.Day, CDate(Chargers.Fields("late_date").Value), Pdate)) + Chargers.Fields("GraceDays").Value) * Amount)
+                            LCharge = (((DateDiff(DateInterval.Day, CDate(rsTenant.Fields("late_date").Value), Pdate)) + rsTenant.Fields("GraceDays").Value) * Amount)
                         Case 3
-                            LCharge = TenantTotalCharges(Chargers.Fields("ID").Value) * Amount
+                            LCharge = TenantTotalCharges(rsTenant.Fields("ID").Value) * Amount
                         Case 4
                             ' The ledger balance is recalculated before Current_Balance is
                             ' multiplied by Amount.
                             Call UpdateTenantLedgerBalance(TenantID, True, "", False)
-                            LCharge = Chargers.Fields("Current_Balance").Value * Amount
+                            LCharge = rsTenant.Fields("Current_Balance").Value * Amount
                     End Select
 
-                    sAcct = GetDefaultAccount(New Guid(Chargers.Fields("Group_ID").Value.ToString.Substring(7, 36)), AcctType.Late)
+                    sAcct = GetDefaultAccount(New Guid(rsTenant.Fields("Group_ID").Value.ToString.Substring(7, 36)), AcctType.Late)
                     sDesc = "Late Fee Charge"
 
                     If bAdd And (LCharge <> 0) Then 'increment charge in ledger
@@ -271,20 +271,20 @@ Partial Module modTenLedger
                     End If
 
                     If CreateLD And (LCharge <> 0) Then
-                        CreateCharge2(Chargers, sAcct, LCharge, sDesc, ChargeType.Late, Pdate, Post, 0, "")
+                        CreateCharge2(rsTenant, sAcct, LCharge, sDesc, ChargeType.Late, Pdate, Post, 0, "")
                     End If
 
                     If LCharge <> 0 Then
-                        Chargers.Edit()
+                        rsTenant.Edit()
                         If EnableMultiples Then
                             ' With multiples enabled, the next late date is the day after Pdate,
                             ' which lets a daily fee be applied again. Otherwise no late fee is
                             ' due before the next due date.
-                            Chargers.Fields("Late_date").Value = CDate(DateAdd(DateInterval.Day, 1, Pdate).ToShortDateString)
+                            rsTenant.Fields("Late_date").Value = CDate(DateAdd(DateInterval.Day, 1, Pdate).ToShortDateString)
                         Else
-                            Chargers.Fields("Late_date").Value = Chargers.Fields("Date_Next_Due").Value
+                            rsTenant.Fields("Late_date").Value = rsTenant.Fields("Date_Next_Due").Value
                         End If
-                        Chargers.Update()
+                        rsTenant.Update()
 
                         Call UpdateTenantLedgerBalance(TenantID, True, "", False)
                     End If
@@ -307,13 +307,13 @@ Partial Module modTenLedger
         End Try
 
         Try
-            Chargers.Close()
+            rsTenant.Close()
         Catch ex As Exception
 
         End Try
 
         rstemp = Nothing
-        Chargers = Nothing
+        rsTenant = Nothing
         If db IsNot Nothing Then db.Close()
         db = Nothing
         Dbengine = Nothing
