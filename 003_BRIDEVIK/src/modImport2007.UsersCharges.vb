@@ -91,8 +91,8 @@ Partial Module modImport2007
         Dim z As Double
         Dim i As Double
 
-        Dim sgtn As String
-        Dim stgid As String
+        Dim sPropKey As String
+        Dim sUnitKey As String
 
         Dim sPropId As System.Guid
         Dim sGroupId As System.Guid
@@ -266,13 +266,13 @@ Partial Module modImport2007
 
 
                             'Concatenate the Group and Property numbers.  This should be the key to selecting the correct property.
-                            sgtn = rs.Fields("Grp_Id").Value & rs.Fields("Prop_ID").Value
+                            sPropKey = rs.Fields("Grp_Id").Value & rs.Fields("Prop_ID").Value
 
                             'Find property ID based on concatenated group and prop ID key
                             'appendNewProps bunches up props alphabeticly, messing up unit count towards table end when
                             'evaluating Grp_ID.  To avoid a problem, the GroupID was added to the property.
                             'So this part finds PN and GroupID for the Current Property in the system table.
-                            sPropId = GetID(sgtn, "Property")
+                            sPropId = GetID(sPropKey, "Property")
 
                             'Find Current Group ID using property table
                             sGroupId = GetID(rs.Fields("Grp_Id").Value, "Checkbook")
@@ -280,8 +280,8 @@ Partial Module modImport2007
                             'Find Unit
                             'If they hit a tenant before its unit, handle it.
                             'Used same method as property.
-                            stgid = sgtn & rs.Fields("Tenant_Unit").Value.ToString
-                            sUnitId = GetID(stgid.ToUpper, "Unit")
+                            sUnitKey = sPropKey & rs.Fields("Tenant_Unit").Value.ToString
+                            sUnitId = GetID(sUnitKey.ToUpper, "Unit")
 
                             'find tenant
                             'Test to see if the Group_Prop_Unit finds the tenant
