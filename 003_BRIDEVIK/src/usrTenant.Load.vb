@@ -47,19 +47,15 @@ Partial Public Class usrTenant
                     Me.Lease_AdjustmentsTableAdapter.Fill(Me._2008dataDataSet.Lease_Adjustments)
                     Me.VIOLATIONSTableAdapter.Fill(Me._2008dataDataSet.VIOLATIONS)
                     Me.ViolationMasterTableAdapter.Fill(Me._2008dataDataSet.ViolationMaster)
-
-                    ' These filters read the current tenant row, so they must run after the Fill
-                    ' calls above. For tenant ID g, the second filter becomes "Tenant_ID='g' and
-                    ' CAM = TRUE", which shows only that tenant's CAM accounts. The tenant's own lease
-                    ' is the Leases list's; the unit's lease list keeps the unit CurrentChanged gave it.
-                    LeasesBindingSource.Filter = "ID = '" + TenantBindingSource.Current("Lease_ID").ToString + "'"
-                    OtherAcctsBindingSource.Filter = "Tenant_ID='" + TenantBindingSource.Current("ID").ToString + "' and CAM = TRUE"
-                    txtProperty.Text = FindPropertyname(TenantBindingSource.Current("Property_ID").ToString)
-                Else
-                    LeasesBindingSource.Filter = "ID = '" + TenantBindingSource.Current("Lease_ID").ToString + "'"
-                    OtherAcctsBindingSource.Filter = "Tenant_ID='" + TenantBindingSource.Current("ID").ToString + "' and CAM = TRUE"
-                    txtProperty.Text = FindPropertyname(TenantBindingSource.Current("Property_ID").ToString)
                 End If
+
+                ' These filters read the current tenant row, so they must run after the Fill
+                ' calls above. For tenant ID g, the second filter becomes "Tenant_ID='g' and
+                ' CAM = TRUE", which shows only that tenant's CAM accounts. The tenant's own lease
+                ' is the Leases list's; the unit's lease list keeps the unit CurrentChanged gave it.
+                LeasesBindingSource.Filter = "ID = '" + TenantBindingSource.Current("Lease_ID").ToString + "'"
+                OtherAcctsBindingSource.Filter = "Tenant_ID='" + TenantBindingSource.Current("ID").ToString + "' and CAM = TRUE"
+                txtProperty.Text = FindPropertyname(TenantBindingSource.Current("Property_ID").ToString)
             Catch ex As Exception
                 HandleError(ex)
             End Try
