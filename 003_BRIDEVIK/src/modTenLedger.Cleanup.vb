@@ -193,7 +193,6 @@ Partial Module modTenLedger
                         If balance < 0 Then
 
                             payment = Max(balance, -rsled("Payment").Value)
-                            If payment < balance Then payment = balance
                             balance = balance - payment
                         Else
                             payment = 0
