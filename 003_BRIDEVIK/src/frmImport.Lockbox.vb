@@ -510,10 +510,8 @@ Microsoft.VisualBasic.FileIO.TextFieldParser(ImportTemplate)
         Dim fnt As New Font("Arial", 10, FontStyle.Regular)
 
         linecount = e.PageBounds.Top
-        ' Lines per page is set again once the header is drawn, from the room left above the
-        ' bottom margin. Lines are drawn 12 units apart, starting below a three-line header at
-        ' 48.
-        linesPerPage = e.MarginBounds.Height / 10
+        ' Lines per page is set once the header is drawn, from the room left above the bottom
+        ' margin. Lines are drawn 12 units apart, starting below a three-line header at 48.
         linecount = 48
         e.Graphics.DrawString(Space(10) & "BRIDEVIK 10 Lockbox Import Errors", fnt, Brushes.Black, e.PageBounds.Left, linecount)
         linecount = linecount + 12
