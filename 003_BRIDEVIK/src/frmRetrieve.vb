@@ -110,9 +110,8 @@ Public Class frmRetrieve
             lblStatus.Text = "Retrieval function failed."
         Else
             lblStatus.Text = "Retrieval function complete."
-            Dim i As Integer
-            For i = 1 To 50000 Step 1
-            Next
+            Me.Refresh()
+            System.Threading.Thread.Sleep(1000)
             Me.Close()
         End If
 
