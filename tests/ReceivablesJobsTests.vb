@@ -384,6 +384,13 @@ Public Class ReceivablesJobsTests
         f.btnPost.PerformClick()
         Assert.Equal(#3/5/2026#, CDate(Rows("SELECT Postdate FROM Receipts WHERE ID = '" & early.ToString & "'").Fields(0).Value))
         Assert.Equal(#3/9/2026#, CDate(Rows("SELECT Postdate FROM Receipts WHERE ID = '" & late.ToString & "'").Fields(0).Value))
+
+        ' A user without the posting right gets no Post, whichever receipt is current.
+        gUser.Edit_Posting = False
+        AddReceipt(30D, charge) : AddReceipt(10D, charge)
+        f = Shown(New frmPost With {.SetType = "Receivables"})
+        f.ReceiptsBindingSource.Position = 1
+        Assert.False(f.btnPost.Enabled)
     End Sub
 
     ' Receivables > New Tenant Receipts (DisplayReceipt): the tenant picked in the tree, the amount

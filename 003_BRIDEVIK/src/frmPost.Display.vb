@@ -267,10 +267,11 @@ Partial Public Class frmPost
     End Sub
     Private bLoading As Boolean = False
     ''' <summary>
-    ''' Count reflects the active filter, so Post is enabled only while unposted receipts remain.
+    ''' Count reflects the active filter, so Post is enabled only while unposted receipts remain,
+    ''' and only for a user with the Edit_Posting right.
     ''' </summary>
     Private Sub ReceiptsBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptsBindingSource.CurrentChanged
-        If NewType = "Receivables" Then btnPost.Enabled = ReceiptsBindingSource.Count > 0
+        If NewType = "Receivables" Then btnPost.Enabled = gUser.Edit_Posting And ReceiptsBindingSource.Count > 0
     End Sub
 
     Private Sub ChecksBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChecksBindingSource.CurrentChanged

@@ -145,8 +145,9 @@ Partial Public Class frmPost
 
     Private Sub ReceiptsBindingSource_CurrentItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReceiptsBindingSource.CurrentItemChanged
         If NewType = "Receivables" Then
-            ' Only in Receivables mode is Post tied to whether any receipts remain.
-            btnPost.Enabled = (ReceiptsBindingSource.Count > 0)
+            ' Only in Receivables mode is Post tied to whether any receipts remain (and the
+            ' user's Edit_Posting right).
+            btnPost.Enabled = gUser.Edit_Posting And (ReceiptsBindingSource.Count > 0)
         End If
     End Sub
     Private Sub btnView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnView.Click
