@@ -159,6 +159,13 @@ Public Class PayablesJobsTests
         Assert.Equal(4, Rows("SELECT * FROM Trans WHERE Check_Nbr = '1000' AND Property_Id = '" & Prop.ToString & "'").RecordCount)
         Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Checks WHERE ID = '" & id.ToString & "'").Fields(0).Value))
         Assert.Equal(0, CInt(Rows("SELECT PostStatus FROM Checks WHERE ID = '" & other.ToString & "'").Fields(0).Value))
+
+        ' A user without the posting right gets no Post, whichever check is current.
+        gUser.Edit_Posting = False
+        AddCheck("1001", 0, "5300", 10D) : AddCheck("1002", 0, "5300", 20D)
+        f = Shown(New frmPost With {.SetType = "Disbursements"})
+        f.ChecksBindingSource.Position = 1
+        Assert.False(f.btnPost.Enabled)
     End Sub
 
     ' Payables > Post Voided Checks: a posted check that was voided (status 4) is reversed,

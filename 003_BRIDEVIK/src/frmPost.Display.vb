@@ -276,7 +276,7 @@ Partial Public Class frmPost
 
     Private Sub ChecksBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChecksBindingSource.CurrentChanged
         ' VoidChecks is not included here, so its Post state comes only from the Shown handler.
-        If NewType = "Payables" Or NewType = "Disbursements" Then btnPost.Enabled = ChecksBindingSource.Count > 0
+        If NewType = "Payables" Or NewType = "Disbursements" Then btnPost.Enabled = gUser.Edit_Posting And ChecksBindingSource.Count > 0
     End Sub
 
     Private Sub ONjournalBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ONjournalBindingSource.CurrentChanged
