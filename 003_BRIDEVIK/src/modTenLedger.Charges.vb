@@ -300,6 +300,8 @@ Partial Module modTenLedger
             bsProperty.Position = i
 
             drw = bsLedger.AddNew
+            ' Mono's AddNew leaves Current on the row before; EndEdit below commits the Current row.
+            bsLedger.Position = bsLedger.IndexOf(drw)
             drw("ID") = System.Guid.NewGuid
             drw("Tenant_ID") = bsTenant.Current("ID")
             drw("Group_ID") = bsTenant.Current("Group_ID")
