@@ -589,14 +589,15 @@ Public Class ReceivablesJobsTests
         Assert.Equal(375D, Ledger("1200"))
     End Sub
 
-    ' Balancing the ledger to 800 rent and 50 one-time charges posts the missing 50 on a cash
-    ' checkbook.
+    ' Balancing the ledger to 800 rent and 50 one-time charges posts the missing 50 as a charge
+    ' on a cash checkbook: the tenant owes 850.
     <Fact>
     Public Sub BalancingTheLedgerPostsWhatIsMissing()
         Db.Execute("UPDATE CheckBook SET Accounting_Method = 0")
         CreateRecurringCharges(Tenant, #3/1/2026#, True)
         BalanceTenantLedger(Tenant, New _2008dataDataSet, 800D, 0D, 0D, 50D, 0D, 0D)
-        Assert.Equal(1, Rows("SELECT * FROM TCharge WHERE Type = 3").RecordCount)
+        Assert.Equal(50D, Sum("SELECT Charge FROM TCharge WHERE Type = 3"))
+        Assert.Equal(850D, Balance())
     End Sub
 
     ' Late-charge amounts and dates: a flat fee of 0 takes the tenant's own late fee; a daily fee

@@ -328,7 +328,7 @@ Partial Module modTenLedger
                     acct = taccount
                 Case modTenLedger.TDType.OneTimeCharge
                     Description = "One-Time Charge"
-                    drw("Payment") = Amount
+                    drw("Charge") = Amount
                     acct = bsCheckBook.Current("Acct_Other_Fees")
                 Case modTenLedger.TDType.AdjustedBalance
 
