@@ -731,6 +731,18 @@ Public Class MasterDataJobsTests
         Assert.Equal(350D, CDec(Rows("SELECT Current_Balance FROM Tenant").Fields(0).Value))
     End Sub
 
+    ' An item posted after the last recalculation is counted, though the first item's stored
+    ' running balance still equals the tenant's balance.
+    <Fact>
+    Public Sub RecalculationCountsNewItems()
+        AddCharge(ChargeType.Base, "3/1/2026", 900, 0)
+        Db.Execute("UPDATE TCharge SET Balance = 900")
+        Db.Execute("UPDATE Tenant SET Current_Balance = 900")
+        AddCharge(ChargeType.Late, "3/6/2026", 50, 0)
+        UpdateAllTenantLedgers(Group)
+        Assert.Equal(950D, CDec(Rows("SELECT Current_Balance FROM Tenant").Fields(0).Value))
+    End Sub
+
     ' The first month's rent is prorated from the move-in day (900 from the 21st of a
     ' 30-day month is 300), and the amounts received add up to the total received.
     <Fact>

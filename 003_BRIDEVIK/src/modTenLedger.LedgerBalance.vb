@@ -28,9 +28,9 @@ Rebalance:
             If rsTen.RecordCount = 0 Then
                 dBal = 0
             Else
-                ' The freshly opened recordset is on its first row, so this compares that row's
-                ' stored Balance with the tenant's Current_Balance. A null Balance forces a full
-                ' rebuild.
+                ' This compares the latest row's stored running Balance with the tenant's
+                ' Current_Balance. A null Balance forces a full rebuild.
+                rsTen.MoveLast()
                 If Not IsDBNull(rsTen.Fields("Balance").Value) Then
                     dBal = rsTen.Fields("Balance").Value
                 Else
