@@ -16,6 +16,7 @@ Public Class ToolJobsTests
     Private ReadOnly DbFile As String
     Private Const Group As String = "11111111-1111-1111-1111-111111111111"
     Private Const Gone As String = "44444444-4444-4444-4444-444444444444"
+    Private Const Other As String = "66666666-6666-6666-6666-666666666666"
 
     ' Oak Street with an active tenant and an inactive one (Status 3) holding a charge.
     Private Shared ReadOnly Seed() As String = {
@@ -200,6 +201,17 @@ Public Class ToolJobsTests
         mm.btnOwner.Checked = True
         Assert.True(mm.BuildDatabase(DbFile, merge))
         Assert.Equal(1, Count(merge, "SELECT Owner_Property_Interest_in_Property FROM Merge WHERE Owner_Name = 'Pat Owner'"))
+        ' A new owner document takes the owners of the current property alone, not Pine Court's.
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Other & "', '" & Group & "', 'Pine Court')")
+        db.Execute("INSERT INTO Owner (ID, Group_Id, Name) VALUES ('" & Other & "', '" & Group & "', 'Lee Other')")
+        db.Execute("INSERT INTO Owner_Property (Group_ID, Property_ID, Owner_ID) VALUES ('" & Group & "', '" & Other & "', '" & Other & "')")
+        db.Close()
+        Dim fresh = Shown(New frmMailMerge)
+        fresh.btnOwner.Checked = True
+        Assert.True(fresh.BuildDatabase(DbFile, merge))
+        Assert.Equal(1, Count(merge, "SELECT * FROM Merge"))
+        Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Owner_Name = 'Pat Owner'"))
     End Sub
 
     ' Help > Error Log > Email sends the log as an attachment (Outlook stand-in).

@@ -71,7 +71,7 @@ Partial Public Class frmMailMerge
                 SQL &= "(Owner INNER JOIN Owner_Property ON Owner.Id = Owner_Property.Owner_ID) "
                 SQL &= "ON Property.ID = Owner_Property.Property_ID"
                 If Not bMerge Then
-                    Filter = " Owner.property_ID ='" & MergeID.ToString & "'"
+                    SQL &= " WHERE Owner_Property.Property_ID = '" & MergeID.ToString & "'"
                 Else
                     SQL &= " WHERE " & BuildFilter(dgOwner)
                 End If
