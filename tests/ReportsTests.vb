@@ -108,6 +108,18 @@ Public Class ReportsTests
         Ctl("UsrPropSelect1").Group = Group
     End Sub
 
+    ' The operating statement's table: the property's income and expense accounts, each once (the
+    ' checkbook's own chart beside them aside), a total as a total, a plain account as an account.
+    <Fact>
+    Public Sub OperatingTableHoldsThePropertysIncomeAndExpenseAccounts()
+        AddTotalsAndBudget()
+        Db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, [Level]) VALUES ('" & Group.ToString & "', '" & Guid.Empty.ToString & "', '4000', 'Rent', 1)")
+        Assert.Equal(4, modReporting.LoadOperatingTable(Group, Prop))
+        Assert.Equal({"4000", "4999", "5000", "5999"}, modReporting.OperatingTable.Skip(1).Take(4).Select(Function(r) r.Acct))
+        Assert.Equal("T", modReporting.OperatingTable(2).RecordType)
+        Assert.Equal("A", modReporting.OperatingTable(3).RecordType)
+    End Sub
+
     <Fact>
     Public Sub BudgetingTotalsIncomeAndExpensesAgainstTheirBudget()
         AddTotalsAndBudget()

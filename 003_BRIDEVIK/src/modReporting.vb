@@ -857,7 +857,7 @@ ContinueJLoop:
     End Sub
 
     ''' <summary>
-    ''' Fills OperatingTable for the group and returns the last index filled (0 if nothing was
+    ''' Fills OperatingTable for the property and returns the last index filled (0 if nothing was
     ''' loaded). Accounts in the income or expense range come first, in account order. Other
     ''' accounts flagged for statements follow as type X.
     ''' </summary>
@@ -888,7 +888,7 @@ ContinueJLoop:
             Exit Function
         End If
 
-        Crit = "Select * from GLAccts where GLAccts.Group_ID = '" & GroupID.ToString & "' "
+        Crit = "Select * from GLAccts where GLAccts.Group_ID = '" & GroupID.ToString & "' and GLAccts.Property_ID = '" & PropertyId.ToString & "' "
         Crit = Crit & " ORDER by GLAccts.GRoup_id, Glaccts.Property_ID, Glaccts.Account"
 
         rsAccounts = db.OpenRecordset(Crit)
@@ -912,14 +912,13 @@ ContinueJLoop:
                 If ctr > UBound(OperatingTable) Then
                     Return ctr
                 End If
-                rsAccounts = db.OpenRecordset("Select * from GLACCts  where GLAccts.Group_ID = '" & GroupID.ToString & "' and GLAccts.Property_ID = '" & PropertyId.ToString & "' and  GLAccts.Account  =" & Account.ToString)
-                If rsAccounts.RecordCount() = 0 Then
+                RS = db.OpenRecordset("Select * from GLACCts  where GLAccts.Group_ID = '" & GroupID.ToString & "' and GLAccts.Property_ID = '" & PropertyId.ToString & "' and  GLAccts.Account  ='" & Account.ToString & "'")
+                If RS.RecordCount() = 0 Then
                     Return ctr
                 End If
 
                 ' The first flag that is set decides the type, in this order: header, subtotal,
                 ' total, potential, operating, net, default cash, and otherwise a plain account.
-                ' The net flag is taken from Gr, not from the account row.
                 If rsAccounts.Fields("Header").Value = True Then
                     OperatingTable(ctr).RecordType = "H"
                 ElseIf rsAccounts.Fields("SubTotal").Value = True Then
@@ -930,7 +929,7 @@ ContinueJLoop:
                     OperatingTable(ctr).RecordType = "R"
                 ElseIf rsAccounts.Fields("Operating").Value = True Then
                     OperatingTable(ctr).RecordType = "F"
-                ElseIf Gr.Fields("Net").Value = True Then
+                ElseIf rsAccounts.Fields("Net").Value = True Then
                     OperatingTable(ctr).RecordType = "Z"
                 ElseIf rsAccounts.Fields("DefaultCash").Value = True Then
                     OperatingTable(ctr).RecordType = "D"
