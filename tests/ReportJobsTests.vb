@@ -322,6 +322,18 @@ Public Class ReportJobsTests
         Assert.True(labels.EOF)
     End Sub
 
+    ' Reports > Accounting > Consolidated Cash Journal after Future Vacancies (which ends a year
+    ' on): the journal runs from the first of the posting month to the posting date.
+    <Fact>
+    Public Sub ConsolidatedCashJournalRunsThroughThePostingMonth()
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Future Vacancies")
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Consolidated Cash Journal")
+        Assert.Equal(#12/1/2026#, f.dtStart.Value.Date)
+        Assert.Equal(#12/15/2026#, f.dtEnd.Value.Date)
+    End Sub
+
     ' Reports > Deposit Slips selected by Deposit Number before the data file's first deposit:
     ' the range starts at number 1.
     <Fact>

@@ -1393,7 +1393,7 @@ Partial Public Class frmReports
 
                 Else
                     UsrAcct1.Type = usrAcct.uType.DefaultCash
-                    dtStart.Value = StartOfMonth(dtEnd.Value)
+                    dtStart.Value = StartOfMonth(gPostingDate)
                 End If
                 GroupBox3.Visible = True
                 UsrAcct1.Enable = True
