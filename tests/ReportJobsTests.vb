@@ -305,15 +305,20 @@ Public Class ReportJobsTests
 
     ' Reports > Vendors > Vendor Labels after a check report: the first label is row 1,
     ' column 1 again (the boxes held check numbers), so the sheet holds the vendors and no blanks.
+    ' Before any vendor is entered there are no labels to print, and Preview is given back.
     <Fact>
     Public Sub VendorLabelsStartOnTheSheetsFirstLabel()
-        Db.Execute("INSERT INTO Vendor (ID, Group_Id, Vendor_Name, City) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Acme Plumbing', 'Salem')")
         Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
         f.Show()
         f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Checks by Number")
         f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Vendor Labels")
         Assert.Equal(1D, f.NumericUpDown1.Value)
         Assert.Equal(1D, f.NumericUpDown2.Value)
+        ModalAnswer.Answer(Function(d) IsMessage(d, "Vendor Labels"), Sub(d) d.Close())
+        f.Button2.PerformClick()
+        Assert.True(f.Button2.Enabled)
+        Assert.False(f.ProgressBar1.Visible)
+        Db.Execute("INSERT INTO Vendor (ID, Group_Id, Vendor_Name, City) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 'Acme Plumbing', 'Salem')")
         f.Button2.PerformClick()
 
         Dim labels = New DAO.DBEngine().OpenDatabase(Path.Combine(guReportsPath, "Temp", "Temp.mdb")).OpenRecordset("SELECT Name FROM Vendor")

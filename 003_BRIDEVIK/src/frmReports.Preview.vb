@@ -701,13 +701,14 @@ Partial Public Class frmReports
                 ' Worked example: with NumericUpDown1 = 2, NumericUpDown2 = 2 and
                 ' NumericUpDown2.Maximum = 3, lAdd = (1 × 3) + 1 = 4.
                 lAdd = ((NumericUpDown1.Value - 1) * NumericUpDown2.Maximum) + (NumericUpDown2.Value - 1)
-                ' If the label data cannot be copied, the method leaves before any report is
-                ' loaded.
+                ' If the label data cannot be copied, no report is loaded and Preview is given
+                ' back at the end.
                 If CopyToLabels(lAppName, tName, lAdd, "", lstrDBase) Then
                     lstrTable = tName
                     lblnConsolidate = True
                 Else
-                    Exit Sub
+                    lPath = Nothing
+                    Exit Select
                 End If
             Case "Consolidated Account Journal"
                 lPath = IO.Path.Combine(lAppName & "Accounting", "ConsolidatedAccountJournal.rpt")
@@ -726,7 +727,8 @@ Partial Public Class frmReports
                     lParams(4).ParamNum = 4
                     lParams(4).ParamVal = dtEnd.Value
                 Else
-                    Exit Sub
+                    lPath = Nothing
+                    Exit Select
                 End If
             Case "Vendor Insurance"
                 lstrTable = "Insurance"
@@ -942,8 +944,9 @@ Partial Public Class frmReports
         End Select
 
         Me.ProgressBar1.Value = 10
-        ' lPath stays Nothing when no case matched or the custom report file could not be read. In
-        ' that case nothing is printed or shown and no message appears.
+        ' lPath is Nothing when no case matched, the custom report file could not be read, or the
+        ' label data or account journal could not be built. In that case nothing is printed or shown
+        ' and no further message appears.
         If Not IsNothing(lPath) Then
             If Not IO.File.Exists(lPath) Then
                 MsgBox("The report file may be missing. Please contact Brightwater Systems." & vbCr & "Report: " & lPath, Title:="Reporting Error")
