@@ -759,11 +759,13 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' At move-out the security deposit first pays what is still owed (a retained
-    ' deposit charge), and the rest is refunded on a check with a refund item.
+    ' deposit charge), and the rest is refunded on a new check with a refund item; a check
+    ' already on file stays as it was.
     <Fact>
     Public Sub MoveOutAppliesDepositThenRefundsTheRest()
         Db.Execute("UPDATE Tenant SET Security_Deposit = 500, Cleaning_Fee = 0, Last_Mo_Deposit = 0")
         AddCharge(ChargeType.Base, "3/1/2026", 200, 0)
+        Db.Execute("INSERT INTO Checks (ID, Group_Id, PostStatus, Check_Nbr, Check_Amt, Vendor_Name) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', 0, '900', 75, 'Paint shop')")
         Dim mo = Shown(New frmMoveOut)
         mo.TreeView1.SelectedNode = mo.TreeView1.Nodes.Find(Tenant.ToString, True)(0)
         mo.TextBox3.Text = "1001"
@@ -771,7 +773,8 @@ Public Class MasterDataJobsTests
         mo.txtTtlAmount.Text = "300"
         mo.CreateCheck()
         Assert.Equal(-200D, CDec(Rows("SELECT Charge FROM TCharge WHERE Description = 'Retained Security Deposit'").Fields(0).Value))
-        Assert.Equal(300D, CDec(Rows("SELECT Check_Amt FROM Checks").Fields(0).Value))
+        Assert.Equal(300D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE Check_Nbr = '1001'").Fields(0).Value))
+        Assert.Equal(75D, CDec(Rows("SELECT Check_Amt FROM Checks WHERE Vendor_Name = 'Paint shop'").Fields(0).Value))
         Dim item = Rows("SELECT * FROM CheckItems")
         Assert.Equal(1, item.RecordCount)
         Assert.Equal("Security Deposit refund", item.Fields("Description").Value)

@@ -83,7 +83,8 @@ Partial Public Class frmMoveOut
         lRAmount = lTtlAmt
 
         With ChecksBindingSource
-            .AddNew()
+            ' Mono's AddNew leaves Current on the row before.
+            .Position = .IndexOf(.AddNew())
             .Current("ID") = CheckID
             .Current("Group_ID") = gGroup
             .Current("Check_Amt") = lTtlAmt
