@@ -280,8 +280,9 @@ Partial Public Class frmPost
     End Sub
 
     Private Sub ONjournalBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ONjournalBindingSource.CurrentChanged
-        ' For journal kinds, Post is enabled whether or not any rows pass the filter.
-        If NewType = "Journals" Or NewType = "RecurJournal" Then btnPost.Enabled = NewType = "Journals" Or NewType = "RecurJournal"
+        ' For journal kinds, Post is enabled for a user with the Edit_Posting right whether or not
+        ' any rows pass the filter.
+        If NewType = "Journals" Or NewType = "RecurJournal" Then btnPost.Enabled = gUser.Edit_Posting And (NewType = "Journals" Or NewType = "RecurJournal")
 
     End Sub
 
