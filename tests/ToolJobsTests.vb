@@ -172,7 +172,7 @@ Public Class ToolJobsTests
     ' Tenant, an existing letter, all statuses, Finish: Word merges one page per tenant, with the
     ' fields named Table_Field, also for tenants without an alternate contact, and the numbers, dates
     ' and yes/no values as the tenant holds them; an owner's merge database holds the owner-property
-    ' fields under their own table's name.
+    ' fields and the property's name, filled, under their own table's name.
     <Fact>
     Public Sub MailMergeDatabaseHoldsEachTenantsFields()
         Directory.CreateDirectory(Path.Combine(guBasePath, "Documents", "Temp"))
@@ -200,7 +200,7 @@ Public Class ToolJobsTests
         Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Tenant_DisplayName = 'Ann Smith'"))
         mm.btnOwner.Checked = True
         Assert.True(mm.BuildDatabase(DbFile, merge))
-        Assert.Equal(1, Count(merge, "SELECT Owner_Property_Interest_in_Property FROM Merge WHERE Owner_Name = 'Pat Owner'"))
+        Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Owner_Name = 'Pat Owner' AND Owner_Property_Interest_in_Property = 100 AND Property_Property_Name = 'Oak Apartments'"))
         ' A new owner document takes the owners of the current property alone, not Pine Court's.
         Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
         db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name) VALUES ('" & Other & "', '" & Group & "', 'Pine Court')")

@@ -204,7 +204,7 @@ Partial Public Class frmMailMerge
                         End If
                         ' Merge columns are named Table_Field. For example, Tenant.Name becomes
                         ' Tenant_Name, and Phone under prefix Vendor becomes Vendor_Phone. The
-                        ' copy loop below splits this name again at the first underscore.
+                        ' copy loop below splits this name again after the table name.
                         FldName = strFromTable & "_" & FldName
                         strSQL &= FldName
 
@@ -262,17 +262,21 @@ Partial Public Class frmMailMerge
                 fldData = ""
                 For Each fldVar In rs.Fields
                     Try
-                        ' Splits the merge column name at its first underscore. For example,
-                        ' Tenant_First_Name gives table Tenant and field First_Name, and strUser
-                        ' rebuilds the same column name.
+                        ' Splits the merge column name after its table name. For example,
+                        ' Tenant_First_Name gives table Tenant and field First_Name, and
+                        ' Owner_Property_Title, whose table the query names, gives table
+                        ' Owner_Property and field Title. strUser rebuilds the same column name.
                         lStartPos = InStr(fldVar.Name, "_")
+                        If InStr(SQL, fldVar.Name.Substring(0, InStr(lStartPos + 1, fldVar.Name & "_", "_") - 1)) > 0 Then lStartPos = InStr(lStartPos + 1, fldVar.Name, "_")
                         strUserTable = fldVar.Name.Substring(0, lStartPos - 1)
                         strField = fldVar.Name.Substring(lStartPos)
                         strUser = strUserTable & "_" & strField
                         fldData = strField
-                        ' The source is looked up by the bare field name first, then by the
-                        ' qualified Table.Field form.
-                        If IsNothing(rs1.Fields(fldData)) Then fldData = strUserTable & "." & strField
+                        ' The source is looked up by the qualified Table.Field form where the
+                        ' query has it (a name that joined tables share), else by the bare name.
+                        For Each fldIn As DAO.Field In rs1.Fields
+                            If fldIn.Name = strUserTable & "." & strField Then fldData = fldIn.Name
+                        Next
                         If IsDBNull(rs1.Fields(fldData).Value) = False Then
 
                             ' Type 10 is DAO's dbText. Empty text is not written, so the merge
