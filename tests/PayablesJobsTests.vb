@@ -114,6 +114,24 @@ Public Class PayablesJobsTests
         Assert.Equal(1, Rows("SELECT * FROM InvoiceItems").RecordCount)
     End Sub
 
+    ' New in Edit or Delete Invoices after a saved invoice was shown: a line deleted from the new
+    ' invoice leaves the shown invoice's lines in the database.
+    <Fact>
+    Public Sub NewInvoiceLineDeletedKeepsTheShownInvoice()
+        NewInvoice("A-18", "120.00", "30.50").Close()
+        Dim f As New frmInvoices
+        Shown(f)
+        f.BtnNew.PerformClick()
+        f.PopulateInvoice()
+        f.Invoice_NbrTextBox.Text = "A-19"
+        f.Additem()
+        f.UsrCheckItems1.Item(1).txtAmount.Text = "10.00"
+        f.btnDeleteItem.PerformClick()
+        f.btnSave.PerformClick()
+        Assert.Equal(150.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-18')"))
+        Assert.Equal(1, Rows("SELECT * FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-19')").RecordCount)
+    End Sub
+
     ' A check as Payables > New Checks saves it: the check row and its item rows (account, amount).
     Private Function AddCheck(ByVal nbr As String, ByVal status As Integer, ByVal ParamArray items() As Object) As Guid
         Dim id = Guid.NewGuid

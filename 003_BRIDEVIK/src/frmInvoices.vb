@@ -567,7 +567,9 @@ Public Class frmInvoices
         InvoiceItemsBindingSource.CancelEdit()
         If IsNew Then
 
-            If Not InvoiceItemsBindingSource.Current Is Nothing Then
+            ' The item source lists saved invoices' items; the new invoice's lines are only in the
+            ' grid until Save.
+            If Not InvoiceItemsBindingSource.Current Is Nothing AndAlso InvoiceItemsBindingSource.Current("Invoice_ID").Equals(InvoicesBindingSource.Current("ID")) Then
                 InvoiceItemsBindingSource.RemoveCurrent()
             End If
 
