@@ -443,6 +443,23 @@ Public Class MasterDataJobsTests
         Assert.True(vf.Insurance_CoTextBox.Enabled)
     End Sub
 
+    ' Vendors on a vendor with no year-to-date row in this checkbook (made before the checkbook
+    ' was): the attachments shown are its own, not every vendor's.
+    <Fact>
+    Public Sub VendorWithoutYearToDateRowShowsItsOwnAttachments()
+        Dim best = Guid.NewGuid
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & Guid.NewGuid.ToString & "', 'Acme', -1)")
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & best.ToString & "', 'Best Roofing', -1)")
+        Db.Execute("INSERT INTO Attachments (ID, Vendor_ID, Description, File) VALUES ('" & Guid.NewGuid.ToString & "', '" & best.ToString & "', 'W-9', 'w9.pdf')")
+        AddVendorYTD(Group, best, "")
+        Dim vf = Shown(New frmVendor)
+        Assert.Equal(0, vf.AttachmentsBindingSource.Count)
+        vf.VendorBindingSource.Position = 1
+        Assert.Equal(1, vf.AttachmentsBindingSource.Count)
+        vf.VendorBindingSource.Position = 0
+        Assert.Equal(0, vf.AttachmentsBindingSource.Count)
+    End Sub
+
     ' Tools > Work Orders > New beside an order made before: a new work order for a unit picked
     ' in the tree, numbered from the checkbook, its cost saved; Bill is then offered for the unit's
     ' tenant.

@@ -253,10 +253,6 @@ Partial Public Class frmVendor
         Else
             SplitContainer2.Enabled = (VendorBindingSource.Count > 0)
 
-            ' When VendorYTD has no current row, the child filters, defaults and display fields
-            ' are left as they were for the previous vendor.
-            If VendorYTDBindingSource.Current Is Nothing Then Return
-
             UserFieldsBindingSource.Filter = "Vendor_ID='" & VendorBindingSource.Current("ID").ToString & "'"
             AttachmentsBindingSource.Filter = "Vendor_ID ='" & VendorBindingSource.Current("ID").ToString & "' "
             AttachmentsBindingSource.Sort = "Description ASC"
