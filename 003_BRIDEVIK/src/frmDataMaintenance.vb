@@ -375,7 +375,7 @@ Public Class frmDataMaintenance
         If TabControl1.SelectedIndex = 1 Then
             ' A cancelled prompt returns an empty string, which also sends the user back to the
             ' first tab.
-            If InputBox("Enter Password:", "Expert Functions") <> "Admin" Then
+            If InputBox("Enter Password:", "Expert Functions") <> My.Settings.ExpertPassword Then
                 TabControl1.SelectedIndex = 0
             End If
         End If

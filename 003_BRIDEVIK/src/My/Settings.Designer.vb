@@ -399,6 +399,13 @@ Namespace My
             End Get
         End Property
 
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("Admin")> _
+        Public ReadOnly Property ExpertPassword() As String
+            Get
+                Return CType(Me("ExpertPassword"), String)
+            End Get
+        End Property
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
         Public Property MoveInApplication() As Boolean
             Get
