@@ -132,6 +132,18 @@ Public Class PayablesJobsTests
         Assert.Equal(1, Rows("SELECT * FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-19')").RecordCount)
     End Sub
 
+    ' Edit or Delete Invoices, Paid picked in the toolbar: the paid invoices are listed.
+    <Fact>
+    Public Sub PaidInvoicesAreListed()
+        NewInvoice("A-18", "120.00").Close()
+        NewInvoice("A-19", "30.00").Close()
+        Db.Execute("UPDATE Invoices SET Status = 1 WHERE Invoice_Nbr = 'A-19'")
+        Dim f = Shown(New frmInvoices)
+        f.ToolStripDropDownButton1.SelectedIndex = f.ToolStripDropDownButton1.Items.IndexOf("Paid")
+        Assert.Equal(1, f.InvoicesBindingSource.Count)
+        Assert.Equal("A-19", f.InvoicesBindingSource.Current("Invoice_Nbr"))
+    End Sub
+
     ' A check as Payables > New Checks saves it: the check row and its item rows (account, amount).
     Private Function AddCheck(ByVal nbr As String, ByVal status As Integer, ByVal ParamArray items() As Object) As Guid
         Dim id = Guid.NewGuid

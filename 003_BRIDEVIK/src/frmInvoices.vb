@@ -362,8 +362,7 @@ Public Class frmInvoices
         Setfilter()
     End Sub
     ''' <summary>
-    ''' "Open" filters on 0 and "Paid" on 1. Any other text also filters on 0. The filter replaces
-    ''' any Invoice_ID filter the item source held.
+    ''' "Open" filters the invoices on Status 0 and "Paid" on 1. Any other text also filters on 0.
     ''' </summary>
     Public Sub Setfilter()
 
@@ -374,7 +373,7 @@ Public Class frmInvoices
             Case "Paid"
                 PaidStatus = 1
         End Select
-        InvoiceItemsBindingSource.Filter = "Status =" & PaidStatus.ToString
+        InvoicesBindingSource.Filter = "Status =" & PaidStatus.ToString
         Formatinterface()
     End Sub
 
