@@ -450,22 +450,24 @@ Public Class AccountingJobsTests
                       End Sub)
     End Sub
 
-    Private Function Post(ByVal type As String) As frmPost
+    Private Function Post(ByVal type As String, Optional ByVal current As Integer = 0) As frmPost
         Dim f As New frmPost
         f.SetType = type
         Shown(f)
+        f.ONjournalBindingSource.Position = current
         f.RadioButton2.Checked = True
         f.DateTimePicker1.Value = #3/20/2026#
         f.btnPost.PerformClick()
         Return f
     End Function
 
-    ' Post Journal Entries: each entry becomes a Trans row at the posting date and leaves the list.
+    ' Post Journal Entries: each entry becomes a Trans row at the posting date and leaves the list,
+    ' with the second entry current.
     <Fact>
     Public Sub PostingJournalEntriesWritesTheLedger()
         AddJournal(1000, "5300", 75, 0)
         AddJournal(1001, "1010", 0, 75)
-        Post("Journals")
+        Post("Journals", 1)
         Assert.Equal(0, Rows("SELECT * FROM ONjournal").RecordCount)
         Assert.Equal(75D, Sum("SELECT Debit FROM Trans WHERE Account = '5300' AND Source_Cd = 'JE' AND Trans_Date = #3/20/2026#"))
         Assert.Equal(-75D, GetBalance(#3/1/2026#, #3/31/2026#, False, "1010", Group, Prop, False))

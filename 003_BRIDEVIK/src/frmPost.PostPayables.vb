@@ -344,7 +344,8 @@ Partial Public Class frmPost
             End If
         Next I
         strFilter = ONjournalBindingSource.Filter
-        ONjournalBindingSource.RaiseListChangedEvents = False
+        ' List-change events stay on while posting: with them off, Mono's binding keeps the clicked
+        ' row's position past the one row the filter leaves, and moving to that row throws.
         ' Disabling the grid keeps the user from changing ticks or selection while the filter is
         ' switched per entry.
         ONjournalDataGridView.Enabled = False
@@ -385,8 +386,7 @@ Partial Public Class frmPost
             ProgressBar1.Value = Min(Count, I + 1)
         Next I
 
-        ' With list events off, Mono's binding still holds a row position when every entry was
-        ' removed, and EndEdit on the empty list throws.
+        ' Once every entry was removed there is no row left to end an edit on.
         If ONjournalBindingSource.Count > 0 Then ONjournalBindingSource.EndEdit()
         ' Saves the removals before the reload. Without this, the Fill would bring the posted
         ' entries back.
