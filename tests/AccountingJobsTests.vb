@@ -472,10 +472,18 @@ Public Class AccountingJobsTests
         Assert.Equal(75D, Sum("SELECT Debit FROM Trans WHERE Account = '5300' AND Source_Cd = 'JE' AND Trans_Date = #3/20/2026#"))
         Assert.Equal(-75D, GetBalance(#3/1/2026#, #3/31/2026#, False, "1010", Group, Prop, False))
 
+        ' Delete takes every ticked entry, with the second one current.
+        AddJournal(1002, "5300", 5, 0) : AddJournal(1003, "1010", 0, 5)
+        Dim f = Shown(New frmPost With {.SetType = "Journals"})
+        f.ONjournalBindingSource.Position = 1
+        Answer("Yes")
+        f.btnDelete.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM ONjournal").RecordCount)
+
         ' A user without the posting right gets no Post, whichever entry is current.
         gUser.Edit_Posting = False
         AddJournal(1002, "5300", 5, 0) : AddJournal(1003, "1010", 0, 5)
-        Dim f = Shown(New frmPost With {.SetType = "Journals"})
+        f = Shown(New frmPost With {.SetType = "Journals"})
         f.ONjournalBindingSource.Position = 1
         Assert.False(f.btnPost.Enabled)
     End Sub

@@ -197,7 +197,8 @@ Partial Public Class frmPost
                     Next
                     Dim intRecord As Long
                     Dim strFilter1 As String = ONjournalBindingSource.Filter
-                    ONjournalBindingSource.RaiseListChangedEvents = False
+                    ' List-change events stay on: with them off, Mono's binding keeps the clicked
+                    ' row's position past the entries left, and EndEdit below throws.
                     ONjournalBindingSource.RemoveFilter()
 
                     For J = 0 To RowCount
