@@ -165,6 +165,8 @@ Public Class ReceivablesJobsTests
         Dim f = Shown(New frmCharges)
         f.ToolStripComboBox1.Text = "All"
         f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Charge", 75D)
+        ' The list opened on no unposted row; the posted one is shown for reversal all the same.
+        Assert.StartsWith("Transaction is Posted.", f.LblStatus.Text)
         f.ckPost.Checked = True
         f.btnVoid.PerformClick()
         Assert.Equal(-75D, Sum("SELECT Charge FROM TCharge WHERE Charge < 0"))

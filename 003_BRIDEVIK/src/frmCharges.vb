@@ -191,8 +191,8 @@ Public Class frmCharges
         Dim x As Decimal
         ' Re-entry guard: a nested call raised by the control changes below returns at once.
         If bUpdating Then Exit Sub
-        bUpdating = True
         If TChargeBindingSource.Current Is Nothing Then Exit Sub
+        bUpdating = True
         Newtran = False
         Chg_DateDateTimePicker.Enabled = IsNew
         txtCharge.Visible = Not UsrAcct1.Enable
