@@ -229,10 +229,17 @@ Public Class ToolJobsTests
             Dim form = Shown(BRIDEVIK.My.MyProject.Forms.frmErrors)
             form.btnEmail.PerformClick()
             Dim mail = Application.OpenForms.OfType(Of frmEmail).Concat(Main.MdiChildren.OfType(Of frmEmail)).First
+            ' Addresses typed in the address panel and put in its To and CC lists go too.
+            For Each pick In {"pat.owner@example.com|Button5_Click", "ann.smith@example.com|Button6_Click"}
+                mail.txtaddress.Text = pick.Split("|"c)(0)
+                GetType(frmEmail).GetMethod(pick.Split("|"c)(1), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(mail, {mail, EventArgs.Empty})
+            Next
             mail.ToolStripButton1.PerformClick()
             Dim sent = File.ReadAllText(Directory.GetFiles(outbox, "*.eml").Single)
             Assert.Contains("Subject: Error Log Enclosed", sent)
             Assert.Contains("filename=errors.log", sent)
+            Assert.Contains("pat.owner@example.com", sent)
+            Assert.Contains("ann.smith@example.com", sent)
         Finally
             BRIDEVIK.My.MySettings.Default.EmailEnabled = enabled
             BRIDEVIK.My.MySettings.Default.UseOutlook = outlook

@@ -12,7 +12,20 @@ Public Class frmEmail
         For Each item As ListViewItem In ListView1.Items
             files.Add(item.Text)
         Next
-        If sendemail(txtTo.Text, txtSubject.Text, txtContent.Text, ToolStripButton4.Checked, files) Then
+        ' The addresses put in the To, CC and BCC lists go with the typed ones.
+        Dim sTo As String = txtTo.Text
+        Dim sCC As String = txtCC.Text
+        Dim sBCC As String = txtBCC.Text
+        For Each sAddress As String In lstTO.Items
+            sTo = sTo & If(sTo.Trim.Length > 0, ";", "") & sAddress
+        Next
+        For Each sAddress As String In LstCC.Items
+            sCC = sCC & If(sCC.Trim.Length > 0, ";", "") & sAddress
+        Next
+        For Each sAddress As String In lstBCC.Items
+            sBCC = sBCC & If(sBCC.Trim.Length > 0, ";", "") & sAddress
+        Next
+        If sendemail(sTo, txtSubject.Text, txtContent.Text, ToolStripButton4.Checked, files, sCC, sBCC) Then
             If My.Settings.EmailEnabled = False Then
                 My.Settings.EmailEnabled = True
             End If
@@ -28,6 +41,8 @@ Public Class frmEmail
     Private Sub frmEmail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CenterPanel(Me, Panel1, 0.5)
         Me.Panel1.Visible = False
+        ' The address panel opens over the message, not behind it.
+        Me.Panel1.BringToFront()
         ' With constraints off, Fill does not throw on rows that break the typed DataSet's
         ' constraints.
         Me._2008dataDataSet.EnforceConstraints = False

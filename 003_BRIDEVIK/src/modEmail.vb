@@ -2,11 +2,12 @@ Imports System.Net.Mail
 Module modEmail
     Private server As String = "mail.example"
 
-    Public Function sendemail(ByVal strTo As String, ByVal strSubject As String, ByVal strContent As String, ByVal bUrgent As Boolean, Optional ByVal Attachments As Collection = Nothing) As Boolean
+    Public Function sendemail(ByVal strTo As String, ByVal strSubject As String, ByVal strContent As String, ByVal bUrgent As Boolean, Optional ByVal Attachments As Collection = Nothing, Optional ByVal strCC As String = "", Optional ByVal strBCC As String = "") As Boolean
         ' PURPOSE:  Send an email
-        ' PARAMETERS: strTo - Email address to send to
+        ' PARAMETERS: strTo - Email address to send to (several are separated by ";")
         '             strSubject - email subject
         '             strContent - Body of the email
+        '             strCC, strBCC - Addresses to copy and to blind-copy
         Dim bSent As Boolean = False
         ' Blank or whitespace-only recipient, subject or body returns False without sending
         ' anything or showing a message.
@@ -28,6 +29,8 @@ Module modEmail
                 'Send the message.
                 With objMsg
                     .To = strTo
+                    .CC = strCC
+                    .BCC = strBCC
                     .Subject = strSubject
                     .Body = strContent
 
@@ -47,8 +50,11 @@ Module modEmail
                 objMsg = Nothing
                 objApp = Nothing
             Else
-                Dim email As MailMessage = New MailMessage(My.Settings.EmailAccount, strTo)
+                ' MailMessage separates addresses by commas.
+                Dim email As MailMessage = New MailMessage(My.Settings.EmailAccount, strTo.Replace(";", ","))
                 With email
+                    If strCC.Trim.Length > 0 Then .CC.Add(strCC.Replace(";", ","))
+                    If strBCC.Trim.Length > 0 Then .Bcc.Add(strBCC.Replace(";", ","))
                     ' The sending account is also blind-copied, so it keeps a copy of each
                     ' message.
                     .Bcc.Add(My.Settings.EmailAccount)

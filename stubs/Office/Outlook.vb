@@ -23,6 +23,8 @@ Namespace Global.Microsoft.Office.Interop.Outlook
         Private ReadOnly mAttachments As New Attachments
 
         Public Property [To]() As String = ""
+        Public Property CC() As String = ""
+        Public Property BCC() As String = ""
         Public Property Subject() As String = ""
         Public Property Body() As String = ""
 
@@ -43,6 +45,8 @@ Namespace Global.Microsoft.Office.Interop.Outlook
             Using message As New MailMessage()
                 message.From = New MailAddress(Environment.UserName & "@" & Environment.MachineName)
                 message.To.Add([To].Replace(";"c, ","c))
+                If CC <> "" Then message.CC.Add(CC.Replace(";"c, ","c))
+                If BCC <> "" Then message.Bcc.Add(BCC.Replace(";"c, ","c))
                 message.Subject = Subject
                 message.Body = Body
                 For Each file As String In mAttachments.Files
