@@ -212,6 +212,12 @@ Public Class FileJobsTests
         ' The city, empty here, is filled there.
         db.Execute("UPDATE Tenant SET DisplayName = 'Ann Smith-Jones', City = 'Salem'")
         db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('88888888-8888-8888-8888-888888888888', 'Birch Electric', 0)")
+        ' Tables keyed by a number: an account renamed, one added, a tenant's user field added.
+        db.Execute("UPDATE GLAccts SET Description = 'Laundry Income'")
+        db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, Level) VALUES ('" & Group & "', '22222222-2222-2222-2222-222222222222', '4200', 'Late Fees', 1)")
+        db.Execute("INSERT INTO UserFields (Tenant_ID, Group_ID, User_Title, [Value]) VALUES ('" & Tenant & "', '" & Group & "', 'Parking', 'B12')")
+        db.Execute("INSERT INTO ReceiptItems (Receipt_ID, CAM_Description, CAM_Amount) VALUES ('99999999-9999-9999-9999-999999999999', 'Rent', 800)")
+        db.Execute("INSERT INTO MICR (Group_ID, Account, Bank_Name) VALUES ('" & Group & "', '1010', 'First Bank')")
         db.Close()
         Using f As New frmImport
             f.Show()
@@ -225,6 +231,11 @@ Public Class FileJobsTests
         Assert.Equal("Ann Smith-Jones", Rows(DbFile, "SELECT DisplayName FROM Tenant").Fields(0).Value)
         Assert.Equal("Salem", Rows(DbFile, "SELECT City FROM Tenant").Fields(0).Value)
         Assert.Equal(2, Rows(DbFile, "SELECT * FROM Vendor").RecordCount)
+        Assert.Equal(1, Rows(DbFile, "SELECT * FROM GLAccts WHERE Description = 'Laundry Income'").RecordCount)
+        Assert.Equal(1, Rows(DbFile, "SELECT * FROM GLAccts WHERE Description = 'Late Fees'").RecordCount)
+        Assert.Equal(1, Rows(DbFile, "SELECT * FROM UserFields WHERE [Value] = 'B12'").RecordCount)
+        Assert.Equal(1, Rows(DbFile, "SELECT * FROM ReceiptItems WHERE CAM_Amount = 800").RecordCount)
+        Assert.Equal(1, Rows(DbFile, "SELECT * FROM MICR WHERE Bank_Name = 'First Bank'").RecordCount)
     End Sub
 
     ' Export on one workstation, import on another: the second copy takes the changed tenant and

@@ -80,15 +80,19 @@ Partial Public Class frmImport
                             ' remaining rows still run. MoveNext stays outside the Try so the loop
                             ' always advances.
                             Try
-                                If bridevikTable.Name = "ViolationRules" Then
+                                ' As in FindRemoteUpdates, these tables are keyed by a number.
+                                If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Or bridevikTable.Name = "VendorYTD" Or bridevikTable.Name = "UserFields" Or bridevikTable.Name = "Lease_Adjustments" Or bridevikTable.Name = "Reports" Then
                                     strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                     & ".ID =" & SqlNumber(bridevikRstable.Fields("ID").Value)
                                 ElseIf bridevikTable.Name = "Closes" Then
                                     strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                     & ".Tenant_ID = " & SqlText(bridevikRstable.Fields("Tenant_ID").Value.ToString.Substring(7, 36))
+                                ElseIf bridevikTable.Name = "MICR" Then
+                                    strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
+                                    & ".Group_ID =" & SqlText(bridevikRstable.Fields("Group_ID").Value.ToString.Substring(7, 36)) & " and " & QuoteName(bridevikTable.Name) & ".Account = " & SqlText(bridevikRstable.Fields("Account").Value.ToString)
                                 ElseIf bridevikTable.Name = "ReceiptItems" Then
                                     strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
-                                    & ".Receipt_ID =" & SqlNumber(bridevikRstable.Fields("Receipt_ID").Value)
+                                    & ".Receipt_ID =" & SqlText(bridevikRstable.Fields("Receipt_ID").Value.ToString.Substring(7, 36)) & " and " & QuoteName(bridevikTable.Name) & ".id = " & SqlNumber(bridevikRstable.Fields("ID").Value)
                                 ElseIf bridevikTable.Name = "CheckITems" Then
                                     strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                     & ".Check_ID =" & SqlNumber(bridevikRstable.Fields("Check_ID").Value)
@@ -197,7 +201,7 @@ Partial Public Class frmImport
                         bridevikRs.MoveFirst()
 
                         Do Until bridevikRs.EOF
-                            If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Or bridevikTable.Name = "VendorYTD" Then
+                            If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Or bridevikTable.Name = "VendorYTD" Or bridevikTable.Name = "UserFields" Or bridevikTable.Name = "Lease_Adjustments" Or bridevikTable.Name = "Reports" Then
                                 strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                 & ".ID =" & SqlNumber(bridevikRs.Fields("ID").Value)
                             ElseIf bridevikTable.Name = "Closes" Then
