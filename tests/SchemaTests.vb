@@ -83,6 +83,8 @@ Public Class SchemaTests
             End Using
         End Using
         Assert.True(modDatabaseValidation.VerifyFormat(file, ""))
+        ' So does it as a system database, checked against the same model.
+        Assert.True(modDatabaseValidation.ValidateSystem(file))
         Using conn As New OleDbConnection(Connection(file))
             conn.Open()
             Using cmd As New OleDbCommand("SELECT COUNT(*) FROM Marker", conn)

@@ -662,6 +662,8 @@ Module modDatabaseValidation
             rs.Close()
             rs = Nothing
         ElseIf Data = "System" Then
+            ' Checked against the same model, without the version check.
+            olddatabase = dbe.OpenDatabase(Path.Combine(guSystemPath, "Model.mdb"))
         ElseIf Data = "Tickler" Then
         End If
 
