@@ -82,10 +82,10 @@ Public Class frmArchive
                     myDatabase.Execute(sSQL)
                     sSQL = "delete from TenantAlternates where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
                     myDatabase.Execute(sSQL)
-                    ' Deleting through the recordset removes the live Tenant row. MoveFirst then
-                    ' lands on the next remaining tenant, and the loop ends when none are left.
+                    ' Deleting through the recordset removes the live Tenant row. MoveNext then
+                    ' lands on the next tenant, and the loop ends at EOF after the last one.
                     rs.Delete()
-                    rs.MoveFirst()
+                    rs.MoveNext()
 
                 Loop
             Catch e As Exception
