@@ -218,6 +218,17 @@ Public Class ReportJobsTests
         Assert.Equal("Deposit Slips", f.TreeView1.Nodes(f.SetType).Nodes(f.SetSubType).Text)
     End Sub
 
+    ' Reports > Accounting on a checkbook with no property yet: the window opens, its property
+    ' list empty.
+    <Fact>
+    Public Sub ReportsOpenOnACheckbookWithoutProperties()
+        Db.Execute("DELETE FROM Property")
+        WithMainShown(Sub() Main.AccountingToolStripMenuItem1.PerformClick())
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        Assert.Equal("Accounting", f.TreeView1.SelectedNode.Text)
+        Assert.Equal(0, f.UsrPropSelect1.ComboBox1.Items.Count)
+    End Sub
+
     ' Reports > Custom Reports, in reach on the trial: Preview with no definition picked gives
     ' Preview back; the ad hoc file picked before is not read as one; the definition picked (the
     ' current, selected and all-properties fields, then its layout beside it) previews the layout on

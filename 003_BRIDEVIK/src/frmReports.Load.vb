@@ -355,7 +355,8 @@ Partial Public Class frmReports
             End If
 
         End If
-        If iPropIndex > -1 Then
+        ' A checkbook with no property leaves the property list empty, with nothing to select.
+        If iPropIndex > -1 AndAlso iPropIndex < UsrPropSelect1.ComboBox1.Items.Count Then
             UsrPropSelect1.ComboBox1.SelectedIndex = iPropIndex
             ' The saved consolidation flag is applied only when the current report shows the
             ' checkbox.
