@@ -9,6 +9,9 @@ Partial Public Class frmImport
 
 #Region "New Category Code"
 
+    ''' <summary>The tables whose rows the import and its preview find by their numeric ID.</summary>
+    Private Shared ReadOnly NumberKeyedTables() As String = {"ViolationRules", "GLAccts", "Owner_Property", "VendorYTD", "UserFields", "Lease_Adjustments", "Reports"}
+
     Private Shared Function QuoteName(ByVal name As String) As String
         ' A "]" would close the bracketed identifier early, so such names are refused rather than
         ' escaped.
@@ -80,8 +83,7 @@ Partial Public Class frmImport
                             ' remaining rows still run. MoveNext stays outside the Try so the loop
                             ' always advances.
                             Try
-                                ' As in FindRemoteUpdates, these tables are keyed by a number.
-                                If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Or bridevikTable.Name = "VendorYTD" Or bridevikTable.Name = "UserFields" Or bridevikTable.Name = "Lease_Adjustments" Or bridevikTable.Name = "Reports" Then
+                                If Array.IndexOf(NumberKeyedTables, bridevikTable.Name) >= 0 Then
                                     strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                     & ".ID =" & SqlNumber(bridevikRstable.Fields("ID").Value)
                                 ElseIf bridevikTable.Name = "Closes" Then
@@ -201,7 +203,7 @@ Partial Public Class frmImport
                         bridevikRs.MoveFirst()
 
                         Do Until bridevikRs.EOF
-                            If bridevikTable.Name = "ViolationRules" Or bridevikTable.Name = "GLAccts" Or bridevikTable.Name = "Owner_Property" Or bridevikTable.Name = "VendorYTD" Or bridevikTable.Name = "UserFields" Or bridevikTable.Name = "Lease_Adjustments" Or bridevikTable.Name = "Reports" Then
+                            If Array.IndexOf(NumberKeyedTables, bridevikTable.Name) >= 0 Then
                                 strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
                                 & ".ID =" & SqlNumber(bridevikRs.Fields("ID").Value)
                             ElseIf bridevikTable.Name = "Closes" Then
