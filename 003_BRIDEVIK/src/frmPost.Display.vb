@@ -282,7 +282,7 @@ Partial Public Class frmPost
     Private Sub ONjournalBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ONjournalBindingSource.CurrentChanged
         ' For journal kinds, Post is enabled for a user with the Edit_Posting right whether or not
         ' any rows pass the filter.
-        If NewType = "Journals" Or NewType = "RecurJournal" Then btnPost.Enabled = gUser.Edit_Posting And (NewType = "Journals" Or NewType = "RecurJournal")
+        If NewType = "Journals" Or NewType = "RecurJournal" Then btnPost.Enabled = gUser.Edit_Posting
 
     End Sub
 
