@@ -311,6 +311,21 @@ Public Class ReceivablesJobsTests
         End Using
     End Sub
 
+    ' A deposit used up on the first open charge: the receipt counts only the one item it holds.
+    <Fact>
+    Public Sub DirectDepositCountsOnlyTheItemsWritten()
+        CreateRecurringCharges(Tenant, #3/1/2026#, True)
+        NewCharge(40, "4200")
+        Db.Execute("UPDATE Tenant SET DD_Enabled = True, DD_Amount = 30")
+        UpdateTenantLedgerBalance(Tenant, True, "", False)
+        Dim f As New frmPost
+        f.SetType = "DirectDeposits"
+        Shown(f)
+        f.btnPost.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM ReceiptItems").RecordCount)
+        Assert.Equal(1, CInt(Rows("SELECT CAM_Items FROM Receipts").Fields(0).Value))
+    End Sub
+
     ' Receivables > Mass One-Time Charge or Credit: one charge for every active tenant of the
     ' checkbook, each posted once, and open for a receipt.
     <Fact>

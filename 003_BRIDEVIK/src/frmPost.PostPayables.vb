@@ -162,13 +162,13 @@ Partial Public Class frmPost
                     ' the deposit.
                     If Not (IsDBNull(tdrv("Charge"))) And Not (IsDBNull(tdrv("AmtApplied"))) Then
                         If tdrv("Charge") > tdrv("AmtApplied") Then
-                            rcpt_items_cnt += 1
                             ' Pays the smaller of the charge's unpaid balance and what is left of
                             ' the deposit. For example, a charge of 500 with 200 applied and 250
                             ' left gives 250, and nothing is left for later charges.
                             CamAmount = Min((tdrv("charge") - tdrv("AmtApplied")), AmtLeft)
 
                             If CamAmount > 0 Then
+                                rcpt_items_cnt += 1
                                 ReceiptItemsBindingSource.Position = ReceiptItemsBindingSource.IndexOf(ReceiptItemsBindingSource.AddNew())
                                 ReceiptItemsBindingSource.Current("Receipt_Id") = ReceiptsBindingSource.Current("ID")
                                 ReceiptItemsBindingSource.Current("CAM_Id") = tdrv("ID")
