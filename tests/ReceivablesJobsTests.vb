@@ -115,6 +115,18 @@ Public Class ReceivablesJobsTests
         Assert.Equal(#4/1/2026#, CDate(Rows("SELECT Date_Next_Due FROM Tenant").Fields(0).Value))
     End Sub
 
+    ' A C.A.M. whose group-level amount is missing is charged nothing, and adds nothing to the
+    ' total, though a fixed C.A.M. was charged before it.
+    <Fact>
+    Public Sub CamWithoutGroupAmountIsNotCharged()
+        For Each c In {"1, 'Fixed', 100", "2, 'Percentage', 25"}
+            Db.Execute("INSERT INTO OtherAccts (ID, Group_Id, Property_Id, Unit_ID, Tenant_ID, MasterID, CAM_FORMAT, CAM_Charge, Account, Description, CAM) VALUES ('" &
+                       Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', " & c & ", '4200', 'Common area', True)")
+        Next
+        Assert.Equal(900D, CreateRecurringCharges(Tenant, #3/1/2026#, False))
+        Assert.Equal(100D, Sum("SELECT SUM(Charge) FROM TCharge WHERE Type = " & CInt(ChargeType.CAM)))
+    End Sub
+
     ' Receivables > New One-Time Charge or Credits: the charge is saved for the tenant and,
     ' on an accrual checkbook, posted from the saved row (A/R debit, the charge's account credit).
     <Fact>

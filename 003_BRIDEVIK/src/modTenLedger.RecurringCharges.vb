@@ -75,6 +75,8 @@ Partial Module modTenLedger
                 Do Until Leaserec.EOF
                     ' Check if this is a Cam Charge
                     If Not IsDBNull(Leaserec.Fields("Cam_Charge").Value) Then
+                        ' A row whose group-level amount is not found charges nothing.
+                        Factor = 0
                         If Leaserec.Fields("Cam_format").Value = "Percentage" Then
 
                             ' Group-level CAM rows are the ones with an empty Unit_ID. They
