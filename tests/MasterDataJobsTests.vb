@@ -748,6 +748,19 @@ Public Class MasterDataJobsTests
         Assert.Equal(350D, CDec(Rows("SELECT Current_Balance FROM Tenant").Fields(0).Value))
     End Sub
 
+    ' A tenant whose stored balance is empty (as imported) is skipped; the tenants after it are
+    ' still recalculated.
+    <Fact>
+    Public Sub RecalculationGoesOnPastATenantWithNoBalance()
+        Dim other = Guid.NewGuid
+        Db.Execute("UPDATE Tenant SET Current_Balance = NULL")
+        Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Status, Rent_Charge, Current_Balance) VALUES ('" & other.ToString & "', '" &
+                   Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '102', 'Ben Ortiz', 0, 700, 12345)")
+        AddCharge(ChargeType.Base, "3/1/2026", 700, 0, other)
+        UpdateAllTenantLedgers(Group)
+        Assert.Equal(700D, Sum("SELECT Current_Balance FROM Tenant WHERE ID = '" & other.ToString & "'"))
+    End Sub
+
     ' An item posted after the last recalculation is counted, though the first item's stored
     ' running balance still equals the tenant's balance.
     <Fact>

@@ -398,8 +398,8 @@ Rebalance:
         End Try
         frmMain.lblstatus.Text = ""
         frmMain.lblstatus.Visible = False
-        ' Each close is guarded on its own, because a recordset can still be Nothing if the
-        ' failure happened before it was opened.
+        ' Each close is guarded on its own, because a recordset or the database can still be
+        ' Nothing if the failure happened before it was opened.
         Try
             rsOther.Close()
         Catch
@@ -411,7 +411,7 @@ Rebalance:
 
         End Try
 
-        dbs.Close()
+        If Not dbs Is Nothing Then dbs.Close()
         rsOther = Nothing
         rsTen = Nothing
         dbs = Nothing
