@@ -53,10 +53,13 @@ Public Class ToolJobsTests
         db.Close()
     End Function
 
-    ' Tools > Archive > Inactive Tenants moves Bob Gone and his charge into the
-    ' archive; Tools > Retrieve > Inactive Tenants brings the same rows back.
+    ' Tools > Archive > Inactive Tenants moves Bob Gone, his charge and his alternate contact into
+    ' the archive; Tools > Retrieve > Inactive Tenants brings the same rows back.
     <Fact>
     Public Sub ArchiveThenRetrieveGivesBackTheSameTenant()
+        Dim db = New DAO.DBEngine().OpenDatabase(DbFile)
+        db.Execute("INSERT INTO TenantAlternates (ID, Tenant_ID, Group_Id, Name) VALUES ('77777777-7777-7777-7777-777777777777', '" & Gone & "', '" & Group & "', 'Carol Gone')")
+        db.Close()
         Dim arc = Shown(BRIDEVIK.My.MyProject.Forms.frmArchive)
         ' Retrieve reads the archive beside the program's own folder.
         Dim archive = Path.Combine(GetParentPath(BRIDEVIK.My.MyProject.Application.Info.DirectoryPath), "Archives", "Tenant Archive.arc")
@@ -69,6 +72,7 @@ Public Class ToolJobsTests
             Assert.Equal(0, Count(DbFile, "SELECT * FROM TCharge"))
             Assert.Equal(1, Count(DbFile, "SELECT * FROM Tenant"))
             Assert.Equal(1, Count(archive, "SELECT * FROM Tenant WHERE DisplayName = 'Bob Gone'"))
+            Assert.Equal(1, Count(archive, "SELECT * FROM TenantAlternates WHERE Name = 'Carol Gone'"))
 
             Dim ret = Shown(BRIDEVIK.My.MyProject.Forms.frmRetrieve)
             Assert.Equal(1, ret.DataGridView1.Rows.Count)
@@ -76,6 +80,7 @@ Public Class ToolJobsTests
             ret.btnOk.PerformClick()
             Assert.Equal(1, Count(DbFile, "SELECT * FROM Tenant WHERE DisplayName = 'Bob Gone' AND Status = 3 AND Unit_Nbr = '102'"))
             Assert.Equal(1, Count(DbFile, "SELECT * FROM TCharge WHERE Description = 'Parking' AND Charge = 25"))
+            Assert.Equal(1, Count(DbFile, "SELECT * FROM TenantAlternates WHERE Name = 'Carol Gone'"))
         Finally
             File.Delete(archive)
         End Try

@@ -73,6 +73,8 @@ Public Class frmArchive
                     myDatabase.Execute(sLocation)
                     sLocation = "insert into Attachments in '" & sArchiveSQL & "' select * from Attachments where Tenant_ID = " & sParentID
                     myDatabase.Execute(sLocation)
+                    sLocation = "insert into TenantAlternates in '" & sArchiveSQL & "' select * from TenantAlternates where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
+                    myDatabase.Execute(sLocation)
                     ' Now remove them from original Database
                     sSQL = "delete from Tcharge where Tenant_ID = " & sParentID & " and Group_ID = {" & strGroupID & "}"
                     myDatabase.Execute(sSQL)
