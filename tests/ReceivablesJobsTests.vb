@@ -169,6 +169,32 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
     End Sub
 
+    ' A prepaid rent credit, saved unposted, opens again in Edit or Reverse Charges or Credits
+    ' showing what it was entered as (it settles no charge), and the screen goes on to the next row.
+    <Fact>
+    Public Sub PrepaidCreditOpensAgain()
+        NewCharge(75D, "4200").Dispose()
+        Dim f = Shown(New frmCharges With {.SetNew = True})
+        GetType(frmCharges).GetMethod("TreeView1_NodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f,
+            {f.TreeView1, New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes(0).Nodes(0), MouseButtons.Left, 1, 0, 0)})
+        f.cmbCharge.Text = "Credit"
+        f.cmbType.Text = "Prepaid Rent"
+        f.txtboxCredit.Text = "50"
+        f.txtboxCredit.DataBindings("Text").WriteValue()
+        f.UsrAcct2.Account = "4100"
+        f.ckPost.Checked = False
+        f.BindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(-1, CInt(Rows("SELECT CAMID FROM TCharge WHERE Type = 2").Fields(0).Value))
+        f = Shown(New frmCharges)
+        f.ToolStripComboBox1.Text = "All"
+        f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Payment", 50D)
+        Assert.Equal("Prepaid Rent", f.cmbType.Text)
+        Assert.StartsWith("Transaction is not Posted.", f.LblStatus.Text)
+        ' The screen still follows the list after it.
+        f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Charge", 75D)
+        Assert.StartsWith("Transaction is Posted.", f.LblStatus.Text)
+    End Sub
+
     ' Receivables > Edit or Reverse Charges or Credits: reversing a posted charge adds the
     ' opposite charge, posted, and the tenant owes nothing again.
     <Fact>

@@ -292,12 +292,17 @@ Public Class frmCharges
                 txtboxCredit.Visible = True
                 ' For a type 2 credit, CAMID holds the Recnum of the settled charge. Its text is
                 ' rebuilt in the same format as the cmbType list so it shows the remaining amount
-                ' (Charge - AmtApplied).
+                ' (Charge - AmtApplied). A prepaid credit holds -1 or a CAM's MasterID there and
+                ' settles no charge, so it shows the entry its description was made from.
                 If TChargeBindingSource.Current("tYPE") = 2 Then
                     Charges.RemoveFilter()
                     Charges.Filter = "Recnum =" & TChargeBindingSource.Current("CAMID")
-                    x = Charges.Current("Charge") - Charges.Current("AmtApplied")
-                    cmbType.Text = CDate(Charges.Current("Post_Date")).ToShortDateString & " " & getchargetype(Charges.Current("Type")) & ": " & x.ToString("c2")
+                    If Charges.Current Is Nothing OrElse TChargeBindingSource.Current("Description").ToString.StartsWith("CR-Prepaid") Then
+                        cmbType.Text = Mid(TChargeBindingSource.Current("Description").ToString, 4)
+                    Else
+                        x = Charges.Current("Charge") - Charges.Current("AmtApplied")
+                        cmbType.Text = CDate(Charges.Current("Post_Date")).ToShortDateString & " " & getchargetype(Charges.Current("Type")) & ": " & x.ToString("c2")
+                    End If
                     If Not IsDBNull(TChargeBindingSource.Current("Cr_Account")) Then UsrAcct2.Account = TChargeBindingSource.Current("Cr_Account")
                 Else
                     UsrAcct1.Account = TChargeBindingSource.Current("aCCOUNT")
