@@ -576,6 +576,21 @@ Public Class PayablesJobsTests
         Assert.Equal(0D, third.UsrCheckItems2.Item(1).Amount + third.UsrCheckItems2.Item(2).Amount)
     End Sub
 
+    ' An invoice with no items picked first, then another: the check takes the other one's lines.
+    <Fact>
+    Public Sub InvoiceCheckAfterAnEmptyInvoiceTakesTheNextInvoiceLines()
+        NewInvoice("A-19", "120.00", "30.00").Dispose()
+        NewInvoice("A-20", "50.00").Dispose()
+        Db.Execute("DELETE FROM InvoiceItems WHERE Amt = 50")
+        Dim f = OpenCheck("Invoice")
+        f.InvoicesBindingSource.Position = f.InvoicesBindingSource.Find("Invoice_Nbr", "A-20")
+        Raise(f, "InvoicesDataGridView_CellClick")
+        f.InvoicesBindingSource.Position = f.InvoicesBindingSource.Find("Invoice_Nbr", "A-19")
+        Raise(f, "InvoicesDataGridView_CellClick")
+        Assert.Equal(2, f.UsrCheckItems2.RowCount)
+        Assert.Equal(150D, f.UsrCheckItems2.Item(1).Amount + f.UsrCheckItems2.Item(2).Amount)
+    End Sub
+
     ' Payables > New Checks of type Invoice, the first invoice picked in the grid.
     Private Function InvoiceCheck() As frmCheck
         Dim f = OpenCheck("Invoice")

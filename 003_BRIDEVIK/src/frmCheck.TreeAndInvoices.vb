@@ -242,10 +242,9 @@ Partial Public Class frmCheck
     End Sub
 
     Private Sub InvoicesBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoicesBindingSource.CurrentChanged
-        ' Returns without changing the filter when either list has no current row.
-        If ( _
-            InvoiceItemsBindingSource.Current Is Nothing) Or _
-            (InvoicesBindingSource.Current Is Nothing) Then
+        ' Returns without changing the filter when no invoice is current. The item list may be
+        ' empty, as it is after an invoice with no items.
+        If InvoicesBindingSource.Current Is Nothing Then
             Exit Sub
         End If
         ' Keeps InvoiceItemsBindingSource limited to the items of the selected invoice. The cell
