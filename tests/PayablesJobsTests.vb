@@ -132,6 +132,23 @@ Public Class PayablesJobsTests
         Assert.Equal(1, Rows("SELECT * FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-19')").RecordCount)
     End Sub
 
+    ' New Invoices, Clear pressed on a half-typed invoice: only the invoice then saved is written.
+    <Fact>
+    Public Sub ClearedNewInvoiceIsNotSaved()
+        Dim f As New frmInvoices
+        f.StartNewInvoice()
+        Shown(f)
+        f.PopulateInvoice()
+        f.Invoice_NbrTextBox.Text = "A-20"
+        f.btnClear.PerformClick()
+        f.PopulateInvoice()
+        f.Invoice_NbrTextBox.Text = "A-21"
+        f.btnSave.PerformClick()
+        Dim inv = Rows("SELECT * FROM Invoices")
+        Assert.Equal(1, inv.RecordCount)
+        Assert.Equal("A-21", inv.Fields("Invoice_Nbr").Value)
+    End Sub
+
     ' Edit or Delete Invoices, Paid picked in the toolbar: the paid invoices are listed.
     <Fact>
     Public Sub PaidInvoicesAreListed()

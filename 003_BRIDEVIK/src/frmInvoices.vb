@@ -298,12 +298,13 @@ Public Class frmInvoices
     End Sub
 
     ''' <summary>
-    ''' In new-invoice mode this discards the pending item edit, starts another blank invoice row
-    ''' and empties the grid.
+    ''' In new-invoice mode this discards the pending item edit and the invoice row being entered,
+    ''' starts another blank invoice row and empties the grid.
     ''' </summary>
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         If IsNew Then
             InvoiceItemsBindingSource.CancelEdit()
+            InvoicesBindingSource.CancelEdit()
             AddNewInvoice()
             UsrCheckItems1.Clear()
         Else
