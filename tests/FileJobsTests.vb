@@ -304,6 +304,18 @@ Public Class FileJobsTests
         Assert.Equal("Oak Street", Main.ddCheckbooks.ComboBox.SelectedItem("CheckBook_Name"))
     End Sub
 
+    ' Re-opening the previous year fails when the checkbook was changed elsewhere since it was
+    ' read (another user posted a journal entry); the next posting date picked is still taken.
+    <Fact>
+    Public Sub PostingDateIsTakenAfterAFailedChange()
+        Call New DAO.DBEngine().OpenDatabase(DbFile).Execute("UPDATE CheckBook SET Next_Journal_Nbr = 7")
+        Answer(Function(f) IsMessage(f, "Change Posting Date"), Sub(f) f.DialogResult = DialogResult.Yes)
+        Assert.ThrowsAny(Of Exception)(Sub() Main.ChangePostingDate(#12/1/2025#))
+        Main.ChangePostingDate(#6/1/2025#)
+        Assert.Equal(#6/1/2025#, gPostingDate)
+        Assert.Equal(Cursors.Default, Main.Cursor)
+    End Sub
+
     ' Choosing another checkbook on the toolbar makes it current; its ID becomes guGroupID.
     ' The Checkbooks window opens on it (handed the toolbar's position, as DisplayCheckbook
     ' does), and saving there leaves the toolbar on it, as do Add new and Delete there, which also

@@ -18,175 +18,177 @@ Partial Public Class frmMain
 
         ' This flag is set before anything else runs. Any nested call while this sub runs, such as
         ' one raised by DoEvents or by setting the picker value near the end, exits at the top. It
-        ' is cleared only on the last line, so an exception anywhere below leaves it set and
-        ' blocks every later call.
+        ' is cleared, and the wait cursor put back, even when an exception below ends the change.
         bInitDate = True
-        Dim bChangeDate As Boolean = True
-        My.Application.DoEvents()
+        Try
+            Dim bChangeDate As Boolean = True
+            My.Application.DoEvents()
 
-        Dim bGoToAnnualClose As Boolean = False
-        Dim ControlDate As Date
-        Cursor = Cursors.WaitCursor
+            Dim bGoToAnnualClose As Boolean = False
+            Dim ControlDate As Date
+            Cursor = Cursors.WaitCursor
 
-        If Not dbDefaultBindingSource.Current Is Nothing Then
-            If Not CheckBookBindingSource.Current Is Nothing Then
+            If Not dbDefaultBindingSource.Current Is Nothing Then
+                If Not CheckBookBindingSource.Current Is Nothing Then
 
 
-                ' A PostAfterDate of 1/1/1901 is treated the same as null. Either way, NewDate is
-                ' accepted with no fiscal-year check.
-                If Not IsDBNull(CheckBookBindingSource.Current("PostAfterDate")) AndAlso CheckBookBindingSource.Current("PostAfterDate") <> CDate("#01/01/1901#") Then
-                    Dim CurrentPostDate As Date = CheckBookBindingSource.Current("PostAfterDate")
-                    Dim CurrentEndDate As Date = CheckBookBindingSource.Current("Fiscal_End")
-                    ' Column names are matched without regard to case, so fiscal_YEar and
-                    ' Fiscal_Year are the same column.
-                    Dim CurrentYear As Integer = CheckBookBindingSource.Current("fiscal_YEar")
-                    ' The accepted window excludes PostAfterDate itself and includes Fiscal_End.
-                    If NewDate > CurrentPostDate And NewDate <= CurrentEndDate Then
+                    ' A PostAfterDate of 1/1/1901 is treated the same as null. Either way, NewDate is
+                    ' accepted with no fiscal-year check.
+                    If Not IsDBNull(CheckBookBindingSource.Current("PostAfterDate")) AndAlso CheckBookBindingSource.Current("PostAfterDate") <> CDate("#01/01/1901#") Then
+                        Dim CurrentPostDate As Date = CheckBookBindingSource.Current("PostAfterDate")
+                        Dim CurrentEndDate As Date = CheckBookBindingSource.Current("Fiscal_End")
+                        ' Column names are matched without regard to case, so fiscal_YEar and
+                        ' Fiscal_Year are the same column.
+                        Dim CurrentYear As Integer = CheckBookBindingSource.Current("fiscal_YEar")
+                        ' The accepted window excludes PostAfterDate itself and includes Fiscal_End.
+                        If NewDate > CurrentPostDate And NewDate <= CurrentEndDate Then
+                            ControlDate = NewDate
+                            bChangeDate = False
+                        ElseIf NewDate > CurrentEndDate Then
+                            My.Application.DoEvents()
+                            frmChangeDate.StartPosition = FormStartPosition.CenterScreen
+                            frmChangeDate.Label1.Text = "The new posting date is after the current fiscal year for checkbook '" & CheckBookBindingSource.Current("CheckBook_Name").ToString & "'." & vbCrLf & vbCrLf & "Do you want to recalculate starting totals for " & (CurrentYear + 1).ToString & " or just change the fiscal year?"
+                            ' DialogResult and MsgBoxResult use the same numeric values for Yes, No
+                            ' and Cancel, so these cases match the dialog's result. Yes opens the
+                            ' annual close and then rolls the year forward. No only rolls the year
+                            ' forward. Cancel keeps NewDate.
+                            Select Case frmChangeDate.ShowDialog()
+                                Case MsgBoxResult.Yes
+                                    ' go to annual close form and recalculate values
+                                    frmAnnualClose.SplitContainer1.Panel1Collapsed = True
+                                    DisplayAnnualClose(True)
+
+                                    bGoToAnnualClose = True
+
+
+                                Case MsgBoxResult.No
+                                    ' move to next average and change fiscal dates for the next year
+                                    bGoToAnnualClose = True
+
+
+                                Case MsgBoxResult.Cancel
+                                    ' do nothing
+                                    bGoToAnnualClose = False
+
+
+                            End Select
+                            ' ControlDate is not assigned on this path, so it keeps its default value.
+                            ' The midnight check below then replaces it with today's date.
+                            If bGoToAnnualClose Then
+
+                                ' change the fiscal year on the current record
+                                CheckBookBindingSource.Current("Fiscal_Year") = CurrentYear + 1
+                                ' change the post after date to a date earlier to allow the posting
+                                ' as it must be in the fiscal year to post.
+                                CheckBookBindingSource.Current("Fiscal_Begin") = DateAdd(DateInterval.Year, 1, CheckBookBindingSource.Current("Fiscal_Begin"))
+                                ' Fiscal_Begin has already moved forward at this point, and
+                                ' PostAfterDate is derived from it, so these assignments must keep
+                                ' this order. For example, 1/1/2020 to 12/31/2020 becomes 1/1/2021 to
+                                ' 12/31/2021, with PostAfterDate 12/31/2020.
+                                CheckBookBindingSource.Current("Fiscal_End") = DateAdd(DateInterval.Year, 1, CheckBookBindingSource.Current("Fiscal_End"))
+                                CheckBookBindingSource.Current("PostAfterDate") = DateAdd(DateInterval.Day, -1, CheckBookBindingSource.Current("Fiscal_Begin"))
+                                ' List-changed events are turned off while the row is saved and the
+                                ' table is refilled. This stops bound controls from reacting to each
+                                ' intermediate change.
+                                CheckBookBindingSource.RaiseListChangedEvents = False
+                                CheckBookBindingSource.EndEdit()
+                                CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
+                                CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
+                                CheckBookBindingSource.RaiseListChangedEvents = True
+                                RebindCheckbooks()
+
+                            Else
+                                ControlDate = NewDate
+
+                            End If
+                            bChangeDate = False
+                        ElseIf NewDate <= CurrentPostDate Then
+
+                            ' If the answer is No, the fiscal year stays as it is and the picker is
+                            ' set back to Fiscal_Begin.
+                            If MsgBox("The new posting date is before the current fiscal year for checkbook '" & CheckBookBindingSource.Current("CheckBook_Name").ToString & "'." & vbCrLf & vbCrLf & "Do you want to re-open the previous year?", MsgBoxStyle.YesNo, "Change Posting Date") = MsgBoxResult.Yes Then
+                                ' re-open the previous year
+                                CheckBookBindingSource.Current("Fiscal_Year") = CurrentYear - 1
+                                ' This is the reverse of the forward roll. For example, a Fiscal_Begin
+                                ' of 1/1/2021 becomes 1/1/2020, and PostAfterDate becomes 12/31/2019.
+                                CheckBookBindingSource.Current("Fiscal_Begin") = DateAdd(DateInterval.Year, -1, CheckBookBindingSource.Current("Fiscal_Begin"))
+                                CheckBookBindingSource.Current("Fiscal_End") = DateAdd(DateInterval.Year, -1, CheckBookBindingSource.Current("Fiscal_End"))
+                                CheckBookBindingSource.Current("PostAfterDate") = DateAdd(DateInterval.Day, -1, CheckBookBindingSource.Current("Fiscal_Begin"))
+                                CheckBookBindingSource.RaiseListChangedEvents = False
+                                CheckBookBindingSource.EndEdit()
+                                CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
+                                CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
+                                CheckBookBindingSource.RaiseListChangedEvents = True
+                                RebindCheckbooks()
+
+                                ControlDate = NewDate
+
+                            Else
+                                ' set the control date back to the start date of the checkbook
+                                ControlDate = CheckBookBindingSource.Current("Fiscal_Begin")
+
+                            End If
+                            bChangeDate = False
+
+                        End If
+                    Else
                         ControlDate = NewDate
                         bChangeDate = False
-                    ElseIf NewDate > CurrentEndDate Then
-                        My.Application.DoEvents()
-                        frmChangeDate.StartPosition = FormStartPosition.CenterScreen
-                        frmChangeDate.Label1.Text = "The new posting date is after the current fiscal year for checkbook '" & CheckBookBindingSource.Current("CheckBook_Name").ToString & "'." & vbCrLf & vbCrLf & "Do you want to recalculate starting totals for " & (CurrentYear + 1).ToString & " or just change the fiscal year?"
-                        ' DialogResult and MsgBoxResult use the same numeric values for Yes, No
-                        ' and Cancel, so these cases match the dialog's result. Yes opens the
-                        ' annual close and then rolls the year forward. No only rolls the year
-                        ' forward. Cancel keeps NewDate.
-                        Select Case frmChangeDate.ShowDialog()
-                            Case MsgBoxResult.Yes
-                                ' go to annual close form and recalculate values
-                                frmAnnualClose.SplitContainer1.Panel1Collapsed = True
-                                DisplayAnnualClose(True)
-
-                                bGoToAnnualClose = True
-
-
-                            Case MsgBoxResult.No
-                                ' move to next average and change fiscal dates for the next year
-                                bGoToAnnualClose = True
-
-
-                            Case MsgBoxResult.Cancel
-                                ' do nothing
-                                bGoToAnnualClose = False
-
-
-                        End Select
-                        ' ControlDate is not assigned on this path, so it keeps its default value.
-                        ' The midnight check below then replaces it with today's date.
-                        If bGoToAnnualClose Then
-
-                            ' change the fiscal year on the current record
-                            CheckBookBindingSource.Current("Fiscal_Year") = CurrentYear + 1
-                            ' change the post after date to a date earlier to allow the posting
-                            ' as it must be in the fiscal year to post.
-                            CheckBookBindingSource.Current("Fiscal_Begin") = DateAdd(DateInterval.Year, 1, CheckBookBindingSource.Current("Fiscal_Begin"))
-                            ' Fiscal_Begin has already moved forward at this point, and
-                            ' PostAfterDate is derived from it, so these assignments must keep
-                            ' this order. For example, 1/1/2020 to 12/31/2020 becomes 1/1/2021 to
-                            ' 12/31/2021, with PostAfterDate 12/31/2020.
-                            CheckBookBindingSource.Current("Fiscal_End") = DateAdd(DateInterval.Year, 1, CheckBookBindingSource.Current("Fiscal_End"))
-                            CheckBookBindingSource.Current("PostAfterDate") = DateAdd(DateInterval.Day, -1, CheckBookBindingSource.Current("Fiscal_Begin"))
-                            ' List-changed events are turned off while the row is saved and the
-                            ' table is refilled. This stops bound controls from reacting to each
-                            ' intermediate change.
-                            CheckBookBindingSource.RaiseListChangedEvents = False
-                            CheckBookBindingSource.EndEdit()
-                            CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
-                            CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
-                            CheckBookBindingSource.RaiseListChangedEvents = True
-                            RebindCheckbooks()
-
-                        Else
-                            ControlDate = NewDate
-
-                        End If
-                        bChangeDate = False
-                    ElseIf NewDate <= CurrentPostDate Then
-
-                        ' If the answer is No, the fiscal year stays as it is and the picker is
-                        ' set back to Fiscal_Begin.
-                        If MsgBox("The new posting date is before the current fiscal year for checkbook '" & CheckBookBindingSource.Current("CheckBook_Name").ToString & "'." & vbCrLf & vbCrLf & "Do you want to re-open the previous year?", MsgBoxStyle.YesNo, "Change Posting Date") = MsgBoxResult.Yes Then
-                            ' re-open the previous year
-                            CheckBookBindingSource.Current("Fiscal_Year") = CurrentYear - 1
-                            ' This is the reverse of the forward roll. For example, a Fiscal_Begin
-                            ' of 1/1/2021 becomes 1/1/2020, and PostAfterDate becomes 12/31/2019.
-                            CheckBookBindingSource.Current("Fiscal_Begin") = DateAdd(DateInterval.Year, -1, CheckBookBindingSource.Current("Fiscal_Begin"))
-                            CheckBookBindingSource.Current("Fiscal_End") = DateAdd(DateInterval.Year, -1, CheckBookBindingSource.Current("Fiscal_End"))
-                            CheckBookBindingSource.Current("PostAfterDate") = DateAdd(DateInterval.Day, -1, CheckBookBindingSource.Current("Fiscal_Begin"))
-                            CheckBookBindingSource.RaiseListChangedEvents = False
-                            CheckBookBindingSource.EndEdit()
-                            CheckBookTableAdapter.Update(_2008dataDataSet.CheckBook)
-                            CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
-                            CheckBookBindingSource.RaiseListChangedEvents = True
-                            RebindCheckbooks()
-
-                            ControlDate = NewDate
-
-                        Else
-                            ' set the control date back to the start date of the checkbook
-                            ControlDate = CheckBookBindingSource.Current("Fiscal_Begin")
-
-                        End If
-                        bChangeDate = False
-
                     End If
-                Else
-                    ControlDate = NewDate
-                    bChangeDate = False
+                End If
+
+
+            Else
+                ' The short date string is converted back to a Date, which drops the time of day.
+                ControlDate = Now.ToShortDateString
+            End If
+
+            ' An unassigned Date is midnight of 1/1/0001, which is what this time-only literal equals.
+            ' Any path that never set ControlDate therefore ends up on today's date.
+            If ControlDate = CDate("#12:00:00 AM#") Then ControlDate = Now.ToShortDateString
+
+            ' --------Set posting date to today-------------
+            If IsDate(ControlDate) Then
+                gPostingDate = CDate(ControlDate.ToShortDateString)
+            Else
+                gPostingDate = CDate(Now.ToShortDateString)
+            End If
+
+            ' Change in dbDefault binding source so that this user line's
+            ' posting date is remembered in case of shutdown and so everyone
+            ' can start with a common posting date.
+            If Not dbDefaultBindingSource.Current Is Nothing Then
+                ' If the save fails, the error is ignored. gPostingDate and the picker still change.
+                dbDefaultBindingSource.Current("Postingdate") = gPostingDate
+                dbDefaultBindingSource.EndEdit()
+
+                Try
+                    dbDefaultBindingSource.RaiseListChangedEvents = False
+                    dbDefaultTableAdapter.Update(_2008dataDataSet.dbDefault)
+                    dbDefaultTableAdapter.Fill(_2008dataDataSet.dbDefault)
+                    dbDefaultBindingSource.RaiseListChangedEvents = True
+
+                Catch ex As Exception
+
+                End Try
+
+            End If
+
+            newcal.DateTimePicker.Value = ControlDate
+            ' bChangeDate stays True only when dbDefaultBindingSource or CheckBookBindingSource has no
+            ' current row. CheckforAutoCharge therefore runs only when both have a current row and no
+            ' database load is in progress.
+            If bChangeDate Then
+            Else
+                If Not bDatabaseLoading Then
+                    CheckforAutoCharge()
                 End If
             End If
-
-
-        Else
-            ' The short date string is converted back to a Date, which drops the time of day.
-            ControlDate = Now.ToShortDateString
-        End If
-
-        ' An unassigned Date is midnight of 1/1/0001, which is what this time-only literal equals.
-        ' Any path that never set ControlDate therefore ends up on today's date.
-        If ControlDate = CDate("#12:00:00 AM#") Then ControlDate = Now.ToShortDateString
-
-        ' --------Set posting date to today-------------
-        If IsDate(ControlDate) Then
-            gPostingDate = CDate(ControlDate.ToShortDateString)
-        Else
-            gPostingDate = CDate(Now.ToShortDateString)
-        End If
-
-        ' Change in dbDefault binding source so that this user line's
-        ' posting date is remembered in case of shutdown and so everyone
-        ' can start with a common posting date.
-        If Not dbDefaultBindingSource.Current Is Nothing Then
-            ' If the save fails, the error is ignored. gPostingDate and the picker still change.
-            dbDefaultBindingSource.Current("Postingdate") = gPostingDate
-            dbDefaultBindingSource.EndEdit()
-
-            Try
-                dbDefaultBindingSource.RaiseListChangedEvents = False
-                dbDefaultTableAdapter.Update(_2008dataDataSet.dbDefault)
-                dbDefaultTableAdapter.Fill(_2008dataDataSet.dbDefault)
-                dbDefaultBindingSource.RaiseListChangedEvents = True
-
-            Catch ex As Exception
-
-            End Try
-
-        End If
-
-        newcal.DateTimePicker.Value = ControlDate
-        ' bChangeDate stays True only when dbDefaultBindingSource or CheckBookBindingSource has no
-        ' current row. CheckforAutoCharge therefore runs only when both have a current row and no
-        ' database load is in progress.
-        If bChangeDate Then
-        Else
-            If Not bDatabaseLoading Then
-                CheckforAutoCharge()
-            End If
-        End If
-        LastPostingDate = gPostingDate
-        Cursor = Cursors.Default
-        bInitDate = False
+            LastPostingDate = gPostingDate
+        Finally
+            Cursor = Cursors.Default
+            bInitDate = False
+        End Try
     End Sub
 #End Region
 
