@@ -218,6 +218,16 @@ Public Class ReportJobsTests
         Assert.Equal("Deposit Slips", f.TreeView1.Nodes(f.SetType).Nodes(f.SetSubType).Text)
     End Sub
 
+    ' A tenant's ledger printed before the tenant is deleted (a modal request) while the reports
+    ' window opened from the menu is still in the main window: the report window opens.
+    <Fact>
+    Public Sub ModalReportAfterTheMenusReportWindow()
+        Main.DisplayReports("Tenants", "", "", False, -1, -1, -1, False)
+        Answer(Function(x) TypeOf x Is frmReports AndAlso x.Modal, Sub(x) x.Close())
+        Main.DisplayReports("Tenants", "TenantDetails", "", True, -1, -1, -1, False)
+        Assert.False(BRIDEVIK.My.MyProject.Forms.frmReports.IsMdiChild)
+    End Sub
+
     ' Reports > Accounting on a checkbook with no property yet: the window opens, its property
     ' list empty.
     <Fact>

@@ -284,7 +284,9 @@ Partial Public Class frmMain
         ' show a frmReports window
         Cursor.Current = Cursors.WaitCursor
         ' This uses the default frmReports instance, so a value set by an earlier call stays when
-        ' its argument here is empty or -1.
+        ' its argument here is empty or -1. A modal request can't show the instance an earlier
+        ' request left in the main window as an MDI child: that one is closed and made anew.
+        If bModal AndAlso frmReports.IsMdiChild Then frmReports.Dispose()
         With frmReports
             If My.Settings.UseSeparatePreview Then
                 .Width = 580
