@@ -35,6 +35,7 @@ Public Class AccountingJobsTests
 
     ' The main window's checkbook and properties, read again as it does when a database opens.
     Private Shared Sub ReloadMain()
+        Main._2008dataDataSet.EnforceConstraints = False
         Main._2008dataDataSet.Clear()
         Main.CheckBookTableAdapter.Connection.ConnectionString = DataConnection
         Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
@@ -400,6 +401,18 @@ Public Class AccountingJobsTests
         f.DebitTextBox.Text = "80"
         f.ONjournalBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(80D, Sum("SELECT Debit FROM ONjournal"))
+    End Sub
+
+    ' Edit Journal Entries: a save that fails (the amount left empty) says so instead of dropping
+    ' the change unseen.
+    <Fact>
+    Public Sub FailedJournalSaveIsReported()
+        AddJournal(1000, "5300", 75, 0)
+        Dim f = Journal(False)
+        Dim said = ModalAnswer.Answer(Function(m) IsMessage(m, "Save Journal Entry"), Sub(m) m.Close())
+        f.DebitTextBox.Text = ""
+        f.ONjournalBindingNavigatorSaveItem.PerformClick()
+        Assert.False(said.Enabled)
     End Sub
 
     ' New Recurring Journal Entry: saved with Recur set and no entry number.

@@ -480,6 +480,7 @@ Public Class frmJournal
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Journal Entry")
         End Try
 
 
