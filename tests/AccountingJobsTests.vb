@@ -403,8 +403,8 @@ Public Class AccountingJobsTests
         Assert.Equal(80D, Sum("SELECT Debit FROM ONjournal"))
     End Sub
 
-    ' Edit Journal Entries: a save that fails (the amount left empty) says so instead of dropping
-    ' the change unseen.
+    ' Edit Journal Entries: a save that fails (the amount left empty) and a close whose save fails
+    ' (another user changed the entry meanwhile) each say so instead of dropping the change unseen.
     <Fact>
     Public Sub FailedJournalSaveIsReported()
         AddJournal(1000, "5300", 75, 0)
@@ -412,6 +412,12 @@ Public Class AccountingJobsTests
         Dim said = ModalAnswer.Answer(Function(m) IsMessage(m, "Save Journal Entry"), Sub(m) m.Close())
         f.DebitTextBox.Text = ""
         f.ONjournalBindingNavigatorSaveItem.PerformClick()
+        Assert.False(said.Enabled)
+        said = ModalAnswer.Answer(Function(m) IsMessage(m, "Save Journal Entry"), Sub(m) m.Close())
+        f.DescriptionTextBox1.Select()
+        f.DescriptionTextBox1.Text = "Paint"
+        Db.Execute("UPDATE ONjournal SET Description = 'Repairs'")
+        f.Close()
         Assert.False(said.Enabled)
     End Sub
 

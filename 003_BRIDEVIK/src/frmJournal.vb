@@ -575,7 +575,7 @@ Public Class frmJournal
 
         Try
             ' The form is hidden first so the save does not run behind a visible form. Any save
-            ' error is swallowed, and EnableMenus always runs. Mono validates every child on close
+            ' error is shown, and EnableMenus always runs. Mono validates every child on close
             ' and cancels when a bound box is empty: the form closes all the same, as it does on .NET.
             e.Cancel = False
             Me.Hide()
@@ -585,7 +585,7 @@ Public Class frmJournal
             ONjournalTableAdapter.Update(Me._2008dataDataSet.ONjournal)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Journal Entry")
 
         End Try
 
