@@ -89,7 +89,7 @@ Partial Public Class frmReceipts
                     Ten.Fields("Business_name").Value = Tenant_NameTextBox.Text
                 End If
                 Ten.Fields("Unit_Nbr").Value = cmbUnit.Text
-                Ten.Fields("Unit_ID").Value = UnitBindingSource.Current("ID")
+                Ten.Fields("Unit_ID").Value = "{guid {" & UnitBindingSource.Current("ID").ToString & "}}"
                 Ten.Fields("DisplayName").Value = Tenant_NameTextBox.Text
                 Ten.Fields("State").Value = UsrState1.State
                 Ten.Fields("Status").Value = 0
