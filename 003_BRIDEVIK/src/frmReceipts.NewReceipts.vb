@@ -38,7 +38,8 @@ Partial Public Class frmReceipts
             End If
         End If
         ' List-change events stay off while rows are edited and saved, and are turned back on at
-        ' the end. The early exit above returns before this point, so it leaves them untouched.
+        ' the end (or at the short-term exit below). The early exit above returns before this
+        ' point, so it leaves them untouched.
         TenantBindingSource.RaiseListChangedEvents = False
         ReceiptItemsBindingSource.RaiseListChangedEvents = False
         ReceiptsBindingSource.RaiseListChangedEvents = False
@@ -97,7 +98,8 @@ Partial Public Class frmReceipts
                 Ten.Fields("Updated_By").Value = gUser.Name
                 Ten.Update()
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Receipt")
+                TenantID = Guid.Empty
             End Try
             Try
                 Ten.Close()
@@ -111,6 +113,15 @@ Partial Public Class frmReceipts
             End Try
             Ten = Nothing
             myDB = Nothing
+            ' A tenant that was not written gets no receipt: nothing is saved.
+            If TenantID = Guid.Empty Then
+                TenantBindingSource.RaiseListChangedEvents = True
+                ReceiptItemsBindingSource.RaiseListChangedEvents = True
+                ReceiptsBindingSource.RaiseListChangedEvents = True
+                Me.ResumeLayout()
+                Me.Cursor = Cursors.Default
+                Exit Sub
+            End If
             ValidateActive(Me)
             ' Reloads tenants so the row written through DAO appears in the dataset.
             TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
