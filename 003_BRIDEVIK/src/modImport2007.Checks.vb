@@ -267,7 +267,7 @@ Partial Module modImport2007
                     End With
                 End If
             Catch ex As Exception
-
+                HandleError(ex)
             End Try
             ' Progress advances for skipped and failed records too, so the bar still ends at 100.
             fPercent = fPercent + fStep
