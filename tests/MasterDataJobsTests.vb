@@ -210,6 +210,29 @@ Public Class MasterDataJobsTests
         Assert.Equal(Drawing.Color.Red.ToArgb, page.GetPixel(page.Width \ 2, page.Height \ 2).ToArgb)
     End Sub
 
+    ' Properties > Building > Find Image, Delete, Find Image cancelled: the bar stays empty (the
+    ' dialog kept its last name, which the cancel took).
+    <Fact>
+    Public Sub CancelledPictureDialogsChangeNothing()
+        Dim bar = ShownProperties(Group).UsrPicBar1
+        bar.PictureBox1.WaitOnLoad = True
+        ' Kept in the temporary folder itself: the dialogs start where the last one ended, and
+        ' Mono's, started in a folder since deleted, fails (when there is no Desktop folder).
+        Dim files = {"red", "blue", "saved"}.Select(Function(f) Path.Combine(Path.GetTempPath(), Path.GetFileName(Dir) & f & ".bmp")).ToArray, saved = files(2)
+        For i = 0 To 0
+            Dim pic = New Drawing.Bitmap(4, 4)
+            Drawing.Graphics.FromImage(pic).Clear(If(i = 0, Drawing.Color.Red, Drawing.Color.Blue))
+            pic.Save(files(i), Drawing.Imaging.ImageFormat.Bmp)
+        Next
+        PickFile("Find Picture Files", files(0))
+        bar.btnOpen.PerformClick()
+        bar.btnDelete.PerformClick()
+        PickFile("Find Picture Files", "", "Cancel")
+        bar.btnOpen.PerformClick()
+        Assert.Null(bar.PictureBox1.Image)
+        Array.ForEach(files, AddressOf IO.File.Delete)
+    End Sub
+
     ' Properties > Attachments > Add new, twice: a file picked and described each time is
     ' kept under the property (the second, never made current under Mono, was not stored).
     <Fact>

@@ -113,13 +113,13 @@ Public MustInherit Class TestData
 
     ''' <summary>
     ''' The file dialog titled title, when it opens, is given the file (its file name box is the combo box that takes
-    ''' typing) and Open.
+    ''' typing) and its button (Open, Save or Cancel).
     ''' </summary>
-    Protected Shared Sub PickFile(ByVal title As String, ByVal file As String)
+    Protected Shared Sub PickFile(ByVal title As String, ByVal file As String, Optional ByVal button As String = "Open")
         ModalAnswer.Answer(Function(f) f.Text = title AndAlso f.Controls.OfType(Of ComboBox).Any,
                            Sub(f)
                                f.Controls.OfType(Of ComboBox).First(Function(b) b.DropDownStyle <> ComboBoxStyle.DropDownList).Text = file
-                               f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                               f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
                            End Sub)
     End Sub
 

@@ -48,8 +48,8 @@ Public Class usrPicBar
             .CheckFileExists = True
             .CheckPathExists = True
             .Title = "Find Picture Files"
-            .ShowDialog()
-            If .FileName > "" Then
+            Dim result As DialogResult = .ShowDialog()
+            If result = DialogResult.OK AndAlso .FileName > "" Then
                 FileName = .FileName
                 ' Setting ImageLocation may not load the image at once, so SetControls below can
                 ' still see no image. The Invalidated and LoadCompleted handlers run SetControls
