@@ -272,10 +272,10 @@ Public Class usrPicBar
             .SupportMultiDottedExtensions = False
             .OverwritePrompt = True
             .AddExtension = True
-            .ShowDialog()
+            Dim result As DialogResult = .ShowDialog()
             Dim savePath As String = .FileName
-            ' A cancelled dialog leaves FileName empty unless it already held a name.
-            If savePath > "" Then
+            ' A cancelled dialog keeps the name last saved to, so only OK saves.
+            If result = DialogResult.OK AndAlso savePath > "" Then
                 PictureBox1.Image.Save(savePath)
 
             End If
