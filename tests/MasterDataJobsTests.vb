@@ -931,6 +931,17 @@ Public Class MasterDataJobsTests
         Assert.Equal("Bob", Rows("SELECT First_Name FROM Tenant WHERE Surname = 'Park'").Fields(0).Value)
     End Sub
 
+    ' Tenants > Custom, a value typed into the tenant's user field, Save: the value is saved (its
+    ' update was never run).
+    <Fact>
+    Public Sub TenantUserFieldIsSaved()
+        Db.Execute("INSERT INTO UserFields (Group_ID, Tenant_ID, Property_ID, User_Title, [Value], Tenant) VALUES ('" & Group.ToString & "', '" & Tenant.ToString & "', '" & Prop.ToString & "', 'Pets', '', True)")
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        tf.UsrTenant11.UserFieldsBindingSource.Current("Value") = "One cat"
+        tf.btnSave.PerformClick()
+        Assert.Equal("One cat", Rows("SELECT [Value] FROM UserFields").Fields(0).Value)
+    End Sub
+
     ' Error paths the routines check: a charge of nothing or to no account is not written, a delete
     ' with nothing named deletes nothing, and a work order can't be billed without a tenant.
     <Fact>

@@ -173,8 +173,8 @@ Partial Public Class usrTenant
 
             Me.UserFieldsBindingSource.EndEdit()
             Try
-            Catch ex As Exception
                 Me.UserFieldsTableAdapter.Update(Me._2008dataDataSet.UserFields)
+            Catch ex As Exception
             End Try
             Me.OtherAcctsBindingSource.EndEdit()
             Try
