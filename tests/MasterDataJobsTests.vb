@@ -942,6 +942,28 @@ Public Class MasterDataJobsTests
         Assert.Equal("One cat", Rows("SELECT [Value] FROM UserFields").Fields(0).Value)
     End Sub
 
+    ' Tenants, from a tenant paying monthly to one with no rent type (an upgraded database), then to
+    ' one paying Other: each shows its own ledger (the screen's refresh stopped at the rent type and
+    ' left the ledger of the tenant before).
+    <Fact>
+    Public Sub TenantWithNoOrOtherRentTypeShowsItsLedger()
+        Dim bo = Guid.NewGuid, cy = Guid.NewGuid
+        For Each t In {bo, cy}
+            Db.Execute("INSERT INTO Tenant (ID, Group_ID, Property_ID, Unit_ID, Unit_Nbr, DisplayName, Surname, Status) SELECT '" & t.ToString & "', Group_ID, Property_ID, Unit_ID, Unit_Nbr, 'X', 'X', 0 FROM Tenant WHERE ID = '" & Tenant.ToString & "'")
+        Next
+        Db.Execute("UPDATE Tenant SET OccType = 0")
+        Db.Execute("UPDATE Tenant SET Payment_type = 2 WHERE ID = '" & Tenant.ToString & "'")
+        Db.Execute("UPDATE Tenant SET Payment_type = 9 WHERE ID = '" & cy.ToString & "'")
+        AddCharge(ChargeType.Base, "3/1/2026", 900, 0)
+        AddCharge(ChargeType.Base, "3/1/2026", 700, 0, cy)
+        Dim tf = Shown(New frmTenant With {.Group = Group, .DefaultProperty = Prop})
+        For Each t In {Tenant, bo, cy}
+            tf.TenantBindingSource.Position = tf.TenantBindingSource.Find("ID", t)
+            Assert.Equal(If(t = bo, 0, 1), tf.UsrTenant11.TChargeBindingSource.Count)
+        Next
+        Assert.Equal("Other", tf.UsrTenant11.cmbRentType.Text)
+    End Sub
+
     ' Error paths the routines check: a charge of nothing or to no account is not written, a delete
     ' with nothing named deletes nothing, and a work order can't be billed without a tenant.
     <Fact>

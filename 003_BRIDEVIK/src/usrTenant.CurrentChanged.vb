@@ -178,7 +178,9 @@ Partial Public Class usrTenant
                     End If
                 End If
 
-                cmbRentType.SelectedIndex = TenantBindingSource.Current("Payment_type")
+                ' The rent type named above is selected: the stored code may be Null, and Other (9) is
+                ' not its place in the list.
+                cmbRentType.SelectedIndex = cmbRentType.Items.IndexOf(cmbRentType.Text)
                 If IsDBNull(TenantBindingSource.Current("Lease_ID")) Then
                     Lease_AdjustmentsBindingSource.Filter = "Lease_ID = '" & System.Guid.Empty.ToString & "'"
                 Else
