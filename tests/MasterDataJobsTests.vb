@@ -932,7 +932,8 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' Tenants > Custom, a value typed into the tenant's user field, Save: the value is saved (its
-    ' update was never run).
+    ' update was never run). A save that fails, the tenant changed elsewhere since it was shown, says
+    ' so and keeps the name typed (the failure was dropped and the tenant read again over it).
     <Fact>
     Public Sub TenantUserFieldIsSaved()
         Db.Execute("INSERT INTO UserFields (Group_ID, Tenant_ID, Property_ID, User_Title, [Value], Tenant) VALUES ('" & Group.ToString & "', '" & Tenant.ToString & "', '" & Prop.ToString & "', 'Pets', '', True)")
@@ -940,6 +941,14 @@ Public Class MasterDataJobsTests
         tf.UsrTenant11.UserFieldsBindingSource.Current("Value") = "One cat"
         tf.btnSave.PerformClick()
         Assert.Equal("One cat", Rows("SELECT [Value] FROM UserFields").Fields(0).Value)
+        Db.Execute("UPDATE Tenant SET Cell_Nbr = '555-0100'")
+        tf.UsrTenant11.FirstName.Focus() : tf.UsrTenant11.FirstName.Text = "Anna"
+        tf.UsrTenant11.LastName.Focus()
+        Dim told = ModalAnswer.Answer(Function(f) IsMessage(f, "Save Tenant"), Sub(f) f.Close())
+        tf.btnSave.PerformClick()
+        Assert.False(told.Enabled)
+        StopAnswers()
+        Assert.Equal("Anna", tf.UsrTenant11.FirstName.Text)
     End Sub
 
     ' Tenants, from a tenant paying monthly to one with no rent type (an upgraded database), then to

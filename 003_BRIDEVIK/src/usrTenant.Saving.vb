@@ -138,13 +138,15 @@ Partial Public Class usrTenant
             Me.TenantBindingSource.EndEdit()
 
             TenantBindingSource.RaiseListChangedEvents = False
-            ' Each table has its own Try, so a failed update of one table does not stop the later
-            ' ones.
+            ' Each other table has its own Try, so a failed update of one does not stop the later
+            ' ones. A failed tenant update stops the save: the edits stay on screen, not read over.
             Try
                 Me.TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
 
             Catch ex As Exception
-
+                TenantBindingSource.RaiseListChangedEvents = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Tenant")
+                Throw
             End Try
 
             Me.LeasesBindingSource.EndEdit()
