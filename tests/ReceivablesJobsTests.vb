@@ -148,10 +148,7 @@ Public Class ReceivablesJobsTests
     <Fact>
     Public Sub CreditIsHeldToItsChargeAndPostedBothSides()
         NewCharge(20D, "4200").Dispose()
-        Dim f = Shown(New frmCharges With {.SetNew = True})
-        GetType(frmCharges).GetMethod("TreeView1_NodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f,
-            {f.TreeView1, New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes(0).Nodes(0), MouseButtons.Left, 1, 0, 0)})
-        f.cmbCharge.Text = "Credit"
+        Dim f = NewCredit()
         f.DescriptionTextBox.Text = "Waive the fee"
         f.txtboxCredit.Text = "35"
         GetType(frmCharges).GetMethod("txtboxCredit_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.txtboxCredit, New System.ComponentModel.CancelEventArgs})
@@ -169,15 +166,21 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
     End Sub
 
+    ' Receivables > New One-Time Charge or Credits > Credit, the tenant clicked in the tree.
+    Private Function NewCredit() As frmCharges
+        Dim f = Shown(New frmCharges With {.SetNew = True})
+        GetType(frmCharges).GetMethod("TreeView1_NodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f,
+            {f.TreeView1, New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes(0).Nodes(0), MouseButtons.Left, 1, 0, 0)})
+        f.cmbCharge.Text = "Credit"
+        Return f
+    End Function
+
     ' A prepaid rent credit, saved unposted, opens again in Edit or Reverse Charges or Credits
     ' showing what it was entered as (it settles no charge), and the screen goes on to the next row.
     <Fact>
     Public Sub PrepaidCreditOpensAgain()
         NewCharge(75D, "4200").Dispose()
-        Dim f = Shown(New frmCharges With {.SetNew = True})
-        GetType(frmCharges).GetMethod("TreeView1_NodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f,
-            {f.TreeView1, New TreeNodeMouseClickEventArgs(f.TreeView1.Nodes(0).Nodes(0), MouseButtons.Left, 1, 0, 0)})
-        f.cmbCharge.Text = "Credit"
+        Dim f = NewCredit()
         f.cmbType.Text = "Prepaid Rent"
         f.txtboxCredit.Text = "50"
         f.txtboxCredit.DataBindings("Text").WriteValue()
