@@ -197,6 +197,31 @@ Public Class MoveJobsTests
         Assert.Equal(3, CInt(Rows("SELECT Status FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value))
     End Sub
 
+    ' Toolbar Move Out, tenant owed: a credit of 200 and deposits of 500 and 100 are refunded on
+    ' one check. Payables > Post Checks writes its rent refund on the ledger as a credit that
+    ' settles no charge (no CAMID), and the tenant's ledger is balanced again over it.
+    <Fact>
+    Public Sub MoveOutRefundsTheDepositsAndTheCredit()
+        Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Account, Type, CAMID, Description, Chg_Date, Post_Date, PostStatus, Charge, Payment, AmtApplied, Balance) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', '4100', -1, -1, 'Prepaid', #4/1/2026#, #4/1/2026#, 1, 0, 200, -200, -200)")
+        Db.Execute("UPDATE Tenant SET Current_Balance = -200")
+        Dim mo = Shown(New frmMoveOut)
+        mo.TreeView1.SelectedNode = mo.TreeView1.Nodes.Find(Tenant.ToString, True)(0)
+        Press(mo.WizardTemplate1, "btnNext")
+        Press(mo.WizardTemplate1, "btnNext")
+        Assert.Contains("800.00", mo.txtTtlAmount.Text)
+        mo.TextBox3.Text = "4001"
+        mo.UsrAcct2.GroupID = Group
+        mo.UsrAcct2.PropertyID = Prop
+        mo.UsrAcct2.Account = "1010"
+        mo.RadioButton2.Checked = True
+        mo.ckPost.Checked = True
+        mo.btnCreate.PerformClick()
+        Shown(New frmPost With {.SetType = "Disbursements"}).btnPost.PerformClick()
+        UpdateTenantLedgerBalance(Tenant)
+        Assert.False(IsDBNull(Rows("SELECT Balance FROM TCharge WHERE Type = 2").Fields(0).Value))
+    End Sub
+
     ' Tenants > Tracking > Add new, title, status, fine and wording typed, then Save, twice:
     ' both violations are kept under the tenant shown (the second replaced the first while Mono kept
     ' the first current), the title and status are the violation's, not the tenant's, and so is

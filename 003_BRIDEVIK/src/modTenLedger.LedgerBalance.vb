@@ -160,7 +160,7 @@ Rebalance:
                             dCredit = dCredit + bal + rsTen.Fields("AmtApplied").Value
                             ' On a credit row, CAMID holds the Recnum of the charge being
                             ' credited, not a CAM id.
-                            If rsTen.Fields("CAMID").Value > 0 Then
+                            If Not IsDBNull(rsTen.Fields("CAMID").Value) AndAlso rsTen.Fields("CAMID").Value > 0 Then
                                 Dim rsCredttenRow As DAO.Recordset = dbs.OpenRecordset("Select * from Tcharge where Recnum = " & rsTen.Fields("CAMID").Value.ToString)
                                 If rsCredttenRow.RecordCount > 0 Then
                                     Select Case rsCredttenRow.Fields("Type").Value
