@@ -146,6 +146,7 @@ Partial Public Class frmMoveOut
                     lCharge = lRAmount
                     sDescription = "Rent Refund"
                     sAccount = GetDefaultAccount(gGroup, AcctType.Rent)
+                    [cType] = ChargeType.Rent
             End Select
             ' Zero amounts add no item, so item numbers stay consecutive from 1.
             If lCharge <> 0 Then
