@@ -198,9 +198,9 @@ Public Class MoveJobsTests
     End Sub
 
     ' Toolbar Move Out, tenant owed: a credit of 200 and deposits of 500 and 100 are refunded on
-    ' one check, the credit charged back to rent. Payables > Post Checks writes its rent refund
-    ' on the ledger as a credit that settles no charge (no CAMID), and the tenant's ledger is
-    ' balanced again over it.
+    ' one check of three items, the credit charged back to rent. Payables > Post Checks writes its
+    ' rent refund on the ledger as a credit that settles no charge (no CAMID), and the tenant's
+    ' ledger is balanced again over it.
     <Fact>
     Public Sub MoveOutRefundsTheDepositsAndTheCredit()
         Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Account, Type, CAMID, Description, Chg_Date, Post_Date, PostStatus, Charge, Payment, AmtApplied, Balance) VALUES ('" &
@@ -218,6 +218,7 @@ Public Class MoveJobsTests
         mo.RadioButton2.Checked = True
         mo.ckPost.Checked = True
         mo.btnCreate.PerformClick()
+        Assert.Equal(3, CInt(Rows("SELECT Item_Count FROM Checks").Fields(0).Value))
         Assert.Equal(CInt(ChargeType.Rent), CInt(Rows("SELECT Type FROM TCharge WHERE Description = 'Refund Rent Refund'").Fields(0).Value))
         Shown(New frmPost With {.SetType = "Disbursements"}).btnPost.PerformClick()
         UpdateTenantLedgerBalance(Tenant)

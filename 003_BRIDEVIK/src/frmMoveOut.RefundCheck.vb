@@ -181,7 +181,7 @@ Partial Public Class frmMoveOut
         ' Do checks table update
         With ChecksBindingSource
             ' After the loop, iItemNumber is one more than the number of items added.
-            .Current("Item_Count") = iItemNumber
+            .Current("Item_Count") = iItemNumber - 1
         End With
         ChecksBindingSource.EndEdit()
 
