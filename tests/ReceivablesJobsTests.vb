@@ -142,6 +142,18 @@ Public Class ReceivablesJobsTests
         Assert.Equal(-75D, Ledger("4200"))
     End Sub
 
+    ' A charge handed on for the unit's second tenant (Tenants > Tracking > Charge Fine, a work
+    ' order's Bill) opens on that tenant, ready to be entered.
+    <Fact>
+    Public Sub HandedOnChargeOpensOnItsTenant()
+        AddSecondTenant()
+        Dim f As New frmCharges With {.SetNew = True}
+        f.CreateCharge = New frmCharges.newCharge With {.TenantID = ToGuid(Rows("SELECT ID FROM Tenant WHERE Unit_Nbr = '102'").Fields(0).Value).ToString, .Amount = 30D, .Description = "Noise"}
+        Shown(f)
+        Assert.Equal("Ben Ortiz", f.Tenant_NameTextBox.Text)
+        Assert.True(f.UsrAcct1.Enabled)
+    End Sub
+
     ' Receivables > New One-Time Charge or Credits > Credit: the tenant clicked in the tree, the
     ' open charge picked in the list and 35 typed against its 20 is held to the charge; posted, the
     ' credit takes A/R off the account to charge and settles the charge.

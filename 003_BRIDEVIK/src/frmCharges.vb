@@ -596,8 +596,10 @@ Public Class frmCharges
             If tCharge.Amount <> 0 Then
                 Dim bf As Boolean = False
                 BindingNavigatorAddNewItem.Enabled = False
+                ' A unit's first tenant is the unit node's Tag; further tenants, and tenants at root
+                ' level, are nodes keyed by tenant ID.
                 For Each Node As TreeNode In TreeView1.Nodes
-                    If Node.Tag = tCharge.TenantID Then
+                    If Node.Name = tCharge.TenantID Then
                         P = Node
                         bf = True
                     Else
@@ -605,6 +607,10 @@ Public Class frmCharges
                             Debug.Print(node1.Text)
                             If node1.Tag = tCharge.TenantID Then
                                 P = node1
+                                bf = True
+                                Exit For
+                            ElseIf node1.Nodes.ContainsKey(tCharge.TenantID) Then
+                                P = node1.Nodes(tCharge.TenantID)
                                 bf = True
                                 Exit For
                             End If
@@ -616,7 +622,7 @@ Public Class frmCharges
                     TreeView1.SelectedNode = P
                     TreeView1.Select()
 
-                    SelectNode(P.Tag)
+                    SelectNode(tCharge.TenantID)
                 End If
                 cmbCharge.Text = "Charge"
                 txtboxDebit.Text = tCharge.Amount.ToString
