@@ -143,14 +143,16 @@ Public Class ReceivablesJobsTests
     End Sub
 
     ' A charge handed on for the unit's second tenant (Tenants > Tracking > Charge Fine, a work
-    ' order's Bill) opens on that tenant, ready to be entered.
+    ' order's Bill) opens on that tenant, ready to be entered; a business with no display name is
+    ' named by its business name.
     <Fact>
     Public Sub HandedOnChargeOpensOnItsTenant()
         AddSecondTenant()
+        Db.Execute("UPDATE Tenant SET DisplayName = NULL, Business_Name = 'Ortiz Bakery' WHERE Unit_Nbr = '102'")
         Dim f As New frmCharges With {.SetNew = True}
         f.CreateCharge = New frmCharges.newCharge With {.TenantID = ToGuid(Rows("SELECT ID FROM Tenant WHERE Unit_Nbr = '102'").Fields(0).Value).ToString, .Amount = 30D, .Description = "Noise"}
         Shown(f)
-        Assert.Equal("Ben Ortiz", f.Tenant_NameTextBox.Text)
+        Assert.Equal("Ortiz Bakery", f.Tenant_NameTextBox.Text)
         Assert.True(f.UsrAcct1.Enabled)
     End Sub
 

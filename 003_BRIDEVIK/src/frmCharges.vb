@@ -986,7 +986,7 @@ Public Class frmCharges
             PropertyBindingSource.RemoveFilter()
             x = PropertyBindingSource.Find("ID", PropID)
             PropertyBindingSource.Position = x
-            If TenantBindingSource.Current("DisplayName") Is Nothing Then
+            If IsDBNull(TenantBindingSource.Current("DisplayName")) Then
                 Tenant_NameTextBox.Text = TenantBindingSource.Current("Business_name").ToString
             Else
                 Tenant_NameTextBox.Text = TenantBindingSource.Current("DisplayName").ToString
