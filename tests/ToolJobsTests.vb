@@ -86,6 +86,21 @@ Public Class ToolJobsTests
         End Try
     End Sub
 
+    ' A second archive of inactive tenants into the same file adds to it: the tenant archived
+    ' first stays in the archive.
+    <Fact>
+    Public Sub SecondArchiveKeepsTheTenantsArchivedFirst()
+        Dim archive = Path.Combine(guArchivesPath, "Tenant Archive.arc")
+        For Each name In {"Bob Gone", "Ann Smith"}
+            Call New DAO.DBEngine().OpenDatabase(DbFile).Execute("UPDATE Tenant SET Status = 3 WHERE DisplayName = '" & name & "'")
+            Dim arc = Shown(BRIDEVIK.My.MyProject.Forms.frmArchive)
+            arc.txtArchiveLocation.Text = archive
+            arc.btnOk.PerformClick()
+            Assert.Equal("Archive function complete.", arc.lblStatus.Text)
+        Next
+        Assert.Equal(2, Count(archive, "SELECT * FROM Tenant"))
+    End Sub
+
     ' Error path: with no inactive tenant, the archive reports failure, stays open and the tenants stay.
     <Fact>
     Public Sub ArchiveWithNoInactiveTenantFails()

@@ -29,9 +29,9 @@ Public Class frmArchive
         ProgressBar1.Visible = True
         btnOk.Enabled = False
 
-        ' The archive starts as a copy of model.mdb, so the tables that INSERT INTO ... IN expects
-        ' already exist there.
-        FileCopy(System.IO.Path.Combine(guSystemPath, "model.mdb"), sArchiveLocation)
+        ' A new archive starts as a copy of model.mdb, so the tables that INSERT INTO ... IN expects
+        ' already exist there. An archive file already there is added to.
+        If Not System.IO.File.Exists(sArchiveLocation) Then FileCopy(System.IO.Path.Combine(guSystemPath, "model.mdb"), sArchiveLocation)
 
         ' SystemDB must be set before OpenDatabase creates the default workspace.
         DBEngine.SystemDB = "System.mdw"
