@@ -520,7 +520,8 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         Assert.Equal(850D, CDec(Rows(file, "SELECT Current_Balance FROM Tenant").Fields(0).Value))
         Assert.Equal(2, Rows(file, "SELECT * FROM GLAccts WHERE Group_ID = '" & group.Substring(7, 36) & "' AND Account IN ('1010', '4100')").RecordCount)
         ' An old file with no password (null) and a second checkbook without a Defaults row is
-        ' imported whole as well.
+        ' imported whole as well; an account of a checkbook the file no longer has is left out,
+        ' and the import says so.
         Dim odb = New DAO.DBEngine().OpenDatabase(old)
         Dim sys = odb.OpenRecordset("System")
         sys.Edit()
@@ -528,7 +529,9 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         sys.Update()
         sys.Close()
         odb.Execute("INSERT INTO Checkbook (Check_Book_ID, Description) VALUES ('02', 'Elm Street')")
+        odb.Execute("INSERT INTO GLAccts (Grp_ID, Grp_Prop, Account_Nbr, Description, Grp_Prop_Acct) VALUES ('03', '', '1010', 'Cash', '031010')")
         odb.Close()
+        Dim said = Answer(Function(m) m.GetType.Name = "MessageBoxForm", Sub(m) m.Close())
         f = BRIDEVIK.My.MyProject.Forms.frmImport
         Try
             f.Show()
@@ -542,6 +545,7 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
             f.Dispose()
         End Try
         Assert.Equal(2, Rows(Path.Combine(Dir, "Second.mdb"), "SELECT * FROM CheckBook").RecordCount)
+        Assert.False(said.Enabled)
     End Sub
 
     ' Printer Setup lists the installed printers; OK keeps the printers of the main window's

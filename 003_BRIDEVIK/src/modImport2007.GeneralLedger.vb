@@ -55,7 +55,7 @@ Partial Module modImport2007
                 gID = GetID(recAccts.Fields("Grp_ID").Value, "Checkbook")
                 ' The Checkbook row supplies the asset, liability, equity, income and expense
                 ' ranges used to pick the parent. If no row matches, reading those fields throws
-                ' and the account is skipped by the outer Catch.
+                ' and the outer Catch skips the account with a message.
                 Try
                     rchkbk.Close()
                 Catch ex As Exception
@@ -286,6 +286,7 @@ Partial Module modImport2007
                     End Try
                 End With
             Catch ex As Exception
+                MsgBox("Error importing account " & strAccount)
             End Try
 Skip:
             ' The progress step is added for every source row, whether it was written, skipped or
@@ -434,7 +435,7 @@ Skip:
         rGL = Nothing
         recAccts = Nothing
         ' True is returned even when some accounts or defaults failed, because those errors are
-        ' caught inside the loops.
+        ' caught and reported inside the loops.
         AppendGL = True
 
 
