@@ -355,6 +355,14 @@ Public Class MasterDataJobsTests
         Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
     End Sub
 
+    ' Deleting a unit's tenants and attachments from a database that can't be opened (moved away)
+    ' fails to the caller instead of passing for done.
+    <Fact>
+    Public Sub UnitDataDeleteThatFailsReachesTheCaller()
+        gBRIDEVIKDatabase = Path.Combine(Dir, "Moved.mdb")
+        Assert.ThrowsAny(Of Exception)(Sub() DeleteUnitStuff(Unit))
+    End Sub
+
     ' Tools > View Screens > Name Lookup: a search by surname finds the tenant.
     <Fact>
     Public Sub NameLookupFindsTheTenant()

@@ -68,7 +68,7 @@ Partial Module modTenLedger
     ''' <summary>
     ''' Each tenant on the unit is deleted through DeleteTenant, and then the unit's attachments and
     ''' user fields are deleted. A failed tenant delete only shows a message and the loop goes on.
-    ''' Any exception is swallowed.
+    ''' Any exception reaches the caller once the database is closed.
     ''' </summary>
     Public Sub DeleteUnitStuff(ByVal UnitID As Guid)
 
@@ -99,6 +99,7 @@ Partial Module modTenLedger
             db.Close()
             db = Nothing
         Catch ex
+            Throw
         Finally
             If rs IsNot Nothing Then rs.Close()
             If db IsNot Nothing Then db.Close()
