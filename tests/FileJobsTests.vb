@@ -511,13 +511,19 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         Assert.Equal(1, ten.RecordCount)
         Assert.Equal(prop.Fields("ID").Value.ToString, ten.Fields("Property_Id").Value.ToString)
         Assert.Equal(Rows(file, "SELECT ID FROM Unit WHERE Unit_Nbr = '101'").Fields(0).Value.ToString, ten.Fields("Unit_Id").Value.ToString)
-        Dim tc = Rows(file, "SELECT * FROM TCharge")
-        Assert.Equal(1, tc.RecordCount)
+        Dim tc = Rows(file, "SELECT * FROM TCharge ORDER BY Type")
+        Assert.Equal(2, tc.RecordCount)
         Assert.Equal(ten.Fields("ID").Value.ToString, tc.Fields("Tenant_ID").Value.ToString)
         Assert.Equal(850D, CDec(tc.Fields("Charge").Value))
         ' A base rent charge ("B"): type Base; the tenant's ledger then owes it.
         Assert.Equal(9, CInt(tc.Fields("Type").Value))
         Assert.Equal(850D, CDec(Rows(file, "SELECT Current_Balance FROM Tenant").Fields(0).Value))
+        ' Her ledger is worked out: next due on her day (the 1st) of the month after the charge,
+        ' and the 500.00 deposit that no payment covers is booked as paid to the owner.
+        Assert.Equal(#1/1/2027#, CDate(Rows(file, "SELECT Date_Next_Due FROM Tenant").Fields(0).Value))
+        tc.MoveNext()
+        Assert.Equal(14, CInt(tc.Fields("Type").Value))
+        Assert.Equal(500D, CDec(tc.Fields("Charge").Value))
         Assert.Equal(2, Rows(file, "SELECT * FROM GLAccts WHERE Group_ID = '" & group.Substring(7, 36) & "' AND Account IN ('1010', '4100')").RecordCount)
         ' An old file with no password (null) and a second checkbook without a Defaults row is
         ' imported whole as well; an account of a checkbook the file no longer has is left out,

@@ -316,6 +316,7 @@ Partial Module modImport2007
                                     Case "C"
 
                                         rs_res.Fields("Charge").Value = rs.Fields("Chg_amt").Value
+                                        rs_res.Fields("Payment").Value = 0
                                         If Not IsDBNull(rs.Fields("chg_type").Value) Then
                                             Select Case rs.Fields("chg_type").Value
 
