@@ -606,7 +606,7 @@ ContinueJLoop:
             ' When a new property begins, in per-property mode, the finished property is written
             ' and the table reloaded, which sets its totals back to zero. In consolidated mode
             ' totals keep adding up across properties.
-            If CType(me1_rs.Fields("Property_ID").Value, Guid) <> PrevProp And PrevProp <> Guid.Empty Then
+            If ToGuid(me1_rs.Fields("Property_ID").Value) <> PrevProp And PrevProp <> Guid.Empty Then
                 If frmReports.ckConsolidate.Checked = False Then
                     TakeTotals(NetIndex, SqFt, NetIndex, mainds, ctr2, me1_rs.Fields("Account").Value, EndDate)
                     LoadOperatingTable(GroupID, PropertyID)
@@ -616,7 +616,7 @@ ContinueJLoop:
             'Loop thru account arrays and accumalate total in net index
 
             FirstTime = False
-            PrevProp = CType(me1_rs.Fields("Property_ID").Value, Guid)
+            PrevProp = ToGuid(me1_rs.Fields("Property_ID").Value)
 
             For i As Integer = 0 To NetIndex
                 If OperatingTable(i).Acct = me1_rs.Fields("Account").Value.ToString Then
