@@ -673,7 +673,7 @@ ContinueJLoop:
         Loop
         ' The last property never meets a property change inside the loop, so its totals are
         ' written here.
-        TakeTotals(NetIndex, SqFt, NetIndex, mainds, ctr2, me1_rs.Fields("Account").Value, EndDate)
+        TakeTotals(NetIndex, SqFt, NetIndex, mainds, ctr2, "", EndDate)
 
         If frmReports.ckConsolidate.Checked = True Then
 
