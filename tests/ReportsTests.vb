@@ -49,6 +49,7 @@ Public Class ReportsTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Db.Close()
         Form.Dispose()
+        BRIDEVIK.My.MyProject.Forms.frmReports = Nothing
         Directory.Delete(Dir, True)
     End Sub
 
@@ -118,6 +119,23 @@ Public Class ReportsTests
         Assert.Equal({"4000", "4999", "5000", "5999"}, modReporting.OperatingTable.Skip(1).Take(4).Select(Function(r) r.Acct))
         Assert.Equal("T", modReporting.OperatingTable(2).RecordType)
         Assert.Equal("A", modReporting.OperatingTable(3).RecordType)
+    End Sub
+
+    ' The operating statement modReporting writes: each total of the property's table a line of
+    ' the Details table, the last property's written once its accounts run out.
+    <Fact>
+    Public Sub OperatingStatementWritesTheTotalLines()
+        AddTotalsAndBudget()
+        With BRIDEVIK.My.MyProject.Forms.frmReports
+            .UsrPropSelect1.Group = Group
+            .dtStart.Value = #1/1/2026#
+            .dtEnd.Value = #3/31/2026#
+        End With
+        Directory.CreateDirectory(Path.Combine(ReportBase, "Temp"))
+        modReporting.OperatingStatement(ReportBase, "", Group, Prop)
+        Dim file = Path.Combine(ReportBase, "Temp", "Temp.mdb")
+        Assert.Equal(1200D, Total(file, "Details", "Total_2", "Description = 'Total 4999'"))
+        Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Total 5999'"))
     End Sub
 
     <Fact>

@@ -396,9 +396,11 @@ ContinueJLoop:
         AddDAOField(tempp, "Owner_Zip", DataTypeEnum.dbText, 120)
 
         tempd.Name = "Details"
+        AddDAOField(tempd, "ID", DataTypeEnum.dbGuid, 0)
+        AddDAOField(tempd, "Code", DataTypeEnum.dbLong, 0)
         AddDAOField(tempd, "Select_Date", DataTypeEnum.dbDate, 0)
         AddDAOField(tempd, "From_Date", DataTypeEnum.dbDate, 0)
-        AddDAOField(tempd, "Account", DataTypeEnum.dbLong, 0)
+        AddDAOField(tempd, "Account", DataTypeEnum.dbText, 20)
         AddDAOField(tempd, "Description", DataTypeEnum.dbText, 80)
 
         AddDAOField(tempd, "Order", DataTypeEnum.dbInteger, 0)
