@@ -228,6 +228,27 @@ Public Class ReportJobsTests
         Assert.False(BRIDEVIK.My.MyProject.Forms.frmReports.IsMdiChild)
     End Sub
 
+    ' A tenant's Print Ledger, previewed from March 1, then again from January 1: the second
+    ' preview takes January's charge too (the first start date stayed in the selection).
+    <Fact>
+    Public Sub TenantLedgerTakesEachPreviewsStartDate()
+        Dim tenant = Guid.NewGuid
+        For Each c In {"#1/5/2026#, 'January rent'", "#3/5/2026#, 'March rent'"}
+            Db.Execute("INSERT INTO TCharge (ID, Tenant_ID, Group_Id, Property_Id, Chg_Date, Description, Charge) VALUES ('" & Guid.NewGuid.ToString & "', '" &
+                       tenant.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', " & c & ", 500)")
+        Next
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        WithMainShown(Sub()
+                          Main.DisplayReports("Tenants", "Tenant Ledger", "cstr({tcharge.tenant_ID}) = '{guid {" & tenant.ToString & "}}'", False, -1, -1, -1, False)
+                          f.dtStart.Value = #3/1/2026#
+                          f.Button2.PerformClick()
+                          Assert.DoesNotContain("January rent", String.Join(vbLf, f.reportDocument1.Render()))
+                          f.dtStart.Value = #1/1/2026#
+                          f.Button2.PerformClick()
+                          Assert.Contains("January rent", String.Join(vbLf, f.reportDocument1.Render()))
+                      End Sub)
+    End Sub
+
     ' Reports > Accounting on a checkbook with no property yet: the window opens, its property
     ' list empty.
     <Fact>

@@ -184,12 +184,12 @@ Partial Public Class frmReports
                 End If
                 lstrDBase = gBRIDEVIKDatabase
                 lintPageBreak = 0
-                ' gSQL is global, so the start-date condition stays in it after this report. The
-                ' Contains check keeps repeated previews from adding the same condition twice. The
-                ' date is written in the short date format of the current culture inside #
-                ' delimiters.
-                If gSQL > "" And Not gSQL.Contains("Chg_date") Then
-                    gSQL = gSQL & " and {Tcharge.Chg_date} >= #" & dtStart.Value.ToShortDateString & "#"
+                ' gSQL is global, so the start-date condition stays in it after this report. A
+                ' repeated preview cuts the earlier condition off and adds the start date shown
+                ' now. The date is written in the short date format of the current culture inside
+                ' # delimiters.
+                If gSQL > "" Then
+                    gSQL = Split(gSQL, " and {Tcharge.Chg_date}")(0) & " and {Tcharge.Chg_date} >= #" & dtStart.Value.ToShortDateString & "#"
                 End If
                 ReDim lParams(0)
                 lParams(0).ParamNum = 0
