@@ -210,26 +210,27 @@ Public Class MasterDataJobsTests
         Assert.Equal(Drawing.Color.Red.ToArgb, page.GetPixel(page.Width \ 2, page.Height \ 2).ToArgb)
     End Sub
 
-    ' Properties > Building > Find Image, Save Image to a file, another picture found, Save Image
-    ' cancelled: the file keeps the first picture. Delete, Find Image cancelled: the bar stays empty.
-    ' (Each dialog kept its last name, which the cancel took.)
+    ' Properties > Building > Find Image (a GIF), Save Image to a .jpg file: a JPEG (it was the
+    ' GIF). Another picture found, Save Image cancelled: the file keeps the first picture. Delete,
+    ' Find Image cancelled: the bar stays empty. (Each dialog kept its last name, which the cancel took.)
     <Fact>
     Public Sub CancelledPictureDialogsChangeNothing()
         Dim bar = ShownProperties(Group).UsrPicBar1
         bar.PictureBox1.WaitOnLoad = True
         ' Kept in the temporary folder itself: the dialogs start where the last one ended, and
         ' Mono's, started in a folder since deleted, fails (when there is no Desktop folder).
-        Dim files = {"red", "blue", "saved"}.Select(Function(f) Path.Combine(Path.GetTempPath(), Path.GetFileName(Dir) & f & ".bmp")).ToArray, saved = files(2)
+        Dim files = {"red.gif", "blue.bmp", "saved.jpg"}.Select(Function(f) Path.Combine(Path.GetTempPath(), Path.GetFileName(Dir) & f)).ToArray, saved = files(2)
         For i = 0 To 1
             Dim pic = New Drawing.Bitmap(4, 4)
             Drawing.Graphics.FromImage(pic).Clear(If(i = 0, Drawing.Color.Red, Drawing.Color.Blue))
-            pic.Save(files(i), Drawing.Imaging.ImageFormat.Bmp)
+            pic.Save(files(i), If(i = 0, Drawing.Imaging.ImageFormat.Gif, Drawing.Imaging.ImageFormat.Bmp))
         Next
         PickFile("Find Picture Files", files(0))
         bar.btnOpen.PerformClick()
         PickFile("Save Image", saved, "Save")
         bar.SaveImageToolStripMenuItem.PerformClick()
         Dim first = IO.File.ReadAllBytes(saved)
+        Assert.Equal(Drawing.Imaging.ImageFormat.Jpeg, Drawing.Image.FromStream(New MemoryStream(first)).RawFormat)
         PickFile("Find Picture Files", files(1))
         bar.btnOpen.PerformClick()
         PickFile("Save Image", "", "Cancel")

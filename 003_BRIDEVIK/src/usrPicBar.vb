@@ -274,9 +274,11 @@ Public Class usrPicBar
             .AddExtension = True
             Dim result As DialogResult = .ShowDialog()
             Dim savePath As String = .FileName
-            ' A cancelled dialog keeps the name last saved to, so only OK saves.
+            ' A cancelled dialog keeps the name last saved to, so only OK saves. The picture is
+            ' written in the format its name gives (a .bmp as a bitmap, else as a JPEG), whatever
+            ' format it was loaded or pasted in.
             If result = DialogResult.OK AndAlso savePath > "" Then
-                PictureBox1.Image.Save(savePath)
+                PictureBox1.Image.Save(savePath, If(IO.Path.GetExtension(savePath).ToLower = ".bmp", Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg))
 
             End If
         End With
