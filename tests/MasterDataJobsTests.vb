@@ -941,8 +941,9 @@ Public Class MasterDataJobsTests
     End Sub
 
     ' Tenants > Custom, a value typed into the tenant's user field, Save: the value is saved (its
-    ' update was never run). A save that fails, the tenant changed elsewhere since it was shown, says
-    ' so and keeps the name typed (the failure was dropped and the tenant read again over it).
+    ' update was never run). A save that fails, the unit or then the tenant changed elsewhere since
+    ' it was shown, says so and keeps the rent or name typed (the failure was dropped and the row
+    ' read again over it).
     <Fact>
     Public Sub TenantUserFieldIsSaved()
         Db.Execute("INSERT INTO UserFields (Group_ID, Tenant_ID, Property_ID, User_Title, [Value], Tenant) VALUES ('" & Group.ToString & "', '" & Tenant.ToString & "', '" & Prop.ToString & "', 'Pets', '', True)")
@@ -950,10 +951,16 @@ Public Class MasterDataJobsTests
         tf.UsrTenant11.UserFieldsBindingSource.Current("Value") = "One cat"
         tf.btnSave.PerformClick()
         Assert.Equal("One cat", Rows("SELECT [Value] FROM UserFields").Fields(0).Value)
+        Db.Execute("UPDATE Unit SET Rent_Nov = 900")
+        tf.UsrTenant11.UnitBindingSource.Current("Rent_Oct") = 950
+        Dim told = ModalAnswer.Answer(Function(f) IsMessage(f, "Save Tenant"), Sub(f) f.Close())
+        tf.btnSave.PerformClick()
+        Assert.False(told.Enabled)
+        Assert.Equal(950D, CDec(tf.UsrTenant11.UnitBindingSource.Current("Rent_Oct")))
         Db.Execute("UPDATE Tenant SET Cell_Nbr = '555-0100'")
         tf.UsrTenant11.FirstName.Focus() : tf.UsrTenant11.FirstName.Text = "Anna"
         tf.UsrTenant11.LastName.Focus()
-        Dim told = ModalAnswer.Answer(Function(f) IsMessage(f, "Save Tenant"), Sub(f) f.Close())
+        told = ModalAnswer.Answer(Function(f) IsMessage(f, "Save Tenant"), Sub(f) f.Close())
         tf.btnSave.PerformClick()
         Assert.False(told.Enabled)
         StopAnswers()

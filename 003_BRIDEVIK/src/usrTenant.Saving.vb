@@ -138,8 +138,8 @@ Partial Public Class usrTenant
             Me.TenantBindingSource.EndEdit()
 
             TenantBindingSource.RaiseListChangedEvents = False
-            ' Each other table has its own Try, so a failed update of one does not stop the later
-            ' ones. A failed tenant update stops the save: the edits stay on screen, not read over.
+            ' A failed tenant, lease, unit or violation update stops the save: the edits stay on
+            ' screen, not read over. A failed update of a later table does not stop the ones after it.
             Try
                 Me.TenantTableAdapter.Update(Me._2008dataDataSet.Tenant)
 
@@ -154,7 +154,9 @@ Partial Public Class usrTenant
 
                 Me.LeasesTableAdapter.Update(Me._2008dataDataSet.Leases)
             Catch ex As Exception
-
+                TenantBindingSource.RaiseListChangedEvents = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Tenant")
+                Throw
             End Try
 
 
@@ -162,7 +164,9 @@ Partial Public Class usrTenant
             Try
                 Me.UnitTableAdapter.Update(Me._2008dataDataSet.Unit)
             Catch ex As Exception
-
+                TenantBindingSource.RaiseListChangedEvents = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Tenant")
+                Throw
             End Try
 
 
@@ -170,7 +174,9 @@ Partial Public Class usrTenant
             Try
                 Me.VIOLATIONSTableAdapter.Update(Me._2008dataDataSet.VIOLATIONS)
             Catch ex As Exception
-
+                TenantBindingSource.RaiseListChangedEvents = True
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Tenant")
+                Throw
             End Try
 
             Me.UserFieldsBindingSource.EndEdit()
