@@ -275,8 +275,9 @@ Public Class FileJobsTests
     End Sub
 
     ' A posting date past the fiscal year end, answered "Change Fiscal Year", rolls the
-    ' checkbook's fiscal year forward one year; a date before it, answered Yes, re-opens the
-    ' previous year. The toolbar's list keeps showing the checkbook after each.
+    ' checkbook's fiscal year forward one year and becomes the posting date (it was today's); a
+    ' date before it, answered Yes, re-opens the previous year. The toolbar's list keeps showing
+    ' the checkbook after each.
     <Fact>
     Public Sub PostingDatePastTheYearRollsTheFiscalYear()
         Main.ddCheckbooks.ComboBox.BindingContext = Main.BindingContext
@@ -287,6 +288,7 @@ Public Class FileJobsTests
         t.Start()
         Main.ChangePostingDate(#1/15/2027#)
         t.Stop()
+        Assert.Equal(#1/15/2027#, gPostingDate)
         Dim ck = Rows(DbFile, "SELECT * FROM CheckBook WHERE ID = '" & Group & "'")
         Assert.Equal(2027, CInt(ck.Fields("Fiscal_Year").Value))
         Assert.Equal(#1/1/2027#, ck.Fields("Fiscal_Begin").Value)

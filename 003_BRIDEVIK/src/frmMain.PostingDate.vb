@@ -72,8 +72,7 @@ Partial Public Class frmMain
 
 
                             End Select
-                            ' ControlDate is not assigned on this path, so it keeps its default value.
-                            ' The midnight check below then replaces it with today's date.
+                            ' Either way the date chosen becomes the posting date.
                             If bGoToAnnualClose Then
 
                                 ' change the fiscal year on the current record
@@ -96,6 +95,7 @@ Partial Public Class frmMain
                                 CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
                                 CheckBookBindingSource.RaiseListChangedEvents = True
                                 RebindCheckbooks()
+                                ControlDate = NewDate
 
                             Else
                                 ControlDate = NewDate
