@@ -392,15 +392,24 @@ Public Class AccountingJobsTests
                    If(credit <> 0, 1, 0) & ", 'Accrual', #3/1/2026#, " & recur & ")")
     End Sub
 
-    ' Edit Journal Entries: the entry's amount changed and saved.
+    ' Edit Journal Entries: the entry's amount changed and saved, then that of an entry with no
+    ' number (one imported so) saved with no error message.
     <Fact>
     Public Sub EditJournalEntryChangesItsAmount()
         AddJournal(1000, "5300", 75, 0)
+        AddJournal(0, "5200", 20, 0) : Db.Execute("UPDATE ONjournal SET Entry_Nbr = NULL WHERE Account = '5200'")
         Dim f = Journal(False)
-        Assert.Equal(1, f.ONjournalBindingSource.Count)
+        Assert.Equal(2, f.ONjournalBindingSource.Count)
         f.DebitTextBox.Text = "80"
         f.ONjournalBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal(80D, Sum("SELECT Debit FROM ONjournal"))
+        Assert.Equal(100D, Sum("SELECT SUM(Debit) FROM ONjournal"))
+        Dim said = ModalAnswer.Answer(Function(m) IsMessage(m, "Save Journal Entry"), Sub(m) m.Close())
+        f.ONjournalBindingSource.Position = 1
+        f.DebitTextBox.Text = "25"
+        f.ONjournalBindingNavigatorSaveItem.PerformClick()
+        Assert.True(said.Enabled)
+        StopAnswers()
+        Assert.Equal(105D, Sum("SELECT SUM(Debit) FROM ONjournal"))
     End Sub
 
     ' Edit Journal Entries: a save that fails (the amount left empty) and a close whose save fails

@@ -765,9 +765,9 @@ Public Class frmJournal
     End Sub
 
     Private Sub Entry_NbrTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Entry_NbrTextBox.TextChanged
-        ' Example: entry number 1000 makes the offset 1001. CInt throws if the text is empty or
-        ' not numeric.
-        TextBox7.Text = CInt(Entry_NbrTextBox.Text) + 1
+        ' Example: entry number 1000 makes the offset 1001. Val reads an empty box (an entry with
+        ' no number) as 0, as the save does.
+        TextBox7.Text = Val(Entry_NbrTextBox.Text) + 1
 
     End Sub
 
