@@ -615,6 +615,15 @@ Public Class MasterDataJobsTests
         Assert.Equal("Noise, first notice", charge.Description)
     End Sub
 
+    ' Properties of a condo checkbook: the owner panel offers a new or an existing board member
+    ' (the new-member choice read "Existing Board Member:" and the other "Existing owner").
+    <Fact>
+    Public Sub CondoPropertiesOfferBoardMembers()
+        Db.Execute("UPDATE CheckBook SET Business = 1")
+        Dim pf = ShownProperties(Group)
+        Assert.Equal("New Board Member:|Existing Board Member:", pf.RadioButton1.Text & "|" & pf.RadioButton2.Text)
+    End Sub
+
     ' Properties > Insurance: a policy added and saved under the property.
     <Fact>
     Public Sub PropertyInsurancePolicyIsSaved()

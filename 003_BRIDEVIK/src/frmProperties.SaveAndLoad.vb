@@ -339,7 +339,7 @@ Partial Public Class frmProperties
             Me.lblAgent.Text = "Contact:"
             Me.lblAgentPhone.Text = "Contact Phone:"
             Me.RadioButton1.Text = "New Board Member:"
-            Me.RadioButton1.Text = "Existing Board Member:"
+            Me.RadioButton2.Text = "Existing Board Member:"
             Me.Owner.Text = "Board"
             Me.Label4.Text = "Add New or Existing Board Member to this Community"
         ElseIf Btype = uBusType.MobileHome Then
