@@ -353,7 +353,8 @@ Public Class AccountingJobsTests
     End Function
 
     ' New Journal Entries: a debit with its offsetting credit saved as two unposted entries
-    ' numbered from the checkbook's next journal number; the toolbar keeps showing the checkbook.
+    ' numbered from the checkbook's next journal number, at the posting date shown (not today's);
+    ' the toolbar keeps showing the checkbook.
     <Fact>
     Public Sub NewJournalEntryWithOffset()
         Db.Execute("UPDATE CheckBook SET Next_Journal_Nbr = 1000")
@@ -379,9 +380,11 @@ Public Class AccountingJobsTests
         Assert.Equal("5300", je.Fields("Account").Value)
         Assert.Equal(75D, CDec(je.Fields("Debit").Value))
         Assert.Equal(1000, CInt(je.Fields("Entry_Nbr").Value))
+        Assert.Equal(#3/15/2026#, CDate(je.Fields("OJ_Date").Value))
         je.MoveNext()
         Assert.Equal("1010", je.Fields("Account").Value)
         Assert.Equal(75D, CDec(je.Fields("Credit").Value))
+        Assert.Equal(#3/15/2026#, CDate(je.Fields("OJ_Date").Value))
         Assert.Equal(1002, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
         Assert.Equal(Group, Main.ddCheckbooks.ComboBox.SelectedItem("ID"))
     End Sub

@@ -284,6 +284,11 @@ Public Class frmJournal
                     End If
                 End If
 
+                ' The dates are read first: the pickers are bound to the rows, so once a new row is
+                ' Current they show its empty date as today.
+                Dim dEntryDate As Date = OJ_DateDateTimePicker.Value
+                Dim dOffsetDate As Date = DateTimePicker1.Value
+
                 ' The new row is made Current (Mono's AddNew leaves Current where it was). The
                 ' RemoveCurrent calls and the EndEdit below depend on that.
                 newrow = CType(ONjournalBindingSource.AddNew, DataRowView)
@@ -329,14 +334,14 @@ Public Class frmJournal
                 newrow("je_tYPE") = DBNull.Value
                 newrow("Account") = UsrAcct1.Account
                 newrow("Description") = DescriptionTextBox.Text
-                newrow("Oj_date") = OJ_DateDateTimePicker.Value
+                newrow("Oj_date") = dEntryDate
 
 
                 If ckPost.Checked And gUser.Edit_Posting Then
 
                     ' A posted non-recurring row is removed from the unposted list before Update
                     ' runs. A recurring row is kept even when posting succeeds.
-                    If PostJournal(newrow, OJ_DateDateTimePicker.Value, _2008dataDataSet) And Not bRecurring Then
+                    If PostJournal(newrow, dEntryDate, _2008dataDataSet) And Not bRecurring Then
 
                         ONjournalBindingSource.RemoveCurrent()
 
@@ -381,12 +386,12 @@ Public Class frmJournal
 
                     newrow("Account") = UsrAcct2.Account
                     newrow("Description") = TextBox4.Text
-                    newrow("Oj_date") = DateTimePicker1.Value
+                    newrow("Oj_date") = dOffsetDate
 
 
                     If ckPost.Checked And gUser.Edit_Posting Then
 
-                        If PostJournal(newrow, OJ_DateDateTimePicker.Value, _2008dataDataSet) And Not bRecurring Then
+                        If PostJournal(newrow, dEntryDate, _2008dataDataSet) And Not bRecurring Then
                             ONjournalBindingSource.RemoveCurrent()
                         End If
 
