@@ -486,6 +486,43 @@ Public Class PayablesJobsTests
         Assert.Equal(75D, Sum("SELECT Amt FROM CheckItems WHERE Account = '5400'"))
     End Sub
 
+    ' A line naming a property not on file: Save says so and keeps nothing of the save. Edit
+    ' Checks then shows the next check picked and saves it with the first check's lines as they
+    ' were; after Save & New on a new check, the next check saved brings none of its lines.
+    <Fact>
+    Public Sub CheckLineWithAnUnknownPropertyKeepsNothing()
+        AddCheck("1000", 0, "5300", 100D, "5400", 60D)
+        AddCheck("1001", 0, "5300", 40D)
+        Dim f As New frmCheck
+        f.SetType = "Check"
+        f.SetNew = False
+        Shown(f)
+        f.ChecksBindingSource.Position = f.ChecksBindingSource.Find("Check_Nbr", "1000")
+        f.UsrCheckItems2.Item(2).cmbProperty.Text = "Elm Ct"
+        Dim told = ModalAnswer.Answer(Function(m) m.GetType.Name = "MessageBoxForm", Sub(m) m.Close())
+        f.btnSave.PerformClick()
+        Assert.False(told.Enabled)
+        f.ChecksBindingSource.Position = f.ChecksBindingSource.Find("Check_Nbr", "1001")
+        Assert.Equal(1, f.UsrCheckItems2.RowCount)
+        f.btnSave.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM CheckItems WHERE Property_Name <> 'Elm Court'").RecordCount)
+        Assert.Equal(160D, Sum("SELECT SUM(Amt) FROM CheckItems WHERE Check_Nbr = '1000'"))
+        Dim n = NewCheck("Regular", "250.00", "40.00")
+        n.ckPost.Checked = False
+        Dim id As Guid = n.ChecksBindingSource.Current("ID")
+        n.UsrCheckItems2.Item(2).cmbProperty.Text = "Elm Ct"
+        told = ModalAnswer.Answer(Function(m) m.GetType.Name = "MessageBoxForm", Sub(m) m.Close())
+        n.btnSaveAndNew.PerformClick()
+        Assert.False(told.Enabled)
+        n.VendorBindingSource.Position = 0
+        Raise(n, "VendorDataGridView_CellClick")
+        n.UsrCheckItems2.Item(1).txtAmount.Text = "80.00"
+        n.ckPost.Checked = False
+        n.btnSave.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM CheckItems WHERE Amt = 80").RecordCount)
+        Assert.Equal(0, Rows("SELECT * FROM CheckItems WHERE Check_ID = '" & id.ToString & "'").RecordCount)
+    End Sub
+
     ' A manual check edited and saved stays manual; a printed check may be voided or marked
     ' for reprint; a Show choice that lists nothing leaves nothing to void or save; a Monthly
     ' template (its period 2 kept in PostStatus) is no voided check.

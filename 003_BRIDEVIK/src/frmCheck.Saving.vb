@@ -4,7 +4,7 @@ Partial Public Class frmCheck
     ''' <summary>
     ''' Edit path rebuilds every item from the grid and saves. New path fills the check, saves items
     ''' then check, and may advance numbering and post. An unknown property or unit shows a message
-    ''' and returns before any table adapter Update runs.
+    ''' and returns before any table adapter Update runs, the items put back as they were.
     ''' </summary>
     Private Sub SaveCheck()
 
@@ -29,7 +29,7 @@ Partial Public Class frmCheck
             Me.SuspendLayout()
 
             ' Stops bound controls refreshing on every delete and add. Notifications are turned
-            ' back on only after the tables are refilled. The items' stay on: without them Mono's
+            ' back on after the tables are refilled. The items' stay on: without them Mono's
             ' position in the item list goes stale as items are deleted and added.
             ChecksBindingSource.RaiseListChangedEvents = False
 
@@ -80,6 +80,12 @@ Partial Public Class frmCheck
                     If PropertyBindingSource.Count <> 1 Then
                         MsgBox("Property '" & uRowItem.cmbProperty.Text & "' not found.")
                         PropertyBindingSource.Filter = sFilter
+                        ' Nothing of this save is kept: the items are put back as they were, and
+                        ' the list events and the layout stopped above start again.
+                        CheckItemsBindingSource.CancelEdit()
+                        Me._2008dataDataSet.CheckItems.RejectChanges()
+                        ChecksBindingSource.RaiseListChangedEvents = True
+                        Me.ResumeLayout()
                         Exit Sub 'do not post unless property is found...
                     End If
                     PropertyID = PropertyBindingSource.Current("ID")
@@ -108,6 +114,10 @@ Partial Public Class frmCheck
                         If UnitBindingSource.Count <> 1 Then
                             MsgBox("Unit '" & uRowItem.cmbUnit.Text & "' not found.")
                             UnitBindingSource.Filter = sFilter
+                            CheckItemsBindingSource.CancelEdit()
+                            Me._2008dataDataSet.CheckItems.RejectChanges()
+                            ChecksBindingSource.RaiseListChangedEvents = True
+                            Me.ResumeLayout()
                             Exit Sub 'do not post unless property is found...
                         End If
                         CheckItemsBindingSource.Current("Unit_ID") = UnitBindingSource.Current("ID")
@@ -242,6 +252,9 @@ Partial Public Class frmCheck
                         If PropertyBindingSource.Count <> 1 Then
                             MsgBox("Property '" & Replace(uRowItem.cmbProperty.Text, "'", "''") & "' not found.")
                             PropertyBindingSource.Filter = sFilter
+                            ' The items added so far go, so that no later save writes them.
+                            CheckItemsBindingSource.CancelEdit()
+                            Me._2008dataDataSet.CheckItems.RejectChanges()
                             Exit Sub 'do not post unless property is found...
                         End If
                         PropertyID = PropertyBindingSource(0)("ID") ' Mono keeps Current past the filtered list
@@ -268,6 +281,8 @@ Partial Public Class frmCheck
                             If UnitBindingSource.Count <> 1 Then
                                 MsgBox("Unit '" & uRowItem.cmbUnit.Text & "' not found.")
                                 UnitBindingSource.Filter = sFilter
+                                CheckItemsBindingSource.CancelEdit()
+                                Me._2008dataDataSet.CheckItems.RejectChanges()
                                 Exit Sub 'do not post unless property is found
                             End If
                             CheckItemsBindingSource.Current("Unit_ID") = UnitBindingSource.Current("ID")
