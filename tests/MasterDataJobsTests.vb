@@ -58,13 +58,17 @@ Public Class MasterDataJobsTests
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' Toolbar Checkbooks: the checkbook's settings are edited on the form and Save writes them.
+    ' Toolbar Checkbooks: the checkbook's settings, and a receipt on the Register, are edited on
+    ' the form and Save writes them.
     <Fact>
     Public Sub CheckbookSettingsAreSaved()
+        Db.Execute("INSERT INTO Receipts (ID, Group_Id, Check_Nbr, PostStatus) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group.ToString & "', '101', 1)")
         Dim ck = Shown(New frmCheckbook)
         ck.CheckBookBindingSource.Current("Description") = "Main account"
+        ck.FKCheckBookReceiptsBindingSource.Current("Check_Nbr") = "102"
         ck.btnSave.PerformClick()
         Assert.Equal("Main account", Rows("SELECT Description FROM CheckBook").Fields(0).Value)
+        Assert.Equal("102", Rows("SELECT Check_Nbr FROM Receipts").Fields(0).Value)
         ' The receipts drilled into are those of the period picked.
         ck.ToolStripComboBox1.SelectedIndex = 1
         ck.ToolStripComboBox1.SelectedIndex = 0

@@ -115,6 +115,11 @@ Partial Public Class frmCheckbook
             Catch ex As Exception
                 HandleError(ex)
             End Try
+            Try
+                ReceiptsTableAdapter.Update(_2008dataDataSet.Receipts)
+            Catch ex As Exception
+                HandleError(ex)
+            End Try
             ' The checkbook table is saved after its related tables.
             Try
                 CheckBookBindingSource.RaiseListChangedEvents = False
