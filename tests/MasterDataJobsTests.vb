@@ -421,6 +421,19 @@ Public Class MasterDataJobsTests
         Assert.Equal(0, Rows("SELECT * FROM Vendor").RecordCount + Rows("SELECT * FROM VendorYTD").RecordCount)
     End Sub
 
+    ' Vendors closed on an edit that can't be saved, the vendor changed elsewhere since it was
+    ' shown: closing says so (the failure was dropped and the edit lost unseen).
+    <Fact>
+    Public Sub VendorSaveFailingOnCloseIsShown()
+        Db.Execute("INSERT INTO Vendor (ID, Vendor_Name, Status) VALUES ('" & Guid.NewGuid.ToString & "', 'Acme', -1)")
+        Dim vf = Shown(New frmVendor)
+        Db.Execute("UPDATE Vendor SET City = 'Dayton'")
+        vf.VendorBindingSource.Current("Address") = "1 Main St"
+        Dim told = ModalAnswer.Answer(Function(f) IsMessage(f, "Save Vendor"), Sub(f) f.Close())
+        vf.Close()
+        Assert.False(told.Enabled)
+    End Sub
+
     ' Vendors > Insurance > New, twice: two policies saved under the vendor; the property's
     ' policy stays out of the vendor's list. The policy picked again is deleted alone, and the
     ' vendor's Save keeps the other.

@@ -318,7 +318,7 @@ Partial Public Class frmVendor
 
     Private Sub frmVendor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' Closing always tries to save, and any failure is swallowed so the form still closes.
+            ' Closing always tries to save; a failure is shown and the form still closes.
             ' The refresh of frmCheck and frmInvoices repeats the one done inside SaveVendor.
             SaveVendor()
             'As changes can affect check totals in main display -- update main display and frmcheck datasets!
@@ -339,6 +339,7 @@ Partial Public Class frmVendor
             End Try
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Save Vendor")
         End Try
         ' Menus are re-enabled whether or not the save succeeded.
         frmMain.EnableMenus()
