@@ -416,7 +416,8 @@ Public Class AccountingJobsTests
     End Sub
 
     ' Edit Journal Entries: a save that fails (the amount left empty) and a close whose save fails
-    ' (another user changed the entry meanwhile) each say so instead of dropping the change unseen.
+    ' (another user changed the entry meanwhile) each say so instead of dropping the change unseen;
+    ' so does a new entry's save with no property to take.
     <Fact>
     Public Sub FailedJournalSaveIsReported()
         AddJournal(1000, "5300", 75, 0)
@@ -430,6 +431,14 @@ Public Class AccountingJobsTests
         f.DescriptionTextBox1.Text = "Paint"
         Db.Execute("UPDATE ONjournal SET Description = 'Repairs'")
         f.Close()
+        Assert.False(said.Enabled)
+        ' New Journal Entries on a checkbook with no property yet opens, and its save says why.
+        Db.Execute("DELETE FROM Property")
+        ReloadMain()
+        f = Journal(True)
+        said = ModalAnswer.Answer(Function(m) IsMessage(m, "Save Journal Entry"), Sub(m) m.Close())
+        f.CreditTextBox.Text = "75"
+        f.ONjournalBindingNavigatorSaveItem.PerformClick()
         Assert.False(said.Enabled)
     End Sub
 

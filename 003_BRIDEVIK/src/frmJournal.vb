@@ -243,7 +243,8 @@ Public Class frmJournal
         CreditTextBox.Text = ""
         DescriptionTextBox.Text = ""
 
-        ComboBox2.Text = frmMain.PropertyBindingSource.Current("Property_Name")
+        ' With no property yet in the checkbook the box stays empty.
+        If frmMain.PropertyBindingSource.Current IsNot Nothing Then ComboBox2.Text = frmMain.PropertyBindingSource.Current("Property_Name")
         ' A new entry takes the global posting date, not today's date.
         OJ_DateDateTimePicker.Value = gPostingDate
 
