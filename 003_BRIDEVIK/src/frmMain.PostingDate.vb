@@ -95,12 +95,9 @@ Partial Public Class frmMain
                                 CheckBookTableAdapter.Fill(_2008dataDataSet.CheckBook)
                                 CheckBookBindingSource.RaiseListChangedEvents = True
                                 RebindCheckbooks()
-                                ControlDate = NewDate
-
-                            Else
-                                ControlDate = NewDate
 
                             End If
+                            ControlDate = NewDate
                             bChangeDate = False
                         ElseIf NewDate <= CurrentPostDate Then
 

@@ -38,7 +38,7 @@ Partial Public Class frmReceipts
             End If
         End If
         ' List-change events stay off while rows are edited and saved, and are turned back on at
-        ' the end (or at the short-term exit below). The early exit above returns before this
+        ' the end (the short-term exit below jumps there). The early exit above returns before this
         ' point, so it leaves them untouched.
         TenantBindingSource.RaiseListChangedEvents = False
         ReceiptItemsBindingSource.RaiseListChangedEvents = False
@@ -114,14 +114,7 @@ Partial Public Class frmReceipts
             Ten = Nothing
             myDB = Nothing
             ' A tenant that was not written gets no receipt: nothing is saved.
-            If TenantID = Guid.Empty Then
-                TenantBindingSource.RaiseListChangedEvents = True
-                ReceiptItemsBindingSource.RaiseListChangedEvents = True
-                ReceiptsBindingSource.RaiseListChangedEvents = True
-                Me.ResumeLayout()
-                Me.Cursor = Cursors.Default
-                Exit Sub
-            End If
+            If TenantID = Guid.Empty Then GoTo Restore
             ValidateActive(Me)
             ' Reloads tenants so the row written through DAO appears in the dataset.
             TenantTableAdapter.Fill(Me._2008dataDataSet.Tenant)
@@ -246,6 +239,7 @@ Partial Public Class frmReceipts
             myRecordset = Nothing
             myDB = Nothing
         End If
+Restore:
         TenantBindingSource.RaiseListChangedEvents = True
         ReceiptItemsBindingSource.RaiseListChangedEvents = True
         ReceiptsBindingSource.RaiseListChangedEvents = True
