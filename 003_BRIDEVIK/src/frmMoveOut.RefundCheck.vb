@@ -199,10 +199,10 @@ Partial Public Class frmMoveOut
     ''' </summary>
     Sub ttldue()
         Dim ttl As Decimal = 0
-        If Not IsDBNull(TextBox10.Text) Then ttl += CDec(TextBox10.Text)
-        If Not IsDBNull(Last_Mo_DepositTextBox.Text) Then ttl -= CDec(Last_Mo_DepositTextBox.Text)
-        If Not IsDBNull(Security_DepositTextBox.Text) Then ttl -= CDec(Security_DepositTextBox.Text)
-        If Not IsDBNull(Cleaning_FeeTextBox.Text) Then ttl -= CDec(Cleaning_FeeTextBox.Text)
+        If TextBox10.Text <> "" Then ttl += CDec(TextBox10.Text)
+        If Last_Mo_DepositTextBox.Text <> "" Then ttl -= CDec(Last_Mo_DepositTextBox.Text)
+        If Security_DepositTextBox.Text <> "" Then ttl -= CDec(Security_DepositTextBox.Text)
+        If Cleaning_FeeTextBox.Text <> "" Then ttl -= CDec(Cleaning_FeeTextBox.Text)
         txtTtlDue.Text = ttl.ToString("c2")
         If CDec(txtTtlDue.Text) > 0 Then
             Label20.Text = displayname.Text & " owes money. Press 'Next' to receive payment."
