@@ -228,7 +228,7 @@ Partial Public Class usrTenant
 
             RaiseEvent SaveCompleted()
         Catch ex As Exception
-
+            TenantBindingSource.RaiseListChangedEvents = True
             HandleError(ex)
         End Try
         ' This runs outside the Try, so bLoading is cleared even after an error.
