@@ -401,6 +401,7 @@ Public Class ReceivablesJobsTests
         Assert.Equal(1, CInt(c.Fields("PostStatus").Value))
         Assert.Equal(20D, Ledger("1200"))
         Assert.Equal(-20D, Ledger("4200"))
+        Assert.Equal(20D, Balance())
         ' New Tenant Receipts offers the charge (AmtApplied 0, below Charge) and spreads 20 onto it.
         Dim r = NewReceipt("20")
         Assert.StartsWith("Pool fee", r.TChargeDataGridView.Rows(0).Cells("Title").Value)
