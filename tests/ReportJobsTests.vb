@@ -184,8 +184,8 @@ Public Class ReportJobsTests
     End Sub
 
     ' Reports > Tenants after a work order report: Delinquent Tenants starts at 5 days late
-    ' (fewer work orders had lowered the box's maximum), and Lease Expiration lists the leases that
-    ' end within the coming year.
+    ' (fewer work orders had lowered the box's maximum) and previews as of the posting date, and
+    ' Lease Expiration lists the leases that end within the coming year.
     <Fact>
     Public Sub TenantReportsAfterAWorkOrderReport()
         Main.CheckBookBindingSource.Current("Next_WO_Nbr") = 3
@@ -197,6 +197,9 @@ Public Class ReportJobsTests
         f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Work Order Status")
         f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Delinquent Tenants")
         Assert.Equal(5D, f.NumericUpDown1.Value)
+        ' Its preview is as of the posting date.
+        f.Button2.PerformClick()
+        Assert.Contains("Parameter 0: " & #12/15/2026#.ToShortDateString, Shown(f.CrystalReportViewer1))
         f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Lease Expiration")
         f.Button2.PerformClick()
 

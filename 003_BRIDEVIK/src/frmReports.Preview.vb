@@ -214,7 +214,7 @@ Partial Public Class frmReports
                     UpdateAllTenantLedgers(guGroupID)
                 End If
                 lstrDBase = gBRIDEVIKDatabase
-                ReDim lParams(4)
+                ReDim lParams(2)
                 lParams(0).ParamNum = 0
                 lParams(0).ParamVal = gPostingDate
                 lParams(1).ParamNum = 1
