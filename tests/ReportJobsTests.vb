@@ -208,6 +208,20 @@ Public Class ReportJobsTests
         Assert.Contains("Elm lease", listing)
     End Sub
 
+    ' Reports > Members > Assessment Roll on a condo checkbook: the simplified roll is previewed.
+    <Fact>
+    Public Sub AssessmentRollPreviewsOnACondoCheckbook()
+        Main.CheckBookBindingSource.Current("business") = uBusType.Condo
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Assessment Roll")
+        f.cmbOpt2.Text = "Simplified"
+        f.Button2.PerformClick()
+
+        Assert.EndsWith("Tenants/RentRoll.rpt", f.reportDocument1.FileName.Replace("\", "/"))
+        Assert.Contains("Parameter 0: Assessment Roll", Shown(f.CrystalReportViewer1))
+    End Sub
+
     ' Accounting > Journal Reports, and the Deposits window's report button: the report each
     ' names is a node of the tree (List Journals, Deposit Slips), which the window opens on with its options.
     <Fact>

@@ -782,7 +782,7 @@ Partial Public Class frmReports
                 ReDim lParams(0)
                 lParams(0).ParamNum = 0
                 lParams(0).ParamVal = ReportName
-            Case "Rent Roll", "Assesssment Roll"
+            Case "Rent Roll", "Assessment Roll"
                 ' Month-to-date and year-to-date figures are refreshed before any roll layout
                 ' reads them.
                 UpdateMTDYTD()
