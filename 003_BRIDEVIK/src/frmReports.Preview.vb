@@ -800,6 +800,7 @@ Partial Public Class frmReports
                 lParams(0).ParamVal = ReportName
                 lParams(1).ParamNum = 1
                 lParams(1).ParamVal = ckConsolidate.Checked
+                lstrTable = "Tenant"
                 lstrField1 = "Unit_Nbr"
                 lstrField2 = "DisplayName"
                 lintPageBreak = 0
