@@ -208,6 +208,20 @@ Public Class ReportJobsTests
         Assert.Contains("Elm lease", listing)
     End Sub
 
+    ' Reports > Properties > Vacancy Loss is previewed through its ending date, and Reports >
+    ' Tenants > Billing Register for the one property keeps its page-break choice.
+    <Fact>
+    Public Sub VacancyLossAndBillingRegisterKeepTheirParameters()
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        f.Show()
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Vacancy Loss")
+        f.Button2.PerformClick()
+        Assert.Contains("Parameter 0: " & #12/15/2027#.ToShortDateString, Shown(f.CrystalReportViewer1))
+        f.TreeView1.SelectedNode = f.FindReportNode(f.TreeView1.Nodes, "Billing Register")
+        f.Button2.PerformClick()
+        Assert.Contains("Parameter 0: True", Shown(f.CrystalReportViewer1))
+    End Sub
+
     ' Reports > Members > Assessment Roll on a condo checkbook: the simplified roll is previewed.
     <Fact>
     Public Sub AssessmentRollPreviewsOnACondoCheckbook()

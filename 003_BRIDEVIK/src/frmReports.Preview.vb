@@ -260,7 +260,7 @@ Partial Public Class frmReports
                 End If
                 lstrDBase = BuildBilling(lAppName)
                 lblnConsolidate = True
-                ReDim lParams(1)
+                ReDim lParams(0)
                 lParams(0).ParamNum = 0
                 lParams(0).ParamVal = ckPageBreak.Checked
             Case "Aged Accounts Receivable"
@@ -284,7 +284,7 @@ Partial Public Class frmReports
             Case "Vacancy Loss"
                 lPath = IO.Path.Combine(lAppName & "Property", "VacancyLoss.rpt")
                 lstrDBase = gBRIDEVIKDatabase
-                ReDim lParams(1)
+                ReDim lParams(0)
                 lParams(0).ParamNum = 0
                 lParams(0).ParamVal = dtEnd.Value
             Case "Insurance"
