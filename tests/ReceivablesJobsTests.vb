@@ -178,6 +178,19 @@ Public Class ReceivablesJobsTests
         Assert.Equal(Sum("SELECT SUM(Debit) FROM Trans"), Sum("SELECT SUM(Credit) FROM Trans"))
         Assert.Equal(0D, Ledger("1200"))
         Assert.Equal(0D, Balance())
+        ' A prepaid rent credit posted against a sub-account leaves the tenant in credit; a receipt
+        ' posted then applies the open credits and is posted itself.
+        Db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, [Level]) VALUES ('" & Group.ToString & "', '" & Prop.ToString & "', '4100G', 'Rent, garages', 2)")
+        f = NewCredit()
+        f.cmbType.Text = "Prepaid Rent"
+        f.txtboxCredit.Text = "50"
+        f.txtboxCredit.DataBindings("Text").WriteValue()
+        f.UsrAcct2.Account = "4100G"
+        f.ckPost.Checked = True
+        f.BindingNavigatorSaveItem.PerformClick()
+        AddReceipt(10D, Rows("SELECT ID FROM TCharge WHERE Type = 3").Fields(0).Value)
+        Shown(New frmPost With {.SetType = "Receivables"}).btnPost.PerformClick()
+        Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Receipts").Fields(0).Value))
     End Sub
 
     ' Receivables > New One-Time Charge or Credits > Credit, the tenant clicked in the tree.

@@ -962,7 +962,7 @@ Done:
                   chargeamt = charge_rs.Fields("Payment").Value
                   ' Charges with no CR_Account stay unpaid.
                   If Not IsDBNull(charge_rs.Fields("CR_Account").Value) Then
-                     If charge_rs.Fields("CR_Account").Value Then
+                     If charge_rs.Fields("CR_Account").Value > "" Then
                         acct = charge_rs.Fields("CR_Account").Value
                         OutRow.AddNew()
                         CreatePostRecord(inRow, OutRow, acct, chargeamt, True, Postdate)
