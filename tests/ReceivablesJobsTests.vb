@@ -336,6 +336,14 @@ Public Class ReceivablesJobsTests
         Assert.Equal(40D, Ledger("1200"))
         Assert.Equal(-40D, Ledger("4200"))
         Assert.Equal(40D, Balance())
+        ' A retained deposit left unposted at move-out (a type the A/R posting takes no amount of)
+        ' is posted without a blank ledger row.
+        Db.Execute("INSERT INTO TCharge (ID, Group_ID, Property_ID, Unit_ID, Tenant_ID, Tenant_Name, Account, Type, CAMID, Description, Chg_Date, PostStatus, Charge, Payment, AmtApplied) VALUES ('" &
+                   Guid.NewGuid.ToString & "', '" & Group.ToString & "', '" & Prop.ToString & "', '" & Unit.ToString & "', '" & Tenant.ToString & "', 'Ann Lee', '2100', 11, 0, 'Retained Security Deposit', #3/20/2026#, 0, -100, 0, 0)")
+        f = Shown(New frmPost With {.SetType = "Charges and Credits"})
+        f.btnPost.PerformClick()
+        Assert.Equal(0, Rows("SELECT * FROM TCharge WHERE PostStatus = 0").RecordCount)
+        Assert.Equal(2, Rows("SELECT * FROM Trans").RecordCount)
     End Sub
 
     ' Receivables > Post Direct Deposits: each direct-deposit tenant gets a receipt of the

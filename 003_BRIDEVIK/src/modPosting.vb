@@ -1058,16 +1058,22 @@ Done:
 
                   acct = defaulttacct
                   trs.AddNew()
-                  Call CreatePostRecord(dr, trs, acct, amt, debit, PostDate)
-                  trs.Update()
+                  If CreatePostRecord(dr, trs, acct, amt, debit, PostDate) Then
+                     trs.Update()
+                  Else
+                     trs.CancelUpdate()
+                  End If
 
                   trs.AddNew()
 
                   acct = dr.Fields("Account").Value
                   ' The second row puts the opposite side on the row's own Account, so the pair
                   ' balances. Example: a charge of 75 debits A/R 75 and credits Account 75.
-                  Call CreatePostRecord(dr, trs, acct, amt, Not debit, PostDate)
-                  trs.Update()
+                  If CreatePostRecord(dr, trs, acct, amt, Not debit, PostDate) Then
+                     trs.Update()
+                  Else
+                     trs.CancelUpdate()
+                  End If
 
                End If
             End If
