@@ -83,8 +83,8 @@ Partial Module modImport2007
 
         Do While rsSrc.EOF = False
 
-            ' Any error on a tenant row skips that tenant's remaining slots, but progress still
-            ' advances below.
+            ' Any error on a tenant row skips that tenant's remaining slots with a message, but
+            ' progress still advances below.
             Try
 
                 'CODE FOR RECORDS WITH UNIT VALUE ONLY'
@@ -179,7 +179,7 @@ Partial Module modImport2007
                     re = Nothing
                 End If
             Catch ex As Exception
-
+                MsgBox("Error importing other accounts of tenant " & rsSrc.Fields("Name").Value)
             End Try
             ' Progress moves one step per tenant row, whether or not rows were written.
             progress += pct
