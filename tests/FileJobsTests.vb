@@ -538,13 +538,14 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         sys.Close()
         odb.Execute("INSERT INTO Checkbook (Check_Book_ID, Description) VALUES ('02', 'Elm Street')")
         odb.Execute("INSERT INTO GLAccts (Grp_ID, Grp_Prop, Account_Nbr, Description, Grp_Prop_Acct) VALUES ('03', '', '1010', 'Cash', '031010')")
-        ' A tenant whose water charge reads "N/A" is imported, and the import says that his
-        ' other accounts could not be.
+        ' A tenant whose water charge reads "N/A" and who has no billing cycle is imported, and
+        ' the import says that his other accounts and his ledger could not be.
         odb.Execute("INSERT INTO Tenant (Grp_ID, Grp_Prop, Property_Id, Grp_Prop_Unit, Grp_Prop_Unit_Name, Name, Unit_Nbr, Base_Rent, Billing_1_Charge, Unique_Tenant_ID, Current_Balance) " &
                     "VALUES ('01', '0101', '0101', '0101101', '0101101BOB JONES', 'Bob Jones', '101', 600, 'N/A', 'T-102', 0)")
         odb.Close()
         Dim said = Answer(Function(m) m.GetType.Name = "MessageBoxForm" AndAlso MessageText(m).StartsWith("Error importing account"), Sub(m) m.Close())
         Dim saidOther = Answer(Function(m) m.GetType.Name = "MessageBoxForm" AndAlso MessageText(m) = "Error importing other accounts of tenant Bob Jones", Sub(m) m.Close())
+        Dim saidLedger = Answer(Function(m) m.GetType.Name = "MessageBoxForm" AndAlso MessageText(m) = "Error calculating the ledger of tenant Bob Jones", Sub(m) m.Close())
         f = BRIDEVIK.My.MyProject.Forms.frmImport
         Try
             f.Show()
@@ -561,6 +562,7 @@ ONJournal: Acct_Nbr TEXT(50), Amount CURRENCY, Debit_Credit TEXT(50), Descriptio
         Assert.Equal(2, Rows(Path.Combine(Dir, "Second.mdb"), "SELECT * FROM Tenant").RecordCount)
         Assert.False(said.Enabled)
         Assert.False(saidOther.Enabled)
+        Assert.False(saidLedger.Enabled)
     End Sub
 
     ' The text of a message box.

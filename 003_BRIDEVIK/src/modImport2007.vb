@@ -146,9 +146,9 @@ Partial Module modImport2007
 
         If rsTenant.RecordCount Then
             While Not rsTenant.EOF
-                ' An exception ends only this tenant's work. MoveNext sits outside the Try, so the
-                ' loop moves on. Progress is not advanced when the failure comes before the ledger
-                ' pass ends.
+                ' An exception ends only this tenant's work, with a message. MoveNext sits outside
+                ' the Try, so the loop moves on. Progress is not advanced when the failure comes
+                ' before the ledger pass ends.
                 Try
                     'get the first charge input the first due date as the first charge +1 month
                     'get the security charge
@@ -357,7 +357,7 @@ Partial Module modImport2007
                     frmImport.UpdateStep(Progress)
 
                 Catch ex As Exception
-
+                    MsgBox("Error calculating the ledger of tenant " & rsTenant.Fields("DisplayName").Value)
                 End Try
 
                 rsTenant.MoveNext()
@@ -375,7 +375,8 @@ Partial Module modImport2007
         rsTenant = Nothing
         rsLedger = Nothing
 
-        ' Always returns True, so per-tenant failures are not reported to the caller.
+        ' Always returns True: per-tenant failures are reported by a message in the loop, not
+        ' to the caller.
         Return True    'return true
 
     End Function
