@@ -126,16 +126,21 @@ Public Class ReportsTests
     <Fact>
     Public Sub OperatingStatementWritesTheTotalLines()
         AddTotalsAndBudget()
-        With BRIDEVIK.My.MyProject.Forms.frmReports
-            .UsrPropSelect1.Group = Group
-            .dtStart.Value = #1/1/2026#
-            .dtEnd.Value = #3/31/2026#
-        End With
+        ' The report window set out for the Operating Statement, as picking it in the list does, the checkbook current in the main window.
+        BRIDEVIK.My.MyProject.Forms.frmMain.CheckBookTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & modGeneral.gBRIDEVIKDatabase & "'"
+        BRIDEVIK.My.MyProject.Forms.frmMain.CheckBookTableAdapter.Fill(BRIDEVIK.My.MyProject.Forms.frmMain._2008dataDataSet.CheckBook)
+        Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
+        GetType(frmReports).GetField("ReportName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, "Operating Statement")
+        f.FormatInterface()
+        f.UsrPropSelect1.Group = Group
+        f.cmbOpt2.Text = "All Accounts"
         Directory.CreateDirectory(Path.Combine(ReportBase, "Temp"))
         modReporting.OperatingStatement(ReportBase, "", Group, Prop)
         Dim file = Path.Combine(ReportBase, "Temp", "Temp.mdb")
         Assert.Equal(1200D, Total(file, "Details", "Total_2", "Description = 'Total 4999'"))
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Total 5999'"))
+        ' All accounts: the plain account's own line too.
+        Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000'"))
     End Sub
 
     <Fact>

@@ -97,28 +97,28 @@ Module modReporting
                 acctnumber = OperatingTable(i).Acct
                 OperatingTable(i).Percent_1 = 0
                 OperatingTable(i).Percent_2 = 0
-                Select Case frmReports.cmbOpt1.Text
-                    Case "Print All Accounts"
+                Select Case frmReports.cmbOpt2.Text
+                    Case "All Accounts"
                         CreateAccountLine(i, dbTemp, EndDate, Count, acctnumber)
-                    Case "Print All Accounts with Dollar Values"
+                    Case "Only Accounts with Activity"
                         ' In this mode a row is skipped only when both columns are exactly zero.
                         If OperatingTable(i).Total_1 <> 0 Or OperatingTable(i).Total_2 <> 0 Then
                             CreateAccountLine(i, dbTemp, EndDate, Count, acctnumber)
                         End If
                     ' With this option no line is written for detail rows, so only the rows
                     ' handled above reach the report.
-                    Case "Print Only Totals"
+                    Case "Only Totals"
                 End Select
             Case Else
                 acctnumber = OperatingTable(i).Acct
-                Select Case frmReports.cmbOpt1.Text
-                    Case "Print All Accounts"
+                Select Case frmReports.cmbOpt2.Text
+                    Case "All Accounts"
                         CreateAccountLine(i, dbTemp, EndDate, Count, acctnumber)
-                    Case "Print All Accounts with Dollar Values"
+                    Case "Only Accounts with Activity"
                         If OperatingTable(i).Total_1 <> 0 Or OperatingTable(i).Total_2 <> 0 Then
                             CreateAccountLine(i, dbTemp, EndDate, Count, acctnumber)
                         End If
-                    Case "Print Only Totals"
+                    Case "Only Totals"
                 End Select
         End Select
 
