@@ -141,6 +141,14 @@ Public Class ReportsTests
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Total 5999'"))
         ' All accounts: the plain account's own line too.
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000'"))
+        ' Consolidated, for the properties picked: each one's heading row, under its ID and with its square feet (none given for Elm Court).
+        Dim oak = Guid.NewGuid
+        Db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name, Bldg_Sq_Ft) VALUES ('" & oak.ToString & "', '" & Group.ToString & "', 'Oak Row', 100)")
+        f.UsrPropSelect1.Props.Add(Prop.ToString)
+        f.UsrPropSelect1.Props.Add(oak.ToString)
+        f.ckConsolidate.Checked = True
+        modReporting.OperatingStatement(ReportBase, "", Group, Prop)
+        Assert.Equal(100D, Total(file, "Property", "Bldg_Sq_Ft", "Property_Name = 'Oak Row' and ID = '" & oak.ToString & "'"))
     End Sub
 
     <Fact>

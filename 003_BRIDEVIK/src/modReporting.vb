@@ -380,6 +380,7 @@ ContinueJLoop:
         AddDAOField(tempp, "Heading", DataTypeEnum.dbText, 80)
         AddDAOField(tempp, "Footing", DataTypeEnum.dbText, 80)
         AddDAOField(tempp, "Opt1", DataTypeEnum.dbText, 20)
+        AddDAOField(tempp, "Opt2", DataTypeEnum.dbText, 20)
         AddDAOField(tempp, "Pct1", DataTypeEnum.dbText, 20)
         AddDAOField(tempp, "Pct2", DataTypeEnum.dbText, 20)
         AddDAOField(tempp, "AcctHdg", DataTypeEnum.dbText, 10)
@@ -542,9 +543,10 @@ ContinueJLoop:
                 ' Opening cash balance of the group's default cash account as of EndDate, for this
                 ' property.
                 StartBal = modglfunctions.GetStartTotal(EndDate, GAccount, GroupID.ToString, GotProp)
+                Prop = OpenQuery(dbSource, "Select * from Property where ID = [p0]", GotProp)
 
                 dbtemprop.AddNew()
-                dbtemprop.Fields("Grp_Prop").Value = Prop.Fields("Grp_Prop").Value
+                dbtemprop.Fields("ID").Value = Prop.Fields("ID").Value
                 dbtemprop.Fields("Property_Name").Value = Prop.Fields("Property_Name").Value
                 dbtemprop.Fields("Address_1").Value = Prop.Fields("Address_1").Value
                 dbtemprop.Fields("Address_2").Value = Prop.Fields("Address_2").Value
@@ -557,8 +559,8 @@ ContinueJLoop:
                     dbtemprop.Fields("Zip_Code").Value = Prop.Fields("Zip_Code").Value
                 End If
 
-                dbtemprop.Fields("sqft").Value = Prop.Fields("Bldg_Sq_Ft")
-                SqFt = Prop.Fields("Bldg_Sq_Ft").Value
+                dbtemprop.Fields("Bldg_Sq_Ft").Value = Prop.Fields("Bldg_Sq_Ft").Value
+                If Not IsDBNull(Prop.Fields("Bldg_Sq_Ft").Value) Then SqFt = Prop.Fields("Bldg_Sq_Ft").Value
 
                 dbtemprop.Fields("Cash").Value = StartBal
                 dbtemprop.Fields("Heading").Value = Prop.Fields("Report_Heading").Value
@@ -568,7 +570,7 @@ ContinueJLoop:
                 dbtemprop.Fields("Pct1").Value = TotalPercent_1
                 dbtemprop.Fields("Pct2").Value = TotalPercent_2
                 dbtemprop.Fields("AcctHdg").Value = testspace
-                dbtemprop.Fields("RangeHdg").Value = RangeHdg
+                dbtemprop.Fields("Range").Value = RangeHdg
 
                 dbtemprop.Update(DAO.UpdateCriteriaEnum.dbUpdateRegular, False)
 
