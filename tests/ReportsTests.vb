@@ -147,8 +147,11 @@ Public Class ReportsTests
         f.UsrPropSelect1.Props.Add(Prop.ToString)
         f.UsrPropSelect1.Props.Add(oak.ToString)
         f.ckConsolidate.Checked = True
+        f.cmbOpt1.Text = "Per Sq Ft/No Account Numbers"
         modReporting.OperatingStatement(ReportBase, "", Group, Prop)
         Assert.Equal(100D, Total(file, "Property", "Bldg_Sq_Ft", "Property_Name = 'Oak Row' and ID = '" & oak.ToString & "'"))
+        ' Amounts per square foot, and no account column.
+        Assert.Equal(100D, Total(file, "Property", "Bldg_Sq_Ft", "Property_Name = 'Oak Row' and Pct1 = '$SF' and AcctHdg = ''"))
     End Sub
 
     <Fact>
