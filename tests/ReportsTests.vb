@@ -141,6 +141,8 @@ Public Class ReportsTests
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Total 5999'"))
         ' All accounts: the plain account's own line too.
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000'"))
+        ' Repairs of 300 against rent of 1,200: a quarter of the income.
+        Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000' and Percent_1 = '" & 0.25D.ToString("p") & "'"))
         ' Consolidated, for the properties picked: each one's heading row, under its ID and with its square feet (none given for Elm Court).
         Dim oak = Guid.NewGuid
         Db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name, Bldg_Sq_Ft) VALUES ('" & oak.ToString & "', '" & Group.ToString & "', 'Oak Row', 100)")
@@ -152,6 +154,7 @@ Public Class ReportsTests
         Assert.Equal(100D, Total(file, "Property", "Bldg_Sq_Ft", "Property_Name = 'Oak Row' and ID = '" & oak.ToString & "'"))
         ' Amounts per square foot, and no account column.
         Assert.Equal(100D, Total(file, "Property", "Bldg_Sq_Ft", "Property_Name = 'Oak Row' and Pct1 = '$SF' and AcctHdg = ''"))
+        Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000' and Percent_1 = '" & 3D.ToString("c2") & "'"))
     End Sub
 
     <Fact>

@@ -730,22 +730,23 @@ ContinueJLoop:
                 TotalPercent_2 = ""
             Case "Account Numbers and Percentages"
                 testspace = acctnumber
-                ' "p" is the .NET percent format string, and "c2" below is currency with two
-                ' decimals in the current culture.
-                TotalPercent_1 = OperatingTable(I).Percent_1.ToString("p")
-                TotalPercent_2 = OperatingTable(I).Percent_2.ToString("p")
+                ' "p" is the .NET percent format string, which multiplies by 100 itself, so the
+                ' percent (25 for a quarter) is divided by 100 first. "c2" is currency with two
+                ' decimals in the current culture, for amounts and amounts per square foot.
+                TotalPercent_1 = (OperatingTable(I).Percent_1 / 100).ToString("p")
+                TotalPercent_2 = (OperatingTable(I).Percent_2 / 100).ToString("p")
             Case "Account Numbers and Per Sq Ft"
                 testspace = acctnumber
-                TotalPercent_1 = OperatingTable(I).Percent_1.ToString("p")
-                TotalPercent_2 = OperatingTable(I).Percent_2.ToString("p")
+                TotalPercent_1 = OperatingTable(I).Percent_1.ToString("c2")
+                TotalPercent_2 = OperatingTable(I).Percent_2.ToString("c2")
             Case "Per Sq Ft/No Account Numbers"
                 testspace = ""
-                TotalPercent_1 = OperatingTable(I).Percent_1.ToString("p")
-                TotalPercent_2 = OperatingTable(I).Percent_2.ToString("p")
+                TotalPercent_1 = OperatingTable(I).Percent_1.ToString("c2")
+                TotalPercent_2 = OperatingTable(I).Percent_2.ToString("c2")
             Case "Percentages/No Account Numbers"
                 testspace = ""
-                TotalPercent_1 = OperatingTable(I).Percent_1.ToString("p")
-                TotalPercent_2 = OperatingTable(I).Percent_2.ToString("p")
+                TotalPercent_1 = (OperatingTable(I).Percent_1 / 100).ToString("p")
+                TotalPercent_2 = (OperatingTable(I).Percent_2 / 100).ToString("p")
         End Select
         dbTemp.Fields("Account").Value = testspace
         dbTemp.Fields("Percent_2").Value = TotalPercent_1
