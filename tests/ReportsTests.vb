@@ -143,6 +143,10 @@ Public Class ReportsTests
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000'"))
         ' Repairs of 300 against rent of 1,200: a quarter of the income.
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000' and Percent_1 = '" & 0.25D.ToString("p") & "'"))
+        ' February's rent of 800 falls in the year-to-date column only: there the repairs are 15 percent.
+        AddTrans("4000", "2/5/2026", 0, 800)
+        modReporting.OperatingStatement(ReportBase, "", Group, Prop)
+        Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000' and Percent_1 = '" & 0.25D.ToString("p") & "' and Percent_2 = '" & 0.15D.ToString("p") & "'"))
         ' Consolidated, for the properties picked: each one's heading row, under its ID and with its square feet (none given for Elm Court).
         Dim oak = Guid.NewGuid
         Db.Execute("INSERT INTO Property (ID, Group_Id, Property_Name, Bldg_Sq_Ft) VALUES ('" & oak.ToString & "', '" & Group.ToString & "', 'Oak Row', 100)")

@@ -749,8 +749,8 @@ ContinueJLoop:
                 TotalPercent_2 = (OperatingTable(I).Percent_2 / 100).ToString("p")
         End Select
         dbTemp.Fields("Account").Value = testspace
-        dbTemp.Fields("Percent_2").Value = TotalPercent_1
-        dbTemp.Fields("Percent_1").Value = TotalPercent_2
+        dbTemp.Fields("Percent_1").Value = TotalPercent_1
+        dbTemp.Fields("Percent_2").Value = TotalPercent_2
         dbTemp.Fields("Total_1").Value = OperatingTable(I).Total_1.ToString("c2")
         dbTemp.Fields("Total_2").Value = OperatingTable(I).Total_2.ToString("c2")
 
