@@ -127,6 +127,7 @@ Public Class ReportsTests
     Public Sub OperatingStatementWritesTheTotalLines()
         AddTotalsAndBudget()
         ' The report window set out for the Operating Statement, as picking it in the list does, the checkbook current in the main window.
+        Db.Execute("UPDATE CheckBook SET Fiscal_End = #12/31/2026#")
         BRIDEVIK.My.MyProject.Forms.frmMain.CheckBookTableAdapter.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & modGeneral.gBRIDEVIKDatabase & "'"
         BRIDEVIK.My.MyProject.Forms.frmMain.CheckBookTableAdapter.Fill(BRIDEVIK.My.MyProject.Forms.frmMain._2008dataDataSet.CheckBook)
         Dim f = BRIDEVIK.My.MyProject.Forms.frmReports
@@ -159,6 +160,11 @@ Public Class ReportsTests
         ' Amounts per square foot, and no account column.
         Assert.Equal(100D, Total(file, "Property", "Bldg_Sq_Ft", "Property_Name = 'Oak Row' and Pct1 = '$SF' and AcctHdg = ''"))
         Assert.Equal(300D, Total(file, "Details", "Total_1", "Description = 'Account 5000' and Percent_1 = '" & 3D.ToString("c2") & "'"))
+        ' The previous fiscal year: the figures the accounts keep for it.
+        Db.Execute("UPDATE GLAccts SET Prev_Hist_Mar = 700 WHERE Account = '5000'")
+        f.cmbOpt4.Text = "Previous Fiscal Year"
+        modReporting.OperatingStatement(ReportBase, "", Group, Prop)
+        Assert.Equal(700D, Total(file, "Details", "Total_2", "Description = 'Total 5999'"))
     End Sub
 
     <Fact>

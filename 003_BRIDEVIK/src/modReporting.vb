@@ -627,7 +627,7 @@ ContinueJLoop:
                     ' Only plain accounts (type A) take balances. Other types get their values in
                     ' TakeTotals.
                     If OperatingTable(i).RecordType = "A" Then
-                        If frmReports.cmbOpt1.Text = "Previous Fiscal Year" Then
+                        If frmReports.cmbOpt4.Text = "Previous Fiscal Year" Then
                             totalbalance = 0
                             ' Prior-year amount = the twelve prior-year monthly figures plus
                             ' Prev_YTD. Null months add nothing.
