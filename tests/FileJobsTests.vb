@@ -218,6 +218,8 @@ Public Class FileJobsTests
         db.Execute("INSERT INTO UserFields (Tenant_ID, Group_ID, User_Title, [Value]) VALUES ('" & Tenant & "', '" & Group & "', 'Parking', 'B12')")
         db.Execute("INSERT INTO ReceiptItems (Receipt_ID, CAM_Description, CAM_Amount) VALUES ('99999999-9999-9999-9999-999999999999', 'Rent', 800)")
         db.Execute("INSERT INTO MICR (Group_ID, Account, Bank_Name) VALUES ('" & Group & "', '1010', 'First Bank')")
+        ' A refund check's charge row has no ID of its own: the preview passes it over.
+        db.Execute("INSERT INTO TCharge (Group_Id, Tenant_ID, Description, Charge) VALUES ('" & Group & "', '" & Tenant & "', 'Refund', -150)")
         db.Close()
         Using f As New frmImport
             f.Show()

@@ -203,23 +203,23 @@ Partial Public Class frmImport
                         bridevikRs.MoveFirst()
 
                         Do Until bridevikRs.EOF
-                            If Array.IndexOf(NumberKeyedTables, bridevikTable.Name) >= 0 Then
-                                strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
-                                & ".ID =" & SqlNumber(bridevikRs.Fields("ID").Value)
-                            ElseIf bridevikTable.Name = "Closes" Then
-                                strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
-                                & ".recID =" & SqlNumber(bridevikRs.Fields("recID").Value)
-                            ElseIf bridevikTable.Name = "MICR" Then
-                                strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
-                                & ".Group_ID =" & SqlText(bridevikRs.Fields("Group_ID").Value.ToString.Substring(7, 36)) & " and " & QuoteName(bridevikTable.Name) & ".Account = " & SqlText(bridevikRs.Fields("Account").Value.ToString)
-                            ElseIf bridevikTable.Name = "ReceiptItems" Then
-                                strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
-                                & ".Receipt_ID =" & SqlText(bridevikRs.Fields("Receipt_ID").Value.ToString.Substring(7, 36)) & " and " & QuoteName(bridevikTable.Name) & ".id = " & SqlNumber(bridevikRs.Fields("ID").Value)
-                            Else
-                                strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
-                                & ".ID = " & SqlText(bridevikRs.Fields("ID").Value.ToString.Substring(7, 36))
-                            End If
                             Try
+                                If Array.IndexOf(NumberKeyedTables, bridevikTable.Name) >= 0 Then
+                                    strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
+                                    & ".ID =" & SqlNumber(bridevikRs.Fields("ID").Value)
+                                ElseIf bridevikTable.Name = "Closes" Then
+                                    strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
+                                    & ".recID =" & SqlNumber(bridevikRs.Fields("recID").Value)
+                                ElseIf bridevikTable.Name = "MICR" Then
+                                    strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
+                                    & ".Group_ID =" & SqlText(bridevikRs.Fields("Group_ID").Value.ToString.Substring(7, 36)) & " and " & QuoteName(bridevikTable.Name) & ".Account = " & SqlText(bridevikRs.Fields("Account").Value.ToString)
+                                ElseIf bridevikTable.Name = "ReceiptItems" Then
+                                    strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
+                                    & ".Receipt_ID =" & SqlText(bridevikRs.Fields("Receipt_ID").Value.ToString.Substring(7, 36)) & " and " & QuoteName(bridevikTable.Name) & ".id = " & SqlNumber(bridevikRs.Fields("ID").Value)
+                                Else
+                                    strDeleteText = "Select * from " & QuoteName(bridevikTable.Name) & " where " & QuoteName(bridevikTable.Name) _
+                                    & ".ID = " & SqlText(bridevikRs.Fields("ID").Value.ToString.Substring(7, 36))
+                                End If
 
                                 bridevikRs1 = bridevikLocal.OpenRecordset(strDeleteText)
 
