@@ -220,6 +220,10 @@ Public Class FileJobsTests
         db.Execute("INSERT INTO MICR (Group_ID, Account, Bank_Name) VALUES ('" & Group & "', '1010', 'First Bank')")
         ' A refund check's charge row has no ID of its own: the preview passes it over.
         db.Execute("INSERT INTO TCharge (Group_Id, Tenant_ID, Description, Charge) VALUES ('" & Group & "', '" & Tenant & "', 'Refund', -150)")
+        ' More than 100 tables step the progress bar no further than its end.
+        For i = 1 To 70
+            db.Execute("CREATE TABLE Extra" & i & " (Note TEXT(20))")
+        Next
         db.Close()
         Using f As New frmImport
             f.Show()

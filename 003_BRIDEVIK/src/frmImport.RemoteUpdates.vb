@@ -61,10 +61,10 @@ Partial Public Class frmImport
             ProgressBar1.Value = 0
             ProgressBar1.Visible = True
             WizardPage6.HasPreviousButton = False
-            ' Integer conversion rounds the per-table step. With 80 tables, 0.8 becomes 1 per
-            ' table. With 50 tables or fewer the step is 0, and the bar only jumps to 100 at the
-            ' end.
-            ThousandthRecord = bridevikRemote.TableDefs.Count / 100
+            ' Integer division rounds the per-table step down, so all tables together never pass
+            ' the bar's 100. With 40 tables the step is 2. With more than 100 tables the step is 0,
+            ' and the bar only jumps to 100 at the end.
+            ThousandthRecord = 100 \ Math.Max(1, bridevikRemote.TableDefs.Count)
             lstChanges.Items.Clear()
             lstNew.Items.Clear()
             For Each bridevikTable In bridevikRemote.TableDefs
