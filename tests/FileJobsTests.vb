@@ -218,13 +218,19 @@ Public Class FileJobsTests
         db.Execute("INSERT INTO UserFields (Tenant_ID, Group_ID, User_Title, [Value]) VALUES ('" & Tenant & "', '" & Group & "', 'Parking', 'B12')")
         db.Execute("INSERT INTO ReceiptItems (Receipt_ID, CAM_Description, CAM_Amount) VALUES ('99999999-9999-9999-9999-999999999999', 'Rent', 800)")
         db.Execute("INSERT INTO MICR (Group_ID, Account, Bank_Name) VALUES ('" & Group & "', '1010', 'First Bank')")
-        ' A refund check's charge row has no ID of its own: the preview passes it over.
+        ' A refund check's charge row has no ID of its own: the preview passes it over, and the
+        ' import says it could not be imported.
         db.Execute("INSERT INTO TCharge (Group_Id, Tenant_ID, Description, Charge) VALUES ('" & Group & "', '" & Tenant & "', 'Refund', -150)")
         ' More than 100 tables step the progress bar no further than its end.
         For i = 1 To 70
             db.Execute("CREATE TABLE Extra" & i & " (Note TEXT(20))")
         Next
         db.Close()
+        Dim message As String = Nothing
+        Answer(Function(m) IsMessage(m, "Import Error"), Sub(m)
+                                                            message = m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)
+                                                            m.Close()
+                                                        End Sub)
         Using f As New frmImport
             f.Show()
             f.RadioButton4.Checked = True
@@ -234,6 +240,7 @@ Public Class FileJobsTests
             Assert.Contains("Table 'Vendor' has 1 new record", f.lstNew.Items.Cast(Of Object).Select(Function(o) o.ToString))
             f.AppendRemoteUpdates()
         End Using
+        Assert.Equal("1 record could not be imported.", message)
         Assert.Equal("Ann Smith-Jones", Rows(DbFile, "SELECT DisplayName FROM Tenant").Fields(0).Value)
         Assert.Equal("Salem", Rows(DbFile, "SELECT City FROM Tenant").Fields(0).Value)
         Assert.Equal(2, Rows(DbFile, "SELECT * FROM Vendor").RecordCount)

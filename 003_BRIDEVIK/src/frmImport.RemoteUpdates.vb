@@ -44,6 +44,7 @@ Partial Public Class frmImport
             Dim bridevikRemote As DAO.Database
             Dim dbeRemote As DAO.DBEngine
             Dim ThousandthRecord As Integer
+            Dim FailedRecords As Integer
             Dim bridevikLocal As DAO.Database
             Dim bridevikRs1 As DAO.Recordset
             Dim bridevikRstable As DAO.Recordset
@@ -79,7 +80,7 @@ Partial Public Class frmImport
                         'check if Import Table contains data
                         Do Until bridevikRstable.EOF
 
-                            ' Any failure for one row, including a bad key, is swallowed so the
+                            ' Any failure for one row, including a bad key, is counted and the
                             ' remaining rows still run. MoveNext stays outside the Try so the loop
                             ' always advances.
                             Try
@@ -132,11 +133,12 @@ Partial Public Class frmImport
                                         ' Runs on the remote database, so the embedded select
                                         ' reads the remote row and the IN clause writes it into
                                         ' the local file. Both tables need matching columns. A
-                                        ' failed insert is swallowed and adds no list line.
+                                        ' failed insert is counted and adds no list line.
                                         strInsertText = "insert into " & QuoteName(bridevikTable.Name) & " in " & SqlText(gBRIDEVIKDatabase) & " " & strDeleteText
                                         bridevikRemote.Execute(strInsertText)
                                         lstNew.Items.Add("One record added in '" & bridevikTable.Name & "'.")
                                     Catch ex As System.Exception
+                                        FailedRecords += 1
                                     End Try
                                 End If
 
@@ -145,6 +147,7 @@ Partial Public Class frmImport
                                 bridevikRs1 = Nothing
 
                             Catch ex As System.Exception
+                                FailedRecords += 1
                             End Try
 
                             bridevikRstable.MoveNext()
@@ -168,6 +171,7 @@ Partial Public Class frmImport
             bridevikRstable = Nothing
             bridevikRemote = Nothing
             dbeRemote = Nothing
+            If FailedRecords > 0 Then MsgBox(FailedRecords & Pluralize(" record", FailedRecords) & " could not be imported.", MsgBoxStyle.OkOnly, "Import Error")
 
         End If
     End Function
