@@ -232,6 +232,17 @@ Public Class ToolJobsTests
         Assert.True(fresh.BuildDatabase(DbFile, merge))
         Assert.Equal(1, Count(merge, "SELECT * FROM Merge"))
         Assert.Equal(1, Count(merge, "SELECT * FROM Merge WHERE Owner_Name = 'Pat Owner'"))
+        ' A few hundred tenants take the bar part of the way, short of the Word step at 90.
+        db = New DAO.DBEngine().OpenDatabase(DbFile)
+        For i = 1 To 300
+            db.Execute("INSERT INTO Tenant (ID, Group_Id, Property_Id, DisplayName, Status) VALUES ('" & Guid.NewGuid.ToString & "', '" & Group & "', '22222222-2222-2222-2222-222222222222', 'Tenant " & i & "', 1)")
+        Next
+        db.Close()
+        Dim many = Shown(New frmMailMerge)
+        many.btnTenant.Checked = True
+        Assert.True(many.BuildDatabase(DbFile, merge))
+        Assert.Equal(302, Count(merge, "SELECT * FROM Merge"))
+        Assert.InRange(many.ProgressBar1.Value, 11, 89)
     End Sub
 
     ' Help > Error Log > Email sends the log as an attachment (Outlook stand-in).

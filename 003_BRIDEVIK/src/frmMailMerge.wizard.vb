@@ -243,9 +243,9 @@ Partial Public Class frmMailMerge
                 End If
 
             End If
-            ' Each copied record advances the status value by RecordCount / 50. For example, 200
-            ' records add 4 per record.
-            lIncrementCounter = (rs1.RecordCount / 50)
+            ' Each copied record advances the status value by 50 / RecordCount, so the copy takes
+            ' the bar 50 further whatever the count. For example, 200 records add 0.25 per record.
+            lIncrementCounter = (50 / rs1.RecordCount)
 
             StartPoint = ProgressBar1.Value
             ' copy data to output file
