@@ -109,6 +109,11 @@ Public Class PayablesJobsTests
         Assert.Equal(195.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems"))
         Assert.Equal(3, Rows("SELECT * FROM InvoiceItems").RecordCount)
         f.InvoicesBindingSource.Position = f.InvoicesBindingSource.Find("Invoice_Nbr", "A-18")
+        ' A line's amount emptied and Save clicked (the toolbar takes no focus): the line is 0.00.
+        f.UsrCheckItems1.Item(2).txtAmount.Text = ""
+        f.btnSave.PerformClick()
+        Assert.Equal(120D, Sum("SELECT SUM(Amt) FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-18')"))
+        Assert.Equal(3, Rows("SELECT * FROM InvoiceItems").RecordCount)
         f.BtnDelete.PerformClick()
         Assert.Equal(1, Rows("SELECT * FROM Invoices").RecordCount)
         Assert.Equal(1, Rows("SELECT * FROM InvoiceItems").RecordCount)

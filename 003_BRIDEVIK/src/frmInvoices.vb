@@ -96,11 +96,11 @@ Public Class frmInvoices
                 InvoiceItemsBindingSource.Position = InvoiceItemsBindingSource.Count - 1
                 InvoiceItemsBindingSource.Current("ID") = Guid.NewGuid
                 InvoiceItemsBindingSource.Current("Invoice_ID") = InvoicesBindingSource.Current("ID")
-                ' CInt and CDec throw on empty or non-numeric text, which stops the save part way
-                ' through.
+                ' The line number is always one the grid set. An amount box left empty or not a
+                ' number gives 0.00, as leaving the box shows it.
                 InvoiceItemsBindingSource.Current("Item_Number") = CInt(UsrRow.TXTNum.Text)
                 InvoiceItemsBindingSource.Current("Account") = UsrRow.UsrAcct1.Account
-                InvoiceItemsBindingSource.Current("Amt") = CDec(UsrRow.txtAmount.Text)
+                InvoiceItemsBindingSource.Current("Amt") = UsrRow.Amount
 
                 If UsrRow.txtDescription.Text.Trim > "" Then
                     InvoiceItemsBindingSource.Current("Description") = UsrRow.txtDescription.Text
