@@ -120,9 +120,11 @@ Public Class PayablesJobsTests
     End Sub
 
     ' New in Edit or Delete Invoices after a saved invoice was shown: a line deleted from the new
-    ' invoice leaves the shown invoice's lines in the database.
+    ' invoice leaves the shown invoice's lines in the database. Add Item on the emptied grid takes
+    ' the vendor's account, its description none when the vendor has none.
     <Fact>
     Public Sub NewInvoiceLineDeletedKeepsTheShownInvoice()
+        Db.Execute("UPDATE VendorYTD SET Description = NULL")
         NewInvoice("A-18", "120.00", "30.50").Close()
         Dim f As New frmInvoices
         Shown(f)
@@ -132,6 +134,10 @@ Public Class PayablesJobsTests
         f.Additem()
         f.UsrCheckItems1.Item(1).txtAmount.Text = "10.00"
         f.btnDeleteItem.PerformClick()
+        f.btnDeleteItem.PerformClick()
+        f.btnAddItem.PerformClick()
+        Assert.Equal("5300", f.UsrCheckItems1.Item(1).UsrAcct1.Account)
+        f.UsrCheckItems1.Item(1).txtAmount.Text = "10.00"
         f.btnSave.PerformClick()
         Assert.Equal(150.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-18')"))
         Assert.Equal(1, Rows("SELECT * FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-19')").RecordCount)

@@ -536,7 +536,7 @@ Public Class frmInvoices
                 If IsDBNull(VendorYTDBindingSource.Current("Description")) = False Then
                     Description = VendorYTDBindingSource.Current("Description")
                 Else
-                    Description = UsrCheckItems1.Item(UsrCheckItems1.RowCount).txtDescription.Text
+                    Description = ""
                 End If
             End If
 
