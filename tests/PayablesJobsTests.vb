@@ -495,6 +495,11 @@ Public Class PayablesJobsTests
         Assert.Equal("1000", ck.Fields("Check_Nbr").Value)
         Assert.Equal(2, Rows("SELECT * FROM CheckItems").RecordCount)
         Assert.Equal(75D, Sum("SELECT Amt FROM CheckItems WHERE Account = '5400'"))
+        ' The first line's amount emptied and Save clicked (the toolbar takes no focus): 0.00.
+        f.UsrCheckItems2.Item(1).txtAmount.Text = ""
+        f.btnSave.PerformClick()
+        Assert.Equal(75D, Sum("SELECT Check_Amt FROM Checks"))
+        Assert.Equal(2, Rows("SELECT * FROM CheckItems").RecordCount)
     End Sub
 
     ' A line naming a property not on file: Save says so and keeps nothing of the save. Edit

@@ -54,14 +54,14 @@ Partial Public Class frmCheck
                     CheckItemsBindingSource.Position = CheckItemsBindingSource.Count - 1 ' Mono leaves Current on the row before
                     CheckItemsBindingSource.Current("ID") = Guid.NewGuid
                     CheckItemsBindingSource.Current("Check_ID") = ChecksBindingSource.Current("ID")
-                    ' CInt and CDec raise an exception on non-numeric text, before anything is
-                    ' written.
+                    ' The line number is always one the grid set. An amount box left empty or not
+                    ' a number gives 0.00, as leaving the box shows it.
                     CheckItemsBindingSource.Current("Item_Number") = CInt(uRowItem.TXTNum.Text)
                     CheckItemsBindingSource.Current("Account") = uRowItem.UsrAcct1.Account
-                    CheckItemsBindingSource.Current("Amt") = CDec(uRowItem.txtAmount.Text)
+                    CheckItemsBindingSource.Current("Amt") = uRowItem.Amount
 
                     ' Running total of item amounts, e.g. 100.00 and 25.50 give 125.50.
-                    CheckAmt = CheckAmt + CDec(uRowItem.txtAmount.Text)
+                    CheckAmt = CheckAmt + uRowItem.Amount
 
                     If uRowItem.txtDescription.Text.Trim > "" Then
                         CheckItemsBindingSource.Current("Description") = uRowItem.txtDescription.Text
@@ -232,8 +232,8 @@ Partial Public Class frmCheck
                         CheckItemsBindingSource.Current("Item_Number") = CInt(uRowItem.TXTNum.Text)
 
                         CheckItemsBindingSource.Current("Account") = uRowItem.UsrAcct1.Account
-                        CheckItemsBindingSource.Current("Amt") = CDec(uRowItem.txtAmount.Text)
-                        CheckAmt = CheckAmt + CDec(uRowItem.txtAmount.Text)
+                        CheckItemsBindingSource.Current("Amt") = uRowItem.Amount
+                        CheckAmt = CheckAmt + uRowItem.Amount
 
 
                         If uRowItem.txtDescription.Text.Trim > "" Then
