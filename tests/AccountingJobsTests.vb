@@ -442,11 +442,13 @@ Public Class AccountingJobsTests
         Assert.False(said.Enabled)
     End Sub
 
-    ' New Recurring Journal Entry: saved with Recur set and no entry number.
+    ' New Recurring Journal Entry: saved with Recur set and no entry number; Automatically Post is
+    ' not offered, nor on a new entry to a user without the posting right.
     <Fact>
     Public Sub RecurringJournalEntryIsSavedAsRecurring()
         Dim f = Journal(True, True)
         Assert.Equal("Create New Recurring Journal Entry", f.Text)
+        Assert.False(f.ckPost.Visible)
         f.UsrAcct1.Account = "5200"
         f.ComboBox1.Text = "Debit"
         f.CreditTextBox.Text = "150"
@@ -457,6 +459,8 @@ Public Class AccountingJobsTests
         Assert.Equal(1, je.RecordCount)
         Assert.True(CBool(je.Fields("Recur").Value))
         Assert.Equal(150D, CDec(je.Fields("Debit").Value))
+        gUser.Edit_Posting = False
+        Assert.False(Journal(True).ckPost.Visible)
     End Sub
 
     ' Batch Journal Entries: two balanced lines saved together, the journal number moved on;

@@ -196,7 +196,7 @@ Public Class frmJournal
 
         ' newly added controls
 
-        ckPost.Visible = bSetNew
+        ckPost.Visible = bSetNew And Not bRecurring And gUser.Edit_Posting
 
 
         TotalBatch()
