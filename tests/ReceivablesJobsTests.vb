@@ -252,6 +252,19 @@ Public Class ReceivablesJobsTests
         f.ckPost.Checked = False
         f.btnVoid.PerformClick()
         Assert.Equal("Prepaid Rent", NewReceipt("40").TChargeDataGridView.Rows(0).Cells("Title").Value)
+        ' On a checkbook of method 0 the charge is deleted; a delete that fails (another user
+        ' changed the charge meanwhile) says so, and the charge stays listed.
+        Db.Execute("UPDATE CheckBook SET Accounting_Method = 0")
+        Main.CheckBookTableAdapter.Fill(Main._2008dataDataSet.CheckBook)
+        f = Shown(New frmCharges)
+        f.ToolStripComboBox1.Text = "All"
+        f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Charge", 40D)
+        Db.Execute("UPDATE TCharge SET Description = 'Keys' WHERE Charge = 40")
+        Dim said = ModalAnswer.Answer(Function(m) IsMessage(m, "Reverse"), Sub(m) m.Close())
+        f.btnVoid.PerformClick()
+        Assert.False(said.Enabled)
+        Assert.Equal(1, Rows("SELECT * FROM TCharge WHERE Charge = 40").RecordCount)
+        Assert.NotEqual(-1, f.TChargeBindingSource.Find("Charge", 40D))
     End Sub
 
     ' Receivables > Edit or Reverse Charges or Credits > Delete: an unposted charge is

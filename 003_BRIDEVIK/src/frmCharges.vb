@@ -934,7 +934,9 @@ Public Class frmCharges
                 CreateChargeReversal(TChargeBindingSource.Current, ckPost.Checked, Date.MinValue)
             End If
         Catch ex As Exception
-
+            ' Nothing is reversed: the user is told, and the transaction is listed again.
+            Me._2008dataDataSet.TCharge.RejectChanges()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Reverse")
         End Try
     End Sub
 
