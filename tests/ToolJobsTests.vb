@@ -243,6 +243,9 @@ Public Class ToolJobsTests
         Assert.True(many.BuildDatabase(DbFile, merge))
         Assert.Equal(302, Count(merge, "SELECT * FROM Merge"))
         Assert.InRange(many.ProgressBar1.Value, 11, 89)
+        ' A checkbook with no property yet has no owner to merge, and says so by False.
+        Main.PropertyBindingSource.Filter = "Property_Name = 'None'"
+        Assert.False(fresh.BuildDatabase(DbFile, merge))
     End Sub
 
     ' Help > Error Log > Email sends the log as an attachment (Outlook stand-in).

@@ -19,8 +19,9 @@ Partial Public Class frmMailMerge
 
         Dim lStartPos As Integer
         ' This property ID is used only when bMerge is False, to limit the merge to the property
-        ' currently selected on the main form.
-        Dim MergeID As Guid = BRIDEVIK.frmMain.PropertyBindingSource.Current("ID")
+        ' currently selected on the main form; with no property yet it stays empty and matches none.
+        Dim MergeID As Guid
+        If BRIDEVIK.frmMain.PropertyBindingSource.Current IsNot Nothing Then MergeID = BRIDEVIK.frmMain.PropertyBindingSource.Current("ID")
         Dim StartPoint As Double
 
 
