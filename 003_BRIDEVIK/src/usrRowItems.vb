@@ -131,7 +131,7 @@ Public Class usrRowItems
     End Sub
 
     Private Sub txtAmount_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmount.Leave
-        ' The saving code converts the text with CDec, so it always holds a number.
+        ' The box is shown as the Amount that the saving code takes, always a number.
         txtAmount.Text = Amount.ToString("0.00")
     End Sub
 
