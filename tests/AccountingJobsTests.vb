@@ -387,6 +387,17 @@ Public Class AccountingJobsTests
         Assert.Equal(#3/15/2026#, CDate(je.Fields("OJ_Date").Value))
         Assert.Equal(1002, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
         Assert.Equal(Group, Main.ddCheckbooks.ComboBox.SelectedItem("ID"))
+        ' The next entry, posted as it is saved (Automatically Post), takes 1002 and moves the number on.
+        f = Journal(True)
+        f.ckPost.Checked = True
+        f.UsrAcct1.Account = "5300"
+        f.ComboBox1.Text = "Debit"
+        f.CreditTextBox.Text = "20"
+        f.DescriptionTextBox.Text = "Brushes"
+        f.ValidateChildren()
+        f.ONjournalBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(1, Rows("SELECT * FROM Trans WHERE Check_nbr = '1002'").RecordCount)
+        Assert.Equal(1003, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
     End Sub
 
     Private Sub AddJournal(ByVal nbr As Integer, ByVal account As String, ByVal debit As Decimal, ByVal credit As Decimal, Optional ByVal recur As Boolean = False)

@@ -410,19 +410,17 @@ Public Class frmJournal
                 ONjournalTableAdapter.Fill(_2008dataDataSet.ONjournal)
 
 
-                ' The next journal number is only saved to CheckBook here, when Automatically Post
-                ' is unchecked.
+                ' The next journal number is saved to CheckBook here, posted or not: the posting's
+                ' own write-back finds the number already moved on above, and leaves it.
                 If Not bRecurring Then
-                    If Not ckPost.Checked Then
-                        frmMain.CheckBookBindingSource.RaiseListChangedEvents = False
-                        frmMain.CheckBookBindingSource.Current("Next_Journal_Nbr") = lCheckNbr + 1
+                    frmMain.CheckBookBindingSource.RaiseListChangedEvents = False
+                    frmMain.CheckBookBindingSource.Current("Next_Journal_Nbr") = lCheckNbr + 1
 
-                        frmMain.CheckBookBindingSource.EndEdit()
-                        frmMain.CheckBookTableAdapter.Update(frmMain._2008dataDataSet.CheckBook)
-                        frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
-                        frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
-                        frmMain.RebindCheckbooks()
-                    End If
+                    frmMain.CheckBookBindingSource.EndEdit()
+                    frmMain.CheckBookTableAdapter.Update(frmMain._2008dataDataSet.CheckBook)
+                    frmMain.CheckBookTableAdapter.Fill(frmMain._2008dataDataSet.CheckBook)
+                    frmMain.CheckBookBindingSource.RaiseListChangedEvents = True
+                    frmMain.RebindCheckbooks()
 
                 End If
 
