@@ -228,7 +228,7 @@ Public Class FileJobsTests
         db.Close()
         Dim message As String = Nothing
         Answer(Function(m) IsMessage(m, "Import Error"), Sub(m)
-                                                            message = m.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)
+                                                            message = MessageText(m)
                                                             m.Close()
                                                         End Sub)
         Using f As New frmImport
