@@ -278,6 +278,8 @@ Public Class ReceivablesJobsTests
         f.BindingNavigatorDeleteItem.PerformClick()
         Assert.Equal(0, Rows("SELECT * FROM TCharge").RecordCount)
         Assert.Equal(0D, Balance())
+        ' Delete on the now empty list does nothing.
+        f.BindingNavigatorDeleteItem.PerformClick()
     End Sub
 
     ' Receivables > Create Late Charges: the tenant's late fee is charged and posted to the

@@ -854,6 +854,7 @@ Public Class frmCharges
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         ' The row is removed from the table first; Update then sends the delete and Fill reloads.
+        If TChargeBindingSource.Current Is Nothing Then Exit Sub
         TChargeBindingSource.RemoveCurrent()
         SuspendLayout()
         ValidateActive(Me)
