@@ -280,6 +280,9 @@ Public Class ReceivablesJobsTests
         Assert.Equal(0D, Balance())
         ' Delete on the now empty list does nothing.
         f.BindingNavigatorDeleteItem.PerformClick()
+        ' A checkbook with no property yet opens on its unposted charges all the same.
+        Main._2008dataDataSet._Property.Clear()
+        Assert.Contains("PostStatus=0", Shown(New frmCharges).TChargeBindingSource.Filter)
     End Sub
 
     ' Receivables > Create Late Charges: the tenant's late fee is charged and posted to the

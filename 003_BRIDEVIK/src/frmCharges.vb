@@ -867,7 +867,7 @@ Public Class frmCharges
         ' type > 1 keeps only types 2 and above in the list.
         Dim x As String = "Group_ID = '" & frmMain.CheckBookBindingSource.Current("ID").ToString & "' and type >1 "
         Dim x1 As String
-        If CurrentProperty.Checked Then
+        If CurrentProperty.Checked AndAlso frmMain.PropertyBindingSource.Current IsNot Nothing Then
             x = x & " and Property_ID = '" & frmMain.PropertyBindingSource.Current("ID").ToString & "'"
         End If
         x1 = ""
