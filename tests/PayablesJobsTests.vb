@@ -141,6 +141,13 @@ Public Class PayablesJobsTests
         f.btnSave.PerformClick()
         Assert.Equal(150.5D, Sum("SELECT SUM(Amt) FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-18')"))
         Assert.Equal(1, Rows("SELECT * FROM InvoiceItems WHERE Invoice_ID IN (SELECT ID FROM Invoices WHERE Invoice_Nbr = 'A-19')").RecordCount)
+        ' A checkbook with no chart of accounts yet gives a blank first line; Add Item adds one more.
+        Db.Execute("DELETE FROM GLAccts")
+        f = Shown(New frmInvoices)
+        f.BtnNew.PerformClick()
+        f.PopulateInvoice()
+        f.btnAddItem.PerformClick()
+        Assert.Equal(2, f.UsrCheckItems1.RowCount)
     End Sub
 
     ' New Invoices, Clear pressed on a half-typed invoice: only the invoice then saved is written.

@@ -509,11 +509,11 @@ Public Class frmInvoices
 
     ''' <summary>
     ''' A new line copies the account, description, property and unit from the last line. If the
-    ''' grid is empty, it uses the vendor's VendorYTD defaults instead.
+    ''' grid is empty or its last line blank, it uses the vendor's VendorYTD defaults instead.
     ''' </summary>
     Public Sub Additem()
         Dim GLAcct As String = "", Description As String = "", Term As String, PropUnit As String = ""
-        If UsrCheckItems1.RowCount > 0 Then
+        If UsrCheckItems1.Item(UsrCheckItems1.RowCount) IsNot Nothing Then
             GLAcct = UsrCheckItems1.Item(UsrCheckItems1.RowCount).UsrAcct1.Account
             Description = UsrCheckItems1.Item(UsrCheckItems1.RowCount).txtDescription.Text
             Term = UsrCheckItems1.Item(UsrCheckItems1.RowCount).cmbProperty.Text
@@ -525,7 +525,7 @@ Public Class frmInvoices
                 If IsDBNull(VendorYTDBindingSource.Current("GLACCounT")) = False Then
                     GLAcct = VendorYTDBindingSource.Current("GLACCounT")
                 Else
-                    If UsrCheckItems1.RowCount > 0 Then
+                    If UsrCheckItems1.Item(UsrCheckItems1.RowCount) IsNot Nothing Then
                         GLAcct = UsrCheckItems1.Item(UsrCheckItems1.RowCount).UsrAcct1.Account
                     Else
                         GLAcct = ""
