@@ -352,6 +352,15 @@ Public Class AccountingJobsTests
         Return Shown(f)
     End Function
 
+    ' A debit typed into the entry window: account, amount and description, each box left.
+    Private Shared Sub DebitEntry(ByVal f As frmJournal, ByVal account As String, ByVal amount As String, ByVal description As String)
+        f.UsrAcct1.Account = account
+        f.ComboBox1.Text = "Debit"
+        f.CreditTextBox.Text = amount
+        f.DescriptionTextBox.Text = description
+        f.ValidateChildren()
+    End Sub
+
     ' New Journal Entries: a debit with its offsetting credit saved as two unposted entries
     ' numbered from the checkbook's next journal number, at the posting date shown (not today's);
     ' the toolbar keeps showing the checkbook.
@@ -361,11 +370,7 @@ Public Class AccountingJobsTests
         ReloadMain()
         Main.ddCheckbooks.ComboBox.BindingContext = Main.BindingContext
         Dim f = Journal(True)
-        f.UsrAcct1.Account = "5300"
-        f.ComboBox1.Text = "Debit"
-        f.CreditTextBox.Text = "75"
-        f.DescriptionTextBox.Text = "Paint"
-        f.ValidateChildren()
+        DebitEntry(f, "5300", "75", "Paint")
         f.btnOffset.PerformClick()
         f.UsrAcct2.Account = "1010"
         f.TextBox4.Text = "Paint"
@@ -390,11 +395,7 @@ Public Class AccountingJobsTests
         ' The next entry, posted as it is saved (Automatically Post), takes 1002 and moves the number on.
         f = Journal(True)
         f.ckPost.Checked = True
-        f.UsrAcct1.Account = "5300"
-        f.ComboBox1.Text = "Debit"
-        f.CreditTextBox.Text = "20"
-        f.DescriptionTextBox.Text = "Brushes"
-        f.ValidateChildren()
+        DebitEntry(f, "5300", "20", "Brushes")
         f.ONjournalBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(1, Rows("SELECT * FROM Trans WHERE Check_nbr = '1002'").RecordCount)
         Assert.Equal(1003, CInt(Rows("SELECT Next_Journal_Nbr FROM CheckBook").Fields(0).Value))
@@ -460,11 +461,7 @@ Public Class AccountingJobsTests
         Dim f = Journal(True, True)
         Assert.Equal("Create New Recurring Journal Entry", f.Text)
         Assert.False(f.ckPost.Visible)
-        f.UsrAcct1.Account = "5200"
-        f.ComboBox1.Text = "Debit"
-        f.CreditTextBox.Text = "150"
-        f.DescriptionTextBox.Text = "Management fee"
-        f.ValidateChildren()
+        DebitEntry(f, "5200", "150", "Management fee")
         f.ONjournalBindingNavigatorSaveItem.PerformClick()
         Dim je = Rows("SELECT * FROM ONjournal")
         Assert.Equal(1, je.RecordCount)
@@ -663,11 +660,7 @@ Public Class AccountingJobsTests
     <Fact>
     Public Sub JournalEntriesMustBalance()
         Dim f = Journal(True)
-        f.UsrAcct1.Account = "5300"
-        f.ComboBox1.Text = "Debit"
-        f.CreditTextBox.Text = "40"
-        f.DescriptionTextBox.Text = "Paint"
-        f.ValidateChildren()
+        DebitEntry(f, "5300", "40", "Paint")
         Assert.True(f.lblInfo.Visible)
         Assert.Equal(40D, CDec(f.txtBalance.Text))
         f.btnOffset.PerformClick()

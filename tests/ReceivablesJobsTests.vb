@@ -181,13 +181,7 @@ Public Class ReceivablesJobsTests
         ' A prepaid rent credit posted against a sub-account leaves the tenant in credit; a receipt
         ' posted then applies the open credits and is posted itself.
         Db.Execute("INSERT INTO GLAccts (Group_ID, Property_ID, Account, Description, [Level]) VALUES ('" & Group.ToString & "', '" & Prop.ToString & "', '4100G', 'Rent, garages', 2)")
-        f = NewCredit()
-        f.cmbType.Text = "Prepaid Rent"
-        f.txtboxCredit.Text = "50"
-        f.txtboxCredit.DataBindings("Text").WriteValue()
-        f.UsrAcct2.Account = "4100G"
-        f.ckPost.Checked = True
-        f.BindingNavigatorSaveItem.PerformClick()
+        SavePrepaidCredit("4100G", True)
         AddReceipt(10D, Rows("SELECT ID FROM TCharge WHERE Type = 3").Fields(0).Value)
         Shown(New frmPost With {.SetType = "Receivables"}).btnPost.PerformClick()
         Assert.Equal(1, CInt(Rows("SELECT PostStatus FROM Receipts").Fields(0).Value))
@@ -202,20 +196,25 @@ Public Class ReceivablesJobsTests
         Return f
     End Function
 
+    ' A prepaid rent credit of 50 to the given account, saved posted or not.
+    Private Sub SavePrepaidCredit(ByVal account As String, ByVal post As Boolean)
+        Dim f = NewCredit()
+        f.cmbType.Text = "Prepaid Rent"
+        f.txtboxCredit.Text = "50"
+        f.txtboxCredit.DataBindings("Text").WriteValue()
+        f.UsrAcct2.Account = account
+        f.ckPost.Checked = post
+        f.BindingNavigatorSaveItem.PerformClick()
+    End Sub
+
     ' A prepaid rent credit, saved unposted, opens again in Edit or Reverse Charges or Credits
     ' showing what it was entered as (it settles no charge), and the screen goes on to the next row.
     <Fact>
     Public Sub PrepaidCreditOpensAgain()
         NewCharge(75D, "4200").Dispose()
-        Dim f = NewCredit()
-        f.cmbType.Text = "Prepaid Rent"
-        f.txtboxCredit.Text = "50"
-        f.txtboxCredit.DataBindings("Text").WriteValue()
-        f.UsrAcct2.Account = "4100"
-        f.ckPost.Checked = False
-        f.BindingNavigatorSaveItem.PerformClick()
+        SavePrepaidCredit("4100", False)
         Assert.Equal(-1, CInt(Rows("SELECT CAMID FROM TCharge WHERE Type = 2").Fields(0).Value))
-        f = Shown(New frmCharges)
+        Dim f = Shown(New frmCharges)
         f.ToolStripComboBox1.Text = "All"
         f.TChargeBindingSource.Position = f.TChargeBindingSource.Find("Payment", 50D)
         Assert.Equal("Prepaid Rent", f.cmbType.Text)
